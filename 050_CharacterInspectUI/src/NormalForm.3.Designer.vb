@@ -1,0 +1,4 @@
+Partial Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+End Class
