@@ -779,6 +779,9 @@ Public Class FZ_FormBase
 
     Public Enum FzPathKind As Integer
         Root = 0
+        common = 1
+        ImageFiles = 2
+        PrmDir = 3
     End Enum
 
     ''' <summary>
