@@ -158,7 +158,7 @@ Public Class NormalForm
     ''' </summary>
     Private Overloads Sub InitControl()
 
-        set_UnitDataN("cameraColor", Me.GetImageFormat(0))
+        UnitDataN("cameraColor") = Me.GetImageFormat(0)
 
         btnOK.Text = GetText("OK")
         btnCancel.Text = GetText("Cancel")
@@ -294,13 +294,13 @@ Public Class NormalForm
 
         ' Only a return of 0 keeps the measured size; any other result stores 640 x 480.
         If Me.GetImageSize(0, xsize, ysize) = 0 Then
-            Me.set_UnitDataN("cameraWidth", xsize)
-            Me.set_UnitDataN("cameraHeight", ysize)
+            Me.UnitDataN("cameraWidth") = xsize
+            Me.UnitDataN("cameraHeight") = ysize
         Else
             xsize = 640
             ysize = 480
-            Me.set_UnitDataN("cameraWidth", xsize)
-            Me.set_UnitDataN("cameraHeight", ysize)
+            Me.UnitDataN("cameraWidth") = xsize
+            Me.UnitDataN("cameraHeight") = ysize
         End If
 
     End Sub
@@ -309,7 +309,7 @@ Public Class NormalForm
     Private Sub DataLoad()
 
         ' 1 is the value of the labeling radio; any other value is treated as binary area.
-        If Me.get_UnitDataN("inspection") = 1 Then
+        If Me.UnitDataN("inspection") = 1 Then
             'ラベリング
             numLabelNo.Enabled = True
             cmbSort.Enabled = True
@@ -322,13 +322,13 @@ Public Class NormalForm
         End If
 
         '個数
-        lblCount.Text = CType(Me.get_UnitDataN("numOfLabels"), Integer)
+        lblCount.Text = CType(Me.UnitDataN("numOfLabels"), Integer)
         '面積
-        lblMenseki.Text = Me.get_UnitDataN("areaValue").ToString("f4")
+        lblMenseki.Text = Me.UnitDataN("areaValue").ToString("f4")
         '欠陥座標X
-        lblKPosX.Text = Me.get_UnitDataN("defectX").ToString("f4")
+        lblKPosX.Text = Me.UnitDataN("defectX").ToString("f4")
         '欠陥座標Y
-        lblKPosY.Text = Me.get_UnitDataN("defectY").ToString("f4")
+        lblKPosY.Text = Me.UnitDataN("defectY").ToString("f4")
 
         ' Only the first word of the registered figure data is read here.
         Dim figureList(0) As Integer
@@ -451,16 +451,16 @@ Public Class NormalForm
 
 
 
-        Call set_UnitDataN("autoMeasure", 0)
+        UnitDataN("autoMeasure") = 0
 
         '個数
-        lblCount.Text = CType(Me.get_UnitDataN("numOfLabels"), Integer)
+        lblCount.Text = CType(Me.UnitDataN("numOfLabels"), Integer)
         '面積
-        lblMenseki.Text = Me.get_UnitDataN("areaValue").ToString("f4")
+        lblMenseki.Text = Me.UnitDataN("areaValue").ToString("f4")
         '欠陥座標X
-        lblKPosX.Text = Me.get_UnitDataN("defectX").ToString("f4")
+        lblKPosX.Text = Me.UnitDataN("defectX").ToString("f4")
         '欠陥座標Y
-        lblKPosY.Text = Me.get_UnitDataN("defectY").ToString("f4")
+        lblKPosY.Text = Me.UnitDataN("defectY").ToString("f4")
 
     End Sub
 

@@ -6,13 +6,13 @@ Imports FZ_FormBase.FZ_FormBase
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
-    Private Sub NormalForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NormalForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' The expression box is set back to white each time the form is activated, so a color left
         ' from earlier use does not carry over when the user returns to the dialog.
         txtStringExpress.BackColor = Color.White
     End Sub
 
-    Private Sub NormalForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NormalForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Each caption is fetched by key in the current language when the form loads. A renamed
         ' key shows a different or missing caption and causes no compile error.
         btnOK.Text = GetText("OK")
@@ -35,6 +35,22 @@ Partial Public Class NormalForm
         ' Setting the back color again after SetControls means the expression box always ends up
         ' white, whatever color SetControls may have given it.
         txtStringExpress.BackColor = Color.White
+    End Sub
+
+    ''' <summary>
+    ''' Joins every code keyboard (skcNN) to CodeChanged, so an edited code string is stored in the
+    ''' unit, and shows the unit's expression, field flags and code strings.
+    ''' </summary>
+    Private Sub SetControls()
+        For Each ctrl As Control In pnlDetailString.Controls
+            If ctrl.Name.StartsWith("skc") Then
+                AddHandler DirectCast(ctrl, FZ_CustomControl.SoftKeyboard).ValueChanged, AddressOf CodeChanged
+            End If
+        Next
+
+        lblExpression.Text = UnitDataS("targetString")
+        FlagRefresh()
+        CodeRefresh()
     End Sub
 
 #Region "btn"

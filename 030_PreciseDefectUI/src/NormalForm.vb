@@ -36,7 +36,7 @@ Public Class NormalForm
     'OKボタン
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' A nonzero checkMemory blocks closing with OK.
-        If get_UnitDataN("checkMemory") <> 0 Then
+        If UnitDataN("checkMemory") <> 0 Then
             Dim msg As String = (GetText("MessageMemoryNG1_1") & vbCrLf _
                                 & GetText("MessageMemoryNG1_2") & vbCrLf _
                                 & GetText("MessageMemoryNG1_3") & vbCrLf _
@@ -89,9 +89,9 @@ Public Class NormalForm
     Private Sub DataLoad()
         '単位項目読み込み
         '欠陥度判定値
-        lblCondDefValue.Text = Format(get_UnitDataN("defect"), "0.0000")
+        lblCondDefValue.Text = Format(UnitDataN("defect"), "0.0000")
         '面積判定値
-        lblCondAreaValue.Text = Format(get_UnitDataN("area"), "0.0000")
+        lblCondAreaValue.Text = Format(UnitDataN("area"), "0.0000")
 
         Dim figStyle() As Integer = New Integer() {0}
         Dim nFigKind As Integer
@@ -106,10 +106,10 @@ Public Class NormalForm
     ''' <remarks></remarks>
     Private Sub InitControl()
         ' This is stored first because the check just below reads it back from the unit.
-        set_UnitDataN("cameraColor", CDbl(GetImageFormat(0)))
+        UnitDataN("cameraColor") = CDbl(GetImageFormat(0))
         'カメラサイズの取得
         Dim w, h As Integer
-        If CInt(get_UnitDataN("cameraColor")) = 1 Then
+        If CInt(UnitDataN("cameraColor")) = 1 Then
             lblcolor.Visible = True
             cmbColor.Visible = True
         Else
@@ -137,13 +137,13 @@ Public Class NormalForm
 
         ' A nonzero return falls back to 640 x 480.
         If (GetImageSize(0, w, h) = 0) Then
-            set_UnitDataN("cameraWidth", CDbl(w))
-            set_UnitDataN("cameraHeight", CDbl(h))
+            UnitDataN("cameraWidth") = CDbl(w)
+            UnitDataN("cameraHeight") = CDbl(h)
         Else
             w = 640
             h = 480
-            set_UnitDataN("cameraWidth", CDbl(w))
-            set_UnitDataN("cameraHeight", CDbl(h))
+            UnitDataN("cameraWidth") = CDbl(w)
+            UnitDataN("cameraHeight") = CDbl(h)
         End If
         'リソース設定
         tabRegion.Text = GetText("tabRegion")
@@ -158,7 +158,7 @@ Public Class NormalForm
     Private Sub SetChkMeasAreaEnable()
         ' When checkMeasurementType is 0, area measurement is forced off and the slider disabled
         ' whatever measArea holds. Otherwise the slider follows measArea.
-        If get_UnitDataN("checkMeasurementType") = 0 Then
+        If UnitDataN("checkMeasurementType") = 0 Then
             chkMeasArea.Enabled = False
             chkMeasArea.Checked = False
             sldAreaJudge.Enabled = False
@@ -173,7 +173,7 @@ Public Class NormalForm
     ''' <remarks></remarks>
     Private Sub SetSldAreaJudgeEnable()
         '面積計測チェックボックス
-        If CInt(get_UnitDataN("measArea")) = 1 Then
+        If CInt(UnitDataN("measArea")) = 1 Then
             sldAreaJudge.Enabled = True
         Else
             sldAreaJudge.Enabled = False
@@ -269,21 +269,21 @@ Public Class NormalForm
     ''' <remarks></remarks>
     Private Sub btnMease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMease.Click
         ' A nonzero checkMemory blocks the test measurement, and the labels keep their old values.
-        If get_UnitDataN("checkMemory") <> 0 Then
+        If UnitDataN("checkMemory") <> 0 Then
             Dim msg As String = GetText("MessageMemoryNG2")
             Dim title As String = GetText("MsgboxTitleWarning")
             FZ_CustomControl.MessageDialog.Show(msg, title, System.Windows.Forms.MessageBoxButtons.OK)
             Exit Sub
         Else
             ' The result labels are read from the unit only after autoMeasure has been written.
-            set_UnitDataN("autoMeasure", 0)
+            UnitDataN("autoMeasure") = 0
         End If
 
         '単位項目読み込み
         '欠陥度判定値
-        lblCondDefValue.Text = Format(get_UnitDataN("defect"), "0.0000")
+        lblCondDefValue.Text = Format(UnitDataN("defect"), "0.0000")
         '面積判定値
-        lblCondAreaValue.Text = Format(get_UnitDataN("area"), "0.0000")
+        lblCondAreaValue.Text = Format(UnitDataN("area"), "0.0000")
 
     End Sub
     Private Sub SliderSet1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SliderSet1.ValueChanged

@@ -31,27 +31,27 @@ Public Class NonstopForm
         tsbNonstop.TabControl = tcNonstop
 
         '↓追加#298/#272 20170208 </十字検査追加指摘事項>
-        limCorr.LowValue = get_UnitDataN("lowerEvolution")
-        limCorr.UppValue = get_UnitDataN("upperEvolution")
-        limSerchX.UppValue = get_UnitDataN("upperX")
-        limSerchX.LowValue = get_UnitDataN("lowerX")
-        limSerchY.UppValue = get_UnitDataN("upperY")
-        limSerchY.LowValue = get_UnitDataN("lowerY")
-        limAngle.LowValue = get_UnitDataN("lowerRadius")
-        limAngle.UppValue = get_UnitDataN("upperRadius")
-        limNum.UppValue = get_UnitDataN("upperSearchNum")
-        limNum.LowValue = get_UnitDataN("lowerSearchNum")
+        limCorr.LowValue = UnitDataN("lowerEvolution")
+        limCorr.UppValue = UnitDataN("upperEvolution")
+        limSerchX.UppValue = UnitDataN("upperX")
+        limSerchX.LowValue = UnitDataN("lowerX")
+        limSerchY.UppValue = UnitDataN("upperY")
+        limSerchY.LowValue = UnitDataN("lowerY")
+        limAngle.LowValue = UnitDataN("lowerRadius")
+        limAngle.UppValue = UnitDataN("upperRadius")
+        limNum.UppValue = UnitDataN("upperSearchNum")
+        limNum.LowValue = UnitDataN("lowerSearchNum")
 
         '計測半径
-        lblMeassureAngle.Text = Format(get_UnitDataN("radius"), "0.0000")
+        lblMeassureAngle.Text = Format(UnitDataN("radius"), "0.0000")
         '計測評価値
-        lblMeasCorr.Text = Format(get_UnitDataN("evoluation"), "0.0000")
+        lblMeasCorr.Text = Format(UnitDataN("evoluation"), "0.0000")
         '計測X
-        lblMeasSearchX.Text = Format(get_UnitDataN("positionX"), "0.0000")
+        lblMeasSearchX.Text = Format(UnitDataN("positionX"), "0.0000")
         '計測Y
-        lblMeasSearchY.Text = Format(get_UnitDataN("positionY"), "0.0000")
+        lblMeasSearchY.Text = Format(UnitDataN("positionY"), "0.0000")
         '検出個数
-        lblMeasureSearchNum.Text = Format(get_UnitDataN("searchCount"), "0")
+        lblMeasureSearchNum.Text = Format(UnitDataN("searchCount"), "0")
 
 
         'リミットボックス：設定
@@ -103,18 +103,18 @@ Public Class NonstopForm
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
         '↓追加#298/#272 20170208 </十字検査追加指摘事項>
-        set_UnitDataN("lowerEvolution", limCorr.LowValue)
+        UnitDataN("lowerEvolution") = limCorr.LowValue
         ' Each key must match the one read in the load handler and the box's DataIdentLow or
         ' DataIdentUpp, or the range is saved under another name.
-        set_UnitDataN("upperEvolution", limCorr.UppValue)
-        set_UnitDataN("lowerRadius", limAngle.LowValue)
-        set_UnitDataN("upperRadius", limAngle.UppValue)
-        set_UnitDataN("upperX", limSerchX.UppValue)
-        set_UnitDataN("lowerX", limSerchX.LowValue)
-        set_UnitDataN("upperY", limSerchY.UppValue)
-        set_UnitDataN("lowerY", limSerchY.LowValue)
-        set_UnitDataN("upperSearchNum", limNum.UppValue)
-        set_UnitDataN("lowerSearchNum", limNum.LowValue)
+        UnitDataN("upperEvolution") = limCorr.UppValue
+        UnitDataN("lowerRadius") = limAngle.LowValue
+        UnitDataN("upperRadius") = limAngle.UppValue
+        UnitDataN("upperX") = limSerchX.UppValue
+        UnitDataN("lowerX") = limSerchX.LowValue
+        UnitDataN("upperY") = limSerchY.UppValue
+        UnitDataN("lowerY") = limSerchY.LowValue
+        UnitDataN("upperSearchNum") = limNum.UppValue
+        UnitDataN("lowerSearchNum") = limNum.LowValue
 
         Me.Close()
     End Sub

@@ -464,7 +464,7 @@ namespace CameraSwitch_UI
 				cmb.Items.Add(GetText("Camera") + Conversions.ToString(i));
 			}
 			cmb = null;
-			prevCameraNo = (int)Math.Round(get_UnitDataN("cameraNo"));
+			prevCameraNo = (int)Math.Round(this["cameraNo"]);
 			for (i = 0; i <= MAX_CAMERA_NUM - 1; i++)
 			{
 				bSetMagnification[i] = false;

@@ -68,19 +68,19 @@ Public Class NormalForm
         Dim height As Integer, width As Integer
 
         'カメラ画像サイズ取得
-        set_UnitDataN("cameraColor", GetImageFormat(0))
+        UnitDataN("cameraColor") = GetImageFormat(0)
         'アイコン登録の設定
         AttachFigureSetting()
         ' A nonzero return means failure, and 640x480 is used instead.
         If GetImageSize(0, width, height) = 0 Then
-            set_UnitDataN("cameraWidth", width)
-            set_UnitDataN("cameraHeight", height)
+            UnitDataN("cameraWidth") = width
+            UnitDataN("cameraHeight") = height
         Else
             'エラーの場合デフォルト値
             width = 640
             height = 480
-            set_UnitDataN("cameraWidth", width)
-            set_UnitDataN("cameraHeight", height)
+            UnitDataN("cameraWidth") = width
+            UnitDataN("cameraHeight") = height
         End If
 
         tabAreaSetting.Text = GetText("TabAreaSetting")
@@ -94,7 +94,7 @@ Public Class NormalForm
 
     Private Sub SetCirclePanelEnable()
         ' The circle settings are enabled only when CheckCircle is exactly 1.
-        If CInt(get_UnitDataN("CheckCircle")) = 1 Then
+        If CInt(UnitDataN("CheckCircle")) = 1 Then
             sldCutOut.Enabled = True
             vsetOverlapStart.Enabled = True
             vsetOverlapEnd.Enabled = True
@@ -122,7 +122,7 @@ Public Class NormalForm
 
     Private Sub figsetSetting_ModeChanged(ByVal sender As Object, ByVal e As FigEditModeEventArgs) Handles figsetSetting.ModeChanged
         Dim val As Double
-        val = get_UnitDataN("dispTransImage")
+        val = UnitDataN("dispTransImage")
         ' While registering, the circle settings and converted-image display are disabled.
         If e.Mode = FigEditMode.Register Then
             figsetSetting.ImageWindow = imgMain
@@ -150,7 +150,7 @@ Public Class NormalForm
 
     Private Sub AttachFigureSetting()
         Dim val As Double
-        val = get_UnitDataN("dispTransImage")
+        val = UnitDataN("dispTransImage")
         ' Figure editing is attached to imgMain only while the converted image is hidden.
         If (val = 0) Then
             figsetSetting.ImageWindow = imgMain
@@ -161,7 +161,7 @@ Public Class NormalForm
     End Sub
 
     Private Sub RefreshTransImage(ByVal sender As Object, ByVal e As System.EventArgs) Handles sldCutOut.ValueChanged, vsetOverlapEnd.ValueChanged, vsetOverlapStart.ValueChanged
-        set_UnitDataN("ImageRefresh", 0)
+        UnitDataN("ImageRefresh") = 0
         imgMain.Refresh()
 
     End Sub

@@ -199,14 +199,14 @@ Public Class NormalForm
         ' from the unit's temp values, whichever control raised the event.
         SetUnitFigure(1, figureData)
 
-        Dim setColor = get_UnitDataN("setColorTemp")
+        Dim setColor = UnitDataN("setColorTemp")
 
-        colSet1.R = get_UnitDataN("colorR1temp")
-        colSet1.G = get_UnitDataN("colorG1temp")
-        colSet1.B = get_UnitDataN("colorB1temp")
-        colSet2.R = get_UnitDataN("colorR2temp")
-        colSet2.G = get_UnitDataN("colorG2temp")
-        colSet2.B = get_UnitDataN("colorB2temp")
+        colSet1.R = UnitDataN("colorR1temp")
+        colSet1.G = UnitDataN("colorG1temp")
+        colSet1.B = UnitDataN("colorB1temp")
+        colSet2.R = UnitDataN("colorR2temp")
+        colSet2.G = UnitDataN("colorG2temp")
+        colSet2.B = UnitDataN("colorB2temp")
 
     End Sub
 
@@ -219,12 +219,12 @@ Public Class NormalForm
     End Sub
     Private Sub setPanelColor()
 
-        Dim r1 As Integer = get_UnitDataN("colorR1")
-        Dim g1 As Integer = get_UnitDataN("colorG1")
-        Dim b1 As Integer = get_UnitDataN("colorB1")
-        Dim r2 As Integer = get_UnitDataN("colorR2")
-        Dim g2 As Integer = get_UnitDataN("colorG2")
-        Dim b2 As Integer = get_UnitDataN("colorB2")
+        Dim r1 As Integer = UnitDataN("colorR1")
+        Dim g1 As Integer = UnitDataN("colorG1")
+        Dim b1 As Integer = UnitDataN("colorB1")
+        Dim r2 As Integer = UnitDataN("colorR2")
+        Dim g2 As Integer = UnitDataN("colorG2")
+        Dim b2 As Integer = UnitDataN("colorB2")
 
         ' Color.FromArgb throws if any component is outside 0 to 255.
         ipnlSetColor1.BackColor = Color.FromArgb(r1, g1, b1)

@@ -140,7 +140,7 @@ Public Class NormalForm
         tmpText = ""
         For i As Integer = 0 To MAX_FIGURE_NUM - 1
             ' Each of the eight slots has its own key, "figureType0" to "figureType7".
-            figureType = get_UnitDataN("figureType" & i)
+            figureType = UnitDataN("figureType" & i)
 
             If figureInfoTable.ContainsKey(figureType) = False Then
                 tmpText = GetText("Undefined")
@@ -154,7 +154,7 @@ Public Class NormalForm
 
 
         Dim targetFigureNo As Integer
-        targetFigureNo = get_UnitDataN("targetFigureNo")
+        targetFigureNo = UnitDataN("targetFigureNo")
         ' A stored number outside 0 to 7 falls back to row 0, so the Items() lookups below stay in
         ' range.
         If targetFigureNo < 0 Or targetFigureNo > MAX_FIGURE_NUM - 1 Then
@@ -177,7 +177,7 @@ Public Class NormalForm
         Me.imgMain.Refresh()
 
         ' Reads "figureType" with no slot suffix, unlike the per-slot keys in UpdateTargetList.
-        figureType = get_UnitDataN("figureType")
+        figureType = UnitDataN("figureType")
         If figureInfoTable.ContainsKey(figureType) = False Then Exit Sub
         figInfo = figureInfoTable.Item(figureType)
 
@@ -190,11 +190,11 @@ Public Class NormalForm
             'ポリゴン
             Dim datacount As Integer
 
-            datacount = get_UnitDataN("dataNo")
+            datacount = UnitDataN("dataNo")
 
             For i As Integer = 0 To datacount - 1
                 itm = New ListViewItem(figInfo.setdata(i))
-                itm.SubItems.Add(get_UnitDataS("setupData" & i))
+                itm.SubItems.Add(UnitDataS("setupData" & i))
                 listSetData.Items.Add(itm)
             Next
         Else
@@ -202,7 +202,7 @@ Public Class NormalForm
             ' aligned.
             For i As Integer = 0 To figInfo.setdata.Length - 1
                 itm = New ListViewItem(figInfo.setdata(i))
-                itm.SubItems.Add(get_UnitDataS("setupData" & i))
+                itm.SubItems.Add(UnitDataS("setupData" & i))
                 listSetData.Items.Add(itm)
             Next
         End If
@@ -322,7 +322,7 @@ Public Class NormalForm
     Private Sub UnitcmbUnit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitcmbUnit.SelectedIndexChanged
 
         ' Written first, then both lists are rebuilt from unit data.
-        set_UnitDataN("targetUnitNo", UnitcmbUnit.ItemNo)
+        UnitDataN("targetUnitNo") = UnitcmbUnit.ItemNo
 
         UpdateTargetList()
         UpdateSetupDataList()
@@ -333,7 +333,7 @@ Public Class NormalForm
     Private Sub valRegistNo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valRegistNo.ValueChanged
 
         ' Written first, then both lists are rebuilt from unit data.
-        set_UnitDataN("registFigureNo", valRegistNo.Value)
+        UnitDataN("registFigureNo") = valRegistNo.Value
 
         UpdateTargetList()
         UpdateSetupDataList()
@@ -359,7 +359,7 @@ Public Class NormalForm
             listSetData.Items(index).SubItems(1).Text = dlg.CalculateStr
             ' Uses the row index as the key suffix, matching how UpdateSetupDataList loads
             ' "setupData" & i.
-            set_UnitDataS("setupData" & index, dlg.CalculateStr)
+            UnitDataS("setupData" & index) = dlg.CalculateStr
         End If
 
         ' A form shown with ShowDialog is not disposed when it closes, so it is released here.
@@ -380,7 +380,7 @@ Public Class NormalForm
         ' Clamped to 0 to 7 so that only a valid slot number is written to "targetFigureNo".
         If index < 0 Or index > MAX_FIGURE_NUM - 1 Then index = 0
 
-        set_UnitDataN("targetFigureNo", index)
+        UnitDataN("targetFigureNo") = index
 
         UpdateSetupDataList()
 

@@ -1568,7 +1568,7 @@ Partial Public Class NormalForm
             ' Filtering only on Checked runs ListCreate once per switch.
             UnitDataN("listFilter") = CType(sender, RadioButtonEx).Value
             '表示条件別に設定する
-            ListCreate()
+            ListCreate(True)
 
         End If
     End Sub
@@ -1586,7 +1586,7 @@ Partial Public Class NormalForm
         'ソート条件を保存
         UnitDataN("listSort") = cmbSort.SelectedIndex
         '表示条件別に設定する
-        ListCreate()
+        ListCreate(True)
         ' The page is reset to 1 after the list is rebuilt in the new order.
         vscPage.Value = 1
     End Sub

@@ -98,7 +98,7 @@ Partial Public Class NormalForm
         SetMeasureData()
 
         ' FROM 2008/05/25 テンプレートマッチングカラー・モノクロ使用
-        set_UnitDataN("cameraColor", CDbl(GetImageFormat(0)))
+        UnitDataN("cameraColor") = CDbl(GetImageFormat(0))
         ' TO
 
     End Sub
@@ -190,7 +190,7 @@ Partial Public Class NormalForm
     '	スキャンライン数変化時
     '-------------------------------------------------------------------------------
     Private Sub figsetArea_FigureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles figsetArea.FigureChanged
-        Me.valsetScanLine.Value = get_UnitDataN("scanLines")
+        Me.valsetScanLine.Value = UnitDataN("scanLines")
 
         'モードが手動編集の為に上記の行を追加する
         figsetArea.DataIdentNum_Figure = 0  ' 最初の図形をディフォルトデータキーとする。
@@ -323,8 +323,8 @@ Partial Public Class NormalForm
             End If
 
             ' コントロールの色設定
-            Color = CInt(get_UnitDataN("Color"))       'エッジ色
-            colorDev = CInt(get_UnitDataN("colorDev"))       'エッジ色
+            Color = CInt(UnitDataN("Color"))       'エッジ色
+            colorDev = CInt(UnitDataN("colorDev"))       'エッジ色
             ' 色彩設定器
             colsetEdge.R = ((Color And &HFF0000) / &H10000)
             colsetEdge.G = ((Color And &HFF00) / &H100)
@@ -369,7 +369,7 @@ Partial Public Class NormalForm
     'FROM 2008/06/11 setting 自動計測
     Private Sub btnMeasure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeasure.Click
         ' The measurement is triggered first, so SetMeasureData reads fresh results.
-        Set_UnitDataN("autoMeasure", 1.0)
+        UnitDataN("autoMeasure") = 1.0
 
         SetMeasureData()
         imgMain.Refresh()
@@ -378,10 +378,10 @@ Partial Public Class NormalForm
 
     Private Sub SetMeasureData()
         'TextBox に値を表示する。
-        lblEdgeWithMax.Text = String.Format("{0:0.0000}", Get_UnitDataN("MAXW")) ' 計測結果  Added 2008/08/04
-        lblEdgeWithMin.Text = String.Format("{0:0.0000}", Get_UnitDataN("MINW")) ' 計測結果  Added 2008/08/04
-        lblEdgeWithAve.Text = String.Format("{0:0.0000}", Get_UnitDataN("AVEW")) ' 計測結果  Added 2008/08/04
-        lblLostPoint.Text = String.Format("{0:0}", Get_UnitDataN("LOST")) ' 計測結果  Added 2008/08/04
+        lblEdgeWithMax.Text = String.Format("{0:0.0000}", UnitDataN("MAXW")) ' 計測結果  Added 2008/08/04
+        lblEdgeWithMin.Text = String.Format("{0:0.0000}", UnitDataN("MINW")) ' 計測結果  Added 2008/08/04
+        lblEdgeWithAve.Text = String.Format("{0:0.0000}", UnitDataN("AVEW")) ' 計測結果  Added 2008/08/04
+        lblLostPoint.Text = String.Format("{0:0}", UnitDataN("LOST")) ' 計測結果  Added 2008/08/04
     End Sub
 
     '---------------------------------------------------------------------------------------
@@ -500,7 +500,7 @@ Partial Public Class NormalForm
         RadioButtonEx4.Enabled = True
 
         'エッジをクリッピングしてから計測するように変更　2008/07/30
-        Set_UnitDataN("autoMeasure", 1.0)
+        UnitDataN("autoMeasure") = 1.0
 
         SetMeasureData()
         imgMain.Refresh()
@@ -512,7 +512,7 @@ Partial Public Class NormalForm
         RadioButtonEx4.Enabled = False
 
         'エッジをクリッピングしてから計測するように変更　2008/07/30
-        Set_UnitDataN("autoMeasure", 1.0)
+        UnitDataN("autoMeasure") = 1.0
 
         SetMeasureData()
         imgMain.Refresh()

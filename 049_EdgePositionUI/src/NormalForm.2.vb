@@ -30,8 +30,8 @@ Partial Public Class NormalForm
         ' The stored camera colour value is refreshed from image format 0 on every open, so any
         ' earlier choice made with btnMonoColor is overwritten here. Only the value 1 selects
         ' mono; any other value selects colour. The button label names the mode it switches to.
-        set_UnitDataN("cameraColor", GetImageFormat(0))
-        If CInt(get_UnitDataN("cameraColor")) = 1 Then
+        UnitDataN("cameraColor") = GetImageFormat(0)
+        If CInt(UnitDataN("cameraColor")) = 1 Then
             MonoColor = 1
             btnMonoColor.Text = "カラーに変更"
         Else
@@ -133,8 +133,8 @@ Partial Public Class NormalForm
         valNoiseWidth.MaxValue = 9999
         valNoiseWidthMono.MaxValue = 9999
 
-        set_UnitDataN("cameraWidth", sizeX)
-        set_UnitDataN("cameraHeight", sizeY)
+        UnitDataN("cameraWidth") = sizeX
+        UnitDataN("cameraHeight") = sizeY
 
     End Sub
 #End Region
@@ -143,7 +143,7 @@ Partial Public Class NormalForm
     Private Sub DataLoad()
         ' This enables the same four controls as chkSpec_CheckStateChanged; keep the two lists in
         ' step.
-        If get_UnitDataN("colorSpecification") = 1 Then
+        If UnitDataN("colorSpecification") = 1 Then
             colsetEdge.Enabled = True
             chkEdgeColorSel.Enabled = True
             grpDetection.Enabled = True
@@ -156,13 +156,13 @@ Partial Public Class NormalForm
         End If
 
         ' f4 always shows four decimals, so 12.5 is shown as "12.5000".
-        lblXVal.Text = get_UnitDataN("positionX").ToString("f4")
-        lblYVal.Text = get_UnitDataN("positionY").ToString("f4")
+        lblXVal.Text = UnitDataN("positionX").ToString("f4")
+        lblYVal.Text = UnitDataN("positionY").ToString("f4")
 
         ' edgeLevelKind 0 gives both sliders 0..100 with ticks of 20, bound to "edgeLevel". Any
         ' other value gives colour 0..442, mono 0..255, ticks of 50, bound to "edgeLevelAbs".
         ' These ranges must match the ones in rdoSou_CheckedChanged and rdoSouMono_CheckedChanged.
-        If get_UnitDataN("edgeLevelKind") = 0 Then
+        If UnitDataN("edgeLevelKind") = 0 Then
             sldEdgeLevel.MaxValue = 100
             sldEdgeLevel.MinValue = 0
             sldEdgeLevel.TickFrequency = 20
@@ -182,8 +182,8 @@ Partial Public Class NormalForm
             sldEdgeLevelMono.DataIdent = "edgeLevelAbs"
         End If
 
-        lblXValMono.Text = get_UnitDataN("positionX").ToString("f4")
-        lblYValMono.Text = get_UnitDataN("positionY").ToString("f4")
+        lblXValMono.Text = UnitDataN("positionX").ToString("f4")
+        lblYValMono.Text = UnitDataN("positionY").ToString("f4")
 
         coorsetOutput.CalibrationModeSupport = True
         coorsetOutput.ScrollModeSupport = True
@@ -211,15 +211,15 @@ Partial Public Class NormalForm
         If Me.MonoColor = 0 Then
             'ここ追加.
             If rdoSou.Checked = True Then
-                set_UnitDataN("edgeLevel", sldEdgeLevel.Measurement)
+                UnitDataN("edgeLevel") = sldEdgeLevel.Measurement
             Else
-                set_UnitDataN("edgeLevelAbs", sldEdgeLevel.Measurement)
+                UnitDataN("edgeLevelAbs") = sldEdgeLevel.Measurement
             End If
         Else
             If rdoSouMono.Checked = True Then
-                set_UnitDataN("edgeLevel", sldEdgeLevelMono.Measurement)
+                UnitDataN("edgeLevel") = sldEdgeLevelMono.Measurement
             Else
-                set_UnitDataN("edgeLevelAbs", sldEdgeLevelMono.Measurement)
+                UnitDataN("edgeLevelAbs") = sldEdgeLevelMono.Measurement
             End If
         End If
 
@@ -401,8 +401,8 @@ Partial Public Class NormalForm
             If level = 0 Then
                 '書き込み完了.
                 '抽出された設定を反映.
-                nColor = get_UnitDataN("colorArea")
-                nColorDev = get_UnitDataN("colorDevArea")
+                nColor = UnitDataN("colorArea")
+                nColorDev = UnitDataN("colorDevArea")
 
                 ' The colours are packed as 0xRRGGBB. After masking, the division is exact. For
                 ' example, &H123456 gives R = 18, G = 52 and B = 86.
@@ -445,16 +445,16 @@ Partial Public Class NormalForm
         End If
 
         '自動反映を無効にする．
-        set_UnitDataN("autoReference", 0)
+        UnitDataN("autoReference") = 0
         ' StopChangeEvent is held True only around these two assignments. Leaving it True would
         ' also block later edits made by the user.
         stdsetReference.StopChangeEvent = True
-        stdsetReference.PositionX = get_UnitDataN("referencePosX")
-        stdsetReference.PositionY = get_UnitDataN("referencePosY")
+        stdsetReference.PositionX = UnitDataN("referencePosX")
+        stdsetReference.PositionY = UnitDataN("referencePosY")
         stdsetReference.StopChangeEvent = False
 
         ' Any change to the region returns the profile graph to the origin (graphMove 0).
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
 
     End Sub
 #End Region
@@ -489,11 +489,11 @@ Partial Public Class NormalForm
             Me.MonoColor = 1
             ' Mono is stored as 1 and colour as 2. InitControl treats any value other than 1 as
             ' colour.
-            set_UnitDataN("cameraColor", 1)
+            UnitDataN("cameraColor") = 1
         Else
             btnMonoColor.Text = "モノクロに変更"
             Me.MonoColor = 0
-            set_UnitDataN("cameraColor", 2)
+            UnitDataN("cameraColor") = 2
         End If
     End Sub
 
@@ -542,7 +542,7 @@ Partial Public Class NormalForm
 #Region "   3Dグラフの有効化   -----------------------------------------------------"
     Private Sub chkGraphExpand_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkGraphExpand.CheckStateChanged
         ' Toggling the expanded graph returns it to the origin before the buttons are updated.
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
         ChangeButtonState()
         imgMain.Refresh()
     End Sub
@@ -557,8 +557,8 @@ Partial Public Class NormalForm
         ' The paging buttons work only when the expand option is both enabled and checked.
         ' Otherwise all four are disabled.
         If chkGraphExpand.Enabled = True And chkGraphExpand.Checked = True Then
-            nOffset = get_UnitDataN("graphOffset")
-            nMax = get_UnitDataN("graphOffsetMax")
+            nOffset = UnitDataN("graphOffset")
+            nMax = UnitDataN("graphOffsetMax")
 
             bLL = True
             bL = True
@@ -592,19 +592,19 @@ Partial Public Class NormalForm
 #Region "   水平方向移動ボタン.   -------------------------------------------------"
     Private Sub btnLL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLL.Click
         '原点移動.
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
         ChangeButtonState()
         imgMain.Refresh()
     End Sub
 
     Private Sub btnL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnL.Click
-        set_UnitDataN("graphMove", 1)
+        UnitDataN("graphMove") = 1
         ChangeButtonState()
         imgMain.Refresh()
     End Sub
 
     Private Sub btnR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnR.Click
-        set_UnitDataN("graphMove", 2)
+        UnitDataN("graphMove") = 2
         ChangeButtonState()
         imgMain.Refresh()
     End Sub

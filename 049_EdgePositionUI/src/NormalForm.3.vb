@@ -9,7 +9,7 @@ Partial Public Class NormalForm
 #Region "操作ボタン"
 
     Private Sub btnRR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRR.Click
-        set_UnitDataN("graphMove", 3)
+        UnitDataN("graphMove") = 3
         ChangeButtonState()
         Me.imgMain.Refresh()
     End Sub
@@ -70,11 +70,11 @@ Partial Public Class NormalForm
 
 #Region "操作ボタン"
     Private Sub btnMeasureRef_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeasureRef.Click
-        set_UnitDataN("autoReference", 0)
+        UnitDataN("autoReference") = 0
         ' Change events are suppressed so that writing X and Y does not feed back as a user edit.
         Me.stdsetReference.StopChangeEvent = True
-        Me.stdsetReference.PositionX = get_UnitDataN("referencePosX")
-        Me.stdsetReference.PositionY = get_UnitDataN("referencePosY")
+        Me.stdsetReference.PositionX = UnitDataN("referencePosX")
+        Me.stdsetReference.PositionY = UnitDataN("referencePosY")
         Me.stdsetReference.StopChangeEvent = False
         Me.imgMain.Refresh()
     End Sub
@@ -105,9 +105,9 @@ Partial Public Class NormalForm
                 If bBackGFlg = True Then
                     bBackGFlgOnOff = Not bBackGFlgOnOff
                     If bBackGFlgOnOff Then
-                        set_UnitDataN("graphBackground", 1)
+                        UnitDataN("graphBackground") = 1
                     Else
-                        set_UnitDataN("graphBackground", 0)
+                        UnitDataN("graphBackground") = 0
                     End If
                     Me.imgMain.Refresh()
                 End If
@@ -116,14 +116,14 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub btnMeassureMono_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeassureMono.Click, btnMeassure.Click
-        set_UnitDataN("autoMeasure", 0)
+        UnitDataN("autoMeasure") = 0
         ' "f4" gives four decimals, e.g. 12.5 becomes "12.5000". Both the colour and mono labels
         ' are filled, so either tab shows the latest result.
-        Me.lblXVal.Text = get_UnitDataN("positionX").ToString("f4")
-        Me.lblYVal.Text = get_UnitDataN("positionY").ToString("f4")
+        Me.lblXVal.Text = UnitDataN("positionX").ToString("f4")
+        Me.lblYVal.Text = UnitDataN("positionY").ToString("f4")
         ' V1.0.2
-        Me.lblXValMono.Text = get_UnitDataN("positionX").ToString("f4")
-        Me.lblYValMono.Text = get_UnitDataN("positionY").ToString("f4")
+        Me.lblXValMono.Text = UnitDataN("positionX").ToString("f4")
+        Me.lblYValMono.Text = UnitDataN("positionY").ToString("f4")
         ' End V1.0.2
     End Sub
 
@@ -145,10 +145,10 @@ Partial Public Class NormalForm
 
         ' Change events are suppressed so that writing X and Y does not feed back as a user edit.
         Me.stdsetReference.StopChangeEvent = True
-        Me.stdsetReference.PositionX = get_UnitDataN("referencePosX")
-        Me.stdsetReference.PositionY = get_UnitDataN("referencePosY")
+        Me.stdsetReference.PositionX = UnitDataN("referencePosX")
+        Me.stdsetReference.PositionY = UnitDataN("referencePosY")
         Me.stdsetReference.StopChangeEvent = False
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
     End Sub
 
     Private Sub figsetModel_ModeChanged(ByVal sender As Object, ByVal e As FZ_CustomControl.FigEditModeEventArgs) Handles figsetModel.ModeChanged

@@ -194,7 +194,7 @@ Partial Public Class NormalForm
         ElseIf rdoMeasMode1.Checked = True Then
             lmtCharNum.Enabled = True
             txtCompareString.Enabled = False
-        ElseIf rdoMeasMode2.Enabled = True Then
+        ElseIf rdoMeasMode2.Checked = True Then
             lmtCharNum.Enabled = False
             txtCompareString.Enabled = True
         Else

@@ -37,7 +37,7 @@ Partial Public Class NormalForm
         coorsetOutput.ScrollModeSupport = True
 
         'カメラタイプ取得
-        UnitDataN("cameraColor") = GetImageFormat(unitNo)
+        UnitDataN("cameraColor") = GetImageFormat(0)
         ' cameraColor 1 is treated as monochrome: the dialog starts on tab 1, and the shared
         ' controls are moved there because they would otherwise stay on the hidden page.
         If CInt(UnitDataN("cameraColor")) = 1 Then
@@ -111,7 +111,7 @@ Partial Public Class NormalForm
         chkTwoReverse.Text = GetText("twoturnover")   '"２値化反転"
         btnAutoSetting.Text = GetText("AutoSet") '"自動設定"
         grptwoValSet.TitleText = GetText("twovalSet")
-        tab2val.Text = GetText("twoval")   '"２値化設定"
+        tabMenu2.Text = GetText("twoval")   '"２値化設定"
 
         'ボタン
         btnOK.Text = GetText("OK")
@@ -515,6 +515,13 @@ Partial Public Class NormalForm
         lblMeasY.Text = UnitDataN("gravityY").ToString("f4")
         imgMain.Refresh()
 
+    End Sub
+
+    ''' <summary>
+    ''' 指定ユニットの試し計測 (autoMeasure にデータを書く)
+    ''' </summary>
+    Private Sub DoSensing(ByVal unit As Integer, ByVal data As Double)
+        FZ_FormBase.FZ_FormBase.SetUnitData(unit, "autoMeasure", data)
     End Sub
 
     Private Sub rdoNothing_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoNothing.CheckedChanged

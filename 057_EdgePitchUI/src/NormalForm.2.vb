@@ -34,8 +34,8 @@ Partial Public Class NormalForm
         coorsetCalibration.ScrollModeSupport = True
 
         'モノクロ、カラーの情報取得
-        set_UnitDataN("cameraColor", GetImageFormat(0))
-        If CInt(get_UnitDataN("cameraColor")) = 1 Then
+        UnitDataN("cameraColor") = GetImageFormat(0)
+        If CInt(UnitDataN("cameraColor")) = 1 Then
             MonoColor = 1
             btnMonoColor.Text = "カラーに変更"
         Else
@@ -108,27 +108,27 @@ Partial Public Class NormalForm
         valNoiseWidthMono.MinValue = 0
         valNoiseWidth.MaxValue = 9999
         valNoiseWidthMono.MaxValue = 9999
-        set_UnitDataN("cameraWidth", imgWidth)
-        set_UnitDataN("cameraHeight", imgHeight)
+        UnitDataN("cameraWidth") = imgWidth
+        UnitDataN("cameraHeight") = imgHeight
     End Sub
 
     Private Sub DataLoad()
         'データの読込
-        lblNumVal.Text = get_UnitDataN("edgePitch")
-        lblPitchVal1.Text = get_UnitDataN("minPitch").ToString("f4")
-        lblPitchVal2.Text = get_UnitDataN("maxPitch").ToString("f4")
-        lblAvePitchVal.Text = get_UnitDataN("averagePitch").ToString("f4")
-        lblWidthVal1.Text = get_UnitDataN("minWidth").ToString("f4")
-        lblWidthVal2.Text = get_UnitDataN("maxWidth").ToString("f4")
-        lblAveWidthVal.Text = get_UnitDataN("averageWidth").ToString("f4")
+        lblNumVal.Text = UnitDataN("edgePitch")
+        lblPitchVal1.Text = UnitDataN("minPitch").ToString("f4")
+        lblPitchVal2.Text = UnitDataN("maxPitch").ToString("f4")
+        lblAvePitchVal.Text = UnitDataN("averagePitch").ToString("f4")
+        lblWidthVal1.Text = UnitDataN("minWidth").ToString("f4")
+        lblWidthVal2.Text = UnitDataN("maxWidth").ToString("f4")
+        lblAveWidthVal.Text = UnitDataN("averageWidth").ToString("f4")
 
-        lblNumValMono.Text = get_UnitDataN("edgePitch")
-        lblPitchVal1Mono.Text = get_UnitDataN("minPitch").ToString("f4")
-        lblPitchVal2Mono.Text = get_UnitDataN("maxPitch").ToString("f4")
-        lblAvePitchValMono.Text = get_UnitDataN("averagePitch").ToString("f4")
-        lblWidthVal1Mono.Text = get_UnitDataN("minWidth").ToString("f4")
-        lblWidthVal2Mono.Text = get_UnitDataN("maxWidth").ToString("f4")
-        lblAveWidthValMono.Text = get_UnitDataN("averageWidth").ToString("f4")
+        lblNumValMono.Text = UnitDataN("edgePitch")
+        lblPitchVal1Mono.Text = UnitDataN("minPitch").ToString("f4")
+        lblPitchVal2Mono.Text = UnitDataN("maxPitch").ToString("f4")
+        lblAvePitchValMono.Text = UnitDataN("averagePitch").ToString("f4")
+        lblWidthVal1Mono.Text = UnitDataN("minWidth").ToString("f4")
+        lblWidthVal2Mono.Text = UnitDataN("maxWidth").ToString("f4")
+        lblAveWidthValMono.Text = UnitDataN("averageWidth").ToString("f4")
 
         '図形設定を図形作成モードに(図形がない場合)
         Dim figData(0) As Integer
@@ -256,8 +256,8 @@ Partial Public Class NormalForm
         ' status leaves the colors unchanged and shows nothing.
         sts = SetUnitFigure(1, figColor)
         If sts = 0 Then
-            color = get_UnitDataN("colorArea")
-            color2 = get_UnitDataN("colorDevArea")
+            color = UnitDataN("colorArea")
+            color2 = UnitDataN("colorDevArea")
             ' Masking before dividing makes each division exact, so the Double result converts
             ' without rounding. For example, &H123456 gives R = &H12 (18), G = &H34 (52) and B =
             ' &H56 (86).
@@ -294,7 +294,7 @@ Partial Public Class NormalForm
 
         ' graphMove codes used in this form are 0 for LL, 1 for L, 2 for R and 3 for RR. A figure
         ' change or an expand toggle sends 0, the same code as LL.
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
     End Sub
 
     '　機能：カラーかモノクロの変更をする
@@ -305,11 +305,11 @@ Partial Public Class NormalForm
         If MonoColor = 0 Then
             btnMonoColor.Text = "カラーに変更"
             MonoColor = 1
-            set_UnitDataN("cameraColor", 1)
+            UnitDataN("cameraColor") = 1
         Else
             btnMonoColor.Text = "モノクロに変更"
             MonoColor = 0
-            set_UnitDataN("cameraColor", 2)
+            UnitDataN("cameraColor") = 2
         End If
     End Sub
 
@@ -326,7 +326,7 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub chkGraphExpand_CheckStateChanged(sender As Object, e As System.EventArgs) Handles chkGraphExpand.CheckStateChanged
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
 
         Call ChangeButtonState()
 
@@ -344,8 +344,8 @@ Partial Public Class NormalForm
             Dim btnREnabled As Boolean
             Dim btnRREnabled As Boolean
 
-            offset = get_UnitDataN("graphOffset")
-            maxOffset = get_UnitDataN("graphOffsetMax")
+            offset = UnitDataN("graphOffset")
+            maxOffset = UnitDataN("graphOffsetMax")
             btnLLEnabled = True
             btnLEnabled = True
             btnREnabled = True
@@ -373,25 +373,25 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub btnLL_Click(sender As System.Object, e As System.EventArgs) Handles btnLL.Click
-        set_UnitDataN("graphMove", 0)
+        UnitDataN("graphMove") = 0
         Call ChangeButtonState()
         imgMain.Refresh()
     End Sub
 
     Private Sub btnL_Click(sender As System.Object, e As System.EventArgs) Handles btnL.Click
-        set_UnitDataN("graphMove", 1)
+        UnitDataN("graphMove") = 1
         Call ChangeButtonState()
         imgMain.Refresh()
     End Sub
 
     Private Sub btnR_Click(sender As System.Object, e As System.EventArgs) Handles btnR.Click
-        set_UnitDataN("graphMove", 2)
+        UnitDataN("graphMove") = 2
         Call ChangeButtonState()
         imgMain.Refresh()
     End Sub
 
     Private Sub btnRR_Click(sender As System.Object, e As System.EventArgs) Handles btnRR.Click
-        set_UnitDataN("graphMove", 3)
+        UnitDataN("graphMove") = 3
         Call ChangeButtonState()
         imgMain.Refresh()
     End Sub
@@ -479,9 +479,9 @@ Partial Public Class NormalForm
 
             ' graphBackground is written as 1 or 0 to follow the toggled flag.
             If bBackGFlgOnOff Then
-                set_UnitDataN("graphBackground", 1)
+                UnitDataN("graphBackground") = 1
             Else
-                set_UnitDataN("graphBackground", 0)
+                UnitDataN("graphBackground") = 0
             End If
             imgMain.Refresh()
         End If
@@ -490,24 +490,24 @@ Partial Public Class NormalForm
     Private Sub btnMeassure_Click(sender As System.Object, e As System.EventArgs) Handles btnMeassure.Click, btnMeassureMono.Click
         ' autoMeasure is written before any result is read, so every label below shows values read
         ' after that write.
-        Call set_UnitDataN("autoMeasure", 0)
+        UnitDataN("autoMeasure") = 0
 
         '測定結果の取得
-        lblPitchVal1.Text = get_UnitDataN("minPitch").ToString("f4")
-        lblPitchVal2.Text = get_UnitDataN("maxPitch").ToString("f4")
-        lblAvePitchVal.Text = get_UnitDataN("averagePitch").ToString("f4")
-        lblWidthVal1.Text = get_UnitDataN("minWidth").ToString("f4")
-        lblWidthVal2.Text = get_UnitDataN("maxWidth").ToString("f4")
-        lblAveWidthVal.Text = get_UnitDataN("averageWidth").ToString("f4")
-        lblNumVal.Text = get_UnitDataN("edgePitch")
+        lblPitchVal1.Text = UnitDataN("minPitch").ToString("f4")
+        lblPitchVal2.Text = UnitDataN("maxPitch").ToString("f4")
+        lblAvePitchVal.Text = UnitDataN("averagePitch").ToString("f4")
+        lblWidthVal1.Text = UnitDataN("minWidth").ToString("f4")
+        lblWidthVal2.Text = UnitDataN("maxWidth").ToString("f4")
+        lblAveWidthVal.Text = UnitDataN("averageWidth").ToString("f4")
+        lblNumVal.Text = UnitDataN("edgePitch")
 
-        lblPitchVal1Mono.Text = get_UnitDataN("minPitch").ToString("f4")
-        lblPitchVal2Mono.Text = get_UnitDataN("maxPitch").ToString("f4")
-        lblAvePitchValMono.Text = get_UnitDataN("averagePitch").ToString("f4")
-        lblWidthVal1Mono.Text = get_UnitDataN("minWidth").ToString("f4")
-        lblWidthVal2Mono.Text = get_UnitDataN("maxWidth").ToString("f4")
-        lblAveWidthValMono.Text = get_UnitDataN("averageWidth").ToString("f4")
-        lblNumValMono.Text = get_UnitDataN("edgePitch")
+        lblPitchVal1Mono.Text = UnitDataN("minPitch").ToString("f4")
+        lblPitchVal2Mono.Text = UnitDataN("maxPitch").ToString("f4")
+        lblAvePitchValMono.Text = UnitDataN("averagePitch").ToString("f4")
+        lblWidthVal1Mono.Text = UnitDataN("minWidth").ToString("f4")
+        lblWidthVal2Mono.Text = UnitDataN("maxWidth").ToString("f4")
+        lblAveWidthValMono.Text = UnitDataN("averageWidth").ToString("f4")
+        lblNumValMono.Text = UnitDataN("edgePitch")
     End Sub
 
 End Class

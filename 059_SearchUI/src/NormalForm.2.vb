@@ -23,7 +23,7 @@ Partial Public Class NormalForm
         imgMain.magnification = -1    'ｱﾌｨﾝ用(-1) 2013 09 05
 
         '--- 表示画像(初期=0:全体表示)
-        set_UnitDataN("dispimagekind", 0)
+        UnitDataN("dispimagekind") = 0
         ' Matches the image that tab 0 shows, since tab 0 is selected when the form opens.
         imgMain.subNo = 1     'ｱﾌｨﾝ用(0)  2013 09 05
 
@@ -56,7 +56,7 @@ Partial Public Class NormalForm
         Dim strMsg As String
         Dim strTitle As String
         ' A nonzero checkMemory keeps the dialog open, so the settings are not accepted.
-        If get_UnitDataN("checkMemory") Then
+        If UnitDataN("checkMemory") Then
             strMsg = GetText("MessageMemoryNG1") + vbNewLine +
                      GetText("MessageMemoryNG2") + vbNewLine +
                      GetText("MessageMemoryNG3") + vbNewLine +
@@ -67,7 +67,7 @@ Partial Public Class NormalForm
         End If
 
         ' Both OK and Cancel reset the displayed image kind to 0 before closing.
-        set_UnitDataN("dispimagekind", 0)
+        UnitDataN("dispimagekind") = 0
 
         '--- DialogResult=OKにする ---
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -78,7 +78,7 @@ Partial Public Class NormalForm
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         'ユーザーによるキャンセルボタン押下処理
-        set_UnitDataN("dispimagekind", 0)
+        UnitDataN("dispimagekind") = 0
 
         '--- DialogResult=Cancelにする ---
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
@@ -224,7 +224,7 @@ Partial Public Class NormalForm
         ' The format of image 0 is stored as cameraColor, and only RGB colour counts as colour for
         ' the VGA flag below.
         ret = GetImageFormat(0)
-        set_UnitDataN("cameraColor", ret)
+        UnitDataN("cameraColor") = ret
         If ret = CAM_FORMAT.CFMT_RGB_COLOR Then
             cntColor = True
         End If
@@ -349,8 +349,8 @@ Partial Public Class NormalForm
         ' A nonzero return from GetImageSize is treated as failure.
         If ret = 0 Then
             '--- 正常取得  2013-10-15
-            set_UnitDataN("cameraWidth", srcw)
-            set_UnitDataN("cameraHeight", srch)
+            UnitDataN("cameraWidth") = srcw
+            UnitDataN("cameraHeight") = srch
 
             '--- フラグを立てる  2013-10-15
             If (cntColor = True And (srcw = 640 And srch = 480)) Then      '成立ならば
@@ -363,9 +363,9 @@ Partial Public Class NormalForm
             '  ||  カラーカメラはＶＧＡ（６４０Pix*４８０Pix）しかサポートしていない 
             '  ||  固定値を使用する
             srcw = 640
-            set_UnitDataN("cameraWidth", srcw)
+            UnitDataN("cameraWidth") = srcw
             srch = 480
-            set_UnitDataN("cameraHeight", srch)
+            UnitDataN("cameraHeight") = srch
 
         End If
 
