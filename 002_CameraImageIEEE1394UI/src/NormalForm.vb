@@ -37,7 +37,7 @@ Public Class NormalForm
         ' 共通部品の初期化
         imgMain.magnification = -1                              ' カメラ選択時にFormと同じ倍率にならないため
         imgMain.unitNo = unitNo
-        iSelectCanmeraNo = CInt(get_UnitDataN("cameraNo"))      ' カメラNoを更新
+        iSelectCanmeraNo = CInt(UnitDataN("cameraNo"))      ' カメラNoを更新
         imgMain.throughDisp = True
         ' prevCameraNo starts at 0, so the first camera change stores the current view under
         ' camera 0.
@@ -52,7 +52,7 @@ Public Class NormalForm
 
         ' 変数の初期化
         Dim sampling As Double
-        sampling = get_UnitDataN("SetupSampling")
+        sampling = UnitDataN("SetupSampling")
         ' Each camera starts unvisited, so its first selection fits the whole image.
         For i As Integer = 0 To MAX_CAMERA - 1
             bSetMagnification(i) = False
@@ -74,7 +74,7 @@ Public Class NormalForm
 
         ' サンプリングデータ書き込み
         Dim iMode As Double
-        iMode = get_UnitDataN("initialSampling")
+        iMode = UnitDataN("initialSampling")
 
         ' The line brightness display is hidden before the form closes.
         lbcLineBright.VisibleChanged(False)
@@ -90,7 +90,7 @@ Public Class NormalForm
 
         ' サンプリングデータ書き込み
         Dim iMode As Double
-        iMode = get_UnitDataN("initialSampling")
+        iMode = UnitDataN("initialSampling")
 
         lbcLineBright.VisibleChanged(False)
         DialogResult = System.Windows.Forms.DialogResult.Cancel
@@ -116,7 +116,7 @@ Public Class NormalForm
         lstPointSet.Items.Clear()
         ' Changing tabs throws away the listed points and resets the unit's sampling count to
         ' match.
-        set_UnitDataN("samplingPointNum", 0)
+        UnitDataN("samplingPointNum") = 0
         Dim i As Integer = tcNormal.SelectedIndex
 
         ' A control has only one parent, so adding the shared buttons, image window and zoom
@@ -151,14 +151,14 @@ Public Class NormalForm
             ' case it is -1.
             If rdoSampling.Checked Then
                 ' サンプリング点指定中
-                Call set_UnitDataN("operateSamplingNo", 0)
+                UnitDataN("operateSamplingNo") = 0
             Else
-                Call set_UnitDataN("operateSamplingNo", -1)
+                UnitDataN("operateSamplingNo") = -1
             End If
 
         Else
             ' サンプリング点指定以外は-1を設定
-            Call set_UnitDataN("operateSamplingNo", -1)
+            UnitDataN("operateSamplingNo") = -1
         End If
 
         ' 第Ⅰ,Ⅱ，第Ⅳ象限のタブが選択された場合は、第ⅠⅡ象限、第ⅠⅣ象限の画面を表示する
@@ -265,7 +265,7 @@ Public Class NormalForm
 
         ' Only the camera number is saved here. The other settings are written by their own
         ' controls and by the make calibration button.
-        set_UnitDataN("cameraNo", iSelectCanmeraNo)
+        UnitDataN("cameraNo") = iSelectCanmeraNo
 
     End Sub
 
@@ -305,14 +305,14 @@ Public Class NormalForm
         ' Setting SelectedIndex can raise cmbCameraNo_SelectedIndexChanged, which switches the
         ' saved view.
         cmbCameraNo.SelectedIndex = iSelectCanmeraNo
-        Call set_UnitDataN("cameraNo", iSelectCanmeraNo)
+        UnitDataN("cameraNo") = iSelectCanmeraNo
         ImageUpdate()
     End Sub
 
     ' カメラ選択
     Private Sub cmbCameraNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCameraNo.SelectedIndexChanged
         iSelectCanmeraNo = cmbCameraNo.SelectedIndex
-        set_UnitDataN("cameraNo", iSelectCanmeraNo)
+        UnitDataN("cameraNo") = iSelectCanmeraNo
         ImageUpdate()
 
         ' カメラ切り替え
@@ -399,7 +399,7 @@ Public Class NormalForm
         End If
 
         ' データ計測中でないことを設定する
-        Call set_UnitDataN("operateSamplingNo", 0)
+        UnitDataN("operateSamplingNo") = 0
 
     End Sub
 
@@ -429,7 +429,7 @@ Public Class NormalForm
             ' 図形登録しやすいようにすべてを書き直し
             imgMain.Refresh()
         Else
-            Call set_UnitDataN("cameraNo", get_UnitDataN("cameraNo"))
+            UnitDataN("cameraNo") = UnitDataN("cameraNo")
             imgMain.throughDisp = True
             ' 図形登録コントロールの画像コントロールを解除
             figSetArea.ImageWindow = Nothing
@@ -489,7 +489,7 @@ Public Class NormalForm
 
         ' サンプリング点リストのクリア
         lstPointSet.Items.Clear()
-        set_UnitDataN("samplingPointNum", 0)
+        UnitDataN("samplingPointNum") = 0
 
         If rdoPoint.Checked Then
             ' --- 点指定の場合 ---
@@ -531,7 +531,7 @@ Public Class NormalForm
             tmrCalibCursor.Interval = 100
             tmrCalibCursor.Enabled = True
             ' サンプリング点同期用変数を設定
-            Call set_UnitDataN("operateSamplingNo", -1)
+            UnitDataN("operateSamplingNo") = -1
         ElseIf rdoVal.Checked Then
             ' --- 数値指定の場合---
             grpPointSet.TitleText = GetText("ValueAppointment")     ' 数値指定
@@ -558,7 +558,7 @@ Public Class NormalForm
             ' 十字カーソルを表示しない
             tmrCalibCursor.Enabled = False
             ' サンプリング点同期用変数を設定
-            Call set_UnitDataN("operateSamplingNo", -1)
+            UnitDataN("operateSamplingNo") = -1
         Else
             ' --- サンプリングは点指定と同じ動き ---
             grpPointSet.TitleText = GetText("Sampling")      ' サンプリング
@@ -584,7 +584,7 @@ Public Class NormalForm
             ' 十字カーソルを表示しない
             tmrCalibCursor.Enabled = False
             ' サンプリング点同期用変数を設定
-            Call set_UnitDataN("operateSamplingNo", 0)
+            UnitDataN("operateSamplingNo") = 0
         End If
     End Sub
 
@@ -602,9 +602,9 @@ Public Class NormalForm
 
             If rdoSampling.Checked Then
                 ' サンプリング点同期用変数を設定
-                Call set_UnitDataN("operateSamplingNo", Num)
+                UnitDataN("operateSamplingNo") = Num
                 ' サンプリング処理実行
-                Dim rtn As Double = get_UnitDataN("deleteSampling")
+                Dim rtn As Double = UnitDataN("deleteSampling")
             End If
 
 
@@ -829,12 +829,12 @@ Public Class NormalForm
                 rtnSampling = frmSamp.ShowDialog()
                 If rtnSampling = System.Windows.Forms.DialogResult.OK Then
                     ' サンプリング点同期用変数を設定
-                    Call set_UnitDataN("operateSamplingNo", lstPointSet.FocusedItem.Index)
-                    Call set_UnitDataN("realPositionX", frmSamp.positionX)
-                    Call set_UnitDataN("realPositionY", frmSamp.positionY)
+                    UnitDataN("operateSamplingNo") = lstPointSet.FocusedItem.Index
+                    UnitDataN("realPositionX") = frmSamp.positionX
+                    UnitDataN("realPositionY") = frmSamp.positionY
                     ' The row is rebuilt from unit data so it shows what the unit stored.
-                    lstPointSet.Items(Num).SubItems(1).Text = "(" & get_UnitDataN("samplingPositionX").ToString & "," & get_UnitDataN("samplingPositionY").ToString & ")"
-                    lstPointSet.Items(Num).SubItems(2).Text = "(" & CStr(get_UnitDataN("realPositionX")) & "," & CStr(get_UnitDataN("realPositionY")) & ")"
+                    lstPointSet.Items(Num).SubItems(1).Text = "(" & UnitDataN("samplingPositionX").ToString & "," & UnitDataN("samplingPositionY").ToString & ")"
+                    lstPointSet.Items(Num).SubItems(2).Text = "(" & CStr(UnitDataN("realPositionX")) & "," & CStr(UnitDataN("realPositionY")) & ")"
                 End If
                 frmSamp.Dispose()
                 ' サンプリングの状態確認
@@ -901,7 +901,7 @@ Public Class NormalForm
         Dim strWork As String
         Dim aryWork() As String
 
-        strParam = get_UnitDataS("calibParameter")
+        strParam = UnitDataS("calibParameter")
         aryWork = Split(strParam, ",")
         ' The labels change only when exactly six values come back. Otherwise they keep their
         ' previous text.
@@ -914,7 +914,7 @@ Public Class NormalForm
             lblCalibFVal.Text = aryWork(5)
         End If
 
-        strWork = get_UnitDataS("calibView")
+        strWork = UnitDataS("calibView")
         aryWork = Split(strWork, ",")
         ' Only the first of the two values is shown.
         If aryWork.Length = 2 Then
@@ -931,7 +931,7 @@ Public Class NormalForm
         GroupPanel6.Visible = False
         grpCalib.Visible = False
         grpPointSet.Visible = False
-        Call set_UnitDataN("operateSamplingNo", -1)
+        UnitDataN("operateSamplingNo") = -1
         ' Figure 10 is registered by the model button and figure 11 by the region button.
         ' CheckSamplingFase reads figure 10.
         figSetArea.DataIdentNum_Figure = 10
@@ -945,7 +945,7 @@ Public Class NormalForm
         Dim Num As Double
         ' The count is read before executeSampling, so Num is the number of points that existed
         ' before this run.
-        Num = get_UnitDataN("samplingPointNum")
+        Num = UnitDataN("samplingPointNum")
         ' サンプリングの実行中を表示する
         Dim progress As New Progress
         progress.Text = GetText("ProgressTitle")
@@ -955,10 +955,10 @@ Public Class NormalForm
         progress.Show()
         progress.Refresh()
         ' サンプリング処理実行
-        Dim rtn As Double = get_UnitDataN("executeSampling")
+        Dim rtn As Double = UnitDataN("executeSampling")
 
         ' サンプリング点同期用変数を設定
-        Call set_UnitDataN("operateSamplingNo", Num)
+        UnitDataN("operateSamplingNo") = Num
 
         ' サンプリングの実行中表示のダイアログを閉じる
         progress.Dispose()
@@ -969,12 +969,12 @@ Public Class NormalForm
         rtnSampling = frmSamp.ShowDialog()
 
         If rtnSampling = System.Windows.Forms.DialogResult.OK Then
-            Call set_UnitDataN("realPositionX", frmSamp.positionX)
-            Call set_UnitDataN("realPositionY", frmSamp.positionY)
+            UnitDataN("realPositionX") = frmSamp.positionX
+            UnitDataN("realPositionY") = frmSamp.positionY
             Dim lsiItem As System.Windows.Forms.ListViewItem
             lsiItem = New System.Windows.Forms.ListViewItem
-            lsiItem.SubItems.Add("(" & get_UnitDataN("samplingPositionX").ToString & "," & get_UnitDataN("samplingPositionY").ToString & ")")                   ' 座標系
-            lsiItem.SubItems.Add("(" & CStr(get_UnitDataN("realPositionX")) & "," & CStr(get_UnitDataN("realPositionY")) & ")") '実寸値
+            lsiItem.SubItems.Add("(" & UnitDataN("samplingPositionX").ToString & "," & UnitDataN("samplingPositionY").ToString & ")")                   ' 座標系
+            lsiItem.SubItems.Add("(" & CStr(UnitDataN("realPositionX")) & "," & CStr(UnitDataN("realPositionY")) & ")") '実寸値
 
             ' 「サンプリング確認ダイアログOK.の場合
             With lstPointSet
@@ -985,7 +985,7 @@ Public Class NormalForm
             End With
         Else
             ' サンプリングデータの取消を自動実行
-            Dim rtn2 As Double = get_UnitDataN("deleteSampling")
+            Dim rtn2 As Double = UnitDataN("deleteSampling")
             'サンプリング点リスト　フォーカス移動
             lstPointSet.Focus()
         End If
@@ -1006,7 +1006,7 @@ Public Class NormalForm
         GroupPanel6.Visible = False
         grpCalib.Visible = False
         grpPointSet.Visible = False
-        Call set_UnitDataN("operateSamplingNo", -1)
+        UnitDataN("operateSamplingNo") = -1
         figSetArea.DataIdentNum_Figure = 11
         figSetArea.SwitchEditMode()
     End Sub

@@ -76,7 +76,7 @@ Partial Public Class NormalForm
         ' Runs after the controls are labelled, then records the camera colour format in the unit
         ' data.
         SetMeasureData()
-        set_UnitDataN("cameraColor", GetImageFormat(0))
+        UnitDataN("cameraColor") = GetImageFormat(0)
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
@@ -195,7 +195,7 @@ Partial Public Class NormalForm
             Dim AreaNo As Integer = SetUnitData("Position2AreaNo", pnt.X * 65536 + pnt.Y)
 
             ' 領域番号のタイトルを変更
-            MenuItemTitle.Text = GetText("AREA") & AreaNo.ToString
+            MenuItemTitle.Text = GetText("AREA") & ":" & AreaNo.ToString
 
             ' A negative area number means the point lies in no area.
             If AreaNo >= 0 Then

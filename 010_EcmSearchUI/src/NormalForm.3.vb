@@ -56,12 +56,12 @@ Partial Public Class NormalForm
     End Sub
     Private Sub btnMeassure_Click(sender As Object, e As EventArgs) Handles btnMeassure.Click
         ' The measurement has to run first so the four readings below come from this run.
-        set_UnitDataN("autoMeasure", 0)
+        UnitDataN("autoMeasure") = 0
 
-        lblMeasCorr.Text = Format(get_UnitDataN("correlation"), "0.0000")
-        lblMeasSearchX.Text = Format(get_UnitDataN("positionX"), "0.0000")
-        lblMeasSearchY.Text = Format(get_UnitDataN("positionY"), "0.0000")
-        lblMeassureAngle.Text = Format(get_UnitDataN("angle"), "0.0000")
+        lblMeasCorr.Text = Format(UnitDataN("correlation"), "0.0000")
+        lblMeasSearchX.Text = Format(UnitDataN("positionX"), "0.0000")
+        lblMeasSearchY.Text = Format(UnitDataN("positionY"), "0.0000")
+        lblMeassureAngle.Text = Format(UnitDataN("angle"), "0.0000")
     End Sub
     Private Sub btnEdge_Click(sender As Object, e As EventArgs) Handles btnEdge.Click
         Static iProcMode As Integer = 0
@@ -168,9 +168,9 @@ Partial Public Class NormalForm
         If chkSizechange.Checked Then
             ' The index is stored plus one so that 0 stays free to mean size change off; the first
             ' entry is stored as 1.
-            set_UnitDataN("chgsize", cmbUmu.SelectedIndex + 1)
+            UnitDataN("chgsize") = cmbUmu.SelectedIndex + 1
         Else
-            set_UnitDataN("chgsize", 0)
+            UnitDataN("chgsize") = 0
         End If
     End Sub
 
@@ -182,7 +182,7 @@ Partial Public Class NormalForm
             btnSizeChange.Enabled = False
             ' Checking the box again does not restore the combo value; chgsize stays 0 until the
             ' selection changes.
-            set_UnitDataN("chgsize", 0)
+            UnitDataN("chgsize") = 0
 
         End If
     End Sub
@@ -195,7 +195,7 @@ Partial Public Class NormalForm
             btnSmallMask.Enabled = False
             btnDetMaskMOdelDisp.Text = GetText("ModelDispEnd")
             imgMain.subNo = 5
-            iSmallSerchFigNo = 2
+            iSmallSerchFigNo = 4
             figsetSetting.FigureMax = 8
             figsetSetting.DataIdentNum_Figure = 4
             figsetSetting.NotOnlyFigureEnabled = True
@@ -225,13 +225,13 @@ Partial Public Class NormalForm
         imgMain.Refresh()
     End Sub
     Private Sub btnMeasureRef_Click(sender As Object, e As EventArgs) Handles btnMeasureRef.Click
-        set_UnitDataN("measureReference", 0)
+        UnitDataN("measureReference") = 0
 
         ' Suppresses the control's change event while X and Y are loaded from the unit.
         stdsetRefPos.StopChangeEvent = True
 
-        stdsetRefPos.PositionX = get_UnitDataN("referencePosX")
-        stdsetRefPos.PositionY = get_UnitDataN("referencePosY")
+        stdsetRefPos.PositionX = UnitDataN("referencePosX")
+        stdsetRefPos.PositionY = UnitDataN("referencePosY")
         stdsetRefPos.StopChangeEvent = False
 
         imgMain.Refresh()

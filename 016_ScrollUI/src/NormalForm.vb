@@ -182,7 +182,7 @@ Public Class NormalForm
     Private Sub DataLoad()
 
         ' 設定方法
-        cmbMode.SelectedIndex = get_UnitDataN("setupMode")
+        cmbMode.SelectedIndex = UnitDataN("setupMode")
 
         ' 図形表示するために指示
         Dim destFigureNo(0) As Integer
@@ -223,15 +223,15 @@ Public Class NormalForm
         End If
 
         ' メニューの選択項目をパラメータへ書き込み
-        set_UnitDataN("setupMode", cmbMode.SelectedIndex)
+        UnitDataN("setupMode") = cmbMode.SelectedIndex
 
-        calcboxRefX.CalculateStr = get_UnitDataS("setDataRefX")
-        calcboxRefY.CalculateStr = get_UnitDataS("setDataRefY")
-        calcboxRefAngl.CalculateStr = get_UnitDataS("setDataRefAngl")
-        calcboxPosX.CalculateStr = get_UnitDataS("setDataPosX")
-        calcboxPosY.CalculateStr = get_UnitDataS("setDataPosY")
+        calcboxRefX.CalculateStr = UnitDataS("setDataRefX")
+        calcboxRefY.CalculateStr = UnitDataS("setDataRefY")
+        calcboxRefAngl.CalculateStr = UnitDataS("setDataRefAngl")
+        calcboxPosX.CalculateStr = UnitDataS("setDataPosX")
+        calcboxPosY.CalculateStr = UnitDataS("setDataPosY")
         ' The key is "setDataAngl", matching this box's DataIdent, not a "Pos" form of the name.
-        calcboxPosAngl.CalculateStr = get_UnitDataS("setDataAngl")
+        calcboxPosAngl.CalculateStr = UnitDataS("setDataAngl")
 
         ' 選択項目が無効なら設定できなくする
         SelectedChanged()
@@ -252,17 +252,17 @@ Public Class NormalForm
 
         ' メニューの選択項目をパラメータへ書き込み
         If (chkRotate.Checked) Then
-            set_UnitDataN("rotation", 1)
+            UnitDataN("rotation") = 1
         Else
-            set_UnitDataN("rotation", 0)
+            UnitDataN("rotation") = 0
         End If
 
-        calcboxRefX.CalculateStr = get_UnitDataS("setDataRefX")
-        calcboxRefY.CalculateStr = get_UnitDataS("setDataRefY")
-        calcboxRefAngl.CalculateStr = get_UnitDataS("setDataRefAngl")
-        calcboxPosX.CalculateStr = get_UnitDataS("setDataPosX")
-        calcboxPosY.CalculateStr = get_UnitDataS("setDataPosY")
-        calcboxPosAngl.CalculateStr = get_UnitDataS("setDataAngl")
+        calcboxRefX.CalculateStr = UnitDataS("setDataRefX")
+        calcboxRefY.CalculateStr = UnitDataS("setDataRefY")
+        calcboxRefAngl.CalculateStr = UnitDataS("setDataRefAngl")
+        calcboxPosX.CalculateStr = UnitDataS("setDataPosX")
+        calcboxPosY.CalculateStr = UnitDataS("setDataPosY")
+        calcboxPosAngl.CalculateStr = UnitDataS("setDataAngl")
 
         ' 選択項目が無効なら設定できなくする
         SelectedChanged()

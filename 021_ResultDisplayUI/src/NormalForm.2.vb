@@ -36,8 +36,8 @@ Partial Public Class NormalForm
                                     {"", ""}}
 
         '//Resource反映
-        MyBase.clmTitle.Text = GetText("TitleName")
-        MyBase.clmItem.Text = GetText("ItemName")
+        Me.clmTitle.Text = GetText("TitleName")
+        Me.clmItem.Text = GetText("ItemName")
         btnEdit.Text = GetText("Edit")
         btnAdd.Text = GetText("Add")
         btnClear.Text = GetText("Delete")
@@ -391,7 +391,7 @@ Partial Public Class NormalForm
         clbF5.Visible = False
         clbF6.Visible = False
 
-        MyBase.LoadPanelFigure()
+        Me.LoadPanelFigure()
 
         pnlFigure.Visible = True
     End Sub
@@ -411,7 +411,7 @@ Partial Public Class NormalForm
         txtValF6.Visible = False
         clbF6.Visible = False
 
-        MyBase.LoadPanelFigure()
+        Me.LoadPanelFigure()
 
         pnlFigure.Visible = True
     End Sub
@@ -433,7 +433,7 @@ Partial Public Class NormalForm
         clbF5.Visible = False
         clbF6.Visible = False
 
-        MyBase.LoadPanelFigure()
+        Me.LoadPanelFigure()
 
         pnlFigure.Visible = True
 
@@ -456,7 +456,7 @@ Partial Public Class NormalForm
         clbF5.Visible = False
         clbF6.Visible = False
 
-        MyBase.LoadPanelFigure()
+        Me.LoadPanelFigure()
 
         pnlFigure.Visible = True
 
@@ -474,7 +474,7 @@ Partial Public Class NormalForm
 
         ' Only the arc passes True. It is also the only figure that uses all six fields, adding a
         ' start angle and an end angle.
-        MyBase.LoadPanelFigure(True)
+        Me.LoadPanelFigure(True)
 
         pnlFigure.Visible = True
 
@@ -501,7 +501,7 @@ Partial Public Class NormalForm
         clbF5.Visible = False
         clbF6.Visible = False
 
-        MyBase.LoadPanelFigure()
+        Me.LoadPanelFigure()
 
         pnlFigure.Visible = True
 
@@ -532,7 +532,7 @@ Partial Public Class NormalForm
         cmbSmallNumber.Visible = False
 
 
-        MyBase.LoadPanelText()
+        Me.LoadPanelText()
         pnlText.Visible = True
 
     End Sub
@@ -564,7 +564,7 @@ Partial Public Class NormalForm
         cmbInteger.Visible = True
         cmbSmallNumber.Visible = True
 
-        MyBase.LoadPanelText()
+        Me.LoadPanelText()
         pnlText.Visible = True
 
     End Sub
@@ -593,7 +593,7 @@ Partial Public Class NormalForm
         cmbInteger.Visible = False
         cmbSmallNumber.Visible = False
 
-        MyBase.LoadPanelText()
+        Me.LoadPanelText()
 
         pnlText.Visible = True
 

@@ -84,21 +84,21 @@ Partial Public Class NormalForm
         ' The figure data key is (unit number + 1) times DATABOUNDARY, so unit 0 uses DATABOUNDARY
         ' and unit 2 uses 3 times DATABOUNDARY. GetUnitFigure, SetUnitFigure and imgMain.subNo
         ' must all use the same formula.
-        pnlFigure.TitleText = innerUnitNo.ToString & "." & get_UnitDataS("title" & innerUnitNo.ToString)   '図形名の設定
+        pnlFigure.TitleText = innerUnitNo.ToString & "." & UnitDataS("title" & innerUnitNo.ToString)   '図形名の設定
 
-        txtValF1.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres0")
-        txtValF2.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres1")
-        txtValF3.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres2")
-        txtValF4.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres3")
-        txtValF5.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres4")
-        txtValF6.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres5")
+        txtValF1.Text = UnitDataN(innerUnitNo.ToString & ".calcres0")
+        txtValF2.Text = UnitDataN(innerUnitNo.ToString & ".calcres1")
+        txtValF3.Text = UnitDataN(innerUnitNo.ToString & ".calcres2")
+        txtValF4.Text = UnitDataN(innerUnitNo.ToString & ".calcres3")
+        txtValF5.Text = UnitDataN(innerUnitNo.ToString & ".calcres4")
+        txtValF6.Text = UnitDataN(innerUnitNo.ToString & ".calcres5")
 
-        clbF1.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcstr0")
-        clbF2.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcstr1")
-        clbF3.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcstr2")
-        clbF4.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcstr3")
-        clbF5.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcstr4")
-        clbF6.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcstr5")
+        clbF1.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcstr0")
+        clbF2.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcstr1")
+        clbF3.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcstr2")
+        clbF4.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcstr3")
+        clbF5.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcstr4")
+        clbF6.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcstr5")
 
         '配置項目の設定
         clbF1.Caption = lblF1.Text
@@ -109,16 +109,16 @@ Partial Public Class NormalForm
         clbF6.Caption = lblF6.Text
 
         'キャプション文字列の設定
-        displaySetF.LineStyle = CInt(get_UnitDataN(innerUnitNo.ToString & ".style"))        'フォントスタイルの設定
-        displaySetF.LineWidth = CInt(get_UnitDataN(innerUnitNo.ToString & ".width"))        'フォントサイズの設定
-        displaySetF.LineColor = CInt(get_UnitDataN(innerUnitNo.ToString & ".colorKind"))    '文字表示色の設定
-        displaySetF.ColorR = CInt(get_UnitDataN(innerUnitNo.ToString & ".colorR"))          '文字表示色Rの設定
-        displaySetF.ColorG = CInt(get_UnitDataN(innerUnitNo.ToString & ".colorG"))          '文字表示色Gの設定
-        displaySetF.ColorB = CInt(get_UnitDataN(innerUnitNo.ToString & ".colorB"))          '文字表示色Bの設定
-        displaySetF.JudgementString = get_UnitDataS(innerUnitNo.ToString & ".colorStr")     '色判定文字列の設定
-        displaySetF.JudgementValue = get_UnitDataN(innerUnitNo.ToString & ".colorValue")    '色判定実数の設定
-        displaySetF.LowJudgement = get_UnitDataN(innerUnitNo.ToString & ".colorLow")        '色判定下限の設定
-        displaySetF.UppJudgement = get_UnitDataN(innerUnitNo.ToString & ".colorUpp")        '色判定上限の設定
+        displaySetF.LineStyle = CInt(UnitDataN(innerUnitNo.ToString & ".style"))        'フォントスタイルの設定
+        displaySetF.LineWidth = CInt(UnitDataN(innerUnitNo.ToString & ".width"))        'フォントサイズの設定
+        displaySetF.LineColor = CInt(UnitDataN(innerUnitNo.ToString & ".colorKind"))    '文字表示色の設定
+        displaySetF.ColorR = CInt(UnitDataN(innerUnitNo.ToString & ".colorR"))          '文字表示色Rの設定
+        displaySetF.ColorG = CInt(UnitDataN(innerUnitNo.ToString & ".colorG"))          '文字表示色Gの設定
+        displaySetF.ColorB = CInt(UnitDataN(innerUnitNo.ToString & ".colorB"))          '文字表示色Bの設定
+        displaySetF.JudgementString = UnitDataS(innerUnitNo.ToString & ".colorStr")     '色判定文字列の設定
+        displaySetF.JudgementValue = UnitDataN(innerUnitNo.ToString & ".colorValue")    '色判定実数の設定
+        displaySetF.LowJudgement = UnitDataN(innerUnitNo.ToString & ".colorLow")        '色判定下限の設定
+        displaySetF.UppJudgement = UnitDataN(innerUnitNo.ToString & ".colorUpp")        '色判定上限の設定
         ' Circle and two-side figures limit the width to 2 and disable the line style. Other
         ' figures allow widths up to MAX_INTEGER_DIGIT.
         If bArcflg Then
@@ -131,7 +131,7 @@ Partial Public Class NormalForm
 
         '表示タイプの設定
         Dim TypeKind As Integer
-        TypeKind = CInt(get_UnitDataN(innerUnitNo.ToString & ".type"))
+        TypeKind = CInt(UnitDataN(innerUnitNo.ToString & ".type"))
         ' Type 0 is numeric positioning. Every other stored value is treated as calculated.
         If TypeKind = 0 Then
             rbNumericF.Checked = True
@@ -152,8 +152,8 @@ Partial Public Class NormalForm
         ''カーソル座標の設定
         Dim pt As Point
         ' If the stored value has a fraction, CInt rounds halves to even, so 2.5 becomes 2.
-        pt.X = CInt(get_UnitDataN(innerUnitNo.ToString & ".positionX"))
-        pt.Y = CInt(get_UnitDataN(innerUnitNo.ToString & ".positionY"))
+        pt.X = CInt(UnitDataN(innerUnitNo.ToString & ".positionX"))
+        pt.Y = CInt(UnitDataN(innerUnitNo.ToString & ".positionY"))
         stsCursor.Position = pt
 
         '図形設定の初期化
@@ -183,56 +183,56 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub clbF1_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbF1.CalculateChanged
-        Call set_UnitDataS(innerUnitNo.ToString & ".calcstr0", clbF1.CalculateStr)   '計算式の設定
+        UnitDataS(innerUnitNo.ToString & ".calcstr0") = clbF1.CalculateStr   '計算式の設定
 
         'すべての係数を計算し、画面上のstsValueの値を更新
-        txtValF1.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres0")
+        txtValF1.Text = UnitDataN(innerUnitNo.ToString & ".calcres0")
 
         imgMain.Refresh()
     End Sub
 
 
     Private Sub clbF2_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbF2.CalculateChanged
-        Call set_UnitDataS(innerUnitNo.ToString & ".calcstr1", clbF2.CalculateStr)   '計算式の設定
+        UnitDataS(innerUnitNo.ToString & ".calcstr1") = clbF2.CalculateStr   '計算式の設定
 
         'すべての係数を計算し、画面上のstsValueの値を更新
-        txtValF2.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres1")
+        txtValF2.Text = UnitDataN(innerUnitNo.ToString & ".calcres1")
 
         imgMain.Refresh()
     End Sub
 
     Private Sub clbF3_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbF3.CalculateChanged
-        Call set_UnitDataS(innerUnitNo.ToString & ".calcstr2", clbF3.CalculateStr)   '計算式の設定
+        UnitDataS(innerUnitNo.ToString & ".calcstr2") = clbF3.CalculateStr   '計算式の設定
 
         'すべての係数を計算し、画面上のstsValueの値を更新
-        txtValF3.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres2")
+        txtValF3.Text = UnitDataN(innerUnitNo.ToString & ".calcres2")
 
         imgMain.Refresh()
     End Sub
 
     Private Sub clbF4_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbF4.CalculateChanged
-        Call set_UnitDataS(innerUnitNo.ToString & ".calcstr3", clbF4.CalculateStr)   '計算式の設定
+        UnitDataS(innerUnitNo.ToString & ".calcstr3") = clbF4.CalculateStr   '計算式の設定
 
         'すべての係数を計算し、画面上のstsValueの値を更新
-        txtValF4.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres3")
+        txtValF4.Text = UnitDataN(innerUnitNo.ToString & ".calcres3")
 
         imgMain.Refresh()
     End Sub
 
     Private Sub clbF5_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbF5.CalculateChanged
-        Call set_UnitDataS(innerUnitNo.ToString & ".calcstr4", clbF5.CalculateStr)   '計算式の設定
+        UnitDataS(innerUnitNo.ToString & ".calcstr4") = clbF5.CalculateStr   '計算式の設定
 
         'すべての係数を計算し、画面上のstsValueの値を更新
-        txtValF5.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres4")
+        txtValF5.Text = UnitDataN(innerUnitNo.ToString & ".calcres4")
 
         imgMain.Refresh()
     End Sub
 
     Private Sub clbF6_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbF6.CalculateChanged
-        Call set_UnitDataS(innerUnitNo.ToString & ".calcstr5", clbF6.CalculateStr)   '計算式の設定
+        UnitDataS(innerUnitNo.ToString & ".calcstr5") = clbF6.CalculateStr   '計算式の設定
 
         'すべての係数を計算し、画面上のstsValueの値を更新
-        txtValF6.Text = get_UnitDataN(innerUnitNo.ToString & ".calcres5")
+        txtValF6.Text = UnitDataN(innerUnitNo.ToString & ".calcres5")
 
         imgMain.Refresh()
     End Sub
@@ -243,17 +243,17 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub displaySet_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles displaySetF.ValueChanged
-        set_UnitDataN(innerUnitNo.ToString & ".style", displaySetF.LineStyle)                 'フォントスタイル
-        set_UnitDataN(innerUnitNo.ToString & ".width", displaySetF.LineWidth)                 'フォントサイズ
-        set_UnitDataN(innerUnitNo.ToString & ".colorKind", displaySetF.LineColor)             '文字表示色
-        set_UnitDataN(innerUnitNo.ToString & ".colorR", displaySetF.ColorR)                   '文字表示色R
-        set_UnitDataN(innerUnitNo.ToString & ".colorG", displaySetF.ColorG)                   '文字表示色G
-        set_UnitDataN(innerUnitNo.ToString & ".colorB", displaySetF.ColorB)                   '文字表示色B
-        set_UnitDataS(innerUnitNo.ToString & ".colorStr", displaySetF.JudgementString)        '色判定文字列
-        set_UnitDataN(innerUnitNo.ToString & ".colorLow", displaySetF.LowJudgement)           '色判定下限値
-        set_UnitDataN(innerUnitNo.ToString & ".colorUpp", displaySetF.UppJudgement)           '色判定上限値
+        UnitDataN(innerUnitNo.ToString & ".style") = displaySetF.LineStyle                 'フォントスタイル
+        UnitDataN(innerUnitNo.ToString & ".width") = displaySetF.LineWidth                 'フォントサイズ
+        UnitDataN(innerUnitNo.ToString & ".colorKind") = displaySetF.LineColor             '文字表示色
+        UnitDataN(innerUnitNo.ToString & ".colorR") = displaySetF.ColorR                   '文字表示色R
+        UnitDataN(innerUnitNo.ToString & ".colorG") = displaySetF.ColorG                   '文字表示色G
+        UnitDataN(innerUnitNo.ToString & ".colorB") = displaySetF.ColorB                   '文字表示色B
+        UnitDataS(innerUnitNo.ToString & ".colorStr") = displaySetF.JudgementString        '色判定文字列
+        UnitDataN(innerUnitNo.ToString & ".colorLow") = displaySetF.LowJudgement           '色判定下限値
+        UnitDataN(innerUnitNo.ToString & ".colorUpp") = displaySetF.UppJudgement           '色判定上限値
         'ディストリビュータから色判定値を再計算し、表示する
-        displaySetF.JudgementValue = get_UnitDataN(innerUnitNo.ToString & ".colorValue")      '色判定計算結果値
+        displaySetF.JudgementValue = UnitDataN(innerUnitNo.ToString & ".colorValue")      '色判定計算結果値
         imgMain.Refresh()
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class NormalForm
                 pnlFigEdit.Visible = True
                 pnlFigCursor.Visible = False
             End If
-            set_UnitDataN(innerUnitNo.ToString & ".type", 0)                 '表示タイプ
+            UnitDataN(innerUnitNo.ToString & ".type") = 0                 '表示タイプ
             imgMain.Refresh()
         End If
     End Sub
@@ -301,7 +301,7 @@ Partial Public Class NormalForm
         If rbCalculateF.Checked Then
             pnlFigEdit.Visible = False
             pnlFigCursor.Visible = False
-            set_UnitDataN(innerUnitNo.ToString & ".type", 1)                 '表示タイプ
+            UnitDataN(innerUnitNo.ToString & ".type") = 1                 '表示タイプ
             imgMain.Refresh()
         End If
     End Sub
@@ -350,8 +350,8 @@ Partial Public Class NormalForm
     Private Sub stsCursor_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles stsCursor.ValueChanged
         ' Writes to the same positionX and positionY keys that the text panel uses through
         ' stsPosition.
-        set_UnitDataN(innerUnitNo.ToString & ".positionX", stsCursor.PositionX)  'X座標の設定
-        set_UnitDataN(innerUnitNo.ToString & ".positionY", stsCursor.PositionY)  'Y座標の設定
+        UnitDataN(innerUnitNo.ToString & ".positionX") = stsCursor.PositionX  'X座標の設定
+        UnitDataN(innerUnitNo.ToString & ".positionY") = stsCursor.PositionY  'Y座標の設定
         imgMain.Refresh()
     End Sub
 
@@ -391,39 +391,39 @@ Partial Public Class NormalForm
 
         imgMain.subNo = (innerUnitNo + 1) * Me.DATABOUNDARY
 
-        pnlText.TitleText = innerUnitNo.ToString & "." & get_UnitDataS("title" & innerUnitNo.ToString)
+        pnlText.TitleText = innerUnitNo.ToString & "." & UnitDataS("title" & innerUnitNo.ToString)
 
         '文字座標の設定
-        txtValTX.Text = get_UnitDataN(innerUnitNo.ToString & ".displayX").ToString
-        txtValTY.Text = get_UnitDataN(innerUnitNo.ToString & ".displayY").ToString
+        txtValTX.Text = UnitDataN(innerUnitNo.ToString & ".displayX").ToString
+        txtValTY.Text = UnitDataN(innerUnitNo.ToString & ".displayY").ToString
 
         Dim pt As System.Drawing.Point
-        pt.X = get_UnitDataN(innerUnitNo.ToString & ".positionX")
-        pt.Y = get_UnitDataN(innerUnitNo.ToString & ".positionY")
+        pt.X = UnitDataN(innerUnitNo.ToString & ".positionX")
+        pt.Y = UnitDataN(innerUnitNo.ToString & ".positionY")
         stsPosition.Position = pt
 
         '文字座標の計算方法の設定
-        clbT1.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcPositionX")
-        clbT2.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcPositionY")
+        clbT1.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcPositionX")
+        clbT2.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcPositionY")
 
         '配置項目の設定
         clbT1.Caption = GetText("LUPosX")
         clbT2.Caption = GetText("LUPosY")
 
-        skString.TextString = get_UnitDataS(innerUnitNo.ToString & ".setString")        '値を表す文字列を初期化します
-        clbValue.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcValue")              '計算内容式を初期化します
-        clbJudge.CalculateStr = get_UnitDataS(innerUnitNo.ToString & ".calcJudge")              '計算内容式を初期化します
-        lbJudge.LowValue = get_UnitDataN(innerUnitNo.ToString & ".judgeLow")                    '文字判定下限値の設定
-        lbJudge.UppValue = get_UnitDataN(innerUnitNo.ToString & ".judgeUpp")                    '文字判定上限値の設定
-        skStringOK.TextString = get_UnitDataS(innerUnitNo.ToString & ".stringOK")               'ＯＫ判定時表示文字列の設定
-        skStringNG.TextString = get_UnitDataS(innerUnitNo.ToString & ".stringNG")               'ＮＧ判定時表示文字列の設定
+        skString.TextString = UnitDataS(innerUnitNo.ToString & ".setString")        '値を表す文字列を初期化します
+        clbValue.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcValue")              '計算内容式を初期化します
+        clbJudge.CalculateStr = UnitDataS(innerUnitNo.ToString & ".calcJudge")              '計算内容式を初期化します
+        lbJudge.LowValue = UnitDataN(innerUnitNo.ToString & ".judgeLow")                    '文字判定下限値の設定
+        lbJudge.UppValue = UnitDataN(innerUnitNo.ToString & ".judgeUpp")                    '文字判定上限値の設定
+        skStringOK.TextString = UnitDataS(innerUnitNo.ToString & ".stringOK")               'ＯＫ判定時表示文字列の設定
+        skStringNG.TextString = UnitDataS(innerUnitNo.ToString & ".stringNG")               'ＮＧ判定時表示文字列の設定
 
         Dim typeDate As Integer
-        typeDate = get_UnitDataN(innerUnitNo.ToString & ".typeDate")
+        typeDate = UnitDataN(innerUnitNo.ToString & ".typeDate")
         ' Only 0 to 3 are taken from the store. Any other value falls back to 0 before it reaches
         ' SelectedIndex, because an index outside the list raises ArgumentOutOfRangeException.
         If typeDate >= 0 And typeDate <= 3 Then
-            typeDate = get_UnitDataN(innerUnitNo.ToString & ".typeDate")       '表示文字列種類の設定
+            typeDate = UnitDataN(innerUnitNo.ToString & ".typeDate")       '表示文字列種類の設定
         Else
             typeDate = 0
         End If
@@ -431,7 +431,7 @@ Partial Public Class NormalForm
 
         '表示タイプの設定
         Dim TypeKind As Integer
-        TypeKind = get_UnitDataN(innerUnitNo.ToString & ".type")
+        TypeKind = UnitDataN(innerUnitNo.ToString & ".type")
         '表示タイプ()が0の時（"数値"設定） 1の時（"計算"設定）
         If TypeKind = 0 Then
             ' Setting Checked here raises rbNumeric_CheckedChanged, which stores type 0 again and
@@ -454,62 +454,62 @@ Partial Public Class NormalForm
         ' The text style control starts hidden here, whatever was shown before.
         tssText.Visible = False
         '文字設定
-        align = get_UnitDataN(innerUnitNo.ToString & ".align")                  '表示位置
+        align = UnitDataN(innerUnitNo.ToString & ".align")                  '表示位置
         ' Values outside 0 to 5 leave TextAlign as it was, which may be the value from the
         ' previously shown unit.
         Select Case align
             Case 0
-                tssText.TextAlign = TextAlign.textAlignLeftTop
+                tssText.TextAlign = TextAlign.Edge
             Case 1
-                tssText.TextAlign = TextAlign.textAlignLeftBottom
+                tssText.TextAlign = TextAlign.Left
             Case 2
-                tssText.TextAlign = TextAlign.textAlignRightTop
+                tssText.TextAlign = TextAlign.Center
             Case 3
-                tssText.TextAlign = TextAlign.textAlignRightBottom
+                tssText.TextAlign = TextAlign.Right
             Case 4
-                tssText.TextAlign = TextAlign.textAlignCenter
+                tssText.TextAlign = TextAlign.Top
             Case 5
-                tssText.TextAlign = TextAlign.textAlignMiddle
+                tssText.TextAlign = TextAlign.Bottom
         End Select
 
         ' Only a stored value of exactly 1 turns the style on. Any other value turns it off.
-        If get_UnitDataN(innerUnitNo.ToString & ".bold") = 1 Then
+        If UnitDataN(innerUnitNo.ToString & ".bold") = 1 Then
             tssText.TextBold = True                                     'フォントスタイル
         Else
             tssText.TextBold = False                                    'フォントスタイル
         End If
 
-        If get_UnitDataN(innerUnitNo.ToString & ".italic") = 1 Then
+        If UnitDataN(innerUnitNo.ToString & ".italic") = 1 Then
             tssText.TextItalic = True                                     'フォントスタイル
         Else
             tssText.TextItalic = False                                    'フォントスタイル
         End If
 
-        If get_UnitDataN(innerUnitNo.ToString & ".underline") = 1 Then
+        If UnitDataN(innerUnitNo.ToString & ".underline") = 1 Then
             tssText.TextUnderLine = True                                     'フォントスタイル
         Else
             tssText.TextUnderLine = False                                    'フォントスタイル
         End If
 
-        If get_UnitDataN(innerUnitNo.ToString & ".strikeout") = 1 Then
+        If UnitDataN(innerUnitNo.ToString & ".strikeout") = 1 Then
             tssText.TextStrikeOut = True                                     'フォントスタイル
         Else
             tssText.TextStrikeOut = False                                    'フォントスタイル
         End If
 
-        tssText.TextSize = get_UnitDataN(innerUnitNo.ToString & ".size")                '文字サイズ
-        tssText.TextAngle = get_UnitDataN(innerUnitNo.ToString & ".angle")
-        tssText.TextColor = get_UnitDataN(innerUnitNo.ToString & ".colorKind")          '文字表示色
-        tssText.ColorR = get_UnitDataN(innerUnitNo.ToString & ".colorR")                '文字表示色R
-        tssText.ColorG = get_UnitDataN(innerUnitNo.ToString & ".colorG")                '文字表示色G
-        tssText.ColorB = get_UnitDataN(innerUnitNo.ToString & ".colorB")                '文字表示色B
-        tssText.JudgementString = get_UnitDataS(innerUnitNo.ToString & ".colorStr")     '色判定文字列
-        tssText.JudgementValue = get_UnitDataN(innerUnitNo.ToString & ".colorValue")    '色判定計算結果値
-        tssText.LowJudgement = get_UnitDataN(innerUnitNo.ToString & ".colorLow")        '色判定下限値
-        tssText.UppJudgement = get_UnitDataN(innerUnitNo.ToString & ".colorUpp")        '色判定上限値
+        tssText.TextSize = UnitDataN(innerUnitNo.ToString & ".size")                '文字サイズ
+        tssText.TextAngle = UnitDataN(innerUnitNo.ToString & ".angle")
+        tssText.TextColor = UnitDataN(innerUnitNo.ToString & ".colorKind")          '文字表示色
+        tssText.ColorR = UnitDataN(innerUnitNo.ToString & ".colorR")                '文字表示色R
+        tssText.ColorG = UnitDataN(innerUnitNo.ToString & ".colorG")                '文字表示色G
+        tssText.ColorB = UnitDataN(innerUnitNo.ToString & ".colorB")                '文字表示色B
+        tssText.JudgementString = UnitDataS(innerUnitNo.ToString & ".colorStr")     '色判定文字列
+        tssText.JudgementValue = UnitDataN(innerUnitNo.ToString & ".colorValue")    '色判定計算結果値
+        tssText.LowJudgement = UnitDataN(innerUnitNo.ToString & ".colorLow")        '色判定下限値
+        tssText.UppJudgement = UnitDataN(innerUnitNo.ToString & ".colorUpp")        '色判定上限値
 
         Dim intNo As Integer                                                    '数値の整数部桁数
-        intNo = get_UnitDataN(innerUnitNo.ToString & ".integerDigit")                '表示文字列の整数部桁数
+        intNo = UnitDataN(innerUnitNo.ToString & ".integerDigit")                '表示文字列の整数部桁数
         ' Stored digit counts map to combo indexes with an offset of one: 1 to MAX_INTEGER_DIGIT
         ' gives index count minus 1, so 3 digits selects index 2. Larger values select index 9.
         ' Zero or negative selects index 0.
@@ -523,8 +523,8 @@ Partial Public Class NormalForm
 
         ' Unlike the integer digits, the decimal digit count is used as the index directly, so 0
         ' digits is index 0 and 3 digits is index 3.
-        cmbSmallNumber.SelectedIndex = get_UnitDataN(innerUnitNo.ToString & ".decimalDigit")       '表示文字列の小数部桁数コンボボックスの設定
-        clbProcItem.ItemNo = get_UnitDataN(innerUnitNo.ToString & ".unitNo")
+        cmbSmallNumber.SelectedIndex = UnitDataN(innerUnitNo.ToString & ".decimalDigit")       '表示文字列の小数部桁数コンボボックスの設定
+        clbProcItem.ItemNo = UnitDataN(innerUnitNo.ToString & ".unitNo")
 
         ' As with figures, OK/Cancel start disabled after the text panel is loaded.
         btnOK.Enabled = False
@@ -538,7 +538,7 @@ Partial Public Class NormalForm
 
         ' Adds back the one subtracted when loading, so index 2 stores 3 digits. Keep this offset
         ' in step with the mapping in LoadPanelText.
-        set_UnitDataN(innerUnitNo.ToString & ".integerDigit", cmbInteger.SelectedIndex + 1) '値を表す文字列の整数部桁数表示設定の初期化します
+        UnitDataN(innerUnitNo.ToString & ".integerDigit") = cmbInteger.SelectedIndex + 1 '値を表す文字列の整数部桁数表示設定の初期化します
 
         imgMain.Refresh()
     End Sub
@@ -546,15 +546,15 @@ Partial Public Class NormalForm
     Private Sub cmbSmallNumber_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSmallNumber.SelectedIndexChanged
         If Not bInit Then Return
 
-        set_UnitDataN(innerUnitNo.ToString & ".decimalDigit", cmbSmallNumber.SelectedIndex)      '値を表す文字列の小数部桁数表示設定を初期化します
+        UnitDataN(innerUnitNo.ToString & ".decimalDigit") = cmbSmallNumber.SelectedIndex      '値を表す文字列の小数部桁数表示設定を初期化します
 
         imgMain.Refresh()
     End Sub
 
 
     Private Sub stsPosition_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles stsPosition.ValueChanged
-        set_UnitDataN(innerUnitNo.ToString & ".positionX", stsPosition.PositionX)  'X座標の設定
-        set_UnitDataN(innerUnitNo.ToString & ".positionY", stsPosition.PositionY)  'Y座標の設定
+        UnitDataN(innerUnitNo.ToString & ".positionX") = stsPosition.PositionX  'X座標の設定
+        UnitDataN(innerUnitNo.ToString & ".positionY") = stsPosition.PositionY  'Y座標の設定
         imgMain.Refresh()
     End Sub
 
@@ -568,7 +568,7 @@ Partial Public Class NormalForm
             clbT2.Visible = False                                                               'Y座標計算式設定コントロールは隠す
             txtValTX.Visible = False                                                            '計算結果X値コントロールは隠す
             txtValTY.Visible = False                                                            '計算結果Y値コントロールは隠す
-            set_UnitDataN(innerUnitNo.ToString & ".type", 0)                                 '表示タイプを"数値"設定にする
+            UnitDataN(innerUnitNo.ToString & ".type") = 0                                 '表示タイプを"数値"設定にする
             imgMain.Refresh()
         End If
     End Sub
@@ -583,25 +583,25 @@ Partial Public Class NormalForm
             clbT2.Visible = True                                                            'Y座標計算式設定コントロールは表示
             txtValTX.Visible = True                                                             '計算結果X値コントロールは表示
             txtValTY.Visible = True                                                             '計算結果Y値コントロールは表示
-            set_UnitDataN(innerUnitNo.ToString & ".type", 1)                                 '表示タイプを"計算"設定にする
+            UnitDataN(innerUnitNo.ToString & ".type") = 1                                 '表示タイプを"計算"設定にする
             imgMain.Refresh()
         End If
     End Sub
 
     Private Sub clbT1_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbT1.CalculateChanged
-        set_UnitDataS(innerUnitNo.ToString & ".calcPositionX", clbT1.CalculateStr)   'X座標計算式設定コントロールの設定
+        UnitDataS(innerUnitNo.ToString & ".calcPositionX") = clbT1.CalculateStr   'X座標計算式設定コントロールの設定
 
         'X方向座標を計算し、画面上のtxtValTXの値を更新
-        txtValTX.Text = ((get_UnitDataN(innerUnitNo.ToString & ".displayX")))
+        txtValTX.Text = ((UnitDataN(innerUnitNo.ToString & ".displayX")))
 
         imgMain.Refresh()
     End Sub
 
     Private Sub clbT2_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbT2.CalculateChanged
-        set_UnitDataS(innerUnitNo.ToString & ".calcPositionY", clbT2.CalculateStr)   'Y座標計算式設定コントロールの設定
+        UnitDataS(innerUnitNo.ToString & ".calcPositionY") = clbT2.CalculateStr   'Y座標計算式設定コントロールの設定
 
         'Y方向座標を計算し、画面上のtxtValTYの値を更新
-        txtValTY.Text = ((get_UnitDataN(innerUnitNo.ToString & ".displayY")))
+        txtValTY.Text = ((UnitDataN(innerUnitNo.ToString & ".displayY")))
 
         imgMain.Refresh()
     End Sub
@@ -613,7 +613,7 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub skString_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles skString.ValueChanged
-        set_UnitDataS(innerUnitNo.ToString & ".setString", skString.TextString) '値を表す文字列を初期化します
+        UnitDataS(innerUnitNo.ToString & ".setString") = skString.TextString '値を表す文字列を初期化します
         imgMain.Refresh()
     End Sub
 
@@ -626,7 +626,7 @@ Partial Public Class NormalForm
         ' Same bInit rule as the digit combos: an item number set while loading is not written
         ' back.
         If Not bInit Then Return
-        set_UnitDataN(innerUnitNo.ToString & ".unitNo", clbProcItem.ItemNo) '値の工程番号を初期化します
+        UnitDataN(innerUnitNo.ToString & ".unitNo") = clbProcItem.ItemNo '値の工程番号を初期化します
         imgMain.Refresh()
     End Sub
 
@@ -637,7 +637,7 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub clbJudge_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbJudge.CalculateChanged
-        set_UnitDataS(innerUnitNo.ToString & ".calcJudge", clbJudge.CalculateStr)
+        UnitDataS(innerUnitNo.ToString & ".calcJudge") = clbJudge.CalculateStr
 
         imgMain.Refresh()
     End Sub
@@ -649,9 +649,9 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub clbValue_CalculateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbValue.CalculateChanged
-        set_UnitDataS(innerUnitNo.ToString & ".calcValue", clbValue.CalculateStr)
+        UnitDataS(innerUnitNo.ToString & ".calcValue") = clbValue.CalculateStr
         ' The flag is set after the new value formula, so the next evaluation uses that formula.
-        set_UnitDataN(innerUnitNo.ToString & ".updatevalue", 1)         '新しい値を取り込んだ時、選択されたデータに対し、判定値を取得する
+        UnitDataN(innerUnitNo.ToString & ".updatevalue") = 1         '新しい値を取り込んだ時、選択されたデータに対し、判定値を取得する
 
 
         imgMain.Refresh()
@@ -664,7 +664,7 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub lbJudge_ValueChangedLow(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbJudge.ValueChangedLow
-        set_UnitDataN(innerUnitNo.ToString & ".judgeLow", lbJudge.LowValue)        '文字判定下限値の設定
+        UnitDataN(innerUnitNo.ToString & ".judgeLow") = lbJudge.LowValue        '文字判定下限値の設定
         imgMain.Refresh()
     End Sub
 
@@ -674,7 +674,7 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub lbJudge_ValueChangedUpp(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbJudge.ValueChangedUpp
-        set_UnitDataN(innerUnitNo.ToString & ".judgeUpp", lbJudge.UppValue)        '文字判定上限値の設定
+        UnitDataN(innerUnitNo.ToString & ".judgeUpp") = lbJudge.UppValue        '文字判定上限値の設定
         imgMain.Refresh()
     End Sub
 
@@ -684,7 +684,7 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub skStringOK_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles skStringOK.ValueChanged
-        set_UnitDataS(innerUnitNo.ToString & ".stringOK", skStringOK.TextString)        'ＯＫ判定時表示文字列の設定
+        UnitDataS(innerUnitNo.ToString & ".stringOK") = skStringOK.TextString        'ＯＫ判定時表示文字列の設定
 
         imgMain.Refresh()
     End Sub
@@ -695,7 +695,7 @@ Partial Public Class NormalForm
     '   出力　：　なし
     '-----------------------------------------------------------------------------
     Private Sub skStringNG_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles skStringNG.ValueChanged
-        set_UnitDataS(innerUnitNo.ToString & ".stringNG", skStringNG.TextString)        'NG判定表示文字列の設定
+        UnitDataS(innerUnitNo.ToString & ".stringNG") = skStringNG.TextString        'NG判定表示文字列の設定
 
         imgMain.Refresh()
     End Sub
@@ -708,7 +708,7 @@ Partial Public Class NormalForm
     Private Sub cmbDate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDate.SelectedIndexChanged
         ' This handler has no bInit check, so the SelectedIndex set in LoadPanelText can store the
         ' clamped date type back when the index changes.
-        set_UnitDataN(innerUnitNo.ToString & ".typeDate", cmbDate.SelectedIndex)   '表示文字列種類の設定
+        UnitDataN(innerUnitNo.ToString & ".typeDate") = cmbDate.SelectedIndex   '表示文字列種類の設定
 
         imgMain.Refresh()
     End Sub

@@ -89,54 +89,54 @@ Partial Public Class NormalForm
         ' Align codes are Edge 0, Left 1, Center 2, Right 3, Top 4 and Bottom 5. Any other
         ' TextAlign leaves the stored align unchanged.
         If (tssText.TextAlign = FZ_CustomControl.TextAlign.Edge) Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".align", 0)
+            Me.UnitDataN(innerUnitNo.ToString & ".align") = 0
         ElseIf (tssText.TextAlign = FZ_CustomControl.TextAlign.Left) Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".align", 1)
+            Me.UnitDataN(innerUnitNo.ToString & ".align") = 1
         ElseIf (tssText.TextAlign = FZ_CustomControl.TextAlign.Center) Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".align", 2)
+            Me.UnitDataN(innerUnitNo.ToString & ".align") = 2
         ElseIf (tssText.TextAlign = FZ_CustomControl.TextAlign.Right) Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".align", 3)
+            Me.UnitDataN(innerUnitNo.ToString & ".align") = 3
         ElseIf (tssText.TextAlign = FZ_CustomControl.TextAlign.Top) Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".align", 4)
+            Me.UnitDataN(innerUnitNo.ToString & ".align") = 4
         ElseIf (tssText.TextAlign = FZ_CustomControl.TextAlign.Bottom) Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".align", 5)
+            Me.UnitDataN(innerUnitNo.ToString & ".align") = 5
         End If
 
         If tssText.TextBold Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".bold", 1)
+            Me.UnitDataN(innerUnitNo.ToString & ".bold") = 1
         Else
-            Me.set_UnitDataN(innerUnitNo.ToString & ".bold", 0)
+            Me.UnitDataN(innerUnitNo.ToString & ".bold") = 0
         End If
         If tssText.TextItalic Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".italic", 1)
+            Me.UnitDataN(innerUnitNo.ToString & ".italic") = 1
         Else
-            Me.set_UnitDataN(innerUnitNo.ToString & ".italic", 0)
+            Me.UnitDataN(innerUnitNo.ToString & ".italic") = 0
         End If
         If tssText.TextUnderLine Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".underline", 1)
+            Me.UnitDataN(innerUnitNo.ToString & ".underline") = 1
         Else
-            Me.set_UnitDataN(innerUnitNo.ToString & ".underline", 0)
+            Me.UnitDataN(innerUnitNo.ToString & ".underline") = 0
         End If
         If tssText.TextStrikeOut Then
-            Me.set_UnitDataN(innerUnitNo.ToString & ".strikeout", 1)
+            Me.UnitDataN(innerUnitNo.ToString & ".strikeout") = 1
         Else
-            Me.set_UnitDataN(innerUnitNo.ToString & ".strikeout", 0)
+            Me.UnitDataN(innerUnitNo.ToString & ".strikeout") = 0
         End If
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".size", tssText.TextSize)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".angle", tssText.TextAngle)
+        Me.UnitDataN(innerUnitNo.ToString & ".size") = tssText.TextSize
+        Me.UnitDataN(innerUnitNo.ToString & ".angle") = tssText.TextAngle
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorKind", tssText.TextColor)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorR", tssText.ColorR)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorG", tssText.ColorG)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorB", tssText.ColorB)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".colorStr", tssText.JudgementString)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorLow", tssText.LowJudgement)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorUpp", tssText.UppJudgement)
+        Me.UnitDataN(innerUnitNo.ToString & ".colorKind") = tssText.TextColor
+        Me.UnitDataN(innerUnitNo.ToString & ".colorR") = tssText.ColorR
+        Me.UnitDataN(innerUnitNo.ToString & ".colorG") = tssText.ColorG
+        Me.UnitDataN(innerUnitNo.ToString & ".colorB") = tssText.ColorB
+        Me.UnitDataS(innerUnitNo.ToString & ".colorStr") = tssText.JudgementString
+        Me.UnitDataN(innerUnitNo.ToString & ".colorLow") = tssText.LowJudgement
+        Me.UnitDataN(innerUnitNo.ToString & ".colorUpp") = tssText.UppJudgement
 
         ' Read only after colorStr, colorLow and colorUpp are written, so the control shows the
         ' value judged against the new range.
-        tssText.JudgementValue = Me.get_UnitDataN(innerUnitNo.ToString & ".colorValue")
+        tssText.JudgementValue = Me.UnitDataN(innerUnitNo.ToString & ".colorValue")
 
         imgMain.Refresh()
     End Sub
@@ -203,17 +203,17 @@ Partial Public Class NormalForm
         keyForm.MaxLength = 31
         ' The title is stored under "title" & unit number, not the "n.key" form used for the other
         ' values.
-        keyForm.TextString = Me.get_UnitDataS("title" & innerUnitNo.ToString)
+        keyForm.TextString = Me.UnitDataS("title" & innerUnitNo.ToString)
         keyForm.Text = Me.GetText("TitleChange")
 
         '2005.05.27 タイトル文字入力時に大文字・小文字を使用
         result = keyForm.ShowDialog()
         If result = DialogResult.OK Then
-            Me.set_UnitDataS("title" & innerUnitNo.ToString, keyForm.TextString)
+            Me.UnitDataS("title" & innerUnitNo.ToString) = keyForm.TextString
         End If
         keyForm.Dispose()
         '---------------------------------------------------
-        grpParent.TitleText = innerUnitNo.ToString & "." & Me.get_UnitDataS("title" & innerUnitNo.ToString)
+        grpParent.TitleText = innerUnitNo.ToString & "." & Me.UnitDataS("title" & innerUnitNo.ToString)
         grpParent.Refresh()
     End Sub
 #End Region
@@ -229,59 +229,59 @@ Partial Public Class NormalForm
         Dim figureInt(0) As Integer
         Dim idx As Integer
 
-        storeData.title = Me.get_UnitDataS("title" & innerUnitNo.ToString)
+        storeData.title = Me.UnitDataS("title" & innerUnitNo.ToString)
 
-        storeData.calcstr0 = Me.get_UnitDataS(innerUnitNo.ToString & ".calcstr0")
-        storeData.calcstr1 = Me.get_UnitDataS(innerUnitNo.ToString & ".calcstr1")
-        storeData.calcstr2 = Me.get_UnitDataS(innerUnitNo.ToString & ".calcstr2")
-        storeData.calcstr3 = Me.get_UnitDataS(innerUnitNo.ToString & ".calcstr3")
-        storeData.calcstr4 = Me.get_UnitDataS(innerUnitNo.ToString & ".calcstr4")
-        storeData.calcstr5 = Me.get_UnitDataS(innerUnitNo.ToString & ".calcstr5")
+        storeData.calcstr0 = Me.UnitDataS(innerUnitNo.ToString & ".calcstr0")
+        storeData.calcstr1 = Me.UnitDataS(innerUnitNo.ToString & ".calcstr1")
+        storeData.calcstr2 = Me.UnitDataS(innerUnitNo.ToString & ".calcstr2")
+        storeData.calcstr3 = Me.UnitDataS(innerUnitNo.ToString & ".calcstr3")
+        storeData.calcstr4 = Me.UnitDataS(innerUnitNo.ToString & ".calcstr4")
+        storeData.calcstr5 = Me.UnitDataS(innerUnitNo.ToString & ".calcstr5")
 
-        storeData.style = Me.get_UnitDataN(innerUnitNo.ToString & ".style")
-        storeData.width = Me.get_UnitDataN(innerUnitNo.ToString & ".width")
+        storeData.style = Me.UnitDataN(innerUnitNo.ToString & ".style")
+        storeData.width = Me.UnitDataN(innerUnitNo.ToString & ".width")
 
-        storeData.colorKind = Me.get_UnitDataN(innerUnitNo.ToString & ".colorKind")
-        storeData.colorR = Me.get_UnitDataN(innerUnitNo.ToString & ".colorR")
-        storeData.colorG = Me.get_UnitDataN(innerUnitNo.ToString & ".colorG")
-        storeData.colorB = Me.get_UnitDataN(innerUnitNo.ToString & ".colorB")
+        storeData.colorKind = Me.UnitDataN(innerUnitNo.ToString & ".colorKind")
+        storeData.colorR = Me.UnitDataN(innerUnitNo.ToString & ".colorR")
+        storeData.colorG = Me.UnitDataN(innerUnitNo.ToString & ".colorG")
+        storeData.colorB = Me.UnitDataN(innerUnitNo.ToString & ".colorB")
 
         '2006.08.27追加
 
-        storeData.colorStr = Me.get_UnitDataS(innerUnitNo.ToString & ".colorStr")
-        storeData.colorLow = Me.get_UnitDataN(innerUnitNo.ToString & ".colorLow")
-        storeData.colorUpp = Me.get_UnitDataN(innerUnitNo.ToString & ".colorUpp")
+        storeData.colorStr = Me.UnitDataS(innerUnitNo.ToString & ".colorStr")
+        storeData.colorLow = Me.UnitDataN(innerUnitNo.ToString & ".colorLow")
+        storeData.colorUpp = Me.UnitDataN(innerUnitNo.ToString & ".colorUpp")
 
-        storeData.type = Me.get_UnitDataN(innerUnitNo.ToString & ".type")
+        storeData.type = Me.UnitDataN(innerUnitNo.ToString & ".type")
 
-        storeData.positionX = Me.get_UnitDataN(innerUnitNo.ToString & ".positionX")
-        storeData.positionY = Me.get_UnitDataN(innerUnitNo.ToString & ".positionY")
+        storeData.positionX = Me.UnitDataN(innerUnitNo.ToString & ".positionX")
+        storeData.positionY = Me.UnitDataN(innerUnitNo.ToString & ".positionY")
 
-        storeData.calcPositionX = Me.get_UnitDataS(innerUnitNo.ToString & ".calcPositionX")
-        storeData.calcPositionY = Me.get_UnitDataS(innerUnitNo.ToString & ".calcPositionY")
+        storeData.calcPositionX = Me.UnitDataS(innerUnitNo.ToString & ".calcPositionX")
+        storeData.calcPositionY = Me.UnitDataS(innerUnitNo.ToString & ".calcPositionY")
 
-        storeData.setString = Me.get_UnitDataS(innerUnitNo.ToString & ".setString")
-        storeData.calcJudge = Me.get_UnitDataS(innerUnitNo.ToString & ".calcJudge")
-        storeData.calcValue = Me.get_UnitDataS(innerUnitNo.ToString & ".calcValue")
+        storeData.setString = Me.UnitDataS(innerUnitNo.ToString & ".setString")
+        storeData.calcJudge = Me.UnitDataS(innerUnitNo.ToString & ".calcJudge")
+        storeData.calcValue = Me.UnitDataS(innerUnitNo.ToString & ".calcValue")
 
-        storeData.judgeLow = Me.get_UnitDataN(innerUnitNo.ToString & ".judgeLow")
-        storeData.judgeUpp = Me.get_UnitDataN(innerUnitNo.ToString & ".judgeUpp")
+        storeData.judgeLow = Me.UnitDataN(innerUnitNo.ToString & ".judgeLow")
+        storeData.judgeUpp = Me.UnitDataN(innerUnitNo.ToString & ".judgeUpp")
 
-        storeData.stringOK = Me.get_UnitDataS(innerUnitNo.ToString & ".stringOK")
-        storeData.stringNG = Me.get_UnitDataS(innerUnitNo.ToString & ".stringNG")
+        storeData.stringOK = Me.UnitDataS(innerUnitNo.ToString & ".stringOK")
+        storeData.stringNG = Me.UnitDataS(innerUnitNo.ToString & ".stringNG")
 
-        storeData.typeDate = Me.get_UnitDataN(innerUnitNo.ToString & ".typeDate")
+        storeData.typeDate = Me.UnitDataN(innerUnitNo.ToString & ".typeDate")
 
-        storeData.align = Me.get_UnitDataN(innerUnitNo.ToString & ".align")
-        storeData.bold = Me.get_UnitDataN(innerUnitNo.ToString & ".bold")
-        storeData.italic = Me.get_UnitDataN(innerUnitNo.ToString & ".italic")
-        storeData.underline = Me.get_UnitDataN(innerUnitNo.ToString & ".underline")
-        storeData.strikeout = Me.get_UnitDataN(innerUnitNo.ToString & ".strikeout")
-        storeData.size = Me.get_UnitDataN(innerUnitNo.ToString & ".size")
-        storeData.angle = Me.get_UnitDataN(innerUnitNo.ToString & ".angle")
+        storeData.align = Me.UnitDataN(innerUnitNo.ToString & ".align")
+        storeData.bold = Me.UnitDataN(innerUnitNo.ToString & ".bold")
+        storeData.italic = Me.UnitDataN(innerUnitNo.ToString & ".italic")
+        storeData.underline = Me.UnitDataN(innerUnitNo.ToString & ".underline")
+        storeData.strikeout = Me.UnitDataN(innerUnitNo.ToString & ".strikeout")
+        storeData.size = Me.UnitDataN(innerUnitNo.ToString & ".size")
+        storeData.angle = Me.UnitDataN(innerUnitNo.ToString & ".angle")
 
-        storeData.integerDigit = Me.get_UnitDataN(innerUnitNo.ToString & ".integerDigit")
-        storeData.decimalDigit = Me.get_UnitDataN(innerUnitNo.ToString & ".decimalDigit")
+        storeData.integerDigit = Me.UnitDataN(innerUnitNo.ToString & ".integerDigit")
+        storeData.decimalDigit = Me.UnitDataN(innerUnitNo.ToString & ".decimalDigit")
 
         'figure取得
         Call Me.GetUnitFigure((innerUnitNo + 1) * DATABOUNDARY, dummyInt, figureInt)
@@ -301,56 +301,56 @@ Partial Public Class NormalForm
     ''' Writes the snapshot back key by key, for the same set of keys StoreSettingData read.
     ''' </summary>
     Private Sub RestoreSettingData()
-        Me.set_UnitDataS("title" & innerUnitNo.ToString, storeData.title)
+        Me.UnitDataS("title" & innerUnitNo.ToString) = storeData.title
 
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcstr0", storeData.calcstr0)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcstr1", storeData.calcstr1)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcstr2", storeData.calcstr2)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcstr3", storeData.calcstr3)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcstr4", storeData.calcstr4)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcstr5", storeData.calcstr5)
+        Me.UnitDataS(innerUnitNo.ToString & ".calcstr0") = storeData.calcstr0
+        Me.UnitDataS(innerUnitNo.ToString & ".calcstr1") = storeData.calcstr1
+        Me.UnitDataS(innerUnitNo.ToString & ".calcstr2") = storeData.calcstr2
+        Me.UnitDataS(innerUnitNo.ToString & ".calcstr3") = storeData.calcstr3
+        Me.UnitDataS(innerUnitNo.ToString & ".calcstr4") = storeData.calcstr4
+        Me.UnitDataS(innerUnitNo.ToString & ".calcstr5") = storeData.calcstr5
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".style", storeData.style)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".width", storeData.width)
+        Me.UnitDataN(innerUnitNo.ToString & ".style") = storeData.style
+        Me.UnitDataN(innerUnitNo.ToString & ".width") = storeData.width
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorKind", storeData.colorKind)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorR", storeData.colorR)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorG", storeData.colorG)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorB", storeData.colorB)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".colorStr", storeData.colorStr)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorLow", storeData.colorLow)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".colorUpp", storeData.colorUpp)
+        Me.UnitDataN(innerUnitNo.ToString & ".colorKind") = storeData.colorKind
+        Me.UnitDataN(innerUnitNo.ToString & ".colorR") = storeData.colorR
+        Me.UnitDataN(innerUnitNo.ToString & ".colorG") = storeData.colorG
+        Me.UnitDataN(innerUnitNo.ToString & ".colorB") = storeData.colorB
+        Me.UnitDataS(innerUnitNo.ToString & ".colorStr") = storeData.colorStr
+        Me.UnitDataN(innerUnitNo.ToString & ".colorLow") = storeData.colorLow
+        Me.UnitDataN(innerUnitNo.ToString & ".colorUpp") = storeData.colorUpp
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".type", storeData.type)
+        Me.UnitDataN(innerUnitNo.ToString & ".type") = storeData.type
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".positionX", storeData.positionX)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".positionY", storeData.positionY)
+        Me.UnitDataN(innerUnitNo.ToString & ".positionX") = storeData.positionX
+        Me.UnitDataN(innerUnitNo.ToString & ".positionY") = storeData.positionY
 
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcPositionX", storeData.calcPositionX)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcPositionY", storeData.calcPositionY)
+        Me.UnitDataS(innerUnitNo.ToString & ".calcPositionX") = storeData.calcPositionX
+        Me.UnitDataS(innerUnitNo.ToString & ".calcPositionY") = storeData.calcPositionY
 
-        Me.set_UnitDataS(innerUnitNo.ToString & ".setString", storeData.setString)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcJudge", storeData.calcJudge)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".calcValue", storeData.calcValue)
+        Me.UnitDataS(innerUnitNo.ToString & ".setString") = storeData.setString
+        Me.UnitDataS(innerUnitNo.ToString & ".calcJudge") = storeData.calcJudge
+        Me.UnitDataS(innerUnitNo.ToString & ".calcValue") = storeData.calcValue
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".judgeLow", storeData.judgeLow)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".judgeUpp", storeData.judgeUpp)
+        Me.UnitDataN(innerUnitNo.ToString & ".judgeLow") = storeData.judgeLow
+        Me.UnitDataN(innerUnitNo.ToString & ".judgeUpp") = storeData.judgeUpp
 
-        Me.set_UnitDataS(innerUnitNo.ToString & ".stringOK", storeData.stringOK)
-        Me.set_UnitDataS(innerUnitNo.ToString & ".stringNG", storeData.stringNG)
+        Me.UnitDataS(innerUnitNo.ToString & ".stringOK") = storeData.stringOK
+        Me.UnitDataS(innerUnitNo.ToString & ".stringNG") = storeData.stringNG
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".typeDate", storeData.typeDate)
+        Me.UnitDataN(innerUnitNo.ToString & ".typeDate") = storeData.typeDate
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".align", storeData.align)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".bold", storeData.bold)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".italic", storeData.italic)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".underline", storeData.underline)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".strikeout", storeData.strikeout)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".size", storeData.size)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".angle", storeData.angle)
+        Me.UnitDataN(innerUnitNo.ToString & ".align") = storeData.align
+        Me.UnitDataN(innerUnitNo.ToString & ".bold") = storeData.bold
+        Me.UnitDataN(innerUnitNo.ToString & ".italic") = storeData.italic
+        Me.UnitDataN(innerUnitNo.ToString & ".underline") = storeData.underline
+        Me.UnitDataN(innerUnitNo.ToString & ".strikeout") = storeData.strikeout
+        Me.UnitDataN(innerUnitNo.ToString & ".size") = storeData.size
+        Me.UnitDataN(innerUnitNo.ToString & ".angle") = storeData.angle
 
-        Me.set_UnitDataN(innerUnitNo.ToString & ".integerDigit", storeData.integerDigit)
-        Me.set_UnitDataN(innerUnitNo.ToString & ".decimalDigit", storeData.decimalDigit)
+        Me.UnitDataN(innerUnitNo.ToString & ".integerDigit") = storeData.integerDigit
+        Me.UnitDataN(innerUnitNo.ToString & ".decimalDigit") = storeData.decimalDigit
 
         ' Uses the same figure key as StoreSettingData.
         Call Me.SetUnitFigure((innerUnitNo + 1) * DATABOUNDARY, storeData.figure)

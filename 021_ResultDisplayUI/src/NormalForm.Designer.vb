@@ -805,7 +805,7 @@ Partial Class NormalForm
         Me.tssText.Name = "tssText"
         Me.tssText.Size = New System.Drawing.Size(350, 417)
         Me.tssText.TabIndex = 46
-        Me.tssText.TextAlign = FZ_CustomControl.TextAlign.UpLeft
+        Me.tssText.TextAlign = FZ_CustomControl.TextAlign.Edge
         Me.tssText.TextAngle = CType(0, Short)
         Me.tssText.TextBold = False
         Me.tssText.TextColor = CType(-1, Long)

@@ -162,10 +162,10 @@ Public Class NormalForm
 
     Private Sub DataLoad()
         '出力フォーマットタブ
-        Me.txtOutPutData.TextString = get_UnitDataS("fileName")
+        Me.txtOutPutData.TextString = UnitDataS("fileName")
 
         With Me.cmbInteger
-            Dim iintegerdigit As Integer = CInt(get_UnitDataN("integerDigit"))
+            Dim iintegerdigit As Integer = CInt(UnitDataN("integerDigit"))
             If iintegerdigit >= 1 And iintegerdigit <= MAX_INTEGER_DIGIT Then
                 .SelectedIndex = iintegerdigit - 1
             ElseIf iintegerdigit > MAX_INTEGER_DIGIT Then
@@ -181,10 +181,10 @@ Public Class NormalForm
 
     Private Sub DataSave()
         '出力フォーマットタブ
-        Call set_UnitDataS("fileName", Me.txtOutPutData.TextString)
+        UnitDataS("fileName") = Me.txtOutPutData.TextString
         ' This is the inverse of the mapping in DataLoad: index 0 is saved as 1 digit and index 9
         ' as 10.
-        Call set_UnitDataN("integerDigit", Me.cmbInteger.SelectedIndex + 1)
+        UnitDataN("integerDigit") = Me.cmbInteger.SelectedIndex + 1
 
         Call calclist.REC_DATA()
         Call calclist.CalculationListRefresh()

@@ -148,7 +148,7 @@ Partial Public Class NormalForm
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         'メモリ不足の場合はメッセージを表示して終了しない
-        If get_UnitDataN("checkMemory") <> 0 Then
+        If UnitDataN("checkMemory") <> 0 Then
             ' A nonzero memory check keeps the dialog open. DialogResult is left unset, so the
             ' caller sees no OK.
             Dim msgText, msgTitle As String
@@ -251,7 +251,7 @@ Partial Public Class NormalForm
         Dim bColor As Boolean = False
 
         'モノクロVGA仕様に変更
-        Call set_UnitDataN("cameraColor", GetImageFormat(0))
+        UnitDataN("cameraColor") = GetImageFormat(0)
         ' Image format 2 is the one treated as color.
         If GetImageFormat(0) = 2 Then
             bColor = True
@@ -400,8 +400,8 @@ Partial Public Class NormalForm
         ' A return of 0 means the size was read. Otherwise 640 x 480 is written as the camera
         ' size.
         If GetImageSize(0, CaptureWidth, CaptureHeight) = 0 Then
-            Call set_UnitDataN("cameraWidth", CaptureWidth)
-            Call set_UnitDataN("cameraHeight", CaptureHeight)
+            UnitDataN("cameraWidth") = CaptureWidth
+            UnitDataN("cameraHeight") = CaptureHeight
 
             ' bColorVGA becomes True only for a color camera at exactly 640 x 480. This is the
             ' only place in this file that sets it.
@@ -411,8 +411,8 @@ Partial Public Class NormalForm
         Else
             CaptureWidth = 640
             CaptureHeight = 480
-            Call set_UnitDataN("cameraWidth", CaptureWidth)
-            Call set_UnitDataN("cameraHeight", CaptureHeight)
+            UnitDataN("cameraWidth") = CaptureWidth
+            UnitDataN("cameraHeight") = CaptureHeight
 
         End If ''GetImageSize
 
@@ -431,20 +431,20 @@ Partial Public Class NormalForm
         Else
             rdoSou1.Enabled = True
             rdoKei1.Enabled = False
-            Call set_UnitDataN("searchMode", 0)
+            UnitDataN("searchMode") = 0
         End If
 
         '合焦データ
-        If get_UnitDataN("searchMode") = 0 Then
+        If UnitDataN("searchMode") = 0 Then
             ' Mode 0 shows page 1. Any other mode shows page 2, with rotation forced on and locked
             ' regardless of the stored rotation flag.
             rdoSou1.Checked = True
             grpPanelPage1.Visible = True
             grpPanelPage2.Visible = False
         Else
-            limTurnRange2.LowValue = get_UnitDataN("startAngle")
-            limTurnRange2.UppValue = get_UnitDataN("endAngle")
-            If get_UnitDataN("rotation") = 1 Then
+            limTurnRange2.LowValue = UnitDataN("startAngle")
+            limTurnRange2.UppValue = UnitDataN("endAngle")
+            If UnitDataN("rotation") = 1 Then
                 chkTurn2.Checked = True
             Else
                 chkTurn2.Checked = False
@@ -459,7 +459,7 @@ Partial Public Class NormalForm
 
         ' Page 1 rotation follows the stored flag. The rotation group is enabled only when the
         ' flag is 1.
-        If CInt(get_UnitDataN("rotation")) = 1 Then
+        If CInt(UnitDataN("rotation")) = 1 Then
             chkTurn1.Checked = True
             grpTurn1.Enabled = True
         Else
@@ -471,11 +471,11 @@ Partial Public Class NormalForm
         Call RefreshList()
 
         '計測値の表示
-        lblMeasCorr.Text = Format(get_UnitDataN("correlation"), "0.0000")
+        lblMeasCorr.Text = Format(UnitDataN("correlation"), "0.0000")
         ' Four decimals are always shown, e.g. 12.5 is displayed as 12.5000.
-        lblMeasX.Text = Format(get_UnitDataN("x"), "0.0000")
-        lblMeasY.Text = Format(get_UnitDataN("y"), "0.0000")
-        lblMeasAngle.Text = Format(get_UnitDataN("angle"), "0.0000")
+        lblMeasX.Text = Format(UnitDataN("x"), "0.0000")
+        lblMeasY.Text = Format(UnitDataN("y"), "0.0000")
+        lblMeasAngle.Text = Format(UnitDataN("angle"), "0.0000")
 
     End Sub
 
@@ -776,12 +776,12 @@ Partial Public Class NormalForm
             If (extra(0) And &HFFFF0000) <> 0 Then
                 '"targetDetNo"に現在のcamerNoの他に"index"番目の
                 'カメラ画像を表示する為のNoを入れてaliveEventを呼ぶ
-                Call set_UnitDataN("targetDetNo", index * NumModel + iCnt)
+                UnitDataN("targetDetNo") = index * NumModel + iCnt
 
                 '登録されていれば
                 listModel.Items(iCnt).SubItems(1).Text = _
-                "(" & CInt(get_UnitDataN("detectionPosX")).ToString() & _
-                "," & CInt(get_UnitDataN("detectionPosY")).ToString() & ")"
+                "(" & CInt(UnitDataN("detectionPosX")).ToString() & _
+                "," & CInt(UnitDataN("detectionPosY")).ToString() & ")"
 
                 setCount = setCount + 1
                 bRegist = True
