@@ -845,6 +845,8 @@ Public Class FZ_FormBase
         ResolutionY = 12
 		LightType = 100
 		LenzType = 101
+        ' Non-zero when the white balance of the camera can be changed (024 shows its white balance tab).
+        CI_CONTROL_WB_MODIFY = 102
     End Enum
 
     Public Enum SystemInfoKind As Integer
