@@ -123,7 +123,7 @@ Partial Class NormalForm
         'lblPointY
         '
         Me.lblPointY.DataIdent = "gravityY"
-        Me.lblPointY.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblPointY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPointY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPointY.Location = New System.Drawing.Point(87, 126)
         Me.lblPointY.Name = "lblPointY"
@@ -140,7 +140,7 @@ Partial Class NormalForm
         'lblPointX
         '
         Me.lblPointX.DataIdent = "gravityX"
-        Me.lblPointX.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblPointX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPointX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPointX.Location = New System.Drawing.Point(87, 76)
         Me.lblPointX.Name = "lblPointX"
@@ -157,7 +157,7 @@ Partial Class NormalForm
         'lblArea
         '
         Me.lblArea.DataIdent = "area"
-        Me.lblArea.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblArea.Location = New System.Drawing.Point(87, 26)
         Me.lblArea.Name = "lblArea"
@@ -173,12 +173,12 @@ Partial Class NormalForm
         '
         'limPointY
         '
-        Me.limPointY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.COUPLED1D2D
+        Me.limPointY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limPointY.BackColor = System.Drawing.SystemColors.Window
         Me.limPointY.DataIdent = ""
         Me.limPointY.DataIdentLow = "lowerGravityY"
         Me.limPointY.DataIdentUpp = "upperGravityY"
-        Me.limPointY.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.limPointY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limPointY.DecimalDigits = 4
         Me.limPointY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limPointY.Location = New System.Drawing.Point(72, 148)
@@ -198,12 +198,12 @@ Partial Class NormalForm
         '
         'limPointX
         '
-        Me.limPointX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.COUPLED1D2D
+        Me.limPointX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limPointX.BackColor = System.Drawing.SystemColors.Window
         Me.limPointX.DataIdent = ""
         Me.limPointX.DataIdentLow = "lowerGravityX"
         Me.limPointX.DataIdentUpp = "upperGravityX"
-        Me.limPointX.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.limPointX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limPointX.DecimalDigits = 4
         Me.limPointX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limPointX.Location = New System.Drawing.Point(72, 100)
@@ -224,7 +224,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 126)
         Me.LabelEx3.Name = "LabelEx3"
@@ -241,7 +241,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 77)
         Me.LabelEx2.Name = "LabelEx2"
@@ -258,7 +258,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx1.Name = "LabelEx1"
@@ -274,12 +274,12 @@ Partial Class NormalForm
         '
         'limArea
         '
-        Me.limArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.COUPLED1D2D
+        Me.limArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limArea.BackColor = System.Drawing.SystemColors.Window
         Me.limArea.DataIdent = ""
         Me.limArea.DataIdentLow = "lowerArea"
         Me.limArea.DataIdentUpp = "upperArea"
-        Me.limArea.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.limArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limArea.DecimalDigits = 4
         Me.limArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limArea.Location = New System.Drawing.Point(72, 51)
@@ -317,7 +317,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx4.Name = "LabelEx4"
@@ -334,7 +334,7 @@ Partial Class NormalForm
         'UnitcmbUnit
         '
         Me.UnitcmbUnit.DataIdent = "labelUnit"
-        Me.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.UnitcmbUnit.FilterCategory = 0
         Me.UnitcmbUnit.FilterItemName = "ColorLabeling"
         Me.UnitcmbUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -357,7 +357,7 @@ Partial Class NormalForm
         '
         Me.numLabelNumber.BackColor = System.Drawing.SystemColors.Window
         Me.numLabelNumber.DataIdent = "labelNo"
-        Me.numLabelNumber.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.numLabelNumber.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numLabelNumber.DecimalDigits = 0
         Me.numLabelNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numLabelNumber.Location = New System.Drawing.Point(208, 59)
@@ -377,7 +377,7 @@ Partial Class NormalForm
         'lblOutputData
         '
         Me.lblOutputData.DataIdent = ""
-        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOutputData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOutputData.Location = New System.Drawing.Point(9, 62)
         Me.lblOutputData.Name = "lblOutputData"
@@ -394,9 +394,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.DefaultBox
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -419,9 +419,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.DefaultBox
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -444,9 +444,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.DefaultBox
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -470,7 +470,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -526,7 +526,7 @@ Partial Class NormalForm
         Me.coordControl.DataIdent = ""
         Me.coordControl.DataIdentCalibrationMode = "calibration"
         Me.coordControl.DataIdentPositionMode = "outputCoordinate"
-        Me.coordControl.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.coordControl.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coordControl.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coordControl.Location = New System.Drawing.Point(13, 15)
         Me.coordControl.Name = "coordControl"
@@ -559,7 +559,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -576,7 +576,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -592,9 +592,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.DefaultBox
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -617,7 +617,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 425)
         Me.lblMeassurement.Name = "lblMeassurement"

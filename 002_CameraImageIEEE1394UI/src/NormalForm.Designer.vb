@@ -106,9 +106,9 @@ Partial Class NormalForm
         'ImageButton1
         '
         Me.ImageButton1.BorderColor = System.Drawing.Color.Empty
-        Me.ImageButton1.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.ImageButton1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.ImageButton1.DataIdent = ""
-        Me.ImageButton1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.ImageButton1.DataType = FZ_CustomControl.DATATYPE.None
         Me.ImageButton1.DropDownMenu = Nothing
         Me.ImageButton1.Icon = Nothing
         Me.ImageButton1.IconDisabled = Nothing
@@ -129,9 +129,9 @@ Partial Class NormalForm
         'ImageButton2
         '
         Me.ImageButton2.BorderColor = System.Drawing.Color.Empty
-        Me.ImageButton2.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.ImageButton2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.ImageButton2.DataIdent = ""
-        Me.ImageButton2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.ImageButton2.DataType = FZ_CustomControl.DATATYPE.None
         Me.ImageButton2.DropDownMenu = Nothing
         Me.ImageButton2.Icon = Nothing
         Me.ImageButton2.IconDisabled = Nothing
@@ -152,9 +152,9 @@ Partial Class NormalForm
         'ImageButton3
         '
         Me.ImageButton3.BorderColor = System.Drawing.Color.Empty
-        Me.ImageButton3.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.ImageButton3.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.ImageButton3.DataIdent = ""
-        Me.ImageButton3.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.ImageButton3.DataType = FZ_CustomControl.DATATYPE.None
         Me.ImageButton3.DropDownMenu = Nothing
         Me.ImageButton3.Icon = Nothing
         Me.ImageButton3.IconDisabled = Nothing
@@ -198,7 +198,7 @@ Partial Class NormalForm
         'cmbCameraNo
         '
         Me.cmbCameraNo.DataIdent = ""
-        Me.cmbCameraNo.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.cmbCameraNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbCameraNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbCameraNo.Location = New System.Drawing.Point(177, 22)
         Me.cmbCameraNo.Name = "cmbCameraNo"
@@ -210,7 +210,7 @@ Partial Class NormalForm
         'lblCameraNo
         '
         Me.lblCameraNo.DataIdent = ""
-        Me.lblCameraNo.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCameraNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCameraNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCameraNo.Location = New System.Drawing.Point(9, 26)
         Me.lblCameraNo.Name = "lblCameraNo"
@@ -256,7 +256,7 @@ Partial Class NormalForm
         '
         Me.rdoPoint.Checked = True
         Me.rdoPoint.DataIdent = ""
-        Me.rdoPoint.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoPoint.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoPoint.Location = New System.Drawing.Point(15, 23)
         Me.rdoPoint.Name = "rdoPoint"
@@ -274,7 +274,7 @@ Partial Class NormalForm
         '
         Me.rdoVal.Checked = True
         Me.rdoVal.DataIdent = ""
-        Me.rdoVal.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoVal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoVal.Location = New System.Drawing.Point(199, 23)
         Me.rdoVal.Name = "rdoVal"
@@ -292,7 +292,7 @@ Partial Class NormalForm
         '
         Me.rdoSampling.Checked = True
         Me.rdoSampling.DataIdent = ""
-        Me.rdoSampling.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoSampling.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSampling.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSampling.Location = New System.Drawing.Point(15, 47)
         Me.rdoSampling.Name = "rdoSampling"
@@ -337,7 +337,7 @@ Partial Class NormalForm
         'lblSiya
         '
         Me.lblSiya.DataIdent = ""
-        Me.lblSiya.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblSiya.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSiya.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSiya.Location = New System.Drawing.Point(131, 114)
         Me.lblSiya.Name = "lblSiya"
@@ -355,7 +355,7 @@ Partial Class NormalForm
         'lblCalibFVal
         '
         Me.lblCalibFVal.DataIdent = ""
-        Me.lblCalibFVal.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCalibFVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCalibFVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCalibFVal.Location = New System.Drawing.Point(198, 84)
         Me.lblCalibFVal.Name = "lblCalibFVal"
@@ -373,7 +373,7 @@ Partial Class NormalForm
         'lblCalibEVal
         '
         Me.lblCalibEVal.DataIdent = ""
-        Me.lblCalibEVal.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCalibEVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCalibEVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCalibEVal.Location = New System.Drawing.Point(198, 59)
         Me.lblCalibEVal.Name = "lblCalibEVal"
@@ -391,7 +391,7 @@ Partial Class NormalForm
         'lblCalibDVal
         '
         Me.lblCalibDVal.DataIdent = ""
-        Me.lblCalibDVal.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCalibDVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCalibDVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCalibDVal.Location = New System.Drawing.Point(198, 34)
         Me.lblCalibDVal.Name = "lblCalibDVal"
@@ -409,7 +409,7 @@ Partial Class NormalForm
         'lblCalibCVal
         '
         Me.lblCalibCVal.DataIdent = ""
-        Me.lblCalibCVal.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCalibCVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCalibCVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCalibCVal.Location = New System.Drawing.Point(38, 84)
         Me.lblCalibCVal.Name = "lblCalibCVal"
@@ -427,7 +427,7 @@ Partial Class NormalForm
         'lblCalibBVal
         '
         Me.lblCalibBVal.DataIdent = ""
-        Me.lblCalibBVal.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCalibBVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCalibBVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCalibBVal.Location = New System.Drawing.Point(38, 59)
         Me.lblCalibBVal.Name = "lblCalibBVal"
@@ -445,7 +445,7 @@ Partial Class NormalForm
         'lblCalibAVal
         '
         Me.lblCalibAVal.DataIdent = ""
-        Me.lblCalibAVal.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCalibAVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCalibAVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCalibAVal.Location = New System.Drawing.Point(38, 34)
         Me.lblCalibAVal.Name = "lblCalibAVal"
@@ -471,7 +471,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(16, 113)
         Me.LabelEx1.Name = "LabelEx1"
@@ -489,7 +489,7 @@ Partial Class NormalForm
         'lblF
         '
         Me.lblF.DataIdent = ""
-        Me.lblF.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblF.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF.Location = New System.Drawing.Point(176, 84)
         Me.lblF.Name = "lblF"
@@ -507,7 +507,7 @@ Partial Class NormalForm
         'lblE
         '
         Me.lblE.DataIdent = ""
-        Me.lblE.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblE.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblE.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblE.Location = New System.Drawing.Point(176, 59)
         Me.lblE.Name = "lblE"
@@ -525,7 +525,7 @@ Partial Class NormalForm
         'lblD
         '
         Me.lblD.DataIdent = ""
-        Me.lblD.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblD.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblD.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblD.Location = New System.Drawing.Point(176, 34)
         Me.lblD.Name = "lblD"
@@ -543,7 +543,7 @@ Partial Class NormalForm
         'lblC
         '
         Me.lblC.DataIdent = ""
-        Me.lblC.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblC.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblC.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblC.Location = New System.Drawing.Point(16, 84)
         Me.lblC.Name = "lblC"
@@ -561,7 +561,7 @@ Partial Class NormalForm
         'lblB
         '
         Me.lblB.DataIdent = ""
-        Me.lblB.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblB.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblB.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblB.Location = New System.Drawing.Point(16, 59)
         Me.lblB.Name = "lblB"
@@ -579,7 +579,7 @@ Partial Class NormalForm
         'lblA
         '
         Me.lblA.DataIdent = ""
-        Me.lblA.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblA.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblA.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblA.Location = New System.Drawing.Point(16, 34)
         Me.lblA.Name = "lblA"
@@ -633,9 +633,9 @@ Partial Class NormalForm
         'btnRegion
         '
         Me.btnRegion.BorderColor = System.Drawing.Color.Empty
-        Me.btnRegion.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnRegion.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnRegion.DataIdent = ""
-        Me.btnRegion.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnRegion.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnRegion.DropDownMenu = Nothing
         Me.btnRegion.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnRegion.Icon = Nothing
@@ -659,9 +659,9 @@ Partial Class NormalForm
         'btnSampling
         '
         Me.btnSampling.BorderColor = System.Drawing.Color.Empty
-        Me.btnSampling.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnSampling.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSampling.DataIdent = ""
-        Me.btnSampling.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnSampling.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSampling.DropDownMenu = Nothing
         Me.btnSampling.Enabled = False
         Me.btnSampling.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -686,9 +686,9 @@ Partial Class NormalForm
         'btnModel
         '
         Me.btnModel.BorderColor = System.Drawing.Color.Empty
-        Me.btnModel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnModel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnModel.DataIdent = ""
-        Me.btnModel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnModel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnModel.DropDownMenu = Nothing
         Me.btnModel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnModel.Icon = Nothing
@@ -712,7 +712,7 @@ Partial Class NormalForm
         'cmbOriginPoint
         '
         Me.cmbOriginPoint.DataIdent = ""
-        Me.cmbOriginPoint.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.cmbOriginPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbOriginPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbOriginPoint.Location = New System.Drawing.Point(131, 73)
         Me.cmbOriginPoint.Name = "cmbOriginPoint"
@@ -724,7 +724,7 @@ Partial Class NormalForm
         'cmbPoint
         '
         Me.cmbPoint.DataIdent = ""
-        Me.cmbPoint.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.cmbPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbPoint.Location = New System.Drawing.Point(131, 38)
         Me.cmbPoint.Name = "cmbPoint"
@@ -736,9 +736,9 @@ Partial Class NormalForm
         'btnEdit
         '
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Enabled = False
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -762,9 +762,9 @@ Partial Class NormalForm
         'btnMakeCalib
         '
         Me.btnMakeCalib.BorderColor = System.Drawing.Color.Empty
-        Me.btnMakeCalib.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnMakeCalib.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMakeCalib.DataIdent = ""
-        Me.btnMakeCalib.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnMakeCalib.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMakeCalib.DropDownMenu = Nothing
         Me.btnMakeCalib.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMakeCalib.Icon = Nothing
@@ -787,9 +787,9 @@ Partial Class NormalForm
         'btnDelete
         '
         Me.btnDelete.BorderColor = System.Drawing.Color.Empty
-        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDelete.DataIdent = ""
-        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDelete.DropDownMenu = Nothing
         Me.btnDelete.Enabled = False
         Me.btnDelete.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -814,7 +814,7 @@ Partial Class NormalForm
         '
         Me.numBai.BackColor = System.Drawing.SystemColors.Window
         Me.numBai.DataIdent = ""
-        Me.numBai.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.numBai.DataType = FZ_CustomControl.DATATYPE.None
         Me.numBai.DecimalDigits = 5
         Me.numBai.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numBai.Location = New System.Drawing.Point(131, 111)
@@ -834,7 +834,7 @@ Partial Class NormalForm
         'lblBai
         '
         Me.lblBai.DataIdent = ""
-        Me.lblBai.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblBai.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblBai.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblBai.Location = New System.Drawing.Point(17, 113)
         Me.lblBai.Name = "lblBai"
@@ -852,7 +852,7 @@ Partial Class NormalForm
         'lblOriginPoint
         '
         Me.lblOriginPoint.DataIdent = ""
-        Me.lblOriginPoint.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblOriginPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOriginPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOriginPoint.Location = New System.Drawing.Point(17, 77)
         Me.lblOriginPoint.Name = "lblOriginPoint"
@@ -870,7 +870,7 @@ Partial Class NormalForm
         'lblPintMemo
         '
         Me.lblPintMemo.DataIdent = ""
-        Me.lblPintMemo.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblPintMemo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPintMemo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPintMemo.Location = New System.Drawing.Point(8, 168)
         Me.lblPintMemo.Name = "lblPintMemo"
@@ -888,7 +888,7 @@ Partial Class NormalForm
         'lblPoint
         '
         Me.lblPoint.DataIdent = ""
-        Me.lblPoint.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPoint.Location = New System.Drawing.Point(17, 42)
         Me.lblPoint.Name = "lblPoint"
@@ -910,7 +910,7 @@ Partial Class NormalForm
         Me.figSetArea.CircleMode = 0
         Me.figSetArea.DataIdent = ""
         Me.figSetArea.DataIdentNum_Figure = 0
-        Me.figSetArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.figSetArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figSetArea.DeleteDisable = True
         Me.figSetArea.FigureKind = 0
         Me.figSetArea.FigureMax = 1
@@ -989,7 +989,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(192, 192, 192)
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -1005,9 +1005,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -1030,9 +1030,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -1055,9 +1055,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing

@@ -344,7 +344,7 @@ namespace SetUnitData_UI
             //UnitcmbUnit
             //
             this.UnitcmbUnit.DataIdent = "targetUnitNo";
-            this.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.Direct;
+            this.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.UnitData;
             this.UnitcmbUnit.FilterCategory = 0;
             this.UnitcmbUnit.FilterItemName = "";
             this.UnitcmbUnit.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
@@ -367,7 +367,7 @@ namespace SetUnitData_UI
             //
             this.calcboxSetData.CalculateStr = "";
             this.calcboxSetData.DataIdent = "setupData";
-            this.calcboxSetData.DataType = FZ_CustomControl.DATATYPE.Direct;
+            this.calcboxSetData.DataType = FZ_CustomControl.DATATYPE.UnitData;
             this.calcboxSetData.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
             this.calcboxSetData.Location = new System.Drawing.Point(139, 94);
             this.calcboxSetData.MaxLength = 256;
@@ -401,7 +401,7 @@ namespace SetUnitData_UI
             //
             this.numDataNo.BackColor = System.Drawing.SystemColors.Window;
             this.numDataNo.DataIdent = "targetDataNo";
-            this.numDataNo.DataType = FZ_CustomControl.DATATYPE.Direct;
+            this.numDataNo.DataType = FZ_CustomControl.DATATYPE.UnitData;
             this.numDataNo.DecimalDigits = 0;
             this.numDataNo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
             this.numDataNo.Location = new System.Drawing.Point(247, 58);
@@ -455,7 +455,7 @@ namespace SetUnitData_UI
             //btnHelp
             //
             this.btnHelp.BorderColor = System.Drawing.Color.Empty;
-            this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal;
+            this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
             this.btnHelp.DataIdent = "";
             this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
             this.btnHelp.DropDownMenu = null;
@@ -480,7 +480,7 @@ namespace SetUnitData_UI
             //btnCancel
             //
             this.btnCancel.BorderColor = System.Drawing.Color.Empty;
-            this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal;
+            this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
             this.btnCancel.DataIdent = "";
             this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
             this.btnCancel.DropDownMenu = null;
@@ -505,7 +505,7 @@ namespace SetUnitData_UI
             //btnOK
             //
             this.btnOK.BorderColor = System.Drawing.Color.Empty;
-            this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal;
+            this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
             this.btnOK.DataIdent = "";
             this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
             this.btnOK.DropDownMenu = null;

@@ -153,7 +153,7 @@ Partial Class NormalForm
         'lblthrFreese
         '
         Me.lblthrFreese.DataIdent = ""
-        Me.lblthrFreese.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.lblthrFreese.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblthrFreese.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblthrFreese.Location = New System.Drawing.Point(13, 32)
         Me.lblthrFreese.Name = "lblthrFreese"
@@ -171,9 +171,9 @@ Partial Class NormalForm
         'btnDispChange
         '
         Me.btnDispChange.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispChange.ButtonStyle = FZ_CustomControl.ButtonStyle.通常ボタン
+        Me.btnDispChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispChange.DataIdent = ""
-        Me.btnDispChange.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.btnDispChange.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispChange.DropDownMenu = Nothing
         Me.btnDispChange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispChange.Icon = Nothing
@@ -196,9 +196,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.通常ボタン
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -221,9 +221,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.通常ボタン
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -246,9 +246,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.通常ボタン
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -272,7 +272,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -296,7 +296,7 @@ Partial Class NormalForm
         Me.colSet.DataIdent_GG = ""
         Me.colSet.DataIdent_GR = ""
         Me.colSet.DataIdent_R = "colorR1"
-        Me.colSet.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.colSet.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colSet.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colSet.G = 0
         Me.colSet.GB = 0
@@ -340,7 +340,7 @@ Partial Class NormalForm
         'chkResultImage
         '
         Me.chkResultImage.DataIdent = "highContrastImage"
-        Me.chkResultImage.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.chkResultImage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkResultImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkResultImage.Location = New System.Drawing.Point(178, 516)
         Me.chkResultImage.Name = "chkResultImage"
@@ -356,7 +356,7 @@ Partial Class NormalForm
         'radRGBCommon
         '
         Me.radRGBCommon.DataIdent = "colorMode"
-        Me.radRGBCommon.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.radRGBCommon.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.radRGBCommon.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.radRGBCommon.Location = New System.Drawing.Point(13, 25)
         Me.radRGBCommon.Name = "radRGBCommon"
@@ -372,7 +372,7 @@ Partial Class NormalForm
         'radRGBIndividual
         '
         Me.radRGBIndividual.DataIdent = "colorMode"
-        Me.radRGBIndividual.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.radRGBIndividual.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.radRGBIndividual.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.radRGBIndividual.Location = New System.Drawing.Point(13, 145)
         Me.radRGBIndividual.Name = "radRGBIndividual"
@@ -387,11 +387,11 @@ Partial Class NormalForm
         '
         'lmtCommon
         '
-        Me.lmtCommon.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtCommon.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtCommon.DataIdent = ""
         Me.lmtCommon.DataIdentLow = "lowCommon"
         Me.lmtCommon.DataIdentUpp = "uppCommon"
-        Me.lmtCommon.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.lmtCommon.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtCommon.DecimalDigits = 0
         Me.lmtCommon.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtCommon.Interval = 100
@@ -405,7 +405,7 @@ Partial Class NormalForm
         Me.lmtCommon.RefreshWindow = Me.imgMain
         Me.lmtCommon.Size = New System.Drawing.Size(271, 80)
         Me.lmtCommon.SliderPosReverse = True
-        Me.lmtCommon.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtCommon.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtCommon.SmallChange = 1
         Me.lmtCommon.StopChangeEvent = True
         Me.lmtCommon.TabIndex = 7
@@ -420,7 +420,7 @@ Partial Class NormalForm
         'lblBlue
         '
         Me.lblBlue.DataIdent = ""
-        Me.lblBlue.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.lblBlue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblBlue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblBlue.Location = New System.Drawing.Point(39, 409)
         Me.lblBlue.Name = "lblBlue"
@@ -437,11 +437,11 @@ Partial Class NormalForm
         '
         'lmtBlue
         '
-        Me.lmtBlue.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtBlue.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtBlue.DataIdent = ""
         Me.lmtBlue.DataIdentLow = "lowBlue"
         Me.lmtBlue.DataIdentUpp = "uppBlue"
-        Me.lmtBlue.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.lmtBlue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtBlue.DecimalDigits = 0
         Me.lmtBlue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtBlue.Interval = 100
@@ -455,7 +455,7 @@ Partial Class NormalForm
         Me.lmtBlue.RefreshWindow = Me.imgMain
         Me.lmtBlue.Size = New System.Drawing.Size(271, 80)
         Me.lmtBlue.SliderPosReverse = True
-        Me.lmtBlue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtBlue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtBlue.SmallChange = 1
         Me.lmtBlue.StopChangeEvent = True
         Me.lmtBlue.TabIndex = 5
@@ -470,7 +470,7 @@ Partial Class NormalForm
         'lblGreen
         '
         Me.lblGreen.DataIdent = ""
-        Me.lblGreen.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.lblGreen.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblGreen.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblGreen.Location = New System.Drawing.Point(39, 288)
         Me.lblGreen.Name = "lblGreen"
@@ -487,11 +487,11 @@ Partial Class NormalForm
         '
         'lmtGreen
         '
-        Me.lmtGreen.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtGreen.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGreen.DataIdent = ""
         Me.lmtGreen.DataIdentLow = "lowGreen"
         Me.lmtGreen.DataIdentUpp = "uppGreen"
-        Me.lmtGreen.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.lmtGreen.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtGreen.DecimalDigits = 0
         Me.lmtGreen.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtGreen.Interval = 100
@@ -505,7 +505,7 @@ Partial Class NormalForm
         Me.lmtGreen.RefreshWindow = Me.imgMain
         Me.lmtGreen.Size = New System.Drawing.Size(271, 80)
         Me.lmtGreen.SliderPosReverse = True
-        Me.lmtGreen.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtGreen.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGreen.SmallChange = 1
         Me.lmtGreen.StopChangeEvent = True
         Me.lmtGreen.TabIndex = 5
@@ -520,7 +520,7 @@ Partial Class NormalForm
         'lblRed
         '
         Me.lblRed.DataIdent = ""
-        Me.lblRed.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.lblRed.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRed.Location = New System.Drawing.Point(39, 172)
         Me.lblRed.Name = "lblRed"
@@ -537,11 +537,11 @@ Partial Class NormalForm
         '
         'lmtRed
         '
-        Me.lmtRed.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtRed.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtRed.DataIdent = ""
         Me.lmtRed.DataIdentLow = "lowRed"
         Me.lmtRed.DataIdentUpp = "uppRed"
-        Me.lmtRed.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.lmtRed.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtRed.DecimalDigits = 0
         Me.lmtRed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtRed.Interval = 100
@@ -555,7 +555,7 @@ Partial Class NormalForm
         Me.lmtRed.RefreshWindow = Me.imgMain
         Me.lmtRed.Size = New System.Drawing.Size(271, 80)
         Me.lmtRed.SliderPosReverse = True
-        Me.lmtRed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtRed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtRed.SmallChange = 1
         Me.lmtRed.StopChangeEvent = True
         Me.lmtRed.TabIndex = 5
@@ -587,7 +587,7 @@ Partial Class NormalForm
         'CheckBoxEx1
         '
         Me.CheckBoxEx1.DataIdent = "highContrastImage"
-        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx1.Location = New System.Drawing.Point(178, 148)
         Me.CheckBoxEx1.Name = "CheckBoxEx1"
         Me.CheckBoxEx1.RefreshWindow = Me.imgMain
@@ -601,11 +601,11 @@ Partial Class NormalForm
         '
         'lmtGray
         '
-        Me.lmtGray.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtGray.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGray.DataIdent = ""
         Me.lmtGray.DataIdentLow = "lowGray"
         Me.lmtGray.DataIdentUpp = "uppGray"
-        Me.lmtGray.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.lmtGray.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtGray.DecimalDigits = 0
         Me.lmtGray.Interval = 100
         Me.lmtGray.LargeChange = 10
@@ -618,7 +618,7 @@ Partial Class NormalForm
         Me.lmtGray.RefreshWindow = Me.imgMain
         Me.lmtGray.Size = New System.Drawing.Size(271, 80)
         Me.lmtGray.SliderPosReverse = True
-        Me.lmtGray.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Nomal
+        Me.lmtGray.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGray.SmallChange = 1
         Me.lmtGray.StopChangeEvent = True
         Me.lmtGray.TabIndex = 7
@@ -633,7 +633,7 @@ Partial Class NormalForm
         'lblGray
         '
         Me.lblGray.DataIdent = ""
-        Me.lblGray.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.lblGray.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblGray.Location = New System.Drawing.Point(13, 23)
         Me.lblGray.Name = "lblGray"
         Me.lblGray.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -662,7 +662,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = FZ_FormBase.ImageCircleMode.LineCircle
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = True
         Me.figsetSetting.FigureKind = FZ_CustomControl.FigureEditMode.Figure
         Me.figsetSetting.FigureMax = 1

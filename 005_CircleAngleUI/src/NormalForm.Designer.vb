@@ -89,7 +89,7 @@ Partial Class NormalForm
         Me.figsetAria.CircleMode = 0
         Me.figsetAria.DataIdent = ""
         Me.figsetAria.DataIdentNum_Figure = 0
-        Me.figsetAria.DataType = FZ_CustomControl.DATATYPE.STATICDATA
+        Me.figsetAria.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetAria.DeleteDisable = False
         Me.figsetAria.FigureKind = 0
         Me.figsetAria.FigureMax = 1
@@ -111,9 +111,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -136,9 +136,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -161,9 +161,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -187,7 +187,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -248,7 +248,7 @@ Partial Class NormalForm
         'cmbMode
         '
         Me.cmbMode.DataIdent = "mode"
-        Me.cmbMode.DataType = FZ_CustomControl.DATATYPE.STATICDATA
+        Me.cmbMode.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbMode.Location = New System.Drawing.Point(196, 25)
         Me.cmbMode.Name = "cmbMode"
@@ -259,9 +259,9 @@ Partial Class NormalForm
         '
         'valAdgeInterval
         '
-        Me.valAdgeInterval.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_LRTB
+        Me.valAdgeInterval.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valAdgeInterval.DataIdent = "edgePitch"
-        Me.valAdgeInterval.DataType = FZ_CustomControl.DATATYPE.STATICDATA
+        Me.valAdgeInterval.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valAdgeInterval.DecimalDigits = 0
         Me.valAdgeInterval.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valAdgeInterval.Interval = 100
@@ -283,9 +283,9 @@ Partial Class NormalForm
         '
         'valAngle
         '
-        Me.valAngle.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_LRTB
+        Me.valAngle.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valAngle.DataIdent = "thinning"
-        Me.valAngle.DataType = FZ_CustomControl.DATATYPE.STATICDATA
+        Me.valAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valAngle.DecimalDigits = 1
         Me.valAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valAngle.Interval = 100
@@ -308,7 +308,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 93)
         Me.LabelEx2.Name = "LabelEx2"
@@ -325,7 +325,7 @@ Partial Class NormalForm
         'lblMode
         '
         Me.lblMode.DataIdent = ""
-        Me.lblMode.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.lblMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMode.Location = New System.Drawing.Point(9, 26)
         Me.lblMode.Name = "lblMode"
@@ -342,7 +342,7 @@ Partial Class NormalForm
         'lblCutAngle
         '
         Me.lblCutAngle.DataIdent = ""
-        Me.lblCutAngle.DataType = FZ_CustomControl.DATATYPE.DYNAMICDATA
+        Me.lblCutAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCutAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCutAngle.Location = New System.Drawing.Point(9, 62)
         Me.lblCutAngle.Name = "lblCutAngle"
@@ -372,7 +372,7 @@ Partial Class NormalForm
         Me.coorsetPoint.DataIdent = "outputCoordinate"
         Me.coorsetPoint.DataIdentCalibrationMode = "calibration"
         Me.coorsetPoint.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetPoint.DataType = FZ_CustomControl.DATATYPE.STATICDATA
+        Me.coorsetPoint.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetPoint.Location = New System.Drawing.Point(13, 15)
         Me.coorsetPoint.Name = "coorsetPoint"

@@ -139,7 +139,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -194,7 +194,7 @@ Partial Class NormalForm
         'lblthrFreese
         '
         Me.lblthrFreese.DataIdent = ""
-        Me.lblthrFreese.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.lblthrFreese.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblthrFreese.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblthrFreese.Location = New System.Drawing.Point(15, 34)
         Me.lblthrFreese.Name = "lblthrFreese"
@@ -212,9 +212,9 @@ Partial Class NormalForm
         'btnDispChange
         '
         Me.btnDispChange.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispChange.ButtonStyle = FZ_CustomControl.ButtonStyle.GIFControlStyle
+        Me.btnDispChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispChange.DataIdent = ""
-        Me.btnDispChange.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.btnDispChange.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispChange.DropDownMenu = Nothing
         Me.btnDispChange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispChange.Icon = Nothing
@@ -252,7 +252,7 @@ Partial Class NormalForm
         'rdoFiltKindColor
         '
         Me.rdoFiltKindColor.DataIdent = "kind"
-        Me.rdoFiltKindColor.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoFiltKindColor.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoFiltKindColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFiltKindColor.Location = New System.Drawing.Point(12, 26)
         Me.rdoFiltKindColor.Name = "rdoFiltKindColor"
@@ -268,7 +268,7 @@ Partial Class NormalForm
         'rdoFiltKindColorGray
         '
         Me.rdoFiltKindColorGray.DataIdent = "kind"
-        Me.rdoFiltKindColorGray.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoFiltKindColorGray.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoFiltKindColorGray.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFiltKindColorGray.Location = New System.Drawing.Point(12, 53)
         Me.rdoFiltKindColorGray.Name = "rdoFiltKindColorGray"
@@ -284,9 +284,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.GIFControlStyle
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -309,9 +309,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.GIFControlStyle
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -334,9 +334,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.GIFControlStyle
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -384,7 +384,7 @@ Partial Class NormalForm
         'rdoColFilt8
         '
         Me.rdoColFilt8.DataIdent = "kindColor"
-        Me.rdoColFilt8.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt8.Location = New System.Drawing.Point(12, 162)
         Me.rdoColFilt8.Name = "rdoColFilt8"
@@ -400,7 +400,7 @@ Partial Class NormalForm
         'sldB
         '
         Me.sldB.DataIdent = "gainB"
-        Me.sldB.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.sldB.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldB.DecimalDigits = 4
         Me.sldB.Enabled = False
         Me.sldB.Interval = 100
@@ -413,7 +413,7 @@ Partial Class NormalForm
         Me.sldB.PushMargin = CType(500, Short)
         Me.sldB.RefreshWindow = Me.imgMain
         Me.sldB.Size = New System.Drawing.Size(317, 45)
-        Me.sldB.SliderStyle = FZ_CustomControl.ARRAYSTYLE.SCALE
+        Me.sldB.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldB.SmallChange = 0.0001
         Me.sldB.StopChangeEvent = True
         Me.sldB.TabIndex = 25
@@ -430,7 +430,7 @@ Partial Class NormalForm
         'sldG
         '
         Me.sldG.DataIdent = "gainG"
-        Me.sldG.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.sldG.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldG.DecimalDigits = 4
         Me.sldG.Enabled = False
         Me.sldG.Interval = 100
@@ -443,7 +443,7 @@ Partial Class NormalForm
         Me.sldG.PushMargin = CType(500, Short)
         Me.sldG.RefreshWindow = Me.imgMain
         Me.sldG.Size = New System.Drawing.Size(317, 45)
-        Me.sldG.SliderStyle = FZ_CustomControl.ARRAYSTYLE.SCALE
+        Me.sldG.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldG.SmallChange = 0.0001
         Me.sldG.StopChangeEvent = True
         Me.sldG.TabIndex = 24
@@ -460,7 +460,7 @@ Partial Class NormalForm
         'sldR
         '
         Me.sldR.DataIdent = "gainR"
-        Me.sldR.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.sldR.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldR.DecimalDigits = 4
         Me.sldR.Enabled = False
         Me.sldR.Interval = 100
@@ -473,7 +473,7 @@ Partial Class NormalForm
         Me.sldR.PushMargin = CType(500, Short)
         Me.sldR.RefreshWindow = Me.imgMain
         Me.sldR.Size = New System.Drawing.Size(317, 45)
-        Me.sldR.SliderStyle = FZ_CustomControl.ARRAYSTYLE.SCALE
+        Me.sldR.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldR.SmallChange = 0.0001
         Me.sldR.StopChangeEvent = True
         Me.sldR.TabIndex = 23
@@ -490,7 +490,7 @@ Partial Class NormalForm
         'rdoColFilt7
         '
         Me.rdoColFilt7.DataIdent = "kindColor"
-        Me.rdoColFilt7.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt7.Location = New System.Drawing.Point(12, 136)
         Me.rdoColFilt7.Name = "rdoColFilt7"
@@ -506,7 +506,7 @@ Partial Class NormalForm
         'rdoColFilt6
         '
         Me.rdoColFilt6.DataIdent = "kindColor"
-        Me.rdoColFilt6.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt6.Location = New System.Drawing.Point(12, 110)
         Me.rdoColFilt6.Name = "rdoColFilt6"
@@ -522,7 +522,7 @@ Partial Class NormalForm
         'rdoColFilt4
         '
         Me.rdoColFilt4.DataIdent = "kindColor"
-        Me.rdoColFilt4.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt4.Location = New System.Drawing.Point(12, 84)
         Me.rdoColFilt4.Name = "rdoColFilt4"
@@ -538,7 +538,7 @@ Partial Class NormalForm
         'rdoColFilt5
         '
         Me.rdoColFilt5.DataIdent = "kindColor"
-        Me.rdoColFilt5.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt5.Location = New System.Drawing.Point(171, 84)
         Me.rdoColFilt5.Name = "rdoColFilt5"
@@ -554,7 +554,7 @@ Partial Class NormalForm
         'rdoColFilt2
         '
         Me.rdoColFilt2.DataIdent = "kindColor"
-        Me.rdoColFilt2.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt2.Location = New System.Drawing.Point(12, 58)
         Me.rdoColFilt2.Name = "rdoColFilt2"
@@ -570,7 +570,7 @@ Partial Class NormalForm
         'rdoColFilt3
         '
         Me.rdoColFilt3.DataIdent = "kindColor"
-        Me.rdoColFilt3.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt3.Location = New System.Drawing.Point(171, 58)
         Me.rdoColFilt3.Name = "rdoColFilt3"
@@ -586,7 +586,7 @@ Partial Class NormalForm
         'rdoColFilt0
         '
         Me.rdoColFilt0.DataIdent = "kindColor"
-        Me.rdoColFilt0.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt0.Location = New System.Drawing.Point(12, 32)
         Me.rdoColFilt0.Name = "rdoColFilt0"
@@ -602,7 +602,7 @@ Partial Class NormalForm
         'rdoColFilt1
         '
         Me.rdoColFilt1.DataIdent = "kindColor"
-        Me.rdoColFilt1.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoColFilt1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoColFilt1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoColFilt1.Location = New System.Drawing.Point(171, 32)
         Me.rdoColFilt1.Name = "rdoColFilt1"
@@ -653,7 +653,7 @@ Partial Class NormalForm
         'sldH
         '
         Me.sldH.DataIdent = "standardH"
-        Me.sldH.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.sldH.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldH.DecimalDigits = 0
         Me.sldH.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldH.Interval = 100
@@ -666,7 +666,7 @@ Partial Class NormalForm
         Me.sldH.PushMargin = CType(500, Short)
         Me.sldH.RefreshWindow = Me.imgMain
         Me.sldH.Size = New System.Drawing.Size(257, 70)
-        Me.sldH.SliderStyle = FZ_CustomControl.ARRAYSTYLE.CIRCULAR
+        Me.sldH.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldH.SmallChange = 1
         Me.sldH.StopChangeEvent = True
         Me.sldH.TabIndex = 8
@@ -682,7 +682,7 @@ Partial Class NormalForm
         'sldHRange
         '
         Me.sldHRange.DataIdent = "hueRange"
-        Me.sldHRange.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.sldHRange.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldHRange.DecimalDigits = 0
         Me.sldHRange.Interval = 100
         Me.sldHRange.LargeChange = 10
@@ -694,7 +694,7 @@ Partial Class NormalForm
         Me.sldHRange.PushMargin = CType(500, Short)
         Me.sldHRange.RefreshWindow = Me.imgMain
         Me.sldHRange.Size = New System.Drawing.Size(257, 70)
-        Me.sldHRange.SliderStyle = FZ_CustomControl.ARRAYSTYLE.CIRCULAR
+        Me.sldHRange.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldHRange.SmallChange = 1
         Me.sldHRange.StopChangeEvent = True
         Me.sldHRange.TabIndex = 7
@@ -710,7 +710,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.[PUBLIC]
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Location = New System.Drawing.Point(38, 245)
         Me.LabelEx3.Name = "LabelEx3"
         Me.LabelEx3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -726,11 +726,11 @@ Partial Class NormalForm
         '
         'limitS
         '
-        Me.limitS.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SCALE
+        Me.limitS.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limitS.DataIdent = ""
         Me.limitS.DataIdentLow = "lowerS"
         Me.limitS.DataIdentUpp = "upperS"
-        Me.limitS.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.limitS.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limitS.DecimalDigits = 0
         Me.limitS.Enabled = False
         Me.limitS.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -745,7 +745,7 @@ Partial Class NormalForm
         Me.limitS.RefreshWindow = Me.imgMain
         Me.limitS.Size = New System.Drawing.Size(257, 80)
         Me.limitS.SliderPosReverse = False
-        Me.limitS.SliderStyle = FZ_CustomControl.ARRAYSTYLE.SCALE
+        Me.limitS.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limitS.SmallChange = 1
         Me.limitS.StopChangeEvent = True
         Me.limitS.TabIndex = 5
@@ -760,7 +760,7 @@ Partial Class NormalForm
         'rdoCGFiltLow
         '
         Me.rdoCGFiltLow.DataIdent = "kindColorGray"
-        Me.rdoCGFiltLow.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoCGFiltLow.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCGFiltLow.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCGFiltLow.Location = New System.Drawing.Point(12, 35)
         Me.rdoCGFiltLow.Name = "rdoCGFiltLow"
@@ -776,7 +776,7 @@ Partial Class NormalForm
         'rdoCGFiltHigh
         '
         Me.rdoCGFiltHigh.DataIdent = "kindColorGray"
-        Me.rdoCGFiltHigh.DataType = FZ_CustomControl.DATATYPE.UNIT
+        Me.rdoCGFiltHigh.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCGFiltHigh.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCGFiltHigh.Location = New System.Drawing.Point(160, 35)
         Me.rdoCGFiltHigh.Name = "rdoCGFiltHigh"

@@ -159,7 +159,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -177,7 +177,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -199,7 +199,7 @@ Partial Class NormalForm
         Me.coorsetColorArea.DataIdent = ""
         Me.coorsetColorArea.DataIdentCalibrationMode = "calibration"
         Me.coorsetColorArea.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.coorsetColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetColorArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetColorArea.Location = New System.Drawing.Point(13, 15)
         Me.coorsetColorArea.Name = "coorsetColorArea"
@@ -228,9 +228,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -253,7 +253,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 384)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -295,12 +295,12 @@ Partial Class NormalForm
         '
         'lmtLabelNum
         '
-        Me.lmtLabelNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_MODE_NONE
+        Me.lmtLabelNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtLabelNum.BackColor = System.Drawing.SystemColors.Window
         Me.lmtLabelNum.DataIdent = ""
         Me.lmtLabelNum.DataIdentLow = "lowerLabel"
         Me.lmtLabelNum.DataIdentUpp = "upperLabel"
-        Me.lmtLabelNum.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lmtLabelNum.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtLabelNum.DecimalDigits = 0
         Me.lmtLabelNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtLabelNum.Location = New System.Drawing.Point(72, 47)
@@ -321,7 +321,7 @@ Partial Class NormalForm
         'lblMeasLabelNum
         '
         Me.lblMeasLabelNum.DataIdent = "numOfLabels"
-        Me.lblMeasLabelNum.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lblMeasLabelNum.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblMeasLabelNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasLabelNum.Location = New System.Drawing.Point(93, 26)
         Me.lblMeasLabelNum.Name = "lblMeasLabelNum"
@@ -339,7 +339,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx8.Name = "LabelEx8"
@@ -356,12 +356,12 @@ Partial Class NormalForm
         '
         'limArea
         '
-        Me.limArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_MODE_NONE
+        Me.limArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limArea.BackColor = System.Drawing.SystemColors.Window
         Me.limArea.DataIdent = ""
         Me.limArea.DataIdentLow = "lowerArea"
         Me.limArea.DataIdentUpp = "upperArea"
-        Me.limArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.limArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limArea.DecimalDigits = 4
         Me.limArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limArea.Location = New System.Drawing.Point(72, 96)
@@ -382,7 +382,7 @@ Partial Class NormalForm
         'lblMeasArea
         '
         Me.lblMeasArea.DataIdent = "area"
-        Me.lblMeasArea.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblMeasArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasArea.Location = New System.Drawing.Point(93, 76)
         Me.lblMeasArea.Name = "lblMeasArea"
@@ -399,12 +399,12 @@ Partial Class NormalForm
         '
         'lmtGravityX
         '
-        Me.lmtGravityX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_MODE_NONE
+        Me.lmtGravityX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGravityX.BackColor = System.Drawing.SystemColors.Window
         Me.lmtGravityX.DataIdent = ""
         Me.lmtGravityX.DataIdentLow = "lowerGravityX"
         Me.lmtGravityX.DataIdentUpp = "upperGravityX"
-        Me.lmtGravityX.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lmtGravityX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtGravityX.DecimalDigits = 4
         Me.lmtGravityX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtGravityX.Location = New System.Drawing.Point(72, 146)
@@ -424,12 +424,12 @@ Partial Class NormalForm
         '
         'lmtGravityY
         '
-        Me.lmtGravityY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_MODE_NONE
+        Me.lmtGravityY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGravityY.BackColor = System.Drawing.SystemColors.Window
         Me.lmtGravityY.DataIdent = ""
         Me.lmtGravityY.DataIdentLow = "lowerGravityY"
         Me.lmtGravityY.DataIdentUpp = "upperGravityY"
-        Me.lmtGravityY.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lmtGravityY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtGravityY.DecimalDigits = 4
         Me.lmtGravityY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtGravityY.Location = New System.Drawing.Point(72, 195)
@@ -450,7 +450,7 @@ Partial Class NormalForm
         'lblMeasY
         '
         Me.lblMeasY.DataIdent = "gravityY"
-        Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasY.Location = New System.Drawing.Point(93, 173)
         Me.lblMeasY.Name = "lblMeasY"
@@ -468,7 +468,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(9, 173)
         Me.LabelEx6.Name = "LabelEx6"
@@ -486,7 +486,7 @@ Partial Class NormalForm
         'lblMeasX
         '
         Me.lblMeasX.DataIdent = "gravityX"
-        Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasX.Location = New System.Drawing.Point(93, 125)
         Me.lblMeasX.Name = "lblMeasX"
@@ -504,7 +504,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 125)
         Me.LabelEx4.Name = "LabelEx4"
@@ -522,7 +522,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 76)
         Me.LabelEx1.Name = "LabelEx1"
@@ -561,7 +561,7 @@ Partial Class NormalForm
         'chkTrimming
         '
         Me.chkTrimming.DataIdent = "trimming"
-        Me.chkTrimming.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkTrimming.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTrimming.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTrimming.Location = New System.Drawing.Point(9, 55)
         Me.chkTrimming.Name = "chkTrimming"
@@ -577,7 +577,7 @@ Partial Class NormalForm
         'chkFillingUpHoles
         '
         Me.chkFillingUpHoles.DataIdent = "fillingUpHoles"
-        Me.chkFillingUpHoles.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkFillingUpHoles.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkFillingUpHoles.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkFillingUpHoles.Location = New System.Drawing.Point(9, 26)
         Me.chkFillingUpHoles.Name = "chkFillingUpHoles"
@@ -593,7 +593,7 @@ Partial Class NormalForm
         'cmbSortCondition
         '
         Me.cmbSortCondition.DataIdent = "sortCondition"
-        Me.cmbSortCondition.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.cmbSortCondition.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSortCondition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSortCondition.Location = New System.Drawing.Point(193, 142)
         Me.cmbSortCondition.Name = "cmbSortCondition"
@@ -604,12 +604,12 @@ Partial Class NormalForm
         '
         'lmtLabelArea
         '
-        Me.lmtLabelArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_MODE_NONE
+        Me.lmtLabelArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtLabelArea.BackColor = System.Drawing.SystemColors.Window
         Me.lmtLabelArea.DataIdent = ""
         Me.lmtLabelArea.DataIdentLow = "lowerLabelArea"
         Me.lmtLabelArea.DataIdentUpp = "upperLabelArea"
-        Me.lmtLabelArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lmtLabelArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtLabelArea.DecimalDigits = 0
         Me.lmtLabelArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtLabelArea.Location = New System.Drawing.Point(69, 111)
@@ -630,7 +630,7 @@ Partial Class NormalForm
         'lblAreaCond
         '
         Me.lblAreaCond.DataIdent = ""
-        Me.lblAreaCond.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblAreaCond.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAreaCond.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAreaCond.Location = New System.Drawing.Point(9, 89)
         Me.lblAreaCond.Name = "lblAreaCond"
@@ -648,7 +648,7 @@ Partial Class NormalForm
         'lblSort
         '
         Me.lblSort.DataIdent = ""
-        Me.lblSort.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblSort.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSort.Location = New System.Drawing.Point(9, 146)
         Me.lblSort.Name = "lblSort"
@@ -667,7 +667,7 @@ Partial Class NormalForm
         '
         Me.numLabelNo.BackColor = System.Drawing.SystemColors.Window
         Me.numLabelNo.DataIdent = "labelNo"
-        Me.numLabelNo.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.numLabelNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numLabelNo.DecimalDigits = 0
         Me.numLabelNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numLabelNo.Location = New System.Drawing.Point(243, 174)
@@ -687,7 +687,7 @@ Partial Class NormalForm
         'lblNumber
         '
         Me.lblNumber.DataIdent = ""
-        Me.lblNumber.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblNumber.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNumber.Location = New System.Drawing.Point(9, 180)
         Me.lblNumber.Name = "lblNumber"
@@ -732,7 +732,7 @@ Partial Class NormalForm
         '
         Me.numRefArea.BackColor = System.Drawing.SystemColors.Window
         Me.numRefArea.DataIdent = "referenceArea"
-        Me.numRefArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.numRefArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numRefArea.DecimalDigits = 0
         Me.numRefArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numRefArea.Location = New System.Drawing.Point(203, 31)
@@ -752,7 +752,7 @@ Partial Class NormalForm
         'lblReferenceArea
         '
         Me.lblReferenceArea.DataIdent = ""
-        Me.lblReferenceArea.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblReferenceArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblReferenceArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblReferenceArea.Location = New System.Drawing.Point(9, 35)
         Me.lblReferenceArea.Name = "lblReferenceArea"
@@ -772,7 +772,7 @@ Partial Class NormalForm
         Me.stdsetColorArea.DataIdent = ""
         Me.stdsetColorArea.DataIdentPosX = "referencePosX"
         Me.stdsetColorArea.DataIdentPosY = "referencePosY"
-        Me.stdsetColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.stdsetColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetColorArea.DecimalDigits = 0
         Me.stdsetColorArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetColorArea.ImageWindow = Nothing
@@ -800,7 +800,7 @@ Partial Class NormalForm
         'lblReferencePos
         '
         Me.lblReferencePos.DataIdent = ""
-        Me.lblReferencePos.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblReferencePos.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblReferencePos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblReferencePos.Location = New System.Drawing.Point(9, 101)
         Me.lblReferencePos.Name = "lblReferencePos"
@@ -831,7 +831,7 @@ Partial Class NormalForm
         Me.figsetColorArea.CircleMode = 0
         Me.figsetColorArea.DataIdent = ""
         Me.figsetColorArea.DataIdentNum_Figure = 0
-        Me.figsetColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.figsetColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetColorArea.DeleteDisable = False
         Me.figsetColorArea.FigureKind = 0
         Me.figsetColorArea.FigureMax = 1
@@ -878,7 +878,7 @@ Partial Class NormalForm
         'chkExtractImage
         '
         Me.chkExtractImage.DataIdent = "extractImage"
-        Me.chkExtractImage.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkExtractImage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkExtractImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkExtractImage.Location = New System.Drawing.Point(15, 33)
         Me.chkExtractImage.Name = "chkExtractImage"
@@ -937,7 +937,7 @@ Partial Class NormalForm
         Me.limTwoValLevel.DataIdent = ""
         Me.limTwoValLevel.DataIdentLow = "lowerBinary"
         Me.limTwoValLevel.DataIdentUpp = "upperBinary"
-        Me.limTwoValLevel.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.limTwoValLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTwoValLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTwoValLevel.Location = New System.Drawing.Point(76, 28)
         Me.limTwoValLevel.LowValue = 0
@@ -955,9 +955,9 @@ Partial Class NormalForm
         'btnAutoSetting
         '
         Me.btnAutoSetting.BorderColor = System.Drawing.Color.Empty
-        Me.btnAutoSetting.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnAutoSetting.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAutoSetting.DataIdent = ""
-        Me.btnAutoSetting.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnAutoSetting.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAutoSetting.DropDownMenu = Nothing
         Me.btnAutoSetting.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAutoSetting.Icon = Nothing
@@ -980,7 +980,7 @@ Partial Class NormalForm
         'chkTwoReverse
         '
         Me.chkTwoReverse.DataIdent = "areaInv"
-        Me.chkTwoReverse.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkTwoReverse.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTwoReverse.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTwoReverse.Location = New System.Drawing.Point(9, 325)
         Me.chkTwoReverse.Name = "chkTwoReverse"
@@ -1029,7 +1029,7 @@ Partial Class NormalForm
         'cmbImageKind
         '
         Me.cmbImageKind.DataIdent = "imageKind"
-        Me.cmbImageKind.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.cmbImageKind.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbImageKind.Items.AddRange(New Object() {"##MeasureImage", "##ExtractImage", "##ExtractImage_Select", "##ExtractImage_Bin"})
         Me.cmbImageKind.Location = New System.Drawing.Point(148, 27)
@@ -1042,7 +1042,7 @@ Partial Class NormalForm
         'lblImageKind
         '
         Me.lblImageKind.DataIdent = ""
-        Me.lblImageKind.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblImageKind.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblImageKind.Location = New System.Drawing.Point(19, 31)
         Me.lblImageKind.Name = "lblImageKind"
@@ -1080,9 +1080,9 @@ Partial Class NormalForm
         'btnClear
         '
         Me.btnClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClear.DataIdent = ""
-        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClear.DropDownMenu = Nothing
         Me.btnClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClear.Icon = Nothing
@@ -1105,7 +1105,7 @@ Partial Class NormalForm
         'cmbBackground
         '
         Me.cmbBackground.DataIdent = "backGround0"
-        Me.cmbBackground.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.cmbBackground.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbBackground.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbBackground.Items.AddRange(New Object() {"##LabelBlack", "##LabelWhite", "##LabelRed", "##LabelGreen", "##LabelBlue"})
         Me.cmbBackground.Location = New System.Drawing.Point(148, 362)
@@ -1118,7 +1118,7 @@ Partial Class NormalForm
         'chkOrNot
         '
         Me.chkOrNot.DataIdent = "ornot0"
-        Me.chkOrNot.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkOrNot.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkOrNot.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkOrNot.Location = New System.Drawing.Point(19, 340)
         Me.chkOrNot.Name = "chkOrNot"
@@ -1134,7 +1134,7 @@ Partial Class NormalForm
         'lblBackGround
         '
         Me.lblBackGround.DataIdent = ""
-        Me.lblBackGround.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.lblBackGround.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblBackGround.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblBackGround.Location = New System.Drawing.Point(19, 366)
         Me.lblBackGround.Name = "lblBackGround"
@@ -1152,7 +1152,7 @@ Partial Class NormalForm
         'CheckBoxEx9
         '
         Me.CheckBoxEx9.DataIdent = "areaInv"
-        Me.CheckBoxEx9.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx9.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx9.Location = New System.Drawing.Point(194, 25)
         Me.CheckBoxEx9.Name = "CheckBoxEx9"
@@ -1168,7 +1168,7 @@ Partial Class NormalForm
         'chkAutomatic
         '
         Me.chkAutomatic.DataIdent = ""
-        Me.chkAutomatic.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.chkAutomatic.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAutomatic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAutomatic.Location = New System.Drawing.Point(19, 25)
         Me.chkAutomatic.Name = "chkAutomatic"
@@ -1192,9 +1192,9 @@ Partial Class NormalForm
         Me.colextColorArea.DataIdent_SUpp = "upperS0"
         Me.colextColorArea.DataIdent_VLow = "lowerV0"
         Me.colextColorArea.DataIdent_VUpp = "upperV0"
-        Me.colextColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.colextColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colextColorArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.colextColorArea.GetColorMode = FZ_CustomControl.ColorMode.RGB
+        Me.colextColorArea.GetColorMode = FZ_CustomControl.ColorMode.HSV
         Me.colextColorArea.H_Low = 0
         Me.colextColorArea.H_Upp = 359
         Me.colextColorArea.ImageWindow = Me.imgMain
@@ -1253,7 +1253,7 @@ Partial Class NormalForm
         'chkColorSelect
         '
         Me.chkColorSelect.DataIdent = "multiSelect"
-        Me.chkColorSelect.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkColorSelect.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkColorSelect.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkColorSelect.Location = New System.Drawing.Point(8, 2)
         Me.chkColorSelect.Name = "chkColorSelect"
@@ -1320,7 +1320,7 @@ Partial Class NormalForm
         'CheckBoxEx5
         '
         Me.CheckBoxEx5.DataIdent = "flag7"
-        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx5.Location = New System.Drawing.Point(279, 106)
         Me.CheckBoxEx5.Name = "CheckBoxEx5"
@@ -1335,7 +1335,7 @@ Partial Class NormalForm
         'CheckBoxEx6
         '
         Me.CheckBoxEx6.DataIdent = "flag5"
-        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx6.Location = New System.Drawing.Point(279, 79)
         Me.CheckBoxEx6.Name = "CheckBoxEx6"
@@ -1350,7 +1350,7 @@ Partial Class NormalForm
         'CheckBoxEx7
         '
         Me.CheckBoxEx7.DataIdent = "flag3"
-        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx7.Location = New System.Drawing.Point(279, 52)
         Me.CheckBoxEx7.Name = "CheckBoxEx7"
@@ -1365,7 +1365,7 @@ Partial Class NormalForm
         'CheckBoxEx8
         '
         Me.CheckBoxEx8.DataIdent = "flag1"
-        Me.CheckBoxEx8.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx8.Location = New System.Drawing.Point(279, 25)
         Me.CheckBoxEx8.Name = "CheckBoxEx8"
@@ -1380,7 +1380,7 @@ Partial Class NormalForm
         'CheckBoxEx4
         '
         Me.CheckBoxEx4.DataIdent = "flag6"
-        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx4.Location = New System.Drawing.Point(117, 106)
         Me.CheckBoxEx4.Name = "CheckBoxEx4"
@@ -1395,7 +1395,7 @@ Partial Class NormalForm
         'CheckBoxEx3
         '
         Me.CheckBoxEx3.DataIdent = "flag4"
-        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx3.Location = New System.Drawing.Point(117, 79)
         Me.CheckBoxEx3.Name = "CheckBoxEx3"
@@ -1410,7 +1410,7 @@ Partial Class NormalForm
         'CheckBoxEx2
         '
         Me.CheckBoxEx2.DataIdent = "flag2"
-        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx2.Location = New System.Drawing.Point(117, 52)
         Me.CheckBoxEx2.Name = "CheckBoxEx2"
@@ -1439,7 +1439,7 @@ Partial Class NormalForm
         'CheckBoxEx1
         '
         Me.CheckBoxEx1.DataIdent = "flag0"
-        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx1.Location = New System.Drawing.Point(117, 25)
         Me.CheckBoxEx1.Name = "CheckBoxEx1"
@@ -1493,7 +1493,7 @@ Partial Class NormalForm
         'rdArea7
         '
         Me.rdArea7.DataIdent = "colorSetArea"
-        Me.rdArea7.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea7.Location = New System.Drawing.Point(182, 106)
         Me.rdArea7.Name = "rdArea7"
@@ -1510,7 +1510,7 @@ Partial Class NormalForm
         'rdArea6
         '
         Me.rdArea6.DataIdent = "colorSetArea"
-        Me.rdArea6.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea6.Location = New System.Drawing.Point(19, 106)
         Me.rdArea6.Name = "rdArea6"
@@ -1527,7 +1527,7 @@ Partial Class NormalForm
         'rdArea5
         '
         Me.rdArea5.DataIdent = "colorSetArea"
-        Me.rdArea5.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea5.Location = New System.Drawing.Point(182, 79)
         Me.rdArea5.Name = "rdArea5"
@@ -1544,7 +1544,7 @@ Partial Class NormalForm
         'rdArea4
         '
         Me.rdArea4.DataIdent = "colorSetArea"
-        Me.rdArea4.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea4.Location = New System.Drawing.Point(19, 79)
         Me.rdArea4.Name = "rdArea4"
@@ -1561,7 +1561,7 @@ Partial Class NormalForm
         'rdArea3
         '
         Me.rdArea3.DataIdent = "colorSetArea"
-        Me.rdArea3.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea3.Location = New System.Drawing.Point(182, 52)
         Me.rdArea3.Name = "rdArea3"
@@ -1578,7 +1578,7 @@ Partial Class NormalForm
         'rdArea2
         '
         Me.rdArea2.DataIdent = "colorSetArea"
-        Me.rdArea2.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea2.Location = New System.Drawing.Point(19, 52)
         Me.rdArea2.Name = "rdArea2"
@@ -1595,7 +1595,7 @@ Partial Class NormalForm
         'rdArea1
         '
         Me.rdArea1.DataIdent = "colorSetArea"
-        Me.rdArea1.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea1.Location = New System.Drawing.Point(182, 25)
         Me.rdArea1.Name = "rdArea1"
@@ -1613,7 +1613,7 @@ Partial Class NormalForm
         '
         Me.rdArea0.Checked = True
         Me.rdArea0.DataIdent = "colorSetArea"
-        Me.rdArea0.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea0.Location = New System.Drawing.Point(19, 25)
         Me.rdArea0.Name = "rdArea0"
@@ -1629,9 +1629,9 @@ Partial Class NormalForm
         'btnDispAllTab
         '
         Me.btnDispAllTab.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispAllTab.DataIdent = ""
-        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispAllTab.DropDownMenu = Nothing
         Me.btnDispAllTab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispAllTab.Icon = Nothing
@@ -1655,9 +1655,9 @@ Partial Class NormalForm
         'btnMonoColor
         '
         Me.btnMonoColor.BorderColor = System.Drawing.Color.Empty
-        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMonoColor.DataIdent = ""
-        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMonoColor.DropDownMenu = Nothing
         Me.btnMonoColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMonoColor.Icon = Nothing
@@ -1681,9 +1681,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -1706,9 +1706,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -1731,9 +1731,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.NARROW
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -1757,7 +1757,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.BOTH
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)

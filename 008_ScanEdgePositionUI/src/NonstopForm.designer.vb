@@ -68,9 +68,9 @@ Partial Class NonstopForm
         '
         Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -94,9 +94,9 @@ Partial Class NonstopForm
         '
         Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -204,7 +204,7 @@ Partial Class NonstopForm
         'lblLostPoint
         '
         Me.lblLostPoint.DataIdent = ""
-        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLostPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLostPoint.Location = New System.Drawing.Point(193, 474)
         Me.lblLostPoint.Name = "lblLostPoint"
@@ -222,7 +222,7 @@ Partial Class NonstopForm
         'LabelEx41
         '
         Me.LabelEx41.DataIdent = ""
-        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx41.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx41.Location = New System.Drawing.Point(17, 474)
         Me.LabelEx41.Name = "LabelEx41"
@@ -239,11 +239,11 @@ Partial Class NonstopForm
         '
         'limLost
         '
-        Me.limLost.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limLost.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limLost.DataIdent = ""
         Me.limLost.DataIdentLow = ""
         Me.limLost.DataIdentUpp = ""
-        Me.limLost.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limLost.DataType = FZ_CustomControl.DATATYPE.None
         Me.limLost.DecimalDigits = 0
         Me.limLost.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limLost.Location = New System.Drawing.Point(124, 497)
@@ -264,7 +264,7 @@ Partial Class NonstopForm
         'lblAngle
         '
         Me.lblAngle.DataIdent = ""
-        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAngle.Location = New System.Drawing.Point(193, 426)
         Me.lblAngle.Name = "lblAngle"
@@ -282,7 +282,7 @@ Partial Class NonstopForm
         'LabelEx37
         '
         Me.LabelEx37.DataIdent = ""
-        Me.LabelEx37.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx37.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx37.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx37.Location = New System.Drawing.Point(17, 426)
         Me.LabelEx37.Name = "LabelEx37"
@@ -299,11 +299,11 @@ Partial Class NonstopForm
         '
         'limAngle
         '
-        Me.limAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAngle.DataIdent = ""
         Me.limAngle.DataIdentLow = ""
         Me.limAngle.DataIdentUpp = ""
-        Me.limAngle.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.limAngle.DecimalDigits = 0
         Me.limAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAngle.Location = New System.Drawing.Point(124, 447)
@@ -324,7 +324,7 @@ Partial Class NonstopForm
         'lblDev
         '
         Me.lblDev.DataIdent = ""
-        Me.lblDev.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblDev.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDev.Location = New System.Drawing.Point(193, 381)
         Me.lblDev.Name = "lblDev"
@@ -342,7 +342,7 @@ Partial Class NonstopForm
         'LabelEx39
         '
         Me.LabelEx39.DataIdent = ""
-        Me.LabelEx39.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx39.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx39.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx39.Location = New System.Drawing.Point(15, 381)
         Me.LabelEx39.Name = "LabelEx39"
@@ -359,11 +359,11 @@ Partial Class NonstopForm
         '
         'limEdgeDev
         '
-        Me.limEdgeDev.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeDev.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeDev.DataIdent = ""
         Me.limEdgeDev.DataIdentLow = ""
         Me.limEdgeDev.DataIdentUpp = ""
-        Me.limEdgeDev.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeDev.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeDev.DecimalDigits = 4
         Me.limEdgeDev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeDev.Location = New System.Drawing.Point(124, 402)
@@ -384,7 +384,7 @@ Partial Class NonstopForm
         'lblShortD
         '
         Me.lblShortD.DataIdent = ""
-        Me.lblShortD.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblShortD.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblShortD.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblShortD.Location = New System.Drawing.Point(193, 336)
         Me.lblShortD.Name = "lblShortD"
@@ -402,7 +402,7 @@ Partial Class NonstopForm
         'LabelEx33
         '
         Me.LabelEx33.DataIdent = ""
-        Me.LabelEx33.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx33.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx33.Location = New System.Drawing.Point(17, 336)
         Me.LabelEx33.Name = "LabelEx33"
@@ -419,11 +419,11 @@ Partial Class NonstopForm
         '
         'limEdgeSDMax
         '
-        Me.limEdgeSDMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeSDMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeSDMax.DataIdent = ""
         Me.limEdgeSDMax.DataIdentLow = ""
         Me.limEdgeSDMax.DataIdentUpp = ""
-        Me.limEdgeSDMax.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeSDMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeSDMax.DecimalDigits = 4
         Me.limEdgeSDMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeSDMax.Location = New System.Drawing.Point(124, 357)
@@ -444,7 +444,7 @@ Partial Class NonstopForm
         'lblLongD
         '
         Me.lblLongD.DataIdent = ""
-        Me.lblLongD.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblLongD.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLongD.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLongD.Location = New System.Drawing.Point(193, 291)
         Me.lblLongD.Name = "lblLongD"
@@ -462,7 +462,7 @@ Partial Class NonstopForm
         'LabelEx35
         '
         Me.LabelEx35.DataIdent = ""
-        Me.LabelEx35.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx35.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx35.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx35.Location = New System.Drawing.Point(17, 291)
         Me.LabelEx35.Name = "LabelEx35"
@@ -479,11 +479,11 @@ Partial Class NonstopForm
         '
         'limEdgeLDMax
         '
-        Me.limEdgeLDMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeLDMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeLDMax.DataIdent = ""
         Me.limEdgeLDMax.DataIdentLow = ""
         Me.limEdgeLDMax.DataIdentUpp = ""
-        Me.limEdgeLDMax.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeLDMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeLDMax.DecimalDigits = 4
         Me.limEdgeLDMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeLDMax.Location = New System.Drawing.Point(124, 312)
@@ -504,7 +504,7 @@ Partial Class NonstopForm
         'lblAveY
         '
         Me.lblAveY.DataIdent = ""
-        Me.lblAveY.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblAveY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAveY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAveY.Location = New System.Drawing.Point(193, 246)
         Me.lblAveY.Name = "lblAveY"
@@ -522,7 +522,7 @@ Partial Class NonstopForm
         'LabelEx29
         '
         Me.LabelEx29.DataIdent = ""
-        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx29.Location = New System.Drawing.Point(17, 246)
         Me.LabelEx29.Name = "LabelEx29"
@@ -539,11 +539,11 @@ Partial Class NonstopForm
         '
         'limEdgeYAve
         '
-        Me.limEdgeYAve.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeYAve.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeYAve.DataIdent = ""
         Me.limEdgeYAve.DataIdentLow = ""
         Me.limEdgeYAve.DataIdentUpp = ""
-        Me.limEdgeYAve.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeYAve.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeYAve.DecimalDigits = 4
         Me.limEdgeYAve.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeYAve.Location = New System.Drawing.Point(124, 267)
@@ -564,7 +564,7 @@ Partial Class NonstopForm
         'lblAveX
         '
         Me.lblAveX.DataIdent = ""
-        Me.lblAveX.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblAveX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAveX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAveX.Location = New System.Drawing.Point(193, 200)
         Me.lblAveX.Name = "lblAveX"
@@ -582,7 +582,7 @@ Partial Class NonstopForm
         'LabelEx31
         '
         Me.LabelEx31.DataIdent = ""
-        Me.LabelEx31.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx31.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx31.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx31.Location = New System.Drawing.Point(17, 201)
         Me.LabelEx31.Name = "LabelEx31"
@@ -599,11 +599,11 @@ Partial Class NonstopForm
         '
         'limEdgeXAve
         '
-        Me.limEdgeXAve.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeXAve.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeXAve.DataIdent = ""
         Me.limEdgeXAve.DataIdentLow = ""
         Me.limEdgeXAve.DataIdentUpp = ""
-        Me.limEdgeXAve.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeXAve.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeXAve.DecimalDigits = 4
         Me.limEdgeXAve.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeXAve.Location = New System.Drawing.Point(124, 222)
@@ -624,7 +624,7 @@ Partial Class NonstopForm
         'lblMinY
         '
         Me.lblMinY.DataIdent = ""
-        Me.lblMinY.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblMinY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMinY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMinY.Location = New System.Drawing.Point(193, 155)
         Me.lblMinY.Name = "lblMinY"
@@ -642,7 +642,7 @@ Partial Class NonstopForm
         'LabelEx25
         '
         Me.LabelEx25.DataIdent = ""
-        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx25.Location = New System.Drawing.Point(17, 155)
         Me.LabelEx25.Name = "LabelEx25"
@@ -659,11 +659,11 @@ Partial Class NonstopForm
         '
         'limEdgeYMin
         '
-        Me.limEdgeYMin.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeYMin.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeYMin.DataIdent = ""
         Me.limEdgeYMin.DataIdentLow = ""
         Me.limEdgeYMin.DataIdentUpp = ""
-        Me.limEdgeYMin.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeYMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeYMin.DecimalDigits = 4
         Me.limEdgeYMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeYMin.Location = New System.Drawing.Point(124, 176)
@@ -684,7 +684,7 @@ Partial Class NonstopForm
         'lblMinX
         '
         Me.lblMinX.DataIdent = ""
-        Me.lblMinX.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblMinX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMinX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMinX.Location = New System.Drawing.Point(193, 110)
         Me.lblMinX.Name = "lblMinX"
@@ -702,7 +702,7 @@ Partial Class NonstopForm
         'LabelEx27
         '
         Me.LabelEx27.DataIdent = ""
-        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx27.Location = New System.Drawing.Point(17, 110)
         Me.LabelEx27.Name = "LabelEx27"
@@ -719,11 +719,11 @@ Partial Class NonstopForm
         '
         'limEdgeXMin
         '
-        Me.limEdgeXMin.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeXMin.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeXMin.DataIdent = ""
         Me.limEdgeXMin.DataIdentLow = ""
         Me.limEdgeXMin.DataIdentUpp = ""
-        Me.limEdgeXMin.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeXMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeXMin.DecimalDigits = 4
         Me.limEdgeXMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeXMin.Location = New System.Drawing.Point(124, 131)
@@ -744,7 +744,7 @@ Partial Class NonstopForm
         'lblMaxY
         '
         Me.lblMaxY.DataIdent = ""
-        Me.lblMaxY.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblMaxY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaxY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaxY.Location = New System.Drawing.Point(193, 65)
         Me.lblMaxY.Name = "lblMaxY"
@@ -762,7 +762,7 @@ Partial Class NonstopForm
         'LabelEx23
         '
         Me.LabelEx23.DataIdent = ""
-        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx23.Location = New System.Drawing.Point(17, 65)
         Me.LabelEx23.Name = "LabelEx23"
@@ -779,11 +779,11 @@ Partial Class NonstopForm
         '
         'limEdgeYMax
         '
-        Me.limEdgeYMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeYMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeYMax.DataIdent = ""
         Me.limEdgeYMax.DataIdentLow = ""
         Me.limEdgeYMax.DataIdentUpp = ""
-        Me.limEdgeYMax.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeYMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeYMax.DecimalDigits = 4
         Me.limEdgeYMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeYMax.Location = New System.Drawing.Point(124, 86)
@@ -804,7 +804,7 @@ Partial Class NonstopForm
         'lblMaxX
         '
         Me.lblMaxX.DataIdent = ""
-        Me.lblMaxX.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.lblMaxX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaxX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaxX.Location = New System.Drawing.Point(193, 21)
         Me.lblMaxX.Name = "lblMaxX"
@@ -822,7 +822,7 @@ Partial Class NonstopForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx20.Location = New System.Drawing.Point(17, 21)
         Me.LabelEx20.Name = "LabelEx20"
@@ -839,11 +839,11 @@ Partial Class NonstopForm
         '
         'limEdgeXMax
         '
-        Me.limEdgeXMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Array_None
+        Me.limEdgeXMax.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limEdgeXMax.DataIdent = ""
         Me.limEdgeXMax.DataIdentLow = ""
         Me.limEdgeXMax.DataIdentUpp = ""
-        Me.limEdgeXMax.DataType = FZ_CustomControl.DATATYPE.DATA_UNDEFINED
+        Me.limEdgeXMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.limEdgeXMax.DecimalDigits = 4
         Me.limEdgeXMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limEdgeXMax.Location = New System.Drawing.Point(124, 41)

@@ -17,9 +17,9 @@ Partial Public Class NormalForm
         '
         'valAreaNoC
         '
-        Me.valAreaNoC.AdjustMode = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.valAreaNoC.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valAreaNoC.DataIdent = "displayRegion"
-        Me.valAreaNoC.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valAreaNoC.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valAreaNoC.DecimalDigits = 0
         Me.valAreaNoC.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valAreaNoC.Interval = 100
@@ -67,7 +67,7 @@ Partial Public Class NormalForm
         'LabelEx11
         '
         Me.LabelEx11.DataIdent = ""
-        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx11.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx11.Name = "LabelEx11"
@@ -85,7 +85,7 @@ Partial Public Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 99)
         Me.LabelEx4.Name = "LabelEx4"
@@ -103,7 +103,7 @@ Partial Public Class NormalForm
         'sldNoiseLevel
         '
         Me.sldNoiseLevel.DataIdent = "noiseLevel"
-        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevel.DecimalDigits = 0
         Me.sldNoiseLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldNoiseLevel.Interval = 100
@@ -116,7 +116,7 @@ Partial Public Class NormalForm
         Me.sldNoiseLevel.PushMargin = 500
         Me.sldNoiseLevel.RefreshWindow = Me.imgMain
         Me.sldNoiseLevel.Size = New System.Drawing.Size(312, 42)
-        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevel.SmallChange = 1.0R
         Me.sldNoiseLevel.StopChangeEvent = True
         Me.sldNoiseLevel.TabIndex = 3
@@ -132,9 +132,9 @@ Partial Public Class NormalForm
         '
         'valNoiseWidth
         '
-        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidth.DataIdent = "noiseWidth"
-        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidth.DecimalDigits = 0
         Me.valNoiseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidth.Interval = 100
@@ -177,9 +177,9 @@ Partial Public Class NormalForm
         '
         'numEdgeNo
         '
-        Me.numEdgeNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.numEdgeNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.numEdgeNo.DataIdent = "edgeNo"
-        Me.numEdgeNo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numEdgeNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numEdgeNo.DecimalDigits = 0
         Me.numEdgeNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numEdgeNo.Interval = 100
@@ -209,7 +209,7 @@ Partial Public Class NormalForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx10.Location = New System.Drawing.Point(9, 167)
         Me.LabelEx10.Name = "LabelEx10"
@@ -227,7 +227,7 @@ Partial Public Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(9, 50)
         Me.LabelEx5.Name = "LabelEx5"
@@ -261,7 +261,7 @@ Partial Public Class NormalForm
         '
         Me.rdoZet.Checked = True
         Me.rdoZet.DataIdent = "edgeLevelKind"
-        Me.rdoZet.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoZet.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoZet.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoZet.Location = New System.Drawing.Point(21, 30)
         Me.rdoZet.Name = "rdoZet"
@@ -279,7 +279,7 @@ Partial Public Class NormalForm
         '
         Me.rdoSou.Checked = True
         Me.rdoSou.DataIdent = "edgeLevelKind"
-        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou.Location = New System.Drawing.Point(21, 6)
         Me.rdoSou.Name = "rdoSou"
@@ -295,7 +295,7 @@ Partial Public Class NormalForm
         'lblEdgeNo
         '
         Me.lblEdgeNo.DataIdent = ""
-        Me.lblEdgeNo.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblEdgeNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeNo.Location = New System.Drawing.Point(9, 26)
         Me.lblEdgeNo.Name = "lblEdgeNo"
@@ -313,7 +313,7 @@ Partial Public Class NormalForm
         'sldColorLevel
         '
         Me.sldColorLevel.DataIdent = "colorLevel"
-        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldColorLevel.DecimalDigits = 0
         Me.sldColorLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldColorLevel.Interval = 100
@@ -326,7 +326,7 @@ Partial Public Class NormalForm
         Me.sldColorLevel.PushMargin = 500
         Me.sldColorLevel.RefreshWindow = Me.imgMain
         Me.sldColorLevel.Size = New System.Drawing.Size(312, 42)
-        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldColorLevel.SmallChange = 1.0R
         Me.sldColorLevel.StopChangeEvent = True
         Me.sldColorLevel.TabIndex = 4
@@ -343,7 +343,7 @@ Partial Public Class NormalForm
         'sldEdgeLevel
         '
         Me.sldEdgeLevel.DataIdent = "edgeLevel"
-        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevel.DecimalDigits = 0
         Me.sldEdgeLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevel.Interval = 100
@@ -356,7 +356,7 @@ Partial Public Class NormalForm
         Me.sldEdgeLevel.PushMargin = 500
         Me.sldEdgeLevel.RefreshWindow = Me.imgMain
         Me.sldEdgeLevel.Size = New System.Drawing.Size(312, 42)
-        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevel.SmallChange = 1.0R
         Me.sldEdgeLevel.StopChangeEvent = True
         Me.sldEdgeLevel.TabIndex = 1
@@ -401,7 +401,7 @@ Partial Public Class NormalForm
         'LabelEx22
         '
         Me.LabelEx22.DataIdent = ""
-        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx22.Location = New System.Drawing.Point(10, 38)
         Me.LabelEx22.Name = "LabelEx22"
@@ -420,7 +420,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx9.Checked = True
         Me.RadioButtonEx9.DataIdent = "noisePointCut"
-        Me.RadioButtonEx9.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.RadioButtonEx9.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx9.Location = New System.Drawing.Point(239, 34)
         Me.RadioButtonEx9.Name = "RadioButtonEx9"
@@ -438,7 +438,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx10.Checked = True
         Me.RadioButtonEx10.DataIdent = "noisePointCut"
-        Me.RadioButtonEx10.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.RadioButtonEx10.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx10.Location = New System.Drawing.Point(136, 34)
         Me.RadioButtonEx10.Name = "RadioButtonEx10"
@@ -471,7 +471,7 @@ Partial Public Class NormalForm
         'chkAreaEnabledM
         '
         Me.chkAreaEnabledM.DataIdent = ""
-        Me.chkAreaEnabledM.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.chkAreaEnabledM.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAreaEnabledM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAreaEnabledM.Location = New System.Drawing.Point(184, 67)
         Me.chkAreaEnabledM.Name = "chkAreaEnabledM"
@@ -487,7 +487,7 @@ Partial Public Class NormalForm
         'LabelEx42
         '
         Me.LabelEx42.DataIdent = ""
-        Me.LabelEx42.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx42.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx42.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx42.Location = New System.Drawing.Point(11, 40)
         Me.LabelEx42.Name = "LabelEx42"
@@ -504,9 +504,9 @@ Partial Public Class NormalForm
         '
         'valAreaNoM
         '
-        Me.valAreaNoM.AdjustMode = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.valAreaNoM.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valAreaNoM.DataIdent = "displayRegion"
-        Me.valAreaNoM.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valAreaNoM.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valAreaNoM.DecimalDigits = 0
         Me.valAreaNoM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valAreaNoM.Interval = 100
@@ -569,7 +569,7 @@ Partial Public Class NormalForm
         '
         Me.rdoDiff.Checked = True
         Me.rdoDiff.DataIdent = "measureType"
-        Me.rdoDiff.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoDiff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDiff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDiff.Location = New System.Drawing.Point(225, 2)
         Me.rdoDiff.Name = "rdoDiff"
@@ -587,7 +587,7 @@ Partial Public Class NormalForm
         '
         Me.rdoProj.Checked = True
         Me.rdoProj.DataIdent = "measureType"
-        Me.rdoProj.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoProj.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoProj.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoProj.Location = New System.Drawing.Point(121, 2)
         Me.rdoProj.Name = "rdoProj"
@@ -604,7 +604,7 @@ Partial Public Class NormalForm
         'lblMeasureMode
         '
         Me.lblMeasureMode.DataIdent = ""
-        Me.lblMeasureMode.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblMeasureMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureMode.Location = New System.Drawing.Point(4, 8)
         Me.lblMeasureMode.Name = "lblMeasureMode"
@@ -621,9 +621,9 @@ Partial Public Class NormalForm
         '
         'ValueSetControl1
         '
-        Me.ValueSetControl1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.ValueSetControl1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl1.DataIdent = "edgeNo"
-        Me.ValueSetControl1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.ValueSetControl1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl1.DecimalDigits = 0
         Me.ValueSetControl1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValueSetControl1.Interval = 100
@@ -647,7 +647,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx1.Checked = True
         Me.RadioButtonEx1.DataIdent = "monoDetectMode"
-        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx1.Location = New System.Drawing.Point(230, 52)
         Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -665,7 +665,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx2.Checked = True
         Me.RadioButtonEx2.DataIdent = "monoDetectMode"
-        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx2.Location = New System.Drawing.Point(126, 52)
         Me.RadioButtonEx2.Name = "RadioButtonEx2"
@@ -689,7 +689,7 @@ Partial Public Class NormalForm
         'LabelEx13
         '
         Me.LabelEx13.DataIdent = ""
-        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx13.Location = New System.Drawing.Point(9, 125)
         Me.LabelEx13.Name = "LabelEx13"
@@ -723,7 +723,7 @@ Partial Public Class NormalForm
         '
         Me.rdoEdgeModeM1.Checked = True
         Me.rdoEdgeModeM1.DataIdent = "edgeLevelKind"
-        Me.rdoEdgeModeM1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoEdgeModeM1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoEdgeModeM1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoEdgeModeM1.Location = New System.Drawing.Point(25, 32)
         Me.rdoEdgeModeM1.Name = "rdoEdgeModeM1"
@@ -741,7 +741,7 @@ Partial Public Class NormalForm
         '
         Me.rdoEdgeModeM0.Checked = True
         Me.rdoEdgeModeM0.DataIdent = "edgeLevelKind"
-        Me.rdoEdgeModeM0.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoEdgeModeM0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoEdgeModeM0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoEdgeModeM0.Location = New System.Drawing.Point(25, 8)
         Me.rdoEdgeModeM0.Name = "rdoEdgeModeM0"
@@ -757,7 +757,7 @@ Partial Public Class NormalForm
         'LabelEx14
         '
         Me.LabelEx14.DataIdent = ""
-        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx14.Location = New System.Drawing.Point(9, 58)
         Me.LabelEx14.Name = "LabelEx14"
@@ -775,7 +775,7 @@ Partial Public Class NormalForm
         'LabelEx15
         '
         Me.LabelEx15.DataIdent = ""
-        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx15.Location = New System.Drawing.Point(9, 95)
         Me.LabelEx15.Name = "LabelEx15"
@@ -793,7 +793,7 @@ Partial Public Class NormalForm
         'sldEdgeLevelM
         '
         Me.sldEdgeLevelM.DataIdent = "edgeLevel"
-        Me.sldEdgeLevelM.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldEdgeLevelM.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevelM.DecimalDigits = 0
         Me.sldEdgeLevelM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevelM.Interval = 100
@@ -806,7 +806,7 @@ Partial Public Class NormalForm
         Me.sldEdgeLevelM.PushMargin = 500
         Me.sldEdgeLevelM.RefreshWindow = Me.imgMain
         Me.sldEdgeLevelM.Size = New System.Drawing.Size(311, 42)
-        Me.sldEdgeLevelM.SliderStyle = FZ_CustomControl.ARRAYSTYLE.PRINCIPAL
+        Me.sldEdgeLevelM.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevelM.SmallChange = 1.0R
         Me.sldEdgeLevelM.StopChangeEvent = True
         Me.sldEdgeLevelM.TabIndex = 1

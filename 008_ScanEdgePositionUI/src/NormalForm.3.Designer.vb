@@ -23,7 +23,7 @@ Partial Class NormalForm
         'LabelEx16
         '
         Me.LabelEx16.DataIdent = ""
-        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx16.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx16.Name = "LabelEx16"
@@ -41,7 +41,7 @@ Partial Class NormalForm
         'LabelEx17
         '
         Me.LabelEx17.DataIdent = ""
-        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx17.Location = New System.Drawing.Point(9, 114)
         Me.LabelEx17.Name = "LabelEx17"
@@ -59,7 +59,7 @@ Partial Class NormalForm
         'SliderSet2
         '
         Me.SliderSet2.DataIdent = "noiseLevel"
-        Me.SliderSet2.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.SliderSet2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.SliderSet2.DecimalDigits = 0
         Me.SliderSet2.Interval = 100
         Me.SliderSet2.LargeChange = 10
@@ -71,7 +71,7 @@ Partial Class NormalForm
         Me.SliderSet2.PushMargin = 500
         Me.SliderSet2.RefreshWindow = Me.imgMain
         Me.SliderSet2.Size = New System.Drawing.Size(311, 42)
-        Me.SliderSet2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.SliderSet2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.SliderSet2.SmallChange = 1
         Me.SliderSet2.StopChangeEvent = True
         Me.SliderSet2.TabIndex = 9
@@ -87,9 +87,9 @@ Partial Class NormalForm
         '
         'ValueSetControl2
         '
-        Me.ValueSetControl2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.ValueSetControl2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl2.DataIdent = "noiseWidth"
-        Me.ValueSetControl2.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.ValueSetControl2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl2.DecimalDigits = 0
         Me.ValueSetControl2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValueSetControl2.Interval = 100
@@ -122,9 +122,9 @@ Partial Class NormalForm
         'btnMeasure
         '
         Me.btnMeasure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeasure.ButtonStyle = FZ_CustomControl.ButtonStyle.STYLE_BUTTON
+        Me.btnMeasure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasure.DataIdent = ""
-        Me.btnMeasure.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.btnMeasure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasure.DropDownMenu = Nothing
         Me.btnMeasure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasure.Icon = Nothing
@@ -147,7 +147,7 @@ Partial Class NormalForm
         'LabelEx43
         '
         Me.LabelEx43.DataIdent = ""
-        Me.LabelEx43.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx43.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx43.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx43.Location = New System.Drawing.Point(13, 13)
         Me.LabelEx43.Name = "LabelEx43"
@@ -211,7 +211,7 @@ Partial Class NormalForm
         'lblLostPoint
         '
         Me.lblLostPoint.DataIdent = ""
-        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLostPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLostPoint.Location = New System.Drawing.Point(198, 520)
         Me.lblLostPoint.Name = "lblLostPoint"
@@ -229,7 +229,7 @@ Partial Class NormalForm
         'LabelEx41
         '
         Me.LabelEx41.DataIdent = ""
-        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx41.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx41.Location = New System.Drawing.Point(17, 520)
         Me.LabelEx41.Name = "LabelEx41"
@@ -246,11 +246,11 @@ Partial Class NormalForm
         '
         'LimitBox11
         '
-        Me.LimitBox11.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox11.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox11.DataIdent = ""
         Me.LimitBox11.DataIdentLow = "lowerLostPoint"
         Me.LimitBox11.DataIdentUpp = "upperLostPoint"
-        Me.LimitBox11.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox11.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox11.DecimalDigits = 0
         Me.LimitBox11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox11.Location = New System.Drawing.Point(48, 543)
@@ -271,7 +271,7 @@ Partial Class NormalForm
         'lblAngle
         '
         Me.lblAngle.DataIdent = ""
-        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAngle.Location = New System.Drawing.Point(198, 471)
         Me.lblAngle.Name = "lblAngle"
@@ -289,7 +289,7 @@ Partial Class NormalForm
         'LabelEx37
         '
         Me.LabelEx37.DataIdent = ""
-        Me.LabelEx37.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx37.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx37.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx37.Location = New System.Drawing.Point(17, 471)
         Me.LabelEx37.Name = "LabelEx37"
@@ -306,11 +306,11 @@ Partial Class NormalForm
         '
         'LimitBox9
         '
-        Me.LimitBox9.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox9.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox9.DataIdent = ""
         Me.LimitBox9.DataIdentLow = "lowerAngle"
         Me.LimitBox9.DataIdentUpp = "upperAngle"
-        Me.LimitBox9.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox9.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox9.DecimalDigits = 0
         Me.LimitBox9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox9.Location = New System.Drawing.Point(48, 494)
@@ -331,7 +331,7 @@ Partial Class NormalForm
         'lblDev
         '
         Me.lblDev.DataIdent = ""
-        Me.lblDev.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblDev.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDev.Location = New System.Drawing.Point(198, 422)
         Me.lblDev.Name = "lblDev"
@@ -349,7 +349,7 @@ Partial Class NormalForm
         'LabelEx39
         '
         Me.LabelEx39.DataIdent = ""
-        Me.LabelEx39.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx39.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx39.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx39.Location = New System.Drawing.Point(17, 422)
         Me.LabelEx39.Name = "LabelEx39"
@@ -366,11 +366,11 @@ Partial Class NormalForm
         '
         'LimitBox10
         '
-        Me.LimitBox10.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox10.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox10.DataIdent = ""
         Me.LimitBox10.DataIdentLow = "lowerDeviation"
         Me.LimitBox10.DataIdentUpp = "upperDeviation"
-        Me.LimitBox10.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox10.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox10.DecimalDigits = 4
         Me.LimitBox10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox10.Location = New System.Drawing.Point(48, 445)
@@ -391,7 +391,7 @@ Partial Class NormalForm
         'lblShortD
         '
         Me.lblShortD.DataIdent = ""
-        Me.lblShortD.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblShortD.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblShortD.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblShortD.Location = New System.Drawing.Point(198, 373)
         Me.lblShortD.Name = "lblShortD"
@@ -409,7 +409,7 @@ Partial Class NormalForm
         'LabelEx33
         '
         Me.LabelEx33.DataIdent = ""
-        Me.LabelEx33.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx33.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx33.Location = New System.Drawing.Point(17, 373)
         Me.LabelEx33.Name = "LabelEx33"
@@ -426,11 +426,11 @@ Partial Class NormalForm
         '
         'LimitBox7
         '
-        Me.LimitBox7.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox7.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox7.DataIdent = ""
         Me.LimitBox7.DataIdentLow = "lowerMaxBottomDist"
         Me.LimitBox7.DataIdentUpp = "upperMaxBottomDist"
-        Me.LimitBox7.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox7.DecimalDigits = 4
         Me.LimitBox7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox7.Location = New System.Drawing.Point(48, 396)
@@ -451,7 +451,7 @@ Partial Class NormalForm
         'lblLongD
         '
         Me.lblLongD.DataIdent = ""
-        Me.lblLongD.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblLongD.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLongD.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLongD.Location = New System.Drawing.Point(198, 324)
         Me.lblLongD.Name = "lblLongD"
@@ -469,7 +469,7 @@ Partial Class NormalForm
         'LabelEx35
         '
         Me.LabelEx35.DataIdent = ""
-        Me.LabelEx35.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx35.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx35.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx35.Location = New System.Drawing.Point(17, 324)
         Me.LabelEx35.Name = "LabelEx35"
@@ -486,11 +486,11 @@ Partial Class NormalForm
         '
         'LimitBox8
         '
-        Me.LimitBox8.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox8.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox8.DataIdent = ""
         Me.LimitBox8.DataIdentLow = "lowerMaxPeakDist"
         Me.LimitBox8.DataIdentUpp = "upperMaxPeakDist"
-        Me.LimitBox8.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox8.DecimalDigits = 4
         Me.LimitBox8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox8.Location = New System.Drawing.Point(48, 347)
@@ -511,7 +511,7 @@ Partial Class NormalForm
         'lblAveY
         '
         Me.lblAveY.DataIdent = ""
-        Me.lblAveY.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblAveY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAveY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAveY.Location = New System.Drawing.Point(198, 275)
         Me.lblAveY.Name = "lblAveY"
@@ -529,7 +529,7 @@ Partial Class NormalForm
         'LabelEx29
         '
         Me.LabelEx29.DataIdent = ""
-        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx29.Location = New System.Drawing.Point(17, 275)
         Me.LabelEx29.Name = "LabelEx29"
@@ -546,11 +546,11 @@ Partial Class NormalForm
         '
         'LimitBox5
         '
-        Me.LimitBox5.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox5.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox5.DataIdent = ""
         Me.LimitBox5.DataIdentLow = "lowerAveEdgePosY"
         Me.LimitBox5.DataIdentUpp = "upperAveEdgePosY"
-        Me.LimitBox5.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox5.DecimalDigits = 4
         Me.LimitBox5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox5.Location = New System.Drawing.Point(48, 298)
@@ -571,7 +571,7 @@ Partial Class NormalForm
         'lblAveX
         '
         Me.lblAveX.DataIdent = ""
-        Me.lblAveX.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblAveX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAveX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAveX.Location = New System.Drawing.Point(198, 226)
         Me.lblAveX.Name = "lblAveX"
@@ -589,7 +589,7 @@ Partial Class NormalForm
         'LabelEx31
         '
         Me.LabelEx31.DataIdent = ""
-        Me.LabelEx31.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx31.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx31.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx31.Location = New System.Drawing.Point(17, 226)
         Me.LabelEx31.Name = "LabelEx31"
@@ -606,11 +606,11 @@ Partial Class NormalForm
         '
         'LimitBox6
         '
-        Me.LimitBox6.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox6.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox6.DataIdent = ""
         Me.LimitBox6.DataIdentLow = "lowerAveEdgePosX"
         Me.LimitBox6.DataIdentUpp = "upperAveEdgePosX"
-        Me.LimitBox6.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox6.DecimalDigits = 4
         Me.LimitBox6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox6.Location = New System.Drawing.Point(48, 249)
@@ -631,7 +631,7 @@ Partial Class NormalForm
         'lblMinY
         '
         Me.lblMinY.DataIdent = ""
-        Me.lblMinY.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblMinY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMinY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMinY.Location = New System.Drawing.Point(198, 177)
         Me.lblMinY.Name = "lblMinY"
@@ -649,7 +649,7 @@ Partial Class NormalForm
         'LabelEx25
         '
         Me.LabelEx25.DataIdent = ""
-        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx25.Location = New System.Drawing.Point(17, 177)
         Me.LabelEx25.Name = "LabelEx25"
@@ -666,11 +666,11 @@ Partial Class NormalForm
         '
         'LimitBox3
         '
-        Me.LimitBox3.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox3.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox3.DataIdent = ""
         Me.LimitBox3.DataIdentLow = "lowerBottomY"
         Me.LimitBox3.DataIdentUpp = "upperBottomY"
-        Me.LimitBox3.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox3.DecimalDigits = 4
         Me.LimitBox3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox3.Location = New System.Drawing.Point(48, 200)
@@ -691,7 +691,7 @@ Partial Class NormalForm
         'lblMinX
         '
         Me.lblMinX.DataIdent = ""
-        Me.lblMinX.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblMinX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMinX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMinX.Location = New System.Drawing.Point(198, 128)
         Me.lblMinX.Name = "lblMinX"
@@ -709,7 +709,7 @@ Partial Class NormalForm
         'LabelEx27
         '
         Me.LabelEx27.DataIdent = ""
-        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx27.Location = New System.Drawing.Point(17, 128)
         Me.LabelEx27.Name = "LabelEx27"
@@ -726,11 +726,11 @@ Partial Class NormalForm
         '
         'LimitBox4
         '
-        Me.LimitBox4.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox4.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox4.DataIdent = ""
         Me.LimitBox4.DataIdentLow = "lowerBottomX"
         Me.LimitBox4.DataIdentUpp = "upperBottomX"
-        Me.LimitBox4.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox4.DecimalDigits = 4
         Me.LimitBox4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox4.Location = New System.Drawing.Point(48, 151)
@@ -751,7 +751,7 @@ Partial Class NormalForm
         'lblMaxY
         '
         Me.lblMaxY.DataIdent = ""
-        Me.lblMaxY.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblMaxY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaxY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaxY.Location = New System.Drawing.Point(198, 79)
         Me.lblMaxY.Name = "lblMaxY"
@@ -769,7 +769,7 @@ Partial Class NormalForm
         'LabelEx23
         '
         Me.LabelEx23.DataIdent = ""
-        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx23.Location = New System.Drawing.Point(17, 79)
         Me.LabelEx23.Name = "LabelEx23"
@@ -786,11 +786,11 @@ Partial Class NormalForm
         '
         'LimitBox2
         '
-        Me.LimitBox2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.AS_NONE
+        Me.LimitBox2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox2.DataIdent = ""
         Me.LimitBox2.DataIdentLow = "lowerPeakY"
         Me.LimitBox2.DataIdentUpp = "upperPeakY"
-        Me.LimitBox2.DataType = FZ_CustomControl.DATATYPE.DT_NUM
+        Me.LimitBox2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox2.DecimalDigits = 4
         Me.LimitBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox2.Location = New System.Drawing.Point(48, 102)
@@ -811,7 +811,7 @@ Partial Class NormalForm
         'lblMaxX
         '
         Me.lblMaxX.DataIdent = ""
-        Me.lblMaxX.DataType = FZ_CustomControl.DATATYPE.DT_UNDEF
+        Me.lblMaxX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaxX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaxX.Location = New System.Drawing.Point(198, 30)
         Me.lblMaxX.Name = "lblMaxX"

@@ -19,7 +19,7 @@ Partial Public Class NormalForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx20.Location = New System.Drawing.Point(17, 30)
         Me.LabelEx20.Name = "LabelEx20"
@@ -36,11 +36,11 @@ Partial Public Class NormalForm
         '
         'LimitBox1
         '
-        Me.LimitBox1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SCALAR
+        Me.LimitBox1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox1.DataIdent = ""
         Me.LimitBox1.DataIdentLow = "lowerPeakX"
         Me.LimitBox1.DataIdentUpp = "upperPeakX"
-        Me.LimitBox1.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.LimitBox1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox1.DecimalDigits = 4
         Me.LimitBox1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox1.Location = New System.Drawing.Point(48, 53)
@@ -75,7 +75,7 @@ Partial Public Class NormalForm
         Me.coorsetOutput.DataIdent = ""
         Me.coorsetOutput.DataIdentCalibrationMode = "calibration"
         Me.coorsetOutput.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetOutput.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetOutput.ForeColor = System.Drawing.Color.Black
         Me.coorsetOutput.Location = New System.Drawing.Point(13, 15)
@@ -109,7 +109,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx5.Checked = True
         Me.RadioButtonEx5.DataIdent = "overallJudge"
-        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx5.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx5.Name = "RadioButtonEx5"
@@ -127,7 +127,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx6.Checked = True
         Me.RadioButtonEx6.DataIdent = "overallJudge"
-        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx6.Location = New System.Drawing.Point(15, 34)
         Me.RadioButtonEx6.Name = "RadioButtonEx6"
@@ -162,9 +162,9 @@ Partial Public Class NormalForm
         '
         'numEdgeNoMono
         '
-        Me.numEdgeNoMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.SCALAR
+        Me.numEdgeNoMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.numEdgeNoMono.DataIdent = "edgeNo"
-        Me.numEdgeNoMono.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.numEdgeNoMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numEdgeNoMono.DecimalDigits = 0
         Me.numEdgeNoMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numEdgeNoMono.Interval = 100
@@ -188,7 +188,7 @@ Partial Public Class NormalForm
         '
         Me.rdoMonoDetectMode2.Checked = True
         Me.rdoMonoDetectMode2.DataIdent = "monoDetectMode"
-        Me.rdoMonoDetectMode2.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.rdoMonoDetectMode2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMonoDetectMode2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMonoDetectMode2.Location = New System.Drawing.Point(202, 48)
         Me.rdoMonoDetectMode2.Name = "rdoMonoDetectMode2"
@@ -206,7 +206,7 @@ Partial Public Class NormalForm
         '
         Me.rdoMonoDetectMode1.Checked = True
         Me.rdoMonoDetectMode1.DataIdent = "monoDetectMode"
-        Me.rdoMonoDetectMode1.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.rdoMonoDetectMode1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMonoDetectMode1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMonoDetectMode1.Location = New System.Drawing.Point(29, 48)
         Me.rdoMonoDetectMode1.Name = "rdoMonoDetectMode1"
@@ -230,7 +230,7 @@ Partial Public Class NormalForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(9, 112)
         Me.LabelEx9.Name = "LabelEx9"
@@ -264,7 +264,7 @@ Partial Public Class NormalForm
         '
         Me.rdoZetMono.Checked = True
         Me.rdoZetMono.DataIdent = "edgeLevelKind"
-        Me.rdoZetMono.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.rdoZetMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoZetMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoZetMono.Location = New System.Drawing.Point(25, 32)
         Me.rdoZetMono.Name = "rdoZetMono"
@@ -282,7 +282,7 @@ Partial Public Class NormalForm
         '
         Me.rdoSouMono.Checked = True
         Me.rdoSouMono.DataIdent = "edgeLevelKind"
-        Me.rdoSouMono.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.rdoSouMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSouMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSouMono.Location = New System.Drawing.Point(25, 8)
         Me.rdoSouMono.Name = "rdoSouMono"
@@ -298,7 +298,7 @@ Partial Public Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx6.Name = "LabelEx6"
@@ -316,7 +316,7 @@ Partial Public Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(9, 82)
         Me.LabelEx7.Name = "LabelEx7"
@@ -334,7 +334,7 @@ Partial Public Class NormalForm
         'sldEdgeLevelMono
         '
         Me.sldEdgeLevelMono.DataIdent = "edgeLevel"
-        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevelMono.DecimalDigits = 0
         Me.sldEdgeLevelMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevelMono.Interval = 100
@@ -347,7 +347,7 @@ Partial Public Class NormalForm
         Me.sldEdgeLevelMono.PushMargin = 500
         Me.sldEdgeLevelMono.RefreshWindow = Nothing
         Me.sldEdgeLevelMono.Size = New System.Drawing.Size(311, 42)
-        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.SCALAR
+        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevelMono.SmallChange = 1.0R
         Me.sldEdgeLevelMono.StopChangeEvent = True
         Me.sldEdgeLevelMono.TabIndex = 1
@@ -371,7 +371,7 @@ Partial Public Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx12.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx12.Name = "LabelEx12"
@@ -389,7 +389,7 @@ Partial Public Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(9, 114)
         Me.LabelEx8.Name = "LabelEx8"
@@ -407,7 +407,7 @@ Partial Public Class NormalForm
         'sldNoiseLevelMono
         '
         Me.sldNoiseLevelMono.DataIdent = "noiseLevel"
-        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevelMono.DecimalDigits = 0
         Me.sldNoiseLevelMono.Interval = 100
         Me.sldNoiseLevelMono.LargeChange = 10.0R
@@ -419,7 +419,7 @@ Partial Public Class NormalForm
         Me.sldNoiseLevelMono.PushMargin = 500
         Me.sldNoiseLevelMono.RefreshWindow = Nothing
         Me.sldNoiseLevelMono.Size = New System.Drawing.Size(311, 42)
-        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.SCALAR
+        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevelMono.SmallChange = 1.0R
         Me.sldNoiseLevelMono.StopChangeEvent = True
         Me.sldNoiseLevelMono.TabIndex = 9
@@ -435,9 +435,9 @@ Partial Public Class NormalForm
         '
         'valNoiseWidthMono
         '
-        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.SCALAR
+        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidthMono.DataIdent = "noiseWidth"
-        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidthMono.DecimalDigits = 0
         Me.valNoiseWidthMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidthMono.Interval = 100
@@ -461,7 +461,7 @@ Partial Public Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -479,7 +479,7 @@ Partial Public Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -496,7 +496,7 @@ Partial Public Class NormalForm
         'LabelEx19
         '
         Me.LabelEx19.DataIdent = ""
-        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx19.Location = New System.Drawing.Point(11, 40)
         Me.LabelEx19.Name = "LabelEx19"
@@ -513,9 +513,9 @@ Partial Public Class NormalForm
         '
         'ValueSetControl4
         '
-        Me.ValueSetControl4.AdjustMode = FZ_CustomControl.ARRAYSTYLE.SCALAR
+        Me.ValueSetControl4.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl4.DataIdent = "displayRegion"
-        Me.ValueSetControl4.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.ValueSetControl4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl4.DecimalDigits = 0
         Me.ValueSetControl4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValueSetControl4.Interval = 100
@@ -539,7 +539,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx3.Checked = True
         Me.RadioButtonEx3.DataIdent = "overallJudge"
-        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx3.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
@@ -557,7 +557,7 @@ Partial Public Class NormalForm
         '
         Me.RadioButtonEx4.Checked = True
         Me.RadioButtonEx4.DataIdent = "overallJudge"
-        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.NUMBER
+        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx4.Location = New System.Drawing.Point(15, 34)
         Me.RadioButtonEx4.Name = "RadioButtonEx4"

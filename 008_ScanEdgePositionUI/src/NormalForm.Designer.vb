@@ -304,7 +304,7 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Push
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
         Me.btnHelp.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnHelp.DropDownMenu = Nothing
@@ -329,7 +329,7 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Push
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
         Me.btnCancel.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnCancel.DropDownMenu = Nothing
@@ -354,7 +354,7 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Push
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
         Me.btnOK.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnOK.DropDownMenu = Nothing
@@ -413,7 +413,7 @@ Partial Class NormalForm
         'btnMakeArea
         '
         Me.btnMakeArea.BorderColor = System.Drawing.Color.Empty
-        Me.btnMakeArea.ButtonStyle = FZ_CustomControl.ButtonStyle.Push
+        Me.btnMakeArea.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMakeArea.DataIdent = ""
         Me.btnMakeArea.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnMakeArea.DropDownMenu = Nothing
@@ -474,7 +474,7 @@ Partial Class NormalForm
         '
         'valsetScanWidth
         '
-        Me.valsetScanWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.SquareCenter
+        Me.valsetScanWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valsetScanWidth.DataIdent = "scanWidth"
         Me.valsetScanWidth.DataType = CType(1, FZ_CustomControl.DATATYPE)
         Me.valsetScanWidth.DecimalDigits = 0
@@ -497,7 +497,7 @@ Partial Class NormalForm
         '
         'valsetScanLine
         '
-        Me.valsetScanLine.AdjustMode = FZ_CustomControl.ARRAYSTYLE.SquareCenter
+        Me.valsetScanLine.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valsetScanLine.DataIdent = "scanLines"
         Me.valsetScanLine.DataType = CType(1, FZ_CustomControl.DATATYPE)
         Me.valsetScanLine.DecimalDigits = 0
@@ -670,7 +670,7 @@ Partial Class NormalForm
         'btnSetStdPos
         '
         Me.btnSetStdPos.BorderColor = System.Drawing.Color.Empty
-        Me.btnSetStdPos.ButtonStyle = FZ_CustomControl.ButtonStyle.Push
+        Me.btnSetStdPos.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSetStdPos.DataIdent = ""
         Me.btnSetStdPos.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnSetStdPos.DropDownMenu = Nothing

@@ -93,7 +93,7 @@ namespace GetUnitFigure_UI
 			//
 			this.zoomMain.BackColor = System.Drawing.Color.FromArgb(192, 192, 192);
 			this.zoomMain.DataIdent = "";
-			this.zoomMain.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.zoomMain.DataType = FZ_CustomControl.DATATYPE.None;
 			this.zoomMain.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.zoomMain.ImageWindow = this.imgMain;
 			this.zoomMain.Location = new System.Drawing.Point(373, 505);
@@ -151,7 +151,7 @@ namespace GetUnitFigure_UI
 			//cmbUnitNo
 			//
 			this.cmbUnitNo.DataIdent = "unitNo";
-			this.cmbUnitNo.DataType = FZ_CustomControl.DATATYPE.INTEGER_NULLABLE;
+			this.cmbUnitNo.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.cmbUnitNo.FilterCategories = null;
 			this.cmbUnitNo.FilterCategory = 0;
 			this.cmbUnitNo.FilterItemName = "";
@@ -174,9 +174,9 @@ namespace GetUnitFigure_UI
 			//
 			//valFigureNo
 			//
-			this.valFigureNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.FIXED_HORIZONTAL;
+			this.valFigureNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal;
 			this.valFigureNo.DataIdent = "figureNo";
-			this.valFigureNo.DataType = FZ_CustomControl.DATATYPE.INTEGER_NULLABLE;
+			this.valFigureNo.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.valFigureNo.DecimalDigits = 0;
 			this.valFigureNo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.valFigureNo.Interval = 100;
@@ -199,7 +199,7 @@ namespace GetUnitFigure_UI
 			//lblFigureNo
 			//
 			this.lblFigureNo.DataIdent = "";
-			this.lblFigureNo.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.lblFigureNo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblFigureNo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.lblFigureNo.Location = new System.Drawing.Point(9, 85);
 			this.lblFigureNo.Name = "lblFigureNo";
@@ -217,7 +217,7 @@ namespace GetUnitFigure_UI
 			//lblUnitNo
 			//
 			this.lblUnitNo.DataIdent = "";
-			this.lblUnitNo.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.lblUnitNo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblUnitNo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.lblUnitNo.Location = new System.Drawing.Point(9, 36);
 			this.lblUnitNo.Name = "lblUnitNo";
@@ -235,9 +235,9 @@ namespace GetUnitFigure_UI
 			//btnHelp
 			//
 			this.btnHelp.BorderColor = System.Drawing.Color.Empty;
-			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL_BUTTON;
+			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnHelp.DataIdent = "";
-			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnHelp.DropDownMenu = null;
 			this.btnHelp.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.btnHelp.Icon = null;
@@ -260,9 +260,9 @@ namespace GetUnitFigure_UI
 			//btnCancel
 			//
 			this.btnCancel.BorderColor = System.Drawing.Color.Empty;
-			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL_BUTTON;
+			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCancel.DataIdent = "";
-			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCancel.DropDownMenu = null;
 			this.btnCancel.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.btnCancel.Icon = null;
@@ -285,9 +285,9 @@ namespace GetUnitFigure_UI
 			//btnOK
 			//
 			this.btnOK.BorderColor = System.Drawing.Color.Empty;
-			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL_BUTTON;
+			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnOK.DataIdent = "";
-			this.btnOK.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnOK.DropDownMenu = null;
 			this.btnOK.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.btnOK.Icon = null;

@@ -168,9 +168,9 @@ Partial Public Class NormalForm
         'btnEdge
         '
         Me.btnEdge.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdge.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnEdge.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdge.DataIdent = ""
-        Me.btnEdge.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnEdge.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdge.DropDownMenu = Nothing
         Me.btnEdge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdge.Icon = Nothing
@@ -193,9 +193,9 @@ Partial Public Class NormalForm
         'btnModelDisp
         '
         Me.btnModelDisp.BorderColor = System.Drawing.Color.Empty
-        Me.btnModelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnModelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnModelDisp.DataIdent = ""
-        Me.btnModelDisp.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnModelDisp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnModelDisp.DropDownMenu = Nothing
         Me.btnModelDisp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnModelDisp.Icon = Nothing
@@ -218,9 +218,9 @@ Partial Public Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -243,9 +243,9 @@ Partial Public Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -268,9 +268,9 @@ Partial Public Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -320,7 +320,7 @@ Partial Public Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -375,7 +375,7 @@ Partial Public Class NormalForm
         'chkSizechange
         '
         Me.chkSizechange.DataIdent = ""
-        Me.chkSizechange.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.chkSizechange.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkSizechange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSizechange.Location = New System.Drawing.Point(9, 126)
         Me.chkSizechange.Name = "chkSizechange"
@@ -391,7 +391,7 @@ Partial Public Class NormalForm
         'chkWhiteBlackRev
         '
         Me.chkWhiteBlackRev.DataIdent = "reverse"
-        Me.chkWhiteBlackRev.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkWhiteBlackRev.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkWhiteBlackRev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkWhiteBlackRev.Location = New System.Drawing.Point(9, 102)
         Me.chkWhiteBlackRev.Name = "chkWhiteBlackRev"
@@ -407,7 +407,7 @@ Partial Public Class NormalForm
         'chkRotation
         '
         Me.chkRotation.DataIdent = "rotation"
-        Me.chkRotation.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkRotation.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkRotation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkRotation.Location = New System.Drawing.Point(9, 23)
         Me.chkRotation.Name = "chkRotation"
@@ -423,9 +423,9 @@ Partial Public Class NormalForm
         'btnSizeChange
         '
         Me.btnSizeChange.BorderColor = System.Drawing.Color.Empty
-        Me.btnSizeChange.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnSizeChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSizeChange.DataIdent = ""
-        Me.btnSizeChange.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnSizeChange.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSizeChange.DropDownMenu = Nothing
         Me.btnSizeChange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSizeChange.Icon = Nothing
@@ -447,12 +447,12 @@ Partial Public Class NormalForm
         '
         'limTurnAlngle
         '
-        Me.limTurnAlngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limTurnAlngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnAlngle.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnAlngle.DataIdent = ""
         Me.limTurnAlngle.DataIdentLow = "startAngle"
         Me.limTurnAlngle.DataIdentUpp = "endAngle"
-        Me.limTurnAlngle.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limTurnAlngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnAlngle.DecimalDigits = 0
         Me.limTurnAlngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnAlngle.Location = New System.Drawing.Point(117, 49)
@@ -473,7 +473,7 @@ Partial Public Class NormalForm
         'lblTurnAngle
         '
         Me.lblTurnAngle.DataIdent = ""
-        Me.lblTurnAngle.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblTurnAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnAngle.Location = New System.Drawing.Point(9, 52)
         Me.lblTurnAngle.Name = "lblTurnAngle"
@@ -489,9 +489,9 @@ Partial Public Class NormalForm
         '
         'valRotdeg
         '
-        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRotdeg.DataIdent = "rotdeg"
-        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRotdeg.DecimalDigits = 0
         Me.valRotdeg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRotdeg.Interval = 100
@@ -514,7 +514,7 @@ Partial Public Class NormalForm
         'lblChopAngle
         '
         Me.lblChopAngle.DataIdent = ""
-        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblChopAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblChopAngle.Location = New System.Drawing.Point(9, 80)
         Me.lblChopAngle.Name = "lblChopAngle"
@@ -531,9 +531,9 @@ Partial Public Class NormalForm
         'btnEdit
         '
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = Nothing
@@ -556,9 +556,9 @@ Partial Public Class NormalForm
         'btnMask
         '
         Me.btnMask.BorderColor = System.Drawing.Color.Empty
-        Me.btnMask.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnMask.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMask.DataIdent = ""
-        Me.btnMask.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnMask.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMask.DropDownMenu = Nothing
         Me.btnMask.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMask.Icon = Nothing
@@ -600,9 +600,9 @@ Partial Public Class NormalForm
         '
         'valChop
         '
-        Me.valChop.AdjustMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.valChop.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valChop.DataIdent = "chgsizsdeg"
-        Me.valChop.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valChop.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valChop.DecimalDigits = 0
         Me.valChop.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valChop.Interval = 100
@@ -625,7 +625,7 @@ Partial Public Class NormalForm
         'cmbUmu
         '
         Me.cmbUmu.DataIdent = ""
-        Me.cmbUmu.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.cmbUmu.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbUmu.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbUmu.Items.Add("なし")
         Me.cmbUmu.Items.Add("XY")
@@ -640,12 +640,12 @@ Partial Public Class NormalForm
         '
         'limWidth
         '
-        Me.limWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limWidth.BackColor = System.Drawing.SystemColors.Window
         Me.limWidth.DataIdent = ""
         Me.limWidth.DataIdentLow = "lowerchgsize"
         Me.limWidth.DataIdentUpp = "upperchgsize"
-        Me.limWidth.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limWidth.DecimalDigits = 0
         Me.limWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limWidth.Location = New System.Drawing.Point(112, 64)
@@ -666,9 +666,9 @@ Partial Public Class NormalForm
         'BtnReturn
         '
         Me.BtnReturn.BorderColor = System.Drawing.Color.Empty
-        Me.BtnReturn.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.BtnReturn.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.BtnReturn.DataIdent = ""
-        Me.BtnReturn.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.BtnReturn.DataType = FZ_CustomControl.DATATYPE.None
         Me.BtnReturn.DropDownMenu = Nothing
         Me.BtnReturn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.BtnReturn.Icon = Nothing
@@ -691,7 +691,7 @@ Partial Public Class NormalForm
         'lblChop
         '
         Me.lblChop.DataIdent = ""
-        Me.lblChop.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblChop.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblChop.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblChop.Location = New System.Drawing.Point(9, 111)
         Me.lblChop.Name = "lblChop"
@@ -708,7 +708,7 @@ Partial Public Class NormalForm
         'lblWidth
         '
         Me.lblWidth.DataIdent = ""
-        Me.lblWidth.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblWidth.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblWidth.Location = New System.Drawing.Point(9, 70)
         Me.lblWidth.Name = "lblWidth"
@@ -725,7 +725,7 @@ Partial Public Class NormalForm
         'lblOnOff
         '
         Me.lblOnOff.DataIdent = ""
-        Me.lblOnOff.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblOnOff.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOnOff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOnOff.Location = New System.Drawing.Point(9, 29)
         Me.lblOnOff.Name = "lblOnOff"
@@ -746,7 +746,7 @@ Partial Public Class NormalForm
         Me.figsetSetting.CircleMode = CType(0, Short)
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = CType(0, Short)
         Me.figsetSetting.FigureMax = 1
@@ -799,7 +799,7 @@ Partial Public Class NormalForm
         'sldEdgeLevel
         '
         Me.sldEdgeLevel.DataIdent = "edgeLowerLevel"
-        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevel.DecimalDigits = 0
         Me.sldEdgeLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevel.Interval = 100
@@ -812,7 +812,7 @@ Partial Public Class NormalForm
         Me.sldEdgeLevel.PushMargin = 500
         Me.sldEdgeLevel.RefreshWindow = Nothing
         Me.sldEdgeLevel.Size = New System.Drawing.Size(303, 45)
-        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevel.SmallChange = 1
         Me.sldEdgeLevel.StopChangeEvent = True
         Me.sldEdgeLevel.TabIndex = 19
@@ -828,7 +828,7 @@ Partial Public Class NormalForm
         'cmbMaskSize
         '
         Me.cmbMaskSize.DataIdent = "maskSize"
-        Me.cmbMaskSize.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.cmbMaskSize.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbMaskSize.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbMaskSize.Items.Add("3X3")
         Me.cmbMaskSize.Items.Add("5X5")
@@ -844,7 +844,7 @@ Partial Public Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 64)
         Me.LabelEx3.Name = "LabelEx3"
@@ -861,7 +861,7 @@ Partial Public Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx2.Name = "LabelEx2"
@@ -887,9 +887,9 @@ Partial Public Class NormalForm
         'btnDetMaskMOdelDisp
         '
         Me.btnDetMaskMOdelDisp.BorderColor = System.Drawing.Color.Empty
-        Me.btnDetMaskMOdelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnDetMaskMOdelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDetMaskMOdelDisp.DataIdent = ""
-        Me.btnDetMaskMOdelDisp.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnDetMaskMOdelDisp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDetMaskMOdelDisp.DropDownMenu = Nothing
         Me.btnDetMaskMOdelDisp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDetMaskMOdelDisp.Icon = Nothing
@@ -927,9 +927,9 @@ Partial Public Class NormalForm
         'btnSmallEdit
         '
         Me.btnSmallEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnSmallEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnSmallEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSmallEdit.DataIdent = ""
-        Me.btnSmallEdit.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnSmallEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSmallEdit.DropDownMenu = Nothing
         Me.btnSmallEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSmallEdit.Icon = Nothing
@@ -952,9 +952,9 @@ Partial Public Class NormalForm
         'btnSmallMask
         '
         Me.btnSmallMask.BorderColor = System.Drawing.Color.Empty
-        Me.btnSmallMask.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnSmallMask.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSmallMask.DataIdent = ""
-        Me.btnSmallMask.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnSmallMask.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSmallMask.DropDownMenu = Nothing
         Me.btnSmallMask.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSmallMask.Icon = Nothing
@@ -1008,7 +1008,7 @@ Partial Public Class NormalForm
         Me.stdsetSearchPos.DataIdent = ""
         Me.stdsetSearchPos.DataIdentPosX = "searchPosX"
         Me.stdsetSearchPos.DataIdentPosY = "searchPosY"
-        Me.stdsetSearchPos.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.stdsetSearchPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetSearchPos.DecimalDigits = 0
         Me.stdsetSearchPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetSearchPos.ImageWindow = Nothing
@@ -1060,7 +1060,7 @@ Partial Public Class NormalForm
         Me.stdsetRefPos.DataIdent = ""
         Me.stdsetRefPos.DataIdentPosX = "referencePosX"
         Me.stdsetRefPos.DataIdentPosY = "referencePosY"
-        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetRefPos.DecimalDigits = 0
         Me.stdsetRefPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetRefPos.ImageWindow = Nothing
@@ -1098,9 +1098,9 @@ Partial Public Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -1123,7 +1123,7 @@ Partial Public Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(21, 376)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -1162,7 +1162,7 @@ Partial Public Class NormalForm
         '
         Me.numReduction.BackColor = System.Drawing.SystemColors.Window
         Me.numReduction.DataIdent = "reduction"
-        Me.numReduction.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numReduction.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numReduction.DecimalDigits = 0
         Me.numReduction.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numReduction.Location = New System.Drawing.Point(208, 56)
@@ -1182,7 +1182,7 @@ Partial Public Class NormalForm
         'lblReduction
         '
         Me.lblReduction.DataIdent = ""
-        Me.lblReduction.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblReduction.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblReduction.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblReduction.Location = New System.Drawing.Point(9, 58)
         Me.lblReduction.Name = "lblReduction"
@@ -1200,7 +1200,7 @@ Partial Public Class NormalForm
         '
         Me.numSearchSkipping.BackColor = System.Drawing.SystemColors.Window
         Me.numSearchSkipping.DataIdent = "searchSkipping"
-        Me.numSearchSkipping.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numSearchSkipping.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numSearchSkipping.DecimalDigits = 0
         Me.numSearchSkipping.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numSearchSkipping.Location = New System.Drawing.Point(208, 118)
@@ -1221,7 +1221,7 @@ Partial Public Class NormalForm
         '
         Me.numModelSkipping.BackColor = System.Drawing.SystemColors.Window
         Me.numModelSkipping.DataIdent = "modelSkipping"
-        Me.numModelSkipping.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numModelSkipping.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numModelSkipping.DecimalDigits = 0
         Me.numModelSkipping.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numModelSkipping.Location = New System.Drawing.Point(208, 87)
@@ -1242,7 +1242,7 @@ Partial Public Class NormalForm
         '
         Me.numCandidateLevel.BackColor = System.Drawing.SystemColors.Window
         Me.numCandidateLevel.DataIdent = "candidateLevel"
-        Me.numCandidateLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numCandidateLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numCandidateLevel.DecimalDigits = 0
         Me.numCandidateLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numCandidateLevel.Location = New System.Drawing.Point(208, 26)
@@ -1262,7 +1262,7 @@ Partial Public Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(9, 122)
         Me.LabelEx5.Name = "LabelEx5"
@@ -1279,7 +1279,7 @@ Partial Public Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 90)
         Me.LabelEx4.Name = "LabelEx4"
@@ -1296,7 +1296,7 @@ Partial Public Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx1.Name = "LabelEx1"
@@ -1337,12 +1337,12 @@ Partial Public Class NormalForm
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(106, 49)
@@ -1361,12 +1361,12 @@ Partial Public Class NormalForm
         '
         'limAngle
         '
-        Me.limAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAngle.BackColor = System.Drawing.SystemColors.Window
         Me.limAngle.DataIdent = ""
         Me.limAngle.DataIdentLow = "lowerAngle"
         Me.limAngle.DataIdentUpp = "upperAngle"
-        Me.limAngle.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAngle.DecimalDigits = 0
         Me.limAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAngle.Location = New System.Drawing.Point(106, 150)
@@ -1387,7 +1387,7 @@ Partial Public Class NormalForm
         'lblMeassureAngle
         '
         Me.lblMeassureAngle.DataIdent = "angle"
-        Me.lblMeassureAngle.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMeassureAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassureAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassureAngle.Location = New System.Drawing.Point(140, 131)
         Me.lblMeassureAngle.Name = "lblMeassureAngle"
@@ -1404,7 +1404,7 @@ Partial Public Class NormalForm
         'lblMessureAngleTitle
         '
         Me.lblMessureAngleTitle.DataIdent = ""
-        Me.lblMessureAngleTitle.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMessureAngleTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessureAngleTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessureAngleTitle.Location = New System.Drawing.Point(9, 131)
         Me.lblMessureAngleTitle.Name = "lblMessureAngleTitle"
@@ -1420,12 +1420,12 @@ Partial Public Class NormalForm
         '
         'limCorr
         '
-        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limCorr.BackColor = System.Drawing.SystemColors.Window
         Me.limCorr.DataIdent = ""
         Me.limCorr.DataIdentLow = "lowerCorrelation"
         Me.limCorr.DataIdentUpp = "upperCorrelation"
-        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limCorr.DecimalDigits = 4
         Me.limCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limCorr.Location = New System.Drawing.Point(106, 202)
@@ -1446,7 +1446,7 @@ Partial Public Class NormalForm
         'lblMeasCorr
         '
         Me.lblMeasCorr.DataIdent = "correlation"
-        Me.lblMeasCorr.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMeasCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasCorr.Location = New System.Drawing.Point(140, 180)
         Me.lblMeasCorr.Name = "lblMeasCorr"
@@ -1463,7 +1463,7 @@ Partial Public Class NormalForm
         'lblMeasSearchY
         '
         Me.lblMeasSearchY.DataIdent = "positionY"
-        Me.lblMeasSearchY.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMeasSearchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasSearchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasSearchY.Location = New System.Drawing.Point(140, 82)
         Me.lblMeasSearchY.Name = "lblMeasSearchY"
@@ -1480,7 +1480,7 @@ Partial Public Class NormalForm
         'lblCorr
         '
         Me.lblCorr.DataIdent = ""
-        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCorr.Location = New System.Drawing.Point(9, 181)
         Me.lblCorr.Name = "lblCorr"
@@ -1497,7 +1497,7 @@ Partial Public Class NormalForm
         'lblMeasSearchX
         '
         Me.lblMeasSearchX.DataIdent = "positionX"
-        Me.lblMeasSearchX.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMeasSearchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasSearchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasSearchX.Location = New System.Drawing.Point(140, 28)
         Me.lblMeasSearchX.Name = "lblMeasSearchX"
@@ -1513,12 +1513,12 @@ Partial Public Class NormalForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchY.Location = New System.Drawing.Point(106, 104)
@@ -1539,7 +1539,7 @@ Partial Public Class NormalForm
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(9, 82)
         Me.lblSerchY.Name = "lblSerchY"
@@ -1556,7 +1556,7 @@ Partial Public Class NormalForm
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(9, 28)
         Me.lblSerchX.Name = "lblSerchX"
@@ -1599,7 +1599,7 @@ Partial Public Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -1618,7 +1618,7 @@ Partial Public Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -1640,7 +1640,7 @@ Partial Public Class NormalForm
         Me.coorsetpos.DataIdent = ""
         Me.coorsetpos.DataIdentCalibrationMode = "calibration"
         Me.coorsetpos.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetpos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetpos.Location = New System.Drawing.Point(13, 8)
         Me.coorsetpos.Name = "coorsetpos"
@@ -1659,7 +1659,7 @@ Partial Public Class NormalForm
         Me.rdoTurnOFF.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoTurnOFF.Checked = True
         Me.rdoTurnOFF.DataIdent = "rotation"
-        Me.rdoTurnOFF.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoTurnOFF.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoTurnOFF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoTurnOFF.Location = New System.Drawing.Point(106, 7)
         Me.rdoTurnOFF.Name = "rdoTurnOFF"
@@ -1678,7 +1678,7 @@ Partial Public Class NormalForm
         Me.rdoTurnOn.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoTurnOn.Checked = True
         Me.rdoTurnOn.DataIdent = "rotation"
-        Me.rdoTurnOn.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoTurnOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoTurnOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoTurnOn.Location = New System.Drawing.Point(3, 7)
         Me.rdoTurnOn.Name = "rdoTurnOn"
@@ -1696,7 +1696,7 @@ Partial Public Class NormalForm
         '
         Me.rdoChangeOFF.Checked = True
         Me.rdoChangeOFF.DataIdent = "chgsize"
-        Me.rdoChangeOFF.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoChangeOFF.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoChangeOFF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoChangeOFF.Location = New System.Drawing.Point(108, 3)
         Me.rdoChangeOFF.Name = "rdoChangeOFF"
@@ -1714,7 +1714,7 @@ Partial Public Class NormalForm
         '
         Me.rdoChangeOn.Checked = True
         Me.rdoChangeOn.DataIdent = "chgsize"
-        Me.rdoChangeOn.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoChangeOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoChangeOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoChangeOn.Location = New System.Drawing.Point(5, 6)
         Me.rdoChangeOn.Name = "rdoChangeOn"
@@ -1746,9 +1746,9 @@ Partial Public Class NormalForm
         'btnEdgeDelEdit
         '
         Me.btnEdgeDelEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdgeDelEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnEdgeDelEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdgeDelEdit.DataIdent = ""
-        Me.btnEdgeDelEdit.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnEdgeDelEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdgeDelEdit.DropDownMenu = Nothing
         Me.btnEdgeDelEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdgeDelEdit.Icon = Nothing
@@ -1770,7 +1770,7 @@ Partial Public Class NormalForm
         'lblModelEraseMes
         '
         Me.lblModelEraseMes.DataIdent = ""
-        Me.lblModelEraseMes.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblModelEraseMes.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblModelEraseMes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblModelEraseMes.Location = New System.Drawing.Point(9, 37)
         Me.lblModelEraseMes.Name = "lblModelEraseMes"
@@ -1801,9 +1801,9 @@ Partial Public Class NormalForm
         'btnModelMaskEdit
         '
         Me.btnModelMaskEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnModelMaskEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnModelMaskEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnModelMaskEdit.DataIdent = ""
-        Me.btnModelMaskEdit.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnModelMaskEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnModelMaskEdit.DropDownMenu = Nothing
         Me.btnModelMaskEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnModelMaskEdit.Icon = Nothing
@@ -1825,7 +1825,7 @@ Partial Public Class NormalForm
         'lblMaskArea
         '
         Me.lblMaskArea.DataIdent = ""
-        Me.lblMaskArea.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.lblMaskArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaskArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaskArea.Location = New System.Drawing.Point(9, 37)
         Me.lblMaskArea.Name = "lblMaskArea"
@@ -1841,9 +1841,9 @@ Partial Public Class NormalForm
         'btnMeasureRef
         '
         Me.btnMeasureRef.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.TopTextButton
+        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasureRef.DataIdent = ""
-        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.GENERAL
+        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasureRef.DropDownMenu = Nothing
         Me.btnMeasureRef.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasureRef.Icon = Nothing

@@ -112,7 +112,7 @@ namespace Wait_UI
 			// lblWaitTimeUnit
 			// 
 			this.lblWaitTimeUnit.DataIdent = "";
-			this.lblWaitTimeUnit.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.lblWaitTimeUnit.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblWaitTimeUnit.Font = new System.Drawing.Font( "ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Regular );
 			this.lblWaitTimeUnit.Location = new System.Drawing.Point( 305, 31 );
 			this.lblWaitTimeUnit.Name = "lblWaitTimeUnit";
@@ -129,7 +129,7 @@ namespace Wait_UI
 			// lblWaitTime
 			// 
 			this.lblWaitTime.DataIdent = "";
-			this.lblWaitTime.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.lblWaitTime.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblWaitTime.Font = new System.Drawing.Font( "ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Regular );
 			this.lblWaitTime.Location = new System.Drawing.Point( 9, 26 );
 			this.lblWaitTime.Name = "lblWaitTime";
@@ -147,7 +147,7 @@ namespace Wait_UI
 			// 
 			this.numWaitTime.BackColor = System.Drawing.SystemColors.Window;
 			this.numWaitTime.DataIdent = "waitingTime";
-			this.numWaitTime.DataType = FZ_CustomControl.DATATYPE.INT;
+			this.numWaitTime.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.numWaitTime.DecimalDigits = 0;
 			this.numWaitTime.Font = new System.Drawing.Font( "ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Regular );
 			this.numWaitTime.Location = new System.Drawing.Point( 220, 24 );
@@ -167,9 +167,9 @@ namespace Wait_UI
 			// btnHelp
 			// 
 			this.btnHelp.BorderColor = System.Drawing.Color.Empty;
-			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal;
+			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnHelp.DataIdent = "";
-			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnHelp.DropDownMenu = null;
 			this.btnHelp.Font = new System.Drawing.Font( "ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Regular );
 			this.btnHelp.Icon = null;
@@ -193,9 +193,9 @@ namespace Wait_UI
 			// btnCancel
 			// 
 			this.btnCancel.BorderColor = System.Drawing.Color.Empty;
-			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal;
+			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCancel.DataIdent = "";
-			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCancel.DropDownMenu = null;
 			this.btnCancel.Font = new System.Drawing.Font( "ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Regular );
 			this.btnCancel.Icon = null;
@@ -219,9 +219,9 @@ namespace Wait_UI
 			// btnOK
 			// 
 			this.btnOK.BorderColor = System.Drawing.Color.Empty;
-			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal;
+			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnOK.DataIdent = "";
-			this.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnOK.DropDownMenu = null;
 			this.btnOK.Font = new System.Drawing.Font( "ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Regular );
 			this.btnOK.Icon = null;

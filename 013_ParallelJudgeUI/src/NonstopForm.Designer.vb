@@ -82,9 +82,9 @@ Partial Class NonstopForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.ImageButton
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -107,9 +107,9 @@ Partial Class NonstopForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.ImageButton
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -224,12 +224,12 @@ Partial Class NonstopForm
         '
         'limValue15
         '
-        Me.limValue15.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue15.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue15.BackColor = System.Drawing.SystemColors.Window
         Me.limValue15.DataIdent = ""
         Me.limValue15.DataIdentLow = ""
         Me.limValue15.DataIdentUpp = ""
-        Me.limValue15.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue15.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue15.DecimalDigits = 4
         Me.limValue15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue15.Location = New System.Drawing.Point(210, 403)
@@ -489,12 +489,12 @@ Partial Class NonstopForm
         '
         'limValue13
         '
-        Me.limValue13.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue13.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue13.BackColor = System.Drawing.SystemColors.Window
         Me.limValue13.DataIdent = ""
         Me.limValue13.DataIdentLow = ""
         Me.limValue13.DataIdentUpp = ""
-        Me.limValue13.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue13.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue13.DecimalDigits = 4
         Me.limValue13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue13.Location = New System.Drawing.Point(210, 351)
@@ -514,12 +514,12 @@ Partial Class NonstopForm
         '
         'limValue12
         '
-        Me.limValue12.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue12.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue12.BackColor = System.Drawing.SystemColors.Window
         Me.limValue12.DataIdent = ""
         Me.limValue12.DataIdentLow = ""
         Me.limValue12.DataIdentUpp = ""
-        Me.limValue12.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue12.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue12.DecimalDigits = 4
         Me.limValue12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue12.Location = New System.Drawing.Point(210, 325)
@@ -539,12 +539,12 @@ Partial Class NonstopForm
         '
         'limValue11
         '
-        Me.limValue11.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue11.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue11.BackColor = System.Drawing.SystemColors.Window
         Me.limValue11.DataIdent = ""
         Me.limValue11.DataIdentLow = ""
         Me.limValue11.DataIdentUpp = ""
-        Me.limValue11.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue11.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue11.DecimalDigits = 4
         Me.limValue11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue11.Location = New System.Drawing.Point(210, 299)
@@ -564,12 +564,12 @@ Partial Class NonstopForm
         '
         'limValue10
         '
-        Me.limValue10.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue10.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue10.BackColor = System.Drawing.SystemColors.Window
         Me.limValue10.DataIdent = ""
         Me.limValue10.DataIdentLow = ""
         Me.limValue10.DataIdentUpp = ""
-        Me.limValue10.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue10.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue10.DecimalDigits = 4
         Me.limValue10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue10.Location = New System.Drawing.Point(210, 273)
@@ -589,12 +589,12 @@ Partial Class NonstopForm
         '
         'limValue9
         '
-        Me.limValue9.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue9.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue9.BackColor = System.Drawing.SystemColors.Window
         Me.limValue9.DataIdent = ""
         Me.limValue9.DataIdentLow = ""
         Me.limValue9.DataIdentUpp = ""
-        Me.limValue9.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue9.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue9.DecimalDigits = 4
         Me.limValue9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue9.Location = New System.Drawing.Point(210, 247)
@@ -614,12 +614,12 @@ Partial Class NonstopForm
         '
         'limValue8
         '
-        Me.limValue8.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue8.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue8.BackColor = System.Drawing.SystemColors.Window
         Me.limValue8.DataIdent = ""
         Me.limValue8.DataIdentLow = ""
         Me.limValue8.DataIdentUpp = ""
-        Me.limValue8.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue8.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue8.DecimalDigits = 4
         Me.limValue8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue8.Location = New System.Drawing.Point(210, 221)
@@ -639,12 +639,12 @@ Partial Class NonstopForm
         '
         'limValue7
         '
-        Me.limValue7.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue7.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue7.BackColor = System.Drawing.SystemColors.Window
         Me.limValue7.DataIdent = ""
         Me.limValue7.DataIdentLow = ""
         Me.limValue7.DataIdentUpp = ""
-        Me.limValue7.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue7.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue7.DecimalDigits = 4
         Me.limValue7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue7.Location = New System.Drawing.Point(210, 195)
@@ -664,12 +664,12 @@ Partial Class NonstopForm
         '
         'limValue6
         '
-        Me.limValue6.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue6.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue6.BackColor = System.Drawing.SystemColors.Window
         Me.limValue6.DataIdent = ""
         Me.limValue6.DataIdentLow = ""
         Me.limValue6.DataIdentUpp = ""
-        Me.limValue6.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue6.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue6.DecimalDigits = 4
         Me.limValue6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue6.Location = New System.Drawing.Point(210, 169)
@@ -689,12 +689,12 @@ Partial Class NonstopForm
         '
         'limValue14
         '
-        Me.limValue14.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue14.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue14.BackColor = System.Drawing.SystemColors.Window
         Me.limValue14.DataIdent = ""
         Me.limValue14.DataIdentLow = ""
         Me.limValue14.DataIdentUpp = ""
-        Me.limValue14.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue14.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue14.DecimalDigits = 4
         Me.limValue14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue14.Location = New System.Drawing.Point(210, 377)
@@ -714,12 +714,12 @@ Partial Class NonstopForm
         '
         'limValue5
         '
-        Me.limValue5.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue5.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue5.BackColor = System.Drawing.SystemColors.Window
         Me.limValue5.DataIdent = ""
         Me.limValue5.DataIdentLow = ""
         Me.limValue5.DataIdentUpp = ""
-        Me.limValue5.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue5.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue5.DecimalDigits = 4
         Me.limValue5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue5.Location = New System.Drawing.Point(210, 143)
@@ -739,12 +739,12 @@ Partial Class NonstopForm
         '
         'limValue4
         '
-        Me.limValue4.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue4.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue4.BackColor = System.Drawing.SystemColors.Window
         Me.limValue4.DataIdent = ""
         Me.limValue4.DataIdentLow = ""
         Me.limValue4.DataIdentUpp = ""
-        Me.limValue4.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue4.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue4.DecimalDigits = 4
         Me.limValue4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue4.Location = New System.Drawing.Point(210, 117)
@@ -764,12 +764,12 @@ Partial Class NonstopForm
         '
         'limValue3
         '
-        Me.limValue3.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue3.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue3.BackColor = System.Drawing.SystemColors.Window
         Me.limValue3.DataIdent = ""
         Me.limValue3.DataIdentLow = ""
         Me.limValue3.DataIdentUpp = ""
-        Me.limValue3.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue3.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue3.DecimalDigits = 4
         Me.limValue3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue3.Location = New System.Drawing.Point(210, 91)
@@ -789,12 +789,12 @@ Partial Class NonstopForm
         '
         'limValue2
         '
-        Me.limValue2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue2.BackColor = System.Drawing.SystemColors.Window
         Me.limValue2.DataIdent = ""
         Me.limValue2.DataIdentLow = ""
         Me.limValue2.DataIdentUpp = ""
-        Me.limValue2.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue2.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue2.DecimalDigits = 4
         Me.limValue2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue2.Location = New System.Drawing.Point(210, 65)
@@ -814,12 +814,12 @@ Partial Class NonstopForm
         '
         'limValue1
         '
-        Me.limValue1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue1.BackColor = System.Drawing.SystemColors.Window
         Me.limValue1.DataIdent = ""
         Me.limValue1.DataIdentLow = ""
         Me.limValue1.DataIdentUpp = ""
-        Me.limValue1.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue1.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue1.DecimalDigits = 4
         Me.limValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue1.Location = New System.Drawing.Point(210, 39)
@@ -855,12 +855,12 @@ Partial Class NonstopForm
         '
         'limValue0
         '
-        Me.limValue0.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limValue0.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue0.BackColor = System.Drawing.SystemColors.Window
         Me.limValue0.DataIdent = ""
         Me.limValue0.DataIdentLow = ""
         Me.limValue0.DataIdentUpp = ""
-        Me.limValue0.DataType = FZ_CustomControl.DATATYPE.BOOLEAN
+        Me.limValue0.DataType = FZ_CustomControl.DATATYPE.None
         Me.limValue0.DecimalDigits = 4
         Me.limValue0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue0.Location = New System.Drawing.Point(210, 13)

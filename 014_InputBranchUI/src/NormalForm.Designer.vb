@@ -74,7 +74,7 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Press
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
         Me.btnHelp.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnHelp.DropDownMenu = Nothing
@@ -99,7 +99,7 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Press
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
         Me.btnCancel.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnCancel.DropDownMenu = Nothing
@@ -124,7 +124,7 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Press
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
         Me.btnOK.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnOK.DropDownMenu = Nothing

@@ -108,7 +108,7 @@ namespace GetUnitData_UI
 			//UnitcmbUnit
 			//
 			this.UnitcmbUnit.DataIdent = "targetUnitNo";
-			this.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.NUMERIC_DATA;
+			this.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.UnitcmbUnit.FilterCategory = 0;
 			this.UnitcmbUnit.FilterItemName = "";
 			this.UnitcmbUnit.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
@@ -130,7 +130,7 @@ namespace GetUnitData_UI
 			//lblDataNo
 			//
 			this.lblDataNo.DataIdent = "";
-			this.lblDataNo.DataType = FZ_CustomControl.DATATYPE.DEFAULT_DATA;
+			this.lblDataNo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblDataNo.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
 			this.lblDataNo.Location = new System.Drawing.Point(9, 57);
 			this.lblDataNo.Name = "lblDataNo";
@@ -148,7 +148,7 @@ namespace GetUnitData_UI
 			//
 			this.numDataNo.BackColor = System.Drawing.SystemColors.Window;
 			this.numDataNo.DataIdent = "targetDataNo";
-			this.numDataNo.DataType = FZ_CustomControl.DATATYPE.NUMERIC_DATA;
+			this.numDataNo.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.numDataNo.DecimalDigits = 0;
 			this.numDataNo.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
 			this.numDataNo.Location = new System.Drawing.Point(137, 58);
@@ -168,7 +168,7 @@ namespace GetUnitData_UI
 			//lblUnit
 			//
 			this.lblUnit.DataIdent = "";
-			this.lblUnit.DataType = FZ_CustomControl.DATATYPE.DEFAULT_DATA;
+			this.lblUnit.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblUnit.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
 			this.lblUnit.Location = new System.Drawing.Point(9, 26);
 			this.lblUnit.Name = "lblUnit";
@@ -185,9 +185,9 @@ namespace GetUnitData_UI
 			//btnHelp
 			//
 			this.btnHelp.BorderColor = System.Drawing.Color.Empty;
-			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.BUTTON_NORMAL;
+			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnHelp.DataIdent = "";
-			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.DEFAULT_DATA;
+			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnHelp.DropDownMenu = null;
 			this.btnHelp.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
 			this.btnHelp.Icon = null;
@@ -210,9 +210,9 @@ namespace GetUnitData_UI
 			//btnCancel
 			//
 			this.btnCancel.BorderColor = System.Drawing.Color.Empty;
-			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.BUTTON_NORMAL;
+			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCancel.DataIdent = "";
-			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.DEFAULT_DATA;
+			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCancel.DropDownMenu = null;
 			this.btnCancel.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
 			this.btnCancel.Icon = null;
@@ -235,9 +235,9 @@ namespace GetUnitData_UI
 			//btnOK
 			//
 			this.btnOK.BorderColor = System.Drawing.Color.Empty;
-			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.BUTTON_NORMAL;
+			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnOK.DataIdent = "";
-			this.btnOK.DataType = FZ_CustomControl.DATATYPE.DEFAULT_DATA;
+			this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnOK.DropDownMenu = null;
 			this.btnOK.Font = new System.Drawing.Font("ＭＳ ゴシック", (float) 10, System.Drawing.FontStyle.Regular);
 			this.btnOK.Icon = null;

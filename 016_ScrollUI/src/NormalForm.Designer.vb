@@ -109,7 +109,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -150,9 +150,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Label
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -175,9 +175,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Label
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -200,9 +200,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Label
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -245,7 +245,7 @@ Partial Class NormalForm
         '
         Me.calcboxPosAngl.CalculateStr = ""
         Me.calcboxPosAngl.DataIdent = "setDataAngl"
-        Me.calcboxPosAngl.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.calcboxPosAngl.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calcboxPosAngl.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calcboxPosAngl.Location = New System.Drawing.Point(155, 93)
         Me.calcboxPosAngl.MaxLength = 256
@@ -262,7 +262,7 @@ Partial Class NormalForm
         '
         Me.calcboxPosY.CalculateStr = ""
         Me.calcboxPosY.DataIdent = "setDataPosY"
-        Me.calcboxPosY.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.calcboxPosY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calcboxPosY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calcboxPosY.Location = New System.Drawing.Point(155, 59)
         Me.calcboxPosY.MaxLength = 256
@@ -279,7 +279,7 @@ Partial Class NormalForm
         '
         Me.calcboxPosX.CalculateStr = ""
         Me.calcboxPosX.DataIdent = "setDataPosX"
-        Me.calcboxPosX.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.calcboxPosX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calcboxPosX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calcboxPosX.Location = New System.Drawing.Point(155, 22)
         Me.calcboxPosX.MaxLength = 256
@@ -295,7 +295,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(26, 92)
         Me.LabelEx7.Name = "LabelEx7"
@@ -313,7 +313,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(29, 59)
         Me.LabelEx8.Name = "LabelEx8"
@@ -331,7 +331,7 @@ Partial Class NormalForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(29, 26)
         Me.LabelEx9.Name = "LabelEx9"
@@ -369,7 +369,7 @@ Partial Class NormalForm
         '
         Me.calcboxRefAngl.CalculateStr = ""
         Me.calcboxRefAngl.DataIdent = "setDataRefAngl"
-        Me.calcboxRefAngl.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.calcboxRefAngl.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calcboxRefAngl.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calcboxRefAngl.Location = New System.Drawing.Point(155, 88)
         Me.calcboxRefAngl.MaxLength = 256
@@ -386,7 +386,7 @@ Partial Class NormalForm
         '
         Me.calcboxRefY.CalculateStr = ""
         Me.calcboxRefY.DataIdent = "setDataRefY"
-        Me.calcboxRefY.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.calcboxRefY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calcboxRefY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calcboxRefY.Location = New System.Drawing.Point(155, 55)
         Me.calcboxRefY.MaxLength = 256
@@ -403,7 +403,7 @@ Partial Class NormalForm
         '
         Me.calcboxRefX.CalculateStr = ""
         Me.calcboxRefX.DataIdent = "setDataRefX"
-        Me.calcboxRefX.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.calcboxRefX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calcboxRefX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calcboxRefX.Location = New System.Drawing.Point(155, 22)
         Me.calcboxRefX.MaxLength = 256
@@ -419,7 +419,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(26, 92)
         Me.LabelEx6.Name = "LabelEx6"
@@ -437,7 +437,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(29, 59)
         Me.LabelEx5.Name = "LabelEx5"
@@ -455,7 +455,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(29, 26)
         Me.LabelEx4.Name = "LabelEx4"
@@ -507,7 +507,7 @@ Partial Class NormalForm
         'rdoImage
         '
         Me.rdoImage.DataIdent = "targetImage"
-        Me.rdoImage.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.rdoImage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoImage.Location = New System.Drawing.Point(199, 31)
         Me.rdoImage.Name = "rdoImage"
@@ -524,7 +524,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(6, 9)
         Me.LabelEx2.Name = "LabelEx2"
@@ -543,7 +543,7 @@ Partial Class NormalForm
         '
         Me.rdoCamera.Checked = True
         Me.rdoCamera.DataIdent = "targetImage"
-        Me.rdoCamera.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.rdoCamera.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCamera.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCamera.Location = New System.Drawing.Point(25, 31)
         Me.rdoCamera.Name = "rdoCamera"
@@ -576,7 +576,7 @@ Partial Class NormalForm
         'rdoOn
         '
         Me.rdoOn.DataIdent = "compensation"
-        Me.rdoOn.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.rdoOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoOn.Location = New System.Drawing.Point(199, 25)
         Me.rdoOn.Name = "rdoOn"
@@ -593,7 +593,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(6, 3)
         Me.LabelEx3.Name = "LabelEx3"
@@ -612,7 +612,7 @@ Partial Class NormalForm
         '
         Me.rdoOff.Checked = True
         Me.rdoOff.DataIdent = "compensation"
-        Me.rdoOff.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.rdoOff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoOff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoOff.Location = New System.Drawing.Point(25, 25)
         Me.rdoOff.Name = "rdoOff"
@@ -629,7 +629,7 @@ Partial Class NormalForm
         'chkRotate
         '
         Me.chkRotate.DataIdent = "rotation"
-        Me.chkRotate.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.chkRotate.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkRotate.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkRotate.Location = New System.Drawing.Point(154, 50)
         Me.chkRotate.Name = "chkRotate"
@@ -645,7 +645,7 @@ Partial Class NormalForm
         'cmbMode
         '
         Me.cmbMode.DataIdent = "setupMode"
-        Me.cmbMode.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.cmbMode.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbMode.Location = New System.Drawing.Point(155, 22)
         Me.cmbMode.Name = "cmbMode"
@@ -657,7 +657,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.LONG_TYPE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx1.Name = "LabelEx1"
@@ -687,7 +687,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.FLOAT_TYPE
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = True
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1

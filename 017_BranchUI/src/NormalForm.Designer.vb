@@ -103,7 +103,7 @@ Partial Class NormalForm
         'cmbCondition
         '
         Me.cmbCondition.DataIdent = "conditionType"
-        Me.cmbCondition.DataType = FZ_CustomControl.DATATYPE.NUM
+        Me.cmbCondition.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbCondition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbCondition.Location = New System.Drawing.Point(247, 22)
         Me.cmbCondition.Name = "cmbCondition"
@@ -115,7 +115,7 @@ Partial Class NormalForm
         'UnitcmbNo
         '
         Me.UnitcmbNo.DataIdent = "unitBranchNG"
-        Me.UnitcmbNo.DataType = FZ_CustomControl.DATATYPE.NUM
+        Me.UnitcmbNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.UnitcmbNo.FilterCategory = 0
         Me.UnitcmbNo.FilterItemName = ""
         Me.UnitcmbNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -137,7 +137,7 @@ Partial Class NormalForm
         'UnitcmbYes
         '
         Me.UnitcmbYes.DataIdent = "unitBranchOK"
-        Me.UnitcmbYes.DataType = FZ_CustomControl.DATATYPE.NUM
+        Me.UnitcmbYes.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.UnitcmbYes.FilterCategory = 0
         Me.UnitcmbYes.FilterItemName = ""
         Me.UnitcmbYes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -160,7 +160,7 @@ Partial Class NormalForm
         '
         Me.CalcBoxB.CalculateStr = ""
         Me.CalcBoxB.DataIdent = "expressionB"
-        Me.CalcBoxB.DataType = FZ_CustomControl.DATATYPE.NUM
+        Me.CalcBoxB.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CalcBoxB.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CalcBoxB.Location = New System.Drawing.Point(137, 101)
         Me.CalcBoxB.MaxLength = 256
@@ -177,7 +177,7 @@ Partial Class NormalForm
         '
         Me.CalcBoxA.CalculateStr = ""
         Me.CalcBoxA.DataIdent = "expressionA"
-        Me.CalcBoxA.DataType = FZ_CustomControl.DATATYPE.NUM
+        Me.CalcBoxA.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CalcBoxA.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CalcBoxA.Location = New System.Drawing.Point(137, 65)
         Me.CalcBoxA.MaxLength = 256
@@ -193,7 +193,7 @@ Partial Class NormalForm
         'lblConditionUnit
         '
         Me.lblConditionUnit.DataIdent = ""
-        Me.lblConditionUnit.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblConditionUnit.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblConditionUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblConditionUnit.Location = New System.Drawing.Point(9, 136)
         Me.lblConditionUnit.Name = "lblConditionUnit"
@@ -210,7 +210,7 @@ Partial Class NormalForm
         'lblB
         '
         Me.lblB.DataIdent = ""
-        Me.lblB.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblB.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblB.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblB.Location = New System.Drawing.Point(9, 101)
         Me.lblB.Name = "lblB"
@@ -227,7 +227,7 @@ Partial Class NormalForm
         'lblA
         '
         Me.lblA.DataIdent = ""
-        Me.lblA.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblA.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblA.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblA.Location = New System.Drawing.Point(9, 65)
         Me.lblA.Name = "lblA"
@@ -244,7 +244,7 @@ Partial Class NormalForm
         'lblCondition
         '
         Me.lblCondition.DataIdent = ""
-        Me.lblCondition.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblCondition.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCondition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCondition.Location = New System.Drawing.Point(9, 26)
         Me.lblCondition.Name = "lblCondition"
@@ -261,7 +261,7 @@ Partial Class NormalForm
         'lblNo
         '
         Me.lblNo.DataIdent = ""
-        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNo.Location = New System.Drawing.Point(35, 214)
         Me.lblNo.Name = "lblNo"
@@ -278,7 +278,7 @@ Partial Class NormalForm
         'lblYes
         '
         Me.lblYes.DataIdent = ""
-        Me.lblYes.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblYes.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblYes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblYes.Location = New System.Drawing.Point(35, 173)
         Me.lblYes.Name = "lblYes"
@@ -295,9 +295,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.motion
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -320,9 +320,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.motion
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -345,9 +345,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.motion
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing

@@ -195,7 +195,7 @@ Partial Class NormalForm
         'rdoUnit
         '
         Me.rdoUnit.DataIdent = "method"
-        Me.rdoUnit.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.rdoUnit.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUnit.Location = New System.Drawing.Point(1, 4)
         Me.rdoUnit.Name = "rdoUnit"
@@ -235,7 +235,7 @@ Partial Class NormalForm
         'rdoCalc
         '
         Me.rdoCalc.DataIdent = "method"
-        Me.rdoCalc.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.rdoCalc.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCalc.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCalc.Location = New System.Drawing.Point(110, 4)
         Me.rdoCalc.Name = "rdoCalc"
@@ -251,7 +251,7 @@ Partial Class NormalForm
         'lblMethod
         '
         Me.lblMethod.DataIdent = ""
-        Me.lblMethod.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblMethod.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMethod.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMethod.Location = New System.Drawing.Point(13, 27)
         Me.lblMethod.Name = "lblMethod"
@@ -268,9 +268,9 @@ Partial Class NormalForm
         '
         'valPoints
         '
-        Me.valPoints.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ARRAY_SLOT_DISPLAY
+        Me.valPoints.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valPoints.DataIdent = "pointNum"
-        Me.valPoints.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.valPoints.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valPoints.DecimalDigits = 0
         Me.valPoints.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valPoints.Interval = 100
@@ -293,7 +293,7 @@ Partial Class NormalForm
         'lblPoints
         '
         Me.lblPoints.DataIdent = ""
-        Me.lblPoints.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblPoints.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPoints.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPoints.Location = New System.Drawing.Point(13, 56)
         Me.lblPoints.Name = "lblPoints"
@@ -312,7 +312,7 @@ Partial Class NormalForm
         '
         Me.calY7.CalculateStr = ""
         Me.calY7.DataIdent = "setupData15"
-        Me.calY7.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY7.Location = New System.Drawing.Point(87, 567)
         Me.calY7.MaxLength = 256
@@ -329,7 +329,7 @@ Partial Class NormalForm
         '
         Me.calX7.CalculateStr = ""
         Me.calX7.DataIdent = "setupData14"
-        Me.calX7.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX7.Location = New System.Drawing.Point(87, 541)
         Me.calX7.MaxLength = 256
@@ -346,7 +346,7 @@ Partial Class NormalForm
         '
         Me.calY6.CalculateStr = ""
         Me.calY6.DataIdent = "setupData13"
-        Me.calY6.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY6.Location = New System.Drawing.Point(87, 504)
         Me.calY6.MaxLength = 256
@@ -363,7 +363,7 @@ Partial Class NormalForm
         '
         Me.calX6.CalculateStr = ""
         Me.calX6.DataIdent = "setupData12"
-        Me.calX6.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX6.Location = New System.Drawing.Point(87, 478)
         Me.calX6.MaxLength = 256
@@ -380,7 +380,7 @@ Partial Class NormalForm
         '
         Me.calY5.CalculateStr = ""
         Me.calY5.DataIdent = "setupData11"
-        Me.calY5.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY5.Location = New System.Drawing.Point(87, 441)
         Me.calY5.MaxLength = 256
@@ -397,7 +397,7 @@ Partial Class NormalForm
         '
         Me.calX5.CalculateStr = ""
         Me.calX5.DataIdent = "setupData10"
-        Me.calX5.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX5.Location = New System.Drawing.Point(87, 415)
         Me.calX5.MaxLength = 256
@@ -414,7 +414,7 @@ Partial Class NormalForm
         '
         Me.calY4.CalculateStr = ""
         Me.calY4.DataIdent = "setupData9"
-        Me.calY4.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY4.Location = New System.Drawing.Point(87, 378)
         Me.calY4.MaxLength = 256
@@ -431,7 +431,7 @@ Partial Class NormalForm
         '
         Me.calX4.CalculateStr = ""
         Me.calX4.DataIdent = "setupData8"
-        Me.calX4.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX4.Location = New System.Drawing.Point(87, 352)
         Me.calX4.MaxLength = 256
@@ -448,7 +448,7 @@ Partial Class NormalForm
         '
         Me.calY3.CalculateStr = ""
         Me.calY3.DataIdent = "setupData7"
-        Me.calY3.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY3.Location = New System.Drawing.Point(87, 315)
         Me.calY3.MaxLength = 256
@@ -465,7 +465,7 @@ Partial Class NormalForm
         '
         Me.calX3.CalculateStr = ""
         Me.calX3.DataIdent = "setupData6"
-        Me.calX3.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX3.Location = New System.Drawing.Point(87, 289)
         Me.calX3.MaxLength = 256
@@ -482,7 +482,7 @@ Partial Class NormalForm
         '
         Me.calY2.CalculateStr = ""
         Me.calY2.DataIdent = "setupData5"
-        Me.calY2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY2.Location = New System.Drawing.Point(87, 252)
         Me.calY2.MaxLength = 256
@@ -499,7 +499,7 @@ Partial Class NormalForm
         '
         Me.calX2.CalculateStr = ""
         Me.calX2.DataIdent = "setupData4"
-        Me.calX2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX2.Location = New System.Drawing.Point(87, 226)
         Me.calX2.MaxLength = 256
@@ -516,7 +516,7 @@ Partial Class NormalForm
         '
         Me.calY1.CalculateStr = ""
         Me.calY1.DataIdent = "setupData3"
-        Me.calY1.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY1.Location = New System.Drawing.Point(87, 189)
         Me.calY1.MaxLength = 256
@@ -533,7 +533,7 @@ Partial Class NormalForm
         '
         Me.calX1.CalculateStr = ""
         Me.calX1.DataIdent = "setupData2"
-        Me.calX1.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX1.Location = New System.Drawing.Point(87, 163)
         Me.calX1.MaxLength = 256
@@ -550,7 +550,7 @@ Partial Class NormalForm
         '
         Me.calY0.CalculateStr = ""
         Me.calY0.DataIdent = "setupData1"
-        Me.calY0.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calY0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY0.Location = New System.Drawing.Point(87, 126)
         Me.calY0.MaxLength = 256
@@ -567,7 +567,7 @@ Partial Class NormalForm
         '
         Me.calX0.CalculateStr = ""
         Me.calX0.DataIdent = "setupData0"
-        Me.calX0.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.calX0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX0.Location = New System.Drawing.Point(87, 100)
         Me.calX0.MaxLength = 256
@@ -583,7 +583,7 @@ Partial Class NormalForm
         'lblY7
         '
         Me.lblY7.DataIdent = ""
-        Me.lblY7.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY7.Location = New System.Drawing.Point(24, 567)
         Me.lblY7.Name = "lblY7"
@@ -601,7 +601,7 @@ Partial Class NormalForm
         'lblX7
         '
         Me.lblX7.DataIdent = ""
-        Me.lblX7.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX7.Location = New System.Drawing.Point(24, 546)
         Me.lblX7.Name = "lblX7"
@@ -619,7 +619,7 @@ Partial Class NormalForm
         'lblP7
         '
         Me.lblP7.DataIdent = ""
-        Me.lblP7.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP7.Location = New System.Drawing.Point(13, 525)
         Me.lblP7.Name = "lblP7"
@@ -637,7 +637,7 @@ Partial Class NormalForm
         'lblY6
         '
         Me.lblY6.DataIdent = ""
-        Me.lblY6.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY6.Location = New System.Drawing.Point(24, 504)
         Me.lblY6.Name = "lblY6"
@@ -655,7 +655,7 @@ Partial Class NormalForm
         'lblX6
         '
         Me.lblX6.DataIdent = ""
-        Me.lblX6.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX6.Location = New System.Drawing.Point(24, 483)
         Me.lblX6.Name = "lblX6"
@@ -673,7 +673,7 @@ Partial Class NormalForm
         'lblP6
         '
         Me.lblP6.DataIdent = ""
-        Me.lblP6.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP6.Location = New System.Drawing.Point(13, 462)
         Me.lblP6.Name = "lblP6"
@@ -691,7 +691,7 @@ Partial Class NormalForm
         'lblY5
         '
         Me.lblY5.DataIdent = ""
-        Me.lblY5.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY5.Location = New System.Drawing.Point(24, 441)
         Me.lblY5.Name = "lblY5"
@@ -709,7 +709,7 @@ Partial Class NormalForm
         'lblX5
         '
         Me.lblX5.DataIdent = ""
-        Me.lblX5.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX5.Location = New System.Drawing.Point(24, 420)
         Me.lblX5.Name = "lblX5"
@@ -727,7 +727,7 @@ Partial Class NormalForm
         'lblP5
         '
         Me.lblP5.DataIdent = ""
-        Me.lblP5.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP5.Location = New System.Drawing.Point(13, 399)
         Me.lblP5.Name = "lblP5"
@@ -745,7 +745,7 @@ Partial Class NormalForm
         'lblY4
         '
         Me.lblY4.DataIdent = ""
-        Me.lblY4.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY4.Location = New System.Drawing.Point(24, 378)
         Me.lblY4.Name = "lblY4"
@@ -763,7 +763,7 @@ Partial Class NormalForm
         'lblX4
         '
         Me.lblX4.DataIdent = ""
-        Me.lblX4.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX4.Location = New System.Drawing.Point(24, 357)
         Me.lblX4.Name = "lblX4"
@@ -781,7 +781,7 @@ Partial Class NormalForm
         'lblP4
         '
         Me.lblP4.DataIdent = ""
-        Me.lblP4.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP4.Location = New System.Drawing.Point(13, 336)
         Me.lblP4.Name = "lblP4"
@@ -799,7 +799,7 @@ Partial Class NormalForm
         'lblY3
         '
         Me.lblY3.DataIdent = ""
-        Me.lblY3.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY3.Location = New System.Drawing.Point(24, 315)
         Me.lblY3.Name = "lblY3"
@@ -817,7 +817,7 @@ Partial Class NormalForm
         'lblX3
         '
         Me.lblX3.DataIdent = ""
-        Me.lblX3.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX3.Location = New System.Drawing.Point(24, 294)
         Me.lblX3.Name = "lblX3"
@@ -835,7 +835,7 @@ Partial Class NormalForm
         'lblP3
         '
         Me.lblP3.DataIdent = ""
-        Me.lblP3.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP3.Location = New System.Drawing.Point(13, 273)
         Me.lblP3.Name = "lblP3"
@@ -853,7 +853,7 @@ Partial Class NormalForm
         'lblY2
         '
         Me.lblY2.DataIdent = ""
-        Me.lblY2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY2.Location = New System.Drawing.Point(24, 252)
         Me.lblY2.Name = "lblY2"
@@ -871,7 +871,7 @@ Partial Class NormalForm
         'lblX2
         '
         Me.lblX2.DataIdent = ""
-        Me.lblX2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX2.Location = New System.Drawing.Point(24, 231)
         Me.lblX2.Name = "lblX2"
@@ -889,7 +889,7 @@ Partial Class NormalForm
         'lblP2
         '
         Me.lblP2.DataIdent = ""
-        Me.lblP2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP2.Location = New System.Drawing.Point(13, 210)
         Me.lblP2.Name = "lblP2"
@@ -907,7 +907,7 @@ Partial Class NormalForm
         'lblY1
         '
         Me.lblY1.DataIdent = ""
-        Me.lblY1.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY1.Location = New System.Drawing.Point(24, 189)
         Me.lblY1.Name = "lblY1"
@@ -925,7 +925,7 @@ Partial Class NormalForm
         'lblX1
         '
         Me.lblX1.DataIdent = ""
-        Me.lblX1.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX1.Location = New System.Drawing.Point(24, 168)
         Me.lblX1.Name = "lblX1"
@@ -943,7 +943,7 @@ Partial Class NormalForm
         'lblP1
         '
         Me.lblP1.DataIdent = ""
-        Me.lblP1.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP1.Location = New System.Drawing.Point(13, 147)
         Me.lblP1.Name = "lblP1"
@@ -961,7 +961,7 @@ Partial Class NormalForm
         'lblY0
         '
         Me.lblY0.DataIdent = ""
-        Me.lblY0.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblY0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY0.Location = New System.Drawing.Point(24, 126)
         Me.lblY0.Name = "lblY0"
@@ -979,7 +979,7 @@ Partial Class NormalForm
         'lblX0
         '
         Me.lblX0.DataIdent = ""
-        Me.lblX0.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblX0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX0.Location = New System.Drawing.Point(24, 105)
         Me.lblX0.Name = "lblX0"
@@ -997,7 +997,7 @@ Partial Class NormalForm
         'lblP0
         '
         Me.lblP0.DataIdent = ""
-        Me.lblP0.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.lblP0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP0.Location = New System.Drawing.Point(13, 84)
         Me.lblP0.Name = "lblP0"
@@ -1015,9 +1015,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.StandardButton
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -1040,9 +1040,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.StandardButton
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -1065,9 +1065,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.StandardButton
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -1091,7 +1091,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NUMERIC
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -1119,7 +1119,7 @@ Partial Class NormalForm
         Me.coorsetpos.DataIdent = ""
         Me.coorsetpos.DataIdentCalibrationMode = "calibration"
         Me.coorsetpos.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.DATATYPE_UNIT
+        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetpos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetpos.Location = New System.Drawing.Point(13, 15)
         Me.coorsetpos.Name = "coorsetpos"

@@ -118,9 +118,9 @@ Partial Class NormalForm
         'btnDispAllTab
         '
         Me.btnDispAllTab.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispAllTab.DataIdent = ""
-        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispAllTab.DropDownMenu = Nothing
         Me.btnDispAllTab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispAllTab.Icon = Nothing
@@ -144,9 +144,9 @@ Partial Class NormalForm
         'btnMonoColor
         '
         Me.btnMonoColor.BorderColor = System.Drawing.Color.Empty
-        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMonoColor.DataIdent = ""
-        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMonoColor.DropDownMenu = Nothing
         Me.btnMonoColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMonoColor.Icon = Nothing
@@ -174,7 +174,7 @@ Partial Class NormalForm
         Me.figsetAria.CircleMode = 0
         Me.figsetAria.DataIdent = ""
         Me.figsetAria.DataIdentNum_Figure = 0
-        Me.figsetAria.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.figsetAria.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetAria.DeleteDisable = False
         Me.figsetAria.FigureKind = 0
         Me.figsetAria.FigureMax = 1
@@ -197,9 +197,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -222,9 +222,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -247,9 +247,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -273,7 +273,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -327,9 +327,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -352,7 +352,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 475)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -384,9 +384,9 @@ Partial Class NormalForm
         'btnReference
         '
         Me.btnReference.BorderColor = System.Drawing.Color.Empty
-        Me.btnReference.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnReference.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnReference.DataIdent = ""
-        Me.btnReference.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnReference.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnReference.DropDownMenu = Nothing
         Me.btnReference.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnReference.Icon = Nothing
@@ -418,7 +418,7 @@ Partial Class NormalForm
         Me.colsetReference.DataIdent_GG = ""
         Me.colsetReference.DataIdent_GR = ""
         Me.colsetReference.DataIdent_R = "referenceR"
-        Me.colsetReference.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.colsetReference.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colsetReference.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colsetReference.G = 0
         Me.colsetReference.GB = 0
@@ -457,12 +457,12 @@ Partial Class NormalForm
         '
         'limColorVal
         '
-        Me.limColorVal.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limColorVal.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limColorVal.BackColor = System.Drawing.SystemColors.Window
         Me.limColorVal.DataIdent = ""
         Me.limColorVal.DataIdentLow = "lowerDeviation"
         Me.limColorVal.DataIdentUpp = "upperDeviation"
-        Me.limColorVal.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.limColorVal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limColorVal.DecimalDigits = 0
         Me.limColorVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limColorVal.Location = New System.Drawing.Point(127, 100)
@@ -482,7 +482,7 @@ Partial Class NormalForm
         'lblColorVal
         '
         Me.lblColorVal.DataIdent = "deviation"
-        Me.lblColorVal.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblColorVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblColorVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblColorVal.Location = New System.Drawing.Point(134, 82)
         Me.lblColorVal.Name = "lblColorVal"
@@ -498,12 +498,12 @@ Partial Class NormalForm
         '
         'limAveColor
         '
-        Me.limAveColor.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limAveColor.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAveColor.BackColor = System.Drawing.SystemColors.Window
         Me.limAveColor.DataIdent = ""
         Me.limAveColor.DataIdentLow = "lowerDifference"
         Me.limAveColor.DataIdentUpp = "upperDifference"
-        Me.limAveColor.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.limAveColor.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAveColor.DecimalDigits = 0
         Me.limAveColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAveColor.Location = New System.Drawing.Point(127, 44)
@@ -523,7 +523,7 @@ Partial Class NormalForm
         'lblAverage
         '
         Me.lblAverage.DataIdent = "difference"
-        Me.lblAverage.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblAverage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAverage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAverage.Location = New System.Drawing.Point(134, 26)
         Me.lblAverage.Name = "lblAverage"
@@ -540,7 +540,7 @@ Partial Class NormalForm
         'lblColor
         '
         Me.lblColor.DataIdent = ""
-        Me.lblColor.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblColor.Location = New System.Drawing.Point(9, 82)
         Me.lblColor.Name = "lblColor"
@@ -557,7 +557,7 @@ Partial Class NormalForm
         'lblAverageColor
         '
         Me.lblAverageColor.DataIdent = ""
-        Me.lblAverageColor.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblAverageColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAverageColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAverageColor.Location = New System.Drawing.Point(9, 26)
         Me.lblAverageColor.Name = "lblAverageColor"
@@ -588,7 +588,7 @@ Partial Class NormalForm
         'chkSeikiUmu
         '
         Me.chkSeikiUmu.DataIdent = "normalization"
-        Me.chkSeikiUmu.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.chkSeikiUmu.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSeikiUmu.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSeikiUmu.Location = New System.Drawing.Point(15, 34)
         Me.chkSeikiUmu.Name = "chkSeikiUmu"
@@ -615,9 +615,9 @@ Partial Class NormalForm
         'btnMeassureMono
         '
         Me.btnMeassureMono.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassureMono.DataIdent = ""
-        Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassureMono.DropDownMenu = Nothing
         Me.btnMeassureMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassureMono.Icon = Nothing
@@ -640,7 +640,7 @@ Partial Class NormalForm
         'lblMeassurementMono
         '
         Me.lblMeassurementMono.DataIdent = ""
-        Me.lblMeassurementMono.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblMeassurementMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurementMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurementMono.Location = New System.Drawing.Point(22, 475)
         Me.lblMeassurementMono.Name = "lblMeassurementMono"
@@ -675,12 +675,12 @@ Partial Class NormalForm
         '
         'limDiffDev
         '
-        Me.limDiffDev.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limDiffDev.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limDiffDev.BackColor = System.Drawing.SystemColors.Window
         Me.limDiffDev.DataIdent = ""
         Me.limDiffDev.DataIdentLow = "monoLowerDeviation"
         Me.limDiffDev.DataIdentUpp = "monoUpperDeviation"
-        Me.limDiffDev.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.limDiffDev.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limDiffDev.DecimalDigits = 0
         Me.limDiffDev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limDiffDev.Location = New System.Drawing.Point(127, 100)
@@ -700,7 +700,7 @@ Partial Class NormalForm
         'lblDiffDev
         '
         Me.lblDiffDev.DataIdent = "monoDeviation"
-        Me.lblDiffDev.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblDiffDev.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDiffDev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDiffDev.Location = New System.Drawing.Point(144, 82)
         Me.lblDiffDev.Name = "lblDiffDev"
@@ -716,12 +716,12 @@ Partial Class NormalForm
         '
         'limAveDiff
         '
-        Me.limAveDiff.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.limAveDiff.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAveDiff.BackColor = System.Drawing.SystemColors.Window
         Me.limAveDiff.DataIdent = ""
         Me.limAveDiff.DataIdentLow = "monoLowerDifference"
         Me.limAveDiff.DataIdentUpp = "monoUpperDiffrence"
-        Me.limAveDiff.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.limAveDiff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAveDiff.DecimalDigits = 0
         Me.limAveDiff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAveDiff.Location = New System.Drawing.Point(127, 44)
@@ -741,7 +741,7 @@ Partial Class NormalForm
         'lblDiffAve
         '
         Me.lblDiffAve.DataIdent = "monoAverage"
-        Me.lblDiffAve.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblDiffAve.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDiffAve.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDiffAve.Location = New System.Drawing.Point(144, 26)
         Me.lblDiffAve.Name = "lblDiffAve"
@@ -758,7 +758,7 @@ Partial Class NormalForm
         'lblDiffDevTitle
         '
         Me.lblDiffDevTitle.DataIdent = ""
-        Me.lblDiffDevTitle.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblDiffDevTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDiffDevTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDiffDevTitle.Location = New System.Drawing.Point(9, 82)
         Me.lblDiffDevTitle.Name = "lblDiffDevTitle"
@@ -775,7 +775,7 @@ Partial Class NormalForm
         'lblDiffAveTitle
         '
         Me.lblDiffAveTitle.DataIdent = ""
-        Me.lblDiffAveTitle.DataType = FZ_CustomControl.DATATYPE.TEXT
+        Me.lblDiffAveTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDiffAveTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDiffAveTitle.Location = New System.Drawing.Point(9, 26)
         Me.lblDiffAveTitle.Name = "lblDiffAveTitle"
@@ -817,7 +817,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -835,7 +835,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -852,7 +852,7 @@ Partial Class NormalForm
         'cbStandard
         '
         Me.cbStandard.DataIdent = "standardFlag"
-        Me.cbStandard.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.cbStandard.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbStandard.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbStandard.Location = New System.Drawing.Point(13, 451)
         Me.cbStandard.Name = "cbStandard"

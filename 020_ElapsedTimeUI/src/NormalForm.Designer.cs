@@ -49,9 +49,9 @@ namespace ElapsedTime_UI
             this.lblNothingMes = new FZ_CustomControl.LabelEx();
             base.SuspendLayout();
             this.btnHelp.BorderColor = Color.Empty;
-            this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.BUTTON_STYLE_PRESS;
+            this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
             this.btnHelp.DataIdent = "";
-            this.btnHelp.DataType = FZ_CustomControl.DATATYPE.DATATYPE_INT;
+            this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
             this.btnHelp.DropDownMenu = null;
             this.btnHelp.Font = new Font("ＭＳ ゴシック", 10f, FontStyle.Regular);
             this.btnHelp.Icon = null;
@@ -71,9 +71,9 @@ namespace ElapsedTime_UI
             this.btnHelp.TransparentBackground = false;
             this.btnHelp.UnitNo = -1;
             this.btnCancel.BorderColor = Color.Empty;
-            this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.BUTTON_STYLE_PRESS;
+            this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
             this.btnCancel.DataIdent = "";
-            this.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATATYPE_INT;
+            this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
             this.btnCancel.DropDownMenu = null;
             this.btnCancel.Font = new Font("ＭＳ ゴシック", 10f, FontStyle.Regular);
             this.btnCancel.Icon = null;
@@ -93,9 +93,9 @@ namespace ElapsedTime_UI
             this.btnCancel.TransparentBackground = false;
             this.btnCancel.UnitNo = -1;
             this.btnOK.BorderColor = Color.Empty;
-            this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.BUTTON_STYLE_PRESS;
+            this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
             this.btnOK.DataIdent = "";
-            this.btnOK.DataType = FZ_CustomControl.DATATYPE.DATATYPE_INT;
+            this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
             this.btnOK.DropDownMenu = null;
             this.btnOK.Font = new Font("ＭＳ ゴシック", 10f, FontStyle.Regular);
             this.btnOK.Icon = null;
@@ -115,7 +115,7 @@ namespace ElapsedTime_UI
             this.btnOK.TransparentBackground = false;
             this.btnOK.UnitNo = -1;
             this.lblNothingMes.DataIdent = "";
-            this.lblNothingMes.DataType = FZ_CustomControl.DATATYPE.DATATYPE_INT;
+            this.lblNothingMes.DataType = FZ_CustomControl.DATATYPE.None;
             this.lblNothingMes.Font = new Font("ＭＳ ゴシック", 14f, FontStyle.Regular);
             this.lblNothingMes.Location = new Point(0x185, 0x147);
             this.lblNothingMes.Name = "lblNothingMes";

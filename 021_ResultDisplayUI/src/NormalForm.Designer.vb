@@ -126,9 +126,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -151,9 +151,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -176,9 +176,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -202,7 +202,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(375, 491)
         Me.zoomMain.Name = "zoomMain"
@@ -285,7 +285,7 @@ Partial Class NormalForm
         'lblS06
         '
         Me.lblS06.DataIdent = ""
-        Me.lblS06.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblS06.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblS06.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblS06.Location = New System.Drawing.Point(329, 228)
         Me.lblS06.Name = "lblS06"
@@ -303,7 +303,7 @@ Partial Class NormalForm
         'lblS05
         '
         Me.lblS05.DataIdent = ""
-        Me.lblS05.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblS05.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblS05.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblS05.Location = New System.Drawing.Point(329, 194)
         Me.lblS05.Name = "lblS05"
@@ -321,7 +321,7 @@ Partial Class NormalForm
         'cmbSmallNumber
         '
         Me.cmbSmallNumber.DataIdent = ""
-        Me.cmbSmallNumber.DataType = FZ_CustomControl.DATATYPE.W_INT
+        Me.cmbSmallNumber.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSmallNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSmallNumber.Items.Add("0")
         Me.cmbSmallNumber.Items.Add("1")
@@ -338,7 +338,7 @@ Partial Class NormalForm
         'cmbInteger
         '
         Me.cmbInteger.DataIdent = ""
-        Me.cmbInteger.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.cmbInteger.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbInteger.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbInteger.Items.Add("1")
         Me.cmbInteger.Items.Add("2")
@@ -360,9 +360,9 @@ Partial Class NormalForm
         'btnDetail
         '
         Me.btnDetail.BorderColor = System.Drawing.Color.Empty
-        Me.btnDetail.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnDetail.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDetail.DataIdent = ""
-        Me.btnDetail.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnDetail.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDetail.DropDownMenu = Nothing
         Me.btnDetail.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDetail.Icon = Nothing
@@ -385,7 +385,7 @@ Partial Class NormalForm
         'lblS02
         '
         Me.lblS02.DataIdent = ""
-        Me.lblS02.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblS02.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblS02.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblS02.Location = New System.Drawing.Point(9, 190)
         Me.lblS02.Name = "lblS02"
@@ -402,11 +402,11 @@ Partial Class NormalForm
         '
         'lbJudge
         '
-        Me.lbJudge.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Contnuous
+        Me.lbJudge.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lbJudge.DataIdent = ""
         Me.lbJudge.DataIdentLow = ""
         Me.lbJudge.DataIdentUpp = ""
-        Me.lbJudge.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lbJudge.DataType = FZ_CustomControl.DATATYPE.None
         Me.lbJudge.DecimalDigits = 4
         Me.lbJudge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lbJudge.Location = New System.Drawing.Point(89, 190)
@@ -427,7 +427,7 @@ Partial Class NormalForm
         '
         Me.skStringNG.Caption = "設定文字"
         Me.skStringNG.DataIdent = ""
-        Me.skStringNG.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.skStringNG.DataType = FZ_CustomControl.DATATYPE.None
         Me.skStringNG.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skStringNG.ForFileName = False
         Me.skStringNG.JapaneseEnabled = True
@@ -452,7 +452,7 @@ Partial Class NormalForm
         '
         Me.skStringOK.Caption = "設定文字"
         Me.skStringOK.DataIdent = ""
-        Me.skStringOK.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.skStringOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.skStringOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skStringOK.ForFileName = False
         Me.skStringOK.JapaneseEnabled = True
@@ -476,7 +476,7 @@ Partial Class NormalForm
         'lblS04
         '
         Me.lblS04.DataIdent = ""
-        Me.lblS04.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblS04.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblS04.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblS04.Location = New System.Drawing.Point(9, 246)
         Me.lblS04.Name = "lblS04"
@@ -494,7 +494,7 @@ Partial Class NormalForm
         'lblS03
         '
         Me.lblS03.DataIdent = ""
-        Me.lblS03.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblS03.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblS03.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblS03.Location = New System.Drawing.Point(9, 224)
         Me.lblS03.Name = "lblS03"
@@ -512,7 +512,7 @@ Partial Class NormalForm
         'lblS01
         '
         Me.lblS01.DataIdent = ""
-        Me.lblS01.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblS01.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblS01.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblS01.Location = New System.Drawing.Point(9, 165)
         Me.lblS01.Name = "lblS01"
@@ -549,9 +549,9 @@ Partial Class NormalForm
         'btnPanelSTitle
         '
         Me.btnPanelSTitle.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelSTitle.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelSTitle.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelSTitle.DataIdent = ""
-        Me.btnPanelSTitle.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelSTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelSTitle.DropDownMenu = Nothing
         Me.btnPanelSTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelSTitle.Icon = Nothing
@@ -574,9 +574,9 @@ Partial Class NormalForm
         'btnPanelSCancel
         '
         Me.btnPanelSCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelSCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelSCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelSCancel.DataIdent = ""
-        Me.btnPanelSCancel.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelSCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelSCancel.DropDownMenu = Nothing
         Me.btnPanelSCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelSCancel.Icon = Nothing
@@ -599,9 +599,9 @@ Partial Class NormalForm
         'btnPanelSOK
         '
         Me.btnPanelSOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelSOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelSOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelSOK.DataIdent = ""
-        Me.btnPanelSOK.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelSOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelSOK.DropDownMenu = Nothing
         Me.btnPanelSOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelSOK.Icon = Nothing
@@ -624,7 +624,7 @@ Partial Class NormalForm
         'txtValTY
         '
         Me.txtValTY.DataIdent = ""
-        Me.txtValTY.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValTY.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValTY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValTY.Location = New System.Drawing.Point(91, 94)
         Me.txtValTY.Name = "txtValTY"
@@ -642,7 +642,7 @@ Partial Class NormalForm
         'txtValTX
         '
         Me.txtValTX.DataIdent = ""
-        Me.txtValTX.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValTX.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValTX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValTX.Location = New System.Drawing.Point(91, 58)
         Me.txtValTX.Name = "txtValTX"
@@ -660,7 +660,7 @@ Partial Class NormalForm
         'lblTxtPosX
         '
         Me.lblTxtPosX.DataIdent = ""
-        Me.lblTxtPosX.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblTxtPosX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTxtPosX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTxtPosX.Location = New System.Drawing.Point(9, 58)
         Me.lblTxtPosX.Name = "lblTxtPosX"
@@ -679,7 +679,7 @@ Partial Class NormalForm
         '
         Me.clbT1.CalculateStr = ""
         Me.clbT1.DataIdent = ""
-        Me.clbT1.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbT1.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbT1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbT1.Location = New System.Drawing.Point(190, 56)
         Me.clbT1.MaxLength = 256
@@ -696,7 +696,7 @@ Partial Class NormalForm
         '
         Me.clbT2.CalculateStr = ""
         Me.clbT2.DataIdent = ""
-        Me.clbT2.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbT2.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbT2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbT2.Location = New System.Drawing.Point(190, 92)
         Me.clbT2.MaxLength = 256
@@ -713,7 +713,7 @@ Partial Class NormalForm
         '
         Me.skString.Caption = "設定文字"
         Me.skString.DataIdent = ""
-        Me.skString.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.skString.DataType = FZ_CustomControl.DATATYPE.None
         Me.skString.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skString.ForFileName = False
         Me.skString.JapaneseEnabled = True
@@ -738,7 +738,7 @@ Partial Class NormalForm
         '
         Me.clbJudge.CalculateStr = ""
         Me.clbJudge.DataIdent = ""
-        Me.clbJudge.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbJudge.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbJudge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbJudge.Location = New System.Drawing.Point(130, 162)
         Me.clbJudge.MaxLength = 256
@@ -754,7 +754,7 @@ Partial Class NormalForm
         'clbProcItem
         '
         Me.clbProcItem.DataIdent = ""
-        Me.clbProcItem.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbProcItem.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbProcItem.FilterCategory = 0
         Me.clbProcItem.FilterItemName = ""
         Me.clbProcItem.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -777,7 +777,7 @@ Partial Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx12.Location = New System.Drawing.Point(9, 28)
         Me.LabelEx12.Name = "LabelEx12"
@@ -828,7 +828,7 @@ Partial Class NormalForm
         '
         Me.clbValue.CalculateStr = ""
         Me.clbValue.DataIdent = ""
-        Me.clbValue.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbValue.Location = New System.Drawing.Point(130, 162)
         Me.clbValue.MaxLength = 256
@@ -846,7 +846,7 @@ Partial Class NormalForm
         Me.stsPosition.DataIdent = ""
         Me.stsPosition.DataIdentPosX = ""
         Me.stsPosition.DataIdentPosY = ""
-        Me.stsPosition.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.stsPosition.DataType = FZ_CustomControl.DATATYPE.None
         Me.stsPosition.DecimalDigits = 0
         Me.stsPosition.ImageWindow = Me.imgMain
         Me.stsPosition.Interval = 20
@@ -932,7 +932,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = FZ_CustomControl.tag_UMU_CIRCLE_SET_KIND.UMU_CIRCLE_NORMAL_MODE
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = -1
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.None
         Me.figsetSetting.DeleteDisable = True
         Me.figsetSetting.FigureKind = FZ_CustomControl.UMU_RECT_KIND.UMU_RECTANGLE
         Me.figsetSetting.FigureMax = 1
@@ -972,7 +972,7 @@ Partial Class NormalForm
         Me.stsCursor.DataIdent = ""
         Me.stsCursor.DataIdentPosX = ""
         Me.stsCursor.DataIdentPosY = ""
-        Me.stsCursor.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.stsCursor.DataType = FZ_CustomControl.DATATYPE.None
         Me.stsCursor.DecimalDigits = 0
         Me.stsCursor.ImageWindow = Me.imgMain
         Me.stsCursor.Interval = 20
@@ -998,7 +998,7 @@ Partial Class NormalForm
         'LabelEx14
         '
         Me.LabelEx14.DataIdent = ""
-        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx14.Location = New System.Drawing.Point(0, 2)
         Me.LabelEx14.Name = "LabelEx14"
@@ -1030,9 +1030,9 @@ Partial Class NormalForm
         'btnPanelFEdit
         '
         Me.btnPanelFEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelFEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelFEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelFEdit.DataIdent = ""
-        Me.btnPanelFEdit.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelFEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelFEdit.DropDownMenu = Nothing
         Me.btnPanelFEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelFEdit.Icon = Nothing
@@ -1055,7 +1055,7 @@ Partial Class NormalForm
         'LabelEx13
         '
         Me.LabelEx13.DataIdent = ""
-        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx13.Location = New System.Drawing.Point(9, 28)
         Me.LabelEx13.Name = "LabelEx13"
@@ -1092,7 +1092,7 @@ Partial Class NormalForm
         'txtValF6
         '
         Me.txtValF6.DataIdent = ""
-        Me.txtValF6.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValF6.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValF6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValF6.Location = New System.Drawing.Point(91, 194)
         Me.txtValF6.Name = "txtValF6"
@@ -1110,7 +1110,7 @@ Partial Class NormalForm
         'lblF6
         '
         Me.lblF6.DataIdent = ""
-        Me.lblF6.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblF6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF6.Location = New System.Drawing.Point(9, 194)
         Me.lblF6.Name = "lblF6"
@@ -1129,7 +1129,7 @@ Partial Class NormalForm
         '
         Me.clbF6.CalculateStr = ""
         Me.clbF6.DataIdent = ""
-        Me.clbF6.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbF6.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbF6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbF6.Location = New System.Drawing.Point(190, 192)
         Me.clbF6.MaxLength = 256
@@ -1145,7 +1145,7 @@ Partial Class NormalForm
         'txtValF5
         '
         Me.txtValF5.DataIdent = ""
-        Me.txtValF5.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValF5.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValF5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValF5.Location = New System.Drawing.Point(91, 166)
         Me.txtValF5.Name = "txtValF5"
@@ -1163,7 +1163,7 @@ Partial Class NormalForm
         'lblF5
         '
         Me.lblF5.DataIdent = ""
-        Me.lblF5.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblF5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF5.Location = New System.Drawing.Point(9, 166)
         Me.lblF5.Name = "lblF5"
@@ -1182,7 +1182,7 @@ Partial Class NormalForm
         '
         Me.clbF5.CalculateStr = ""
         Me.clbF5.DataIdent = ""
-        Me.clbF5.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbF5.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbF5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbF5.Location = New System.Drawing.Point(190, 164)
         Me.clbF5.MaxLength = 256
@@ -1198,9 +1198,9 @@ Partial Class NormalForm
         'btnPanelFTitle
         '
         Me.btnPanelFTitle.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelFTitle.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelFTitle.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelFTitle.DataIdent = ""
-        Me.btnPanelFTitle.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelFTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelFTitle.DropDownMenu = Nothing
         Me.btnPanelFTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelFTitle.Icon = Nothing
@@ -1223,9 +1223,9 @@ Partial Class NormalForm
         'btnPanelFCancel
         '
         Me.btnPanelFCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelFCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelFCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelFCancel.DataIdent = ""
-        Me.btnPanelFCancel.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelFCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelFCancel.DropDownMenu = Nothing
         Me.btnPanelFCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelFCancel.Icon = Nothing
@@ -1248,9 +1248,9 @@ Partial Class NormalForm
         'btnPanelFOK
         '
         Me.btnPanelFOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelFOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPanelFOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelFOK.DataIdent = ""
-        Me.btnPanelFOK.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPanelFOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelFOK.DropDownMenu = Nothing
         Me.btnPanelFOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPanelFOK.Icon = Nothing
@@ -1276,7 +1276,7 @@ Partial Class NormalForm
         Me.displaySetF.ColorG = CType(255, Short)
         Me.displaySetF.ColorR = CType(255, Short)
         Me.displaySetF.DataIdent = ""
-        Me.displaySetF.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.displaySetF.DataType = FZ_CustomControl.DATATYPE.None
         Me.displaySetF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.displaySetF.JudgementString = ""
         Me.displaySetF.LineColor = -1
@@ -1299,7 +1299,7 @@ Partial Class NormalForm
         'txtValF4
         '
         Me.txtValF4.DataIdent = ""
-        Me.txtValF4.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValF4.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValF4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValF4.Location = New System.Drawing.Point(91, 138)
         Me.txtValF4.Name = "txtValF4"
@@ -1317,7 +1317,7 @@ Partial Class NormalForm
         'lblF4
         '
         Me.lblF4.DataIdent = ""
-        Me.lblF4.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblF4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF4.Location = New System.Drawing.Point(9, 138)
         Me.lblF4.Name = "lblF4"
@@ -1336,7 +1336,7 @@ Partial Class NormalForm
         '
         Me.clbF4.CalculateStr = ""
         Me.clbF4.DataIdent = ""
-        Me.clbF4.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbF4.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbF4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbF4.Location = New System.Drawing.Point(190, 136)
         Me.clbF4.MaxLength = 256
@@ -1352,7 +1352,7 @@ Partial Class NormalForm
         'txtValF3
         '
         Me.txtValF3.DataIdent = ""
-        Me.txtValF3.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValF3.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValF3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValF3.Location = New System.Drawing.Point(91, 110)
         Me.txtValF3.Name = "txtValF3"
@@ -1370,7 +1370,7 @@ Partial Class NormalForm
         'lblF3
         '
         Me.lblF3.DataIdent = ""
-        Me.lblF3.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblF3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF3.Location = New System.Drawing.Point(9, 110)
         Me.lblF3.Name = "lblF3"
@@ -1389,7 +1389,7 @@ Partial Class NormalForm
         '
         Me.clbF3.CalculateStr = ""
         Me.clbF3.DataIdent = ""
-        Me.clbF3.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbF3.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbF3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbF3.Location = New System.Drawing.Point(190, 108)
         Me.clbF3.MaxLength = 256
@@ -1405,7 +1405,7 @@ Partial Class NormalForm
         'txtValF2
         '
         Me.txtValF2.DataIdent = ""
-        Me.txtValF2.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValF2.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValF2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValF2.Location = New System.Drawing.Point(91, 82)
         Me.txtValF2.Name = "txtValF2"
@@ -1423,7 +1423,7 @@ Partial Class NormalForm
         'lblF2
         '
         Me.lblF2.DataIdent = ""
-        Me.lblF2.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblF2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF2.Location = New System.Drawing.Point(9, 82)
         Me.lblF2.Name = "lblF2"
@@ -1442,7 +1442,7 @@ Partial Class NormalForm
         '
         Me.clbF2.CalculateStr = ""
         Me.clbF2.DataIdent = ""
-        Me.clbF2.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbF2.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbF2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbF2.Location = New System.Drawing.Point(190, 80)
         Me.clbF2.MaxLength = 256
@@ -1458,7 +1458,7 @@ Partial Class NormalForm
         'txtValF1
         '
         Me.txtValF1.DataIdent = ""
-        Me.txtValF1.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.txtValF1.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtValF1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtValF1.Location = New System.Drawing.Point(91, 54)
         Me.txtValF1.Name = "txtValF1"
@@ -1476,7 +1476,7 @@ Partial Class NormalForm
         'lblF1
         '
         Me.lblF1.DataIdent = ""
-        Me.lblF1.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.lblF1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblF1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblF1.Location = New System.Drawing.Point(9, 54)
         Me.lblF1.Name = "lblF1"
@@ -1495,7 +1495,7 @@ Partial Class NormalForm
         '
         Me.clbF1.CalculateStr = ""
         Me.clbF1.DataIdent = ""
-        Me.clbF1.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.clbF1.DataType = FZ_CustomControl.DATATYPE.None
         Me.clbF1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.clbF1.Location = New System.Drawing.Point(190, 52)
         Me.clbF1.MaxLength = 256
@@ -1531,9 +1531,9 @@ Partial Class NormalForm
         'btnCopy
         '
         Me.btnCopy.BorderColor = System.Drawing.Color.Empty
-        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCopy.DataIdent = ""
-        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCopy.DropDownMenu = Nothing
         Me.btnCopy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCopy.Icon = Nothing
@@ -1556,9 +1556,9 @@ Partial Class NormalForm
         'btnPaste
         '
         Me.btnPaste.BorderColor = System.Drawing.Color.Empty
-        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPaste.DataIdent = ""
-        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPaste.DropDownMenu = Nothing
         Me.btnPaste.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPaste.Icon = Nothing
@@ -1581,9 +1581,9 @@ Partial Class NormalForm
         'btnClear
         '
         Me.btnClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClear.DataIdent = ""
-        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClear.DropDownMenu = Nothing
         Me.btnClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClear.Icon = Nothing
@@ -1606,9 +1606,9 @@ Partial Class NormalForm
         'btnAdd
         '
         Me.btnAdd.BorderColor = System.Drawing.Color.Empty
-        Me.btnAdd.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnAdd.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAdd.DataIdent = ""
-        Me.btnAdd.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnAdd.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAdd.DropDownMenu = Nothing
         Me.btnAdd.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAdd.Icon = Nothing
@@ -1631,9 +1631,9 @@ Partial Class NormalForm
         'btnEdit
         '
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.Text
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.Nothing
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = Nothing

@@ -105,7 +105,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -161,7 +161,7 @@ Partial Class NormalForm
         'lblthrFreese
         '
         Me.lblthrFreese.DataIdent = ""
-        Me.lblthrFreese.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.lblthrFreese.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblthrFreese.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblthrFreese.Location = New System.Drawing.Point(15, 34)
         Me.lblthrFreese.Name = "lblthrFreese"
@@ -179,9 +179,9 @@ Partial Class NormalForm
         'btnDispChange
         '
         Me.btnDispChange.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispChange.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnDispChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispChange.DataIdent = ""
-        Me.btnDispChange.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.btnDispChange.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispChange.DropDownMenu = Nothing
         Me.btnDispChange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispChange.Icon = Nothing
@@ -221,7 +221,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(270, 29)
         Me.LabelEx5.Name = "LabelEx5"
@@ -239,7 +239,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(184, 29)
         Me.LabelEx4.Name = "LabelEx4"
@@ -256,11 +256,11 @@ Partial Class NormalForm
         '
         'limSliderLebel
         '
-        Me.limSliderLebel.ArrayMode = FZ_CustomControl.ARRAYSTYLE.DOT_STYLE
+        Me.limSliderLebel.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSliderLebel.DataIdent = ""
         Me.limSliderLebel.DataIdentLow = "backLower"
         Me.limSliderLebel.DataIdentUpp = "backUpper"
-        Me.limSliderLebel.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.limSliderLebel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSliderLebel.DecimalDigits = 0
         Me.limSliderLebel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSliderLebel.Interval = 100
@@ -274,7 +274,7 @@ Partial Class NormalForm
         Me.limSliderLebel.RefreshWindow = Nothing
         Me.limSliderLebel.Size = New System.Drawing.Size(172, 201)
         Me.limSliderLebel.SliderPosReverse = False
-        Me.limSliderLebel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.DOT_STYLE
+        Me.limSliderLebel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSliderLebel.SmallChange = 1
         Me.limSliderLebel.StopChangeEvent = True
         Me.limSliderLebel.TabIndex = 5
@@ -288,7 +288,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx3.Name = "LabelEx3"
@@ -322,7 +322,7 @@ Partial Class NormalForm
         '
         Me.rdoAfter.Checked = True
         Me.rdoAfter.DataIdent = "order"
-        Me.rdoAfter.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.rdoAfter.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoAfter.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoAfter.Location = New System.Drawing.Point(186, 34)
         Me.rdoAfter.Name = "rdoAfter"
@@ -340,7 +340,7 @@ Partial Class NormalForm
         '
         Me.rdoBefore.Checked = True
         Me.rdoBefore.DataIdent = "order"
-        Me.rdoBefore.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.rdoBefore.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoBefore.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoBefore.Location = New System.Drawing.Point(15, 34)
         Me.rdoBefore.Name = "rdoBefore"
@@ -373,7 +373,7 @@ Partial Class NormalForm
         '
         Me.rdoImage.Checked = True
         Me.rdoImage.DataIdent = "targetImage"
-        Me.rdoImage.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.rdoImage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoImage.Location = New System.Drawing.Point(186, 34)
         Me.rdoImage.Name = "rdoImage"
@@ -391,7 +391,7 @@ Partial Class NormalForm
         '
         Me.rdoCamera.Checked = True
         Me.rdoCamera.DataIdent = "targetImage"
-        Me.rdoCamera.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.rdoCamera.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCamera.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCamera.Location = New System.Drawing.Point(15, 34)
         Me.rdoCamera.Name = "rdoCamera"
@@ -408,9 +408,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -433,9 +433,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -458,9 +458,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -502,7 +502,7 @@ Partial Class NormalForm
         '
         Me.rdoMask55.Checked = True
         Me.rdoMask55.DataIdent = "maskSize"
-        Me.rdoMask55.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.rdoMask55.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMask55.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMask55.Location = New System.Drawing.Point(261, 59)
         Me.rdoMask55.Name = "rdoMask55"
@@ -520,7 +520,7 @@ Partial Class NormalForm
         '
         Me.rdoMask33.Checked = True
         Me.rdoMask33.DataIdent = "maskSize"
-        Me.rdoMask33.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.rdoMask33.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMask33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMask33.Location = New System.Drawing.Point(156, 59)
         Me.rdoMask33.Name = "rdoMask33"
@@ -537,7 +537,7 @@ Partial Class NormalForm
         'cmbProcess
         '
         Me.cmbProcess.DataIdent = "filter"
-        Me.cmbProcess.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.cmbProcess.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbProcess.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbProcess.Location = New System.Drawing.Point(128, 23)
         Me.cmbProcess.Name = "cmbProcess"
@@ -549,7 +549,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 59)
         Me.LabelEx2.Name = "LabelEx2"
@@ -567,7 +567,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx1.Name = "LabelEx1"
@@ -597,7 +597,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_INT
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = True
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1

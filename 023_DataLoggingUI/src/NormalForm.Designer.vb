@@ -123,7 +123,7 @@ Partial Class NormalForm
         Me.calclist.DataIdentHeader_JdgLow = ""
         Me.calclist.DataIdentHeader_JdgUpp = ""
         Me.calclist.DataIdentHeader_Result = "resultData"
-        Me.calclist.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.calclist.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calclist.DecimalDigits = 4
         Me.calclist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calclist.JudgeEnabled = False
@@ -143,9 +143,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -168,9 +168,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -193,9 +193,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -257,7 +257,7 @@ Partial Class NormalForm
         'lblMeasurementId
         '
         Me.lblMeasurementId.DataIdent = ""
-        Me.lblMeasurementId.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblMeasurementId.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasurementId.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasurementId.Location = New System.Drawing.Point(9, 105)
         Me.lblMeasurementId.Name = "lblMeasurementId"
@@ -289,7 +289,7 @@ Partial Class NormalForm
         'rdoMessureIdOff
         '
         Me.rdoMessureIdOff.DataIdent = "measID"
-        Me.rdoMessureIdOff.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.rdoMessureIdOff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMessureIdOff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMessureIdOff.Location = New System.Drawing.Point(122, 3)
         Me.rdoMessureIdOff.Name = "rdoMessureIdOff"
@@ -307,7 +307,7 @@ Partial Class NormalForm
         '
         Me.rdoMessureIdOn.Checked = True
         Me.rdoMessureIdOn.DataIdent = "measID"
-        Me.rdoMessureIdOn.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.rdoMessureIdOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMessureIdOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMessureIdOn.Location = New System.Drawing.Point(19, 3)
         Me.rdoMessureIdOn.Name = "rdoMessureIdOn"
@@ -339,7 +339,7 @@ Partial Class NormalForm
         'rdo0SupOff
         '
         Me.rdo0SupOff.DataIdent = "zeroSuppress"
-        Me.rdo0SupOff.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.rdo0SupOff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdo0SupOff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdo0SupOff.Location = New System.Drawing.Point(122, 3)
         Me.rdo0SupOff.Name = "rdo0SupOff"
@@ -357,7 +357,7 @@ Partial Class NormalForm
         '
         Me.rdo0SupOn.Checked = True
         Me.rdo0SupOn.DataIdent = "zeroSuppress"
-        Me.rdo0SupOn.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.rdo0SupOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdo0SupOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdo0SupOn.Location = New System.Drawing.Point(19, 3)
         Me.rdo0SupOn.Name = "rdo0SupOn"
@@ -374,7 +374,7 @@ Partial Class NormalForm
         'lbl0Sup
         '
         Me.lbl0Sup.DataIdent = ""
-        Me.lbl0Sup.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lbl0Sup.DataType = FZ_CustomControl.DATATYPE.None
         Me.lbl0Sup.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lbl0Sup.Location = New System.Drawing.Point(9, 159)
         Me.lbl0Sup.Name = "lbl0Sup"
@@ -407,7 +407,7 @@ Partial Class NormalForm
         '
         Me.rdoeight.Checked = True
         Me.rdoeight.DataIdent = "minusNum"
-        Me.rdoeight.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.rdoeight.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoeight.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoeight.Location = New System.Drawing.Point(122, 3)
         Me.rdoeight.Name = "rdoeight"
@@ -425,7 +425,7 @@ Partial Class NormalForm
         '
         Me.rdoMinus.Checked = True
         Me.rdoMinus.DataIdent = "minusNum"
-        Me.rdoMinus.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.rdoMinus.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMinus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMinus.Location = New System.Drawing.Point(19, 3)
         Me.rdoMinus.Name = "rdoMinus"
@@ -441,7 +441,7 @@ Partial Class NormalForm
         'cmbInteger
         '
         Me.cmbInteger.DataIdent = ""
-        Me.cmbInteger.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.cmbInteger.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbInteger.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbInteger.Location = New System.Drawing.Point(227, 49)
         Me.cmbInteger.Name = "cmbInteger"
@@ -453,7 +453,7 @@ Partial Class NormalForm
         'cmbSmallNumber
         '
         Me.cmbSmallNumber.DataIdent = "decimalDigit"
-        Me.cmbSmallNumber.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.cmbSmallNumber.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSmallNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSmallNumber.Location = New System.Drawing.Point(227, 76)
         Me.cmbSmallNumber.Name = "cmbSmallNumber"
@@ -465,7 +465,7 @@ Partial Class NormalForm
         'cmbField
         '
         Me.cmbField.DataIdent = "fieldSeparator"
-        Me.cmbField.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.cmbField.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbField.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbField.Location = New System.Drawing.Point(227, 181)
         Me.cmbField.Name = "cmbField"
@@ -477,7 +477,7 @@ Partial Class NormalForm
         'cmbRecord
         '
         Me.cmbRecord.DataIdent = "recordSeparator"
-        Me.cmbRecord.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.cmbRecord.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbRecord.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbRecord.Location = New System.Drawing.Point(227, 207)
         Me.cmbRecord.Name = "cmbRecord"
@@ -489,7 +489,7 @@ Partial Class NormalForm
         'lblDigit2
         '
         Me.lblDigit2.DataIdent = ""
-        Me.lblDigit2.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblDigit2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDigit2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDigit2.Location = New System.Drawing.Point(286, 80)
         Me.lblDigit2.Name = "lblDigit2"
@@ -506,7 +506,7 @@ Partial Class NormalForm
         'lblDigit1
         '
         Me.lblDigit1.DataIdent = ""
-        Me.lblDigit1.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblDigit1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDigit1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDigit1.Location = New System.Drawing.Point(286, 54)
         Me.lblDigit1.Name = "lblDigit1"
@@ -523,7 +523,7 @@ Partial Class NormalForm
         'lblRecord
         '
         Me.lblRecord.DataIdent = ""
-        Me.lblRecord.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblRecord.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRecord.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRecord.Location = New System.Drawing.Point(9, 210)
         Me.lblRecord.Name = "lblRecord"
@@ -540,7 +540,7 @@ Partial Class NormalForm
         'lblField
         '
         Me.lblField.DataIdent = ""
-        Me.lblField.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblField.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblField.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblField.Location = New System.Drawing.Point(9, 186)
         Me.lblField.Name = "lblField"
@@ -557,7 +557,7 @@ Partial Class NormalForm
         'lblNegativeNumber
         '
         Me.lblNegativeNumber.DataIdent = ""
-        Me.lblNegativeNumber.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblNegativeNumber.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNegativeNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNegativeNumber.Location = New System.Drawing.Point(9, 132)
         Me.lblNegativeNumber.Name = "lblNegativeNumber"
@@ -574,7 +574,7 @@ Partial Class NormalForm
         'lblSmallNumber
         '
         Me.lblSmallNumber.DataIdent = ""
-        Me.lblSmallNumber.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblSmallNumber.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSmallNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSmallNumber.Location = New System.Drawing.Point(9, 78)
         Me.lblSmallNumber.Name = "lblSmallNumber"
@@ -591,7 +591,7 @@ Partial Class NormalForm
         'lblInteger
         '
         Me.lblInteger.DataIdent = ""
-        Me.lblInteger.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblInteger.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblInteger.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblInteger.Location = New System.Drawing.Point(9, 53)
         Me.lblInteger.Name = "lblInteger"
@@ -608,7 +608,7 @@ Partial Class NormalForm
         'lblOutputData
         '
         Me.lblOutputData.DataIdent = ""
-        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.INTERNAL
+        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOutputData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOutputData.Location = New System.Drawing.Point(9, 26)
         Me.lblOutputData.Name = "lblOutputData"
@@ -626,7 +626,7 @@ Partial Class NormalForm
         '
         Me.txtOutPutData.Caption = ""
         Me.txtOutPutData.DataIdent = "fileName"
-        Me.txtOutPutData.DataType = FZ_CustomControl.DATATYPE.UNITDATA
+        Me.txtOutPutData.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.txtOutPutData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtOutPutData.ForFileName = False
         Me.txtOutPutData.Location = New System.Drawing.Point(144, 23)

@@ -206,9 +206,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -231,9 +231,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -256,9 +256,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -282,7 +282,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -365,7 +365,7 @@ Partial Class NormalForm
         'LabelEx34
         '
         Me.LabelEx34.DataIdent = ""
-        Me.LabelEx34.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx34.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx34.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx34.ForeColor = System.Drawing.Color.White
         Me.LabelEx34.Location = New System.Drawing.Point(425, 433)
@@ -384,7 +384,7 @@ Partial Class NormalForm
         'LabelEx35
         '
         Me.LabelEx35.DataIdent = ""
-        Me.LabelEx35.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx35.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx35.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx35.ForeColor = System.Drawing.Color.White
         Me.LabelEx35.Location = New System.Drawing.Point(425, 395)
@@ -403,7 +403,7 @@ Partial Class NormalForm
         'LabelEx36
         '
         Me.LabelEx36.DataIdent = ""
-        Me.LabelEx36.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx36.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx36.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx36.ForeColor = System.Drawing.Color.White
         Me.LabelEx36.Location = New System.Drawing.Point(425, 357)
@@ -422,7 +422,7 @@ Partial Class NormalForm
         'LabelEx37
         '
         Me.LabelEx37.DataIdent = ""
-        Me.LabelEx37.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx37.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx37.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx37.ForeColor = System.Drawing.Color.White
         Me.LabelEx37.Location = New System.Drawing.Point(425, 319)
@@ -441,7 +441,7 @@ Partial Class NormalForm
         'LabelEx38
         '
         Me.LabelEx38.DataIdent = ""
-        Me.LabelEx38.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx38.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx38.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx38.ForeColor = System.Drawing.Color.White
         Me.LabelEx38.Location = New System.Drawing.Point(425, 281)
@@ -460,7 +460,7 @@ Partial Class NormalForm
         'LabelEx39
         '
         Me.LabelEx39.DataIdent = ""
-        Me.LabelEx39.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx39.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx39.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx39.ForeColor = System.Drawing.Color.White
         Me.LabelEx39.Location = New System.Drawing.Point(425, 243)
@@ -479,7 +479,7 @@ Partial Class NormalForm
         'LabelEx40
         '
         Me.LabelEx40.DataIdent = ""
-        Me.LabelEx40.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx40.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx40.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx40.ForeColor = System.Drawing.Color.White
         Me.LabelEx40.Location = New System.Drawing.Point(425, 205)
@@ -498,7 +498,7 @@ Partial Class NormalForm
         'LabelEx41
         '
         Me.LabelEx41.DataIdent = ""
-        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx41.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx41.ForeColor = System.Drawing.Color.White
         Me.LabelEx41.Location = New System.Drawing.Point(425, 167)
@@ -517,7 +517,7 @@ Partial Class NormalForm
         'LabelEx42
         '
         Me.LabelEx42.DataIdent = ""
-        Me.LabelEx42.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx42.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx42.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx42.ForeColor = System.Drawing.Color.White
         Me.LabelEx42.Location = New System.Drawing.Point(425, 129)
@@ -536,7 +536,7 @@ Partial Class NormalForm
         'LabelEx43
         '
         Me.LabelEx43.DataIdent = ""
-        Me.LabelEx43.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx43.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx43.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx43.ForeColor = System.Drawing.Color.White
         Me.LabelEx43.Location = New System.Drawing.Point(425, 91)
@@ -555,7 +555,7 @@ Partial Class NormalForm
         'LabelEx44
         '
         Me.LabelEx44.DataIdent = ""
-        Me.LabelEx44.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx44.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx44.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx44.ForeColor = System.Drawing.Color.White
         Me.LabelEx44.Location = New System.Drawing.Point(425, 53)
@@ -574,7 +574,7 @@ Partial Class NormalForm
         'LabelEx45
         '
         Me.LabelEx45.DataIdent = ""
-        Me.LabelEx45.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx45.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx45.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx45.ForeColor = System.Drawing.Color.White
         Me.LabelEx45.Location = New System.Drawing.Point(425, 15)
@@ -593,7 +593,7 @@ Partial Class NormalForm
         'LabelEx22
         '
         Me.LabelEx22.DataIdent = ""
-        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx22.ForeColor = System.Drawing.Color.White
         Me.LabelEx22.Location = New System.Drawing.Point(215, 433)
@@ -613,7 +613,7 @@ Partial Class NormalForm
         '
         Me.LabelEx23.BackColor = System.Drawing.Color.Black
         Me.LabelEx23.DataIdent = ""
-        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx23.ForeColor = System.Drawing.Color.White
         Me.LabelEx23.Location = New System.Drawing.Point(215, 395)
@@ -632,7 +632,7 @@ Partial Class NormalForm
         'LabelEx24
         '
         Me.LabelEx24.DataIdent = ""
-        Me.LabelEx24.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx24.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx24.ForeColor = System.Drawing.Color.White
         Me.LabelEx24.Location = New System.Drawing.Point(215, 357)
@@ -651,7 +651,7 @@ Partial Class NormalForm
         'LabelEx25
         '
         Me.LabelEx25.DataIdent = ""
-        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx25.ForeColor = System.Drawing.Color.White
         Me.LabelEx25.Location = New System.Drawing.Point(215, 319)
@@ -670,7 +670,7 @@ Partial Class NormalForm
         'LabelEx26
         '
         Me.LabelEx26.DataIdent = ""
-        Me.LabelEx26.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx26.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx26.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx26.ForeColor = System.Drawing.Color.White
         Me.LabelEx26.Location = New System.Drawing.Point(215, 281)
@@ -689,7 +689,7 @@ Partial Class NormalForm
         'LabelEx27
         '
         Me.LabelEx27.DataIdent = ""
-        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx27.ForeColor = System.Drawing.Color.White
         Me.LabelEx27.Location = New System.Drawing.Point(215, 243)
@@ -708,7 +708,7 @@ Partial Class NormalForm
         'LabelEx28
         '
         Me.LabelEx28.DataIdent = ""
-        Me.LabelEx28.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx28.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx28.ForeColor = System.Drawing.Color.White
         Me.LabelEx28.Location = New System.Drawing.Point(215, 205)
@@ -727,7 +727,7 @@ Partial Class NormalForm
         'LabelEx29
         '
         Me.LabelEx29.DataIdent = ""
-        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx29.ForeColor = System.Drawing.Color.White
         Me.LabelEx29.Location = New System.Drawing.Point(215, 167)
@@ -746,7 +746,7 @@ Partial Class NormalForm
         'LabelEx30
         '
         Me.LabelEx30.DataIdent = ""
-        Me.LabelEx30.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx30.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx30.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx30.ForeColor = System.Drawing.Color.White
         Me.LabelEx30.Location = New System.Drawing.Point(215, 129)
@@ -765,7 +765,7 @@ Partial Class NormalForm
         'LabelEx31
         '
         Me.LabelEx31.DataIdent = ""
-        Me.LabelEx31.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx31.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx31.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx31.ForeColor = System.Drawing.Color.White
         Me.LabelEx31.Location = New System.Drawing.Point(215, 91)
@@ -784,7 +784,7 @@ Partial Class NormalForm
         'LabelEx32
         '
         Me.LabelEx32.DataIdent = ""
-        Me.LabelEx32.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx32.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx32.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx32.ForeColor = System.Drawing.Color.White
         Me.LabelEx32.Location = New System.Drawing.Point(215, 53)
@@ -803,7 +803,7 @@ Partial Class NormalForm
         'LabelEx33
         '
         Me.LabelEx33.DataIdent = ""
-        Me.LabelEx33.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx33.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx33.ForeColor = System.Drawing.Color.White
         Me.LabelEx33.Location = New System.Drawing.Point(215, 15)
@@ -822,7 +822,7 @@ Partial Class NormalForm
         'LabelEx18
         '
         Me.LabelEx18.DataIdent = ""
-        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx18.ForeColor = System.Drawing.Color.White
         Me.LabelEx18.Location = New System.Drawing.Point(5, 433)
@@ -841,7 +841,7 @@ Partial Class NormalForm
         'LabelEx19
         '
         Me.LabelEx19.DataIdent = ""
-        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx19.ForeColor = System.Drawing.Color.White
         Me.LabelEx19.Location = New System.Drawing.Point(5, 395)
@@ -860,7 +860,7 @@ Partial Class NormalForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx20.ForeColor = System.Drawing.Color.White
         Me.LabelEx20.Location = New System.Drawing.Point(5, 357)
@@ -879,7 +879,7 @@ Partial Class NormalForm
         'LabelEx21
         '
         Me.LabelEx21.DataIdent = ""
-        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx21.ForeColor = System.Drawing.Color.White
         Me.LabelEx21.Location = New System.Drawing.Point(5, 319)
@@ -898,7 +898,7 @@ Partial Class NormalForm
         'LabelEx14
         '
         Me.LabelEx14.DataIdent = ""
-        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx14.ForeColor = System.Drawing.Color.White
         Me.LabelEx14.Location = New System.Drawing.Point(5, 281)
@@ -917,7 +917,7 @@ Partial Class NormalForm
         'LabelEx15
         '
         Me.LabelEx15.DataIdent = ""
-        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx15.ForeColor = System.Drawing.Color.White
         Me.LabelEx15.Location = New System.Drawing.Point(5, 243)
@@ -936,7 +936,7 @@ Partial Class NormalForm
         'LabelEx16
         '
         Me.LabelEx16.DataIdent = ""
-        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx16.ForeColor = System.Drawing.Color.White
         Me.LabelEx16.Location = New System.Drawing.Point(5, 205)
@@ -955,7 +955,7 @@ Partial Class NormalForm
         'LabelEx17
         '
         Me.LabelEx17.DataIdent = ""
-        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx17.ForeColor = System.Drawing.Color.White
         Me.LabelEx17.Location = New System.Drawing.Point(5, 167)
@@ -974,7 +974,7 @@ Partial Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx12.ForeColor = System.Drawing.Color.White
         Me.LabelEx12.Location = New System.Drawing.Point(5, 129)
@@ -993,7 +993,7 @@ Partial Class NormalForm
         'LabelEx13
         '
         Me.LabelEx13.DataIdent = ""
-        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx13.ForeColor = System.Drawing.Color.White
         Me.LabelEx13.Location = New System.Drawing.Point(5, 91)
@@ -1012,7 +1012,7 @@ Partial Class NormalForm
         'LabelEx11
         '
         Me.LabelEx11.DataIdent = ""
-        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx11.ForeColor = System.Drawing.Color.White
         Me.LabelEx11.Location = New System.Drawing.Point(5, 53)
@@ -1031,7 +1031,7 @@ Partial Class NormalForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.LabelEx10.ForeColor = System.Drawing.Color.White
         Me.LabelEx10.Location = New System.Drawing.Point(5, 15)
@@ -1089,7 +1089,7 @@ Partial Class NormalForm
         'lblStabValue2
         '
         Me.lblStabValue2.DataIdent = "searchSpeed"
-        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue2.Location = New System.Drawing.Point(70, 138)
         Me.lblStabValue2.Name = "lblStabValue2"
         Me.lblStabValue2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -1106,7 +1106,7 @@ Partial Class NormalForm
         'trkSeido2
         '
         Me.trkSeido2.DataIdent = "searchSpeed"
-        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido2.DecimalDigits = 0
         Me.trkSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido2.Interval = 100
@@ -1119,7 +1119,7 @@ Partial Class NormalForm
         Me.trkSeido2.PushMargin = 500
         Me.trkSeido2.RefreshWindow = Nothing
         Me.trkSeido2.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Right
+        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido2.SmallChange = 1
         Me.trkSeido2.StopChangeEvent = True
         Me.trkSeido2.TabIndex = 31
@@ -1136,7 +1136,7 @@ Partial Class NormalForm
         'lblHighSeido2
         '
         Me.lblHighSeido2.DataIdent = ""
-        Me.lblHighSeido2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblHighSeido2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido2.Location = New System.Drawing.Point(286, 140)
         Me.lblHighSeido2.Name = "lblHighSeido2"
@@ -1154,7 +1154,7 @@ Partial Class NormalForm
         'lblHighSpeed2
         '
         Me.lblHighSpeed2.DataIdent = ""
-        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed2.Location = New System.Drawing.Point(96, 139)
         Me.lblHighSpeed2.Name = "lblHighSpeed2"
@@ -1172,7 +1172,7 @@ Partial Class NormalForm
         'lblSeido2
         '
         Me.lblSeido2.DataIdent = ""
-        Me.lblSeido2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSeido2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido2.Location = New System.Drawing.Point(9, 140)
         Me.lblSeido2.Name = "lblSeido2"
@@ -1192,7 +1192,7 @@ Partial Class NormalForm
         Me.chkTurn2.Checked = True
         Me.chkTurn2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkTurn2.DataIdent = ""
-        Me.chkTurn2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.chkTurn2.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkTurn2.Enabled = False
         Me.chkTurn2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn2.Location = New System.Drawing.Point(22, 42)
@@ -1223,7 +1223,7 @@ Partial Class NormalForm
         'lblTurnRange2
         '
         Me.lblTurnRange2.DataIdent = ""
-        Me.lblTurnRange2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblTurnRange2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange2.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange2.Name = "lblTurnRange2"
@@ -1240,12 +1240,12 @@ Partial Class NormalForm
         '
         'limTurnRange2
         '
-        Me.limTurnRange2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limTurnRange2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange2.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange2.DataIdent = ""
         Me.limTurnRange2.DataIdentLow = ""
         Me.limTurnRange2.DataIdentUpp = ""
-        Me.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.None
         Me.limTurnRange2.DecimalDigits = 0
         Me.limTurnRange2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange2.Location = New System.Drawing.Point(109, 18)
@@ -1281,7 +1281,7 @@ Partial Class NormalForm
         'lblSearchMode2
         '
         Me.lblSearchMode2.DataIdent = ""
-        Me.lblSearchMode2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSearchMode2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchMode2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchMode2.Location = New System.Drawing.Point(3, 3)
         Me.lblSearchMode2.Name = "lblSearchMode2"
@@ -1301,7 +1301,7 @@ Partial Class NormalForm
         Me.rdoSou2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou2.Checked = True
         Me.rdoSou2.DataIdent = ""
-        Me.rdoSou2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.rdoSou2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoSou2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou2.Location = New System.Drawing.Point(123, 2)
         Me.rdoSou2.Name = "rdoSou2"
@@ -1319,7 +1319,7 @@ Partial Class NormalForm
         Me.rdoKei2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei2.Checked = True
         Me.rdoKei2.DataIdent = ""
-        Me.rdoKei2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.rdoKei2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoKei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei2.Location = New System.Drawing.Point(193, 2)
         Me.rdoKei2.Name = "rdoKei2"
@@ -1362,7 +1362,7 @@ Partial Class NormalForm
         'lblSeidoValue
         '
         Me.lblSeidoValue.DataIdent = "accuracy"
-        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSeidoValue.Location = New System.Drawing.Point(70, 179)
         Me.lblSeidoValue.Name = "lblSeidoValue"
         Me.lblSeidoValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -1379,7 +1379,7 @@ Partial Class NormalForm
         'lblStabValue
         '
         Me.lblStabValue.DataIdent = "stability"
-        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue.Location = New System.Drawing.Point(70, 138)
         Me.lblStabValue.Name = "lblStabValue"
         Me.lblStabValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -1396,7 +1396,7 @@ Partial Class NormalForm
         'trkStab
         '
         Me.trkStab.DataIdent = "accuracy"
-        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkStab.DecimalDigits = 0
         Me.trkStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkStab.Interval = 100
@@ -1409,7 +1409,7 @@ Partial Class NormalForm
         Me.trkStab.PushMargin = 500
         Me.trkStab.RefreshWindow = Nothing
         Me.trkStab.Size = New System.Drawing.Size(131, 45)
-        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Right
+        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkStab.SmallChange = 1
         Me.trkStab.StopChangeEvent = True
         Me.trkStab.TabIndex = 33
@@ -1425,7 +1425,7 @@ Partial Class NormalForm
         'trkSeido1
         '
         Me.trkSeido1.DataIdent = "stability"
-        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido1.DecimalDigits = 0
         Me.trkSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido1.Interval = 100
@@ -1438,7 +1438,7 @@ Partial Class NormalForm
         Me.trkSeido1.PushMargin = 500
         Me.trkSeido1.RefreshWindow = Nothing
         Me.trkSeido1.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Right
+        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido1.SmallChange = 1
         Me.trkSeido1.StopChangeEvent = True
         Me.trkSeido1.TabIndex = 10
@@ -1454,7 +1454,7 @@ Partial Class NormalForm
         'lblStab
         '
         Me.lblStab.DataIdent = ""
-        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab.Location = New System.Drawing.Point(286, 140)
         Me.lblStab.Name = "lblStab"
@@ -1472,7 +1472,7 @@ Partial Class NormalForm
         'lblHighSpeed1A
         '
         Me.lblHighSpeed1A.DataIdent = ""
-        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1A.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1A.Location = New System.Drawing.Point(96, 138)
         Me.lblHighSpeed1A.Name = "lblHighSpeed1A"
@@ -1490,7 +1490,7 @@ Partial Class NormalForm
         'lblHighSeido1
         '
         Me.lblHighSeido1.DataIdent = ""
-        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido1.Location = New System.Drawing.Point(286, 182)
         Me.lblHighSeido1.Name = "lblHighSeido1"
@@ -1508,7 +1508,7 @@ Partial Class NormalForm
         'lblHighSpeed1
         '
         Me.lblHighSpeed1.DataIdent = ""
-        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1.Location = New System.Drawing.Point(96, 181)
         Me.lblHighSpeed1.Name = "lblHighSpeed1"
@@ -1526,7 +1526,7 @@ Partial Class NormalForm
         'lblAntei1
         '
         Me.lblAntei1.DataIdent = ""
-        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei1.Location = New System.Drawing.Point(9, 140)
         Me.lblAntei1.Name = "lblAntei1"
@@ -1544,7 +1544,7 @@ Partial Class NormalForm
         'lblSeido1
         '
         Me.lblSeido1.DataIdent = ""
-        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido1.Location = New System.Drawing.Point(9, 182)
         Me.lblSeido1.Name = "lblSeido1"
@@ -1562,7 +1562,7 @@ Partial Class NormalForm
         'chkTurn1
         '
         Me.chkTurn1.DataIdent = "rotation"
-        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTurn1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn1.Location = New System.Drawing.Point(22, 42)
         Me.chkTurn1.Name = "chkTurn1"
@@ -1595,7 +1595,7 @@ Partial Class NormalForm
         'lblChopAngle
         '
         Me.lblChopAngle.DataIdent = ""
-        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblChopAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblChopAngle.Location = New System.Drawing.Point(12, 45)
         Me.lblChopAngle.Name = "lblChopAngle"
@@ -1612,9 +1612,9 @@ Partial Class NormalForm
         '
         'valRotdeg
         '
-        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRotdeg.DataIdent = "angleSkip"
-        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRotdeg.DecimalDigits = 0
         Me.valRotdeg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRotdeg.Interval = 100
@@ -1637,7 +1637,7 @@ Partial Class NormalForm
         'lblTurnRange1
         '
         Me.lblTurnRange1.DataIdent = ""
-        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange1.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange1.Name = "lblTurnRange1"
@@ -1654,12 +1654,12 @@ Partial Class NormalForm
         '
         'limTurnRange1
         '
-        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange1.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange1.DataIdent = ""
         Me.limTurnRange1.DataIdentLow = "startAngle"
         Me.limTurnRange1.DataIdentUpp = "endAngle"
-        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange1.DecimalDigits = 0
         Me.limTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange1.Location = New System.Drawing.Point(109, 18)
@@ -1679,7 +1679,7 @@ Partial Class NormalForm
         'chkSerch1
         '
         Me.chkSerch1.DataIdent = "smartMode"
-        Me.chkSerch1.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.chkSerch1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch1.Location = New System.Drawing.Point(161, 66)
         Me.chkSerch1.Name = "chkSerch1"
@@ -1711,7 +1711,7 @@ Partial Class NormalForm
         'lblSearchMode1
         '
         Me.lblSearchMode1.DataIdent = ""
-        Me.lblSearchMode1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSearchMode1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchMode1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchMode1.Location = New System.Drawing.Point(3, 3)
         Me.lblSearchMode1.Name = "lblSearchMode1"
@@ -1731,7 +1731,7 @@ Partial Class NormalForm
         Me.rdoSou1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou1.Checked = True
         Me.rdoSou1.DataIdent = "searchMode"
-        Me.rdoSou1.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.rdoSou1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou1.Location = New System.Drawing.Point(123, 2)
         Me.rdoSou1.Name = "rdoSou1"
@@ -1749,7 +1749,7 @@ Partial Class NormalForm
         Me.rdoKei1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei1.Checked = True
         Me.rdoKei1.DataIdent = "searchMode"
-        Me.rdoKei1.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.rdoKei1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoKei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei1.Location = New System.Drawing.Point(193, 2)
         Me.rdoKei1.Name = "rdoKei1"
@@ -1766,7 +1766,7 @@ Partial Class NormalForm
         'lblMessage2
         '
         Me.lblMessage2.DataIdent = ""
-        Me.lblMessage2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMessage2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage2.Location = New System.Drawing.Point(16, 638)
         Me.lblMessage2.Name = "lblMessage2"
@@ -1784,7 +1784,7 @@ Partial Class NormalForm
         'lblMessage
         '
         Me.lblMessage.DataIdent = ""
-        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage.Location = New System.Drawing.Point(16, 624)
         Me.lblMessage.Name = "lblMessage"
@@ -1885,9 +1885,9 @@ Partial Class NormalForm
         'btnDelete
         '
         Me.btnDelete.BorderColor = System.Drawing.Color.Empty
-        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDelete.DataIdent = ""
-        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDelete.DropDownMenu = Nothing
         Me.btnDelete.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDelete.Icon = Nothing
@@ -1921,9 +1921,9 @@ Partial Class NormalForm
         'btnEdit
         '
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = Nothing
@@ -1946,9 +1946,9 @@ Partial Class NormalForm
         'btnEntry
         '
         Me.btnEntry.BorderColor = System.Drawing.Color.Empty
-        Me.btnEntry.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnEntry.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEntry.DataIdent = ""
-        Me.btnEntry.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnEntry.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEntry.DropDownMenu = Nothing
         Me.btnEntry.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEntry.Icon = Nothing
@@ -1971,7 +1971,7 @@ Partial Class NormalForm
         'lblNo
         '
         Me.lblNo.DataIdent = ""
-        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNo.Location = New System.Drawing.Point(155, 27)
         Me.lblNo.Name = "lblNo"
@@ -1990,7 +1990,7 @@ Partial Class NormalForm
         'lblRegInfo
         '
         Me.lblRegInfo.DataIdent = ""
-        Me.lblRegInfo.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblRegInfo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRegInfo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRegInfo.Location = New System.Drawing.Point(21, 27)
         Me.lblRegInfo.Name = "lblRegInfo"
@@ -2027,7 +2027,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1
@@ -2084,7 +2084,7 @@ Partial Class NormalForm
         'lblCandidateLv
         '
         Me.lblCandidateLv.DataIdent = ""
-        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCandidateLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCandidateLv.Location = New System.Drawing.Point(9, 55)
         Me.lblCandidateLv.Name = "lblCandidateLv"
@@ -2101,9 +2101,9 @@ Partial Class NormalForm
         '
         'valCandidateLv
         '
-        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valCandidateLv.DataIdent = "candidateLevel"
-        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valCandidateLv.DecimalDigits = 0
         Me.valCandidateLv.Interval = 100
         Me.valCandidateLv.Location = New System.Drawing.Point(188, 50)
@@ -2125,7 +2125,7 @@ Partial Class NormalForm
         'chkSubPix
         '
         Me.chkSubPix.DataIdent = "subPixel"
-        Me.chkSubPix.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.chkSubPix.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPix.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPix.Location = New System.Drawing.Point(9, 27)
         Me.chkSubPix.Name = "chkSubPix"
@@ -2141,9 +2141,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -2166,7 +2166,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 373)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -2208,12 +2208,12 @@ Partial Class NormalForm
         '
         'limCorr
         '
-        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limCorr.BackColor = System.Drawing.SystemColors.Window
         Me.limCorr.DataIdent = ""
         Me.limCorr.DataIdentLow = "lowerCorrelation"
         Me.limCorr.DataIdentUpp = "upperCorrelation"
-        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limCorr.DecimalDigits = 0
         Me.limCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limCorr.Location = New System.Drawing.Point(56, 199)
@@ -2233,7 +2233,7 @@ Partial Class NormalForm
         'lblSoukanTitle
         '
         Me.lblSoukanTitle.DataIdent = ""
-        Me.lblSoukanTitle.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSoukanTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSoukanTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSoukanTitle.Location = New System.Drawing.Point(9, 176)
         Me.lblSoukanTitle.Name = "lblSoukanTitle"
@@ -2251,7 +2251,7 @@ Partial Class NormalForm
         'lblMeasCorr
         '
         Me.lblMeasCorr.DataIdent = "correlation"
-        Me.lblMeasCorr.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMeasCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasCorr.Location = New System.Drawing.Point(131, 177)
         Me.lblMeasCorr.Name = "lblMeasCorr"
@@ -2269,7 +2269,7 @@ Partial Class NormalForm
         'lblMeasAngle
         '
         Me.lblMeasAngle.DataIdent = "angle"
-        Me.lblMeasAngle.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMeasAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAngle.Location = New System.Drawing.Point(131, 124)
         Me.lblMeasAngle.Name = "lblMeasAngle"
@@ -2287,7 +2287,7 @@ Partial Class NormalForm
         'lblMeasY
         '
         Me.lblMeasY.DataIdent = "y"
-        Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasY.Location = New System.Drawing.Point(131, 75)
         Me.lblMeasY.Name = "lblMeasY"
@@ -2305,7 +2305,7 @@ Partial Class NormalForm
         'lblMeasX
         '
         Me.lblMeasX.DataIdent = "x"
-        Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasX.Location = New System.Drawing.Point(131, 26)
         Me.lblMeasX.Name = "lblMeasX"
@@ -2322,12 +2322,12 @@ Partial Class NormalForm
         '
         'limSerchAngle
         '
-        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchAngle.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchAngle.DataIdent = ""
         Me.limSerchAngle.DataIdentLow = "lowerAngle"
         Me.limSerchAngle.DataIdentUpp = "upperAngle"
-        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchAngle.DecimalDigits = 0
         Me.limSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchAngle.Location = New System.Drawing.Point(56, 146)
@@ -2346,12 +2346,12 @@ Partial Class NormalForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchY.Location = New System.Drawing.Point(56, 97)
@@ -2371,12 +2371,12 @@ Partial Class NormalForm
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(56, 46)
@@ -2397,7 +2397,7 @@ Partial Class NormalForm
         'lblSerchAngle
         '
         Me.lblSerchAngle.DataIdent = ""
-        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchAngle.Location = New System.Drawing.Point(9, 123)
         Me.lblSerchAngle.Name = "lblSerchAngle"
@@ -2415,7 +2415,7 @@ Partial Class NormalForm
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(9, 75)
         Me.lblSerchY.Name = "lblSerchY"
@@ -2433,7 +2433,7 @@ Partial Class NormalForm
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(9, 26)
         Me.lblSerchX.Name = "lblSerchX"
@@ -2477,7 +2477,7 @@ Partial Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(198, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -2496,7 +2496,7 @@ Partial Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -2518,7 +2518,7 @@ Partial Class NormalForm
         Me.coorsetPoint.DataIdent = ""
         Me.coorsetPoint.DataIdentCalibrationMode = "calibration"
         Me.coorsetPoint.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetPoint.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.coorsetPoint.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetPoint.Location = New System.Drawing.Point(13, 15)
         Me.coorsetPoint.Name = "coorsetPoint"
@@ -2535,9 +2535,9 @@ Partial Class NormalForm
         'btnPage1_2
         '
         Me.btnPage1_2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPage1_2.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnPage1_2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPage1_2.DataIdent = ""
-        Me.btnPage1_2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnPage1_2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage1_2.DropDownMenu = Nothing
         Me.btnPage1_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage1_2.Icon = Nothing
@@ -2559,7 +2559,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(23, 52)
         Me.LabelEx5.Name = "LabelEx5"
@@ -2576,7 +2576,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(23, 106)
         Me.LabelEx6.Name = "LabelEx6"
@@ -2593,7 +2593,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(79, 52)
         Me.LabelEx7.Name = "LabelEx7"
@@ -2610,7 +2610,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(23, 82)
         Me.LabelEx8.Name = "LabelEx8"
@@ -2627,9 +2627,9 @@ Partial Class NormalForm
         'btnPage1
         '
         Me.btnPage1.BorderColor = System.Drawing.Color.Empty
-        Me.btnPage1.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnPage1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPage1.DataIdent = ""
-        Me.btnPage1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnPage1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage1.DropDownMenu = Nothing
         Me.btnPage1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage1.Icon = Nothing
@@ -2651,7 +2651,7 @@ Partial Class NormalForm
         'lblSerchSpeed
         '
         Me.lblSerchSpeed.DataIdent = ""
-        Me.lblSerchSpeed.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.lblSerchSpeed.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchSpeed.Location = New System.Drawing.Point(23, 54)
         Me.lblSerchSpeed.Name = "lblSerchSpeed"
@@ -2668,7 +2668,7 @@ Partial Class NormalForm
         'trbarSerchSpeed
         '
         Me.trbarSerchSpeed.DataIdent = "searchSpeed"
-        Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trbarSerchSpeed.DecimalDigits = 0
         Me.trbarSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trbarSerchSpeed.Interval = 100
@@ -2681,7 +2681,7 @@ Partial Class NormalForm
         Me.trbarSerchSpeed.PushMargin = 500
         Me.trbarSerchSpeed.RefreshWindow = Nothing
         Me.trbarSerchSpeed.Size = New System.Drawing.Size(252, 45)
-        Me.trbarSerchSpeed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.trbarSerchSpeed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.trbarSerchSpeed.SmallChange = 1
         Me.trbarSerchSpeed.StopChangeEvent = True
         Me.trbarSerchSpeed.TabIndex = 19
@@ -2697,9 +2697,9 @@ Partial Class NormalForm
         'btnPage2
         '
         Me.btnPage2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPage2.ButtonStyle = FZ_CustomControl.ButtonStyle.CustomImage
+        Me.btnPage2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPage2.DataIdent = ""
-        Me.btnPage2.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.btnPage2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage2.DropDownMenu = Nothing
         Me.btnPage2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage2.Icon = Nothing
@@ -2721,7 +2721,7 @@ Partial Class NormalForm
         'chkSerch
         '
         Me.chkSerch.DataIdent = "robustMode"
-        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch.Location = New System.Drawing.Point(9, 102)
         Me.chkSerch.Name = "chkSerch"
@@ -2753,7 +2753,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx1.Name = "LabelEx1"
@@ -2772,7 +2772,7 @@ Partial Class NormalForm
         Me.rdoSou.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou.Checked = True
         Me.rdoSou.DataIdent = "searchMode"
-        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou.Location = New System.Drawing.Point(123, 5)
         Me.rdoSou.Name = "rdoSou"
@@ -2790,7 +2790,7 @@ Partial Class NormalForm
         Me.rdoKei.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei.Checked = True
         Me.rdoKei.DataIdent = "searchMode"
-        Me.rdoKei.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.rdoKei.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoKei.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei.Location = New System.Drawing.Point(212, 5)
         Me.rdoKei.Name = "rdoKei"
@@ -2807,7 +2807,7 @@ Partial Class NormalForm
         'chkSubPic
         '
         Me.chkSubPic.DataIdent = "subPixel"
-        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPic.Location = New System.Drawing.Point(193, 102)
         Me.chkSubPic.Name = "chkSubPic"
@@ -2822,12 +2822,12 @@ Partial Class NormalForm
         '
         'limTurnRange
         '
-        Me.limTurnRange.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Left
+        Me.limTurnRange.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange.DataIdent = ""
         Me.limTurnRange.DataIdentLow = "startAngle"
         Me.limTurnRange.DataIdentUpp = "endAngle"
-        Me.limTurnRange.DataType = FZ_CustomControl.DATATYPE.WORD
+        Me.limTurnRange.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange.DecimalDigits = 0
         Me.limTurnRange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange.Location = New System.Drawing.Point(146, 73)
@@ -2860,7 +2860,7 @@ Partial Class NormalForm
         'sldValue
         '
         Me.sldValue.DataIdent = ""
-        Me.sldValue.DataType = FZ_CustomControl.DATATYPE.BIT
+        Me.sldValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.sldValue.DecimalDigits = 0
         Me.sldValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldValue.Interval = 100
@@ -2873,7 +2873,7 @@ Partial Class NormalForm
         Me.sldValue.PushMargin = 500
         Me.sldValue.RefreshWindow = Nothing
         Me.sldValue.Size = New System.Drawing.Size(302, 70)
-        Me.sldValue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Right
+        Me.sldValue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldValue.SmallChange = 1
         Me.sldValue.StopChangeEvent = True
         Me.sldValue.TabIndex = 0

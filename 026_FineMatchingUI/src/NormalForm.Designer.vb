@@ -132,7 +132,7 @@ Partial Class NormalForm
         Me.figsetModel.CircleMode = 0
         Me.figsetModel.DataIdent = ""
         Me.figsetModel.DataIdentNum_Figure = 0
-        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetModel.DeleteDisable = False
         Me.figsetModel.FigureKind = 0
         Me.figsetModel.FigureMax = 1
@@ -196,7 +196,7 @@ Partial Class NormalForm
         'chkAriaKensa
         '
         Me.chkAriaKensa.DataIdent = "boundaryInspection"
-        Me.chkAriaKensa.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.chkAriaKensa.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkAriaKensa.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAriaKensa.Location = New System.Drawing.Point(9, 26)
         Me.chkAriaKensa.Name = "chkAriaKensa"
@@ -212,7 +212,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 66)
         Me.LabelEx2.Name = "LabelEx2"
@@ -228,9 +228,9 @@ Partial Class NormalForm
         '
         'valLevel
         '
-        Me.valLevel.AdjustMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.valLevel.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valLevel.DataIdent = "boundaryLevel"
-        Me.valLevel.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.valLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valLevel.DecimalDigits = 0
         Me.valLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valLevel.Interval = 100
@@ -252,9 +252,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.OFFIMAGE
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -277,9 +277,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.OFFIMAGE
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -302,9 +302,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.OFFIMAGE
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -328,7 +328,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -368,7 +368,7 @@ Partial Class NormalForm
         'chkperturbation
         '
         Me.chkperturbation.DataIdent = "perturbation"
-        Me.chkperturbation.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.chkperturbation.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkperturbation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkperturbation.Location = New System.Drawing.Point(9, 60)
         Me.chkperturbation.Name = "chkperturbation"
@@ -384,7 +384,7 @@ Partial Class NormalForm
         'chkSeikika
         '
         Me.chkSeikika.DataIdent = "normalization"
-        Me.chkSeikika.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.chkSeikika.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSeikika.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSeikika.Location = New System.Drawing.Point(9, 26)
         Me.chkSeikika.Name = "chkSeikika"
@@ -414,7 +414,7 @@ Partial Class NormalForm
         'sldDiff
         '
         Me.sldDiff.DataIdent = "difference"
-        Me.sldDiff.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.sldDiff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldDiff.DecimalDigits = 0
         Me.sldDiff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldDiff.Interval = 10
@@ -427,7 +427,7 @@ Partial Class NormalForm
         Me.sldDiff.PushMargin = 500
         Me.sldDiff.RefreshWindow = Nothing
         Me.sldDiff.Size = New System.Drawing.Size(301, 67)
-        Me.sldDiff.SliderStyle = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.sldDiff.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldDiff.SmallChange = CType(1, Long)
         Me.sldDiff.StopChangeEvent = True
         Me.sldDiff.TabIndex = 0
@@ -454,9 +454,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.OFFIMAGE
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -479,7 +479,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 363)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -520,12 +520,12 @@ Partial Class NormalForm
         '
         'limKPosY
         '
-        Me.limKPosY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.limKPosY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limKPosY.BackColor = System.Drawing.SystemColors.Window
         Me.limKPosY.DataIdent = ""
         Me.limKPosY.DataIdentLow = "lowerDefectY"
         Me.limKPosY.DataIdentUpp = "upperDefectY"
-        Me.limKPosY.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.limKPosY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limKPosY.DecimalDigits = 4
         Me.limKPosY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limKPosY.Location = New System.Drawing.Point(58, 209)
@@ -546,7 +546,7 @@ Partial Class NormalForm
         'lblKPosY
         '
         Me.lblKPosY.DataIdent = "defectY"
-        Me.lblKPosY.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblKPosY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblKPosY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblKPosY.Location = New System.Drawing.Point(116, 187)
         Me.lblKPosY.Name = "lblKPosY"
@@ -563,7 +563,7 @@ Partial Class NormalForm
         'lblKPosYTitle
         '
         Me.lblKPosYTitle.DataIdent = ""
-        Me.lblKPosYTitle.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblKPosYTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblKPosYTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblKPosYTitle.Location = New System.Drawing.Point(9, 187)
         Me.lblKPosYTitle.Name = "lblKPosYTitle"
@@ -579,12 +579,12 @@ Partial Class NormalForm
         '
         'limKPosX
         '
-        Me.limKPosX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.limKPosX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limKPosX.BackColor = System.Drawing.SystemColors.Window
         Me.limKPosX.DataIdent = ""
         Me.limKPosX.DataIdentLow = "lowerDefectX"
         Me.limKPosX.DataIdentUpp = "upperDefectX"
-        Me.limKPosX.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.limKPosX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limKPosX.DecimalDigits = 4
         Me.limKPosX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limKPosX.Location = New System.Drawing.Point(58, 157)
@@ -605,7 +605,7 @@ Partial Class NormalForm
         'lblKPosX
         '
         Me.lblKPosX.DataIdent = "defectX"
-        Me.lblKPosX.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblKPosX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblKPosX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblKPosX.Location = New System.Drawing.Point(116, 135)
         Me.lblKPosX.Name = "lblKPosX"
@@ -622,7 +622,7 @@ Partial Class NormalForm
         'lblKPosXTitle
         '
         Me.lblKPosXTitle.DataIdent = ""
-        Me.lblKPosXTitle.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblKPosXTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblKPosXTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblKPosXTitle.Location = New System.Drawing.Point(9, 135)
         Me.lblKPosXTitle.Name = "lblKPosXTitle"
@@ -638,12 +638,12 @@ Partial Class NormalForm
         '
         'limMenseki
         '
-        Me.limMenseki.ArrayMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.limMenseki.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limMenseki.BackColor = System.Drawing.SystemColors.Window
         Me.limMenseki.DataIdent = ""
         Me.limMenseki.DataIdentLow = "lowerArea"
         Me.limMenseki.DataIdentUpp = "upperArea"
-        Me.limMenseki.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.limMenseki.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limMenseki.DecimalDigits = 4
         Me.limMenseki.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limMenseki.Location = New System.Drawing.Point(58, 103)
@@ -664,7 +664,7 @@ Partial Class NormalForm
         'lblMenseki
         '
         Me.lblMenseki.DataIdent = "areaValue"
-        Me.lblMenseki.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblMenseki.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMenseki.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMenseki.Location = New System.Drawing.Point(116, 79)
         Me.lblMenseki.Name = "lblMenseki"
@@ -681,7 +681,7 @@ Partial Class NormalForm
         'lblMensekiTitle
         '
         Me.lblMensekiTitle.DataIdent = ""
-        Me.lblMensekiTitle.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblMensekiTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMensekiTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMensekiTitle.Location = New System.Drawing.Point(9, 79)
         Me.lblMensekiTitle.Name = "lblMensekiTitle"
@@ -697,12 +697,12 @@ Partial Class NormalForm
         '
         'limCount
         '
-        Me.limCount.ArrayMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.limCount.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limCount.BackColor = System.Drawing.SystemColors.Window
         Me.limCount.DataIdent = ""
         Me.limCount.DataIdentLow = "lowerQuantity"
         Me.limCount.DataIdentUpp = "upperQuantity"
-        Me.limCount.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.limCount.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limCount.DecimalDigits = 0
         Me.limCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limCount.Location = New System.Drawing.Point(58, 48)
@@ -722,7 +722,7 @@ Partial Class NormalForm
         'lblCount
         '
         Me.lblCount.DataIdent = "numOfLabels"
-        Me.lblCount.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.lblCount.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCount.Location = New System.Drawing.Point(116, 26)
         Me.lblCount.Name = "lblCount"
@@ -739,7 +739,7 @@ Partial Class NormalForm
         'lblCountTitle
         '
         Me.lblCountTitle.DataIdent = ""
-        Me.lblCountTitle.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblCountTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCountTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCountTitle.Location = New System.Drawing.Point(9, 26)
         Me.lblCountTitle.Name = "lblCountTitle"
@@ -776,9 +776,9 @@ Partial Class NormalForm
         '
         'numLabelNo
         '
-        Me.numLabelNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.numLabelNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.numLabelNo.DataIdent = "labelNo"
-        Me.numLabelNo.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.numLabelNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numLabelNo.DecimalDigits = 0
         Me.numLabelNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numLabelNo.Interval = 100
@@ -816,7 +816,7 @@ Partial Class NormalForm
         '
         Me.rdoLaleling.Checked = True
         Me.rdoLaleling.DataIdent = "inspection"
-        Me.rdoLaleling.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.rdoLaleling.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoLaleling.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoLaleling.Location = New System.Drawing.Point(108, 3)
         Me.rdoLaleling.Name = "rdoLaleling"
@@ -834,7 +834,7 @@ Partial Class NormalForm
         '
         Me.rdoMenseki.Checked = True
         Me.rdoMenseki.DataIdent = "inspection"
-        Me.rdoMenseki.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.rdoMenseki.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMenseki.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMenseki.Location = New System.Drawing.Point(3, 3)
         Me.rdoMenseki.Name = "rdoMenseki"
@@ -851,7 +851,7 @@ Partial Class NormalForm
         'cmbSort
         '
         Me.cmbSort.DataIdent = "sortCondition"
-        Me.cmbSort.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.cmbSort.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSort.Location = New System.Drawing.Point(202, 91)
         Me.cmbSort.Name = "cmbSort"
@@ -863,7 +863,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 119)
         Me.LabelEx1.Name = "LabelEx1"
@@ -879,12 +879,12 @@ Partial Class NormalForm
         '
         'limLabelMenseki
         '
-        Me.limLabelMenseki.ArrayMode = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.limLabelMenseki.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limLabelMenseki.BackColor = System.Drawing.SystemColors.Window
         Me.limLabelMenseki.DataIdent = ""
         Me.limLabelMenseki.DataIdentLow = "lowerLabelArea"
         Me.limLabelMenseki.DataIdentUpp = "upperLabelArea"
-        Me.limLabelMenseki.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.limLabelMenseki.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limLabelMenseki.DecimalDigits = 0
         Me.limLabelMenseki.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limLabelMenseki.Location = New System.Drawing.Point(58, 141)
@@ -904,7 +904,7 @@ Partial Class NormalForm
         'lblSortCondition
         '
         Me.lblSortCondition.DataIdent = ""
-        Me.lblSortCondition.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblSortCondition.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSortCondition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSortCondition.Location = New System.Drawing.Point(9, 92)
         Me.lblSortCondition.Name = "lblSortCondition"
@@ -921,7 +921,7 @@ Partial Class NormalForm
         'lblNo
         '
         Me.lblNo.DataIdent = ""
-        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNo.Location = New System.Drawing.Point(9, 57)
         Me.lblNo.Name = "lblNo"
@@ -938,7 +938,7 @@ Partial Class NormalForm
         'lblKensa
         '
         Me.lblKensa.DataIdent = ""
-        Me.lblKensa.DataType = FZ_CustomControl.DATATYPE.IS_DOUBLE
+        Me.lblKensa.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblKensa.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblKensa.Location = New System.Drawing.Point(9, 26)
         Me.lblKensa.Name = "lblKensa"
@@ -969,7 +969,7 @@ Partial Class NormalForm
         Me.coorsetParam.DataIdent = ""
         Me.coorsetParam.DataIdentCalibrationMode = "calibration"
         Me.coorsetParam.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetParam.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.coorsetParam.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetParam.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetParam.Location = New System.Drawing.Point(13, 15)
         Me.coorsetParam.Name = "coorsetParam"
@@ -1002,7 +1002,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -1020,7 +1020,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.IS_LONG
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"

@@ -202,7 +202,7 @@ Partial Class NormalForm
         'rdoDistance
         '
         Me.rdoDistance.DataIdent = "functionType"
-        Me.rdoDistance.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoDistance.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDistance.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDistance.Location = New System.Drawing.Point(8, 75)
         Me.rdoDistance.Name = "rdoDistance"
@@ -242,7 +242,7 @@ Partial Class NormalForm
         'rdoCrossAngle
         '
         Me.rdoCrossAngle.DataIdent = "functionType"
-        Me.rdoCrossAngle.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoCrossAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCrossAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCrossAngle.Location = New System.Drawing.Point(8, 51)
         Me.rdoCrossAngle.Name = "rdoCrossAngle"
@@ -258,7 +258,7 @@ Partial Class NormalForm
         'rdoLine
         '
         Me.rdoLine.DataIdent = "functionType"
-        Me.rdoLine.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoLine.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoLine.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoLine.Location = New System.Drawing.Point(8, 27)
         Me.rdoLine.Name = "rdoLine"
@@ -274,9 +274,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.TOGGLE
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -299,9 +299,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.TOGGLE
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -324,9 +324,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.TOGGLE
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -350,7 +350,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -447,7 +447,7 @@ Partial Class NormalForm
         'rdoUnit
         '
         Me.rdoUnit.DataIdent = "method0"
-        Me.rdoUnit.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoUnit.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUnit.Location = New System.Drawing.Point(1, 4)
         Me.rdoUnit.Name = "rdoUnit"
@@ -463,7 +463,7 @@ Partial Class NormalForm
         'rdoCalc
         '
         Me.rdoCalc.DataIdent = "method0"
-        Me.rdoCalc.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoCalc.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCalc.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCalc.Location = New System.Drawing.Point(110, 4)
         Me.rdoCalc.Name = "rdoCalc"
@@ -494,7 +494,7 @@ Partial Class NormalForm
         'rdoDoNot
         '
         Me.rdoDoNot.DataIdent = "noiseCancel0"
-        Me.rdoDoNot.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoDoNot.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDoNot.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDoNot.Location = New System.Drawing.Point(1, 4)
         Me.rdoDoNot.Name = "rdoDoNot"
@@ -510,7 +510,7 @@ Partial Class NormalForm
         'rdoDo
         '
         Me.rdoDo.DataIdent = "noiseCancel0"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(110, 4)
         Me.rdoDo.Name = "rdoDo"
@@ -526,7 +526,7 @@ Partial Class NormalForm
         'lblMethod
         '
         Me.lblMethod.DataIdent = ""
-        Me.lblMethod.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblMethod.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMethod.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMethod.Location = New System.Drawing.Point(13, 55)
         Me.lblMethod.Name = "lblMethod"
@@ -543,9 +543,9 @@ Partial Class NormalForm
         '
         'valPoints
         '
-        Me.valPoints.AdjustMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.valPoints.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valPoints.DataIdent = "pointNum0"
-        Me.valPoints.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.valPoints.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valPoints.DecimalDigits = 0
         Me.valPoints.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valPoints.Interval = 100
@@ -568,7 +568,7 @@ Partial Class NormalForm
         'lblPoints
         '
         Me.lblPoints.DataIdent = ""
-        Me.lblPoints.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblPoints.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPoints.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPoints.Location = New System.Drawing.Point(13, 84)
         Me.lblPoints.Name = "lblPoints"
@@ -587,7 +587,7 @@ Partial Class NormalForm
         '
         Me.calY7.CalculateStr = ""
         Me.calY7.DataIdent = "setupData15"
-        Me.calY7.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY7.Location = New System.Drawing.Point(87, 595)
         Me.calY7.MaxLength = 256
@@ -604,7 +604,7 @@ Partial Class NormalForm
         '
         Me.calX7.CalculateStr = ""
         Me.calX7.DataIdent = "setupData14"
-        Me.calX7.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX7.Location = New System.Drawing.Point(87, 569)
         Me.calX7.MaxLength = 256
@@ -621,7 +621,7 @@ Partial Class NormalForm
         '
         Me.calY6.CalculateStr = ""
         Me.calY6.DataIdent = "setupData13"
-        Me.calY6.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY6.Location = New System.Drawing.Point(87, 532)
         Me.calY6.MaxLength = 256
@@ -638,7 +638,7 @@ Partial Class NormalForm
         '
         Me.calX6.CalculateStr = ""
         Me.calX6.DataIdent = "setupData12"
-        Me.calX6.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX6.Location = New System.Drawing.Point(87, 506)
         Me.calX6.MaxLength = 256
@@ -655,7 +655,7 @@ Partial Class NormalForm
         '
         Me.calY5.CalculateStr = ""
         Me.calY5.DataIdent = "setupData11"
-        Me.calY5.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY5.Location = New System.Drawing.Point(87, 469)
         Me.calY5.MaxLength = 256
@@ -672,7 +672,7 @@ Partial Class NormalForm
         '
         Me.calX5.CalculateStr = ""
         Me.calX5.DataIdent = "setupData10"
-        Me.calX5.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX5.Location = New System.Drawing.Point(87, 443)
         Me.calX5.MaxLength = 256
@@ -689,7 +689,7 @@ Partial Class NormalForm
         '
         Me.calY4.CalculateStr = ""
         Me.calY4.DataIdent = "setupData9"
-        Me.calY4.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY4.Location = New System.Drawing.Point(87, 406)
         Me.calY4.MaxLength = 256
@@ -706,7 +706,7 @@ Partial Class NormalForm
         '
         Me.calX4.CalculateStr = ""
         Me.calX4.DataIdent = "setupData8"
-        Me.calX4.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX4.Location = New System.Drawing.Point(87, 380)
         Me.calX4.MaxLength = 256
@@ -723,7 +723,7 @@ Partial Class NormalForm
         '
         Me.calY3.CalculateStr = ""
         Me.calY3.DataIdent = "setupData7"
-        Me.calY3.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY3.Location = New System.Drawing.Point(87, 343)
         Me.calY3.MaxLength = 256
@@ -740,7 +740,7 @@ Partial Class NormalForm
         '
         Me.calX3.CalculateStr = ""
         Me.calX3.DataIdent = "setupData6"
-        Me.calX3.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX3.Location = New System.Drawing.Point(87, 317)
         Me.calX3.MaxLength = 256
@@ -757,7 +757,7 @@ Partial Class NormalForm
         '
         Me.calY2.CalculateStr = ""
         Me.calY2.DataIdent = "setupData5"
-        Me.calY2.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY2.Location = New System.Drawing.Point(87, 280)
         Me.calY2.MaxLength = 256
@@ -774,7 +774,7 @@ Partial Class NormalForm
         '
         Me.calX2.CalculateStr = ""
         Me.calX2.DataIdent = "setupData4"
-        Me.calX2.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX2.Location = New System.Drawing.Point(87, 254)
         Me.calX2.MaxLength = 256
@@ -791,7 +791,7 @@ Partial Class NormalForm
         '
         Me.calY1.CalculateStr = ""
         Me.calY1.DataIdent = "setupData3"
-        Me.calY1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY1.Location = New System.Drawing.Point(87, 217)
         Me.calY1.MaxLength = 256
@@ -808,7 +808,7 @@ Partial Class NormalForm
         '
         Me.calX1.CalculateStr = ""
         Me.calX1.DataIdent = "setupData2"
-        Me.calX1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX1.Location = New System.Drawing.Point(87, 191)
         Me.calX1.MaxLength = 256
@@ -825,7 +825,7 @@ Partial Class NormalForm
         '
         Me.calY0.CalculateStr = ""
         Me.calY0.DataIdent = "setupData1"
-        Me.calY0.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY0.Location = New System.Drawing.Point(87, 154)
         Me.calY0.MaxLength = 256
@@ -842,7 +842,7 @@ Partial Class NormalForm
         '
         Me.calX0.CalculateStr = ""
         Me.calX0.DataIdent = "setupData0"
-        Me.calX0.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX0.Location = New System.Drawing.Point(87, 128)
         Me.calX0.MaxLength = 256
@@ -858,7 +858,7 @@ Partial Class NormalForm
         'lblY7
         '
         Me.lblY7.DataIdent = ""
-        Me.lblY7.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY7.Location = New System.Drawing.Point(24, 595)
         Me.lblY7.Name = "lblY7"
@@ -876,7 +876,7 @@ Partial Class NormalForm
         'lblX7
         '
         Me.lblX7.DataIdent = ""
-        Me.lblX7.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX7.Location = New System.Drawing.Point(24, 574)
         Me.lblX7.Name = "lblX7"
@@ -894,7 +894,7 @@ Partial Class NormalForm
         'lblP7
         '
         Me.lblP7.DataIdent = ""
-        Me.lblP7.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP7.Location = New System.Drawing.Point(13, 553)
         Me.lblP7.Name = "lblP7"
@@ -912,7 +912,7 @@ Partial Class NormalForm
         'lblY6
         '
         Me.lblY6.DataIdent = ""
-        Me.lblY6.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY6.Location = New System.Drawing.Point(24, 532)
         Me.lblY6.Name = "lblY6"
@@ -930,7 +930,7 @@ Partial Class NormalForm
         'lblX6
         '
         Me.lblX6.DataIdent = ""
-        Me.lblX6.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX6.Location = New System.Drawing.Point(24, 511)
         Me.lblX6.Name = "lblX6"
@@ -948,7 +948,7 @@ Partial Class NormalForm
         'lblP6
         '
         Me.lblP6.DataIdent = ""
-        Me.lblP6.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP6.Location = New System.Drawing.Point(13, 490)
         Me.lblP6.Name = "lblP6"
@@ -966,7 +966,7 @@ Partial Class NormalForm
         'lblY5
         '
         Me.lblY5.DataIdent = ""
-        Me.lblY5.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY5.Location = New System.Drawing.Point(24, 469)
         Me.lblY5.Name = "lblY5"
@@ -984,7 +984,7 @@ Partial Class NormalForm
         'lblX5
         '
         Me.lblX5.DataIdent = ""
-        Me.lblX5.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX5.Location = New System.Drawing.Point(24, 448)
         Me.lblX5.Name = "lblX5"
@@ -1002,7 +1002,7 @@ Partial Class NormalForm
         'lblP5
         '
         Me.lblP5.DataIdent = ""
-        Me.lblP5.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP5.Location = New System.Drawing.Point(13, 427)
         Me.lblP5.Name = "lblP5"
@@ -1020,7 +1020,7 @@ Partial Class NormalForm
         'lblY4
         '
         Me.lblY4.DataIdent = ""
-        Me.lblY4.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY4.Location = New System.Drawing.Point(24, 406)
         Me.lblY4.Name = "lblY4"
@@ -1038,7 +1038,7 @@ Partial Class NormalForm
         'lblX4
         '
         Me.lblX4.DataIdent = ""
-        Me.lblX4.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX4.Location = New System.Drawing.Point(24, 385)
         Me.lblX4.Name = "lblX4"
@@ -1056,7 +1056,7 @@ Partial Class NormalForm
         'lblP4
         '
         Me.lblP4.DataIdent = ""
-        Me.lblP4.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP4.Location = New System.Drawing.Point(13, 364)
         Me.lblP4.Name = "lblP4"
@@ -1074,7 +1074,7 @@ Partial Class NormalForm
         'lblY3
         '
         Me.lblY3.DataIdent = ""
-        Me.lblY3.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY3.Location = New System.Drawing.Point(24, 343)
         Me.lblY3.Name = "lblY3"
@@ -1092,7 +1092,7 @@ Partial Class NormalForm
         'lblX3
         '
         Me.lblX3.DataIdent = ""
-        Me.lblX3.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX3.Location = New System.Drawing.Point(24, 322)
         Me.lblX3.Name = "lblX3"
@@ -1110,7 +1110,7 @@ Partial Class NormalForm
         'lblP3
         '
         Me.lblP3.DataIdent = ""
-        Me.lblP3.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP3.Location = New System.Drawing.Point(13, 301)
         Me.lblP3.Name = "lblP3"
@@ -1128,7 +1128,7 @@ Partial Class NormalForm
         'lblY2
         '
         Me.lblY2.DataIdent = ""
-        Me.lblY2.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY2.Location = New System.Drawing.Point(24, 280)
         Me.lblY2.Name = "lblY2"
@@ -1146,7 +1146,7 @@ Partial Class NormalForm
         'lblX2
         '
         Me.lblX2.DataIdent = ""
-        Me.lblX2.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX2.Location = New System.Drawing.Point(24, 259)
         Me.lblX2.Name = "lblX2"
@@ -1164,7 +1164,7 @@ Partial Class NormalForm
         'lblP2
         '
         Me.lblP2.DataIdent = ""
-        Me.lblP2.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP2.Location = New System.Drawing.Point(13, 238)
         Me.lblP2.Name = "lblP2"
@@ -1182,7 +1182,7 @@ Partial Class NormalForm
         'lblY1
         '
         Me.lblY1.DataIdent = ""
-        Me.lblY1.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY1.Location = New System.Drawing.Point(24, 217)
         Me.lblY1.Name = "lblY1"
@@ -1200,7 +1200,7 @@ Partial Class NormalForm
         'lblX1
         '
         Me.lblX1.DataIdent = ""
-        Me.lblX1.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX1.Location = New System.Drawing.Point(24, 196)
         Me.lblX1.Name = "lblX1"
@@ -1218,7 +1218,7 @@ Partial Class NormalForm
         'lblP1
         '
         Me.lblP1.DataIdent = ""
-        Me.lblP1.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP1.Location = New System.Drawing.Point(13, 175)
         Me.lblP1.Name = "lblP1"
@@ -1236,7 +1236,7 @@ Partial Class NormalForm
         'lblY0
         '
         Me.lblY0.DataIdent = ""
-        Me.lblY0.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblY0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY0.Location = New System.Drawing.Point(24, 154)
         Me.lblY0.Name = "lblY0"
@@ -1254,7 +1254,7 @@ Partial Class NormalForm
         'lblX0
         '
         Me.lblX0.DataIdent = ""
-        Me.lblX0.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblX0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX0.Location = New System.Drawing.Point(24, 133)
         Me.lblX0.Name = "lblX0"
@@ -1272,7 +1272,7 @@ Partial Class NormalForm
         'lblP0
         '
         Me.lblP0.DataIdent = ""
-        Me.lblP0.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP0.Location = New System.Drawing.Point(13, 112)
         Me.lblP0.Name = "lblP0"
@@ -1290,7 +1290,7 @@ Partial Class NormalForm
         'lblNoiseCancel
         '
         Me.lblNoiseCancel.DataIdent = ""
-        Me.lblNoiseCancel.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblNoiseCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNoiseCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNoiseCancel.Location = New System.Drawing.Point(13, 27)
         Me.lblNoiseCancel.Name = "lblNoiseCancel"
@@ -1390,7 +1390,7 @@ Partial Class NormalForm
         'rdoUnit1
         '
         Me.rdoUnit1.DataIdent = "method1"
-        Me.rdoUnit1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoUnit1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUnit1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUnit1.Location = New System.Drawing.Point(1, 4)
         Me.rdoUnit1.Name = "rdoUnit1"
@@ -1406,7 +1406,7 @@ Partial Class NormalForm
         'rdoCalc1
         '
         Me.rdoCalc1.DataIdent = "method1"
-        Me.rdoCalc1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoCalc1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCalc1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCalc1.Location = New System.Drawing.Point(110, 4)
         Me.rdoCalc1.Name = "rdoCalc1"
@@ -1437,7 +1437,7 @@ Partial Class NormalForm
         'rdoDoNot1
         '
         Me.rdoDoNot1.DataIdent = "noiseCancel1"
-        Me.rdoDoNot1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoDoNot1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDoNot1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDoNot1.Location = New System.Drawing.Point(1, 4)
         Me.rdoDoNot1.Name = "rdoDoNot1"
@@ -1453,7 +1453,7 @@ Partial Class NormalForm
         'rdoDo1
         '
         Me.rdoDo1.DataIdent = "noiseCancel1"
-        Me.rdoDo1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.rdoDo1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo1.Location = New System.Drawing.Point(110, 4)
         Me.rdoDo1.Name = "rdoDo1"
@@ -1469,7 +1469,7 @@ Partial Class NormalForm
         'lblMethod1
         '
         Me.lblMethod1.DataIdent = ""
-        Me.lblMethod1.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblMethod1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMethod1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMethod1.Location = New System.Drawing.Point(13, 55)
         Me.lblMethod1.Name = "lblMethod1"
@@ -1486,9 +1486,9 @@ Partial Class NormalForm
         '
         'valPoints1
         '
-        Me.valPoints1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.HORIZONTAL
+        Me.valPoints1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valPoints1.DataIdent = "pointNum1"
-        Me.valPoints1.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.valPoints1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valPoints1.DecimalDigits = 0
         Me.valPoints1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valPoints1.Interval = 100
@@ -1511,7 +1511,7 @@ Partial Class NormalForm
         'lblPoints1
         '
         Me.lblPoints1.DataIdent = ""
-        Me.lblPoints1.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblPoints1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPoints1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPoints1.Location = New System.Drawing.Point(13, 84)
         Me.lblPoints1.Name = "lblPoints1"
@@ -1530,7 +1530,7 @@ Partial Class NormalForm
         '
         Me.calY107.CalculateStr = ""
         Me.calY107.DataIdent = "setupData31"
-        Me.calY107.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY107.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY107.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY107.Location = New System.Drawing.Point(87, 595)
         Me.calY107.MaxLength = 256
@@ -1547,7 +1547,7 @@ Partial Class NormalForm
         '
         Me.calX107.CalculateStr = ""
         Me.calX107.DataIdent = "setupData30"
-        Me.calX107.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX107.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX107.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX107.Location = New System.Drawing.Point(87, 569)
         Me.calX107.MaxLength = 256
@@ -1564,7 +1564,7 @@ Partial Class NormalForm
         '
         Me.calY106.CalculateStr = ""
         Me.calY106.DataIdent = "setupData29"
-        Me.calY106.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY106.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY106.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY106.Location = New System.Drawing.Point(87, 532)
         Me.calY106.MaxLength = 256
@@ -1581,7 +1581,7 @@ Partial Class NormalForm
         '
         Me.calX106.CalculateStr = ""
         Me.calX106.DataIdent = "setupData28"
-        Me.calX106.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX106.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX106.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX106.Location = New System.Drawing.Point(87, 506)
         Me.calX106.MaxLength = 256
@@ -1598,7 +1598,7 @@ Partial Class NormalForm
         '
         Me.calY105.CalculateStr = ""
         Me.calY105.DataIdent = "setupData27"
-        Me.calY105.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY105.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY105.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY105.Location = New System.Drawing.Point(87, 469)
         Me.calY105.MaxLength = 256
@@ -1615,7 +1615,7 @@ Partial Class NormalForm
         '
         Me.calX105.CalculateStr = ""
         Me.calX105.DataIdent = "setupData26"
-        Me.calX105.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX105.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX105.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX105.Location = New System.Drawing.Point(87, 443)
         Me.calX105.MaxLength = 256
@@ -1632,7 +1632,7 @@ Partial Class NormalForm
         '
         Me.calY104.CalculateStr = ""
         Me.calY104.DataIdent = "setupData25"
-        Me.calY104.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY104.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY104.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY104.Location = New System.Drawing.Point(87, 406)
         Me.calY104.MaxLength = 256
@@ -1649,7 +1649,7 @@ Partial Class NormalForm
         '
         Me.calX104.CalculateStr = ""
         Me.calX104.DataIdent = "setupData24"
-        Me.calX104.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX104.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX104.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX104.Location = New System.Drawing.Point(87, 380)
         Me.calX104.MaxLength = 256
@@ -1666,7 +1666,7 @@ Partial Class NormalForm
         '
         Me.calY103.CalculateStr = ""
         Me.calY103.DataIdent = "setupData23"
-        Me.calY103.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY103.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY103.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY103.Location = New System.Drawing.Point(87, 343)
         Me.calY103.MaxLength = 256
@@ -1683,7 +1683,7 @@ Partial Class NormalForm
         '
         Me.calX103.CalculateStr = ""
         Me.calX103.DataIdent = "setupData22"
-        Me.calX103.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX103.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX103.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX103.Location = New System.Drawing.Point(87, 317)
         Me.calX103.MaxLength = 256
@@ -1700,7 +1700,7 @@ Partial Class NormalForm
         '
         Me.calY102.CalculateStr = ""
         Me.calY102.DataIdent = "setupData21"
-        Me.calY102.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY102.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY102.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY102.Location = New System.Drawing.Point(87, 280)
         Me.calY102.MaxLength = 256
@@ -1717,7 +1717,7 @@ Partial Class NormalForm
         '
         Me.calX102.CalculateStr = ""
         Me.calX102.DataIdent = "setupData20"
-        Me.calX102.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX102.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX102.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX102.Location = New System.Drawing.Point(87, 254)
         Me.calX102.MaxLength = 256
@@ -1734,7 +1734,7 @@ Partial Class NormalForm
         '
         Me.calY101.CalculateStr = ""
         Me.calY101.DataIdent = "setupData19"
-        Me.calY101.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY101.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY101.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY101.Location = New System.Drawing.Point(87, 217)
         Me.calY101.MaxLength = 256
@@ -1751,7 +1751,7 @@ Partial Class NormalForm
         '
         Me.calX101.CalculateStr = ""
         Me.calX101.DataIdent = "setupData18"
-        Me.calX101.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX101.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX101.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX101.Location = New System.Drawing.Point(87, 191)
         Me.calX101.MaxLength = 256
@@ -1768,7 +1768,7 @@ Partial Class NormalForm
         '
         Me.calY100.CalculateStr = ""
         Me.calY100.DataIdent = "setupData17"
-        Me.calY100.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calY100.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calY100.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calY100.Location = New System.Drawing.Point(87, 154)
         Me.calY100.MaxLength = 256
@@ -1785,7 +1785,7 @@ Partial Class NormalForm
         '
         Me.calX100.CalculateStr = ""
         Me.calX100.DataIdent = "setupData16"
-        Me.calX100.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calX100.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calX100.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calX100.Location = New System.Drawing.Point(87, 128)
         Me.calX100.MaxLength = 256
@@ -1801,7 +1801,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(24, 595)
         Me.LabelEx3.Name = "LabelEx3"
@@ -1819,7 +1819,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(24, 574)
         Me.LabelEx4.Name = "LabelEx4"
@@ -1837,7 +1837,7 @@ Partial Class NormalForm
         'lblP107
         '
         Me.lblP107.DataIdent = ""
-        Me.lblP107.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP107.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP107.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP107.Location = New System.Drawing.Point(13, 553)
         Me.lblP107.Name = "lblP107"
@@ -1855,7 +1855,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(24, 532)
         Me.LabelEx6.Name = "LabelEx6"
@@ -1873,7 +1873,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(24, 511)
         Me.LabelEx7.Name = "LabelEx7"
@@ -1891,7 +1891,7 @@ Partial Class NormalForm
         'lblP106
         '
         Me.lblP106.DataIdent = ""
-        Me.lblP106.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP106.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP106.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP106.Location = New System.Drawing.Point(13, 490)
         Me.lblP106.Name = "lblP106"
@@ -1909,7 +1909,7 @@ Partial Class NormalForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(24, 469)
         Me.LabelEx9.Name = "LabelEx9"
@@ -1927,7 +1927,7 @@ Partial Class NormalForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx10.Location = New System.Drawing.Point(24, 448)
         Me.LabelEx10.Name = "LabelEx10"
@@ -1945,7 +1945,7 @@ Partial Class NormalForm
         'lblP105
         '
         Me.lblP105.DataIdent = ""
-        Me.lblP105.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP105.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP105.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP105.Location = New System.Drawing.Point(13, 427)
         Me.lblP105.Name = "lblP105"
@@ -1963,7 +1963,7 @@ Partial Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx12.Location = New System.Drawing.Point(24, 406)
         Me.LabelEx12.Name = "LabelEx12"
@@ -1981,7 +1981,7 @@ Partial Class NormalForm
         'LabelEx13
         '
         Me.LabelEx13.DataIdent = ""
-        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx13.Location = New System.Drawing.Point(24, 385)
         Me.LabelEx13.Name = "LabelEx13"
@@ -1999,7 +1999,7 @@ Partial Class NormalForm
         'lblP104
         '
         Me.lblP104.DataIdent = ""
-        Me.lblP104.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP104.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP104.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP104.Location = New System.Drawing.Point(13, 364)
         Me.lblP104.Name = "lblP104"
@@ -2017,7 +2017,7 @@ Partial Class NormalForm
         'LabelEx15
         '
         Me.LabelEx15.DataIdent = ""
-        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx15.Location = New System.Drawing.Point(24, 343)
         Me.LabelEx15.Name = "LabelEx15"
@@ -2035,7 +2035,7 @@ Partial Class NormalForm
         'LabelEx16
         '
         Me.LabelEx16.DataIdent = ""
-        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx16.Location = New System.Drawing.Point(24, 322)
         Me.LabelEx16.Name = "LabelEx16"
@@ -2053,7 +2053,7 @@ Partial Class NormalForm
         'lblP103
         '
         Me.lblP103.DataIdent = ""
-        Me.lblP103.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP103.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP103.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP103.Location = New System.Drawing.Point(13, 301)
         Me.lblP103.Name = "lblP103"
@@ -2071,7 +2071,7 @@ Partial Class NormalForm
         'LabelEx18
         '
         Me.LabelEx18.DataIdent = ""
-        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx18.Location = New System.Drawing.Point(24, 280)
         Me.LabelEx18.Name = "LabelEx18"
@@ -2089,7 +2089,7 @@ Partial Class NormalForm
         'LabelEx19
         '
         Me.LabelEx19.DataIdent = ""
-        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx19.Location = New System.Drawing.Point(24, 259)
         Me.LabelEx19.Name = "LabelEx19"
@@ -2107,7 +2107,7 @@ Partial Class NormalForm
         'lblP102
         '
         Me.lblP102.DataIdent = ""
-        Me.lblP102.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP102.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP102.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP102.Location = New System.Drawing.Point(13, 238)
         Me.lblP102.Name = "lblP102"
@@ -2125,7 +2125,7 @@ Partial Class NormalForm
         'LabelEx21
         '
         Me.LabelEx21.DataIdent = ""
-        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx21.Location = New System.Drawing.Point(24, 217)
         Me.LabelEx21.Name = "LabelEx21"
@@ -2143,7 +2143,7 @@ Partial Class NormalForm
         'LabelEx22
         '
         Me.LabelEx22.DataIdent = ""
-        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx22.Location = New System.Drawing.Point(24, 196)
         Me.LabelEx22.Name = "LabelEx22"
@@ -2161,7 +2161,7 @@ Partial Class NormalForm
         'lblP101
         '
         Me.lblP101.DataIdent = ""
-        Me.lblP101.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP101.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP101.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP101.Location = New System.Drawing.Point(13, 175)
         Me.lblP101.Name = "lblP101"
@@ -2179,7 +2179,7 @@ Partial Class NormalForm
         'LabelEx24
         '
         Me.LabelEx24.DataIdent = ""
-        Me.LabelEx24.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx24.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx24.Location = New System.Drawing.Point(24, 154)
         Me.LabelEx24.Name = "LabelEx24"
@@ -2197,7 +2197,7 @@ Partial Class NormalForm
         'LabelEx25
         '
         Me.LabelEx25.DataIdent = ""
-        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx25.Location = New System.Drawing.Point(24, 133)
         Me.LabelEx25.Name = "LabelEx25"
@@ -2215,7 +2215,7 @@ Partial Class NormalForm
         'lblP100
         '
         Me.lblP100.DataIdent = ""
-        Me.lblP100.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblP100.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblP100.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblP100.Location = New System.Drawing.Point(13, 112)
         Me.lblP100.Name = "lblP100"
@@ -2233,7 +2233,7 @@ Partial Class NormalForm
         'lblNoiseCancel1
         '
         Me.lblNoiseCancel1.DataIdent = ""
-        Me.lblNoiseCancel1.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.lblNoiseCancel1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNoiseCancel1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNoiseCancel1.Location = New System.Drawing.Point(13, 27)
         Me.lblNoiseCancel1.Name = "lblNoiseCancel1"
@@ -2277,7 +2277,7 @@ Partial Class NormalForm
         '
         Me.calYP0.CalculateStr = ""
         Me.calYP0.DataIdent = "setupData33"
-        Me.calYP0.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calYP0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calYP0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calYP0.Location = New System.Drawing.Point(87, 48)
         Me.calYP0.MaxLength = 256
@@ -2294,7 +2294,7 @@ Partial Class NormalForm
         '
         Me.calXP0.CalculateStr = ""
         Me.calXP0.DataIdent = "setupData32"
-        Me.calXP0.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.calXP0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calXP0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calXP0.Location = New System.Drawing.Point(87, 22)
         Me.calXP0.MaxLength = 256
@@ -2310,7 +2310,7 @@ Partial Class NormalForm
         'LabelEx28
         '
         Me.LabelEx28.DataIdent = ""
-        Me.LabelEx28.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx28.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx28.Location = New System.Drawing.Point(13, 48)
         Me.LabelEx28.Name = "LabelEx28"
@@ -2328,7 +2328,7 @@ Partial Class NormalForm
         'LabelEx29
         '
         Me.LabelEx29.DataIdent = ""
-        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.DT_BOOL
+        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx29.Location = New System.Drawing.Point(13, 27)
         Me.LabelEx29.Name = "LabelEx29"
@@ -2359,7 +2359,7 @@ Partial Class NormalForm
         Me.coorsetpos.DataIdent = ""
         Me.coorsetpos.DataIdentCalibrationMode = "calibration"
         Me.coorsetpos.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.DT_INT
+        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetpos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetpos.Location = New System.Drawing.Point(13, 15)
         Me.coorsetpos.Name = "coorsetpos"

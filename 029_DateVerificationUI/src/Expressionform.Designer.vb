@@ -86,9 +86,9 @@ Partial Class ExpressionForm
         '
         Me.btnN0.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN0.BorderColor = System.Drawing.Color.Empty
-        Me.btnN0.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN0.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN0.DataIdent = ""
-        Me.btnN0.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN0.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN0.DropDownMenu = Nothing
         Me.btnN0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN0.Icon = Nothing
@@ -112,9 +112,9 @@ Partial Class ExpressionForm
         '
         Me.btnN1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN1.BorderColor = System.Drawing.Color.Empty
-        Me.btnN1.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN1.DataIdent = ""
-        Me.btnN1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN1.DropDownMenu = Nothing
         Me.btnN1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN1.Icon = Nothing
@@ -138,9 +138,9 @@ Partial Class ExpressionForm
         '
         Me.btnN2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN2.BorderColor = System.Drawing.Color.Empty
-        Me.btnN2.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN2.DataIdent = ""
-        Me.btnN2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN2.DropDownMenu = Nothing
         Me.btnN2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN2.Icon = Nothing
@@ -164,9 +164,9 @@ Partial Class ExpressionForm
         '
         Me.btnN3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN3.BorderColor = System.Drawing.Color.Empty
-        Me.btnN3.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN3.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN3.DataIdent = ""
-        Me.btnN3.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN3.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN3.DropDownMenu = Nothing
         Me.btnN3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN3.Icon = Nothing
@@ -190,9 +190,9 @@ Partial Class ExpressionForm
         '
         Me.btnN4.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN4.BorderColor = System.Drawing.Color.Empty
-        Me.btnN4.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN4.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN4.DataIdent = ""
-        Me.btnN4.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN4.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN4.DropDownMenu = Nothing
         Me.btnN4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN4.Icon = Nothing
@@ -216,9 +216,9 @@ Partial Class ExpressionForm
         '
         Me.btnN5.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN5.BorderColor = System.Drawing.Color.Empty
-        Me.btnN5.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN5.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN5.DataIdent = ""
-        Me.btnN5.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN5.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN5.DropDownMenu = Nothing
         Me.btnN5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN5.Icon = Nothing
@@ -242,9 +242,9 @@ Partial Class ExpressionForm
         '
         Me.btnN6.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN6.BorderColor = System.Drawing.Color.Empty
-        Me.btnN6.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN6.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN6.DataIdent = ""
-        Me.btnN6.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN6.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN6.DropDownMenu = Nothing
         Me.btnN6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN6.Icon = Nothing
@@ -268,9 +268,9 @@ Partial Class ExpressionForm
         '
         Me.btnN7.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN7.BorderColor = System.Drawing.Color.Empty
-        Me.btnN7.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN7.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN7.DataIdent = ""
-        Me.btnN7.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN7.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN7.DropDownMenu = Nothing
         Me.btnN7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN7.Icon = Nothing
@@ -294,9 +294,9 @@ Partial Class ExpressionForm
         '
         Me.btnN8.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN8.BorderColor = System.Drawing.Color.Empty
-        Me.btnN8.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN8.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN8.DataIdent = ""
-        Me.btnN8.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN8.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN8.DropDownMenu = Nothing
         Me.btnN8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN8.Icon = Nothing
@@ -320,9 +320,9 @@ Partial Class ExpressionForm
         '
         Me.btnN9.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnN9.BorderColor = System.Drawing.Color.Empty
-        Me.btnN9.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnN9.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnN9.DataIdent = ""
-        Me.btnN9.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnN9.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnN9.DropDownMenu = Nothing
         Me.btnN9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnN9.Icon = Nothing
@@ -346,9 +346,9 @@ Partial Class ExpressionForm
         '
         Me.btnAJ.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAJ.BorderColor = System.Drawing.Color.Empty
-        Me.btnAJ.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAJ.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAJ.DataIdent = ""
-        Me.btnAJ.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAJ.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAJ.DropDownMenu = Nothing
         Me.btnAJ.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAJ.Icon = Nothing
@@ -372,9 +372,9 @@ Partial Class ExpressionForm
         '
         Me.btnAI.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAI.BorderColor = System.Drawing.Color.Empty
-        Me.btnAI.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAI.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAI.DataIdent = ""
-        Me.btnAI.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAI.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAI.DropDownMenu = Nothing
         Me.btnAI.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAI.Icon = Nothing
@@ -398,9 +398,9 @@ Partial Class ExpressionForm
         '
         Me.btnAH.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAH.BorderColor = System.Drawing.Color.Empty
-        Me.btnAH.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAH.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAH.DataIdent = ""
-        Me.btnAH.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAH.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAH.DropDownMenu = Nothing
         Me.btnAH.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAH.Icon = Nothing
@@ -424,9 +424,9 @@ Partial Class ExpressionForm
         '
         Me.btnAG.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAG.BorderColor = System.Drawing.Color.Empty
-        Me.btnAG.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAG.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAG.DataIdent = ""
-        Me.btnAG.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAG.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAG.DropDownMenu = Nothing
         Me.btnAG.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAG.Icon = Nothing
@@ -450,9 +450,9 @@ Partial Class ExpressionForm
         '
         Me.btnAF.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAF.BorderColor = System.Drawing.Color.Empty
-        Me.btnAF.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAF.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAF.DataIdent = ""
-        Me.btnAF.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAF.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAF.DropDownMenu = Nothing
         Me.btnAF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAF.Icon = Nothing
@@ -476,9 +476,9 @@ Partial Class ExpressionForm
         '
         Me.btnAE.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAE.BorderColor = System.Drawing.Color.Empty
-        Me.btnAE.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAE.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAE.DataIdent = ""
-        Me.btnAE.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAE.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAE.DropDownMenu = Nothing
         Me.btnAE.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAE.Icon = Nothing
@@ -502,9 +502,9 @@ Partial Class ExpressionForm
         '
         Me.btnAD.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAD.BorderColor = System.Drawing.Color.Empty
-        Me.btnAD.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAD.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAD.DataIdent = ""
-        Me.btnAD.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAD.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAD.DropDownMenu = Nothing
         Me.btnAD.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAD.Icon = Nothing
@@ -528,9 +528,9 @@ Partial Class ExpressionForm
         '
         Me.btnAC.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAC.BorderColor = System.Drawing.Color.Empty
-        Me.btnAC.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAC.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAC.DataIdent = ""
-        Me.btnAC.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAC.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAC.DropDownMenu = Nothing
         Me.btnAC.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAC.Icon = Nothing
@@ -554,9 +554,9 @@ Partial Class ExpressionForm
         '
         Me.btnAB.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAB.BorderColor = System.Drawing.Color.Empty
-        Me.btnAB.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAB.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAB.DataIdent = ""
-        Me.btnAB.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAB.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAB.DropDownMenu = Nothing
         Me.btnAB.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAB.Icon = Nothing
@@ -580,9 +580,9 @@ Partial Class ExpressionForm
         '
         Me.btnAA.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAA.BorderColor = System.Drawing.Color.Empty
-        Me.btnAA.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAA.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAA.DataIdent = ""
-        Me.btnAA.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAA.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAA.DropDownMenu = Nothing
         Me.btnAA.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAA.Icon = Nothing
@@ -606,9 +606,9 @@ Partial Class ExpressionForm
         '
         Me.btnAT.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAT.BorderColor = System.Drawing.Color.Empty
-        Me.btnAT.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAT.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAT.DataIdent = ""
-        Me.btnAT.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAT.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAT.DropDownMenu = Nothing
         Me.btnAT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAT.Icon = Nothing
@@ -632,9 +632,9 @@ Partial Class ExpressionForm
         '
         Me.btnAS.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAS.BorderColor = System.Drawing.Color.Empty
-        Me.btnAS.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAS.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAS.DataIdent = ""
-        Me.btnAS.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAS.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAS.DropDownMenu = Nothing
         Me.btnAS.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAS.Icon = Nothing
@@ -658,9 +658,9 @@ Partial Class ExpressionForm
         '
         Me.btnAR.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAR.BorderColor = System.Drawing.Color.Empty
-        Me.btnAR.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAR.DataIdent = ""
-        Me.btnAR.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAR.DropDownMenu = Nothing
         Me.btnAR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAR.Icon = Nothing
@@ -684,9 +684,9 @@ Partial Class ExpressionForm
         '
         Me.btnAQ.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAQ.BorderColor = System.Drawing.Color.Empty
-        Me.btnAQ.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAQ.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAQ.DataIdent = ""
-        Me.btnAQ.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAQ.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAQ.DropDownMenu = Nothing
         Me.btnAQ.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAQ.Icon = Nothing
@@ -710,9 +710,9 @@ Partial Class ExpressionForm
         '
         Me.btnAP.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAP.BorderColor = System.Drawing.Color.Empty
-        Me.btnAP.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAP.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAP.DataIdent = ""
-        Me.btnAP.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAP.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAP.DropDownMenu = Nothing
         Me.btnAP.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAP.Icon = Nothing
@@ -736,9 +736,9 @@ Partial Class ExpressionForm
         '
         Me.btnAO.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAO.BorderColor = System.Drawing.Color.Empty
-        Me.btnAO.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAO.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAO.DataIdent = ""
-        Me.btnAO.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAO.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAO.DropDownMenu = Nothing
         Me.btnAO.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAO.Icon = Nothing
@@ -762,9 +762,9 @@ Partial Class ExpressionForm
         '
         Me.btnAN.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAN.BorderColor = System.Drawing.Color.Empty
-        Me.btnAN.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAN.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAN.DataIdent = ""
-        Me.btnAN.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAN.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAN.DropDownMenu = Nothing
         Me.btnAN.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAN.Icon = Nothing
@@ -788,9 +788,9 @@ Partial Class ExpressionForm
         '
         Me.btnAM.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAM.BorderColor = System.Drawing.Color.Empty
-        Me.btnAM.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAM.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAM.DataIdent = ""
-        Me.btnAM.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAM.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAM.DropDownMenu = Nothing
         Me.btnAM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAM.Icon = Nothing
@@ -814,9 +814,9 @@ Partial Class ExpressionForm
         '
         Me.btnAL.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAL.BorderColor = System.Drawing.Color.Empty
-        Me.btnAL.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAL.DataIdent = ""
-        Me.btnAL.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAL.DropDownMenu = Nothing
         Me.btnAL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAL.Icon = Nothing
@@ -840,9 +840,9 @@ Partial Class ExpressionForm
         '
         Me.btnAK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAK.BorderColor = System.Drawing.Color.Empty
-        Me.btnAK.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAK.DataIdent = ""
-        Me.btnAK.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAK.DropDownMenu = Nothing
         Me.btnAK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAK.Icon = Nothing
@@ -866,9 +866,9 @@ Partial Class ExpressionForm
         '
         Me.btnSColon.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSColon.BorderColor = System.Drawing.Color.Empty
-        Me.btnSColon.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSColon.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSColon.DataIdent = ""
-        Me.btnSColon.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSColon.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSColon.DropDownMenu = Nothing
         Me.btnSColon.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSColon.Icon = Nothing
@@ -892,9 +892,9 @@ Partial Class ExpressionForm
         '
         Me.btnSConma.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSConma.BorderColor = System.Drawing.Color.Empty
-        Me.btnSConma.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSConma.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSConma.DataIdent = ""
-        Me.btnSConma.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSConma.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSConma.DropDownMenu = Nothing
         Me.btnSConma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSConma.Icon = Nothing
@@ -918,9 +918,9 @@ Partial Class ExpressionForm
         '
         Me.btnSMinus.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSMinus.BorderColor = System.Drawing.Color.Empty
-        Me.btnSMinus.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSMinus.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSMinus.DataIdent = ""
-        Me.btnSMinus.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSMinus.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSMinus.DropDownMenu = Nothing
         Me.btnSMinus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSMinus.Icon = Nothing
@@ -944,9 +944,9 @@ Partial Class ExpressionForm
         '
         Me.btnSSingle.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSSingle.BorderColor = System.Drawing.Color.Empty
-        Me.btnSSingle.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSSingle.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSSingle.DataIdent = ""
-        Me.btnSSingle.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSSingle.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSSingle.DropDownMenu = Nothing
         Me.btnSSingle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSSingle.Icon = Nothing
@@ -970,9 +970,9 @@ Partial Class ExpressionForm
         '
         Me.btnAZ.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAZ.BorderColor = System.Drawing.Color.Empty
-        Me.btnAZ.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAZ.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAZ.DataIdent = ""
-        Me.btnAZ.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAZ.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAZ.DropDownMenu = Nothing
         Me.btnAZ.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAZ.Icon = Nothing
@@ -996,9 +996,9 @@ Partial Class ExpressionForm
         '
         Me.btnAY.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAY.BorderColor = System.Drawing.Color.Empty
-        Me.btnAY.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAY.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAY.DataIdent = ""
-        Me.btnAY.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAY.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAY.DropDownMenu = Nothing
         Me.btnAY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAY.Icon = Nothing
@@ -1022,9 +1022,9 @@ Partial Class ExpressionForm
         '
         Me.btnAX.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAX.BorderColor = System.Drawing.Color.Empty
-        Me.btnAX.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAX.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAX.DataIdent = ""
-        Me.btnAX.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAX.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAX.DropDownMenu = Nothing
         Me.btnAX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAX.Icon = Nothing
@@ -1048,9 +1048,9 @@ Partial Class ExpressionForm
         '
         Me.btnAW.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAW.BorderColor = System.Drawing.Color.Empty
-        Me.btnAW.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAW.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAW.DataIdent = ""
-        Me.btnAW.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAW.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAW.DropDownMenu = Nothing
         Me.btnAW.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAW.Icon = Nothing
@@ -1074,9 +1074,9 @@ Partial Class ExpressionForm
         '
         Me.btnAV.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAV.BorderColor = System.Drawing.Color.Empty
-        Me.btnAV.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAV.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAV.DataIdent = ""
-        Me.btnAV.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAV.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAV.DropDownMenu = Nothing
         Me.btnAV.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAV.Icon = Nothing
@@ -1100,9 +1100,9 @@ Partial Class ExpressionForm
         '
         Me.btnAU.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAU.BorderColor = System.Drawing.Color.Empty
-        Me.btnAU.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnAU.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAU.DataIdent = ""
-        Me.btnAU.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnAU.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAU.DropDownMenu = Nothing
         Me.btnAU.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnAU.Icon = Nothing
@@ -1126,9 +1126,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmyy.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmyy.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmyy.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmyy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmyy.DataIdent = ""
-        Me.btnDmyy.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmyy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmyy.DropDownMenu = Nothing
         Me.btnDmyy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmyy.Icon = Nothing
@@ -1152,9 +1152,9 @@ Partial Class ExpressionForm
         '
         Me.btnFClear.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnFClear.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFClear.DataIdent = ""
-        Me.btnFClear.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFClear.DropDownMenu = Nothing
         Me.btnFClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFClear.Icon = Nothing
@@ -1178,9 +1178,9 @@ Partial Class ExpressionForm
         '
         Me.btnFDEL.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFDEL.BorderColor = System.Drawing.Color.Empty
-        Me.btnFDEL.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFDEL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFDEL.DataIdent = ""
-        Me.btnFDEL.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFDEL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFDEL.DropDownMenu = Nothing
         Me.btnFDEL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFDEL.Icon = Nothing
@@ -1204,9 +1204,9 @@ Partial Class ExpressionForm
         '
         Me.btnFBS.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFBS.BorderColor = System.Drawing.Color.Empty
-        Me.btnFBS.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFBS.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFBS.DataIdent = ""
-        Me.btnFBS.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFBS.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFBS.DropDownMenu = Nothing
         Me.btnFBS.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFBS.Icon = Nothing
@@ -1230,9 +1230,9 @@ Partial Class ExpressionForm
         '
         Me.btnFRight.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFRight.BorderColor = System.Drawing.Color.Empty
-        Me.btnFRight.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFRight.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFRight.DataIdent = ""
-        Me.btnFRight.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFRight.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFRight.DropDownMenu = Nothing
         Me.btnFRight.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFRight.Icon = Nothing
@@ -1256,9 +1256,9 @@ Partial Class ExpressionForm
         '
         Me.btnFLeft.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFLeft.BorderColor = System.Drawing.Color.Empty
-        Me.btnFLeft.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFLeft.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFLeft.DataIdent = ""
-        Me.btnFLeft.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFLeft.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFLeft.DropDownMenu = Nothing
         Me.btnFLeft.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFLeft.Icon = Nothing
@@ -1282,9 +1282,9 @@ Partial Class ExpressionForm
         '
         Me.btnSDoll.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSDoll.BorderColor = System.Drawing.Color.Empty
-        Me.btnSDoll.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSDoll.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSDoll.DataIdent = ""
-        Me.btnSDoll.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSDoll.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSDoll.DropDownMenu = Nothing
         Me.btnSDoll.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSDoll.Icon = Nothing
@@ -1308,9 +1308,9 @@ Partial Class ExpressionForm
         '
         Me.btnSAstarisk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSAstarisk.BorderColor = System.Drawing.Color.Empty
-        Me.btnSAstarisk.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSAstarisk.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSAstarisk.DataIdent = ""
-        Me.btnSAstarisk.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSAstarisk.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSAstarisk.DropDownMenu = Nothing
         Me.btnSAstarisk.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSAstarisk.Icon = Nothing
@@ -1334,9 +1334,9 @@ Partial Class ExpressionForm
         '
         Me.btnSSlush.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSSlush.BorderColor = System.Drawing.Color.Empty
-        Me.btnSSlush.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnSSlush.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSSlush.DataIdent = ""
-        Me.btnSSlush.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnSSlush.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSSlush.DropDownMenu = Nothing
         Me.btnSSlush.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSSlush.Icon = Nothing
@@ -1360,9 +1360,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmyyyy.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmyyyy.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmyyyy.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmyyyy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmyyyy.DataIdent = ""
-        Me.btnDmyyyy.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmyyyy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmyyyy.DropDownMenu = Nothing
         Me.btnDmyyyy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmyyyy.Icon = Nothing
@@ -1386,9 +1386,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmhh.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmhh.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmhh.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmhh.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmhh.DataIdent = ""
-        Me.btnDmhh.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmhh.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmhh.DropDownMenu = Nothing
         Me.btnDmhh.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmhh.Icon = Nothing
@@ -1412,9 +1412,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmrr.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmrr.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmrr.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmrr.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmrr.DataIdent = ""
-        Me.btnDmrr.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmrr.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmrr.DropDownMenu = Nothing
         Me.btnDmrr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmrr.Icon = Nothing
@@ -1438,9 +1438,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmMM.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmMM.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmMM.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmMM.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmMM.DataIdent = ""
-        Me.btnDmMM.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmMM.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmMM.DropDownMenu = Nothing
         Me.btnDmMM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmMM.Icon = Nothing
@@ -1464,9 +1464,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmdd.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmdd.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmdd.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmdd.DataIdent = ""
-        Me.btnDmdd.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmdd.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmdd.DropDownMenu = Nothing
         Me.btnDmdd.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmdd.Icon = Nothing
@@ -1490,9 +1490,9 @@ Partial Class ExpressionForm
         '
         Me.btnDvmm.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDvmm.BorderColor = System.Drawing.Color.Empty
-        Me.btnDvmm.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDvmm.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDvmm.DataIdent = ""
-        Me.btnDvmm.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDvmm.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDvmm.DropDownMenu = Nothing
         Me.btnDvmm.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDvmm.Icon = Nothing
@@ -1516,9 +1516,9 @@ Partial Class ExpressionForm
         '
         Me.btnDvhh.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDvhh.BorderColor = System.Drawing.Color.Empty
-        Me.btnDvhh.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDvhh.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDvhh.DataIdent = ""
-        Me.btnDvhh.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDvhh.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDvhh.DropDownMenu = Nothing
         Me.btnDvhh.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDvhh.Icon = Nothing
@@ -1542,9 +1542,9 @@ Partial Class ExpressionForm
         '
         Me.btnDvdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDvdd.BorderColor = System.Drawing.Color.Empty
-        Me.btnDvdd.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDvdd.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDvdd.DataIdent = ""
-        Me.btnDvdd.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDvdd.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDvdd.DropDownMenu = Nothing
         Me.btnDvdd.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDvdd.Icon = Nothing
@@ -1568,9 +1568,9 @@ Partial Class ExpressionForm
         '
         Me.btnDvyyyy.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDvyyyy.BorderColor = System.Drawing.Color.Empty
-        Me.btnDvyyyy.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDvyyyy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDvyyyy.DataIdent = ""
-        Me.btnDvyyyy.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDvyyyy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDvyyyy.DropDownMenu = Nothing
         Me.btnDvyyyy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDvyyyy.Icon = Nothing
@@ -1594,9 +1594,9 @@ Partial Class ExpressionForm
         '
         Me.btnDvyy.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDvyy.BorderColor = System.Drawing.Color.Empty
-        Me.btnDvyy.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDvyy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDvyy.DataIdent = ""
-        Me.btnDvyy.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDvyy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDvyy.DropDownMenu = Nothing
         Me.btnDvyy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDvyy.Icon = Nothing
@@ -1620,9 +1620,9 @@ Partial Class ExpressionForm
         '
         Me.btnDmnn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDmnn.BorderColor = System.Drawing.Color.Empty
-        Me.btnDmnn.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDmnn.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDmnn.DataIdent = ""
-        Me.btnDmnn.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDmnn.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDmnn.DropDownMenu = Nothing
         Me.btnDmnn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDmnn.Icon = Nothing
@@ -1646,9 +1646,9 @@ Partial Class ExpressionForm
         '
         Me.btnDen1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDen1.BorderColor = System.Drawing.Color.Empty
-        Me.btnDen1.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDen1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDen1.DataIdent = ""
-        Me.btnDen1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDen1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDen1.DropDownMenu = Nothing
         Me.btnDen1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDen1.Icon = Nothing
@@ -1672,9 +1672,9 @@ Partial Class ExpressionForm
         '
         Me.btnDer1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDer1.BorderColor = System.Drawing.Color.Empty
-        Me.btnDer1.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDer1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDer1.DataIdent = ""
-        Me.btnDer1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDer1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDer1.DropDownMenu = Nothing
         Me.btnDer1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDer1.Icon = Nothing
@@ -1698,9 +1698,9 @@ Partial Class ExpressionForm
         '
         Me.btnDed1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDed1.BorderColor = System.Drawing.Color.Empty
-        Me.btnDed1.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDed1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDed1.DataIdent = ""
-        Me.btnDed1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDed1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDed1.DropDownMenu = Nothing
         Me.btnDed1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDed1.Icon = Nothing
@@ -1724,9 +1724,9 @@ Partial Class ExpressionForm
         '
         Me.btnDem1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDem1.BorderColor = System.Drawing.Color.Empty
-        Me.btnDem1.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDem1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDem1.DataIdent = ""
-        Me.btnDem1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDem1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDem1.DropDownMenu = Nothing
         Me.btnDem1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDem1.Icon = Nothing
@@ -1750,9 +1750,9 @@ Partial Class ExpressionForm
         '
         Me.btnDey1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDey1.BorderColor = System.Drawing.Color.Empty
-        Me.btnDey1.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDey1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDey1.DataIdent = ""
-        Me.btnDey1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDey1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDey1.DropDownMenu = Nothing
         Me.btnDey1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDey1.Icon = Nothing
@@ -1776,9 +1776,9 @@ Partial Class ExpressionForm
         '
         Me.btnDen2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDen2.BorderColor = System.Drawing.Color.Empty
-        Me.btnDen2.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDen2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDen2.DataIdent = ""
-        Me.btnDen2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDen2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDen2.DropDownMenu = Nothing
         Me.btnDen2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDen2.Icon = Nothing
@@ -1802,9 +1802,9 @@ Partial Class ExpressionForm
         '
         Me.btnDer2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDer2.BorderColor = System.Drawing.Color.Empty
-        Me.btnDer2.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDer2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDer2.DataIdent = ""
-        Me.btnDer2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDer2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDer2.DropDownMenu = Nothing
         Me.btnDer2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDer2.Icon = Nothing
@@ -1828,9 +1828,9 @@ Partial Class ExpressionForm
         '
         Me.btnDed2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDed2.BorderColor = System.Drawing.Color.Empty
-        Me.btnDed2.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDed2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDed2.DataIdent = ""
-        Me.btnDed2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDed2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDed2.DropDownMenu = Nothing
         Me.btnDed2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDed2.Icon = Nothing
@@ -1854,9 +1854,9 @@ Partial Class ExpressionForm
         '
         Me.btnDem2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDem2.BorderColor = System.Drawing.Color.Empty
-        Me.btnDem2.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDem2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDem2.DataIdent = ""
-        Me.btnDem2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDem2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDem2.DropDownMenu = Nothing
         Me.btnDem2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDem2.Icon = Nothing
@@ -1880,9 +1880,9 @@ Partial Class ExpressionForm
         '
         Me.btnDey2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnDey2.BorderColor = System.Drawing.Color.Empty
-        Me.btnDey2.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnDey2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDey2.DataIdent = ""
-        Me.btnDey2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnDey2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDey2.DropDownMenu = Nothing
         Me.btnDey2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDey2.Icon = Nothing
@@ -1906,9 +1906,9 @@ Partial Class ExpressionForm
         '
         Me.btnFOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnFOK.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFOK.DataIdent = ""
-        Me.btnFOK.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFOK.DropDownMenu = Nothing
         Me.btnFOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFOK.Icon = Nothing
@@ -1932,9 +1932,9 @@ Partial Class ExpressionForm
         '
         Me.btnFCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnFCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnFCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.SimpleTextButton
+        Me.btnFCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnFCancel.DataIdent = ""
-        Me.btnFCancel.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnFCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnFCancel.DropDownMenu = Nothing
         Me.btnFCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnFCancel.Icon = Nothing
@@ -1957,7 +1957,7 @@ Partial Class ExpressionForm
         'txtString
         '
         Me.txtString.DataIdent = ""
-        Me.txtString.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.txtString.DataType = FZ_CustomControl.DATATYPE.None
         Me.txtString.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtString.Location = New System.Drawing.Point(10, 10)
         Me.txtString.MaxLength = 128
@@ -1972,7 +1972,7 @@ Partial Class ExpressionForm
         'lblStringTooLong
         '
         Me.lblStringTooLong.DataIdent = ""
-        Me.lblStringTooLong.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.lblStringTooLong.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStringTooLong.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblStringTooLong.ForeColor = System.Drawing.Color.Red
         Me.lblStringTooLong.Location = New System.Drawing.Point(213, 56)

@@ -169,9 +169,9 @@ Partial Class NormalForm
         'btnExpress
         '
         Me.btnExpress.BorderColor = System.Drawing.Color.Empty
-        Me.btnExpress.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnExpress.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnExpress.DataIdent = ""
-        Me.btnExpress.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnExpress.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnExpress.DropDownMenu = Nothing
         Me.btnExpress.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnExpress.Icon = Nothing
@@ -194,7 +194,7 @@ Partial Class NormalForm
         'txtStringExpress
         '
         Me.txtStringExpress.DataIdent = "stringExpress"
-        Me.txtStringExpress.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.txtStringExpress.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.txtStringExpress.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtStringExpress.Location = New System.Drawing.Point(24, 117)
         Me.txtStringExpress.Name = "txtStringExpress"
@@ -208,7 +208,7 @@ Partial Class NormalForm
         'lblExpression
         '
         Me.lblExpression.DataIdent = "targetString"
-        Me.lblExpression.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.lblExpression.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblExpression.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblExpression.Location = New System.Drawing.Point(24, 56)
         Me.lblExpression.Name = "lblExpression"
@@ -224,7 +224,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(7, 92)
         Me.LabelEx1.Name = "LabelEx1"
@@ -241,7 +241,7 @@ Partial Class NormalForm
         'lblOcv
         '
         Me.lblOcv.DataIdent = ""
-        Me.lblOcv.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblOcv.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOcv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOcv.Location = New System.Drawing.Point(7, 31)
         Me.lblOcv.Name = "lblOcv"
@@ -273,7 +273,7 @@ Partial Class NormalForm
         'lblOcr
         '
         Me.lblOcr.DataIdent = ""
-        Me.lblOcr.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblOcr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOcr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOcr.Location = New System.Drawing.Point(7, 29)
         Me.lblOcr.Name = "lblOcr"
@@ -290,7 +290,7 @@ Partial Class NormalForm
         'ucbOcr
         '
         Me.ucbOcr.DataIdent = "ocrUnit"
-        Me.ucbOcr.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.ucbOcr.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ucbOcr.FilterCategory = 0
         Me.ucbOcr.FilterItemName = "CharacterInspect"
         Me.ucbOcr.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular)
@@ -313,9 +313,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -338,9 +338,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -363,9 +363,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -389,7 +389,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(375, 491)
         Me.zoomMain.Name = "zoomMain"
@@ -440,9 +440,9 @@ Partial Class NormalForm
         'btnUpdate
         '
         Me.btnUpdate.BorderColor = System.Drawing.Color.Empty
-        Me.btnUpdate.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnUpdate.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnUpdate.DataIdent = ""
-        Me.btnUpdate.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnUpdate.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnUpdate.DropDownMenu = Nothing
         Me.btnUpdate.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnUpdate.Icon = Nothing
@@ -481,9 +481,9 @@ Partial Class NormalForm
         '
         'vsBackMargin
         '
-        Me.vsBackMargin.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ZERO_LEADING
+        Me.vsBackMargin.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsBackMargin.DataIdent = "backMargin"
-        Me.vsBackMargin.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.vsBackMargin.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsBackMargin.DecimalDigits = 0
         Me.vsBackMargin.Interval = 100
         Me.vsBackMargin.Location = New System.Drawing.Point(156, 59)
@@ -505,7 +505,7 @@ Partial Class NormalForm
         'lblBack
         '
         Me.lblBack.DataIdent = ""
-        Me.lblBack.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblBack.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblBack.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblBack.Location = New System.Drawing.Point(11, 59)
         Me.lblBack.Name = "lblBack"
@@ -521,9 +521,9 @@ Partial Class NormalForm
         '
         'vsForwardMargin
         '
-        Me.vsForwardMargin.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ZERO_LEADING
+        Me.vsForwardMargin.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsForwardMargin.DataIdent = "forwardMargin"
-        Me.vsForwardMargin.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.vsForwardMargin.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsForwardMargin.DecimalDigits = 0
         Me.vsForwardMargin.Interval = 100
         Me.vsForwardMargin.Location = New System.Drawing.Point(156, 28)
@@ -545,7 +545,7 @@ Partial Class NormalForm
         'lblFoward
         '
         Me.lblFoward.DataIdent = ""
-        Me.lblFoward.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblFoward.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblFoward.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblFoward.Location = New System.Drawing.Point(11, 28)
         Me.lblFoward.Name = "lblFoward"
@@ -599,7 +599,7 @@ Partial Class NormalForm
         'rbAdjust2
         '
         Me.rbAdjust2.DataIdent = "adjustMonthEnd"
-        Me.rbAdjust2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbAdjust2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbAdjust2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbAdjust2.ForeColor = System.Drawing.Color.Black
         Me.rbAdjust2.Location = New System.Drawing.Point(14, 58)
@@ -616,7 +616,7 @@ Partial Class NormalForm
         'rbAdjust1
         '
         Me.rbAdjust1.DataIdent = "adjustMonthEnd"
-        Me.rbAdjust1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbAdjust1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbAdjust1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbAdjust1.ForeColor = System.Drawing.Color.Black
         Me.rbAdjust1.Location = New System.Drawing.Point(14, 34)
@@ -633,7 +633,7 @@ Partial Class NormalForm
         'rbAdjust0
         '
         Me.rbAdjust0.DataIdent = "adjustMonthEnd"
-        Me.rbAdjust0.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbAdjust0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbAdjust0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbAdjust0.ForeColor = System.Drawing.Color.Black
         Me.rbAdjust0.Location = New System.Drawing.Point(14, 10)
@@ -665,7 +665,7 @@ Partial Class NormalForm
         'rbOrder0
         '
         Me.rbOrder0.DataIdent = "orderMonthDay"
-        Me.rbOrder0.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbOrder0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbOrder0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbOrder0.ForeColor = System.Drawing.Color.Black
         Me.rbOrder0.Location = New System.Drawing.Point(14, 12)
@@ -682,7 +682,7 @@ Partial Class NormalForm
         'rbOrder1
         '
         Me.rbOrder1.DataIdent = "orderMonthDay"
-        Me.rbOrder1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbOrder1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbOrder1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbOrder1.Location = New System.Drawing.Point(114, 12)
         Me.rbOrder1.Name = "rbOrder1"
@@ -713,7 +713,7 @@ Partial Class NormalForm
         'rbZero0
         '
         Me.rbZero0.DataIdent = "zeroSuppress"
-        Me.rbZero0.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbZero0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbZero0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbZero0.Location = New System.Drawing.Point(14, 12)
         Me.rbZero0.Name = "rbZero0"
@@ -729,7 +729,7 @@ Partial Class NormalForm
         'rbZero1
         '
         Me.rbZero1.DataIdent = "zeroSuppress"
-        Me.rbZero1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbZero1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbZero1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbZero1.Location = New System.Drawing.Point(114, 12)
         Me.rbZero1.Name = "rbZero1"
@@ -761,7 +761,7 @@ Partial Class NormalForm
         'rbUpdate2
         '
         Me.rbUpdate2.DataIdent = "autoUpdate"
-        Me.rbUpdate2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbUpdate2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbUpdate2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbUpdate2.Location = New System.Drawing.Point(12, 56)
         Me.rbUpdate2.Name = "rbUpdate2"
@@ -777,7 +777,7 @@ Partial Class NormalForm
         'rbUpdate1
         '
         Me.rbUpdate1.DataIdent = "autoUpdate"
-        Me.rbUpdate1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbUpdate1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbUpdate1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbUpdate1.Location = New System.Drawing.Point(12, 32)
         Me.rbUpdate1.Name = "rbUpdate1"
@@ -793,7 +793,7 @@ Partial Class NormalForm
         'rbUpdate0
         '
         Me.rbUpdate0.DataIdent = "autoUpdate"
-        Me.rbUpdate0.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rbUpdate0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbUpdate0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbUpdate0.Location = New System.Drawing.Point(12, 8)
         Me.rbUpdate0.Name = "rbUpdate0"
@@ -809,7 +809,7 @@ Partial Class NormalForm
         'lblAdjustMonthEnd
         '
         Me.lblAdjustMonthEnd.DataIdent = ""
-        Me.lblAdjustMonthEnd.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblAdjustMonthEnd.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAdjustMonthEnd.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAdjustMonthEnd.Location = New System.Drawing.Point(7, 192)
         Me.lblAdjustMonthEnd.Name = "lblAdjustMonthEnd"
@@ -826,7 +826,7 @@ Partial Class NormalForm
         'lblOrderMonthDay
         '
         Me.lblOrderMonthDay.DataIdent = ""
-        Me.lblOrderMonthDay.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblOrderMonthDay.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOrderMonthDay.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOrderMonthDay.Location = New System.Drawing.Point(7, 153)
         Me.lblOrderMonthDay.Name = "lblOrderMonthDay"
@@ -843,7 +843,7 @@ Partial Class NormalForm
         'lblZeroSuppress
         '
         Me.lblZeroSuppress.DataIdent = ""
-        Me.lblZeroSuppress.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblZeroSuppress.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblZeroSuppress.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblZeroSuppress.Location = New System.Drawing.Point(7, 114)
         Me.lblZeroSuppress.Name = "lblZeroSuppress"
@@ -860,7 +860,7 @@ Partial Class NormalForm
         'lblAutoUpdate
         '
         Me.lblAutoUpdate.DataIdent = ""
-        Me.lblAutoUpdate.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblAutoUpdate.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAutoUpdate.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAutoUpdate.Location = New System.Drawing.Point(7, 28)
         Me.lblAutoUpdate.Name = "lblAutoUpdate"
@@ -895,9 +895,9 @@ Partial Class NormalForm
         '
         'vsTermDay
         '
-        Me.vsTermDay.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ZERO_LEADING
+        Me.vsTermDay.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsTermDay.DataIdent = "termDay"
-        Me.vsTermDay.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.vsTermDay.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsTermDay.DecimalDigits = 0
         Me.vsTermDay.Interval = 100
         Me.vsTermDay.Location = New System.Drawing.Point(155, 88)
@@ -919,7 +919,7 @@ Partial Class NormalForm
         'lblTermDay
         '
         Me.lblTermDay.DataIdent = ""
-        Me.lblTermDay.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblTermDay.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTermDay.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTermDay.Location = New System.Drawing.Point(10, 88)
         Me.lblTermDay.Name = "lblTermDay"
@@ -935,9 +935,9 @@ Partial Class NormalForm
         '
         'vsTermMonth
         '
-        Me.vsTermMonth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ZERO_LEADING
+        Me.vsTermMonth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsTermMonth.DataIdent = "termMonth"
-        Me.vsTermMonth.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.vsTermMonth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsTermMonth.DecimalDigits = 0
         Me.vsTermMonth.Interval = 100
         Me.vsTermMonth.Location = New System.Drawing.Point(156, 59)
@@ -959,7 +959,7 @@ Partial Class NormalForm
         'lblTermMonth
         '
         Me.lblTermMonth.DataIdent = ""
-        Me.lblTermMonth.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblTermMonth.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTermMonth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTermMonth.Location = New System.Drawing.Point(11, 59)
         Me.lblTermMonth.Name = "lblTermMonth"
@@ -975,9 +975,9 @@ Partial Class NormalForm
         '
         'vsTermYear
         '
-        Me.vsTermYear.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ZERO_LEADING
+        Me.vsTermYear.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsTermYear.DataIdent = "termYear"
-        Me.vsTermYear.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.vsTermYear.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsTermYear.DecimalDigits = 0
         Me.vsTermYear.Interval = 100
         Me.vsTermYear.Location = New System.Drawing.Point(156, 28)
@@ -999,7 +999,7 @@ Partial Class NormalForm
         'lblTermYear
         '
         Me.lblTermYear.DataIdent = ""
-        Me.lblTermYear.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.lblTermYear.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTermYear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTermYear.Location = New System.Drawing.Point(11, 28)
         Me.lblTermYear.Name = "lblTermYear"
@@ -1041,9 +1041,9 @@ Partial Class NormalForm
         'btnLoadFile
         '
         Me.btnLoadFile.BorderColor = System.Drawing.Color.Empty
-        Me.btnLoadFile.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnLoadFile.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnLoadFile.DataIdent = ""
-        Me.btnLoadFile.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnLoadFile.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnLoadFile.DropDownMenu = Nothing
         Me.btnLoadFile.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnLoadFile.Icon = Nothing
@@ -1066,9 +1066,9 @@ Partial Class NormalForm
         'btnSaveFile
         '
         Me.btnSaveFile.BorderColor = System.Drawing.Color.Empty
-        Me.btnSaveFile.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnSaveFile.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSaveFile.DataIdent = ""
-        Me.btnSaveFile.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.btnSaveFile.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSaveFile.DropDownMenu = Nothing
         Me.btnSaveFile.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSaveFile.Icon = Nothing
@@ -1114,7 +1114,7 @@ Partial Class NormalForm
         'rbMinute2
         '
         Me.rbMinute2.DataIdent = ""
-        Me.rbMinute2.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbMinute2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbMinute2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbMinute2.Location = New System.Drawing.Point(369, 53)
         Me.rbMinute2.Name = "rbMinute2"
@@ -1131,7 +1131,7 @@ Partial Class NormalForm
         'rbMinute1
         '
         Me.rbMinute1.DataIdent = ""
-        Me.rbMinute1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbMinute1.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbMinute1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbMinute1.Location = New System.Drawing.Point(251, 53)
         Me.rbMinute1.Name = "rbMinute1"
@@ -1148,7 +1148,7 @@ Partial Class NormalForm
         'rbHour2
         '
         Me.rbHour2.DataIdent = ""
-        Me.rbHour2.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbHour2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbHour2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbHour2.Location = New System.Drawing.Point(133, 53)
         Me.rbHour2.Name = "rbHour2"
@@ -1165,7 +1165,7 @@ Partial Class NormalForm
         'rbHour1
         '
         Me.rbHour1.DataIdent = ""
-        Me.rbHour1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbHour1.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbHour1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbHour1.Location = New System.Drawing.Point(15, 53)
         Me.rbHour1.Name = "rbHour1"
@@ -1182,7 +1182,7 @@ Partial Class NormalForm
         'rbDay2
         '
         Me.rbDay2.DataIdent = ""
-        Me.rbDay2.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbDay2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbDay2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbDay2.Location = New System.Drawing.Point(603, 29)
         Me.rbDay2.Name = "rbDay2"
@@ -1199,7 +1199,7 @@ Partial Class NormalForm
         'rbDay1
         '
         Me.rbDay1.DataIdent = ""
-        Me.rbDay1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbDay1.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbDay1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbDay1.Location = New System.Drawing.Point(485, 29)
         Me.rbDay1.Name = "rbDay1"
@@ -1216,7 +1216,7 @@ Partial Class NormalForm
         'rbMonth2
         '
         Me.rbMonth2.DataIdent = ""
-        Me.rbMonth2.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbMonth2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbMonth2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbMonth2.Location = New System.Drawing.Point(369, 29)
         Me.rbMonth2.Name = "rbMonth2"
@@ -1233,7 +1233,7 @@ Partial Class NormalForm
         'rbMonth1
         '
         Me.rbMonth1.DataIdent = ""
-        Me.rbMonth1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbMonth1.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbMonth1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbMonth1.Location = New System.Drawing.Point(251, 29)
         Me.rbMonth1.Name = "rbMonth1"
@@ -1250,7 +1250,7 @@ Partial Class NormalForm
         'rbYear2
         '
         Me.rbYear2.DataIdent = ""
-        Me.rbYear2.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbYear2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbYear2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbYear2.Location = New System.Drawing.Point(133, 29)
         Me.rbYear2.Name = "rbYear2"
@@ -1267,7 +1267,7 @@ Partial Class NormalForm
         'rbYear1
         '
         Me.rbYear1.DataIdent = ""
-        Me.rbYear1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.rbYear1.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbYear1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbYear1.Location = New System.Drawing.Point(15, 29)
         Me.rbYear1.Name = "rbYear1"
@@ -1307,7 +1307,7 @@ Partial Class NormalForm
         'cbMinute2
         '
         Me.cbMinute2.DataIdent = "flagMinute2"
-        Me.cbMinute2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbMinute2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbMinute2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbMinute2.Location = New System.Drawing.Point(13, 245)
         Me.cbMinute2.Name = "cbMinute2"
@@ -1323,7 +1323,7 @@ Partial Class NormalForm
         'cbMinute1
         '
         Me.cbMinute1.DataIdent = "flagMinute1"
-        Me.cbMinute1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbMinute1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbMinute1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbMinute1.Location = New System.Drawing.Point(13, 221)
         Me.cbMinute1.Name = "cbMinute1"
@@ -1339,7 +1339,7 @@ Partial Class NormalForm
         'cbHour2
         '
         Me.cbHour2.DataIdent = "flagHour2"
-        Me.cbHour2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbHour2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbHour2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbHour2.Location = New System.Drawing.Point(13, 197)
         Me.cbHour2.Name = "cbHour2"
@@ -1355,7 +1355,7 @@ Partial Class NormalForm
         'cbHour1
         '
         Me.cbHour1.DataIdent = "flagHour1"
-        Me.cbHour1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbHour1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbHour1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbHour1.Location = New System.Drawing.Point(13, 173)
         Me.cbHour1.Name = "cbHour1"
@@ -1371,7 +1371,7 @@ Partial Class NormalForm
         'cbDay2
         '
         Me.cbDay2.DataIdent = "flagDay2"
-        Me.cbDay2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbDay2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbDay2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbDay2.Location = New System.Drawing.Point(13, 149)
         Me.cbDay2.Name = "cbDay2"
@@ -1387,7 +1387,7 @@ Partial Class NormalForm
         'cbDay1
         '
         Me.cbDay1.DataIdent = "flagDay1"
-        Me.cbDay1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbDay1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbDay1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbDay1.Location = New System.Drawing.Point(13, 125)
         Me.cbDay1.Name = "cbDay1"
@@ -1403,7 +1403,7 @@ Partial Class NormalForm
         'cbMonth2
         '
         Me.cbMonth2.DataIdent = "flagMonth2"
-        Me.cbMonth2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbMonth2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbMonth2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbMonth2.Location = New System.Drawing.Point(13, 101)
         Me.cbMonth2.Name = "cbMonth2"
@@ -1419,7 +1419,7 @@ Partial Class NormalForm
         'cbMonth1
         '
         Me.cbMonth1.DataIdent = "flagMonth1"
-        Me.cbMonth1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbMonth1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbMonth1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbMonth1.Location = New System.Drawing.Point(13, 77)
         Me.cbMonth1.Name = "cbMonth1"
@@ -1435,7 +1435,7 @@ Partial Class NormalForm
         'cbYear2
         '
         Me.cbYear2.DataIdent = "flagYear2"
-        Me.cbYear2.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbYear2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbYear2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbYear2.Location = New System.Drawing.Point(13, 53)
         Me.cbYear2.Name = "cbYear2"
@@ -1451,7 +1451,7 @@ Partial Class NormalForm
         'cbYear1
         '
         Me.cbYear1.DataIdent = "flagYear1"
-        Me.cbYear1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.cbYear1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbYear1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbYear1.Location = New System.Drawing.Point(13, 29)
         Me.cbYear1.Name = "cbYear1"
@@ -1490,7 +1490,7 @@ Partial Class NormalForm
         'RadioButtonEx1
         '
         Me.RadioButtonEx1.DataIdent = "overallJudge"
-        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx1.Location = New System.Drawing.Point(178, 26)
         Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -1506,7 +1506,7 @@ Partial Class NormalForm
         'rdoOverallJudge0
         '
         Me.rdoOverallJudge0.DataIdent = "overallJudge"
-        Me.rdoOverallJudge0.DataType = FZ_CustomControl.DATATYPE.STATUS_VALUE
+        Me.rdoOverallJudge0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoOverallJudge0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoOverallJudge0.Location = New System.Drawing.Point(57, 26)
         Me.rdoOverallJudge0.Name = "rdoOverallJudge0"
@@ -1522,7 +1522,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(7, 29)
         Me.LabelEx2.Name = "LabelEx2"
@@ -1539,7 +1539,7 @@ Partial Class NormalForm
         'UnitComboBox1
         '
         Me.UnitComboBox1.DataIdent = ""
-        Me.UnitComboBox1.DataType = FZ_CustomControl.DATATYPE.STATUS_STRING
+        Me.UnitComboBox1.DataType = FZ_CustomControl.DATATYPE.None
         Me.UnitComboBox1.FilterCategory = 0
         Me.UnitComboBox1.FilterItemName = "CharacterInspect"
         Me.UnitComboBox1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular)

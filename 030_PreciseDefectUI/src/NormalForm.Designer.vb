@@ -149,7 +149,7 @@ Partial Class NormalForm
         Me.figRegion.CircleMode = 1
         Me.figRegion.DataIdent = ""
         Me.figRegion.DataIdentNum_Figure = 0
-        Me.figRegion.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.figRegion.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figRegion.DeleteDisable = True
         Me.figRegion.FigureKind = &H3
         Me.figRegion.FigureMax = 8
@@ -197,9 +197,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.ROUNDEDRECTANGLE
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -222,9 +222,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.ROUNDEDRECTANGLE
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -247,9 +247,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.ROUNDEDRECTANGLE
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -273,7 +273,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -317,7 +317,7 @@ Partial Class NormalForm
         'chkDispElement
         '
         Me.chkDispElement.DataIdent = "dispElement"
-        Me.chkDispElement.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.chkDispElement.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkDispElement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkDispElement.Location = New System.Drawing.Point(8, 52)
         Me.chkDispElement.Name = "chkDispElement"
@@ -335,7 +335,7 @@ Partial Class NormalForm
         Me.chkDispProfile.Checked = True
         Me.chkDispProfile.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkDispProfile.DataIdent = "dispProfile"
-        Me.chkDispProfile.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.chkDispProfile.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkDispProfile.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkDispProfile.Location = New System.Drawing.Point(8, 28)
         Me.chkDispProfile.Name = "chkDispProfile"
@@ -351,7 +351,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Location = New System.Drawing.Point(13, 470)
         Me.lblMeassurement.Name = "lblMeassurement"
         Me.lblMeassurement.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -368,9 +368,9 @@ Partial Class NormalForm
         'btnMease
         '
         Me.btnMease.BorderColor = System.Drawing.Color.Empty
-        Me.btnMease.ButtonStyle = FZ_CustomControl.ButtonStyle.ROUNDEDRECTANGLE
+        Me.btnMease.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMease.DataIdent = ""
-        Me.btnMease.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.btnMease.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMease.DropDownMenu = Nothing
         Me.btnMease.Icon = Nothing
         Me.btnMease.IconDisabled = Nothing
@@ -409,7 +409,7 @@ Partial Class NormalForm
         'cmbColor
         '
         Me.cmbColor.DataIdent = "color"
-        Me.cmbColor.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.cmbColor.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbColor.Items.Add("##rbcolor0")
         Me.cmbColor.Items.Add("##rbcolor1")
@@ -424,7 +424,7 @@ Partial Class NormalForm
         'lblcolor
         '
         Me.lblcolor.DataIdent = ""
-        Me.lblcolor.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblcolor.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblcolor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblcolor.Location = New System.Drawing.Point(12, 29)
         Me.lblcolor.Name = "lblcolor"
@@ -442,7 +442,7 @@ Partial Class NormalForm
         'sldAreaJudge
         '
         Me.sldAreaJudge.DataIdent = "areaJudge"
-        Me.sldAreaJudge.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.sldAreaJudge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldAreaJudge.DecimalDigits = 0
         Me.sldAreaJudge.Interval = 10
         Me.sldAreaJudge.LargeChange = 5
@@ -454,7 +454,7 @@ Partial Class NormalForm
         Me.sldAreaJudge.PushMargin = 500
         Me.sldAreaJudge.RefreshWindow = Me.imgMain
         Me.sldAreaJudge.Size = New System.Drawing.Size(310, 81)
-        Me.sldAreaJudge.SliderStyle = FZ_CustomControl.ARRAYSTYLE.FREELINE
+        Me.sldAreaJudge.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldAreaJudge.SmallChange = 1
         Me.sldAreaJudge.StopChangeEvent = True
         Me.sldAreaJudge.TabIndex = 14
@@ -471,7 +471,7 @@ Partial Class NormalForm
         'chkMeasArea
         '
         Me.chkMeasArea.DataIdent = "measArea"
-        Me.chkMeasArea.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.chkMeasArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkMeasArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkMeasArea.Location = New System.Drawing.Point(12, 55)
         Me.chkMeasArea.Name = "chkMeasArea"
@@ -487,7 +487,7 @@ Partial Class NormalForm
         'lblMeasAreaCaution
         '
         Me.lblMeasAreaCaution.DataIdent = ""
-        Me.lblMeasAreaCaution.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblMeasAreaCaution.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasAreaCaution.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAreaCaution.ForeColor = System.Drawing.Color.Black
         Me.lblMeasAreaCaution.Location = New System.Drawing.Point(13, 443)
@@ -524,7 +524,7 @@ Partial Class NormalForm
         'lblCondDefValue
         '
         Me.lblCondDefValue.DataIdent = ""
-        Me.lblCondDefValue.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblCondDefValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCondDefValue.Location = New System.Drawing.Point(109, 24)
         Me.lblCondDefValue.Name = "lblCondDefValue"
         Me.lblCondDefValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -541,7 +541,7 @@ Partial Class NormalForm
         'numAreaJudge
         '
         Me.numAreaJudge.DataIdent = "upperArea"
-        Me.numAreaJudge.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.numAreaJudge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numAreaJudge.DecimalDigits = 4
         Me.numAreaJudge.Location = New System.Drawing.Point(209, 108)
         Me.numAreaJudge.MaxValue = 999999999.9999
@@ -560,7 +560,7 @@ Partial Class NormalForm
         'lblCondAreaValue
         '
         Me.lblCondAreaValue.DataIdent = ""
-        Me.lblCondAreaValue.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblCondAreaValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCondAreaValue.Location = New System.Drawing.Point(99, 108)
         Me.lblCondAreaValue.Name = "lblCondAreaValue"
         Me.lblCondAreaValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -577,7 +577,7 @@ Partial Class NormalForm
         'lblAreaJudge
         '
         Me.lblAreaJudge.DataIdent = ""
-        Me.lblAreaJudge.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblAreaJudge.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAreaJudge.Location = New System.Drawing.Point(8, 108)
         Me.lblAreaJudge.Name = "lblAreaJudge"
         Me.lblAreaJudge.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -594,7 +594,7 @@ Partial Class NormalForm
         'SliderSet1
         '
         Me.SliderSet1.DataIdent = "criteriaValue"
-        Me.SliderSet1.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.SliderSet1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.SliderSet1.DecimalDigits = 0
         Me.SliderSet1.Interval = 10
         Me.SliderSet1.LargeChange = 5
@@ -606,7 +606,7 @@ Partial Class NormalForm
         Me.SliderSet1.PushMargin = 500
         Me.SliderSet1.RefreshWindow = Me.imgMain
         Me.SliderSet1.Size = New System.Drawing.Size(335, 81)
-        Me.SliderSet1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.FREELINE
+        Me.SliderSet1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.SliderSet1.SmallChange = 1
         Me.SliderSet1.StopChangeEvent = True
         Me.SliderSet1.TabIndex = 15
@@ -652,7 +652,7 @@ Partial Class NormalForm
         'cbdirection8
         '
         Me.cbdirection8.DataIdent = "direction8"
-        Me.cbdirection8.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.cbdirection8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbdirection8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbdirection8.Location = New System.Drawing.Point(180, 226)
         Me.cbdirection8.Name = "cbdirection8"
@@ -668,7 +668,7 @@ Partial Class NormalForm
         'cbdirectionY
         '
         Me.cbdirectionY.DataIdent = "directionY"
-        Me.cbdirectionY.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.cbdirectionY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbdirectionY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbdirectionY.Location = New System.Drawing.Point(180, 204)
         Me.cbdirectionY.Name = "cbdirectionY"
@@ -684,7 +684,7 @@ Partial Class NormalForm
         'cbdirectionX
         '
         Me.cbdirectionX.DataIdent = "directionX"
-        Me.cbdirectionX.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.cbdirectionX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cbdirectionX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbdirectionX.Location = New System.Drawing.Point(180, 182)
         Me.cbdirectionX.Name = "cbdirectionX"
@@ -700,7 +700,7 @@ Partial Class NormalForm
         'lbldirection
         '
         Me.lbldirection.DataIdent = ""
-        Me.lbldirection.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lbldirection.DataType = FZ_CustomControl.DATATYPE.None
         Me.lbldirection.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lbldirection.Location = New System.Drawing.Point(12, 177)
         Me.lbldirection.Name = "lbldirection"
@@ -717,9 +717,9 @@ Partial Class NormalForm
         '
         'vsyCompPitch
         '
-        Me.vsyCompPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.vsyCompPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsyCompPitch.DataIdent = "yCompPitch"
-        Me.vsyCompPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.vsyCompPitch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsyCompPitch.DecimalDigits = 0
         Me.vsyCompPitch.Interval = 100
         Me.vsyCompPitch.Location = New System.Drawing.Point(188, 151)
@@ -741,7 +741,7 @@ Partial Class NormalForm
         'lblyCompPitch
         '
         Me.lblyCompPitch.DataIdent = ""
-        Me.lblyCompPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblyCompPitch.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblyCompPitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblyCompPitch.Location = New System.Drawing.Point(12, 151)
         Me.lblyCompPitch.Name = "lblyCompPitch"
@@ -758,9 +758,9 @@ Partial Class NormalForm
         '
         'vsxCompPitch
         '
-        Me.vsxCompPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.vsxCompPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsxCompPitch.DataIdent = "xCompPitch"
-        Me.vsxCompPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.vsxCompPitch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsxCompPitch.DecimalDigits = 0
         Me.vsxCompPitch.Interval = 100
         Me.vsxCompPitch.Location = New System.Drawing.Point(188, 125)
@@ -782,7 +782,7 @@ Partial Class NormalForm
         'lblxCompPitch
         '
         Me.lblxCompPitch.DataIdent = ""
-        Me.lblxCompPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblxCompPitch.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblxCompPitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblxCompPitch.Location = New System.Drawing.Point(12, 125)
         Me.lblxCompPitch.Name = "lblxCompPitch"
@@ -799,9 +799,9 @@ Partial Class NormalForm
         '
         'vsyElmPitch
         '
-        Me.vsyElmPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.vsyElmPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsyElmPitch.DataIdent = "yElmPitch"
-        Me.vsyElmPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.vsyElmPitch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsyElmPitch.DecimalDigits = 0
         Me.vsyElmPitch.Interval = 100
         Me.vsyElmPitch.Location = New System.Drawing.Point(188, 99)
@@ -823,7 +823,7 @@ Partial Class NormalForm
         'lblyElmPitch
         '
         Me.lblyElmPitch.DataIdent = ""
-        Me.lblyElmPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblyElmPitch.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblyElmPitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblyElmPitch.Location = New System.Drawing.Point(12, 99)
         Me.lblyElmPitch.Name = "lblyElmPitch"
@@ -840,9 +840,9 @@ Partial Class NormalForm
         '
         'vsxElmPitch
         '
-        Me.vsxElmPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.vsxElmPitch.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsxElmPitch.DataIdent = "xElmPitch"
-        Me.vsxElmPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.vsxElmPitch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsxElmPitch.DecimalDigits = 0
         Me.vsxElmPitch.Interval = 100
         Me.vsxElmPitch.Location = New System.Drawing.Point(188, 73)
@@ -864,7 +864,7 @@ Partial Class NormalForm
         'lblxElmPitch
         '
         Me.lblxElmPitch.DataIdent = ""
-        Me.lblxElmPitch.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblxElmPitch.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblxElmPitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblxElmPitch.Location = New System.Drawing.Point(12, 73)
         Me.lblxElmPitch.Name = "lblxElmPitch"
@@ -881,9 +881,9 @@ Partial Class NormalForm
         '
         'vsyElmSize
         '
-        Me.vsyElmSize.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.vsyElmSize.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsyElmSize.DataIdent = "yElmSize"
-        Me.vsyElmSize.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.vsyElmSize.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsyElmSize.DecimalDigits = 0
         Me.vsyElmSize.Interval = 100
         Me.vsyElmSize.Location = New System.Drawing.Point(188, 47)
@@ -905,7 +905,7 @@ Partial Class NormalForm
         'lblyElmSize
         '
         Me.lblyElmSize.DataIdent = ""
-        Me.lblyElmSize.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblyElmSize.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblyElmSize.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblyElmSize.Location = New System.Drawing.Point(12, 47)
         Me.lblyElmSize.Name = "lblyElmSize"
@@ -922,9 +922,9 @@ Partial Class NormalForm
         '
         'vsxElmSize
         '
-        Me.vsxElmSize.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.vsxElmSize.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsxElmSize.DataIdent = "xElmSize"
-        Me.vsxElmSize.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.vsxElmSize.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsxElmSize.DecimalDigits = 0
         Me.vsxElmSize.Interval = 100
         Me.vsxElmSize.Location = New System.Drawing.Point(188, 21)
@@ -946,7 +946,7 @@ Partial Class NormalForm
         'lblxElmSize
         '
         Me.lblxElmSize.DataIdent = ""
-        Me.lblxElmSize.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.lblxElmSize.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblxElmSize.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblxElmSize.Location = New System.Drawing.Point(12, 21)
         Me.lblxElmSize.Name = "lblxElmSize"
@@ -988,7 +988,7 @@ Partial Class NormalForm
         '
         Me.rbNo.Checked = True
         Me.rbNo.DataIdent = "overallJudge"
-        Me.rbNo.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.rbNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbNo.Location = New System.Drawing.Point(199, 34)
         Me.rbNo.Name = "rbNo"
@@ -1005,7 +1005,7 @@ Partial Class NormalForm
         '
         Me.rbYes.Checked = True
         Me.rbYes.DataIdent = "overallJudge"
-        Me.rbYes.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.rbYes.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rbYes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbYes.Location = New System.Drawing.Point(15, 34)
         Me.rbYes.Name = "rbYes"
@@ -1023,7 +1023,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx1.Checked = True
         Me.RadioButtonEx1.DataIdent = "figType"
-        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx1.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx1.Location = New System.Drawing.Point(19, 28)
         Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -1040,7 +1040,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx2.Checked = True
         Me.RadioButtonEx2.DataIdent = "figType"
-        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx2.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx2.Location = New System.Drawing.Point(126, 52)
         Me.RadioButtonEx2.Name = "RadioButtonEx2"
@@ -1057,7 +1057,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx3.Checked = True
         Me.RadioButtonEx3.DataIdent = "figType"
-        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx3.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx3.Location = New System.Drawing.Point(19, 52)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
@@ -1074,7 +1074,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx4.Checked = True
         Me.RadioButtonEx4.DataIdent = "figType"
-        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx4.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx4.Location = New System.Drawing.Point(233, 28)
         Me.RadioButtonEx4.Name = "RadioButtonEx4"
@@ -1091,7 +1091,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx5.Checked = True
         Me.RadioButtonEx5.DataIdent = "figType"
-        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx5.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx5.Location = New System.Drawing.Point(126, 28)
         Me.RadioButtonEx5.Name = "RadioButtonEx5"
@@ -1107,7 +1107,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(3, 254)
         Me.LabelEx1.Name = "LabelEx1"
@@ -1125,7 +1125,7 @@ Partial Class NormalForm
         'RadioButtonEx6
         '
         Me.RadioButtonEx6.DataIdent = "color"
-        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx6.Location = New System.Drawing.Point(283, 254)
         Me.RadioButtonEx6.Name = "RadioButtonEx6"
@@ -1141,7 +1141,7 @@ Partial Class NormalForm
         'RadioButtonEx7
         '
         Me.RadioButtonEx7.DataIdent = "color"
-        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx7.Location = New System.Drawing.Point(209, 254)
         Me.RadioButtonEx7.Name = "RadioButtonEx7"
@@ -1157,7 +1157,7 @@ Partial Class NormalForm
         'RadioButtonEx8
         '
         Me.RadioButtonEx8.DataIdent = "color"
-        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx8.Location = New System.Drawing.Point(135, 254)
         Me.RadioButtonEx8.Name = "RadioButtonEx8"
@@ -1173,7 +1173,7 @@ Partial Class NormalForm
         'CheckBoxEx1
         '
         Me.CheckBoxEx1.DataIdent = "direction8"
-        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx1.Location = New System.Drawing.Point(202, 230)
         Me.CheckBoxEx1.Name = "CheckBoxEx1"
@@ -1189,7 +1189,7 @@ Partial Class NormalForm
         'CheckBoxEx2
         '
         Me.CheckBoxEx2.DataIdent = "directionY"
-        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx2.Location = New System.Drawing.Point(202, 206)
         Me.CheckBoxEx2.Name = "CheckBoxEx2"
@@ -1205,7 +1205,7 @@ Partial Class NormalForm
         'CheckBoxEx3
         '
         Me.CheckBoxEx3.DataIdent = "directionX"
-        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx3.Location = New System.Drawing.Point(202, 182)
         Me.CheckBoxEx3.Name = "CheckBoxEx3"
@@ -1221,7 +1221,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(3, 182)
         Me.LabelEx2.Name = "LabelEx2"
@@ -1238,9 +1238,9 @@ Partial Class NormalForm
         '
         'ValueSetControl1
         '
-        Me.ValueSetControl1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.ValueSetControl1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl1.DataIdent = "yCompPitch"
-        Me.ValueSetControl1.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.ValueSetControl1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl1.DecimalDigits = 0
         Me.ValueSetControl1.Interval = 100
         Me.ValueSetControl1.Location = New System.Drawing.Point(202, 151)
@@ -1262,7 +1262,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(3, 156)
         Me.LabelEx3.Name = "LabelEx3"
@@ -1279,9 +1279,9 @@ Partial Class NormalForm
         '
         'ValueSetControl2
         '
-        Me.ValueSetControl2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.ValueSetControl2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl2.DataIdent = "xCompPitch"
-        Me.ValueSetControl2.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.ValueSetControl2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl2.DecimalDigits = 0
         Me.ValueSetControl2.Interval = 100
         Me.ValueSetControl2.Location = New System.Drawing.Point(202, 125)
@@ -1303,7 +1303,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(3, 130)
         Me.LabelEx4.Name = "LabelEx4"
@@ -1320,9 +1320,9 @@ Partial Class NormalForm
         '
         'ValueSetControl3
         '
-        Me.ValueSetControl3.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.ValueSetControl3.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl3.DataIdent = "yElmPitch"
-        Me.ValueSetControl3.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.ValueSetControl3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl3.DecimalDigits = 0
         Me.ValueSetControl3.Interval = 100
         Me.ValueSetControl3.Location = New System.Drawing.Point(202, 99)
@@ -1344,7 +1344,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(3, 104)
         Me.LabelEx5.Name = "LabelEx5"
@@ -1361,9 +1361,9 @@ Partial Class NormalForm
         '
         'ValueSetControl4
         '
-        Me.ValueSetControl4.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.ValueSetControl4.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl4.DataIdent = "xElmPitch"
-        Me.ValueSetControl4.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.ValueSetControl4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl4.DecimalDigits = 0
         Me.ValueSetControl4.Interval = 100
         Me.ValueSetControl4.Location = New System.Drawing.Point(202, 73)
@@ -1385,7 +1385,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(3, 78)
         Me.LabelEx6.Name = "LabelEx6"
@@ -1402,9 +1402,9 @@ Partial Class NormalForm
         '
         'ValueSetControl5
         '
-        Me.ValueSetControl5.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.ValueSetControl5.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl5.DataIdent = "yElmSize"
-        Me.ValueSetControl5.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.ValueSetControl5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl5.DecimalDigits = 0
         Me.ValueSetControl5.Interval = 100
         Me.ValueSetControl5.Location = New System.Drawing.Point(202, 47)
@@ -1426,7 +1426,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(3, 52)
         Me.LabelEx7.Name = "LabelEx7"
@@ -1443,9 +1443,9 @@ Partial Class NormalForm
         '
         'ValueSetControl6
         '
-        Me.ValueSetControl6.AdjustMode = FZ_CustomControl.ARRAYSTYLE.POINTLIST
+        Me.ValueSetControl6.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl6.DataIdent = "xElmSize"
-        Me.ValueSetControl6.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
+        Me.ValueSetControl6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl6.DecimalDigits = 0
         Me.ValueSetControl6.Interval = 100
         Me.ValueSetControl6.Location = New System.Drawing.Point(202, 21)
@@ -1467,7 +1467,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(3, 26)
         Me.LabelEx8.Name = "LabelEx8"

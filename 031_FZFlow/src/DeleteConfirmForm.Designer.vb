@@ -28,9 +28,9 @@ Partial Class DeleteConfirmForm
         'btnYes
         '
         Me.btnYes.BorderColor = System.Drawing.Color.Empty
-        Me.btnYes.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnYes.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnYes.DataIdent = ""
-        Me.btnYes.DataType = FZ_CustomControl.DATATYPE.RSW
+        Me.btnYes.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnYes.DropDownMenu = Nothing
         Me.btnYes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnYes.Icon = Nothing
@@ -53,9 +53,9 @@ Partial Class DeleteConfirmForm
         'btnNo
         '
         Me.btnNo.BorderColor = System.Drawing.Color.Empty
-        Me.btnNo.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnNo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnNo.DataIdent = ""
-        Me.btnNo.DataType = FZ_CustomControl.DATATYPE.RSW
+        Me.btnNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnNo.DropDownMenu = Nothing
         Me.btnNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnNo.Icon = Nothing
@@ -78,7 +78,7 @@ Partial Class DeleteConfirmForm
         'lblMessage
         '
         Me.lblMessage.DataIdent = ""
-        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.RSW
+        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage.Location = New System.Drawing.Point(13, 16)
         Me.lblMessage.Name = "lblMessage"

@@ -49,9 +49,9 @@ Partial Class FZ_FlowForm
         'btnInsert
         '
         Me.btnInsert.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnInsert.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnInsert.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnInsert.DataIdent = ""
-        Me.btnInsert.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnInsert.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnInsert.DropDownMenu = Nothing
         Me.btnInsert.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnInsert.ForeColor = System.Drawing.Color.Teal
@@ -75,9 +75,9 @@ Partial Class FZ_FlowForm
         'btnProperty
         '
         Me.btnProperty.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnProperty.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnProperty.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnProperty.DataIdent = ""
-        Me.btnProperty.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnProperty.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnProperty.DropDownMenu = Nothing
         Me.btnProperty.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnProperty.ForeColor = System.Drawing.Color.Teal
@@ -101,9 +101,9 @@ Partial Class FZ_FlowForm
         'btnDelete
         '
         Me.btnDelete.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDelete.DataIdent = ""
-        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDelete.DropDownMenu = Nothing
         Me.btnDelete.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnDelete.ForeColor = System.Drawing.Color.Teal
@@ -127,9 +127,9 @@ Partial Class FZ_FlowForm
         'btnCopy
         '
         Me.btnCopy.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCopy.DataIdent = ""
-        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCopy.DropDownMenu = Nothing
         Me.btnCopy.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnCopy.ForeColor = System.Drawing.Color.Teal
@@ -153,9 +153,9 @@ Partial Class FZ_FlowForm
         'btnPaste
         '
         Me.btnPaste.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPaste.DataIdent = ""
-        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPaste.DropDownMenu = Nothing
         Me.btnPaste.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPaste.ForeColor = System.Drawing.Color.Teal
@@ -179,9 +179,9 @@ Partial Class FZ_FlowForm
         'btnMoveUp
         '
         Me.btnMoveUp.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnMoveUp.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnMoveUp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMoveUp.DataIdent = ""
-        Me.btnMoveUp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnMoveUp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMoveUp.DropDownMenu = Nothing
         Me.btnMoveUp.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnMoveUp.ForeColor = System.Drawing.Color.Teal
@@ -205,9 +205,9 @@ Partial Class FZ_FlowForm
         'btnMoveDown
         '
         Me.btnMoveDown.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnMoveDown.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnMoveDown.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMoveDown.DataIdent = ""
-        Me.btnMoveDown.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnMoveDown.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMoveDown.DropDownMenu = Nothing
         Me.btnMoveDown.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnMoveDown.ForeColor = System.Drawing.Color.Teal
@@ -231,7 +231,7 @@ Partial Class FZ_FlowForm
         'lblUnitName
         '
         Me.lblUnitName.DataIdent = ""
-        Me.lblUnitName.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblUnitName.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUnitName.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUnitName.ForeColor = System.Drawing.Color.White
         Me.lblUnitName.Location = New System.Drawing.Point(371, 413)
@@ -250,9 +250,9 @@ Partial Class FZ_FlowForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -275,9 +275,9 @@ Partial Class FZ_FlowForm
         'btnClose
         '
         Me.btnClose.BorderColor = System.Drawing.Color.Empty
-        Me.btnClose.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnClose.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClose.DataIdent = ""
-        Me.btnClose.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnClose.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClose.DropDownMenu = Nothing
         Me.btnClose.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClose.Icon = Nothing
@@ -314,9 +314,9 @@ Partial Class FZ_FlowForm
         'btnRename
         '
         Me.btnRename.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnRename.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnRename.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnRename.DataIdent = ""
-        Me.btnRename.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnRename.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnRename.DropDownMenu = Nothing
         Me.btnRename.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnRename.ForeColor = System.Drawing.Color.Teal
@@ -341,7 +341,7 @@ Partial Class FZ_FlowForm
         '
         Me.ImagePanel1.BackColor = System.Drawing.Color.White
         Me.ImagePanel1.BorderColor = System.Drawing.Color.Empty
-        Me.ImagePanel1.ImageDrawMode = FZ_CustomControl.DrawMode.Fit
+        Me.ImagePanel1.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.ImagePanel1.Location = New System.Drawing.Point(755, 470)
         Me.ImagePanel1.Name = "ImagePanel1"
         Me.ImagePanel1.PanelImage = Nothing
@@ -351,9 +351,9 @@ Partial Class FZ_FlowForm
         'btnAdd
         '
         Me.btnAdd.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnAdd.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnAdd.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAdd.DataIdent = ""
-        Me.btnAdd.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnAdd.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAdd.DropDownMenu = Nothing
         Me.btnAdd.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnAdd.ForeColor = System.Drawing.Color.Teal
@@ -377,9 +377,9 @@ Partial Class FZ_FlowForm
         'btnSearchDown
         '
         Me.btnSearchDown.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnSearchDown.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnSearchDown.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSearchDown.DataIdent = ""
-        Me.btnSearchDown.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnSearchDown.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSearchDown.DropDownMenu = Nothing
         Me.btnSearchDown.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSearchDown.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(198, Byte), Integer))
@@ -402,9 +402,9 @@ Partial Class FZ_FlowForm
         'btnSearchUp
         '
         Me.btnSearchUp.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnSearchUp.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnSearchUp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSearchUp.DataIdent = ""
-        Me.btnSearchUp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnSearchUp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSearchUp.DropDownMenu = Nothing
         Me.btnSearchUp.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSearchUp.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(198, Byte), Integer))
@@ -427,9 +427,9 @@ Partial Class FZ_FlowForm
         'btnTop
         '
         Me.btnTop.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnTop.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnTop.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnTop.DataIdent = ""
-        Me.btnTop.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnTop.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnTop.DropDownMenu = Nothing
         Me.btnTop.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnTop.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(198, Byte), Integer))
@@ -452,9 +452,9 @@ Partial Class FZ_FlowForm
         'btnBottom
         '
         Me.btnBottom.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnBottom.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnBottom.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnBottom.DataIdent = ""
-        Me.btnBottom.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnBottom.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnBottom.DropDownMenu = Nothing
         Me.btnBottom.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnBottom.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(198, Byte), Integer))
@@ -477,9 +477,9 @@ Partial Class FZ_FlowForm
         'btnUp
         '
         Me.btnUp.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnUp.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnUp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnUp.DataIdent = ""
-        Me.btnUp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnUp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnUp.DropDownMenu = Nothing
         Me.btnUp.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnUp.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(198, Byte), Integer))
@@ -502,9 +502,9 @@ Partial Class FZ_FlowForm
         'btnDown
         '
         Me.btnDown.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnDown.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnDown.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDown.DataIdent = ""
-        Me.btnDown.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnDown.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDown.DropDownMenu = Nothing
         Me.btnDown.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnDown.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(198, Byte), Integer), CType(CType(198, Byte), Integer))
@@ -582,9 +582,9 @@ Partial Class FZ_FlowForm
         'btnNewFolder
         '
         Me.btnNewFolder.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnNewFolder.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnNewFolder.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnNewFolder.DataIdent = ""
-        Me.btnNewFolder.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnNewFolder.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnNewFolder.DropDownMenu = Nothing
         Me.btnNewFolder.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnNewFolder.ForeColor = System.Drawing.Color.Teal
@@ -608,7 +608,7 @@ Partial Class FZ_FlowForm
         'UnitFlow1
         '
         Me.UnitFlow1.DataIdent = ""
-        Me.UnitFlow1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.UnitFlow1.DataType = FZ_CustomControl.DATATYPE.None
         Me.UnitFlow1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular)
         Me.UnitFlow1.ItemHeight = 45
         Me.UnitFlow1.Location = New System.Drawing.Point(0, 0)
@@ -661,9 +661,9 @@ Partial Class FZ_FlowForm
         'btnChangeAllFigureLocate
         '
         Me.btnChangeAllFigureLocate.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.btnChangeAllFigureLocate.ButtonStyle = FZ_CustomControl.ButtonStyle.Custom
+        Me.btnChangeAllFigureLocate.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnChangeAllFigureLocate.DataIdent = ""
-        Me.btnChangeAllFigureLocate.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnChangeAllFigureLocate.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnChangeAllFigureLocate.DropDownMenu = Nothing
         Me.btnChangeAllFigureLocate.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnChangeAllFigureLocate.ForeColor = System.Drawing.Color.Teal
@@ -687,7 +687,7 @@ Partial Class FZ_FlowForm
         'UnitFlow2
         '
         Me.UnitFlow2.DataIdent = ""
-        Me.UnitFlow2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.UnitFlow2.DataType = FZ_CustomControl.DATATYPE.None
         Me.UnitFlow2.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular)
         Me.UnitFlow2.ItemHeight = 45
         Me.UnitFlow2.Location = New System.Drawing.Point(730, 37)
@@ -725,7 +725,7 @@ Partial Class FZ_FlowForm
         'lblRefScene
         '
         Me.lblRefScene.DataIdent = ""
-        Me.lblRefScene.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblRefScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRefScene.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRefScene.ForeColor = System.Drawing.Color.White
         Me.lblRefScene.Location = New System.Drawing.Point(615, 13)

@@ -31,7 +31,7 @@ Partial Class UnitRenameForm
         'lblSource
         '
         Me.lblSource.DataIdent = ""
-        Me.lblSource.DataType = FZ_CustomControl.DATATYPE.String
+        Me.lblSource.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSource.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSource.Location = New System.Drawing.Point(20, 33)
         Me.lblSource.Name = "lblSource"
@@ -48,7 +48,7 @@ Partial Class UnitRenameForm
         'lblDestination
         '
         Me.lblDestination.DataIdent = ""
-        Me.lblDestination.DataType = FZ_CustomControl.DATATYPE.String
+        Me.lblDestination.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDestination.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDestination.Location = New System.Drawing.Point(20, 70)
         Me.lblDestination.Name = "lblDestination"
@@ -66,7 +66,7 @@ Partial Class UnitRenameForm
         '
         Me.skbDestination.Caption = " "
         Me.skbDestination.DataIdent = ""
-        Me.skbDestination.DataType = FZ_CustomControl.DATATYPE.String
+        Me.skbDestination.DataType = FZ_CustomControl.DATATYPE.None
         Me.skbDestination.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skbDestination.ForFileName = False
         Me.skbDestination.Location = New System.Drawing.Point(203, 67)
@@ -99,7 +99,7 @@ Partial Class UnitRenameForm
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
         Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.String
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -124,7 +124,7 @@ Partial Class UnitRenameForm
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
         Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.String
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing

@@ -679,7 +679,7 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
         Me.btnHelp.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnHelp.DropDownMenu = Nothing
@@ -704,7 +704,7 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
         Me.btnCancel.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnCancel.DropDownMenu = Nothing
@@ -729,7 +729,7 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
         Me.btnOK.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.btnOK.DropDownMenu = Nothing

@@ -49,9 +49,9 @@ Partial Class NonstopForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -74,9 +74,9 @@ Partial Class NonstopForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -159,7 +159,7 @@ Partial Class NonstopForm
         'lblSearchNum
         '
         Me.lblSearchNum.DataIdent = ""
-        Me.lblSearchNum.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblSearchNum.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchNum.Location = New System.Drawing.Point(12, 231)
         Me.lblSearchNum.Name = "lblSearchNum"
@@ -176,12 +176,12 @@ Partial Class NonstopForm
         '
         'limNum
         '
-        Me.limNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SingleDimension
+        Me.limNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limNum.BackColor = System.Drawing.SystemColors.Window
         Me.limNum.DataIdent = ""
         Me.limNum.DataIdentLow = "lowerSearchNum"
         Me.limNum.DataIdentUpp = "upperSearchNum"
-        Me.limNum.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.limNum.DataType = FZ_CustomControl.DATATYPE.None
         Me.limNum.DecimalDigits = 0
         Me.limNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limNum.Location = New System.Drawing.Point(131, 253)
@@ -202,7 +202,7 @@ Partial Class NonstopForm
         'lblMeasureSearchNum
         '
         Me.lblMeasureSearchNum.DataIdent = "angle"
-        Me.lblMeasureSearchNum.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblMeasureSearchNum.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureSearchNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureSearchNum.Location = New System.Drawing.Point(157, 231)
         Me.lblMeasureSearchNum.Name = "lblMeasureSearchNum"
@@ -219,12 +219,12 @@ Partial Class NonstopForm
         '
         'limAngle
         '
-        Me.limAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SingleDimension
+        Me.limAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAngle.BackColor = System.Drawing.SystemColors.Window
         Me.limAngle.DataIdent = ""
         Me.limAngle.DataIdentLow = "lowerRadius"
         Me.limAngle.DataIdentUpp = "upperRadius"
-        Me.limAngle.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.limAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.limAngle.DecimalDigits = 0
         Me.limAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAngle.Location = New System.Drawing.Point(131, 195)
@@ -245,7 +245,7 @@ Partial Class NonstopForm
         'lblMeassureAngle
         '
         Me.lblMeassureAngle.DataIdent = "angle"
-        Me.lblMeassureAngle.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblMeassureAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassureAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassureAngle.Location = New System.Drawing.Point(157, 176)
         Me.lblMeassureAngle.Name = "lblMeassureAngle"
@@ -262,12 +262,12 @@ Partial Class NonstopForm
         '
         'limCorr
         '
-        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SingleDimension
+        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limCorr.BackColor = System.Drawing.SystemColors.Window
         Me.limCorr.DataIdent = ""
         Me.limCorr.DataIdentLow = "lowerEvolution"
         Me.limCorr.DataIdentUpp = "upperEvolution"
-        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.limCorr.DecimalDigits = 0
         Me.limCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limCorr.Location = New System.Drawing.Point(131, 147)
@@ -288,7 +288,7 @@ Partial Class NonstopForm
         'lblMessureAngleTitle
         '
         Me.lblMessureAngleTitle.DataIdent = ""
-        Me.lblMessureAngleTitle.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblMessureAngleTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessureAngleTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessureAngleTitle.Location = New System.Drawing.Point(12, 176)
         Me.lblMessureAngleTitle.Name = "lblMessureAngleTitle"
@@ -306,7 +306,7 @@ Partial Class NonstopForm
         'lblCorr
         '
         Me.lblCorr.DataIdent = ""
-        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCorr.Location = New System.Drawing.Point(12, 125)
         Me.lblCorr.Name = "lblCorr"
@@ -324,7 +324,7 @@ Partial Class NonstopForm
         'lblMeasSearchY
         '
         Me.lblMeasSearchY.DataIdent = ""
-        Me.lblMeasSearchY.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblMeasSearchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasSearchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasSearchY.Location = New System.Drawing.Point(157, 72)
         Me.lblMeasSearchY.Name = "lblMeasSearchY"
@@ -342,7 +342,7 @@ Partial Class NonstopForm
         'lblMeasCorr
         '
         Me.lblMeasCorr.DataIdent = ""
-        Me.lblMeasCorr.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblMeasCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasCorr.Location = New System.Drawing.Point(157, 125)
         Me.lblMeasCorr.Name = "lblMeasCorr"
@@ -360,7 +360,7 @@ Partial Class NonstopForm
         'lblMeasSearchX
         '
         Me.lblMeasSearchX.DataIdent = ""
-        Me.lblMeasSearchX.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblMeasSearchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasSearchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasSearchX.Location = New System.Drawing.Point(157, 18)
         Me.lblMeasSearchX.Name = "lblMeasSearchX"
@@ -377,12 +377,12 @@ Partial Class NonstopForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SingleDimension
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchY.Location = New System.Drawing.Point(131, 94)
@@ -402,12 +402,12 @@ Partial Class NonstopForm
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SingleDimension
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(131, 40)
@@ -428,7 +428,7 @@ Partial Class NonstopForm
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(12, 70)
         Me.lblSerchY.Name = "lblSerchY"
@@ -446,7 +446,7 @@ Partial Class NonstopForm
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.USER
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(12, 18)
         Me.lblSerchX.Name = "lblSerchX"

@@ -134,7 +134,7 @@ Partial Public Class NormalForm
         Me.rdoTurnOFF.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoTurnOFF.Checked = True
         Me.rdoTurnOFF.DataIdent = "rotation"
-        Me.rdoTurnOFF.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoTurnOFF.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoTurnOFF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoTurnOFF.Location = New System.Drawing.Point(106, 7)
         Me.rdoTurnOFF.Name = "rdoTurnOFF"
@@ -153,7 +153,7 @@ Partial Public Class NormalForm
         Me.rdoTurnOn.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoTurnOn.Checked = True
         Me.rdoTurnOn.DataIdent = "rotation"
-        Me.rdoTurnOn.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoTurnOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoTurnOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoTurnOn.Location = New System.Drawing.Point(3, 7)
         Me.rdoTurnOn.Name = "rdoTurnOn"
@@ -171,7 +171,7 @@ Partial Public Class NormalForm
         '
         Me.rdoChangeOFF.Checked = True
         Me.rdoChangeOFF.DataIdent = "chgsize"
-        Me.rdoChangeOFF.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoChangeOFF.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoChangeOFF.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoChangeOFF.Location = New System.Drawing.Point(108, 3)
         Me.rdoChangeOFF.Name = "rdoChangeOFF"
@@ -189,7 +189,7 @@ Partial Public Class NormalForm
         '
         Me.rdoChangeOn.Checked = True
         Me.rdoChangeOn.DataIdent = "chgsize"
-        Me.rdoChangeOn.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoChangeOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoChangeOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoChangeOn.Location = New System.Drawing.Point(5, 6)
         Me.rdoChangeOn.Name = "rdoChangeOn"
@@ -221,9 +221,9 @@ Partial Public Class NormalForm
         'btnEdgeDelEdit
         '
         Me.btnEdgeDelEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdgeDelEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnEdgeDelEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdgeDelEdit.DataIdent = ""
-        Me.btnEdgeDelEdit.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnEdgeDelEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdgeDelEdit.DropDownMenu = Nothing
         Me.btnEdgeDelEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdgeDelEdit.Icon = Nothing
@@ -245,7 +245,7 @@ Partial Public Class NormalForm
         'lblModelEraseMes
         '
         Me.lblModelEraseMes.DataIdent = ""
-        Me.lblModelEraseMes.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblModelEraseMes.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblModelEraseMes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblModelEraseMes.Location = New System.Drawing.Point(9, 37)
         Me.lblModelEraseMes.Name = "lblModelEraseMes"
@@ -277,9 +277,9 @@ Partial Public Class NormalForm
         'btnModelMaskEdit
         '
         Me.btnModelMaskEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnModelMaskEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnModelMaskEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnModelMaskEdit.DataIdent = ""
-        Me.btnModelMaskEdit.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnModelMaskEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnModelMaskEdit.DropDownMenu = Nothing
         Me.btnModelMaskEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnModelMaskEdit.Icon = Nothing
@@ -301,7 +301,7 @@ Partial Public Class NormalForm
         'lblMaskArea
         '
         Me.lblMaskArea.DataIdent = ""
-        Me.lblMaskArea.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMaskArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaskArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaskArea.Location = New System.Drawing.Point(9, 37)
         Me.lblMaskArea.Name = "lblMaskArea"
@@ -332,7 +332,7 @@ Partial Public Class NormalForm
         Me.coorsetpos.DataIdent = ""
         Me.coorsetpos.DataIdentCalibrationMode = "calibration"
         Me.coorsetpos.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetpos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetpos.Location = New System.Drawing.Point(13, 4)
         Me.coorsetpos.Name = "coorsetpos"
@@ -366,7 +366,7 @@ Partial Public Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -385,7 +385,7 @@ Partial Public Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -418,7 +418,7 @@ Partial Public Class NormalForm
         'lblWarning
         '
         Me.lblWarning.DataIdent = ""
-        Me.lblWarning.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblWarning.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblWarning.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblWarning.ForeColor = System.Drawing.Color.Red
         Me.lblWarning.Location = New System.Drawing.Point(21, 12)
@@ -454,7 +454,7 @@ Partial Public Class NormalForm
         'lblDisplayKind
         '
         Me.lblDisplayKind.DataIdent = ""
-        Me.lblDisplayKind.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblDisplayKind.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDisplayKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDisplayKind.Location = New System.Drawing.Point(14, 26)
         Me.lblDisplayKind.Name = "lblDisplayKind"
@@ -472,7 +472,7 @@ Partial Public Class NormalForm
         'rdoRadius
         '
         Me.rdoRadius.DataIdent = "DisplayParameter"
-        Me.rdoRadius.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoRadius.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoRadius.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoRadius.Location = New System.Drawing.Point(173, 49)
         Me.rdoRadius.Name = "rdoRadius"
@@ -513,7 +513,7 @@ Partial Public Class NormalForm
         'rdoDispNone
         '
         Me.rdoDispNone.DataIdent = "DisplayParameter"
-        Me.rdoDispNone.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoDispNone.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDispNone.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDispNone.Location = New System.Drawing.Point(173, 22)
         Me.rdoDispNone.Name = "rdoDispNone"
@@ -529,7 +529,7 @@ Partial Public Class NormalForm
         'rdoCorr
         '
         Me.rdoCorr.DataIdent = "DisplayParameter"
-        Me.rdoCorr.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoCorr.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCorr.Location = New System.Drawing.Point(173, 76)
         Me.rdoCorr.Name = "rdoCorr"
@@ -564,7 +564,7 @@ Partial Public Class NormalForm
         'chkAdvancedSetting1
         '
         Me.chkAdvancedSetting1.DataIdent = "advancedSetting"
-        Me.chkAdvancedSetting1.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.chkAdvancedSetting1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkAdvancedSetting1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAdvancedSetting1.Location = New System.Drawing.Point(19, 78)
         Me.chkAdvancedSetting1.Name = "chkAdvancedSetting1"
@@ -579,7 +579,7 @@ Partial Public Class NormalForm
         'lblRadius1
         '
         Me.lblRadius1.DataIdent = ""
-        Me.lblRadius1.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblRadius1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRadius1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRadius1.Location = New System.Drawing.Point(8, 24)
         Me.lblRadius1.Name = "lblRadius1"
@@ -597,7 +597,7 @@ Partial Public Class NormalForm
         'lblCircleWidth1
         '
         Me.lblCircleWidth1.DataIdent = ""
-        Me.lblCircleWidth1.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblCircleWidth1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCircleWidth1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCircleWidth1.Location = New System.Drawing.Point(8, 51)
         Me.lblCircleWidth1.Name = "lblCircleWidth1"
@@ -614,9 +614,9 @@ Partial Public Class NormalForm
         '
         'ValRadius1
         '
-        Me.ValRadius1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.ValRadius1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValRadius1.DataIdent = "setRadius"
-        Me.ValRadius1.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ValRadius1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValRadius1.DecimalDigits = 0
         Me.ValRadius1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValRadius1.Interval = 100
@@ -638,9 +638,9 @@ Partial Public Class NormalForm
         '
         'ValCirclewidth1
         '
-        Me.ValCirclewidth1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.ValCirclewidth1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValCirclewidth1.DataIdent = "circleWidth"
-        Me.ValCirclewidth1.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ValCirclewidth1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValCirclewidth1.DecimalDigits = 0
         Me.ValCirclewidth1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValCirclewidth1.Interval = 100
@@ -678,7 +678,7 @@ Partial Public Class NormalForm
         'lblGroupingDistance1
         '
         Me.lblGroupingDistance1.DataIdent = ""
-        Me.lblGroupingDistance1.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblGroupingDistance1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblGroupingDistance1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblGroupingDistance1.Location = New System.Drawing.Point(9, 23)
         Me.lblGroupingDistance1.Name = "lblGroupingDistance1"
@@ -695,9 +695,9 @@ Partial Public Class NormalForm
         '
         'ValgroupingDistance1
         '
-        Me.ValgroupingDistance1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.ValgroupingDistance1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValgroupingDistance1.DataIdent = "groupingDistance"
-        Me.ValgroupingDistance1.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ValgroupingDistance1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValgroupingDistance1.DecimalDigits = 3
         Me.ValgroupingDistance1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValgroupingDistance1.Interval = 100
@@ -736,7 +736,7 @@ Partial Public Class NormalForm
         'rdoCircleType0
         '
         Me.rdoCircleType0.DataIdent = "ObjectVal"
-        Me.rdoCircleType0.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoCircleType0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCircleType0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCircleType0.Location = New System.Drawing.Point(24, 20)
         Me.rdoCircleType0.Name = "rdoCircleType0"
@@ -752,7 +752,7 @@ Partial Public Class NormalForm
         'rdoCircleType2
         '
         Me.rdoCircleType2.DataIdent = "ObjectVal"
-        Me.rdoCircleType2.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoCircleType2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCircleType2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCircleType2.Location = New System.Drawing.Point(24, 68)
         Me.rdoCircleType2.Name = "rdoCircleType2"
@@ -768,7 +768,7 @@ Partial Public Class NormalForm
         'rdoCircleType1
         '
         Me.rdoCircleType1.DataIdent = "ObjectVal"
-        Me.rdoCircleType1.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoCircleType1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCircleType1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCircleType1.Location = New System.Drawing.Point(24, 43)
         Me.rdoCircleType1.Name = "rdoCircleType1"
@@ -807,7 +807,7 @@ Partial Public Class NormalForm
         'lblRadius2
         '
         Me.lblRadius2.DataIdent = ""
-        Me.lblRadius2.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblRadius2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRadius2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRadius2.Location = New System.Drawing.Point(8, 22)
         Me.lblRadius2.Name = "lblRadius2"
@@ -824,9 +824,9 @@ Partial Public Class NormalForm
         '
         'ValRadius2
         '
-        Me.ValRadius2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.ValRadius2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValRadius2.DataIdent = "setRadius"
-        Me.ValRadius2.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ValRadius2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValRadius2.DecimalDigits = 0
         Me.ValRadius2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValRadius2.Interval = 100
@@ -849,7 +849,7 @@ Partial Public Class NormalForm
         'lblCircleWidth2
         '
         Me.lblCircleWidth2.DataIdent = ""
-        Me.lblCircleWidth2.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblCircleWidth2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCircleWidth2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCircleWidth2.Location = New System.Drawing.Point(8, 48)
         Me.lblCircleWidth2.Name = "lblCircleWidth2"
@@ -866,9 +866,9 @@ Partial Public Class NormalForm
         '
         'ValCirclewidth2
         '
-        Me.ValCirclewidth2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.ValCirclewidth2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValCirclewidth2.DataIdent = "circleWidth"
-        Me.ValCirclewidth2.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ValCirclewidth2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValCirclewidth2.DecimalDigits = 0
         Me.ValCirclewidth2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValCirclewidth2.Interval = 100
@@ -891,7 +891,7 @@ Partial Public Class NormalForm
         'chkAdvancedSetting2
         '
         Me.chkAdvancedSetting2.DataIdent = "advancedSetting"
-        Me.chkAdvancedSetting2.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.chkAdvancedSetting2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkAdvancedSetting2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAdvancedSetting2.Location = New System.Drawing.Point(19, 125)
         Me.chkAdvancedSetting2.Name = "chkAdvancedSetting2"
@@ -906,7 +906,7 @@ Partial Public Class NormalForm
         'cmbSortCondition
         '
         Me.cmbSortCondition.DataIdent = "sort"
-        Me.cmbSortCondition.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.cmbSortCondition.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSortCondition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSortCondition.Items.Add("テスト")
         Me.cmbSortCondition.Location = New System.Drawing.Point(166, 97)
@@ -919,7 +919,7 @@ Partial Public Class NormalForm
         'lblSortType
         '
         Me.lblSortType.DataIdent = ""
-        Me.lblSortType.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblSortType.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSortType.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSortType.Location = New System.Drawing.Point(8, 100)
         Me.lblSortType.Name = "lblSortType"
@@ -937,7 +937,7 @@ Partial Public Class NormalForm
         'lblCandidateLv
         '
         Me.lblCandidateLv.DataIdent = ""
-        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCandidateLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCandidateLv.Location = New System.Drawing.Point(8, 74)
         Me.lblCandidateLv.Name = "lblCandidateLv"
@@ -954,9 +954,9 @@ Partial Public Class NormalForm
         '
         'valCandidateLv
         '
-        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valCandidateLv.DataIdent = "candidateLevel"
-        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valCandidateLv.DecimalDigits = 0
         Me.valCandidateLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valCandidateLv.Interval = 100
@@ -994,7 +994,7 @@ Partial Public Class NormalForm
         'lblGroupingDistance2
         '
         Me.lblGroupingDistance2.DataIdent = ""
-        Me.lblGroupingDistance2.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblGroupingDistance2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblGroupingDistance2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblGroupingDistance2.Location = New System.Drawing.Point(8, 23)
         Me.lblGroupingDistance2.Name = "lblGroupingDistance2"
@@ -1011,9 +1011,9 @@ Partial Public Class NormalForm
         '
         'ValgroupingDistance2
         '
-        Me.ValgroupingDistance2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.ValgroupingDistance2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValgroupingDistance2.DataIdent = "groupingDistance"
-        Me.ValgroupingDistance2.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ValgroupingDistance2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValgroupingDistance2.DecimalDigits = 3
         Me.ValgroupingDistance2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValgroupingDistance2.Interval = 100
@@ -1051,7 +1051,7 @@ Partial Public Class NormalForm
         'rdoMultiSearch
         '
         Me.rdoMultiSearch.DataIdent = "SearchType"
-        Me.rdoMultiSearch.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoMultiSearch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMultiSearch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMultiSearch.Location = New System.Drawing.Point(200, 21)
         Me.rdoMultiSearch.Name = "rdoMultiSearch"
@@ -1067,7 +1067,7 @@ Partial Public Class NormalForm
         'rdoSingleSearch
         '
         Me.rdoSingleSearch.DataIdent = "SearchType"
-        Me.rdoSingleSearch.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.rdoSingleSearch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSingleSearch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSingleSearch.Location = New System.Drawing.Point(24, 21)
         Me.rdoSingleSearch.Name = "rdoSingleSearch"
@@ -1083,9 +1083,9 @@ Partial Public Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -1108,7 +1108,7 @@ Partial Public Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(21, 375)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -1153,12 +1153,12 @@ Partial Public Class NormalForm
         '
         'limCorr
         '
-        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.limCorr.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limCorr.BackColor = System.Drawing.SystemColors.Window
         Me.limCorr.DataIdent = ""
         Me.limCorr.DataIdentLow = "lowerEvolution"
         Me.limCorr.DataIdentUpp = "upperEvolution"
-        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.limCorr.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limCorr.DecimalDigits = 4
         Me.limCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limCorr.Location = New System.Drawing.Point(105, 142)
@@ -1179,7 +1179,7 @@ Partial Public Class NormalForm
         'lblMeassureCorr
         '
         Me.lblMeassureCorr.DataIdent = "correlation"
-        Me.lblMeassureCorr.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMeassureCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassureCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassureCorr.Location = New System.Drawing.Point(139, 120)
         Me.lblMeassureCorr.Name = "lblMeassureCorr"
@@ -1197,7 +1197,7 @@ Partial Public Class NormalForm
         'lblSearchNum
         '
         Me.lblSearchNum.DataIdent = ""
-        Me.lblSearchNum.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblSearchNum.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchNum.Location = New System.Drawing.Point(11, 216)
         Me.lblSearchNum.Name = "lblSearchNum"
@@ -1214,12 +1214,12 @@ Partial Public Class NormalForm
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(105, 40)
@@ -1238,12 +1238,12 @@ Partial Public Class NormalForm
         '
         'limNum
         '
-        Me.limNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.limNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limNum.BackColor = System.Drawing.SystemColors.Window
         Me.limNum.DataIdent = ""
         Me.limNum.DataIdentLow = "lowerSearchNum"
         Me.limNum.DataIdentUpp = "upperSearchNum"
-        Me.limNum.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.limNum.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limNum.DecimalDigits = 0
         Me.limNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limNum.Location = New System.Drawing.Point(105, 234)
@@ -1264,7 +1264,7 @@ Partial Public Class NormalForm
         'lblMeasureSearchNum
         '
         Me.lblMeasureSearchNum.DataIdent = "angle"
-        Me.lblMeasureSearchNum.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMeasureSearchNum.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureSearchNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureSearchNum.Location = New System.Drawing.Point(139, 216)
         Me.lblMeasureSearchNum.Name = "lblMeasureSearchNum"
@@ -1282,7 +1282,7 @@ Partial Public Class NormalForm
         'lblCorr
         '
         Me.lblCorr.DataIdent = ""
-        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCorr.Location = New System.Drawing.Point(8, 120)
         Me.lblCorr.Name = "lblCorr"
@@ -1299,12 +1299,12 @@ Partial Public Class NormalForm
         '
         'limRadius
         '
-        Me.limRadius.ArrayMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.limRadius.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limRadius.BackColor = System.Drawing.SystemColors.Window
         Me.limRadius.DataIdent = ""
         Me.limRadius.DataIdentLow = "lowerRadius"
         Me.limRadius.DataIdentUpp = "upperRadius"
-        Me.limRadius.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.limRadius.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limRadius.DecimalDigits = 4
         Me.limRadius.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limRadius.Location = New System.Drawing.Point(105, 188)
@@ -1325,7 +1325,7 @@ Partial Public Class NormalForm
         'lblMeasAngle
         '
         Me.lblMeasAngle.DataIdent = "correlation"
-        Me.lblMeasAngle.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMeasAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAngle.Location = New System.Drawing.Point(139, 169)
         Me.lblMeasAngle.Name = "lblMeasAngle"
@@ -1343,7 +1343,7 @@ Partial Public Class NormalForm
         'lblMeasSearchY
         '
         Me.lblMeasSearchY.DataIdent = "positionY"
-        Me.lblMeasSearchY.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMeasSearchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasSearchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasSearchY.Location = New System.Drawing.Point(139, 70)
         Me.lblMeasSearchY.Name = "lblMeasSearchY"
@@ -1361,7 +1361,7 @@ Partial Public Class NormalForm
         'lblAngle
         '
         Me.lblAngle.DataIdent = ""
-        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAngle.Location = New System.Drawing.Point(11, 169)
         Me.lblAngle.Name = "lblAngle"
@@ -1379,7 +1379,7 @@ Partial Public Class NormalForm
         'lblMeasSearchX
         '
         Me.lblMeasSearchX.DataIdent = "positionX"
-        Me.lblMeasSearchX.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblMeasSearchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasSearchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasSearchX.Location = New System.Drawing.Point(139, 21)
         Me.lblMeasSearchX.Name = "lblMeasSearchX"
@@ -1396,12 +1396,12 @@ Partial Public Class NormalForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchY.Location = New System.Drawing.Point(105, 92)
@@ -1422,7 +1422,7 @@ Partial Public Class NormalForm
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(8, 70)
         Me.lblSerchY.Name = "lblSerchY"
@@ -1440,7 +1440,7 @@ Partial Public Class NormalForm
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(8, 21)
         Me.lblSerchX.Name = "lblSerchX"
@@ -1467,9 +1467,9 @@ Partial Public Class NormalForm
         'btnMeasureRef
         '
         Me.btnMeasureRef.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasureRef.DataIdent = ""
-        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasureRef.DropDownMenu = Nothing
         Me.btnMeasureRef.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasureRef.Icon = Nothing
@@ -1508,7 +1508,7 @@ Partial Public Class NormalForm
         Me.stdsetRefPos.DataIdent = ""
         Me.stdsetRefPos.DataIdentPosX = "referencePosX"
         Me.stdsetRefPos.DataIdentPosY = "referencePosY"
-        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetRefPos.DecimalDigits = 0
         Me.stdsetRefPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetRefPos.ImageWindow = Nothing
@@ -1557,9 +1557,9 @@ Partial Public Class NormalForm
         'btnEdge
         '
         Me.btnEdge.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdge.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnEdge.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdge.DataIdent = ""
-        Me.btnEdge.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnEdge.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdge.DropDownMenu = Nothing
         Me.btnEdge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdge.Icon = Nothing
@@ -1613,7 +1613,7 @@ Partial Public Class NormalForm
         'sldEdgeLevel
         '
         Me.sldEdgeLevel.DataIdent = "edgeLowerLevel"
-        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevel.DecimalDigits = 0
         Me.sldEdgeLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevel.Interval = 100
@@ -1626,7 +1626,7 @@ Partial Public Class NormalForm
         Me.sldEdgeLevel.PushMargin = 500
         Me.sldEdgeLevel.RefreshWindow = Me.imgMain
         Me.sldEdgeLevel.Size = New System.Drawing.Size(303, 45)
-        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.BLANK
+        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevel.SmallChange = 1.0R
         Me.sldEdgeLevel.StopChangeEvent = True
         Me.sldEdgeLevel.TabIndex = 19
@@ -1642,7 +1642,7 @@ Partial Public Class NormalForm
         'cmbMaskSize
         '
         Me.cmbMaskSize.DataIdent = "maskSize"
-        Me.cmbMaskSize.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.cmbMaskSize.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbMaskSize.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbMaskSize.Items.Add("3X3")
         Me.cmbMaskSize.Items.Add("5X5")
@@ -1658,7 +1658,7 @@ Partial Public Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 64)
         Me.LabelEx3.Name = "LabelEx3"
@@ -1676,7 +1676,7 @@ Partial Public Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx2.Name = "LabelEx2"
@@ -1694,9 +1694,9 @@ Partial Public Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -1719,9 +1719,9 @@ Partial Public Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -1744,9 +1744,9 @@ Partial Public Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -1770,7 +1770,7 @@ Partial Public Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.BINARY
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -1804,7 +1804,7 @@ Partial Public Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = 3
         Me.figsetSetting.FigureMax = 1
@@ -1897,7 +1897,7 @@ Partial Public Class NormalForm
         Me.ColorSetControl1.DataIdent_GG = ""
         Me.ColorSetControl1.DataIdent_GR = ""
         Me.ColorSetControl1.DataIdent_R = "colorBakR"
-        Me.ColorSetControl1.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.ColorSetControl1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ColorSetControl1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ColorSetControl1.G = 0
         Me.ColorSetControl1.GB = 0
@@ -1918,7 +1918,7 @@ Partial Public Class NormalForm
         'chkColorUmu
         '
         Me.chkColorUmu.DataIdent = "colorSpecification"
-        Me.chkColorUmu.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.chkColorUmu.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkColorUmu.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkColorUmu.Location = New System.Drawing.Point(14, 27)
         Me.chkColorUmu.Name = "chkColorUmu"
@@ -1943,7 +1943,7 @@ Partial Public Class NormalForm
         Me.colsetReference.DataIdent_GG = ""
         Me.colsetReference.DataIdent_GR = ""
         Me.colsetReference.DataIdent_R = "colorObjR"
-        Me.colsetReference.DataType = FZ_CustomControl.DATATYPE.OPESETTING
+        Me.colsetReference.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colsetReference.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colsetReference.G = 0
         Me.colsetReference.GB = 0

@@ -127,7 +127,7 @@ Partial Class NormalForm
         'chkColorSelect
         '
         Me.chkColorSelect.DataIdent = "multiSelect"
-        Me.chkColorSelect.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.chkColorSelect.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkColorSelect.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkColorSelect.Location = New System.Drawing.Point(8, 2)
         Me.chkColorSelect.Name = "chkColorSelect"
@@ -219,7 +219,7 @@ Partial Class NormalForm
         'CheckBoxEx5
         '
         Me.CheckBoxEx5.DataIdent = "flag7"
-        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx5.Location = New System.Drawing.Point(279, 106)
         Me.CheckBoxEx5.Name = "CheckBoxEx5"
@@ -234,7 +234,7 @@ Partial Class NormalForm
         'CheckBoxEx6
         '
         Me.CheckBoxEx6.DataIdent = "flag5"
-        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx6.Location = New System.Drawing.Point(279, 79)
         Me.CheckBoxEx6.Name = "CheckBoxEx6"
@@ -249,7 +249,7 @@ Partial Class NormalForm
         'CheckBoxEx7
         '
         Me.CheckBoxEx7.DataIdent = "flag3"
-        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx7.Location = New System.Drawing.Point(279, 52)
         Me.CheckBoxEx7.Name = "CheckBoxEx7"
@@ -264,7 +264,7 @@ Partial Class NormalForm
         'CheckBoxEx8
         '
         Me.CheckBoxEx8.DataIdent = "flag1"
-        Me.CheckBoxEx8.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx8.Location = New System.Drawing.Point(279, 25)
         Me.CheckBoxEx8.Name = "CheckBoxEx8"
@@ -279,7 +279,7 @@ Partial Class NormalForm
         'CheckBoxEx4
         '
         Me.CheckBoxEx4.DataIdent = "flag6"
-        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx4.Location = New System.Drawing.Point(117, 106)
         Me.CheckBoxEx4.Name = "CheckBoxEx4"
@@ -294,7 +294,7 @@ Partial Class NormalForm
         'CheckBoxEx3
         '
         Me.CheckBoxEx3.DataIdent = "flag4"
-        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx3.Location = New System.Drawing.Point(117, 79)
         Me.CheckBoxEx3.Name = "CheckBoxEx3"
@@ -309,7 +309,7 @@ Partial Class NormalForm
         'CheckBoxEx2
         '
         Me.CheckBoxEx2.DataIdent = "flag2"
-        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx2.Location = New System.Drawing.Point(117, 52)
         Me.CheckBoxEx2.Name = "CheckBoxEx2"
@@ -338,7 +338,7 @@ Partial Class NormalForm
         'CheckBoxEx1
         '
         Me.CheckBoxEx1.DataIdent = "flag0"
-        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx1.Location = New System.Drawing.Point(117, 25)
         Me.CheckBoxEx1.Name = "CheckBoxEx1"
@@ -392,7 +392,7 @@ Partial Class NormalForm
         'rdArea7
         '
         Me.rdArea7.DataIdent = "colorSetArea"
-        Me.rdArea7.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea7.Location = New System.Drawing.Point(182, 106)
         Me.rdArea7.Name = "rdArea7"
@@ -409,7 +409,7 @@ Partial Class NormalForm
         'rdArea6
         '
         Me.rdArea6.DataIdent = "colorSetArea"
-        Me.rdArea6.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea6.Location = New System.Drawing.Point(19, 106)
         Me.rdArea6.Name = "rdArea6"
@@ -426,7 +426,7 @@ Partial Class NormalForm
         'rdArea5
         '
         Me.rdArea5.DataIdent = "colorSetArea"
-        Me.rdArea5.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea5.Location = New System.Drawing.Point(182, 79)
         Me.rdArea5.Name = "rdArea5"
@@ -443,7 +443,7 @@ Partial Class NormalForm
         'rdArea4
         '
         Me.rdArea4.DataIdent = "colorSetArea"
-        Me.rdArea4.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea4.Location = New System.Drawing.Point(19, 79)
         Me.rdArea4.Name = "rdArea4"
@@ -460,7 +460,7 @@ Partial Class NormalForm
         'rdArea3
         '
         Me.rdArea3.DataIdent = "colorSetArea"
-        Me.rdArea3.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea3.Location = New System.Drawing.Point(182, 52)
         Me.rdArea3.Name = "rdArea3"
@@ -477,7 +477,7 @@ Partial Class NormalForm
         'rdArea2
         '
         Me.rdArea2.DataIdent = "colorSetArea"
-        Me.rdArea2.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea2.Location = New System.Drawing.Point(19, 52)
         Me.rdArea2.Name = "rdArea2"
@@ -494,7 +494,7 @@ Partial Class NormalForm
         'rdArea1
         '
         Me.rdArea1.DataIdent = "colorSetArea"
-        Me.rdArea1.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea1.Location = New System.Drawing.Point(182, 25)
         Me.rdArea1.Name = "rdArea1"
@@ -512,7 +512,7 @@ Partial Class NormalForm
         '
         Me.rdArea0.Checked = True
         Me.rdArea0.DataIdent = "colorSetArea"
-        Me.rdArea0.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.rdArea0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea0.Location = New System.Drawing.Point(19, 25)
         Me.rdArea0.Name = "rdArea0"
@@ -528,7 +528,7 @@ Partial Class NormalForm
         'rdoBinaryImage
         '
         Me.rdoBinaryImage.DataIdent = ""
-        Me.rdoBinaryImage.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.rdoBinaryImage.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoBinaryImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoBinaryImage.Location = New System.Drawing.Point(25, 36)
         Me.rdoBinaryImage.Name = "rdoBinaryImage"
@@ -544,7 +544,7 @@ Partial Class NormalForm
         'rdoAllColorImage
         '
         Me.rdoAllColorImage.DataIdent = ""
-        Me.rdoAllColorImage.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.rdoAllColorImage.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoAllColorImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoAllColorImage.Location = New System.Drawing.Point(177, 36)
         Me.rdoAllColorImage.Name = "rdoAllColorImage"
@@ -575,9 +575,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -600,9 +600,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -625,9 +625,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -651,7 +651,7 @@ Partial Class NormalForm
         '
         Me.ZoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.ZoomMain.DataIdent = ""
-        Me.ZoomMain.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.ZoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.ZoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ZoomMain.ImageWindow = Me.imgMain
         Me.ZoomMain.Location = New System.Drawing.Point(373, 505)
@@ -689,9 +689,9 @@ Partial Class NormalForm
         'btnClear
         '
         Me.btnClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClear.DataIdent = ""
-        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClear.DropDownMenu = Nothing
         Me.btnClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClear.Icon = Nothing
@@ -714,7 +714,7 @@ Partial Class NormalForm
         'cmbBackGround
         '
         Me.cmbBackGround.DataIdent = "backGround0"
-        Me.cmbBackGround.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.cmbBackGround.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbBackGround.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbBackGround.Items.Add("##LabelBlack")
         Me.cmbBackGround.Items.Add("##LabelWhite")
@@ -731,7 +731,7 @@ Partial Class NormalForm
         'chkOrNot
         '
         Me.chkOrNot.DataIdent = "ornot0"
-        Me.chkOrNot.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.chkOrNot.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkOrNot.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkOrNot.Location = New System.Drawing.Point(19, 362)
         Me.chkOrNot.Name = "chkOrNot"
@@ -747,7 +747,7 @@ Partial Class NormalForm
         'lblBackGround
         '
         Me.lblBackGround.DataIdent = ""
-        Me.lblBackGround.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.lblBackGround.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblBackGround.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblBackGround.Location = New System.Drawing.Point(19, 386)
         Me.lblBackGround.Name = "lblBackGround"
@@ -765,7 +765,7 @@ Partial Class NormalForm
         'cmbFillMode
         '
         Me.cmbFillMode.DataIdent = "fill"
-        Me.cmbFillMode.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.cmbFillMode.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbFillMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbFillMode.Items.Add("##None")
         Me.cmbFillMode.Items.Add("##Edgefill")
@@ -780,7 +780,7 @@ Partial Class NormalForm
         'lblFill
         '
         Me.lblFill.DataIdent = ""
-        Me.lblFill.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.lblFill.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblFill.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblFill.Location = New System.Drawing.Point(19, 53)
         Me.lblFill.Name = "lblFill"
@@ -798,7 +798,7 @@ Partial Class NormalForm
         'chkAreaInv
         '
         Me.chkAreaInv.DataIdent = "invert"
-        Me.chkAreaInv.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.chkAreaInv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkAreaInv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAreaInv.Location = New System.Drawing.Point(194, 25)
         Me.chkAreaInv.Name = "chkAreaInv"
@@ -814,7 +814,7 @@ Partial Class NormalForm
         'chkAutomatic
         '
         Me.chkAutomatic.DataIdent = ""
-        Me.chkAutomatic.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.chkAutomatic.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAutomatic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAutomatic.Location = New System.Drawing.Point(19, 25)
         Me.chkAutomatic.Name = "chkAutomatic"
@@ -838,7 +838,7 @@ Partial Class NormalForm
         Me.colorExtract.DataIdent_SUpp = "upperS0"
         Me.colorExtract.DataIdent_VLow = "lowerV0"
         Me.colorExtract.DataIdent_VUpp = "upperV0"
-        Me.colorExtract.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.colorExtract.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colorExtract.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colorExtract.GetColorMode = FZ_CustomControl.ColorMode.HSV
         Me.colorExtract.H_Low = 0
@@ -879,7 +879,7 @@ Partial Class NormalForm
         'rdDispThrough
         '
         Me.rdDispThrough.DataIdent = ""
-        Me.rdDispThrough.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.rdDispThrough.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdDispThrough.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdDispThrough.Location = New System.Drawing.Point(148, 20)
         Me.rdDispThrough.Name = "rdDispThrough"
@@ -897,7 +897,7 @@ Partial Class NormalForm
         '
         Me.rdDsipFreeze.Checked = True
         Me.rdDsipFreeze.DataIdent = ""
-        Me.rdDsipFreeze.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.rdDsipFreeze.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdDsipFreeze.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdDsipFreeze.Location = New System.Drawing.Point(239, 20)
         Me.rdDsipFreeze.Name = "rdDsipFreeze"
@@ -913,7 +913,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(19, 23)
         Me.LabelEx2.Name = "LabelEx2"
@@ -931,7 +931,7 @@ Partial Class NormalForm
         'cmbImageKind
         '
         Me.cmbImageKind.DataIdent = "imageKind"
-        Me.cmbImageKind.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.cmbImageKind.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbImageKind.Items.Add("##MeasureImage")
         Me.cmbImageKind.Items.Add("##ExtractImage")
@@ -947,7 +947,7 @@ Partial Class NormalForm
         'lblImageKind
         '
         Me.lblImageKind.DataIdent = ""
-        Me.lblImageKind.DataType = FZ_CustomControl.DATATYPE.TEST
+        Me.lblImageKind.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblImageKind.Location = New System.Drawing.Point(19, 49)
         Me.lblImageKind.Name = "lblImageKind"
@@ -989,7 +989,7 @@ Partial Class NormalForm
         Me.figureset.CircleMode = 0
         Me.figureset.DataIdent = ""
         Me.figureset.DataIdentNum_Figure = 0
-        Me.figureset.DataType = FZ_CustomControl.DATATYPE.RANGE
+        Me.figureset.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figureset.DeleteDisable = True
         Me.figureset.FigureKind = 0
         Me.figureset.FigureMax = 1

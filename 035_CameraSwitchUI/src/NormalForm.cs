@@ -89,7 +89,7 @@ namespace CameraSwitch_UI
 			//
 			this.zoomMain.BackColor = Color.FromArgb(192, 192, 192);
 			this.zoomMain.DataIdent = "";
-			this.zoomMain.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.zoomMain.DataType = FZ_CustomControl.DATATYPE.None;
 			this.zoomMain.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.zoomMain.ImageWindow = this.imgMain;
 			this.zoomMain.Location = new System.Drawing.Point(373, 505);
@@ -145,7 +145,7 @@ namespace CameraSwitch_UI
 			//cmbCameraNo
 			//
 			this.cmbCameraNo.DataIdent = "cameraNo";
-			this.cmbCameraNo.DataType = FZ_CustomControl.DATATYPE.DATATYPE_INT;
+			this.cmbCameraNo.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.cmbCameraNo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.cmbCameraNo.Location = new System.Drawing.Point(177, 23);
 			this.cmbCameraNo.Name = "cmbCameraNo";
@@ -157,7 +157,7 @@ namespace CameraSwitch_UI
 			//lblCameraNo
 			//
 			this.lblCameraNo.DataIdent = "";
-			this.lblCameraNo.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.lblCameraNo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblCameraNo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.lblCameraNo.Location = new System.Drawing.Point(9, 26);
 			this.lblCameraNo.Name = "lblCameraNo";
@@ -175,9 +175,9 @@ namespace CameraSwitch_UI
 			//btnHelp
 			//
 			this.btnHelp.BorderColor = Color.Empty;
-			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.STYLE_ICON_TEXT_TOP;
+			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnHelp.DataIdent = "";
-			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnHelp.DropDownMenu = null;
 			this.btnHelp.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.btnHelp.Icon = null;
@@ -200,9 +200,9 @@ namespace CameraSwitch_UI
 			//btnCancel
 			//
 			this.btnCancel.BorderColor = Color.Empty;
-			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.STYLE_ICON_TEXT_TOP;
+			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCancel.DataIdent = "";
-			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCancel.DropDownMenu = null;
 			this.btnCancel.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.btnCancel.Icon = null;
@@ -225,9 +225,9 @@ namespace CameraSwitch_UI
 			//btnOK
 			//
 			this.btnOK.BorderColor = Color.Empty;
-			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.STYLE_ICON_TEXT_TOP;
+			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnOK.DataIdent = "";
-			this.btnOK.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE;
+			this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnOK.DropDownMenu = null;
 			this.btnOK.Font = new System.Drawing.Font("ＭＳ ゴシック", 10f, System.Drawing.FontStyle.Regular);
 			this.btnOK.Icon = null;

@@ -37,7 +37,7 @@ Partial Class FZ_AppMgrForm
         Me.pnlForm.Controls.Add(Me.btnLcdOff)
         Me.pnlForm.Controls.Add(Me.btnPnlSizeChange)
         Me.pnlForm.Controls.Add(Me.btnCapture)
-        Me.pnlForm.ImageDrawMode = FZ_CustomControl.DrawMode.Resize
+        Me.pnlForm.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.pnlForm.Location = New System.Drawing.Point(0, 0)
         Me.pnlForm.Name = "pnlForm"
         Me.pnlForm.PanelImage = Nothing
@@ -47,9 +47,9 @@ Partial Class FZ_AppMgrForm
         'btnLcdOff
         '
         Me.btnLcdOff.BorderColor = System.Drawing.Color.Empty
-        Me.btnLcdOff.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnLcdOff.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnLcdOff.DataIdent = ""
-        Me.btnLcdOff.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnLcdOff.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnLcdOff.DropDownMenu = Nothing
         Me.btnLcdOff.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnLcdOff.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -73,9 +73,9 @@ Partial Class FZ_AppMgrForm
         'btnPnlSizeChange
         '
         Me.btnPnlSizeChange.BorderColor = System.Drawing.Color.Gray
-        Me.btnPnlSizeChange.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnPnlSizeChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPnlSizeChange.DataIdent = ""
-        Me.btnPnlSizeChange.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnPnlSizeChange.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPnlSizeChange.DropDownMenu = Nothing
         Me.btnPnlSizeChange.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
         Me.btnPnlSizeChange.Icon = Nothing
@@ -98,9 +98,9 @@ Partial Class FZ_AppMgrForm
         'btnCapture
         '
         Me.btnCapture.BorderColor = System.Drawing.Color.Empty
-        Me.btnCapture.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnCapture.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCapture.DataIdent = ""
-        Me.btnCapture.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnCapture.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCapture.DropDownMenu = Nothing
         Me.btnCapture.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnCapture.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -128,9 +128,9 @@ Partial Class FZ_AppMgrForm
         'btnLine
         '
         Me.btnLine.BorderColor = System.Drawing.Color.Empty
-        Me.btnLine.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnLine.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnLine.DataIdent = ""
-        Me.btnLine.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnLine.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnLine.DropDownMenu = Nothing
         Me.btnLine.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnLine.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))

@@ -28,7 +28,7 @@ Partial Class PowerOffLDCForm
         'lblExplain
         '
         Me.lblExplain.DataIdent = ""
-        Me.lblExplain.DataType = FZ_CustomControl.DATATYPE.[NONE]
+        Me.lblExplain.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblExplain.Location = New System.Drawing.Point(12, 13)
         Me.lblExplain.Name = "lblExplain"
         Me.lblExplain.RefreshWindow = Nothing
@@ -44,9 +44,9 @@ Partial Class PowerOffLDCForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.LocalSet
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.[NONE]
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Icon = Nothing
         Me.btnOK.IconDisabled = Nothing
@@ -68,9 +68,9 @@ Partial Class PowerOffLDCForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.LocalSet
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.[NONE]
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Icon = Nothing
         Me.btnCancel.IconDisabled = Nothing

@@ -28,9 +28,9 @@ Partial Class SubConfirmForm
         '
         Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.LocalSet
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.[NONE]
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Icon = Nothing
         Me.btnOK.IconDisabled = Nothing
@@ -52,7 +52,7 @@ Partial Class SubConfirmForm
         'lblMessage
         '
         Me.lblMessage.DataIdent = ""
-        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.[NONE]
+        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage.Location = New System.Drawing.Point(20, 20)
         Me.lblMessage.Name = "lblMessage"
         Me.lblMessage.RefreshWindow = Nothing

@@ -106,7 +106,7 @@ namespace MeasureImageSwitch_UI
 			// unitcmbTarget
 			//
 			this.unitcmbTarget.DataIdent = "unitNo";
-			this.unitcmbTarget.DataType = FZ_CustomControl.DATATYPE.INT;
+			this.unitcmbTarget.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.unitcmbTarget.FilterCategories = new int[] { 2 };
 			this.unitcmbTarget.FilterCategory = 0;
 			this.unitcmbTarget.FilterItemName = "";

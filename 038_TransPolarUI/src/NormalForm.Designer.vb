@@ -98,7 +98,7 @@ Partial Class NormalForm
         'chkTransImage
         '
         Me.chkTransImage.DataIdent = "dispTransImage"
-        Me.chkTransImage.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.chkTransImage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTransImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTransImage.Location = New System.Drawing.Point(8, 28)
         Me.chkTransImage.Name = "chkTransImage"
@@ -132,7 +132,7 @@ Partial Class NormalForm
         'lblOverlapEnd
         '
         Me.lblOverlapEnd.DataIdent = ""
-        Me.lblOverlapEnd.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblOverlapEnd.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOverlapEnd.Location = New System.Drawing.Point(17, 118)
         Me.lblOverlapEnd.Name = "lblOverlapEnd"
         Me.lblOverlapEnd.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -149,7 +149,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Location = New System.Drawing.Point(17, 161)
         Me.LabelEx1.Name = "LabelEx1"
         Me.LabelEx1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -166,9 +166,9 @@ Partial Class NormalForm
         '
         'vsetOverlapEnd
         '
-        Me.vsetOverlapEnd.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Vertical
+        Me.vsetOverlapEnd.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsetOverlapEnd.DataIdent = "overlapEnd"
-        Me.vsetOverlapEnd.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.vsetOverlapEnd.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsetOverlapEnd.DecimalDigits = 0
         Me.vsetOverlapEnd.Interval = 100
         Me.vsetOverlapEnd.Location = New System.Drawing.Point(152, 118)
@@ -189,9 +189,9 @@ Partial Class NormalForm
         '
         'vsetOverlapStart
         '
-        Me.vsetOverlapStart.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Vertical
+        Me.vsetOverlapStart.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsetOverlapStart.DataIdent = "overlapStart"
-        Me.vsetOverlapStart.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.vsetOverlapStart.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.vsetOverlapStart.DecimalDigits = 0
         Me.vsetOverlapStart.Interval = 100
         Me.vsetOverlapStart.Location = New System.Drawing.Point(152, 161)
@@ -213,7 +213,7 @@ Partial Class NormalForm
         'sldCutOut
         '
         Me.sldCutOut.DataIdent = "cutOutAngle"
-        Me.sldCutOut.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.sldCutOut.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldCutOut.DecimalDigits = 0
         Me.sldCutOut.Interval = 100
         Me.sldCutOut.LargeChange = 10.0R
@@ -245,7 +245,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.NUMERIC
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = True
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = CType(1, Short)
@@ -269,7 +269,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -310,9 +310,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.UserImage
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -335,9 +335,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.UserImage
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -360,9 +360,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.UserImage
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing

@@ -643,9 +643,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnPanelCtrl
         '
         Me.btnPanelCtrl.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelCtrl.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnPanelCtrl.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelCtrl.DataIdent = ""
-        Me.btnPanelCtrl.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnPanelCtrl.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelCtrl.DropDownMenu = Nothing
         Me.btnPanelCtrl.Icon = Nothing
         Me.btnPanelCtrl.IconDisabled = Nothing
@@ -680,9 +680,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnPanel1
         '
         Me.btnPanel1.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel1.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnPanel1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel1.DataIdent = ""
-        Me.btnPanel1.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnPanel1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel1.DropDownMenu = Nothing
         Me.btnPanel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel1.ForeColor = System.Drawing.Color.LightGray
@@ -723,7 +723,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblImgLayout
         '
         Me.lblImgLayout.DataIdent = ""
-        Me.lblImgLayout.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblImgLayout.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImgLayout.Location = New System.Drawing.Point(10, 29)
         Me.lblImgLayout.Name = "lblImgLayout"
         Me.lblImgLayout.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -771,7 +771,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblActiveViewNo
         '
         Me.lblActiveViewNo.DataIdent = ""
-        Me.lblActiveViewNo.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblActiveViewNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblActiveViewNo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.lblActiveViewNo.Location = New System.Drawing.Point(115, 10)
         Me.lblActiveViewNo.Name = "lblActiveViewNo"
@@ -806,7 +806,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblImageModeMsg
         '
         Me.lblImageModeMsg.DataIdent = ""
-        Me.lblImageModeMsg.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblImageModeMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageModeMsg.Location = New System.Drawing.Point(5, 38)
         Me.lblImageModeMsg.Name = "lblImageModeMsg"
         Me.lblImageModeMsg.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -832,7 +832,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblActiveView
         '
         Me.lblActiveView.DataIdent = ""
-        Me.lblActiveView.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblActiveView.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblActiveView.Location = New System.Drawing.Point(5, 11)
         Me.lblActiveView.Name = "lblActiveView"
         Me.lblActiveView.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -849,7 +849,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblPosition
         '
         Me.lblPosition.DataIdent = ""
-        Me.lblPosition.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblPosition.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPosition.Location = New System.Drawing.Point(5, 63)
         Me.lblPosition.Name = "lblPosition"
         Me.lblPosition.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -866,7 +866,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblSubImageMsg
         '
         Me.lblSubImageMsg.DataIdent = ""
-        Me.lblSubImageMsg.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblSubImageMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSubImageMsg.Location = New System.Drawing.Point(5, 89)
         Me.lblSubImageMsg.Name = "lblSubImageMsg"
         Me.lblSubImageMsg.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -903,9 +903,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnPanel4
         '
         Me.btnPanel4.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel4.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnPanel4.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel4.DataIdent = ""
-        Me.btnPanel4.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnPanel4.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel4.DropDownMenu = Nothing
         Me.btnPanel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel4.ForeColor = System.Drawing.Color.LightGray
@@ -961,9 +961,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnPanel3
         '
         Me.btnPanel3.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel3.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnPanel3.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel3.DataIdent = ""
-        Me.btnPanel3.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnPanel3.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel3.DropDownMenu = Nothing
         Me.btnPanel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel3.ForeColor = System.Drawing.Color.LightGray
@@ -1009,9 +1009,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnPanel2
         '
         Me.btnPanel2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel2.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnPanel2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel2.DataIdent = ""
-        Me.btnPanel2.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnPanel2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel2.DropDownMenu = Nothing
         Me.btnPanel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel2.ForeColor = System.Drawing.Color.LightGray
@@ -1121,9 +1121,9 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.btnSelectImgNext.BackColor = System.Drawing.Color.Gray
         Me.btnSelectImgNext.BorderColor = System.Drawing.Color.DarkGray
-        Me.btnSelectImgNext.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnSelectImgNext.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSelectImgNext.DataIdent = ""
-        Me.btnSelectImgNext.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnSelectImgNext.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSelectImgNext.DropDownMenu = Nothing
         Me.btnSelectImgNext.Enabled = False
         Me.btnSelectImgNext.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
@@ -1149,9 +1149,9 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.btnSelectImg.BackColor = System.Drawing.Color.Gray
         Me.btnSelectImg.BorderColor = System.Drawing.Color.DarkGray
-        Me.btnSelectImg.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnSelectImg.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSelectImg.DataIdent = ""
-        Me.btnSelectImg.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnSelectImg.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSelectImg.DropDownMenu = Nothing
         Me.btnSelectImg.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnSelectImg.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -1176,7 +1176,7 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.lblImgName.BackColor = System.Drawing.Color.Gainsboro
         Me.lblImgName.DataIdent = ""
-        Me.lblImgName.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblImgName.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImgName.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.lblImgName.Location = New System.Drawing.Point(7, 38)
         Me.lblImgName.Name = "lblImgName"
@@ -1194,9 +1194,9 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.btnSelectImgPrev.BackColor = System.Drawing.Color.Gray
         Me.btnSelectImgPrev.BorderColor = System.Drawing.Color.DarkGray
-        Me.btnSelectImgPrev.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnSelectImgPrev.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSelectImgPrev.DataIdent = ""
-        Me.btnSelectImgPrev.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnSelectImgPrev.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSelectImgPrev.DropDownMenu = Nothing
         Me.btnSelectImgPrev.Enabled = False
         Me.btnSelectImgPrev.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
@@ -1267,9 +1267,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnPanel0
         '
         Me.btnPanel0.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel0.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnPanel0.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel0.DataIdent = ""
-        Me.btnPanel0.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnPanel0.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel0.DropDownMenu = Nothing
         Me.btnPanel0.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel0.ForeColor = System.Drawing.Color.LightGray
@@ -1320,9 +1320,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnEditFlow
         '
         Me.btnEditFlow.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnEditFlow.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnEditFlow.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEditFlow.DataIdent = ""
-        Me.btnEditFlow.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnEditFlow.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEditFlow.DropDownMenu = Nothing
         Me.btnEditFlow.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnEditFlow.ForeColor = System.Drawing.Color.Teal
@@ -1346,9 +1346,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnSave
         '
         Me.btnSave.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnSave.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnSave.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSave.DataIdent = ""
-        Me.btnSave.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnSave.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSave.DropDownMenu = Nothing
         Me.btnSave.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnSave.ForeColor = System.Drawing.Color.Teal
@@ -1372,9 +1372,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnScnChange
         '
         Me.btnScnChange.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnScnChange.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnScnChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnScnChange.DataIdent = ""
-        Me.btnScnChange.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnScnChange.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnScnChange.DropDownMenu = Nothing
         Me.btnScnChange.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnScnChange.ForeColor = System.Drawing.Color.Teal
@@ -1398,9 +1398,9 @@ Partial Public Class FZ_AdjustmentForm
         'btnMeas
         '
         Me.btnMeas.BorderColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(153, Byte), Integer))
-        Me.btnMeas.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnMeas.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeas.DataIdent = ""
-        Me.btnMeas.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnMeas.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeas.DropDownMenu = Nothing
         Me.btnMeas.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.btnMeas.ForeColor = System.Drawing.Color.Teal
@@ -1425,9 +1425,9 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.btnOperationForm.BackColor = System.Drawing.Color.Gray
         Me.btnOperationForm.BorderColor = System.Drawing.Color.Empty
-        Me.btnOperationForm.ButtonStyle = FZ_CustomControl.ButtonStyle.Simple
+        Me.btnOperationForm.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOperationForm.DataIdent = ""
-        Me.btnOperationForm.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.btnOperationForm.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOperationForm.DropDownMenu = Nothing
         Me.btnOperationForm.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnOperationForm.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -1470,7 +1470,7 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.lblPLCError.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblPLCError.DataIdent = ""
-        Me.lblPLCError.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblPLCError.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPLCError.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
         Me.lblPLCError.ForeColor = System.Drawing.Color.Red
         Me.lblPLCError.Location = New System.Drawing.Point(120, 47)
@@ -1491,7 +1491,7 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.lblLogError.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblLogError.DataIdent = ""
-        Me.lblLogError.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblLogError.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLogError.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
         Me.lblLogError.ForeColor = System.Drawing.Color.Red
         Me.lblLogError.Location = New System.Drawing.Point(120, 13)
@@ -1512,7 +1512,7 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.lblImageMode.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblImageMode.DataIdent = ""
-        Me.lblImageMode.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblImageMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageMode.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblImageMode.ForeColor = System.Drawing.Color.White
         Me.lblImageMode.Location = New System.Drawing.Point(361, 61)
@@ -1532,7 +1532,7 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.lblSignalOutputMsg.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblSignalOutputMsg.DataIdent = ""
-        Me.lblSignalOutputMsg.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblSignalOutputMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSignalOutputMsg.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblSignalOutputMsg.ForeColor = System.Drawing.Color.White
         Me.lblSignalOutputMsg.Location = New System.Drawing.Point(372, 42)
@@ -1552,7 +1552,7 @@ Partial Public Class FZ_AdjustmentForm
         '
         Me.lblAdjustingMsg.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblAdjustingMsg.DataIdent = ""
-        Me.lblAdjustingMsg.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblAdjustingMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAdjustingMsg.Font = New System.Drawing.Font("Arial", 20.0!, System.Drawing.FontStyle.Regular)
         Me.lblAdjustingMsg.ForeColor = System.Drawing.Color.White
         Me.lblAdjustingMsg.Location = New System.Drawing.Point(145, 8)
@@ -1571,7 +1571,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblScene
         '
         Me.lblScene.DataIdent = ""
-        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblScene.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblScene.ForeColor = System.Drawing.Color.White
         Me.lblScene.Location = New System.Drawing.Point(286, 23)
@@ -1590,7 +1590,7 @@ Partial Public Class FZ_AdjustmentForm
         'lblSceneGroup
         '
         Me.lblSceneGroup.DataIdent = ""
-        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.NON
+        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSceneGroup.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblSceneGroup.ForeColor = System.Drawing.Color.White
         Me.lblSceneGroup.Location = New System.Drawing.Point(288, 4)

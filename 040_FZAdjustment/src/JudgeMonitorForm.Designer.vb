@@ -31,7 +31,7 @@ Partial Class JudgeMonitorForm
         'ｌblResultMsg
         '
         Me.ｌblResultMsg.DataIdent = ""
-        Me.ｌblResultMsg.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.ｌblResultMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.ｌblResultMsg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ｌblResultMsg.Location = New System.Drawing.Point(3, 31)
         Me.ｌblResultMsg.Name = "ｌblResultMsg"
@@ -49,9 +49,9 @@ Partial Class JudgeMonitorForm
         'btnAdjust
         '
         Me.btnAdjust.BorderColor = System.Drawing.Color.Empty
-        Me.btnAdjust.ButtonStyle = FZ_CustomControl.ButtonStyle.蓄積形
+        Me.btnAdjust.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAdjust.DataIdent = ""
-        Me.btnAdjust.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.btnAdjust.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAdjust.DropDownMenu = Nothing
         Me.btnAdjust.Icon = Nothing
         Me.btnAdjust.IconDisabled = Nothing
@@ -73,9 +73,9 @@ Partial Class JudgeMonitorForm
         'btnMoveImage
         '
         Me.btnMoveImage.BorderColor = System.Drawing.Color.Empty
-        Me.btnMoveImage.ButtonStyle = FZ_CustomControl.ButtonStyle.蓄積形
+        Me.btnMoveImage.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMoveImage.DataIdent = ""
-        Me.btnMoveImage.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.btnMoveImage.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMoveImage.DropDownMenu = Nothing
         Me.btnMoveImage.Icon = Nothing
         Me.btnMoveImage.IconDisabled = Nothing
@@ -97,7 +97,7 @@ Partial Class JudgeMonitorForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(18, 104)
         Me.LabelEx3.Name = "LabelEx3"
@@ -116,7 +116,7 @@ Partial Class JudgeMonitorForm
         '
         Me.FolderBrowser1.ConnectionSelectEnable = False
         Me.FolderBrowser1.DataIdent = ""
-        Me.FolderBrowser1.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.FolderBrowser1.DataType = FZ_CustomControl.DATATYPE.None
         Me.FolderBrowser1.ExSupportFolder = New String() {"RAMDISK", "USBDISK"}
         Me.FolderBrowser1.FolderName = "FolderBrowser"
         Me.FolderBrowser1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -141,7 +141,7 @@ Partial Class JudgeMonitorForm
         Me.lblFileName.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblFileName.DataIdent = ""
-        Me.lblFileName.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.lblFileName.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblFileName.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblFileName.Location = New System.Drawing.Point(3, 4)
         Me.lblFileName.Name = "lblFileName"
@@ -158,9 +158,9 @@ Partial Class JudgeMonitorForm
         'btnVoid
         '
         Me.btnVoid.BorderColor = System.Drawing.Color.Empty
-        Me.btnVoid.ButtonStyle = FZ_CustomControl.ButtonStyle.蓄積形
+        Me.btnVoid.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnVoid.DataIdent = ""
-        Me.btnVoid.DataType = FZ_CustomControl.DATATYPE.Unknown
+        Me.btnVoid.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnVoid.DropDownMenu = Nothing
         Me.btnVoid.Icon = Nothing
         Me.btnVoid.IconDisabled = Nothing

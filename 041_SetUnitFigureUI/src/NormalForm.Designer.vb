@@ -150,9 +150,9 @@ Partial Class NormalForm
         'btnEdit
         '
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.SILVER_LOCKED
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = Nothing
@@ -174,9 +174,9 @@ Partial Class NormalForm
         '
         'valRegistNo
         '
-        Me.valRegistNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.INCREMENT
+        Me.valRegistNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRegistNo.DataIdent = "registFigureNo"
-        Me.valRegistNo.DataType = FZ_CustomControl.DATATYPE.DAT_CHANGE
+        Me.valRegistNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRegistNo.DecimalDigits = 0
         Me.valRegistNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRegistNo.Interval = 1
@@ -199,7 +199,7 @@ Partial Class NormalForm
         'lblTargetNo
         '
         Me.lblTargetNo.DataIdent = ""
-        Me.lblTargetNo.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.lblTargetNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTargetNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTargetNo.Location = New System.Drawing.Point(9, 87)
         Me.lblTargetNo.Name = "lblTargetNo"
@@ -217,7 +217,7 @@ Partial Class NormalForm
         'UnitcmbUnit
         '
         Me.UnitcmbUnit.DataIdent = "targetUnitNo"
-        Me.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.DAT_CHANGE
+        Me.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.UnitcmbUnit.FilterCategory = FZ_CustomControl.MEMCATE.UNDECIDED
         Me.UnitcmbUnit.FilterItemName = ""
         Me.UnitcmbUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -239,7 +239,7 @@ Partial Class NormalForm
         'lblRegistNo
         '
         Me.lblRegistNo.DataIdent = ""
-        Me.lblRegistNo.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.lblRegistNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRegistNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRegistNo.Location = New System.Drawing.Point(9, 59)
         Me.lblRegistNo.Name = "lblRegistNo"
@@ -257,7 +257,7 @@ Partial Class NormalForm
         'lblUnit
         '
         Me.lblUnit.DataIdent = ""
-        Me.lblUnit.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.lblUnit.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUnit.Location = New System.Drawing.Point(9, 27)
         Me.lblUnit.Name = "lblUnit"
@@ -275,9 +275,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.SILVER_LOCKED
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -300,9 +300,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.SILVER_LOCKED
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -325,9 +325,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.SILVER_LOCKED
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -351,7 +351,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.DAT_FIX
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)

@@ -96,9 +96,9 @@ Partial Class FZ_OperationForm
         'btnPanel0
         '
         Me.btnPanel0.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel0.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnPanel0.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel0.DataIdent = ""
-        Me.btnPanel0.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnPanel0.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel0.DropDownMenu = Nothing
         Me.btnPanel0.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel0.ForeColor = System.Drawing.Color.LightGray
@@ -143,9 +143,9 @@ Partial Class FZ_OperationForm
         'btnPanel1
         '
         Me.btnPanel1.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel1.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnPanel1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel1.DataIdent = ""
-        Me.btnPanel1.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnPanel1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel1.DropDownMenu = Nothing
         Me.btnPanel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel1.ForeColor = System.Drawing.Color.LightGray
@@ -192,9 +192,9 @@ Partial Class FZ_OperationForm
         'btnPanel2
         '
         Me.btnPanel2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel2.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnPanel2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel2.DataIdent = ""
-        Me.btnPanel2.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnPanel2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel2.DropDownMenu = Nothing
         Me.btnPanel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel2.ForeColor = System.Drawing.Color.LightGray
@@ -245,7 +245,7 @@ Partial Class FZ_OperationForm
         'lblImgLayout
         '
         Me.lblImgLayout.DataIdent = ""
-        Me.lblImgLayout.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblImgLayout.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImgLayout.Location = New System.Drawing.Point(10, PNL_LOCKBTN_WIDTH)
         Me.lblImgLayout.Name = "lblImgLayout"
         Me.lblImgLayout.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -262,9 +262,9 @@ Partial Class FZ_OperationForm
         'btnPanel3
         '
         Me.btnPanel3.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel3.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnPanel3.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel3.DataIdent = ""
-        Me.btnPanel3.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnPanel3.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel3.DropDownMenu = Nothing
         Me.btnPanel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel3.ForeColor = System.Drawing.Color.LightGray
@@ -321,7 +321,7 @@ Partial Class FZ_OperationForm
         Me.ipnlStep.BackColor = System.Drawing.Color.White
         Me.ipnlStep.BorderColor = System.Drawing.Color.Black
         Me.ipnlStep.Controls.Add(Me.lblImgMode)
-        Me.ipnlStep.ImageDrawMode = FZ_CustomControl.DrawMode.NotArrowExpand
+        Me.ipnlStep.ImageDrawMode = FZ_CustomControl.DrawMode.Center
         Me.ipnlStep.Location = New System.Drawing.Point(115, 35)
         Me.ipnlStep.Name = "ipnlStep"
         Me.ipnlStep.PanelImage = Nothing
@@ -338,7 +338,7 @@ Partial Class FZ_OperationForm
         'lblActiveViewNo
         '
         Me.lblActiveViewNo.DataIdent = ""
-        Me.lblActiveViewNo.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblActiveViewNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblActiveViewNo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.lblActiveViewNo.Location = New System.Drawing.Point(115, 10)
         Me.lblActiveViewNo.Name = "lblActiveViewNo"
@@ -356,7 +356,7 @@ Partial Class FZ_OperationForm
         'lblImageModeMsg
         '
         Me.lblImageModeMsg.DataIdent = ""
-        Me.lblImageModeMsg.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblImageModeMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageModeMsg.Location = New System.Drawing.Point(5, 35)
         Me.lblImageModeMsg.Name = "lblImageModeMsg"
         Me.lblImageModeMsg.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -391,7 +391,7 @@ Partial Class FZ_OperationForm
         'lblActiveView
         '
         Me.lblActiveView.DataIdent = ""
-        Me.lblActiveView.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblActiveView.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblActiveView.Location = New System.Drawing.Point(5, 10)
         Me.lblActiveView.Name = "lblActiveView"
         Me.lblActiveView.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -408,7 +408,7 @@ Partial Class FZ_OperationForm
         'lblPosition
         '
         Me.lblPosition.DataIdent = ""
-        Me.lblPosition.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblPosition.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPosition.Location = New System.Drawing.Point(5, 60)
         Me.lblPosition.Name = "lblPosition"
         Me.lblPosition.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -425,7 +425,7 @@ Partial Class FZ_OperationForm
         'lblSubImageMsg
         '
         Me.lblSubImageMsg.DataIdent = ""
-        Me.lblSubImageMsg.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblSubImageMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSubImageMsg.Location = New System.Drawing.Point(5, 85)
         Me.lblSubImageMsg.Name = "lblSubImageMsg"
         Me.lblSubImageMsg.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -487,9 +487,9 @@ Partial Class FZ_OperationForm
         'btnCallExt_base
         '
         Me.btnCallExt_base.BorderColor = System.Drawing.Color.Empty
-        Me.btnCallExt_base.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnCallExt_base.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCallExt_base.DataIdent = ""
-        Me.btnCallExt_base.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnCallExt_base.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCallExt_base.DropDownMenu = Nothing
         Me.btnCallExt_base.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnCallExt_base.Icon = Nothing
@@ -514,9 +514,9 @@ Partial Class FZ_OperationForm
         'btnPanel4
         '
         Me.btnPanel4.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel4.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnPanel4.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel4.DataIdent = ""
-        Me.btnPanel4.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnPanel4.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel4.DropDownMenu = Nothing
         Me.btnPanel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel4.ForeColor = System.Drawing.Color.LightGray
@@ -540,9 +540,9 @@ Partial Class FZ_OperationForm
         'btnPanelCtrl
         '
         Me.btnPanelCtrl.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelCtrl.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalCharacter
+        Me.btnPanelCtrl.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelCtrl.DataIdent = ""
-        Me.btnPanelCtrl.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.btnPanelCtrl.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelCtrl.DropDownMenu = Nothing
         Me.btnPanelCtrl.Icon = Nothing
         Me.btnPanelCtrl.IconDisabled = Nothing
@@ -564,7 +564,7 @@ Partial Class FZ_OperationForm
         '
         Me.pnlImageWindow.BackColor = System.Drawing.Color.White
         Me.pnlImageWindow.BorderColor = System.Drawing.Color.Empty
-        Me.pnlImageWindow.ImageDrawMode = FZ_CustomControl.DrawMode.NotArrowExpand
+        Me.pnlImageWindow.ImageDrawMode = FZ_CustomControl.DrawMode.Center
         Me.pnlImageWindow.Location = New System.Drawing.Point(0, 80)
         Me.pnlImageWindow.Name = "pnlImageWindow"
         Me.pnlImageWindow.PanelImage = Nothing
@@ -580,7 +580,7 @@ Partial Class FZ_OperationForm
         Me.pnlStatus.Controls.Add(Me.lblScene)
         Me.pnlStatus.Controls.Add(Me.lblSceneGroup)
         Me.pnlStatus.Controls.Add(Me.lblOperatingMsg)
-        Me.pnlStatus.ImageDrawMode = FZ_CustomControl.DrawMode.NotArrowExpand
+        Me.pnlStatus.ImageDrawMode = FZ_CustomControl.DrawMode.Center
         Me.pnlStatus.Location = New System.Drawing.Point(0, 0)
         Me.pnlStatus.Name = "pnlStatus"
         Me.pnlStatus.PanelImage = Nothing
@@ -591,7 +591,7 @@ Partial Class FZ_OperationForm
         '
         Me.lblLogError.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblLogError.DataIdent = ""
-        Me.lblLogError.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblLogError.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLogError.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblLogError.ForeColor = System.Drawing.Color.Red
         Me.lblLogError.Location = New System.Drawing.Point(140, 9)
@@ -611,7 +611,7 @@ Partial Class FZ_OperationForm
         'lblScene
         '
         Me.lblScene.DataIdent = ""
-        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblScene.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblScene.ForeColor = System.Drawing.Color.White
         Me.lblScene.Location = New System.Drawing.Point(364, 42)
@@ -630,7 +630,7 @@ Partial Class FZ_OperationForm
         'lblSceneGroup
         '
         Me.lblSceneGroup.DataIdent = ""
-        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSceneGroup.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblSceneGroup.ForeColor = System.Drawing.Color.White
         Me.lblSceneGroup.Location = New System.Drawing.Point(366, 9)
@@ -649,7 +649,7 @@ Partial Class FZ_OperationForm
         'lblOperatingMsg
         '
         Me.lblOperatingMsg.DataIdent = ""
-        Me.lblOperatingMsg.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblOperatingMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOperatingMsg.Font = New System.Drawing.Font("Arial", 20.0!, System.Drawing.FontStyle.Regular)
         Me.lblOperatingMsg.ForeColor = System.Drawing.Color.White
         Me.lblOperatingMsg.Location = New System.Drawing.Point(140, 8)
@@ -700,7 +700,7 @@ Partial Class FZ_OperationForm
         '
         Me.ImagePanel1.BackColor = System.Drawing.Color.White
         Me.ImagePanel1.BorderColor = System.Drawing.Color.Empty
-        Me.ImagePanel1.ImageDrawMode = FZ_CustomControl.DrawMode.NotArrowExpand
+        Me.ImagePanel1.ImageDrawMode = FZ_CustomControl.DrawMode.Center
         Me.ImagePanel1.Location = New System.Drawing.Point(0, 80)
         Me.ImagePanel1.Name = "ImagePanel1"
         Me.ImagePanel1.PanelImage = Nothing
@@ -711,7 +711,7 @@ Partial Class FZ_OperationForm
         'iplPanel
         '
         Me.iplPanel.BorderColor = System.Drawing.Color.Empty
-        Me.iplPanel.ImageDrawMode = FZ_CustomControl.DrawMode.NotArrowExpand
+        Me.iplPanel.ImageDrawMode = FZ_CustomControl.DrawMode.Center
         Me.iplPanel.Location = New System.Drawing.Point(768, 664)
         Me.iplPanel.Name = "iplPanel"
         Me.iplPanel.PanelImage = CType(resources.GetObject("iplPanel.PanelImage"), System.Drawing.Image)
@@ -785,7 +785,7 @@ Partial Class FZ_OperationForm
         '
         Me.lblPLCError.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblPLCError.DataIdent = ""
-        Me.lblPLCError.DataType = FZ_CustomControl.DATATYPE.NUMERICAL
+        Me.lblPLCError.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPLCError.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblPLCError.ForeColor = System.Drawing.Color.Red
         Me.lblPLCError.Location = New System.Drawing.Point(140, 42)

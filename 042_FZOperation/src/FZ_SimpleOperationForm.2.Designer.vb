@@ -92,9 +92,9 @@ Partial Class FZ_SimpleOperationForm
         'btnPanel0
         '
         Me.btnPanel0.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel0.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnPanel0.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel0.DataIdent = ""
-        Me.btnPanel0.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnPanel0.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel0.DropDownMenu = Nothing
         Me.btnPanel0.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel0.ForeColor = System.Drawing.Color.LightGray
@@ -139,9 +139,9 @@ Partial Class FZ_SimpleOperationForm
         'btnPanel1
         '
         Me.btnPanel1.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel1.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnPanel1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel1.DataIdent = ""
-        Me.btnPanel1.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnPanel1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel1.DropDownMenu = Nothing
         Me.btnPanel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel1.ForeColor = System.Drawing.Color.LightGray
@@ -188,9 +188,9 @@ Partial Class FZ_SimpleOperationForm
         'btnPanel2
         '
         Me.btnPanel2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel2.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnPanel2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel2.DataIdent = ""
-        Me.btnPanel2.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnPanel2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel2.DropDownMenu = Nothing
         Me.btnPanel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel2.ForeColor = System.Drawing.Color.LightGray
@@ -236,7 +236,7 @@ Partial Class FZ_SimpleOperationForm
         Me.ipnlStep.BackColor = System.Drawing.Color.White
         Me.ipnlStep.BorderColor = System.Drawing.Color.Black
         Me.ipnlStep.Controls.Add(Me.lblImgMode)
-        Me.ipnlStep.ImageDrawMode = FZ_CustomControl.DrawMode.Zoom
+        Me.ipnlStep.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.ipnlStep.Location = New System.Drawing.Point(120, 50)
         Me.ipnlStep.Name = "ipnlStep"
         Me.ipnlStep.PanelImage = Nothing
@@ -246,7 +246,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImgMode
         '
         Me.lblImgMode.DataIdent = ""
-        Me.lblImgMode.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImgMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImgMode.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.lblImgMode.Location = New System.Drawing.Point(0, 2)
         Me.lblImgMode.Name = "lblImgMode"
@@ -264,7 +264,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImageModeMsg
         '
         Me.lblImageModeMsg.DataIdent = ""
-        Me.lblImageModeMsg.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImageModeMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageModeMsg.Location = New System.Drawing.Point(10, 50)
         Me.lblImageModeMsg.Name = "lblImageModeMsg"
         Me.lblImageModeMsg.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -281,7 +281,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImgLayout
         '
         Me.lblImgLayout.DataIdent = ""
-        Me.lblImgLayout.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImgLayout.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImgLayout.Location = New System.Drawing.Point(10, PNL_LOCKBTN_WIDTH)
         Me.lblImgLayout.Name = "lblImgLayout"
         Me.lblImgLayout.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -298,9 +298,9 @@ Partial Class FZ_SimpleOperationForm
         'btnPanel3
         '
         Me.btnPanel3.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel3.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnPanel3.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel3.DataIdent = ""
-        Me.btnPanel3.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnPanel3.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel3.DropDownMenu = Nothing
         Me.btnPanel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel3.ForeColor = System.Drawing.Color.LightGray
@@ -353,7 +353,7 @@ Partial Class FZ_SimpleOperationForm
         'lblActiveViewNo
         '
         Me.lblActiveViewNo.DataIdent = ""
-        Me.lblActiveViewNo.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblActiveViewNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblActiveViewNo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.lblActiveViewNo.Location = New System.Drawing.Point(115, 10)
         Me.lblActiveViewNo.Name = "lblActiveViewNo"
@@ -389,7 +389,7 @@ Partial Class FZ_SimpleOperationForm
         'lblActiveView
         '
         Me.lblActiveView.DataIdent = ""
-        Me.lblActiveView.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblActiveView.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblActiveView.Location = New System.Drawing.Point(5, 10)
         Me.lblActiveView.Name = "lblActiveView"
         Me.lblActiveView.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -406,7 +406,7 @@ Partial Class FZ_SimpleOperationForm
         'lblPosition
         '
         Me.lblPosition.DataIdent = ""
-        Me.lblPosition.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblPosition.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPosition.Location = New System.Drawing.Point(5, 35)
         Me.lblPosition.Name = "lblPosition"
         Me.lblPosition.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -423,7 +423,7 @@ Partial Class FZ_SimpleOperationForm
         'lblSubImageMsg
         '
         Me.lblSubImageMsg.DataIdent = ""
-        Me.lblSubImageMsg.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblSubImageMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSubImageMsg.Location = New System.Drawing.Point(5, 60)
         Me.lblSubImageMsg.Name = "lblSubImageMsg"
         Me.lblSubImageMsg.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -485,9 +485,9 @@ Partial Class FZ_SimpleOperationForm
         'btnCallExt_base
         '
         Me.btnCallExt_base.BorderColor = System.Drawing.Color.Empty
-        Me.btnCallExt_base.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCallExt_base.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCallExt_base.DataIdent = ""
-        Me.btnCallExt_base.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnCallExt_base.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCallExt_base.DropDownMenu = Nothing
         Me.btnCallExt_base.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnCallExt_base.Icon = Nothing
@@ -511,9 +511,9 @@ Partial Class FZ_SimpleOperationForm
         'btnPanel4
         '
         Me.btnPanel4.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanel4.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnPanel4.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanel4.DataIdent = ""
-        Me.btnPanel4.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnPanel4.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanel4.DropDownMenu = Nothing
         Me.btnPanel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
         Me.btnPanel4.ForeColor = System.Drawing.Color.LightGray
@@ -537,9 +537,9 @@ Partial Class FZ_SimpleOperationForm
         'btnPanelCtrl
         '
         Me.btnPanelCtrl.BorderColor = System.Drawing.Color.Empty
-        Me.btnPanelCtrl.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnPanelCtrl.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPanelCtrl.DataIdent = ""
-        Me.btnPanelCtrl.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.btnPanelCtrl.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPanelCtrl.DropDownMenu = Nothing
         Me.btnPanelCtrl.Icon = Nothing
         Me.btnPanelCtrl.IconDisabled = Nothing
@@ -561,7 +561,7 @@ Partial Class FZ_SimpleOperationForm
         '
         Me.pnlImageWindow.BackColor = System.Drawing.Color.White
         Me.pnlImageWindow.BorderColor = System.Drawing.Color.Empty
-        Me.pnlImageWindow.ImageDrawMode = FZ_CustomControl.DrawMode.Zoom
+        Me.pnlImageWindow.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.pnlImageWindow.Location = New System.Drawing.Point(13, 80)
         Me.pnlImageWindow.Name = "pnlImageWindow"
         Me.pnlImageWindow.PanelImage = Nothing
@@ -581,7 +581,7 @@ Partial Class FZ_SimpleOperationForm
         Me.pnlStatus.Controls.Add(Me.lblScene)
         Me.pnlStatus.Controls.Add(Me.lblSceneGroup)
         Me.pnlStatus.Controls.Add(Me.lblOperatingMsg)
-        Me.pnlStatus.ImageDrawMode = FZ_CustomControl.DrawMode.Zoom
+        Me.pnlStatus.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.pnlStatus.Location = New System.Drawing.Point(0, 0)
         Me.pnlStatus.Name = "pnlStatus"
         Me.pnlStatus.PanelImage = Nothing
@@ -592,7 +592,7 @@ Partial Class FZ_SimpleOperationForm
         '
         Me.lblPLCError.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblPLCError.DataIdent = ""
-        Me.lblPLCError.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblPLCError.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPLCError.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblPLCError.ForeColor = System.Drawing.Color.Red
         Me.lblPLCError.Location = New System.Drawing.Point(370, 41)
@@ -613,7 +613,7 @@ Partial Class FZ_SimpleOperationForm
         '
         Me.lblLogError.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblLogError.DataIdent = ""
-        Me.lblLogError.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblLogError.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLogError.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblLogError.ForeColor = System.Drawing.Color.Red
         Me.lblLogError.Location = New System.Drawing.Point(34, 41)
@@ -633,7 +633,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImageMode2
         '
         Me.lblImageMode2.DataIdent = ""
-        Me.lblImageMode2.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImageMode2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageMode2.ForeColor = System.Drawing.Color.White
         Me.lblImageMode2.Location = New System.Drawing.Point(193, 43)
         Me.lblImageMode2.Name = "lblImageMode2"
@@ -651,7 +651,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImageMode1
         '
         Me.lblImageMode1.DataIdent = ""
-        Me.lblImageMode1.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImageMode1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageMode1.ForeColor = System.Drawing.Color.White
         Me.lblImageMode1.Location = New System.Drawing.Point(193, 23)
         Me.lblImageMode1.Name = "lblImageMode1"
@@ -669,7 +669,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImageMode3
         '
         Me.lblImageMode3.DataIdent = ""
-        Me.lblImageMode3.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImageMode3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageMode3.ForeColor = System.Drawing.Color.White
         Me.lblImageMode3.Location = New System.Drawing.Point(193, 62)
         Me.lblImageMode3.Name = "lblImageMode3"
@@ -687,7 +687,7 @@ Partial Class FZ_SimpleOperationForm
         'lblImageMode
         '
         Me.lblImageMode.DataIdent = ""
-        Me.lblImageMode.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblImageMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageMode.ForeColor = System.Drawing.Color.White
         Me.lblImageMode.Location = New System.Drawing.Point(193, 3)
         Me.lblImageMode.Name = "lblImageMode"
@@ -705,7 +705,7 @@ Partial Class FZ_SimpleOperationForm
         'lblScene
         '
         Me.lblScene.DataIdent = ""
-        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblScene.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblScene.ForeColor = System.Drawing.Color.White
         Me.lblScene.Location = New System.Drawing.Point(371, 41)
@@ -724,7 +724,7 @@ Partial Class FZ_SimpleOperationForm
         'lblSceneGroup
         '
         Me.lblSceneGroup.DataIdent = ""
-        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSceneGroup.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblSceneGroup.ForeColor = System.Drawing.Color.White
         Me.lblSceneGroup.Location = New System.Drawing.Point(371, 8)
@@ -743,7 +743,7 @@ Partial Class FZ_SimpleOperationForm
         'lblOperatingMsg
         '
         Me.lblOperatingMsg.DataIdent = ""
-        Me.lblOperatingMsg.DataType = FZ_CustomControl.DATATYPE.Unkown
+        Me.lblOperatingMsg.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOperatingMsg.Font = New System.Drawing.Font("Arial", 20.0!, System.Drawing.FontStyle.Regular)
         Me.lblOperatingMsg.ForeColor = System.Drawing.Color.White
         Me.lblOperatingMsg.Location = New System.Drawing.Point(60, 8)
@@ -794,7 +794,7 @@ Partial Class FZ_SimpleOperationForm
         '
         Me.ImagePanel1.BackColor = System.Drawing.Color.White
         Me.ImagePanel1.BorderColor = System.Drawing.Color.Empty
-        Me.ImagePanel1.ImageDrawMode = FZ_CustomControl.DrawMode.Zoom
+        Me.ImagePanel1.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.ImagePanel1.Location = New System.Drawing.Point(0, 80)
         Me.ImagePanel1.Name = "ImagePanel1"
         Me.ImagePanel1.PanelImage = Nothing
@@ -805,7 +805,7 @@ Partial Class FZ_SimpleOperationForm
         'iplPanel
         '
         Me.iplPanel.BorderColor = System.Drawing.Color.Empty
-        Me.iplPanel.ImageDrawMode = FZ_CustomControl.DrawMode.Zoom
+        Me.iplPanel.ImageDrawMode = FZ_CustomControl.DrawMode.Stretch
         Me.iplPanel.Location = New System.Drawing.Point(757, 713)
         Me.iplPanel.Name = "iplPanel"
         Me.iplPanel.PanelImage = CType(resources.GetObject("iplPanel.PanelImage"), System.Drawing.Image)

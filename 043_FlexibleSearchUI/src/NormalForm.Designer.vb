@@ -242,7 +242,7 @@ Partial Class NormalForm
         'lblStabValue2
         '
         Me.lblStabValue2.DataIdent = "searchSpeed"
-        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue2.Location = New System.Drawing.Point(70, 138)
         Me.lblStabValue2.Name = "lblStabValue2"
         Me.lblStabValue2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -259,7 +259,7 @@ Partial Class NormalForm
         'trkSeido2
         '
         Me.trkSeido2.DataIdent = "searchSpeed"
-        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido2.DecimalDigits = 0
         Me.trkSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido2.Interval = 100
@@ -272,7 +272,7 @@ Partial Class NormalForm
         Me.trkSeido2.PushMargin = 500
         Me.trkSeido2.RefreshWindow = Nothing
         Me.trkSeido2.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido2.SmallChange = CType(1, Long)
         Me.trkSeido2.StopChangeEvent = True
         Me.trkSeido2.TabIndex = 31
@@ -289,7 +289,7 @@ Partial Class NormalForm
         'lblStab2
         '
         Me.lblStab2.DataIdent = ""
-        Me.lblStab2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblStab2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab2.Location = New System.Drawing.Point(286, 140)
         Me.lblStab2.Name = "lblStab2"
@@ -307,7 +307,7 @@ Partial Class NormalForm
         'lblHighSpeed2
         '
         Me.lblHighSpeed2.DataIdent = ""
-        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed2.Location = New System.Drawing.Point(96, 139)
         Me.lblHighSpeed2.Name = "lblHighSpeed2"
@@ -325,7 +325,7 @@ Partial Class NormalForm
         'lblAntei2
         '
         Me.lblAntei2.DataIdent = ""
-        Me.lblAntei2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblAntei2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei2.Location = New System.Drawing.Point(9, 140)
         Me.lblAntei2.Name = "lblAntei2"
@@ -345,7 +345,7 @@ Partial Class NormalForm
         Me.chkTurn2.Checked = True
         Me.chkTurn2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkTurn2.DataIdent = ""
-        Me.chkTurn2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.chkTurn2.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkTurn2.Enabled = False
         Me.chkTurn2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn2.Location = New System.Drawing.Point(25, 42)
@@ -376,7 +376,7 @@ Partial Class NormalForm
         'lblTurnRange2
         '
         Me.lblTurnRange2.DataIdent = ""
-        Me.lblTurnRange2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblTurnRange2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange2.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange2.Name = "lblTurnRange2"
@@ -393,12 +393,12 @@ Partial Class NormalForm
         '
         'limTurnRange2
         '
-        Me.limTurnRange2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limTurnRange2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange2.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange2.DataIdent = ""
         Me.limTurnRange2.DataIdentLow = ""
         Me.limTurnRange2.DataIdentUpp = ""
-        Me.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.None
         Me.limTurnRange2.DecimalDigits = 0
         Me.limTurnRange2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange2.Location = New System.Drawing.Point(109, 18)
@@ -434,7 +434,7 @@ Partial Class NormalForm
         'lblSearchMode2
         '
         Me.lblSearchMode2.DataIdent = ""
-        Me.lblSearchMode2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSearchMode2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchMode2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchMode2.Location = New System.Drawing.Point(3, 3)
         Me.lblSearchMode2.Name = "lblSearchMode2"
@@ -454,7 +454,7 @@ Partial Class NormalForm
         Me.rdoSou2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou2.Checked = True
         Me.rdoSou2.DataIdent = ""
-        Me.rdoSou2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.rdoSou2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoSou2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou2.Location = New System.Drawing.Point(123, 2)
         Me.rdoSou2.Name = "rdoSou2"
@@ -472,7 +472,7 @@ Partial Class NormalForm
         Me.rdoKei2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei2.Checked = True
         Me.rdoKei2.DataIdent = ""
-        Me.rdoKei2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.rdoKei2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoKei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei2.Location = New System.Drawing.Point(193, 2)
         Me.rdoKei2.Name = "rdoKei2"
@@ -515,7 +515,7 @@ Partial Class NormalForm
         'lblSeidoValue
         '
         Me.lblSeidoValue.DataIdent = "accuracy"
-        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSeidoValue.Location = New System.Drawing.Point(70, 179)
         Me.lblSeidoValue.Name = "lblSeidoValue"
         Me.lblSeidoValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -532,7 +532,7 @@ Partial Class NormalForm
         'lblStabValue
         '
         Me.lblStabValue.DataIdent = "stability"
-        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue.Location = New System.Drawing.Point(70, 138)
         Me.lblStabValue.Name = "lblStabValue"
         Me.lblStabValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -549,7 +549,7 @@ Partial Class NormalForm
         'trkStab
         '
         Me.trkStab.DataIdent = "accuracy"
-        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkStab.DecimalDigits = 0
         Me.trkStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkStab.Interval = 100
@@ -562,7 +562,7 @@ Partial Class NormalForm
         Me.trkStab.PushMargin = 500
         Me.trkStab.RefreshWindow = Nothing
         Me.trkStab.Size = New System.Drawing.Size(131, 45)
-        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkStab.SmallChange = CType(1, Long)
         Me.trkStab.StopChangeEvent = True
         Me.trkStab.TabIndex = 33
@@ -578,7 +578,7 @@ Partial Class NormalForm
         'trkSeido1
         '
         Me.trkSeido1.DataIdent = "stability"
-        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido1.DecimalDigits = 0
         Me.trkSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido1.Interval = 100
@@ -591,7 +591,7 @@ Partial Class NormalForm
         Me.trkSeido1.PushMargin = 500
         Me.trkSeido1.RefreshWindow = Nothing
         Me.trkSeido1.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido1.SmallChange = CType(1, Long)
         Me.trkSeido1.StopChangeEvent = True
         Me.trkSeido1.TabIndex = 10
@@ -607,7 +607,7 @@ Partial Class NormalForm
         'lblStab
         '
         Me.lblStab.DataIdent = ""
-        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab.Location = New System.Drawing.Point(286, 140)
         Me.lblStab.Name = "lblStab"
@@ -625,7 +625,7 @@ Partial Class NormalForm
         'lblHighSpeed1A
         '
         Me.lblHighSpeed1A.DataIdent = ""
-        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1A.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1A.Location = New System.Drawing.Point(96, 138)
         Me.lblHighSpeed1A.Name = "lblHighSpeed1A"
@@ -643,7 +643,7 @@ Partial Class NormalForm
         'lblHighSeido1
         '
         Me.lblHighSeido1.DataIdent = ""
-        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido1.Location = New System.Drawing.Point(286, 182)
         Me.lblHighSeido1.Name = "lblHighSeido1"
@@ -661,7 +661,7 @@ Partial Class NormalForm
         'lblHighSpeed1
         '
         Me.lblHighSpeed1.DataIdent = ""
-        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1.Location = New System.Drawing.Point(96, 181)
         Me.lblHighSpeed1.Name = "lblHighSpeed1"
@@ -679,7 +679,7 @@ Partial Class NormalForm
         'lblAntei1
         '
         Me.lblAntei1.DataIdent = ""
-        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei1.Location = New System.Drawing.Point(9, 140)
         Me.lblAntei1.Name = "lblAntei1"
@@ -697,7 +697,7 @@ Partial Class NormalForm
         'lblSeido1
         '
         Me.lblSeido1.DataIdent = ""
-        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido1.Location = New System.Drawing.Point(9, 182)
         Me.lblSeido1.Name = "lblSeido1"
@@ -715,7 +715,7 @@ Partial Class NormalForm
         'chkTurn1
         '
         Me.chkTurn1.DataIdent = "rotation"
-        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTurn1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn1.Location = New System.Drawing.Point(25, 42)
         Me.chkTurn1.Name = "chkTurn1"
@@ -748,7 +748,7 @@ Partial Class NormalForm
         'lblChopAngle
         '
         Me.lblChopAngle.DataIdent = ""
-        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblChopAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblChopAngle.Location = New System.Drawing.Point(12, 44)
         Me.lblChopAngle.Name = "lblChopAngle"
@@ -765,9 +765,9 @@ Partial Class NormalForm
         '
         'valRotdeg
         '
-        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRotdeg.DataIdent = "angleSkip"
-        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRotdeg.DecimalDigits = 0
         Me.valRotdeg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRotdeg.Interval = 100
@@ -790,7 +790,7 @@ Partial Class NormalForm
         'lblTurnRange1
         '
         Me.lblTurnRange1.DataIdent = ""
-        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange1.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange1.Name = "lblTurnRange1"
@@ -807,12 +807,12 @@ Partial Class NormalForm
         '
         'limTurnRange1
         '
-        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange1.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange1.DataIdent = ""
         Me.limTurnRange1.DataIdentLow = "startAngle"
         Me.limTurnRange1.DataIdentUpp = "endAngle"
-        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange1.DecimalDigits = 0
         Me.limTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange1.Location = New System.Drawing.Point(109, 18)
@@ -832,7 +832,7 @@ Partial Class NormalForm
         'chkSerch1
         '
         Me.chkSerch1.DataIdent = "smartMode"
-        Me.chkSerch1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkSerch1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch1.Location = New System.Drawing.Point(162, 65)
         Me.chkSerch1.Name = "chkSerch1"
@@ -864,7 +864,7 @@ Partial Class NormalForm
         'lblSearchMode1
         '
         Me.lblSearchMode1.DataIdent = ""
-        Me.lblSearchMode1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSearchMode1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchMode1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchMode1.Location = New System.Drawing.Point(3, 3)
         Me.lblSearchMode1.Name = "lblSearchMode1"
@@ -884,7 +884,7 @@ Partial Class NormalForm
         Me.rdoSou1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou1.Checked = True
         Me.rdoSou1.DataIdent = "searchMode"
-        Me.rdoSou1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoSou1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou1.Location = New System.Drawing.Point(123, 2)
         Me.rdoSou1.Name = "rdoSou1"
@@ -902,7 +902,7 @@ Partial Class NormalForm
         Me.rdoKei1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei1.Checked = True
         Me.rdoKei1.DataIdent = "searchMode"
-        Me.rdoKei1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoKei1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoKei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei1.Location = New System.Drawing.Point(193, 2)
         Me.rdoKei1.Name = "rdoKei1"
@@ -944,9 +944,9 @@ Partial Class NormalForm
         'btnDelete
         '
         Me.btnDelete.BorderColor = System.Drawing.Color.Empty
-        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnDelete.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDelete.DataIdent = ""
-        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDelete.DropDownMenu = Nothing
         Me.btnDelete.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDelete.Icon = Nothing
@@ -969,9 +969,9 @@ Partial Class NormalForm
         'btnEdit
         '
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = Nothing
@@ -994,9 +994,9 @@ Partial Class NormalForm
         'btnEntry
         '
         Me.btnEntry.BorderColor = System.Drawing.Color.Empty
-        Me.btnEntry.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnEntry.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEntry.DataIdent = ""
-        Me.btnEntry.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnEntry.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEntry.DropDownMenu = Nothing
         Me.btnEntry.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEntry.Icon = Nothing
@@ -1019,7 +1019,7 @@ Partial Class NormalForm
         'lblMessage2
         '
         Me.lblMessage2.DataIdent = ""
-        Me.lblMessage2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblMessage2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage2.Location = New System.Drawing.Point(13, 469)
         Me.lblMessage2.Name = "lblMessage2"
@@ -1037,7 +1037,7 @@ Partial Class NormalForm
         'lblMessage
         '
         Me.lblMessage.DataIdent = ""
-        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage.Location = New System.Drawing.Point(13, 450)
         Me.lblMessage.Name = "lblMessage"
@@ -1055,9 +1055,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -1080,9 +1080,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -1105,9 +1105,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -1131,7 +1131,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -1213,7 +1213,7 @@ Partial Class NormalForm
         'lblNo35
         '
         Me.lblNo35.DataIdent = ""
-        Me.lblNo35.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo35.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo35.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo35.ForeColor = System.Drawing.Color.White
         Me.lblNo35.Location = New System.Drawing.Point(425, 433)
@@ -1233,7 +1233,7 @@ Partial Class NormalForm
         'lblNo34
         '
         Me.lblNo34.DataIdent = ""
-        Me.lblNo34.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo34.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo34.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo34.ForeColor = System.Drawing.Color.White
         Me.lblNo34.Location = New System.Drawing.Point(425, 395)
@@ -1253,7 +1253,7 @@ Partial Class NormalForm
         'lblNo33
         '
         Me.lblNo33.DataIdent = ""
-        Me.lblNo33.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo33.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo33.ForeColor = System.Drawing.Color.White
         Me.lblNo33.Location = New System.Drawing.Point(425, 357)
@@ -1273,7 +1273,7 @@ Partial Class NormalForm
         'lblNo32
         '
         Me.lblNo32.DataIdent = ""
-        Me.lblNo32.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo32.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo32.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo32.ForeColor = System.Drawing.Color.White
         Me.lblNo32.Location = New System.Drawing.Point(425, 319)
@@ -1293,7 +1293,7 @@ Partial Class NormalForm
         'lblNo31
         '
         Me.lblNo31.DataIdent = ""
-        Me.lblNo31.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo31.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo31.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo31.ForeColor = System.Drawing.Color.White
         Me.lblNo31.Location = New System.Drawing.Point(425, 281)
@@ -1313,7 +1313,7 @@ Partial Class NormalForm
         'lblNo30
         '
         Me.lblNo30.DataIdent = ""
-        Me.lblNo30.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo30.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo30.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo30.ForeColor = System.Drawing.Color.White
         Me.lblNo30.Location = New System.Drawing.Point(425, 243)
@@ -1333,7 +1333,7 @@ Partial Class NormalForm
         'lblNo29
         '
         Me.lblNo29.DataIdent = ""
-        Me.lblNo29.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo29.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo29.ForeColor = System.Drawing.Color.White
         Me.lblNo29.Location = New System.Drawing.Point(425, 205)
@@ -1353,7 +1353,7 @@ Partial Class NormalForm
         'lblNo28
         '
         Me.lblNo28.DataIdent = ""
-        Me.lblNo28.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo28.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo28.ForeColor = System.Drawing.Color.White
         Me.lblNo28.Location = New System.Drawing.Point(425, 167)
@@ -1373,7 +1373,7 @@ Partial Class NormalForm
         'lblNo27
         '
         Me.lblNo27.DataIdent = ""
-        Me.lblNo27.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo27.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo27.ForeColor = System.Drawing.Color.White
         Me.lblNo27.Location = New System.Drawing.Point(425, 129)
@@ -1393,7 +1393,7 @@ Partial Class NormalForm
         'lblNo26
         '
         Me.lblNo26.DataIdent = ""
-        Me.lblNo26.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo26.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo26.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo26.ForeColor = System.Drawing.Color.White
         Me.lblNo26.Location = New System.Drawing.Point(425, 91)
@@ -1413,7 +1413,7 @@ Partial Class NormalForm
         'lblNo25
         '
         Me.lblNo25.DataIdent = ""
-        Me.lblNo25.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo25.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo25.ForeColor = System.Drawing.Color.White
         Me.lblNo25.Location = New System.Drawing.Point(425, 53)
@@ -1433,7 +1433,7 @@ Partial Class NormalForm
         'lblNo24
         '
         Me.lblNo24.DataIdent = ""
-        Me.lblNo24.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo24.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo24.ForeColor = System.Drawing.Color.White
         Me.lblNo24.Location = New System.Drawing.Point(425, 15)
@@ -1453,7 +1453,7 @@ Partial Class NormalForm
         'lblNo23
         '
         Me.lblNo23.DataIdent = ""
-        Me.lblNo23.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo23.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo23.ForeColor = System.Drawing.Color.White
         Me.lblNo23.Location = New System.Drawing.Point(215, 433)
@@ -1474,7 +1474,7 @@ Partial Class NormalForm
         '
         Me.lblNo22.BackColor = System.Drawing.Color.Black
         Me.lblNo22.DataIdent = ""
-        Me.lblNo22.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo22.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo22.ForeColor = System.Drawing.Color.White
         Me.lblNo22.Location = New System.Drawing.Point(215, 395)
@@ -1494,7 +1494,7 @@ Partial Class NormalForm
         'lblNo21
         '
         Me.lblNo21.DataIdent = ""
-        Me.lblNo21.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo21.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo21.ForeColor = System.Drawing.Color.White
         Me.lblNo21.Location = New System.Drawing.Point(215, 357)
@@ -1514,7 +1514,7 @@ Partial Class NormalForm
         'lblNo20
         '
         Me.lblNo20.DataIdent = ""
-        Me.lblNo20.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo20.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo20.ForeColor = System.Drawing.Color.White
         Me.lblNo20.Location = New System.Drawing.Point(215, 319)
@@ -1534,7 +1534,7 @@ Partial Class NormalForm
         'lblNo19
         '
         Me.lblNo19.DataIdent = ""
-        Me.lblNo19.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo19.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo19.ForeColor = System.Drawing.Color.White
         Me.lblNo19.Location = New System.Drawing.Point(215, 281)
@@ -1554,7 +1554,7 @@ Partial Class NormalForm
         'lblNo18
         '
         Me.lblNo18.DataIdent = ""
-        Me.lblNo18.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo18.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo18.ForeColor = System.Drawing.Color.White
         Me.lblNo18.Location = New System.Drawing.Point(215, 243)
@@ -1574,7 +1574,7 @@ Partial Class NormalForm
         'lblNo17
         '
         Me.lblNo17.DataIdent = ""
-        Me.lblNo17.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo17.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo17.ForeColor = System.Drawing.Color.White
         Me.lblNo17.Location = New System.Drawing.Point(215, 205)
@@ -1594,7 +1594,7 @@ Partial Class NormalForm
         'lblNo16
         '
         Me.lblNo16.DataIdent = ""
-        Me.lblNo16.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo16.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo16.ForeColor = System.Drawing.Color.White
         Me.lblNo16.Location = New System.Drawing.Point(215, 167)
@@ -1614,7 +1614,7 @@ Partial Class NormalForm
         'lblNo15
         '
         Me.lblNo15.DataIdent = ""
-        Me.lblNo15.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo15.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo15.ForeColor = System.Drawing.Color.White
         Me.lblNo15.Location = New System.Drawing.Point(215, 129)
@@ -1634,7 +1634,7 @@ Partial Class NormalForm
         'lblNo14
         '
         Me.lblNo14.DataIdent = ""
-        Me.lblNo14.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo14.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo14.ForeColor = System.Drawing.Color.White
         Me.lblNo14.Location = New System.Drawing.Point(215, 91)
@@ -1654,7 +1654,7 @@ Partial Class NormalForm
         'lblNo13
         '
         Me.lblNo13.DataIdent = ""
-        Me.lblNo13.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo13.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo13.ForeColor = System.Drawing.Color.White
         Me.lblNo13.Location = New System.Drawing.Point(215, 53)
@@ -1674,7 +1674,7 @@ Partial Class NormalForm
         'lblNo12
         '
         Me.lblNo12.DataIdent = ""
-        Me.lblNo12.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo12.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo12.ForeColor = System.Drawing.Color.White
         Me.lblNo12.Location = New System.Drawing.Point(215, 15)
@@ -1694,7 +1694,7 @@ Partial Class NormalForm
         'lblNo11
         '
         Me.lblNo11.DataIdent = ""
-        Me.lblNo11.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo11.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo11.ForeColor = System.Drawing.Color.White
         Me.lblNo11.Location = New System.Drawing.Point(5, 433)
@@ -1714,7 +1714,7 @@ Partial Class NormalForm
         'lblNo10
         '
         Me.lblNo10.DataIdent = ""
-        Me.lblNo10.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo10.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo10.ForeColor = System.Drawing.Color.White
         Me.lblNo10.Location = New System.Drawing.Point(5, 395)
@@ -1734,7 +1734,7 @@ Partial Class NormalForm
         'lblNo9
         '
         Me.lblNo9.DataIdent = ""
-        Me.lblNo9.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo9.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo9.ForeColor = System.Drawing.Color.White
         Me.lblNo9.Location = New System.Drawing.Point(5, 357)
@@ -1754,7 +1754,7 @@ Partial Class NormalForm
         'lblNo8
         '
         Me.lblNo8.DataIdent = ""
-        Me.lblNo8.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo8.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo8.ForeColor = System.Drawing.Color.White
         Me.lblNo8.Location = New System.Drawing.Point(5, 319)
@@ -1774,7 +1774,7 @@ Partial Class NormalForm
         'lblNo7
         '
         Me.lblNo7.DataIdent = ""
-        Me.lblNo7.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo7.ForeColor = System.Drawing.Color.White
         Me.lblNo7.Location = New System.Drawing.Point(5, 281)
@@ -1794,7 +1794,7 @@ Partial Class NormalForm
         'lblNo6
         '
         Me.lblNo6.DataIdent = ""
-        Me.lblNo6.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo6.ForeColor = System.Drawing.Color.White
         Me.lblNo6.Location = New System.Drawing.Point(5, 243)
@@ -1814,7 +1814,7 @@ Partial Class NormalForm
         'lblNo5
         '
         Me.lblNo5.DataIdent = ""
-        Me.lblNo5.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo5.ForeColor = System.Drawing.Color.White
         Me.lblNo5.Location = New System.Drawing.Point(5, 205)
@@ -1834,7 +1834,7 @@ Partial Class NormalForm
         'lblNo4
         '
         Me.lblNo4.DataIdent = ""
-        Me.lblNo4.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo4.ForeColor = System.Drawing.Color.White
         Me.lblNo4.Location = New System.Drawing.Point(5, 167)
@@ -1854,7 +1854,7 @@ Partial Class NormalForm
         'lblNo3
         '
         Me.lblNo3.DataIdent = ""
-        Me.lblNo3.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo3.ForeColor = System.Drawing.Color.White
         Me.lblNo3.Location = New System.Drawing.Point(5, 129)
@@ -1874,7 +1874,7 @@ Partial Class NormalForm
         'lblNo2
         '
         Me.lblNo2.DataIdent = ""
-        Me.lblNo2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo2.ForeColor = System.Drawing.Color.White
         Me.lblNo2.Location = New System.Drawing.Point(5, 91)
@@ -1894,7 +1894,7 @@ Partial Class NormalForm
         'lblNo1
         '
         Me.lblNo1.DataIdent = ""
-        Me.lblNo1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo1.ForeColor = System.Drawing.Color.White
         Me.lblNo1.Location = New System.Drawing.Point(5, 53)
@@ -1914,7 +1914,7 @@ Partial Class NormalForm
         'lblNo0
         '
         Me.lblNo0.DataIdent = ""
-        Me.lblNo0.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblNo0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblNo0.ForeColor = System.Drawing.Color.White
         Me.lblNo0.Location = New System.Drawing.Point(5, 15)
@@ -1952,7 +1952,7 @@ Partial Class NormalForm
         Me.figsetModel.CircleMode = 0
         Me.figsetModel.DataIdent = ""
         Me.figsetModel.DataIdentNum_Figure = 0
-        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetModel.DeleteDisable = False
         Me.figsetModel.FigureKind = 0
         Me.figsetModel.FigureMax = 1
@@ -2009,7 +2009,7 @@ Partial Class NormalForm
         'lblCandidateLv
         '
         Me.lblCandidateLv.DataIdent = ""
-        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCandidateLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCandidateLv.Location = New System.Drawing.Point(9, 55)
         Me.lblCandidateLv.Name = "lblCandidateLv"
@@ -2026,9 +2026,9 @@ Partial Class NormalForm
         '
         'valCandidateLv
         '
-        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valCandidateLv.DataIdent = "candidateLevel"
-        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valCandidateLv.DecimalDigits = 0
         Me.valCandidateLv.Interval = 100
         Me.valCandidateLv.Location = New System.Drawing.Point(188, 50)
@@ -2050,7 +2050,7 @@ Partial Class NormalForm
         'chkSubPix
         '
         Me.chkSubPix.DataIdent = "subPixel"
-        Me.chkSubPix.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkSubPix.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPix.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPix.Location = New System.Drawing.Point(9, 27)
         Me.chkSubPix.Name = "chkSubPix"
@@ -2066,9 +2066,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -2091,7 +2091,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 360)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -2133,12 +2133,12 @@ Partial Class NormalForm
         '
         'limSoukanVal
         '
-        Me.limSoukanVal.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limSoukanVal.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSoukanVal.BackColor = System.Drawing.SystemColors.Window
         Me.limSoukanVal.DataIdent = ""
         Me.limSoukanVal.DataIdentLow = "lowerCorrelation"
         Me.limSoukanVal.DataIdentUpp = "upperCorrelation"
-        Me.limSoukanVal.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limSoukanVal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSoukanVal.DecimalDigits = 0
         Me.limSoukanVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSoukanVal.Location = New System.Drawing.Point(58, 198)
@@ -2159,7 +2159,7 @@ Partial Class NormalForm
         'lblSoukanTitle
         '
         Me.lblSoukanTitle.DataIdent = ""
-        Me.lblSoukanTitle.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSoukanTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSoukanTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSoukanTitle.Location = New System.Drawing.Point(9, 176)
         Me.lblSoukanTitle.Name = "lblSoukanTitle"
@@ -2177,7 +2177,7 @@ Partial Class NormalForm
         'lblSoukanVal
         '
         Me.lblSoukanVal.DataIdent = "correlation"
-        Me.lblSoukanVal.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSoukanVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSoukanVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSoukanVal.Location = New System.Drawing.Point(129, 176)
         Me.lblSoukanVal.Name = "lblSoukanVal"
@@ -2194,12 +2194,12 @@ Partial Class NormalForm
         '
         'limSerchAngle
         '
-        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchAngle.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchAngle.DataIdent = ""
         Me.limSerchAngle.DataIdentLow = "lowerAngle"
         Me.limSerchAngle.DataIdentUpp = "upperAngle"
-        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchAngle.DecimalDigits = 0
         Me.limSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchAngle.Location = New System.Drawing.Point(58, 147)
@@ -2220,7 +2220,7 @@ Partial Class NormalForm
         'lblAngle
         '
         Me.lblAngle.DataIdent = "angle"
-        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAngle.Location = New System.Drawing.Point(129, 127)
         Me.lblAngle.Name = "lblAngle"
@@ -2238,7 +2238,7 @@ Partial Class NormalForm
         'lblY
         '
         Me.lblY.DataIdent = "y"
-        Me.lblY.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblY.Location = New System.Drawing.Point(129, 74)
         Me.lblY.Name = "lblY"
@@ -2256,7 +2256,7 @@ Partial Class NormalForm
         'lblX
         '
         Me.lblX.DataIdent = "x"
-        Me.lblX.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblX.Location = New System.Drawing.Point(129, 26)
         Me.lblX.Name = "lblX"
@@ -2274,7 +2274,7 @@ Partial Class NormalForm
         'lblSerchAngle
         '
         Me.lblSerchAngle.DataIdent = ""
-        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchAngle.Location = New System.Drawing.Point(9, 126)
         Me.lblSerchAngle.Name = "lblSerchAngle"
@@ -2291,12 +2291,12 @@ Partial Class NormalForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchY.Location = New System.Drawing.Point(58, 96)
@@ -2316,12 +2316,12 @@ Partial Class NormalForm
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(58, 48)
@@ -2342,7 +2342,7 @@ Partial Class NormalForm
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(9, 74)
         Me.lblSerchY.Name = "lblSerchY"
@@ -2360,7 +2360,7 @@ Partial Class NormalForm
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(9, 26)
         Me.lblSerchX.Name = "lblSerchX"
@@ -2392,7 +2392,7 @@ Partial Class NormalForm
         Me.coorsetParam.DataIdent = ""
         Me.coorsetParam.DataIdentCalibrationMode = "calibration"
         Me.coorsetParam.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetParam.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.coorsetParam.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetParam.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetParam.Location = New System.Drawing.Point(13, 15)
         Me.coorsetParam.Name = "coorsetParam"
@@ -2426,7 +2426,7 @@ Partial Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(198, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -2445,7 +2445,7 @@ Partial Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -2462,9 +2462,9 @@ Partial Class NormalForm
         'btnPage1_2
         '
         Me.btnPage1_2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPage1_2.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnPage1_2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPage1_2.DataIdent = ""
-        Me.btnPage1_2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnPage1_2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage1_2.DropDownMenu = Nothing
         Me.btnPage1_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage1_2.Icon = Nothing
@@ -2486,7 +2486,7 @@ Partial Class NormalForm
         'LabelEx11
         '
         Me.LabelEx11.DataIdent = ""
-        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx11.Location = New System.Drawing.Point(23, 52)
         Me.LabelEx11.Name = "LabelEx11"
@@ -2503,7 +2503,7 @@ Partial Class NormalForm
         'LabelEx14
         '
         Me.LabelEx14.DataIdent = ""
-        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx14.Location = New System.Drawing.Point(23, 106)
         Me.LabelEx14.Name = "LabelEx14"
@@ -2520,7 +2520,7 @@ Partial Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx12.Location = New System.Drawing.Point(79, 52)
         Me.LabelEx12.Name = "LabelEx12"
@@ -2537,7 +2537,7 @@ Partial Class NormalForm
         'LabelEx13
         '
         Me.LabelEx13.DataIdent = ""
-        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx13.Location = New System.Drawing.Point(23, 82)
         Me.LabelEx13.Name = "LabelEx13"
@@ -2554,9 +2554,9 @@ Partial Class NormalForm
         'btnPage1
         '
         Me.btnPage1.BorderColor = System.Drawing.Color.Empty
-        Me.btnPage1.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnPage1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPage1.DataIdent = ""
-        Me.btnPage1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnPage1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage1.DropDownMenu = Nothing
         Me.btnPage1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage1.Icon = Nothing
@@ -2578,7 +2578,7 @@ Partial Class NormalForm
         'lblSerchSpeed
         '
         Me.lblSerchSpeed.DataIdent = ""
-        Me.lblSerchSpeed.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.lblSerchSpeed.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchSpeed.Location = New System.Drawing.Point(23, 54)
         Me.lblSerchSpeed.Name = "lblSerchSpeed"
@@ -2595,7 +2595,7 @@ Partial Class NormalForm
         'trbarSerchSpeed
         '
         Me.trbarSerchSpeed.DataIdent = "searchSpeed"
-        Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trbarSerchSpeed.DecimalDigits = 0
         Me.trbarSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trbarSerchSpeed.Interval = 100
@@ -2608,7 +2608,7 @@ Partial Class NormalForm
         Me.trbarSerchSpeed.PushMargin = 500
         Me.trbarSerchSpeed.RefreshWindow = Nothing
         Me.trbarSerchSpeed.Size = New System.Drawing.Size(252, 45)
-        Me.trbarSerchSpeed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.trbarSerchSpeed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.trbarSerchSpeed.SmallChange = CType(1, Long)
         Me.trbarSerchSpeed.StopChangeEvent = True
         Me.trbarSerchSpeed.TabIndex = 19
@@ -2624,9 +2624,9 @@ Partial Class NormalForm
         'btnPage2
         '
         Me.btnPage2.BorderColor = System.Drawing.Color.Empty
-        Me.btnPage2.ButtonStyle = FZ_CustomControl.ButtonStyle.TEXT
+        Me.btnPage2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPage2.DataIdent = ""
-        Me.btnPage2.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.btnPage2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage2.DropDownMenu = Nothing
         Me.btnPage2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage2.Icon = Nothing
@@ -2648,7 +2648,7 @@ Partial Class NormalForm
         'chkSerch
         '
         Me.chkSerch.DataIdent = "robustMode"
-        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch.Location = New System.Drawing.Point(9, 102)
         Me.chkSerch.Name = "chkSerch"
@@ -2680,7 +2680,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx1.Name = "LabelEx1"
@@ -2699,7 +2699,7 @@ Partial Class NormalForm
         Me.rdoSou.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou.Checked = True
         Me.rdoSou.DataIdent = "searchMode"
-        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou.Location = New System.Drawing.Point(123, 5)
         Me.rdoSou.Name = "rdoSou"
@@ -2717,7 +2717,7 @@ Partial Class NormalForm
         Me.rdoKei.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei.Checked = True
         Me.rdoKei.DataIdent = "searchMode"
-        Me.rdoKei.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoKei.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoKei.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei.Location = New System.Drawing.Point(212, 5)
         Me.rdoKei.Name = "rdoKei"
@@ -2734,7 +2734,7 @@ Partial Class NormalForm
         'chkSubPic
         '
         Me.chkSubPic.DataIdent = "subPixel"
-        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPic.Location = New System.Drawing.Point(193, 102)
         Me.chkSubPic.Name = "chkSubPic"
@@ -2749,12 +2749,12 @@ Partial Class NormalForm
         '
         'limTurnRange
         '
-        Me.limTurnRange.ArrayMode = FZ_CustomControl.ARRAYSTYLE.HORIZONAL
+        Me.limTurnRange.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange.DataIdent = ""
         Me.limTurnRange.DataIdentLow = "startAngle"
         Me.limTurnRange.DataIdentUpp = "endAngle"
-        Me.limTurnRange.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limTurnRange.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange.DecimalDigits = 0
         Me.limTurnRange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange.Location = New System.Drawing.Point(146, 73)

@@ -111,9 +111,9 @@ namespace DisplayLastNG_UI
 			//btnHelp
 			//
 			this.btnHelp.BorderColor = Color.Empty;
-			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.EnabledOnly;
+			this.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnHelp.DataIdent = "";
-			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.btnHelp.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnHelp.DropDownMenu = null;
 			this.btnHelp.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.btnHelp.Icon = null;
@@ -136,9 +136,9 @@ namespace DisplayLastNG_UI
 			//btnCancel
 			//
 			this.btnCancel.BorderColor = Color.Empty;
-			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.EnabledOnly;
+			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCancel.DataIdent = "";
-			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCancel.DropDownMenu = null;
 			this.btnCancel.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.btnCancel.Icon = null;
@@ -161,9 +161,9 @@ namespace DisplayLastNG_UI
 			//btnOK
 			//
 			this.btnOK.BorderColor = Color.Empty;
-			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.EnabledOnly;
+			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnOK.DataIdent = "";
-			this.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnOK.DropDownMenu = null;
 			this.btnOK.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.btnOK.Icon = null;
@@ -216,7 +216,7 @@ namespace DisplayLastNG_UI
 			//rbOneNG
 			//
 			this.rbOneNG.DataIdent = "judgeMode";
-			this.rbOneNG.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.rbOneNG.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.rbOneNG.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.rbOneNG.Location = new Point(3, 3);
 			this.rbOneNG.Name = "rbOneNG";
@@ -232,7 +232,7 @@ namespace DisplayLastNG_UI
 			//rbAllNG
 			//
 			this.rbAllNG.DataIdent = "judgeMode";
-			this.rbAllNG.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.rbAllNG.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.rbAllNG.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.rbAllNG.Location = new Point(118, 3);
 			this.rbAllNG.Name = "rbAllNG";
@@ -248,7 +248,7 @@ namespace DisplayLastNG_UI
 			//lblJudgeMode
 			//
 			this.lblJudgeMode.DataIdent = "";
-			this.lblJudgeMode.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.lblJudgeMode.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblJudgeMode.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.lblJudgeMode.Location = new Point(9, 22);
 			this.lblJudgeMode.Name = "lblJudgeMode";
@@ -288,7 +288,7 @@ namespace DisplayLastNG_UI
 			this.listJudge.DataIdentHeader_JdgLow = "lowerJudge";
 			this.listJudge.DataIdentHeader_JdgUpp = "upperJudge";
 			this.listJudge.DataIdentHeader_Result = "judgeData";
-			this.listJudge.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.listJudge.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.listJudge.DecimalDigits = 4;
 			this.listJudge.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.listJudge.JudgeEnabled = false;
@@ -336,7 +336,7 @@ namespace DisplayLastNG_UI
 			//cbsetImageFlag
 			//
 			this.cbsetImageFlag.DataIdent = "setImageFlag";
-			this.cbsetImageFlag.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.cbsetImageFlag.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.cbsetImageFlag.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.cbsetImageFlag.Location = new Point(11, 94);
 			this.cbsetImageFlag.Name = "cbsetImageFlag";
@@ -352,7 +352,7 @@ namespace DisplayLastNG_UI
 			//ucbImage
 			//
 			this.ucbImage.DataIdent = "unitNo";
-			this.ucbImage.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.ucbImage.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.ucbImage.FilterCategories = null;
 			this.ucbImage.FilterCategory = 0;
 			this.ucbImage.FilterItemName = "";
@@ -376,7 +376,7 @@ namespace DisplayLastNG_UI
 			//LabelEx1
 			//
 			this.LabelEx1.DataIdent = "";
-			this.LabelEx1.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None;
 			this.LabelEx1.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.LabelEx1.Location = new Point(11, 59);
 			this.LabelEx1.Name = "LabelEx1";
@@ -393,9 +393,9 @@ namespace DisplayLastNG_UI
 			//
 			//vsSaveCount
 			//
-			this.vsSaveCount.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ToStart;
+			this.vsSaveCount.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal;
 			this.vsSaveCount.DataIdent = "saveCount";
-			this.vsSaveCount.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.vsSaveCount.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.vsSaveCount.DecimalDigits = 0;
 			this.vsSaveCount.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.vsSaveCount.Interval = 100;
@@ -417,7 +417,7 @@ namespace DisplayLastNG_UI
 			//lblSaveCount
 			//
 			this.lblSaveCount.DataIdent = "";
-			this.lblSaveCount.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.lblSaveCount.DataType = FZ_CustomControl.DATATYPE.None;
 			this.lblSaveCount.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.lblSaveCount.Location = new Point(11, 25);
 			this.lblSaveCount.Name = "lblSaveCount";
@@ -461,7 +461,7 @@ namespace DisplayLastNG_UI
 			//
 			this.zoomMain.BackColor = Color.FromArgb(192, 192, 192);
 			this.zoomMain.DataIdent = "";
-			this.zoomMain.DataType = FZ_CustomControl.DATATYPE.NONE;
+			this.zoomMain.DataType = FZ_CustomControl.DATATYPE.None;
 			this.zoomMain.ImageWindow = this.imgMain;
 			this.zoomMain.Location = new Point(373, 505);
 			this.zoomMain.Name = "zoomMain";
@@ -499,7 +499,7 @@ namespace DisplayLastNG_UI
 			//cbSaveData
 			//
 			this.cbSaveData.DataIdent = "saveType";
-			this.cbSaveData.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.cbSaveData.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.cbSaveData.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.cbSaveData.Location = new Point(18, 29);
 			this.cbSaveData.Name = "cbSaveData";
@@ -523,7 +523,7 @@ namespace DisplayLastNG_UI
 			this.clData.DataIdentHeader_JdgLow = "lowerCalc";
 			this.clData.DataIdentHeader_JdgUpp = "upperCalc";
 			this.clData.DataIdentHeader_Result = "resultData";
-			this.clData.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.clData.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.clData.DecimalDigits = 4;
 			this.clData.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.clData.JudgeEnabled = false;
@@ -568,7 +568,7 @@ namespace DisplayLastNG_UI
 			this.rdoUndo.BackColor = Color.FromArgb(192, 192, 192);
 			this.rdoUndo.Checked = true;
 			this.rdoUndo.DataIdent = "overallJudge";
-			this.rdoUndo.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.rdoUndo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.rdoUndo.Location = new Point(199, 34);
 			this.rdoUndo.Name = "rdoUndo";
@@ -587,7 +587,7 @@ namespace DisplayLastNG_UI
 			this.rdoDo.BackColor = Color.FromArgb(192, 192, 192);
 			this.rdoDo.Checked = true;
 			this.rdoDo.DataIdent = "overallJudge";
-			this.rdoDo.DataType = FZ_CustomControl.DATATYPE.SHORT;
+			this.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData;
 			this.rdoDo.Font = new System.Drawing.Font("ＭＳ ゴシック", 10.0F, System.Drawing.FontStyle.Regular);
 			this.rdoDo.Location = new Point(15, 34);
 			this.rdoDo.Name = "rdoDo";

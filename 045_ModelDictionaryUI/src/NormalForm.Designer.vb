@@ -308,7 +308,7 @@ Partial Class NormalForm
         'lblstring2
         '
         Me.lblstring2.DataIdent = ""
-        Me.lblstring2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblstring2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblstring2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblstring2.Location = New System.Drawing.Point(18, 78)
         Me.lblstring2.Name = "lblstring2"
@@ -327,7 +327,7 @@ Partial Class NormalForm
         '
         Me.string3.Caption = " "
         Me.string3.DataIdent = ""
-        Me.string3.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.string3.DataType = FZ_CustomControl.DATATYPE.None
         Me.string3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.string3.ForFileName = False
         Me.string3.JapaneseEnabled = True
@@ -352,7 +352,7 @@ Partial Class NormalForm
         'lblstring1
         '
         Me.lblstring1.DataIdent = ""
-        Me.lblstring1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblstring1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblstring1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblstring1.Location = New System.Drawing.Point(18, 52)
         Me.lblstring1.Name = "lblstring1"
@@ -371,7 +371,7 @@ Partial Class NormalForm
         '
         Me.string2.Caption = " "
         Me.string2.DataIdent = ""
-        Me.string2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.string2.DataType = FZ_CustomControl.DATATYPE.None
         Me.string2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.string2.ForFileName = False
         Me.string2.JapaneseEnabled = True
@@ -396,7 +396,7 @@ Partial Class NormalForm
         'lblstring0
         '
         Me.lblstring0.DataIdent = ""
-        Me.lblstring0.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblstring0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblstring0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblstring0.Location = New System.Drawing.Point(18, 26)
         Me.lblstring0.Name = "lblstring0"
@@ -415,7 +415,7 @@ Partial Class NormalForm
         '
         Me.string1.Caption = " "
         Me.string1.DataIdent = ""
-        Me.string1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.string1.DataType = FZ_CustomControl.DATATYPE.None
         Me.string1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.string1.ForFileName = False
         Me.string1.JapaneseEnabled = True
@@ -442,7 +442,7 @@ Partial Class NormalForm
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
         Me.btnHelp.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -467,7 +467,7 @@ Partial Class NormalForm
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
         Me.btnCancel.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -492,7 +492,7 @@ Partial Class NormalForm
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
         Me.btnOK.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -516,7 +516,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -599,7 +599,7 @@ Partial Class NormalForm
         'lblIndex35
         '
         Me.lblIndex35.DataIdent = ""
-        Me.lblIndex35.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex35.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex35.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex35.ForeColor = System.Drawing.Color.White
         Me.lblIndex35.Location = New System.Drawing.Point(425, 433)
@@ -618,7 +618,7 @@ Partial Class NormalForm
         'lblIndex34
         '
         Me.lblIndex34.DataIdent = ""
-        Me.lblIndex34.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex34.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex34.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex34.ForeColor = System.Drawing.Color.White
         Me.lblIndex34.Location = New System.Drawing.Point(425, 395)
@@ -637,7 +637,7 @@ Partial Class NormalForm
         'lblIndex33
         '
         Me.lblIndex33.DataIdent = ""
-        Me.lblIndex33.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex33.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex33.ForeColor = System.Drawing.Color.White
         Me.lblIndex33.Location = New System.Drawing.Point(425, 357)
@@ -656,7 +656,7 @@ Partial Class NormalForm
         'lblIndex32
         '
         Me.lblIndex32.DataIdent = ""
-        Me.lblIndex32.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex32.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex32.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex32.ForeColor = System.Drawing.Color.White
         Me.lblIndex32.Location = New System.Drawing.Point(425, 319)
@@ -675,7 +675,7 @@ Partial Class NormalForm
         'lblIndex31
         '
         Me.lblIndex31.DataIdent = ""
-        Me.lblIndex31.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex31.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex31.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex31.ForeColor = System.Drawing.Color.White
         Me.lblIndex31.Location = New System.Drawing.Point(425, 281)
@@ -694,7 +694,7 @@ Partial Class NormalForm
         'lblIndex30
         '
         Me.lblIndex30.DataIdent = ""
-        Me.lblIndex30.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex30.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex30.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex30.ForeColor = System.Drawing.Color.White
         Me.lblIndex30.Location = New System.Drawing.Point(425, 243)
@@ -713,7 +713,7 @@ Partial Class NormalForm
         'lblIndex29
         '
         Me.lblIndex29.DataIdent = ""
-        Me.lblIndex29.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex29.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex29.ForeColor = System.Drawing.Color.White
         Me.lblIndex29.Location = New System.Drawing.Point(425, 205)
@@ -732,7 +732,7 @@ Partial Class NormalForm
         'lblIndex28
         '
         Me.lblIndex28.DataIdent = ""
-        Me.lblIndex28.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex28.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex28.ForeColor = System.Drawing.Color.White
         Me.lblIndex28.Location = New System.Drawing.Point(425, 167)
@@ -751,7 +751,7 @@ Partial Class NormalForm
         'lblIndex27
         '
         Me.lblIndex27.DataIdent = ""
-        Me.lblIndex27.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex27.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex27.ForeColor = System.Drawing.Color.White
         Me.lblIndex27.Location = New System.Drawing.Point(425, 129)
@@ -770,7 +770,7 @@ Partial Class NormalForm
         'lblIndex26
         '
         Me.lblIndex26.DataIdent = ""
-        Me.lblIndex26.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex26.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex26.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex26.ForeColor = System.Drawing.Color.White
         Me.lblIndex26.Location = New System.Drawing.Point(425, 91)
@@ -789,7 +789,7 @@ Partial Class NormalForm
         'lblIndex25
         '
         Me.lblIndex25.DataIdent = ""
-        Me.lblIndex25.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex25.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex25.ForeColor = System.Drawing.Color.White
         Me.lblIndex25.Location = New System.Drawing.Point(425, 53)
@@ -808,7 +808,7 @@ Partial Class NormalForm
         'lblIndex24
         '
         Me.lblIndex24.DataIdent = ""
-        Me.lblIndex24.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex24.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex24.ForeColor = System.Drawing.Color.White
         Me.lblIndex24.Location = New System.Drawing.Point(425, 15)
@@ -827,7 +827,7 @@ Partial Class NormalForm
         'lblIndex23
         '
         Me.lblIndex23.DataIdent = ""
-        Me.lblIndex23.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex23.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex23.ForeColor = System.Drawing.Color.White
         Me.lblIndex23.Location = New System.Drawing.Point(215, 433)
@@ -847,7 +847,7 @@ Partial Class NormalForm
         '
         Me.lblIndex22.BackColor = System.Drawing.Color.Black
         Me.lblIndex22.DataIdent = ""
-        Me.lblIndex22.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex22.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex22.ForeColor = System.Drawing.Color.White
         Me.lblIndex22.Location = New System.Drawing.Point(215, 395)
@@ -866,7 +866,7 @@ Partial Class NormalForm
         'lblIndex21
         '
         Me.lblIndex21.DataIdent = ""
-        Me.lblIndex21.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex21.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex21.ForeColor = System.Drawing.Color.White
         Me.lblIndex21.Location = New System.Drawing.Point(215, 357)
@@ -885,7 +885,7 @@ Partial Class NormalForm
         'lblIndex20
         '
         Me.lblIndex20.DataIdent = ""
-        Me.lblIndex20.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex20.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex20.ForeColor = System.Drawing.Color.White
         Me.lblIndex20.Location = New System.Drawing.Point(215, 319)
@@ -904,7 +904,7 @@ Partial Class NormalForm
         'lblIndex19
         '
         Me.lblIndex19.DataIdent = ""
-        Me.lblIndex19.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex19.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex19.ForeColor = System.Drawing.Color.White
         Me.lblIndex19.Location = New System.Drawing.Point(215, 281)
@@ -923,7 +923,7 @@ Partial Class NormalForm
         'lblIndex18
         '
         Me.lblIndex18.DataIdent = ""
-        Me.lblIndex18.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex18.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex18.ForeColor = System.Drawing.Color.White
         Me.lblIndex18.Location = New System.Drawing.Point(215, 243)
@@ -942,7 +942,7 @@ Partial Class NormalForm
         'lblIndex17
         '
         Me.lblIndex17.DataIdent = ""
-        Me.lblIndex17.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex17.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex17.ForeColor = System.Drawing.Color.White
         Me.lblIndex17.Location = New System.Drawing.Point(215, 205)
@@ -961,7 +961,7 @@ Partial Class NormalForm
         'lblIndex16
         '
         Me.lblIndex16.DataIdent = ""
-        Me.lblIndex16.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex16.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex16.ForeColor = System.Drawing.Color.White
         Me.lblIndex16.Location = New System.Drawing.Point(215, 167)
@@ -980,7 +980,7 @@ Partial Class NormalForm
         'lblIndex15
         '
         Me.lblIndex15.DataIdent = ""
-        Me.lblIndex15.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex15.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex15.ForeColor = System.Drawing.Color.White
         Me.lblIndex15.Location = New System.Drawing.Point(215, 129)
@@ -999,7 +999,7 @@ Partial Class NormalForm
         'lblIndex14
         '
         Me.lblIndex14.DataIdent = ""
-        Me.lblIndex14.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex14.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex14.ForeColor = System.Drawing.Color.White
         Me.lblIndex14.Location = New System.Drawing.Point(215, 91)
@@ -1018,7 +1018,7 @@ Partial Class NormalForm
         'lblIndex13
         '
         Me.lblIndex13.DataIdent = ""
-        Me.lblIndex13.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex13.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex13.ForeColor = System.Drawing.Color.White
         Me.lblIndex13.Location = New System.Drawing.Point(215, 53)
@@ -1037,7 +1037,7 @@ Partial Class NormalForm
         'lblIndex12
         '
         Me.lblIndex12.DataIdent = ""
-        Me.lblIndex12.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex12.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex12.ForeColor = System.Drawing.Color.White
         Me.lblIndex12.Location = New System.Drawing.Point(215, 15)
@@ -1056,7 +1056,7 @@ Partial Class NormalForm
         'lblIndex11
         '
         Me.lblIndex11.DataIdent = ""
-        Me.lblIndex11.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex11.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex11.ForeColor = System.Drawing.Color.White
         Me.lblIndex11.Location = New System.Drawing.Point(5, 433)
@@ -1075,7 +1075,7 @@ Partial Class NormalForm
         'lblIndex10
         '
         Me.lblIndex10.DataIdent = ""
-        Me.lblIndex10.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex10.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex10.ForeColor = System.Drawing.Color.White
         Me.lblIndex10.Location = New System.Drawing.Point(5, 395)
@@ -1094,7 +1094,7 @@ Partial Class NormalForm
         'lblIndex9
         '
         Me.lblIndex9.DataIdent = ""
-        Me.lblIndex9.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex9.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex9.ForeColor = System.Drawing.Color.White
         Me.lblIndex9.Location = New System.Drawing.Point(5, 357)
@@ -1113,7 +1113,7 @@ Partial Class NormalForm
         'lblIndex8
         '
         Me.lblIndex8.DataIdent = ""
-        Me.lblIndex8.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex8.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex8.ForeColor = System.Drawing.Color.White
         Me.lblIndex8.Location = New System.Drawing.Point(5, 319)
@@ -1132,7 +1132,7 @@ Partial Class NormalForm
         'lblIndex7
         '
         Me.lblIndex7.DataIdent = ""
-        Me.lblIndex7.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex7.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex7.ForeColor = System.Drawing.Color.White
         Me.lblIndex7.Location = New System.Drawing.Point(5, 281)
@@ -1151,7 +1151,7 @@ Partial Class NormalForm
         'lblIndex6
         '
         Me.lblIndex6.DataIdent = ""
-        Me.lblIndex6.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex6.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex6.ForeColor = System.Drawing.Color.White
         Me.lblIndex6.Location = New System.Drawing.Point(5, 243)
@@ -1170,7 +1170,7 @@ Partial Class NormalForm
         'lblIndex5
         '
         Me.lblIndex5.DataIdent = ""
-        Me.lblIndex5.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex5.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex5.ForeColor = System.Drawing.Color.White
         Me.lblIndex5.Location = New System.Drawing.Point(5, 205)
@@ -1189,7 +1189,7 @@ Partial Class NormalForm
         'lblIndex4
         '
         Me.lblIndex4.DataIdent = ""
-        Me.lblIndex4.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex4.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex4.ForeColor = System.Drawing.Color.White
         Me.lblIndex4.Location = New System.Drawing.Point(5, 167)
@@ -1208,7 +1208,7 @@ Partial Class NormalForm
         'lblIndex3
         '
         Me.lblIndex3.DataIdent = ""
-        Me.lblIndex3.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex3.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex3.ForeColor = System.Drawing.Color.White
         Me.lblIndex3.Location = New System.Drawing.Point(5, 129)
@@ -1227,7 +1227,7 @@ Partial Class NormalForm
         'lblIndex2
         '
         Me.lblIndex2.DataIdent = ""
-        Me.lblIndex2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex2.ForeColor = System.Drawing.Color.White
         Me.lblIndex2.Location = New System.Drawing.Point(5, 91)
@@ -1246,7 +1246,7 @@ Partial Class NormalForm
         'lblIndex1
         '
         Me.lblIndex1.DataIdent = ""
-        Me.lblIndex1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex1.ForeColor = System.Drawing.Color.White
         Me.lblIndex1.Location = New System.Drawing.Point(5, 53)
@@ -1265,7 +1265,7 @@ Partial Class NormalForm
         'lblIndex0
         '
         Me.lblIndex0.DataIdent = ""
-        Me.lblIndex0.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIndex0.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIndex0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblIndex0.ForeColor = System.Drawing.Color.White
         Me.lblIndex0.Location = New System.Drawing.Point(5, 15)
@@ -1326,7 +1326,7 @@ Partial Class NormalForm
         'lblSeidoValue
         '
         Me.lblSeidoValue.DataIdent = "accuracy"
-        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSeidoValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeidoValue.Location = New System.Drawing.Point(70, 169)
         Me.lblSeidoValue.Name = "lblSeidoValue"
@@ -1344,7 +1344,7 @@ Partial Class NormalForm
         'lblStabValue
         '
         Me.lblStabValue.DataIdent = "stability"
-        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStabValue.Location = New System.Drawing.Point(70, 128)
         Me.lblStabValue.Name = "lblStabValue"
@@ -1362,7 +1362,7 @@ Partial Class NormalForm
         'trkStab
         '
         Me.trkStab.DataIdent = "accuracy"
-        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkStab.DecimalDigits = 0
         Me.trkStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkStab.Interval = 100
@@ -1375,7 +1375,7 @@ Partial Class NormalForm
         Me.trkStab.PushMargin = 500
         Me.trkStab.RefreshWindow = Nothing
         Me.trkStab.Size = New System.Drawing.Size(131, 45)
-        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.BARONLY
+        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkStab.SmallChange = 1
         Me.trkStab.StopChangeEvent = True
         Me.trkStab.TabIndex = 33
@@ -1391,7 +1391,7 @@ Partial Class NormalForm
         'chkTurn1
         '
         Me.chkTurn1.DataIdent = "rotation"
-        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTurn1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn1.Location = New System.Drawing.Point(16, 24)
         Me.chkTurn1.Name = "chkTurn1"
@@ -1406,7 +1406,7 @@ Partial Class NormalForm
         'trkSeido1
         '
         Me.trkSeido1.DataIdent = "stability"
-        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido1.DecimalDigits = 0
         Me.trkSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido1.Interval = 100
@@ -1419,7 +1419,7 @@ Partial Class NormalForm
         Me.trkSeido1.PushMargin = 500
         Me.trkSeido1.RefreshWindow = Nothing
         Me.trkSeido1.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.BARONLY
+        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido1.SmallChange = 1
         Me.trkSeido1.StopChangeEvent = True
         Me.trkSeido1.TabIndex = 10
@@ -1435,7 +1435,7 @@ Partial Class NormalForm
         'lblStab
         '
         Me.lblStab.DataIdent = ""
-        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab.Location = New System.Drawing.Point(281, 130)
         Me.lblStab.Name = "lblStab"
@@ -1453,7 +1453,7 @@ Partial Class NormalForm
         'lblHighSpeed1A
         '
         Me.lblHighSpeed1A.DataIdent = ""
-        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1A.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1A.Location = New System.Drawing.Point(96, 128)
         Me.lblHighSpeed1A.Name = "lblHighSpeed1A"
@@ -1471,7 +1471,7 @@ Partial Class NormalForm
         'lblHighSeido1
         '
         Me.lblHighSeido1.DataIdent = ""
-        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido1.Location = New System.Drawing.Point(281, 172)
         Me.lblHighSeido1.Name = "lblHighSeido1"
@@ -1489,7 +1489,7 @@ Partial Class NormalForm
         'lblHighSpeed1
         '
         Me.lblHighSpeed1.DataIdent = ""
-        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1.Location = New System.Drawing.Point(96, 171)
         Me.lblHighSpeed1.Name = "lblHighSpeed1"
@@ -1507,7 +1507,7 @@ Partial Class NormalForm
         'lblAntei1
         '
         Me.lblAntei1.DataIdent = ""
-        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei1.Location = New System.Drawing.Point(9, 130)
         Me.lblAntei1.Name = "lblAntei1"
@@ -1525,7 +1525,7 @@ Partial Class NormalForm
         'lblSeido1
         '
         Me.lblSeido1.DataIdent = ""
-        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido1.Location = New System.Drawing.Point(9, 172)
         Me.lblSeido1.Name = "lblSeido1"
@@ -1559,7 +1559,7 @@ Partial Class NormalForm
         'lblTurnRange1
         '
         Me.lblTurnRange1.DataIdent = ""
-        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange1.Location = New System.Drawing.Point(12, 22)
         Me.lblTurnRange1.Name = "lblTurnRange1"
@@ -1576,12 +1576,12 @@ Partial Class NormalForm
         '
         'limTurnRange1
         '
-        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange1.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange1.DataIdent = ""
         Me.limTurnRange1.DataIdentLow = "startAngle"
         Me.limTurnRange1.DataIdentUpp = "endAngle"
-        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange1.DecimalDigits = 0
         Me.limTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange1.Location = New System.Drawing.Point(109, 20)
@@ -1601,7 +1601,7 @@ Partial Class NormalForm
         'chkSerch1
         '
         Me.chkSerch1.DataIdent = "smartMode"
-        Me.chkSerch1.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.chkSerch1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch1.Location = New System.Drawing.Point(161, 51)
         Me.chkSerch1.Name = "chkSerch1"
@@ -1617,7 +1617,7 @@ Partial Class NormalForm
         'lblMessage2
         '
         Me.lblMessage2.DataIdent = ""
-        Me.lblMessage2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblMessage2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage2.Location = New System.Drawing.Point(16, 638)
         Me.lblMessage2.Name = "lblMessage2"
@@ -1635,7 +1635,7 @@ Partial Class NormalForm
         'lblMessage
         '
         Me.lblMessage.DataIdent = ""
-        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblMessage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMessage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMessage.Location = New System.Drawing.Point(16, 624)
         Me.lblMessage.Name = "lblMessage"
@@ -1734,7 +1734,7 @@ Partial Class NormalForm
         Me.btnDelete.BorderColor = System.Drawing.Color.Empty
         Me.btnDelete.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnDelete.DataIdent = ""
-        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnDelete.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDelete.DropDownMenu = Nothing
         Me.btnDelete.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDelete.Icon = Nothing
@@ -1770,7 +1770,7 @@ Partial Class NormalForm
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
         Me.btnEdit.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = Nothing
@@ -1795,7 +1795,7 @@ Partial Class NormalForm
         Me.btnEntry.BorderColor = System.Drawing.Color.Empty
         Me.btnEntry.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnEntry.DataIdent = ""
-        Me.btnEntry.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnEntry.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEntry.DropDownMenu = Nothing
         Me.btnEntry.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEntry.Icon = Nothing
@@ -1818,7 +1818,7 @@ Partial Class NormalForm
         'lblNo
         '
         Me.lblNo.DataIdent = ""
-        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNo.Location = New System.Drawing.Point(155, 27)
         Me.lblNo.Name = "lblNo"
@@ -1837,7 +1837,7 @@ Partial Class NormalForm
         'lblRegInfo
         '
         Me.lblRegInfo.DataIdent = ""
-        Me.lblRegInfo.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblRegInfo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRegInfo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRegInfo.Location = New System.Drawing.Point(21, 27)
         Me.lblRegInfo.Name = "lblRegInfo"
@@ -1874,7 +1874,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1
@@ -1926,9 +1926,9 @@ Partial Class NormalForm
         '
         'vsDCand
         '
-        Me.vsDCand.AdjustMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.vsDCand.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsDCand.DataIdent = ""
-        Me.vsDCand.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.vsDCand.DataType = FZ_CustomControl.DATATYPE.None
         Me.vsDCand.DecimalDigits = 0
         Me.vsDCand.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.vsDCand.Interval = 100
@@ -1951,7 +1951,7 @@ Partial Class NormalForm
         'lblDCand
         '
         Me.lblDCand.DataIdent = ""
-        Me.lblDCand.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblDCand.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDCand.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDCand.Location = New System.Drawing.Point(12, 482)
         Me.lblDCand.Name = "lblDCand"
@@ -1968,9 +1968,9 @@ Partial Class NormalForm
         '
         'vsRCand
         '
-        Me.vsRCand.AdjustMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.vsRCand.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsRCand.DataIdent = ""
-        Me.vsRCand.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.vsRCand.DataType = FZ_CustomControl.DATATYPE.None
         Me.vsRCand.DecimalDigits = 0
         Me.vsRCand.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.vsRCand.Interval = 100
@@ -1993,7 +1993,7 @@ Partial Class NormalForm
         'lblRCand
         '
         Me.lblRCand.DataIdent = ""
-        Me.lblRCand.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblRCand.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRCand.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRCand.Location = New System.Drawing.Point(12, 451)
         Me.lblRCand.Name = "lblRCand"
@@ -2010,9 +2010,9 @@ Partial Class NormalForm
         '
         'vsCorr
         '
-        Me.vsCorr.AdjustMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.vsCorr.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vsCorr.DataIdent = ""
-        Me.vsCorr.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.vsCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.vsCorr.DecimalDigits = 0
         Me.vsCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.vsCorr.Interval = 100
@@ -2035,7 +2035,7 @@ Partial Class NormalForm
         'lblCorr
         '
         Me.lblCorr.DataIdent = ""
-        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCorr.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCorr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCorr.Location = New System.Drawing.Point(12, 420)
         Me.lblCorr.Name = "lblCorr"
@@ -2053,7 +2053,7 @@ Partial Class NormalForm
         'lblCharacter
         '
         Me.lblCharacter.DataIdent = ""
-        Me.lblCharacter.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblCharacter.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCharacter.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCharacter.Location = New System.Drawing.Point(12, 397)
         Me.lblCharacter.Name = "lblCharacter"
@@ -2147,7 +2147,7 @@ Partial Class NormalForm
         Me.cbAllSet.Checked = True
         Me.cbAllSet.CheckState = System.Windows.Forms.CheckState.Checked
         Me.cbAllSet.DataIdent = ""
-        Me.cbAllSet.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.cbAllSet.DataType = FZ_CustomControl.DATATYPE.None
         Me.cbAllSet.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cbAllSet.Location = New System.Drawing.Point(12, 27)
         Me.cbAllSet.Name = "cbAllSet"
@@ -2177,7 +2177,7 @@ Partial Class NormalForm
         Me.btnClearModel.BorderColor = System.Drawing.Color.Empty
         Me.btnClearModel.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnClearModel.DataIdent = ""
-        Me.btnClearModel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnClearModel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClearModel.DropDownMenu = Nothing
         Me.btnClearModel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClearModel.Icon = Nothing
@@ -2202,7 +2202,7 @@ Partial Class NormalForm
         Me.btnAutoModel.BorderColor = System.Drawing.Color.Empty
         Me.btnAutoModel.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnAutoModel.DataIdent = ""
-        Me.btnAutoModel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnAutoModel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAutoModel.DropDownMenu = Nothing
         Me.btnAutoModel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAutoModel.Icon = Nothing
@@ -2226,7 +2226,7 @@ Partial Class NormalForm
         '
         Me.rbRegion.Checked = True
         Me.rbRegion.DataIdent = ""
-        Me.rbRegion.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.rbRegion.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbRegion.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbRegion.Location = New System.Drawing.Point(13, 19)
         Me.rbRegion.Name = "rbRegion"
@@ -2244,7 +2244,7 @@ Partial Class NormalForm
         Me.btnAutoRegion.BorderColor = System.Drawing.Color.Empty
         Me.btnAutoRegion.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnAutoRegion.DataIdent = ""
-        Me.btnAutoRegion.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnAutoRegion.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAutoRegion.DropDownMenu = Nothing
         Me.btnAutoRegion.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAutoRegion.Icon = Nothing
@@ -2267,7 +2267,7 @@ Partial Class NormalForm
         'rbModel
         '
         Me.rbModel.DataIdent = ""
-        Me.rbModel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.rbModel.DataType = FZ_CustomControl.DATATYPE.None
         Me.rbModel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rbModel.Location = New System.Drawing.Point(197, 19)
         Me.rbModel.Name = "rbModel"
@@ -2286,7 +2286,7 @@ Partial Class NormalForm
         Me.btnPage1_2.BorderColor = System.Drawing.Color.Empty
         Me.btnPage1_2.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnPage1_2.DataIdent = ""
-        Me.btnPage1_2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnPage1_2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage1_2.DropDownMenu = Nothing
         Me.btnPage1_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage1_2.Icon = Nothing
@@ -2308,7 +2308,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(23, 52)
         Me.LabelEx5.Name = "LabelEx5"
@@ -2325,7 +2325,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(23, 106)
         Me.LabelEx6.Name = "LabelEx6"
@@ -2342,7 +2342,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(79, 52)
         Me.LabelEx7.Name = "LabelEx7"
@@ -2359,7 +2359,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(23, 82)
         Me.LabelEx8.Name = "LabelEx8"
@@ -2378,7 +2378,7 @@ Partial Class NormalForm
         Me.btnPage1.BorderColor = System.Drawing.Color.Empty
         Me.btnPage1.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnPage1.DataIdent = ""
-        Me.btnPage1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnPage1.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage1.DropDownMenu = Nothing
         Me.btnPage1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage1.Icon = Nothing
@@ -2400,7 +2400,7 @@ Partial Class NormalForm
         'lblSerchSpeed
         '
         Me.lblSerchSpeed.DataIdent = ""
-        Me.lblSerchSpeed.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblSerchSpeed.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchSpeed.Location = New System.Drawing.Point(23, 54)
         Me.lblSerchSpeed.Name = "lblSerchSpeed"
@@ -2417,7 +2417,7 @@ Partial Class NormalForm
         'trbarSerchSpeed
         '
         Me.trbarSerchSpeed.DataIdent = "searchSpeed"
-        Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trbarSerchSpeed.DecimalDigits = 0
         Me.trbarSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trbarSerchSpeed.Interval = 100
@@ -2430,7 +2430,7 @@ Partial Class NormalForm
         Me.trbarSerchSpeed.PushMargin = 500
         Me.trbarSerchSpeed.RefreshWindow = Nothing
         Me.trbarSerchSpeed.Size = New System.Drawing.Size(252, 45)
-        Me.trbarSerchSpeed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.trbarSerchSpeed.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.trbarSerchSpeed.SmallChange = 1
         Me.trbarSerchSpeed.StopChangeEvent = True
         Me.trbarSerchSpeed.TabIndex = 19
@@ -2448,7 +2448,7 @@ Partial Class NormalForm
         Me.btnPage2.BorderColor = System.Drawing.Color.Empty
         Me.btnPage2.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnPage2.DataIdent = ""
-        Me.btnPage2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnPage2.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPage2.DropDownMenu = Nothing
         Me.btnPage2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPage2.Icon = Nothing
@@ -2470,7 +2470,7 @@ Partial Class NormalForm
         'chkSerch
         '
         Me.chkSerch.DataIdent = "robustMode"
-        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch.Location = New System.Drawing.Point(9, 102)
         Me.chkSerch.Name = "chkSerch"
@@ -2502,7 +2502,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx1.Name = "LabelEx1"
@@ -2521,7 +2521,7 @@ Partial Class NormalForm
         Me.rdoSou.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou.Checked = True
         Me.rdoSou.DataIdent = "searchMode"
-        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou.Location = New System.Drawing.Point(123, 5)
         Me.rdoSou.Name = "rdoSou"
@@ -2539,7 +2539,7 @@ Partial Class NormalForm
         Me.rdoKei.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei.Checked = True
         Me.rdoKei.DataIdent = "searchMode"
-        Me.rdoKei.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.rdoKei.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoKei.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei.Location = New System.Drawing.Point(212, 5)
         Me.rdoKei.Name = "rdoKei"
@@ -2556,7 +2556,7 @@ Partial Class NormalForm
         'chkSubPic
         '
         Me.chkSubPic.DataIdent = "subPixel"
-        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPic.Location = New System.Drawing.Point(193, 102)
         Me.chkSubPic.Name = "chkSubPic"
@@ -2571,12 +2571,12 @@ Partial Class NormalForm
         '
         'limTurnRange
         '
-        Me.limTurnRange.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limTurnRange.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange.DataIdent = ""
         Me.limTurnRange.DataIdentLow = "startAngle"
         Me.limTurnRange.DataIdentUpp = "endAngle"
-        Me.limTurnRange.DataType = FZ_CustomControl.DATATYPE.LONG
+        Me.limTurnRange.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange.DecimalDigits = 0
         Me.limTurnRange.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange.Location = New System.Drawing.Point(146, 73)
@@ -2609,7 +2609,7 @@ Partial Class NormalForm
         'sldValue
         '
         Me.sldValue.DataIdent = ""
-        Me.sldValue.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.sldValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.sldValue.DecimalDigits = 0
         Me.sldValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldValue.Interval = 100
@@ -2622,7 +2622,7 @@ Partial Class NormalForm
         Me.sldValue.PushMargin = 500
         Me.sldValue.RefreshWindow = Nothing
         Me.sldValue.Size = New System.Drawing.Size(302, 70)
-        Me.sldValue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.BARONLY
+        Me.sldValue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldValue.SmallChange = 1
         Me.sldValue.StopChangeEvent = True
         Me.sldValue.TabIndex = 0

@@ -20,7 +20,7 @@ Partial Class NormalForm
         'lblMax
         '
         Me.lblMax.DataIdent = "max"
-        Me.lblMax.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMax.Location = New System.Drawing.Point(129, 20)
         Me.lblMax.Name = "lblMax"
@@ -38,7 +38,7 @@ Partial Class NormalForm
         'lblTitleAveMinus3Sigma
         '
         Me.lblTitleAveMinus3Sigma.DataIdent = ""
-        Me.lblTitleAveMinus3Sigma.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleAveMinus3Sigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleAveMinus3Sigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleAveMinus3Sigma.Location = New System.Drawing.Point(13, 132)
         Me.lblTitleAveMinus3Sigma.Name = "lblTitleAveMinus3Sigma"
@@ -56,7 +56,7 @@ Partial Class NormalForm
         'lblTitleAveMinusSigma
         '
         Me.lblTitleAveMinusSigma.DataIdent = ""
-        Me.lblTitleAveMinusSigma.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleAveMinusSigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleAveMinusSigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleAveMinusSigma.Location = New System.Drawing.Point(13, 116)
         Me.lblTitleAveMinusSigma.Name = "lblTitleAveMinusSigma"
@@ -74,7 +74,7 @@ Partial Class NormalForm
         'lblTitleAverage
         '
         Me.lblTitleAverage.DataIdent = ""
-        Me.lblTitleAverage.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleAverage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleAverage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleAverage.Location = New System.Drawing.Point(13, 100)
         Me.lblTitleAverage.Name = "lblTitleAverage"
@@ -92,7 +92,7 @@ Partial Class NormalForm
         'lblTitleAvePlus3Sigma
         '
         Me.lblTitleAvePlus3Sigma.DataIdent = ""
-        Me.lblTitleAvePlus3Sigma.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleAvePlus3Sigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleAvePlus3Sigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleAvePlus3Sigma.Location = New System.Drawing.Point(13, 68)
         Me.lblTitleAvePlus3Sigma.Name = "lblTitleAvePlus3Sigma"
@@ -110,7 +110,7 @@ Partial Class NormalForm
         'lblTitleAvePlusSigma
         '
         Me.lblTitleAvePlusSigma.DataIdent = ""
-        Me.lblTitleAvePlusSigma.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleAvePlusSigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleAvePlusSigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleAvePlusSigma.Location = New System.Drawing.Point(13, 84)
         Me.lblTitleAvePlusSigma.Name = "lblTitleAvePlusSigma"
@@ -128,7 +128,7 @@ Partial Class NormalForm
         'lblTitleStanddev
         '
         Me.lblTitleStanddev.DataIdent = ""
-        Me.lblTitleStanddev.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleStanddev.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleStanddev.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleStanddev.Location = New System.Drawing.Point(13, 52)
         Me.lblTitleStanddev.Name = "lblTitleStanddev"
@@ -146,7 +146,7 @@ Partial Class NormalForm
         'lblTitleMin
         '
         Me.lblTitleMin.DataIdent = ""
-        Me.lblTitleMin.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleMin.Location = New System.Drawing.Point(13, 36)
         Me.lblTitleMin.Name = "lblTitleMin"
@@ -164,7 +164,7 @@ Partial Class NormalForm
         'lblTitleMax
         '
         Me.lblTitleMax.DataIdent = ""
-        Me.lblTitleMax.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblTitleMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleMax.Location = New System.Drawing.Point(13, 20)
         Me.lblTitleMax.Name = "lblTitleMax"
@@ -198,7 +198,7 @@ Partial Class NormalForm
         '
         Me.rdoHistogram.Checked = True
         Me.rdoHistogram.DataIdent = ""
-        Me.rdoHistogram.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.rdoHistogram.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoHistogram.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoHistogram.Location = New System.Drawing.Point(10, 47)
         Me.rdoHistogram.Name = "rdoHistogram"
@@ -216,7 +216,7 @@ Partial Class NormalForm
         '
         Me.rdoTrendGraph.Checked = True
         Me.rdoTrendGraph.DataIdent = ""
-        Me.rdoTrendGraph.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.rdoTrendGraph.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoTrendGraph.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoTrendGraph.Location = New System.Drawing.Point(10, 23)
         Me.rdoTrendGraph.Name = "rdoTrendGraph"
@@ -250,7 +250,7 @@ Partial Class NormalForm
         '
         Me.calclistMessure.CalculateStr = ""
         Me.calclistMessure.DataIdent = "expression"
-        Me.calclistMessure.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.calclistMessure.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calclistMessure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calclistMessure.Location = New System.Drawing.Point(174, 56)
         Me.calclistMessure.MaxLength = 256
@@ -266,7 +266,7 @@ Partial Class NormalForm
         'lblValue
         '
         Me.lblValue.DataIdent = "measurement"
-        Me.lblValue.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblValue.Location = New System.Drawing.Point(174, 25)
         Me.lblValue.Name = "lblValue"
@@ -284,7 +284,7 @@ Partial Class NormalForm
         'lblMeasureData
         '
         Me.lblMeasureData.DataIdent = ""
-        Me.lblMeasureData.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblMeasureData.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureData.Location = New System.Drawing.Point(9, 26)
         Me.lblMeasureData.Name = "lblMeasureData"
@@ -302,9 +302,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -327,9 +327,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -352,9 +352,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -404,7 +404,7 @@ Partial Class NormalForm
         'lblGroupingCount
         '
         Me.lblGroupingCount.DataIdent = ""
-        Me.lblGroupingCount.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblGroupingCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblGroupingCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblGroupingCount.Location = New System.Drawing.Point(9, 52)
         Me.lblGroupingCount.Name = "lblGroupingCount"
@@ -422,7 +422,7 @@ Partial Class NormalForm
         'sldGroupingCount
         '
         Me.sldGroupingCount.DataIdent = "groupingCount"
-        Me.sldGroupingCount.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.sldGroupingCount.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldGroupingCount.DecimalDigits = 0
         Me.sldGroupingCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldGroupingCount.Interval = 100
@@ -451,7 +451,7 @@ Partial Class NormalForm
         'chkGrouping
         '
         Me.chkGrouping.DataIdent = "grouping"
-        Me.chkGrouping.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.chkGrouping.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkGrouping.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkGrouping.Location = New System.Drawing.Point(9, 25)
         Me.chkGrouping.Name = "chkGrouping"
@@ -499,9 +499,9 @@ Partial Class NormalForm
         'btnSizeUp
         '
         Me.btnSizeUp.BorderColor = System.Drawing.Color.Empty
-        Me.btnSizeUp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnSizeUp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSizeUp.DataIdent = ""
-        Me.btnSizeUp.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnSizeUp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSizeUp.DropDownMenu = Nothing
         Me.btnSizeUp.Icon = Nothing
         Me.btnSizeUp.IconDisabled = Nothing
@@ -523,9 +523,9 @@ Partial Class NormalForm
         'btnMoveUp
         '
         Me.btnMoveUp.BorderColor = System.Drawing.Color.Empty
-        Me.btnMoveUp.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnMoveUp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMoveUp.DataIdent = ""
-        Me.btnMoveUp.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnMoveUp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMoveUp.DropDownMenu = Nothing
         Me.btnMoveUp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMoveUp.Icon = Nothing
@@ -548,9 +548,9 @@ Partial Class NormalForm
         'btnGlaphAuto
         '
         Me.btnGlaphAuto.BorderColor = System.Drawing.Color.Empty
-        Me.btnGlaphAuto.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnGlaphAuto.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnGlaphAuto.DataIdent = ""
-        Me.btnGlaphAuto.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnGlaphAuto.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnGlaphAuto.DropDownMenu = Nothing
         Me.btnGlaphAuto.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnGlaphAuto.Icon = Nothing
@@ -573,9 +573,9 @@ Partial Class NormalForm
         'btnAreaDwnR
         '
         Me.btnAreaDwnR.BorderColor = System.Drawing.Color.Empty
-        Me.btnAreaDwnR.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnAreaDwnR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAreaDwnR.DataIdent = ""
-        Me.btnAreaDwnR.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnAreaDwnR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAreaDwnR.DropDownMenu = Nothing
         Me.btnAreaDwnR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAreaDwnR.Icon = Nothing
@@ -598,9 +598,9 @@ Partial Class NormalForm
         'btnAreaDwnL
         '
         Me.btnAreaDwnL.BorderColor = System.Drawing.Color.Empty
-        Me.btnAreaDwnL.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnAreaDwnL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAreaDwnL.DataIdent = ""
-        Me.btnAreaDwnL.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnAreaDwnL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAreaDwnL.DropDownMenu = Nothing
         Me.btnAreaDwnL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAreaDwnL.Icon = Nothing
@@ -623,9 +623,9 @@ Partial Class NormalForm
         'btnAreaUpR
         '
         Me.btnAreaUpR.BorderColor = System.Drawing.Color.Empty
-        Me.btnAreaUpR.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnAreaUpR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAreaUpR.DataIdent = ""
-        Me.btnAreaUpR.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnAreaUpR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAreaUpR.DropDownMenu = Nothing
         Me.btnAreaUpR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAreaUpR.Icon = Nothing
@@ -648,9 +648,9 @@ Partial Class NormalForm
         'btnAreaUpL
         '
         Me.btnAreaUpL.BorderColor = System.Drawing.Color.Empty
-        Me.btnAreaUpL.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnAreaUpL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAreaUpL.DataIdent = ""
-        Me.btnAreaUpL.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnAreaUpL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAreaUpL.DropDownMenu = Nothing
         Me.btnAreaUpL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAreaUpL.Icon = Nothing
@@ -673,7 +673,7 @@ Partial Class NormalForm
         'lblAreaMax
         '
         Me.lblAreaMax.DataIdent = ""
-        Me.lblAreaMax.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblAreaMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAreaMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAreaMax.Location = New System.Drawing.Point(9, 26)
         Me.lblAreaMax.Name = "lblAreaMax"
@@ -692,7 +692,7 @@ Partial Class NormalForm
         '
         Me.numAreaMax.BackColor = System.Drawing.SystemColors.Window
         Me.numAreaMax.DataIdent = "maxVertical"
-        Me.numAreaMax.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.numAreaMax.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numAreaMax.DecimalDigits = 4
         Me.numAreaMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numAreaMax.Location = New System.Drawing.Point(189, 26)
@@ -723,7 +723,7 @@ Partial Class NormalForm
         'lblAreaMin
         '
         Me.lblAreaMin.DataIdent = ""
-        Me.lblAreaMin.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblAreaMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAreaMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAreaMin.Location = New System.Drawing.Point(9, 125)
         Me.lblAreaMin.Name = "lblAreaMin"
@@ -742,7 +742,7 @@ Partial Class NormalForm
         '
         Me.numAreaMin.BackColor = System.Drawing.SystemColors.Window
         Me.numAreaMin.DataIdent = "minVertical"
-        Me.numAreaMin.DataType = FZ_CustomControl.DATATYPE.STRING
+        Me.numAreaMin.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numAreaMin.DecimalDigits = 4
         Me.numAreaMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numAreaMin.Location = New System.Drawing.Point(189, 121)
@@ -763,9 +763,9 @@ Partial Class NormalForm
         'btnSizeDown
         '
         Me.btnSizeDown.BorderColor = System.Drawing.Color.Empty
-        Me.btnSizeDown.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnSizeDown.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSizeDown.DataIdent = ""
-        Me.btnSizeDown.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnSizeDown.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSizeDown.DropDownMenu = Nothing
         Me.btnSizeDown.Icon = Nothing
         Me.btnSizeDown.IconDisabled = Nothing

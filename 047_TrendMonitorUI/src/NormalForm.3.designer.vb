@@ -15,7 +15,7 @@ Partial Public Class NormalForm
         'btnMoveDown
         '
         Me.btnMoveDown.BorderColor = System.Drawing.Color.Empty
-        Me.btnMoveDown.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnMoveDown.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMoveDown.DataIdent = ""
         Me.btnMoveDown.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMoveDown.DropDownMenu = Nothing
@@ -40,7 +40,7 @@ Partial Public Class NormalForm
         '
         Me.numButton.BackColor = System.Drawing.SystemColors.Window
         Me.numButton.DataIdent = "unitVertical"
-        Me.numButton.DataType = FZ_CustomControl.DATATYPE.Float
+        Me.numButton.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numButton.DecimalDigits = 4
         Me.numButton.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numButton.Location = New System.Drawing.Point(189, 275)
@@ -139,7 +139,7 @@ Partial Public Class NormalForm
         'cmbDisplayCount
         '
         Me.cmbDisplayCount.DataIdent = "horizontal"
-        Me.cmbDisplayCount.DataType = FZ_CustomControl.DATATYPE.Float
+        Me.cmbDisplayCount.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbDisplayCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbDisplayCount.Items.Add("##Latest200")
         Me.cmbDisplayCount.Items.Add("##Latest1000")
@@ -314,7 +314,7 @@ Partial Public Class NormalForm
         'btnWarningAuto
         '
         Me.btnWarningAuto.BorderColor = System.Drawing.Color.Empty
-        Me.btnWarningAuto.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnWarningAuto.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnWarningAuto.DataIdent = ""
         Me.btnWarningAuto.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnWarningAuto.DropDownMenu = Nothing
@@ -339,7 +339,7 @@ Partial Public Class NormalForm
         'btnWarningDwnL
         '
         Me.btnWarningDwnL.BorderColor = System.Drawing.Color.Empty
-        Me.btnWarningDwnL.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnWarningDwnL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnWarningDwnL.DataIdent = ""
         Me.btnWarningDwnL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnWarningDwnL.DropDownMenu = Nothing
@@ -364,7 +364,7 @@ Partial Public Class NormalForm
         'btnWarningDwnR
         '
         Me.btnWarningDwnR.BorderColor = System.Drawing.Color.Empty
-        Me.btnWarningDwnR.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnWarningDwnR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnWarningDwnR.DataIdent = ""
         Me.btnWarningDwnR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnWarningDwnR.DropDownMenu = Nothing
@@ -389,7 +389,7 @@ Partial Public Class NormalForm
         'btnWarningUpL
         '
         Me.btnWarningUpL.BorderColor = System.Drawing.Color.Empty
-        Me.btnWarningUpL.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnWarningUpL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnWarningUpL.DataIdent = ""
         Me.btnWarningUpL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnWarningUpL.DropDownMenu = Nothing
@@ -414,7 +414,7 @@ Partial Public Class NormalForm
         'btnWarningUpR
         '
         Me.btnWarningUpR.BorderColor = System.Drawing.Color.Empty
-        Me.btnWarningUpR.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnWarningUpR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnWarningUpR.DataIdent = ""
         Me.btnWarningUpR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnWarningUpR.DropDownMenu = Nothing
@@ -450,7 +450,7 @@ Partial Public Class NormalForm
         '
         Me.numWarningMin.BackColor = System.Drawing.SystemColors.Window
         Me.numWarningMin.DataIdent = "lowerWarn"
-        Me.numWarningMin.DataType = FZ_CustomControl.DATATYPE.Float
+        Me.numWarningMin.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numWarningMin.DecimalDigits = 4
         Me.numWarningMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numWarningMin.Location = New System.Drawing.Point(189, 121)
@@ -482,7 +482,7 @@ Partial Public Class NormalForm
         '
         Me.numWarningMax.BackColor = System.Drawing.SystemColors.Window
         Me.numWarningMax.DataIdent = "upperWarn"
-        Me.numWarningMax.DataType = FZ_CustomControl.DATATYPE.Float
+        Me.numWarningMax.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numWarningMax.DecimalDigits = 4
         Me.numWarningMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numWarningMax.Location = New System.Drawing.Point(189, 26)
@@ -590,7 +590,7 @@ Partial Public Class NormalForm
         'btnJudgeAuto
         '
         Me.btnJudgeAuto.BorderColor = System.Drawing.Color.Empty
-        Me.btnJudgeAuto.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnJudgeAuto.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnJudgeAuto.DataIdent = ""
         Me.btnJudgeAuto.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnJudgeAuto.DropDownMenu = Nothing
@@ -615,7 +615,7 @@ Partial Public Class NormalForm
         'btnJudgeDwnR
         '
         Me.btnJudgeDwnR.BorderColor = System.Drawing.Color.Empty
-        Me.btnJudgeDwnR.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnJudgeDwnR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnJudgeDwnR.DataIdent = ""
         Me.btnJudgeDwnR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnJudgeDwnR.DropDownMenu = Nothing
@@ -640,7 +640,7 @@ Partial Public Class NormalForm
         'btnJudgeDwnL
         '
         Me.btnJudgeDwnL.BorderColor = System.Drawing.Color.Empty
-        Me.btnJudgeDwnL.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnJudgeDwnL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnJudgeDwnL.DataIdent = ""
         Me.btnJudgeDwnL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnJudgeDwnL.DropDownMenu = Nothing
@@ -665,7 +665,7 @@ Partial Public Class NormalForm
         'btnJudgeUpR
         '
         Me.btnJudgeUpR.BorderColor = System.Drawing.Color.Empty
-        Me.btnJudgeUpR.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnJudgeUpR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnJudgeUpR.DataIdent = ""
         Me.btnJudgeUpR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnJudgeUpR.DropDownMenu = Nothing
@@ -690,7 +690,7 @@ Partial Public Class NormalForm
         'btnJudgeUpL
         '
         Me.btnJudgeUpL.BorderColor = System.Drawing.Color.Empty
-        Me.btnJudgeUpL.ButtonStyle = FZ_CustomControl.ButtonStyle.Momentary
+        Me.btnJudgeUpL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnJudgeUpL.DataIdent = ""
         Me.btnJudgeUpL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnJudgeUpL.DropDownMenu = Nothing
@@ -716,7 +716,7 @@ Partial Public Class NormalForm
         '
         Me.numJudgeMin.BackColor = System.Drawing.SystemColors.Window
         Me.numJudgeMin.DataIdent = "lowerJudge"
-        Me.numJudgeMin.DataType = FZ_CustomControl.DATATYPE.Float
+        Me.numJudgeMin.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numJudgeMin.DecimalDigits = 4
         Me.numJudgeMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numJudgeMin.Location = New System.Drawing.Point(189, 121)
@@ -748,7 +748,7 @@ Partial Public Class NormalForm
         '
         Me.numJudgeMax.BackColor = System.Drawing.SystemColors.Window
         Me.numJudgeMax.DataIdent = "upperJudge"
-        Me.numJudgeMax.DataType = FZ_CustomControl.DATATYPE.Float
+        Me.numJudgeMax.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numJudgeMax.DecimalDigits = 4
         Me.numJudgeMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numJudgeMax.Location = New System.Drawing.Point(189, 26)

@@ -19,7 +19,7 @@ Partial Class NormalForm
         'lblJudgeMax
         '
         Me.lblJudgeMax.DataIdent = ""
-        Me.lblJudgeMax.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.lblJudgeMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblJudgeMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblJudgeMax.Location = New System.Drawing.Point(9, 26)
         Me.lblJudgeMax.Name = "lblJudgeMax"
@@ -66,7 +66,7 @@ Partial Class NormalForm
         '
         Me.rdoJudgeAll.Checked = True
         Me.rdoJudgeAll.DataIdent = ""
-        Me.rdoJudgeAll.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.rdoJudgeAll.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoJudgeAll.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoJudgeAll.Location = New System.Drawing.Point(94, 26)
         Me.rdoJudgeAll.Name = "rdoJudgeAll"
@@ -83,7 +83,7 @@ Partial Class NormalForm
         'rdoJudgeOkOnly
         '
         Me.rdoJudgeOkOnly.DataIdent = ""
-        Me.rdoJudgeOkOnly.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.rdoJudgeOkOnly.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoJudgeOkOnly.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoJudgeOkOnly.Location = New System.Drawing.Point(166, 26)
         Me.rdoJudgeOkOnly.Name = "rdoJudgeOkOnly"
@@ -100,7 +100,7 @@ Partial Class NormalForm
         'rdoJudgeNgOnly
         '
         Me.rdoJudgeNgOnly.DataIdent = ""
-        Me.rdoJudgeNgOnly.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.rdoJudgeNgOnly.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoJudgeNgOnly.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoJudgeNgOnly.Location = New System.Drawing.Point(250, 26)
         Me.rdoJudgeNgOnly.Name = "rdoJudgeNgOnly"
@@ -117,7 +117,7 @@ Partial Class NormalForm
         'lblJudgment
         '
         Me.lblJudgment.DataIdent = ""
-        Me.lblJudgment.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.lblJudgment.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblJudgment.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblJudgment.Location = New System.Drawing.Point(9, 27)
         Me.lblJudgment.Name = "lblJudgment"
@@ -135,7 +135,7 @@ Partial Class NormalForm
         'cmbSort
         '
         Me.cmbSort.DataIdent = ""
-        Me.cmbSort.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.cmbSort.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSort.Items.Add("##CountAsc")
         Me.cmbSort.Items.Add("##CountDesc")
@@ -151,7 +151,7 @@ Partial Class NormalForm
         'lblSort
         '
         Me.lblSort.DataIdent = ""
-        Me.lblSort.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.lblSort.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSort.Location = New System.Drawing.Point(9, 52)
         Me.lblSort.Name = "lblSort"
@@ -187,7 +187,7 @@ Partial Class NormalForm
         'lblHistoryPage
         '
         Me.lblHistoryPage.DataIdent = ""
-        Me.lblHistoryPage.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.lblHistoryPage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHistoryPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHistoryPage.Location = New System.Drawing.Point(9, 521)
         Me.lblHistoryPage.Name = "lblHistoryPage"
@@ -205,9 +205,9 @@ Partial Class NormalForm
         'btnMaxPage
         '
         Me.btnMaxPage.BorderColor = System.Drawing.Color.Empty
-        Me.btnMaxPage.ButtonStyle = FZ_CustomControl.ButtonStyle.RoundCorner
+        Me.btnMaxPage.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMaxPage.DataIdent = ""
-        Me.btnMaxPage.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.btnMaxPage.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMaxPage.DropDownMenu = Nothing
         Me.btnMaxPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMaxPage.Icon = Nothing
@@ -230,9 +230,9 @@ Partial Class NormalForm
         'btnMinPage
         '
         Me.btnMinPage.BorderColor = System.Drawing.Color.Empty
-        Me.btnMinPage.ButtonStyle = FZ_CustomControl.ButtonStyle.RoundCorner
+        Me.btnMinPage.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMinPage.DataIdent = ""
-        Me.btnMinPage.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.btnMinPage.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMinPage.DropDownMenu = Nothing
         Me.btnMinPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMinPage.Icon = Nothing
@@ -254,9 +254,9 @@ Partial Class NormalForm
         '
         'vscPage
         '
-        Me.vscPage.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Free
+        Me.vscPage.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.vscPage.DataIdent = ""
-        Me.vscPage.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.vscPage.DataType = FZ_CustomControl.DATATYPE.None
         Me.vscPage.DecimalDigits = 0
         Me.vscPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.vscPage.Interval = 100
@@ -338,7 +338,7 @@ Partial Class NormalForm
         'rdoFZ3Format
         '
         Me.rdoFZ3Format.DataIdent = ""
-        Me.rdoFZ3Format.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.rdoFZ3Format.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoFZ3Format.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFZ3Format.Location = New System.Drawing.Point(134, 49)
         Me.rdoFZ3Format.Name = "rdoFZ3Format"
@@ -356,7 +356,7 @@ Partial Class NormalForm
         '
         Me.rdoFZ2Format.Checked = True
         Me.rdoFZ2Format.DataIdent = ""
-        Me.rdoFZ2Format.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.rdoFZ2Format.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoFZ2Format.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFZ2Format.Location = New System.Drawing.Point(134, 25)
         Me.rdoFZ2Format.Name = "rdoFZ2Format"
@@ -372,7 +372,7 @@ Partial Class NormalForm
         'lblFileFormat
         '
         Me.lblFileFormat.DataIdent = ""
-        Me.lblFileFormat.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.lblFileFormat.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblFileFormat.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblFileFormat.Location = New System.Drawing.Point(9, 26)
         Me.lblFileFormat.Name = "lblFileFormat"
@@ -390,9 +390,9 @@ Partial Class NormalForm
         'btnSaveData
         '
         Me.btnSaveData.BorderColor = System.Drawing.Color.Empty
-        Me.btnSaveData.ButtonStyle = FZ_CustomControl.ButtonStyle.RoundCorner
+        Me.btnSaveData.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSaveData.DataIdent = ""
-        Me.btnSaveData.DataType = FZ_CustomControl.DATATYPE.Decimal
+        Me.btnSaveData.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSaveData.DropDownMenu = Nothing
         Me.btnSaveData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSaveData.Icon = Nothing
@@ -439,7 +439,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -457,7 +457,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.[Integer]
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"

@@ -174,7 +174,7 @@ Partial Public Class NormalForm
         'lblMaxPageCount
         '
         Me.lblMaxPageCount.DataIdent = ""
-        Me.lblMaxPageCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblMaxPageCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMaxPageCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMaxPageCount.Location = New System.Drawing.Point(123, 25)
         Me.lblMaxPageCount.Name = "lblMaxPageCount"
@@ -243,7 +243,7 @@ Partial Public Class NormalForm
         'numCurrentPage
         '
         Me.numCurrentPage.DataIdent = "currentPage"
-        Me.numCurrentPage.DataType = FZ_CustomControl.DATATYPE.DATATYPE_INT
+        Me.numCurrentPage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numCurrentPage.DecimalDigits = 0
         Me.numCurrentPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numCurrentPage.Location = New System.Drawing.Point(75, 21)
@@ -288,7 +288,7 @@ Partial Public Class NormalForm
         'lblGraphPage
         '
         Me.lblGraphPage.DataIdent = ""
-        Me.lblGraphPage.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblGraphPage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblGraphPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblGraphPage.Location = New System.Drawing.Point(9, 25)
         Me.lblGraphPage.Name = "lblGraphPage"
@@ -306,9 +306,9 @@ Partial Public Class NormalForm
         'btnRR
         '
         Me.btnRR.BorderColor = System.Drawing.Color.Empty
-        Me.btnRR.ButtonStyle = FZ_CustomControl.ButtonStyle.ButtonStyle_Button
+        Me.btnRR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnRR.DataIdent = ""
-        Me.btnRR.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.btnRR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnRR.DropDownMenu = Nothing
         Me.btnRR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnRR.Icon = Nothing
@@ -331,9 +331,9 @@ Partial Public Class NormalForm
         'btnR
         '
         Me.btnR.BorderColor = System.Drawing.Color.Empty
-        Me.btnR.ButtonStyle = FZ_CustomControl.ButtonStyle.ButtonStyle_Button
+        Me.btnR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnR.DataIdent = ""
-        Me.btnR.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.btnR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnR.DropDownMenu = Nothing
         Me.btnR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnR.Icon = Nothing
@@ -356,9 +356,9 @@ Partial Public Class NormalForm
         'btnL
         '
         Me.btnL.BorderColor = System.Drawing.Color.Empty
-        Me.btnL.ButtonStyle = FZ_CustomControl.ButtonStyle.ButtonStyle_Button
+        Me.btnL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnL.DataIdent = ""
-        Me.btnL.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.btnL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnL.DropDownMenu = Nothing
         Me.btnL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnL.Icon = Nothing
@@ -381,9 +381,9 @@ Partial Public Class NormalForm
         'btnLL
         '
         Me.btnLL.BorderColor = System.Drawing.Color.Empty
-        Me.btnLL.ButtonStyle = FZ_CustomControl.ButtonStyle.ButtonStyle_Button
+        Me.btnLL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnLL.DataIdent = ""
-        Me.btnLL.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.btnLL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnLL.DropDownMenu = Nothing
         Me.btnLL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnLL.Icon = Nothing
@@ -421,7 +421,7 @@ Partial Public Class NormalForm
         'cmbSaveCount
         '
         Me.cmbSaveCount.DataIdent = ""
-        Me.cmbSaveCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.cmbSaveCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbSaveCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSaveCount.Items.Add("##Save1000")
         Me.cmbSaveCount.Items.Add("##Save5000")
@@ -438,7 +438,7 @@ Partial Public Class NormalForm
         'lblSaveCount
         '
         Me.lblSaveCount.DataIdent = ""
-        Me.lblSaveCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblSaveCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSaveCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSaveCount.Location = New System.Drawing.Point(9, 31)
         Me.lblSaveCount.Name = "lblSaveCount"
@@ -495,7 +495,7 @@ Partial Public Class NormalForm
         'lblOkCount
         '
         Me.lblOkCount.DataIdent = "okCount"
-        Me.lblOkCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblOkCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOkCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOkCount.Location = New System.Drawing.Point(356, 36)
         Me.lblOkCount.Name = "lblOkCount"
@@ -513,7 +513,7 @@ Partial Public Class NormalForm
         'lblTitleOKCount
         '
         Me.lblTitleOKCount.DataIdent = ""
-        Me.lblTitleOKCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblTitleOKCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleOKCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleOKCount.Location = New System.Drawing.Point(240, 36)
         Me.lblTitleOKCount.Name = "lblTitleOKCount"
@@ -531,7 +531,7 @@ Partial Public Class NormalForm
         'lblYield
         '
         Me.lblYield.DataIdent = "yield"
-        Me.lblYield.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblYield.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblYield.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblYield.Location = New System.Drawing.Point(356, 84)
         Me.lblYield.Name = "lblYield"
@@ -549,7 +549,7 @@ Partial Public Class NormalForm
         'lblWarnCount
         '
         Me.lblWarnCount.DataIdent = "warnCount"
-        Me.lblWarnCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblWarnCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblWarnCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblWarnCount.Location = New System.Drawing.Point(356, 68)
         Me.lblWarnCount.Name = "lblWarnCount"
@@ -567,7 +567,7 @@ Partial Public Class NormalForm
         'lblNgCount
         '
         Me.lblNgCount.DataIdent = "ngCount"
-        Me.lblNgCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblNgCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNgCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNgCount.Location = New System.Drawing.Point(356, 52)
         Me.lblNgCount.Name = "lblNgCount"
@@ -585,7 +585,7 @@ Partial Public Class NormalForm
         'lblMeasureCount
         '
         Me.lblMeasureCount.DataIdent = "measureCount"
-        Me.lblMeasureCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblMeasureCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureCount.Location = New System.Drawing.Point(356, 20)
         Me.lblMeasureCount.Name = "lblMeasureCount"
@@ -603,7 +603,7 @@ Partial Public Class NormalForm
         'lblTitleYield
         '
         Me.lblTitleYield.DataIdent = ""
-        Me.lblTitleYield.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblTitleYield.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleYield.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleYield.Location = New System.Drawing.Point(240, 84)
         Me.lblTitleYield.Name = "lblTitleYield"
@@ -621,7 +621,7 @@ Partial Public Class NormalForm
         'lblTitleWarningCount
         '
         Me.lblTitleWarningCount.DataIdent = ""
-        Me.lblTitleWarningCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblTitleWarningCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleWarningCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleWarningCount.Location = New System.Drawing.Point(240, 68)
         Me.lblTitleWarningCount.Name = "lblTitleWarningCount"
@@ -639,7 +639,7 @@ Partial Public Class NormalForm
         'lblTitleNGCount
         '
         Me.lblTitleNGCount.DataIdent = ""
-        Me.lblTitleNGCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblTitleNGCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleNGCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleNGCount.Location = New System.Drawing.Point(240, 52)
         Me.lblTitleNGCount.Name = "lblTitleNGCount"
@@ -657,7 +657,7 @@ Partial Public Class NormalForm
         'lblTitleMeasureCount
         '
         Me.lblTitleMeasureCount.DataIdent = ""
-        Me.lblTitleMeasureCount.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblTitleMeasureCount.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTitleMeasureCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTitleMeasureCount.Location = New System.Drawing.Point(240, 20)
         Me.lblTitleMeasureCount.Name = "lblTitleMeasureCount"
@@ -675,7 +675,7 @@ Partial Public Class NormalForm
         'lblAveMinus3Sigma
         '
         Me.lblAveMinus3Sigma.DataIdent = "aveMinus3Sigma"
-        Me.lblAveMinus3Sigma.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblAveMinus3Sigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAveMinus3Sigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAveMinus3Sigma.Location = New System.Drawing.Point(129, 132)
         Me.lblAveMinus3Sigma.Name = "lblAveMinus3Sigma"
@@ -693,7 +693,7 @@ Partial Public Class NormalForm
         'lblAveMinusSigma
         '
         Me.lblAveMinusSigma.DataIdent = "aveMinusSigma"
-        Me.lblAveMinusSigma.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblAveMinusSigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAveMinusSigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAveMinusSigma.Location = New System.Drawing.Point(129, 116)
         Me.lblAveMinusSigma.Name = "lblAveMinusSigma"
@@ -711,7 +711,7 @@ Partial Public Class NormalForm
         'lblAverage
         '
         Me.lblAverage.DataIdent = "average"
-        Me.lblAverage.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblAverage.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAverage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAverage.Location = New System.Drawing.Point(129, 100)
         Me.lblAverage.Name = "lblAverage"
@@ -729,7 +729,7 @@ Partial Public Class NormalForm
         'lblAvePlusSigma
         '
         Me.lblAvePlusSigma.DataIdent = "avePlusSigma"
-        Me.lblAvePlusSigma.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblAvePlusSigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAvePlusSigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAvePlusSigma.Location = New System.Drawing.Point(129, 84)
         Me.lblAvePlusSigma.Name = "lblAvePlusSigma"
@@ -747,7 +747,7 @@ Partial Public Class NormalForm
         'lblAvePlus3Sigma
         '
         Me.lblAvePlus3Sigma.DataIdent = "avePlus3Sigma"
-        Me.lblAvePlus3Sigma.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblAvePlus3Sigma.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAvePlus3Sigma.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAvePlus3Sigma.Location = New System.Drawing.Point(129, 68)
         Me.lblAvePlus3Sigma.Name = "lblAvePlus3Sigma"
@@ -765,7 +765,7 @@ Partial Public Class NormalForm
         'lblDeviation
         '
         Me.lblDeviation.DataIdent = "deviation"
-        Me.lblDeviation.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblDeviation.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDeviation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDeviation.Location = New System.Drawing.Point(129, 52)
         Me.lblDeviation.Name = "lblDeviation"
@@ -783,7 +783,7 @@ Partial Public Class NormalForm
         'lblMin
         '
         Me.lblMin.DataIdent = "min"
-        Me.lblMin.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NON
+        Me.lblMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMin.Location = New System.Drawing.Point(129, 36)
         Me.lblMin.Name = "lblMin"

@@ -47,9 +47,9 @@ Partial Class NonstopForm
         '
         Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -73,9 +73,9 @@ Partial Class NonstopForm
         '
         Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Normal
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -159,7 +159,7 @@ Partial Class NonstopForm
         'lblLostPoint
         '
         Me.lblLostPoint.DataIdent = ""
-        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLostPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLostPoint.Location = New System.Drawing.Point(161, 166)
         Me.lblLostPoint.Name = "lblLostPoint"
@@ -177,7 +177,7 @@ Partial Class NonstopForm
         'LabelEx41
         '
         Me.LabelEx41.DataIdent = ""
-        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx41.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx41.Location = New System.Drawing.Point(12, 166)
         Me.LabelEx41.Name = "LabelEx41"
@@ -194,11 +194,11 @@ Partial Class NonstopForm
         '
         'limLost
         '
-        Me.limLost.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NON
+        Me.limLost.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limLost.DataIdent = ""
         Me.limLost.DataIdentLow = ""
         Me.limLost.DataIdentUpp = ""
-        Me.limLost.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.limLost.DataType = FZ_CustomControl.DATATYPE.None
         Me.limLost.DecimalDigits = 0
         Me.limLost.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limLost.Location = New System.Drawing.Point(124, 189)
@@ -219,7 +219,7 @@ Partial Class NonstopForm
         'lblEdgeWithAve
         '
         Me.lblEdgeWithAve.DataIdent = ""
-        Me.lblEdgeWithAve.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblEdgeWithAve.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeWithAve.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeWithAve.Location = New System.Drawing.Point(161, 117)
         Me.lblEdgeWithAve.Name = "lblEdgeWithAve"
@@ -237,7 +237,7 @@ Partial Class NonstopForm
         'LabelEx27
         '
         Me.LabelEx27.DataIdent = ""
-        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx27.Location = New System.Drawing.Point(12, 117)
         Me.LabelEx27.Name = "LabelEx27"
@@ -254,11 +254,11 @@ Partial Class NonstopForm
         '
         'limAveWidth
         '
-        Me.limAveWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NON
+        Me.limAveWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAveWidth.DataIdent = ""
         Me.limAveWidth.DataIdentLow = ""
         Me.limAveWidth.DataIdentUpp = ""
-        Me.limAveWidth.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.limAveWidth.DataType = FZ_CustomControl.DATATYPE.None
         Me.limAveWidth.DecimalDigits = 4
         Me.limAveWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAveWidth.Location = New System.Drawing.Point(124, 140)
@@ -279,7 +279,7 @@ Partial Class NonstopForm
         'lblEdgeWithMin
         '
         Me.lblEdgeWithMin.DataIdent = ""
-        Me.lblEdgeWithMin.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblEdgeWithMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeWithMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeWithMin.Location = New System.Drawing.Point(161, 68)
         Me.lblEdgeWithMin.Name = "lblEdgeWithMin"
@@ -297,7 +297,7 @@ Partial Class NonstopForm
         'LabelEx23
         '
         Me.LabelEx23.DataIdent = ""
-        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx23.Location = New System.Drawing.Point(12, 68)
         Me.LabelEx23.Name = "LabelEx23"
@@ -314,11 +314,11 @@ Partial Class NonstopForm
         '
         'limMinWidth
         '
-        Me.limMinWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NON
+        Me.limMinWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limMinWidth.DataIdent = ""
         Me.limMinWidth.DataIdentLow = ""
         Me.limMinWidth.DataIdentUpp = ""
-        Me.limMinWidth.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.limMinWidth.DataType = FZ_CustomControl.DATATYPE.None
         Me.limMinWidth.DecimalDigits = 4
         Me.limMinWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limMinWidth.Location = New System.Drawing.Point(124, 91)
@@ -339,7 +339,7 @@ Partial Class NonstopForm
         'lblEdgeWithMax
         '
         Me.lblEdgeWithMax.DataIdent = ""
-        Me.lblEdgeWithMax.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblEdgeWithMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeWithMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeWithMax.Location = New System.Drawing.Point(161, 19)
         Me.lblEdgeWithMax.Name = "lblEdgeWithMax"
@@ -357,7 +357,7 @@ Partial Class NonstopForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx20.Location = New System.Drawing.Point(12, 21)
         Me.LabelEx20.Name = "LabelEx20"
@@ -374,11 +374,11 @@ Partial Class NonstopForm
         '
         'limMaxWidth
         '
-        Me.limMaxWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NON
+        Me.limMaxWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limMaxWidth.DataIdent = ""
         Me.limMaxWidth.DataIdentLow = ""
         Me.limMaxWidth.DataIdentUpp = ""
-        Me.limMaxWidth.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.limMaxWidth.DataType = FZ_CustomControl.DATATYPE.None
         Me.limMaxWidth.DecimalDigits = 4
         Me.limMaxWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limMaxWidth.Location = New System.Drawing.Point(124, 42)

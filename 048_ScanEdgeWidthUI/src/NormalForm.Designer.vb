@@ -178,7 +178,7 @@ Partial Class NormalForm
         'chkFixScanWidth
         '
         Me.chkFixScanWidth.DataIdent = "separateType"
-        Me.chkFixScanWidth.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.chkFixScanWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkFixScanWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkFixScanWidth.Location = New System.Drawing.Point(14, 403)
         Me.chkFixScanWidth.Name = "chkFixScanWidth"
@@ -199,7 +199,7 @@ Partial Class NormalForm
         Me.figsetArea.CircleMode = FZ_CustomControl.DISPCIRCLE.NO
         Me.figsetArea.DataIdent = ""
         Me.figsetArea.DataIdentNum_Figure = 0
-        Me.figsetArea.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.figsetArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetArea.DeleteDisable = True
         Me.figsetArea.FigureKind = FZ_CustomControl.FIGURE.RECTANGLE
         Me.figsetArea.FigureMax = 1
@@ -249,7 +249,7 @@ Partial Class NormalForm
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
         Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -274,7 +274,7 @@ Partial Class NormalForm
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
         Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -299,7 +299,7 @@ Partial Class NormalForm
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
         Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -323,7 +323,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -358,7 +358,7 @@ Partial Class NormalForm
         Me.btnMakeArea.BorderColor = System.Drawing.Color.Empty
         Me.btnMakeArea.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMakeArea.DataIdent = ""
-        Me.btnMakeArea.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.btnMakeArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMakeArea.DropDownMenu = Nothing
         Me.btnMakeArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMakeArea.Icon = Nothing
@@ -382,7 +382,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(15, 73)
         Me.LabelEx2.Name = "LabelEx2"
@@ -400,7 +400,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(15, 42)
         Me.LabelEx1.Name = "LabelEx1"
@@ -417,9 +417,9 @@ Partial Class NormalForm
         '
         'valsetScanWidth
         '
-        Me.valsetScanWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.valsetScanWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valsetScanWidth.DataIdent = "scanWidth"
-        Me.valsetScanWidth.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.valsetScanWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valsetScanWidth.DecimalDigits = 0
         Me.valsetScanWidth.Interval = 100
         Me.valsetScanWidth.Location = New System.Drawing.Point(144, 67)
@@ -440,9 +440,9 @@ Partial Class NormalForm
         '
         'valsetScanLine
         '
-        Me.valsetScanLine.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.valsetScanLine.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valsetScanLine.DataIdent = "scanLines"
-        Me.valsetScanLine.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.valsetScanLine.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valsetScanLine.DecimalDigits = 0
         Me.valsetScanLine.Interval = 100
         Me.valsetScanLine.Location = New System.Drawing.Point(144, 36)
@@ -490,7 +490,7 @@ Partial Class NormalForm
         'chkSpec
         '
         Me.chkSpec.DataIdent = "colorSpecification"
-        Me.chkSpec.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.chkSpec.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSpec.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSpec.Location = New System.Drawing.Point(9, 31)
         Me.chkSpec.Name = "chkSpec"
@@ -506,7 +506,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 431)
         Me.LabelEx3.Name = "LabelEx3"
@@ -539,7 +539,7 @@ Partial Class NormalForm
         'rdoOut
         '
         Me.rdoOut.DataIdent = "detectionMode"
-        Me.rdoOut.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoOut.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoOut.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoOut.Location = New System.Drawing.Point(147, 6)
         Me.rdoOut.Name = "rdoOut"
@@ -557,7 +557,7 @@ Partial Class NormalForm
         '
         Me.rdoIN.Checked = True
         Me.rdoIN.DataIdent = "detectionMode"
-        Me.rdoIN.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoIN.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoIN.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoIN.Location = New System.Drawing.Point(19, 6)
         Me.rdoIN.Name = "rdoIN"
@@ -583,7 +583,7 @@ Partial Class NormalForm
         Me.colsetEdge.DataIdent_GG = "colorDevG"
         Me.colsetEdge.DataIdent_GR = "colorDevR"
         Me.colsetEdge.DataIdent_R = "colorR"
-        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colsetEdge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colsetEdge.G = 0
         Me.colsetEdge.GB = 0
@@ -633,7 +633,7 @@ Partial Class NormalForm
         'chkAreaEnabledC
         '
         Me.chkAreaEnabledC.DataIdent = ""
-        Me.chkAreaEnabledC.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.chkAreaEnabledC.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAreaEnabledC.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAreaEnabledC.Location = New System.Drawing.Point(184, 52)
         Me.chkAreaEnabledC.Name = "chkAreaEnabledC"
@@ -649,7 +649,7 @@ Partial Class NormalForm
         'rdoDispNoDir0
         '
         Me.rdoDispNoDir0.DataIdent = "displayRegionDir"
-        Me.rdoDispNoDir0.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoDispNoDir0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDispNoDir0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDispNoDir0.Location = New System.Drawing.Point(55, 84)
         Me.rdoDispNoDir0.Name = "rdoDispNoDir0"
@@ -665,7 +665,7 @@ Partial Class NormalForm
         'rdoDispDir1
         '
         Me.rdoDispDir1.DataIdent = "displayRegionDir"
-        Me.rdoDispDir1.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoDispDir1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDispDir1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDispDir1.Location = New System.Drawing.Point(185, 84)
         Me.rdoDispDir1.Name = "rdoDispDir1"
@@ -681,7 +681,7 @@ Partial Class NormalForm
         'LabelEx18
         '
         Me.LabelEx18.DataIdent = ""
-        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx18.Location = New System.Drawing.Point(11, 27)
         Me.LabelEx18.Name = "LabelEx18"
@@ -698,9 +698,9 @@ Partial Class NormalForm
         '
         'valRegionCol
         '
-        Me.valRegionCol.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.valRegionCol.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRegionCol.DataIdent = "displayRegion"
-        Me.valRegionCol.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.valRegionCol.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRegionCol.DecimalDigits = 0
         Me.valRegionCol.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRegionCol.Interval = 100
@@ -748,7 +748,7 @@ Partial Class NormalForm
         'LabelEx11
         '
         Me.LabelEx11.DataIdent = ""
-        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx11.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx11.Name = "LabelEx11"
@@ -766,7 +766,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 99)
         Me.LabelEx4.Name = "LabelEx4"
@@ -784,7 +784,7 @@ Partial Class NormalForm
         'sldNoiseLevel
         '
         Me.sldNoiseLevel.DataIdent = "noiseLevel"
-        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevel.DecimalDigits = 0
         Me.sldNoiseLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldNoiseLevel.Interval = 100
@@ -797,7 +797,7 @@ Partial Class NormalForm
         Me.sldNoiseLevel.PushMargin = 500
         Me.sldNoiseLevel.RefreshWindow = Me.imgMain
         Me.sldNoiseLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevel.SmallChange = 1
         Me.sldNoiseLevel.StopChangeEvent = True
         Me.sldNoiseLevel.TabIndex = 3
@@ -813,9 +813,9 @@ Partial Class NormalForm
         '
         'valNoiseWidth
         '
-        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidth.DataIdent = "noiseWidth"
-        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidth.DecimalDigits = 0
         Me.valNoiseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidth.Interval = 100
@@ -864,7 +864,7 @@ Partial Class NormalForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx10.Location = New System.Drawing.Point(9, 150)
         Me.LabelEx10.Name = "LabelEx10"
@@ -882,7 +882,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(9, 33)
         Me.LabelEx5.Name = "LabelEx5"
@@ -916,7 +916,7 @@ Partial Class NormalForm
         '
         Me.rdoZet.Checked = True
         Me.rdoZet.DataIdent = "edgeLevelKind"
-        Me.rdoZet.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoZet.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoZet.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoZet.Location = New System.Drawing.Point(21, 30)
         Me.rdoZet.Name = "rdoZet"
@@ -934,7 +934,7 @@ Partial Class NormalForm
         '
         Me.rdoSou.Checked = True
         Me.rdoSou.DataIdent = "edgeLevelKind"
-        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou.Location = New System.Drawing.Point(21, 6)
         Me.rdoSou.Name = "rdoSou"
@@ -950,7 +950,7 @@ Partial Class NormalForm
         'sldColorLevel
         '
         Me.sldColorLevel.DataIdent = "colorLevel"
-        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldColorLevel.DecimalDigits = 0
         Me.sldColorLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldColorLevel.Interval = 100
@@ -963,7 +963,7 @@ Partial Class NormalForm
         Me.sldColorLevel.PushMargin = 500
         Me.sldColorLevel.RefreshWindow = Me.imgMain
         Me.sldColorLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldColorLevel.SmallChange = 1
         Me.sldColorLevel.StopChangeEvent = True
         Me.sldColorLevel.TabIndex = 4
@@ -980,7 +980,7 @@ Partial Class NormalForm
         'sldEdgeLevel
         '
         Me.sldEdgeLevel.DataIdent = "edgeLevel"
-        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevel.DecimalDigits = 0
         Me.sldEdgeLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevel.Interval = 100
@@ -993,7 +993,7 @@ Partial Class NormalForm
         Me.sldEdgeLevel.PushMargin = 500
         Me.sldEdgeLevel.RefreshWindow = Me.imgMain
         Me.sldEdgeLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevel.SmallChange = 1
         Me.sldEdgeLevel.StopChangeEvent = True
         Me.sldEdgeLevel.TabIndex = 1
@@ -1039,7 +1039,7 @@ Partial Class NormalForm
         'chkAreaEnabledM
         '
         Me.chkAreaEnabledM.DataIdent = ""
-        Me.chkAreaEnabledM.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.chkAreaEnabledM.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAreaEnabledM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAreaEnabledM.Location = New System.Drawing.Point(184, 53)
         Me.chkAreaEnabledM.Name = "chkAreaEnabledM"
@@ -1055,7 +1055,7 @@ Partial Class NormalForm
         'rdoRegionDirMono0
         '
         Me.rdoRegionDirMono0.DataIdent = "displayRegionDir"
-        Me.rdoRegionDirMono0.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoRegionDirMono0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoRegionDirMono0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoRegionDirMono0.Location = New System.Drawing.Point(55, 84)
         Me.rdoRegionDirMono0.Name = "rdoRegionDirMono0"
@@ -1071,7 +1071,7 @@ Partial Class NormalForm
         'rdoRegionDirMono1
         '
         Me.rdoRegionDirMono1.DataIdent = "displayRegionDir"
-        Me.rdoRegionDirMono1.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoRegionDirMono1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoRegionDirMono1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoRegionDirMono1.Location = New System.Drawing.Point(185, 84)
         Me.rdoRegionDirMono1.Name = "rdoRegionDirMono1"
@@ -1087,7 +1087,7 @@ Partial Class NormalForm
         'LabelEx30
         '
         Me.LabelEx30.DataIdent = ""
-        Me.LabelEx30.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx30.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx30.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx30.Location = New System.Drawing.Point(11, 27)
         Me.LabelEx30.Name = "LabelEx30"
@@ -1104,9 +1104,9 @@ Partial Class NormalForm
         '
         'valRegionMono
         '
-        Me.valRegionMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.valRegionMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRegionMono.DataIdent = "displayRegion"
-        Me.valRegionMono.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.valRegionMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRegionMono.DecimalDigits = 0
         Me.valRegionMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRegionMono.Interval = 100
@@ -1167,7 +1167,7 @@ Partial Class NormalForm
         '
         Me.rdoDiff.Checked = True
         Me.rdoDiff.DataIdent = "measureType"
-        Me.rdoDiff.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoDiff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDiff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDiff.Location = New System.Drawing.Point(197, 28)
         Me.rdoDiff.Name = "rdoDiff"
@@ -1185,7 +1185,7 @@ Partial Class NormalForm
         '
         Me.rdoProj.Checked = True
         Me.rdoProj.DataIdent = "measureType"
-        Me.rdoProj.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoProj.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoProj.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoProj.Location = New System.Drawing.Point(24, 28)
         Me.rdoProj.Name = "rdoProj"
@@ -1202,7 +1202,7 @@ Partial Class NormalForm
         'lblMeasureMode
         '
         Me.lblMeasureMode.DataIdent = ""
-        Me.lblMeasureMode.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.lblMeasureMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureMode.Location = New System.Drawing.Point(4, 8)
         Me.lblMeasureMode.Name = "lblMeasureMode"
@@ -1221,7 +1221,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx3.Checked = True
         Me.RadioButtonEx3.DataIdent = "monoDetectMode"
-        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx3.Location = New System.Drawing.Point(202, 115)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
@@ -1239,7 +1239,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx4.Checked = True
         Me.RadioButtonEx4.DataIdent = "monoDetectMode"
-        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx4.Location = New System.Drawing.Point(29, 115)
         Me.RadioButtonEx4.Name = "RadioButtonEx4"
@@ -1263,7 +1263,7 @@ Partial Class NormalForm
         'LabelEx15
         '
         Me.LabelEx15.DataIdent = ""
-        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx15.Location = New System.Drawing.Point(9, 155)
         Me.LabelEx15.Name = "LabelEx15"
@@ -1297,7 +1297,7 @@ Partial Class NormalForm
         '
         Me.rdoZetMono.Checked = True
         Me.rdoZetMono.DataIdent = "edgeLevelKind"
-        Me.rdoZetMono.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoZetMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoZetMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoZetMono.Location = New System.Drawing.Point(25, 32)
         Me.rdoZetMono.Name = "rdoZetMono"
@@ -1315,7 +1315,7 @@ Partial Class NormalForm
         '
         Me.rdoSouMono.Checked = True
         Me.rdoSouMono.DataIdent = "edgeLevelKind"
-        Me.rdoSouMono.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoSouMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSouMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSouMono.Location = New System.Drawing.Point(25, 8)
         Me.rdoSouMono.Name = "rdoSouMono"
@@ -1331,7 +1331,7 @@ Partial Class NormalForm
         'LabelEx24
         '
         Me.LabelEx24.DataIdent = ""
-        Me.LabelEx24.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx24.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx24.Location = New System.Drawing.Point(9, 93)
         Me.LabelEx24.Name = "LabelEx24"
@@ -1349,7 +1349,7 @@ Partial Class NormalForm
         'sldEdgeLevelMono
         '
         Me.sldEdgeLevelMono.DataIdent = "edgeLevel"
-        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevelMono.DecimalDigits = 0
         Me.sldEdgeLevelMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevelMono.Interval = 100
@@ -1362,7 +1362,7 @@ Partial Class NormalForm
         Me.sldEdgeLevelMono.PushMargin = 500
         Me.sldEdgeLevelMono.RefreshWindow = Me.imgMain
         Me.sldEdgeLevelMono.Size = New System.Drawing.Size(311, 45)
-        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevelMono.SmallChange = 1
         Me.sldEdgeLevelMono.StopChangeEvent = True
         Me.sldEdgeLevelMono.TabIndex = 1
@@ -1404,7 +1404,7 @@ Partial Class NormalForm
         'LabelEx28
         '
         Me.LabelEx28.DataIdent = ""
-        Me.LabelEx28.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx28.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx28.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx28.Name = "LabelEx28"
@@ -1422,7 +1422,7 @@ Partial Class NormalForm
         'LabelEx29
         '
         Me.LabelEx29.DataIdent = ""
-        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx29.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx29.Location = New System.Drawing.Point(9, 114)
         Me.LabelEx29.Name = "LabelEx29"
@@ -1440,7 +1440,7 @@ Partial Class NormalForm
         'sldNoiseLevelMono
         '
         Me.sldNoiseLevelMono.DataIdent = "noiseLevel"
-        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevelMono.DecimalDigits = 0
         Me.sldNoiseLevelMono.Interval = 100
         Me.sldNoiseLevelMono.LargeChange = 10
@@ -1452,7 +1452,7 @@ Partial Class NormalForm
         Me.sldNoiseLevelMono.PushMargin = 500
         Me.sldNoiseLevelMono.RefreshWindow = Me.imgMain
         Me.sldNoiseLevelMono.Size = New System.Drawing.Size(311, 45)
-        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevelMono.SmallChange = 1
         Me.sldNoiseLevelMono.StopChangeEvent = True
         Me.sldNoiseLevelMono.TabIndex = 9
@@ -1468,9 +1468,9 @@ Partial Class NormalForm
         '
         'valNoiseWidthMono
         '
-        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidthMono.DataIdent = "noiseWidth"
-        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidthMono.DecimalDigits = 0
         Me.valNoiseWidthMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidthMono.Interval = 100
@@ -1505,7 +1505,7 @@ Partial Class NormalForm
         Me.btnMeasure.BorderColor = System.Drawing.Color.Empty
         Me.btnMeasure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasure.DataIdent = ""
-        Me.btnMeasure.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.btnMeasure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasure.DropDownMenu = Nothing
         Me.btnMeasure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasure.Icon = Nothing
@@ -1528,7 +1528,7 @@ Partial Class NormalForm
         'LabelEx25
         '
         Me.LabelEx25.DataIdent = ""
-        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx25.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx25.Location = New System.Drawing.Point(19, 342)
         Me.LabelEx25.Name = "LabelEx25"
@@ -1571,7 +1571,7 @@ Partial Class NormalForm
         'lblLostPoint
         '
         Me.lblLostPoint.DataIdent = ""
-        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.lblLostPoint.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblLostPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLostPoint.Location = New System.Drawing.Point(169, 177)
         Me.lblLostPoint.Name = "lblLostPoint"
@@ -1589,7 +1589,7 @@ Partial Class NormalForm
         'LabelEx41
         '
         Me.LabelEx41.DataIdent = ""
-        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx41.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx41.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx41.Location = New System.Drawing.Point(17, 177)
         Me.LabelEx41.Name = "LabelEx41"
@@ -1606,11 +1606,11 @@ Partial Class NormalForm
         '
         'LimitBox11
         '
-        Me.LimitBox11.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.LimitBox11.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox11.DataIdent = ""
         Me.LimitBox11.DataIdentLow = "lowerLostPoint"
         Me.LimitBox11.DataIdentUpp = "upperLostPoint"
-        Me.LimitBox11.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.LimitBox11.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox11.DecimalDigits = 0
         Me.LimitBox11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox11.Location = New System.Drawing.Point(48, 200)
@@ -1631,7 +1631,7 @@ Partial Class NormalForm
         'lblEdgeWithAve
         '
         Me.lblEdgeWithAve.DataIdent = ""
-        Me.lblEdgeWithAve.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.lblEdgeWithAve.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeWithAve.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeWithAve.Location = New System.Drawing.Point(169, 128)
         Me.lblEdgeWithAve.Name = "lblEdgeWithAve"
@@ -1649,7 +1649,7 @@ Partial Class NormalForm
         'LabelEx27
         '
         Me.LabelEx27.DataIdent = ""
-        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx27.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx27.Location = New System.Drawing.Point(17, 128)
         Me.LabelEx27.Name = "LabelEx27"
@@ -1666,11 +1666,11 @@ Partial Class NormalForm
         '
         'LimitBox4
         '
-        Me.LimitBox4.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.LimitBox4.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox4.DataIdent = ""
         Me.LimitBox4.DataIdentLow = "lowerAveWidth"
         Me.LimitBox4.DataIdentUpp = "upperAveWidth"
-        Me.LimitBox4.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.LimitBox4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox4.DecimalDigits = 4
         Me.LimitBox4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox4.Location = New System.Drawing.Point(48, 151)
@@ -1691,7 +1691,7 @@ Partial Class NormalForm
         'lblEdgeWithMin
         '
         Me.lblEdgeWithMin.DataIdent = ""
-        Me.lblEdgeWithMin.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.lblEdgeWithMin.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeWithMin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeWithMin.Location = New System.Drawing.Point(169, 79)
         Me.lblEdgeWithMin.Name = "lblEdgeWithMin"
@@ -1709,7 +1709,7 @@ Partial Class NormalForm
         'LabelEx23
         '
         Me.LabelEx23.DataIdent = ""
-        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx23.Location = New System.Drawing.Point(17, 79)
         Me.LabelEx23.Name = "LabelEx23"
@@ -1726,11 +1726,11 @@ Partial Class NormalForm
         '
         'LimitBox2
         '
-        Me.LimitBox2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.LimitBox2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox2.DataIdent = ""
         Me.LimitBox2.DataIdentLow = "lowerMinWidth"
         Me.LimitBox2.DataIdentUpp = "upperMinWidth"
-        Me.LimitBox2.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.LimitBox2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox2.DecimalDigits = 4
         Me.LimitBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox2.Location = New System.Drawing.Point(48, 102)
@@ -1751,7 +1751,7 @@ Partial Class NormalForm
         'lblEdgeWithMax
         '
         Me.lblEdgeWithMax.DataIdent = ""
-        Me.lblEdgeWithMax.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.lblEdgeWithMax.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeWithMax.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeWithMax.Location = New System.Drawing.Point(169, 30)
         Me.lblEdgeWithMax.Name = "lblEdgeWithMax"
@@ -1769,7 +1769,7 @@ Partial Class NormalForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx20.Location = New System.Drawing.Point(17, 30)
         Me.LabelEx20.Name = "LabelEx20"
@@ -1786,11 +1786,11 @@ Partial Class NormalForm
         '
         'LimitBox1
         '
-        Me.LimitBox1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.LimitBox1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.LimitBox1.DataIdent = ""
         Me.LimitBox1.DataIdentLow = "lowerMaxWidth"
         Me.LimitBox1.DataIdentUpp = "upperMaxWidth"
-        Me.LimitBox1.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.LimitBox1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.LimitBox1.DecimalDigits = 4
         Me.LimitBox1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LimitBox1.Location = New System.Drawing.Point(48, 53)
@@ -1825,7 +1825,7 @@ Partial Class NormalForm
         Me.coorsetOutput.DataIdent = ""
         Me.coorsetOutput.DataIdentCalibrationMode = "calibration"
         Me.coorsetOutput.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetOutput.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetOutput.ForeColor = System.Drawing.Color.Black
         Me.coorsetOutput.Location = New System.Drawing.Point(13, 15)
@@ -1859,7 +1859,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx5.Checked = True
         Me.RadioButtonEx5.DataIdent = "overallJudge"
-        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx5.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx5.Name = "RadioButtonEx5"
@@ -1877,7 +1877,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx6.Checked = True
         Me.RadioButtonEx6.DataIdent = "overallJudge"
-        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx6.Location = New System.Drawing.Point(15, 34)
         Me.RadioButtonEx6.Name = "RadioButtonEx6"
@@ -1938,7 +1938,7 @@ Partial Class NormalForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(9, 112)
         Me.LabelEx9.Name = "LabelEx9"
@@ -1956,7 +1956,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx6.Name = "LabelEx6"
@@ -1974,7 +1974,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(9, 82)
         Me.LabelEx7.Name = "LabelEx7"
@@ -1992,7 +1992,7 @@ Partial Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx12.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx12.Name = "LabelEx12"
@@ -2010,7 +2010,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(9, 114)
         Me.LabelEx8.Name = "LabelEx8"
@@ -2029,7 +2029,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -2047,7 +2047,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -2064,7 +2064,7 @@ Partial Class NormalForm
         'LabelEx19
         '
         Me.LabelEx19.DataIdent = ""
-        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx19.Location = New System.Drawing.Point(11, 40)
         Me.LabelEx19.Name = "LabelEx19"
@@ -2081,9 +2081,9 @@ Partial Class NormalForm
         '
         'ValueSetControl4
         '
-        Me.ValueSetControl4.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Development
+        Me.ValueSetControl4.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl4.DataIdent = "displayRegion"
-        Me.ValueSetControl4.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.ValueSetControl4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl4.DecimalDigits = 0
         Me.ValueSetControl4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValueSetControl4.Interval = 100
@@ -2106,7 +2106,7 @@ Partial Class NormalForm
         'LabelEx17
         '
         Me.LabelEx17.DataIdent = ""
-        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx17.Location = New System.Drawing.Point(9, 114)
         Me.LabelEx17.Name = "LabelEx17"
@@ -2123,7 +2123,7 @@ Partial Class NormalForm
         'LabelEx16
         '
         Me.LabelEx16.DataIdent = ""
-        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx16.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx16.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx16.Name = "LabelEx16"
@@ -2140,7 +2140,7 @@ Partial Class NormalForm
         'LabelEx14
         '
         Me.LabelEx14.DataIdent = ""
-        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx14.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx14.Name = "LabelEx14"
@@ -2170,7 +2170,7 @@ Partial Class NormalForm
         'LabelEx13
         '
         Me.LabelEx13.DataIdent = ""
-        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx13.Location = New System.Drawing.Point(9, 86)
         Me.LabelEx13.Name = "LabelEx13"
@@ -2188,7 +2188,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx2.Checked = True
         Me.RadioButtonEx2.DataIdent = "monoDetectMode"
-        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx2.Location = New System.Drawing.Point(39, 48)
         Me.RadioButtonEx2.Name = "RadioButtonEx2"
@@ -2206,7 +2206,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx1.Checked = True
         Me.RadioButtonEx1.DataIdent = "monoDetectMode"
-        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.Ivalue
+        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx1.Location = New System.Drawing.Point(202, 48)
         Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -2223,7 +2223,7 @@ Partial Class NormalForm
         'LabelEx42
         '
         Me.LabelEx42.DataIdent = ""
-        Me.LabelEx42.DataType = FZ_CustomControl.DATATYPE.Sys
+        Me.LabelEx42.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx42.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx42.Location = New System.Drawing.Point(11, 27)
         Me.LabelEx42.Name = "LabelEx42"

@@ -193,7 +193,7 @@ Partial Class NormalForm
         'chkCounterclockwise
         '
         Me.chkCounterclockwise.DataIdent = "counterclockwise"
-        Me.chkCounterclockwise.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkCounterclockwise.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkCounterclockwise.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkCounterclockwise.Location = New System.Drawing.Point(6, 27)
         Me.chkCounterclockwise.Name = "chkCounterclockwise"
@@ -221,9 +221,9 @@ Partial Class NormalForm
         'btnDispAllTab
         '
         Me.btnDispAllTab.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispAllTab.DataIdent = ""
-        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispAllTab.DropDownMenu = Nothing
         Me.btnDispAllTab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispAllTab.Icon = Nothing
@@ -247,9 +247,9 @@ Partial Class NormalForm
         'btnMonoColor
         '
         Me.btnMonoColor.BorderColor = System.Drawing.Color.Empty
-        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMonoColor.DataIdent = ""
-        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMonoColor.DropDownMenu = Nothing
         Me.btnMonoColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMonoColor.Icon = Nothing
@@ -273,9 +273,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -298,9 +298,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -323,9 +323,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -349,7 +349,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -392,7 +392,7 @@ Partial Class NormalForm
         Me.figsetModel.CircleMode = 0
         Me.figsetModel.DataIdent = ""
         Me.figsetModel.DataIdentNum_Figure = 0
-        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetModel.DeleteDisable = False
         Me.figsetModel.FigureKind = 0
         Me.figsetModel.FigureMax = 1
@@ -440,7 +440,7 @@ Partial Class NormalForm
         'chkEdgeColorSel
         '
         Me.chkEdgeColorSel.DataIdent = "colEmphasisDisp"
-        Me.chkEdgeColorSel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkEdgeColorSel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkEdgeColorSel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkEdgeColorSel.Location = New System.Drawing.Point(15, 34)
         Me.chkEdgeColorSel.Name = "chkEdgeColorSel"
@@ -473,7 +473,7 @@ Partial Class NormalForm
         'chkSpec
         '
         Me.chkSpec.DataIdent = "colorSpecification"
-        Me.chkSpec.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkSpec.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSpec.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSpec.Location = New System.Drawing.Point(9, 31)
         Me.chkSpec.Name = "chkSpec"
@@ -489,7 +489,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 431)
         Me.LabelEx1.Name = "LabelEx1"
@@ -523,7 +523,7 @@ Partial Class NormalForm
         '
         Me.rdoOut.Checked = True
         Me.rdoOut.DataIdent = "detectionMode"
-        Me.rdoOut.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoOut.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoOut.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoOut.Location = New System.Drawing.Point(147, 6)
         Me.rdoOut.Name = "rdoOut"
@@ -541,7 +541,7 @@ Partial Class NormalForm
         '
         Me.rdoIN.Checked = True
         Me.rdoIN.DataIdent = "detectionMode"
-        Me.rdoIN.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoIN.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoIN.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoIN.Location = New System.Drawing.Point(19, 6)
         Me.rdoIN.Name = "rdoIN"
@@ -566,7 +566,7 @@ Partial Class NormalForm
         Me.colsetEdge.DataIdent_GG = "colorDevG"
         Me.colsetEdge.DataIdent_GR = "colorDevR"
         Me.colsetEdge.DataIdent_R = "colorR"
-        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colsetEdge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colsetEdge.G = 0
         Me.colsetEdge.GB = 0
@@ -596,9 +596,9 @@ Partial Class NormalForm
         'btnMeasureRef
         '
         Me.btnMeasureRef.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasureRef.DataIdent = ""
-        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasureRef.DropDownMenu = Nothing
         Me.btnMeasureRef.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasureRef.Icon = Nothing
@@ -637,7 +637,7 @@ Partial Class NormalForm
         Me.stdsetReference.DataIdent = ""
         Me.stdsetReference.DataIdentPosX = "referencePosX"
         Me.stdsetReference.DataIdentPosY = "referencePosY"
-        Me.stdsetReference.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.stdsetReference.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetReference.DecimalDigits = 0
         Me.stdsetReference.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetReference.ImageWindow = Nothing
@@ -678,9 +678,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -703,7 +703,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 483)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -746,7 +746,7 @@ Partial Class NormalForm
         'LabelEx11
         '
         Me.LabelEx11.DataIdent = ""
-        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx11.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx11.Name = "LabelEx11"
@@ -764,7 +764,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 99)
         Me.LabelEx2.Name = "LabelEx2"
@@ -782,7 +782,7 @@ Partial Class NormalForm
         'sldNoiseLevel
         '
         Me.sldNoiseLevel.DataIdent = "noiseLevel"
-        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevel.DecimalDigits = 0
         Me.sldNoiseLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldNoiseLevel.Interval = 100
@@ -795,7 +795,7 @@ Partial Class NormalForm
         Me.sldNoiseLevel.PushMargin = 500
         Me.sldNoiseLevel.RefreshWindow = Nothing
         Me.sldNoiseLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevel.SmallChange = 1.0R
         Me.sldNoiseLevel.StopChangeEvent = True
         Me.sldNoiseLevel.TabIndex = 3
@@ -811,9 +811,9 @@ Partial Class NormalForm
         '
         'valNoiseWidth
         '
-        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidth.DataIdent = "noiseWidth"
-        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidth.DecimalDigits = 0
         Me.valNoiseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidth.Interval = 100
@@ -855,7 +855,7 @@ Partial Class NormalForm
         'lblYVal
         '
         Me.lblYVal.DataIdent = "positionY"
-        Me.lblYVal.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblYVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblYVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblYVal.Location = New System.Drawing.Point(129, 70)
         Me.lblYVal.Name = "lblYVal"
@@ -872,7 +872,7 @@ Partial Class NormalForm
         'lblXVal
         '
         Me.lblXVal.DataIdent = "positionX"
-        Me.lblXVal.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblXVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblXVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblXVal.Location = New System.Drawing.Point(129, 23)
         Me.lblXVal.Name = "lblXVal"
@@ -889,7 +889,7 @@ Partial Class NormalForm
         'lblEdgeY
         '
         Me.lblEdgeY.DataIdent = ""
-        Me.lblEdgeY.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblEdgeY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeY.Location = New System.Drawing.Point(9, 69)
         Me.lblEdgeY.Name = "lblEdgeY"
@@ -907,7 +907,7 @@ Partial Class NormalForm
         'lblEdgeX
         '
         Me.lblEdgeX.DataIdent = ""
-        Me.lblEdgeX.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblEdgeX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeX.Location = New System.Drawing.Point(9, 22)
         Me.lblEdgeX.Name = "lblEdgeX"
@@ -924,12 +924,12 @@ Partial Class NormalForm
         '
         'limY
         '
-        Me.limY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.limY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limY.BackColor = System.Drawing.SystemColors.Window
         Me.limY.DataIdent = ""
         Me.limY.DataIdentLow = "lowerY"
         Me.limY.DataIdentUpp = "upperY"
-        Me.limY.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limY.DecimalDigits = 4
         Me.limY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limY.Location = New System.Drawing.Point(93, 88)
@@ -949,12 +949,12 @@ Partial Class NormalForm
         '
         'limX
         '
-        Me.limX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.limX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limX.BackColor = System.Drawing.SystemColors.Window
         Me.limX.DataIdent = ""
         Me.limX.DataIdentLow = "lowerX"
         Me.limX.DataIdentUpp = "upperX"
-        Me.limX.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limX.DecimalDigits = 4
         Me.limX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limX.Location = New System.Drawing.Point(93, 40)
@@ -995,9 +995,9 @@ Partial Class NormalForm
         '
         'numEdgeNo
         '
-        Me.numEdgeNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.numEdgeNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.numEdgeNo.DataIdent = "edgeNo"
-        Me.numEdgeNo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numEdgeNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numEdgeNo.DecimalDigits = 0
         Me.numEdgeNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numEdgeNo.Interval = 100
@@ -1027,7 +1027,7 @@ Partial Class NormalForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx10.Location = New System.Drawing.Point(9, 167)
         Me.LabelEx10.Name = "LabelEx10"
@@ -1045,7 +1045,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 50)
         Me.LabelEx3.Name = "LabelEx3"
@@ -1079,7 +1079,7 @@ Partial Class NormalForm
         '
         Me.rdoZet.Checked = True
         Me.rdoZet.DataIdent = "edgeLevelKind"
-        Me.rdoZet.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoZet.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoZet.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoZet.Location = New System.Drawing.Point(21, 30)
         Me.rdoZet.Name = "rdoZet"
@@ -1097,7 +1097,7 @@ Partial Class NormalForm
         '
         Me.rdoSou.Checked = True
         Me.rdoSou.DataIdent = "edgeLevelKind"
-        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoSou.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou.Location = New System.Drawing.Point(21, 6)
         Me.rdoSou.Name = "rdoSou"
@@ -1113,7 +1113,7 @@ Partial Class NormalForm
         'lblEdgeNo
         '
         Me.lblEdgeNo.DataIdent = ""
-        Me.lblEdgeNo.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblEdgeNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeNo.Location = New System.Drawing.Point(9, 26)
         Me.lblEdgeNo.Name = "lblEdgeNo"
@@ -1131,7 +1131,7 @@ Partial Class NormalForm
         'sldColorLevel
         '
         Me.sldColorLevel.DataIdent = "colorLevel"
-        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldColorLevel.DecimalDigits = 0
         Me.sldColorLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldColorLevel.Interval = 100
@@ -1144,7 +1144,7 @@ Partial Class NormalForm
         Me.sldColorLevel.PushMargin = 500
         Me.sldColorLevel.RefreshWindow = Nothing
         Me.sldColorLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldColorLevel.SmallChange = 1.0R
         Me.sldColorLevel.StopChangeEvent = True
         Me.sldColorLevel.TabIndex = 4
@@ -1161,7 +1161,7 @@ Partial Class NormalForm
         'sldEdgeLevel
         '
         Me.sldEdgeLevel.DataIdent = "edgeLevel"
-        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevel.DecimalDigits = 0
         Me.sldEdgeLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevel.Interval = 100
@@ -1174,7 +1174,7 @@ Partial Class NormalForm
         Me.sldEdgeLevel.PushMargin = 500
         Me.sldEdgeLevel.RefreshWindow = Nothing
         Me.sldEdgeLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevel.SmallChange = 1.0R
         Me.sldEdgeLevel.StopChangeEvent = True
         Me.sldEdgeLevel.TabIndex = 1
@@ -1205,9 +1205,9 @@ Partial Class NormalForm
         'btnMeassureMono
         '
         Me.btnMeassureMono.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassureMono.DataIdent = ""
-        Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassureMono.DropDownMenu = Nothing
         Me.btnMeassureMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassureMono.Icon = Nothing
@@ -1230,7 +1230,7 @@ Partial Class NormalForm
         'lblMeassurementMono
         '
         Me.lblMeassurementMono.DataIdent = ""
-        Me.lblMeassurementMono.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblMeassurementMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurementMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurementMono.Location = New System.Drawing.Point(22, 483)
         Me.lblMeassurementMono.Name = "lblMeassurementMono"
@@ -1266,7 +1266,7 @@ Partial Class NormalForm
         'chkGraphExpand
         '
         Me.chkGraphExpand.DataIdent = "graphExpand"
-        Me.chkGraphExpand.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.chkGraphExpand.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkGraphExpand.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkGraphExpand.Location = New System.Drawing.Point(15, 24)
         Me.chkGraphExpand.Name = "chkGraphExpand"
@@ -1282,9 +1282,9 @@ Partial Class NormalForm
         'btnRR
         '
         Me.btnRR.BorderColor = System.Drawing.Color.Empty
-        Me.btnRR.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnRR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnRR.DataIdent = ""
-        Me.btnRR.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnRR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnRR.DropDownMenu = Nothing
         Me.btnRR.Icon = Nothing
         Me.btnRR.IconDisabled = Nothing
@@ -1306,9 +1306,9 @@ Partial Class NormalForm
         'btnR
         '
         Me.btnR.BorderColor = System.Drawing.Color.Empty
-        Me.btnR.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnR.DataIdent = ""
-        Me.btnR.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnR.DropDownMenu = Nothing
         Me.btnR.Icon = Nothing
         Me.btnR.IconDisabled = Nothing
@@ -1330,9 +1330,9 @@ Partial Class NormalForm
         'btnL
         '
         Me.btnL.BorderColor = System.Drawing.Color.Empty
-        Me.btnL.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnL.DataIdent = ""
-        Me.btnL.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnL.DropDownMenu = Nothing
         Me.btnL.Icon = Nothing
         Me.btnL.IconDisabled = Nothing
@@ -1354,9 +1354,9 @@ Partial Class NormalForm
         'btnLL
         '
         Me.btnLL.BorderColor = System.Drawing.Color.Empty
-        Me.btnLL.ButtonStyle = FZ_CustomControl.ButtonStyle.STANDARD_BUTTON
+        Me.btnLL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnLL.DataIdent = ""
-        Me.btnLL.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.btnLL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnLL.DropDownMenu = Nothing
         Me.btnLL.Icon = Nothing
         Me.btnLL.IconDisabled = Nothing
@@ -1402,7 +1402,7 @@ Partial Class NormalForm
         'lblMeasureMode
         '
         Me.lblMeasureMode.DataIdent = ""
-        Me.lblMeasureMode.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblMeasureMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasureMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasureMode.Location = New System.Drawing.Point(9, 23)
         Me.lblMeasureMode.Name = "lblMeasureMode"
@@ -1436,7 +1436,7 @@ Partial Class NormalForm
         '
         Me.rdoDiff.Checked = True
         Me.rdoDiff.DataIdent = "measureType"
-        Me.rdoDiff.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoDiff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDiff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDiff.Location = New System.Drawing.Point(192, 6)
         Me.rdoDiff.Name = "rdoDiff"
@@ -1454,7 +1454,7 @@ Partial Class NormalForm
         '
         Me.rdoProj.Checked = True
         Me.rdoProj.DataIdent = "measureType"
-        Me.rdoProj.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoProj.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoProj.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoProj.Location = New System.Drawing.Point(19, 6)
         Me.rdoProj.Name = "rdoProj"
@@ -1470,9 +1470,9 @@ Partial Class NormalForm
         '
         'numEdgeNoMono
         '
-        Me.numEdgeNoMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.numEdgeNoMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.numEdgeNoMono.DataIdent = "edgeNo"
-        Me.numEdgeNoMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.numEdgeNoMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numEdgeNoMono.DecimalDigits = 0
         Me.numEdgeNoMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numEdgeNoMono.Interval = 100
@@ -1496,7 +1496,7 @@ Partial Class NormalForm
         '
         Me.rdoMonoDetectMode2.Checked = True
         Me.rdoMonoDetectMode2.DataIdent = "monoDetectMode"
-        Me.rdoMonoDetectMode2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoMonoDetectMode2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMonoDetectMode2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMonoDetectMode2.Location = New System.Drawing.Point(202, 92)
         Me.rdoMonoDetectMode2.Name = "rdoMonoDetectMode2"
@@ -1514,7 +1514,7 @@ Partial Class NormalForm
         '
         Me.rdoMonoDetectMode1.Checked = True
         Me.rdoMonoDetectMode1.DataIdent = "monoDetectMode"
-        Me.rdoMonoDetectMode1.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoMonoDetectMode1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMonoDetectMode1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMonoDetectMode1.Location = New System.Drawing.Point(29, 92)
         Me.rdoMonoDetectMode1.Name = "rdoMonoDetectMode1"
@@ -1538,7 +1538,7 @@ Partial Class NormalForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(9, 156)
         Me.LabelEx9.Name = "LabelEx9"
@@ -1572,7 +1572,7 @@ Partial Class NormalForm
         '
         Me.rdoZetMono.Checked = True
         Me.rdoZetMono.DataIdent = "edgeLevelKind"
-        Me.rdoZetMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoZetMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoZetMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoZetMono.Location = New System.Drawing.Point(25, 32)
         Me.rdoZetMono.Name = "rdoZetMono"
@@ -1590,7 +1590,7 @@ Partial Class NormalForm
         '
         Me.rdoSouMono.Checked = True
         Me.rdoSouMono.DataIdent = "edgeLevelKind"
-        Me.rdoSouMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoSouMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSouMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSouMono.Location = New System.Drawing.Point(25, 8)
         Me.rdoSouMono.Name = "rdoSouMono"
@@ -1606,7 +1606,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(9, 73)
         Me.LabelEx6.Name = "LabelEx6"
@@ -1624,7 +1624,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(9, 126)
         Me.LabelEx7.Name = "LabelEx7"
@@ -1642,7 +1642,7 @@ Partial Class NormalForm
         'sldEdgeLevelMono
         '
         Me.sldEdgeLevelMono.DataIdent = "edgeLevel"
-        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevelMono.DecimalDigits = 0
         Me.sldEdgeLevelMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevelMono.Interval = 100
@@ -1655,7 +1655,7 @@ Partial Class NormalForm
         Me.sldEdgeLevelMono.PushMargin = 500
         Me.sldEdgeLevelMono.RefreshWindow = Nothing
         Me.sldEdgeLevelMono.Size = New System.Drawing.Size(311, 45)
-        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevelMono.SmallChange = 1.0R
         Me.sldEdgeLevelMono.StopChangeEvent = True
         Me.sldEdgeLevelMono.TabIndex = 1
@@ -1697,7 +1697,7 @@ Partial Class NormalForm
         'LabelEx12
         '
         Me.LabelEx12.DataIdent = ""
-        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx12.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx12.Name = "LabelEx12"
@@ -1715,7 +1715,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(9, 114)
         Me.LabelEx8.Name = "LabelEx8"
@@ -1733,7 +1733,7 @@ Partial Class NormalForm
         'sldNoiseLevelMono
         '
         Me.sldNoiseLevelMono.DataIdent = "noiseLevel"
-        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevelMono.DecimalDigits = 0
         Me.sldNoiseLevelMono.Interval = 100
         Me.sldNoiseLevelMono.LargeChange = 10.0R
@@ -1745,7 +1745,7 @@ Partial Class NormalForm
         Me.sldNoiseLevelMono.PushMargin = 500
         Me.sldNoiseLevelMono.RefreshWindow = Nothing
         Me.sldNoiseLevelMono.Size = New System.Drawing.Size(311, 45)
-        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevelMono.SmallChange = 1.0R
         Me.sldNoiseLevelMono.StopChangeEvent = True
         Me.sldNoiseLevelMono.TabIndex = 9
@@ -1761,9 +1761,9 @@ Partial Class NormalForm
         '
         'valNoiseWidthMono
         '
-        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidthMono.DataIdent = "noiseWidth"
-        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidthMono.DecimalDigits = 0
         Me.valNoiseWidthMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidthMono.Interval = 100
@@ -1805,7 +1805,7 @@ Partial Class NormalForm
         'lblYValMono
         '
         Me.lblYValMono.DataIdent = "positionY"
-        Me.lblYValMono.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblYValMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblYValMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblYValMono.Location = New System.Drawing.Point(132, 71)
         Me.lblYValMono.Name = "lblYValMono"
@@ -1822,7 +1822,7 @@ Partial Class NormalForm
         'lblXValMono
         '
         Me.lblXValMono.DataIdent = "positionX"
-        Me.lblXValMono.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.lblXValMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblXValMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblXValMono.Location = New System.Drawing.Point(132, 23)
         Me.lblXValMono.Name = "lblXValMono"
@@ -1839,7 +1839,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 69)
         Me.LabelEx4.Name = "LabelEx4"
@@ -1857,7 +1857,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.NONE_TYPE
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(9, 22)
         Me.LabelEx5.Name = "LabelEx5"
@@ -1874,12 +1874,12 @@ Partial Class NormalForm
         '
         'limYMono
         '
-        Me.limYMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.limYMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limYMono.BackColor = System.Drawing.SystemColors.Window
         Me.limYMono.DataIdent = ""
         Me.limYMono.DataIdentLow = "lowerY"
         Me.limYMono.DataIdentUpp = "upperY"
-        Me.limYMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limYMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limYMono.DecimalDigits = 4
         Me.limYMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limYMono.Location = New System.Drawing.Point(93, 88)
@@ -1899,12 +1899,12 @@ Partial Class NormalForm
         '
         'limXMono
         '
-        Me.limXMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.OFF
+        Me.limXMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limXMono.BackColor = System.Drawing.SystemColors.Window
         Me.limXMono.DataIdent = ""
         Me.limXMono.DataIdentLow = "lowerX"
         Me.limXMono.DataIdentUpp = "upperX"
-        Me.limXMono.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.limXMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limXMono.DecimalDigits = 4
         Me.limXMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limXMono.Location = New System.Drawing.Point(93, 40)
@@ -1939,7 +1939,7 @@ Partial Class NormalForm
         Me.coorsetOutput.DataIdent = ""
         Me.coorsetOutput.DataIdentCalibrationMode = "calibration"
         Me.coorsetOutput.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetOutput.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetOutput.ForeColor = System.Drawing.Color.Black
         Me.coorsetOutput.Location = New System.Drawing.Point(13, 15)
@@ -1973,7 +1973,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -1991,7 +1991,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"

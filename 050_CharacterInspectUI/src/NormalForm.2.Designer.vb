@@ -212,7 +212,7 @@ Partial Public Class NormalForm
 		'LabelEx1
 		'
 		Me.LabelEx1.DataIdent = ""
-		Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx1.Location = New System.Drawing.Point(7, 34)
 		Me.LabelEx1.Name = "LabelEx1"
@@ -230,7 +230,7 @@ Partial Public Class NormalForm
 		'chkIndex23
 		'
 		Me.chkIndex23.DataIdent = ""
-		Me.chkIndex23.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex23.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex23.Location = New System.Drawing.Point(146, 373)
 		Me.chkIndex23.Name = "chkIndex23"
@@ -246,7 +246,7 @@ Partial Public Class NormalForm
 		'chkIndex35
 		'
 		Me.chkIndex35.DataIdent = ""
-		Me.chkIndex35.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex35.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex35.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex35.Location = New System.Drawing.Point(261, 373)
 		Me.chkIndex35.Name = "chkIndex35"
@@ -262,7 +262,7 @@ Partial Public Class NormalForm
 		'chkIndex22
 		'
 		Me.chkIndex22.DataIdent = ""
-		Me.chkIndex22.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex22.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex22.Location = New System.Drawing.Point(146, 346)
 		Me.chkIndex22.Name = "chkIndex22"
@@ -278,7 +278,7 @@ Partial Public Class NormalForm
 		'chkIndex34
 		'
 		Me.chkIndex34.DataIdent = ""
-		Me.chkIndex34.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex34.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex34.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex34.Location = New System.Drawing.Point(261, 346)
 		Me.chkIndex34.Name = "chkIndex34"
@@ -294,7 +294,7 @@ Partial Public Class NormalForm
 		'chkIndex21
 		'
 		Me.chkIndex21.DataIdent = ""
-		Me.chkIndex21.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex21.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex21.Location = New System.Drawing.Point(146, 319)
 		Me.chkIndex21.Name = "chkIndex21"
@@ -310,7 +310,7 @@ Partial Public Class NormalForm
 		'chkIndex33
 		'
 		Me.chkIndex33.DataIdent = ""
-		Me.chkIndex33.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex33.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex33.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex33.Location = New System.Drawing.Point(261, 319)
 		Me.chkIndex33.Name = "chkIndex33"
@@ -326,7 +326,7 @@ Partial Public Class NormalForm
 		'chkIndex20
 		'
 		Me.chkIndex20.DataIdent = ""
-		Me.chkIndex20.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex20.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex20.Location = New System.Drawing.Point(146, 292)
 		Me.chkIndex20.Name = "chkIndex20"
@@ -342,7 +342,7 @@ Partial Public Class NormalForm
 		'chkIndex32
 		'
 		Me.chkIndex32.DataIdent = ""
-		Me.chkIndex32.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex32.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex32.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex32.Location = New System.Drawing.Point(261, 292)
 		Me.chkIndex32.Name = "chkIndex32"
@@ -358,7 +358,7 @@ Partial Public Class NormalForm
 		'chkIndex19
 		'
 		Me.chkIndex19.DataIdent = ""
-		Me.chkIndex19.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex19.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex19.Location = New System.Drawing.Point(146, 265)
 		Me.chkIndex19.Name = "chkIndex19"
@@ -374,7 +374,7 @@ Partial Public Class NormalForm
 		'chkIndex31
 		'
 		Me.chkIndex31.DataIdent = ""
-		Me.chkIndex31.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex31.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex31.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex31.Location = New System.Drawing.Point(261, 265)
 		Me.chkIndex31.Name = "chkIndex31"
@@ -390,7 +390,7 @@ Partial Public Class NormalForm
 		'chkIndex18
 		'
 		Me.chkIndex18.DataIdent = ""
-		Me.chkIndex18.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex18.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex18.Location = New System.Drawing.Point(146, 238)
 		Me.chkIndex18.Name = "chkIndex18"
@@ -406,7 +406,7 @@ Partial Public Class NormalForm
 		'chkIndex30
 		'
 		Me.chkIndex30.DataIdent = ""
-		Me.chkIndex30.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex30.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex30.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex30.Location = New System.Drawing.Point(261, 238)
 		Me.chkIndex30.Name = "chkIndex30"
@@ -422,7 +422,7 @@ Partial Public Class NormalForm
 		'chkIndex17
 		'
 		Me.chkIndex17.DataIdent = ""
-		Me.chkIndex17.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex17.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex17.Location = New System.Drawing.Point(146, 211)
 		Me.chkIndex17.Name = "chkIndex17"
@@ -438,7 +438,7 @@ Partial Public Class NormalForm
 		'chkIndex29
 		'
 		Me.chkIndex29.DataIdent = ""
-		Me.chkIndex29.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex29.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex29.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex29.Location = New System.Drawing.Point(261, 211)
 		Me.chkIndex29.Name = "chkIndex29"
@@ -454,7 +454,7 @@ Partial Public Class NormalForm
 		'chkIndex16
 		'
 		Me.chkIndex16.DataIdent = ""
-		Me.chkIndex16.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex16.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex16.Location = New System.Drawing.Point(146, 184)
 		Me.chkIndex16.Name = "chkIndex16"
@@ -470,7 +470,7 @@ Partial Public Class NormalForm
 		'chkIndex28
 		'
 		Me.chkIndex28.DataIdent = ""
-		Me.chkIndex28.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex28.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex28.Location = New System.Drawing.Point(261, 184)
 		Me.chkIndex28.Name = "chkIndex28"
@@ -486,7 +486,7 @@ Partial Public Class NormalForm
 		'chkIndex15
 		'
 		Me.chkIndex15.DataIdent = ""
-		Me.chkIndex15.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex15.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex15.Location = New System.Drawing.Point(146, 157)
 		Me.chkIndex15.Name = "chkIndex15"
@@ -502,7 +502,7 @@ Partial Public Class NormalForm
 		'chkIndex27
 		'
 		Me.chkIndex27.DataIdent = ""
-		Me.chkIndex27.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex27.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex27.Location = New System.Drawing.Point(261, 157)
 		Me.chkIndex27.Name = "chkIndex27"
@@ -518,7 +518,7 @@ Partial Public Class NormalForm
 		'chkIndex14
 		'
 		Me.chkIndex14.DataIdent = ""
-		Me.chkIndex14.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex14.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex14.Location = New System.Drawing.Point(146, 130)
 		Me.chkIndex14.Name = "chkIndex14"
@@ -534,7 +534,7 @@ Partial Public Class NormalForm
 		'chkIndex26
 		'
 		Me.chkIndex26.DataIdent = ""
-		Me.chkIndex26.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex26.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex26.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex26.Location = New System.Drawing.Point(261, 130)
 		Me.chkIndex26.Name = "chkIndex26"
@@ -550,7 +550,7 @@ Partial Public Class NormalForm
 		'chkIndex13
 		'
 		Me.chkIndex13.DataIdent = ""
-		Me.chkIndex13.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex13.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex13.Location = New System.Drawing.Point(146, 103)
 		Me.chkIndex13.Name = "chkIndex13"
@@ -566,7 +566,7 @@ Partial Public Class NormalForm
 		'chkIndex25
 		'
 		Me.chkIndex25.DataIdent = ""
-		Me.chkIndex25.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex25.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex25.Location = New System.Drawing.Point(261, 103)
 		Me.chkIndex25.Name = "chkIndex25"
@@ -582,7 +582,7 @@ Partial Public Class NormalForm
 		'chkIndex12
 		'
 		Me.chkIndex12.DataIdent = ""
-		Me.chkIndex12.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex12.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex12.Location = New System.Drawing.Point(146, 76)
 		Me.chkIndex12.Name = "chkIndex12"
@@ -598,7 +598,7 @@ Partial Public Class NormalForm
 		'chkIndex24
 		'
 		Me.chkIndex24.DataIdent = ""
-		Me.chkIndex24.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex24.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex24.Location = New System.Drawing.Point(261, 76)
 		Me.chkIndex24.Name = "chkIndex24"
@@ -614,7 +614,7 @@ Partial Public Class NormalForm
 		'chkIndex11
 		'
 		Me.chkIndex11.DataIdent = ""
-		Me.chkIndex11.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex11.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex11.Location = New System.Drawing.Point(37, 373)
 		Me.chkIndex11.Name = "chkIndex11"
@@ -630,7 +630,7 @@ Partial Public Class NormalForm
 		'cmbSelectDic
 		'
 		Me.cmbSelectDic.DataIdent = ""
-		Me.cmbSelectDic.DataType = FZ_CustomControl.DATATYPE.String
+		Me.cmbSelectDic.DataType = FZ_CustomControl.DATATYPE.None
 		Me.cmbSelectDic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.cmbSelectDic.Items.Add("##DicUnit1")
 		Me.cmbSelectDic.Items.Add("##DicUnit2")
@@ -646,7 +646,7 @@ Partial Public Class NormalForm
 		'chkIndex10
 		'
 		Me.chkIndex10.DataIdent = ""
-		Me.chkIndex10.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex10.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex10.Location = New System.Drawing.Point(37, 346)
 		Me.chkIndex10.Name = "chkIndex10"
@@ -662,7 +662,7 @@ Partial Public Class NormalForm
 		'chkIndex9
 		'
 		Me.chkIndex9.DataIdent = ""
-		Me.chkIndex9.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex9.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex9.Location = New System.Drawing.Point(37, 319)
 		Me.chkIndex9.Name = "chkIndex9"
@@ -678,7 +678,7 @@ Partial Public Class NormalForm
 		'chkIndex8
 		'
 		Me.chkIndex8.DataIdent = ""
-		Me.chkIndex8.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex8.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex8.Location = New System.Drawing.Point(37, 292)
 		Me.chkIndex8.Name = "chkIndex8"
@@ -694,7 +694,7 @@ Partial Public Class NormalForm
 		'chkIndex7
 		'
 		Me.chkIndex7.DataIdent = ""
-		Me.chkIndex7.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex7.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex7.Location = New System.Drawing.Point(37, 265)
 		Me.chkIndex7.Name = "chkIndex7"
@@ -710,7 +710,7 @@ Partial Public Class NormalForm
 		'chkIndex6
 		'
 		Me.chkIndex6.DataIdent = ""
-		Me.chkIndex6.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex6.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex6.Location = New System.Drawing.Point(37, 238)
 		Me.chkIndex6.Name = "chkIndex6"
@@ -726,7 +726,7 @@ Partial Public Class NormalForm
 		'chkIndex5
 		'
 		Me.chkIndex5.DataIdent = ""
-		Me.chkIndex5.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex5.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex5.Location = New System.Drawing.Point(37, 211)
 		Me.chkIndex5.Name = "chkIndex5"
@@ -742,7 +742,7 @@ Partial Public Class NormalForm
 		'chkIndex4
 		'
 		Me.chkIndex4.DataIdent = ""
-		Me.chkIndex4.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex4.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex4.Location = New System.Drawing.Point(37, 184)
 		Me.chkIndex4.Name = "chkIndex4"
@@ -758,7 +758,7 @@ Partial Public Class NormalForm
 		'chkIndex3
 		'
 		Me.chkIndex3.DataIdent = ""
-		Me.chkIndex3.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex3.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex3.Location = New System.Drawing.Point(37, 157)
 		Me.chkIndex3.Name = "chkIndex3"
@@ -774,7 +774,7 @@ Partial Public Class NormalForm
 		'chkIndex2
 		'
 		Me.chkIndex2.DataIdent = ""
-		Me.chkIndex2.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex2.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex2.Location = New System.Drawing.Point(37, 130)
 		Me.chkIndex2.Name = "chkIndex2"
@@ -790,7 +790,7 @@ Partial Public Class NormalForm
 		'chkIndex1
 		'
 		Me.chkIndex1.DataIdent = ""
-		Me.chkIndex1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex1.Location = New System.Drawing.Point(37, 103)
 		Me.chkIndex1.Name = "chkIndex1"
@@ -806,7 +806,7 @@ Partial Public Class NormalForm
 		'chkIndex0
 		'
 		Me.chkIndex0.DataIdent = ""
-		Me.chkIndex0.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkIndex0.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkIndex0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkIndex0.Location = New System.Drawing.Point(37, 76)
 		Me.chkIndex0.Name = "chkIndex0"
@@ -843,7 +843,7 @@ Partial Public Class NormalForm
 		'LabelEx5
 		'
 		Me.LabelEx5.DataIdent = ""
-		Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx5.Location = New System.Drawing.Point(7, 111)
 		Me.LabelEx5.Name = "LabelEx5"
@@ -861,7 +861,7 @@ Partial Public Class NormalForm
 		'LabelEx4
 		'
 		Me.LabelEx4.DataIdent = ""
-		Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx4.Location = New System.Drawing.Point(7, 85)
 		Me.LabelEx4.Name = "LabelEx4"
@@ -879,7 +879,7 @@ Partial Public Class NormalForm
 		'LabelEx3
 		'
 		Me.LabelEx3.DataIdent = ""
-		Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx3.Location = New System.Drawing.Point(7, 60)
 		Me.LabelEx3.Name = "LabelEx3"
@@ -897,7 +897,7 @@ Partial Public Class NormalForm
 		'LabelEx2
 		'
 		Me.LabelEx2.DataIdent = ""
-		Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx2.Location = New System.Drawing.Point(7, 33)
 		Me.LabelEx2.Name = "LabelEx2"
@@ -915,7 +915,7 @@ Partial Public Class NormalForm
 		'UnitDic3
 		'
 		Me.UnitDic3.DataIdent = "dicUnit3"
-		Me.UnitDic3.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.UnitDic3.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.UnitDic3.FilterCategories = Nothing
 		Me.UnitDic3.FilterCategory = 0
 		Me.UnitDic3.FilterItemName = "ModelDictionary"
@@ -939,7 +939,7 @@ Partial Public Class NormalForm
 		'UnitDic2
 		'
 		Me.UnitDic2.DataIdent = "dicUnit2"
-		Me.UnitDic2.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.UnitDic2.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.UnitDic2.FilterCategories = Nothing
 		Me.UnitDic2.FilterCategory = 0
 		Me.UnitDic2.FilterItemName = "ModelDictionary"
@@ -963,7 +963,7 @@ Partial Public Class NormalForm
 		'UnitDic1
 		'
 		Me.UnitDic1.DataIdent = "dicUnit1"
-		Me.UnitDic1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.UnitDic1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.UnitDic1.FilterCategories = Nothing
 		Me.UnitDic1.FilterCategory = 0
 		Me.UnitDic1.FilterItemName = "ModelDictionary"
@@ -987,7 +987,7 @@ Partial Public Class NormalForm
 		'UnitDic0
 		'
 		Me.UnitDic0.DataIdent = "dicUnit0"
-		Me.UnitDic0.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.UnitDic0.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.UnitDic0.FilterCategories = Nothing
 		Me.UnitDic0.FilterCategory = 0
 		Me.UnitDic0.FilterItemName = "ModelDictionary"
@@ -1011,9 +1011,9 @@ Partial Public Class NormalForm
 		'btnHelp
 		'
 		Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-		Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.OneImage
+		Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
 		Me.btnHelp.DataIdent = ""
-		Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.String
+		Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
 		Me.btnHelp.DropDownMenu = Nothing
 		Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.btnHelp.Icon = Nothing
@@ -1036,9 +1036,9 @@ Partial Public Class NormalForm
 		'btnCancel
 		'
 		Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-		Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.OneImage
+		Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
 		Me.btnCancel.DataIdent = ""
-		Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.String
+		Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
 		Me.btnCancel.DropDownMenu = Nothing
 		Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.btnCancel.Icon = Nothing
@@ -1061,9 +1061,9 @@ Partial Public Class NormalForm
 		'btnOK
 		'
 		Me.btnOK.BorderColor = System.Drawing.Color.Empty
-		Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.OneImage
+		Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
 		Me.btnOK.DataIdent = ""
-		Me.btnOK.DataType = FZ_CustomControl.DATATYPE.String
+		Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
 		Me.btnOK.DropDownMenu = Nothing
 		Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.btnOK.Icon = Nothing
@@ -1087,7 +1087,7 @@ Partial Public Class NormalForm
 		'
 		Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
 		Me.zoomMain.DataIdent = ""
-		Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.String
+		Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
 		Me.zoomMain.ImageWindow = Me.imgMain
 		Me.zoomMain.Location = New System.Drawing.Point(373, 505)
 		Me.zoomMain.Name = "zoomMain"
@@ -1138,7 +1138,7 @@ Partial Public Class NormalForm
 		Me.FigureSetControl1.CircleMode = 0
 		Me.FigureSetControl1.DataIdent = ""
 		Me.FigureSetControl1.DataIdentNum_Figure = 0
-		Me.FigureSetControl1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.FigureSetControl1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.FigureSetControl1.DeleteDisable = True
 		Me.FigureSetControl1.FigureKind = 0
 		Me.FigureSetControl1.FigureMax = 1
@@ -1191,7 +1191,7 @@ Partial Public Class NormalForm
 		'
 		Me.txtCompareString.Caption = " "
 		Me.txtCompareString.DataIdent = "compareString"
-		Me.txtCompareString.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.txtCompareString.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.txtCompareString.ForFileName = False
 		Me.txtCompareString.JapaneseEnabled = True
 		Me.txtCompareString.Location = New System.Drawing.Point(11, 152)
@@ -1214,11 +1214,11 @@ Partial Public Class NormalForm
 		'
 		'lmtCharNum
 		'
-		Me.lmtCharNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.MainData
+		Me.lmtCharNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
 		Me.lmtCharNum.DataIdent = ""
 		Me.lmtCharNum.DataIdentLow = "lowerCharNum"
 		Me.lmtCharNum.DataIdentUpp = "upperCharNum"
-		Me.lmtCharNum.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.lmtCharNum.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.lmtCharNum.DecimalDigits = 0
 		Me.lmtCharNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.lmtCharNum.Location = New System.Drawing.Point(134, 93)
@@ -1239,7 +1239,7 @@ Partial Public Class NormalForm
 		'LabelEx13
 		'
 		Me.LabelEx13.DataIdent = ""
-		Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx13.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx13.Location = New System.Drawing.Point(11, 132)
 		Me.LabelEx13.Name = "LabelEx13"
@@ -1257,7 +1257,7 @@ Partial Public Class NormalForm
 		'LabelEx12
 		'
 		Me.LabelEx12.DataIdent = ""
-		Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx12.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx12.Location = New System.Drawing.Point(11, 95)
 		Me.LabelEx12.Name = "LabelEx12"
@@ -1275,7 +1275,7 @@ Partial Public Class NormalForm
 		'LabelEx11
 		'
 		Me.LabelEx11.DataIdent = ""
-		Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx11.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx11.Location = New System.Drawing.Point(18, 54)
 		Me.LabelEx11.Name = "LabelEx11"
@@ -1292,9 +1292,9 @@ Partial Public Class NormalForm
 		'
 		'ValueSetControl3
 		'
-		Me.ValueSetControl3.AdjustMode = FZ_CustomControl.ARRAYSTYLE.MainData
+		Me.ValueSetControl3.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
 		Me.ValueSetControl3.DataIdent = "lowerCorrlation"
-		Me.ValueSetControl3.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.ValueSetControl3.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.ValueSetControl3.DecimalDigits = 0
 		Me.ValueSetControl3.Interval = 100
 		Me.ValueSetControl3.Location = New System.Drawing.Point(194, 49)
@@ -1316,7 +1316,7 @@ Partial Public Class NormalForm
 		'chkDicCorrelation
 		'
 		Me.chkDicCorrelation.DataIdent = "dicCorrelation"
-		Me.chkDicCorrelation.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkDicCorrelation.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkDicCorrelation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkDicCorrelation.Location = New System.Drawing.Point(11, 30)
 		Me.chkDicCorrelation.Name = "chkDicCorrelation"
@@ -1356,7 +1356,7 @@ Partial Public Class NormalForm
 		'lblVertPermit
 		'
 		Me.lblVertPermit.DataIdent = ""
-		Me.lblVertPermit.DataType = FZ_CustomControl.DATATYPE.String
+		Me.lblVertPermit.DataType = FZ_CustomControl.DATATYPE.None
 		Me.lblVertPermit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.lblVertPermit.Location = New System.Drawing.Point(11, 198)
 		Me.lblVertPermit.Name = "lblVertPermit"
@@ -1373,9 +1373,9 @@ Partial Public Class NormalForm
 		'
 		'valvertPermit
 		'
-		Me.valvertPermit.AdjustMode = FZ_CustomControl.ARRAYSTYLE.MainData
+		Me.valvertPermit.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
 		Me.valvertPermit.DataIdent = "vertPermit"
-		Me.valvertPermit.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.valvertPermit.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.valvertPermit.DecimalDigits = 0
 		Me.valvertPermit.Interval = 100
 		Me.valvertPermit.Location = New System.Drawing.Point(183, 195)
@@ -1415,7 +1415,7 @@ Partial Public Class NormalForm
 		'rdoDirection2
 		'
 		Me.rdoDirection2.DataIdent = "direction"
-		Me.rdoDirection2.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoDirection2.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoDirection2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoDirection2.Location = New System.Drawing.Point(223, 4)
 		Me.rdoDirection2.Name = "rdoDirection2"
@@ -1431,7 +1431,7 @@ Partial Public Class NormalForm
 		'rdoDirection3
 		'
 		Me.rdoDirection3.DataIdent = "direction"
-		Me.rdoDirection3.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoDirection3.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoDirection3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoDirection3.Location = New System.Drawing.Point(279, 4)
 		Me.rdoDirection3.Name = "rdoDirection3"
@@ -1447,7 +1447,7 @@ Partial Public Class NormalForm
 		'rdoDirection0
 		'
 		Me.rdoDirection0.DataIdent = "direction"
-		Me.rdoDirection0.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoDirection0.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoDirection0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoDirection0.Location = New System.Drawing.Point(111, 4)
 		Me.rdoDirection0.Name = "rdoDirection0"
@@ -1463,7 +1463,7 @@ Partial Public Class NormalForm
 		'LabelEx7
 		'
 		Me.LabelEx7.DataIdent = ""
-		Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx7.Location = New System.Drawing.Point(0, 3)
 		Me.LabelEx7.Name = "LabelEx7"
@@ -1481,7 +1481,7 @@ Partial Public Class NormalForm
 		'rdoDirection1
 		'
 		Me.rdoDirection1.DataIdent = "direction"
-		Me.rdoDirection1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoDirection1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoDirection1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoDirection1.Location = New System.Drawing.Point(167, 4)
 		Me.rdoDirection1.Name = "rdoDirection1"
@@ -1514,7 +1514,7 @@ Partial Public Class NormalForm
 		'LabelEx8
 		'
 		Me.LabelEx8.DataIdent = ""
-		Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx8.Location = New System.Drawing.Point(4, 5)
 		Me.LabelEx8.Name = "LabelEx8"
@@ -1532,7 +1532,7 @@ Partial Public Class NormalForm
 		'rdoMeasMode1
 		'
 		Me.rdoMeasMode1.DataIdent = "inspectMode"
-		Me.rdoMeasMode1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoMeasMode1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoMeasMode1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoMeasMode1.Location = New System.Drawing.Point(62, 53)
 		Me.rdoMeasMode1.Name = "rdoMeasMode1"
@@ -1548,7 +1548,7 @@ Partial Public Class NormalForm
 		'rdoMeasMode0
 		'
 		Me.rdoMeasMode0.DataIdent = "inspectMode"
-		Me.rdoMeasMode0.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoMeasMode0.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoMeasMode0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoMeasMode0.Location = New System.Drawing.Point(62, 26)
 		Me.rdoMeasMode0.Name = "rdoMeasMode0"
@@ -1564,7 +1564,7 @@ Partial Public Class NormalForm
 		'rdoMeasMode2
 		'
 		Me.rdoMeasMode2.DataIdent = "inspectMode"
-		Me.rdoMeasMode2.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoMeasMode2.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoMeasMode2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoMeasMode2.Location = New System.Drawing.Point(62, 80)
 		Me.rdoMeasMode2.Name = "rdoMeasMode2"
@@ -1580,7 +1580,7 @@ Partial Public Class NormalForm
 		'LabelEx6
 		'
 		Me.LabelEx6.DataIdent = ""
-		Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx6.Location = New System.Drawing.Point(11, 168)
 		Me.LabelEx6.Name = "LabelEx6"
@@ -1597,9 +1597,9 @@ Partial Public Class NormalForm
 		'
 		'valHorizPermit
 		'
-		Me.valHorizPermit.AdjustMode = FZ_CustomControl.ARRAYSTYLE.MainData
+		Me.valHorizPermit.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
 		Me.valHorizPermit.DataIdent = "horizPermit"
-		Me.valHorizPermit.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.valHorizPermit.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.valHorizPermit.DecimalDigits = 0
 		Me.valHorizPermit.Interval = 100
 		Me.valHorizPermit.Location = New System.Drawing.Point(183, 165)
@@ -1621,7 +1621,7 @@ Partial Public Class NormalForm
 		'chkDicCandidate
 		'
 		Me.chkDicCandidate.DataIdent = "dicCandidate"
-		Me.chkDicCandidate.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkDicCandidate.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkDicCandidate.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkDicCandidate.Location = New System.Drawing.Point(11, 240)
 		Me.chkDicCandidate.Name = "chkDicCandidate"
@@ -1636,9 +1636,9 @@ Partial Public Class NormalForm
 		'
 		'valRoughCandidate
 		'
-		Me.valRoughCandidate.AdjustMode = FZ_CustomControl.ARRAYSTYLE.MainData
+		Me.valRoughCandidate.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
 		Me.valRoughCandidate.DataIdent = "roughCandidate"
-		Me.valRoughCandidate.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.valRoughCandidate.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.valRoughCandidate.DecimalDigits = 0
 		Me.valRoughCandidate.Interval = 100
 		Me.valRoughCandidate.Location = New System.Drawing.Point(203, 259)
@@ -1659,9 +1659,9 @@ Partial Public Class NormalForm
 		'
 		'valDetailCandidate
 		'
-		Me.valDetailCandidate.AdjustMode = FZ_CustomControl.ARRAYSTYLE.MainData
+		Me.valDetailCandidate.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
 		Me.valDetailCandidate.DataIdent = "detailCandidate"
-		Me.valDetailCandidate.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.valDetailCandidate.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.valDetailCandidate.DecimalDigits = 0
 		Me.valDetailCandidate.Interval = 100
 		Me.valDetailCandidate.Location = New System.Drawing.Point(203, 288)
@@ -1683,7 +1683,7 @@ Partial Public Class NormalForm
 		'LabelEx10
 		'
 		Me.LabelEx10.DataIdent = ""
-		Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx10.Location = New System.Drawing.Point(28, 291)
 		Me.LabelEx10.Name = "LabelEx10"
@@ -1701,7 +1701,7 @@ Partial Public Class NormalForm
 		'LabelEx9
 		'
 		Me.LabelEx9.DataIdent = ""
-		Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx9.Location = New System.Drawing.Point(28, 262)
 		Me.LabelEx9.Name = "LabelEx9"
@@ -1745,7 +1745,7 @@ Partial Public Class NormalForm
 		'LabelEx14
 		'
 		Me.LabelEx14.DataIdent = ""
-		Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.String
+		Me.LabelEx14.DataType = FZ_CustomControl.DATATYPE.None
 		Me.LabelEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.LabelEx14.Location = New System.Drawing.Point(16, 67)
 		Me.LabelEx14.Name = "LabelEx14"
@@ -1763,7 +1763,7 @@ Partial Public Class NormalForm
 		'rdoOutputDevice1
 		'
 		Me.rdoOutputDevice1.DataIdent = "outputDevice"
-		Me.rdoOutputDevice1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoOutputDevice1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoOutputDevice1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoOutputDevice1.Location = New System.Drawing.Point(202, 88)
 		Me.rdoOutputDevice1.Name = "rdoOutputDevice1"
@@ -1779,7 +1779,7 @@ Partial Public Class NormalForm
 		'rdoOutputDevice0
 		'
 		Me.rdoOutputDevice0.DataIdent = "outputDevice"
-		Me.rdoOutputDevice0.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoOutputDevice0.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoOutputDevice0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoOutputDevice0.Location = New System.Drawing.Point(57, 88)
 		Me.rdoOutputDevice0.Name = "rdoOutputDevice0"
@@ -1795,7 +1795,7 @@ Partial Public Class NormalForm
 		'chkOutputFlag
 		'
 		Me.chkOutputFlag.DataIdent = "outputFlag"
-		Me.chkOutputFlag.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.chkOutputFlag.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.chkOutputFlag.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.chkOutputFlag.Location = New System.Drawing.Point(16, 29)
 		Me.chkOutputFlag.Name = "chkOutputFlag"
@@ -1826,7 +1826,7 @@ Partial Public Class NormalForm
 		'RadioButtonEx1
 		'
 		Me.RadioButtonEx1.DataIdent = "overallJudge"
-		Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.RadioButtonEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.RadioButtonEx1.Location = New System.Drawing.Point(199, 34)
 		Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -1842,7 +1842,7 @@ Partial Public Class NormalForm
 		'rdoOverallJudge0
 		'
 		Me.rdoOverallJudge0.DataIdent = "overallJudge"
-		Me.rdoOverallJudge0.DataType = FZ_CustomControl.DATATYPE.Numeric
+		Me.rdoOverallJudge0.DataType = FZ_CustomControl.DATATYPE.UnitData
 		Me.rdoOverallJudge0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
 		Me.rdoOverallJudge0.Location = New System.Drawing.Point(15, 34)
 		Me.rdoOverallJudge0.Name = "rdoOverallJudge0"

@@ -168,9 +168,9 @@ Partial Public Class NormalForm
         'btnClear
         '
         Me.btnClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClear.DataIdent = ""
-        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClear.DropDownMenu = Nothing
         Me.btnClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClear.Icon = Nothing
@@ -193,7 +193,7 @@ Partial Public Class NormalForm
         'cmbBackground
         '
         Me.cmbBackground.DataIdent = "backGround0"
-        Me.cmbBackground.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.cmbBackground.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbBackground.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbBackground.Items.Add("##LabelBlack")
         Me.cmbBackground.Items.Add("##LabelWhite")
@@ -235,7 +235,7 @@ Partial Public Class NormalForm
         'chkOrNot
         '
         Me.chkOrNot.DataIdent = "ornot0"
-        Me.chkOrNot.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkOrNot.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkOrNot.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkOrNot.Location = New System.Drawing.Point(19, 340)
         Me.chkOrNot.Name = "chkOrNot"
@@ -251,7 +251,7 @@ Partial Public Class NormalForm
         'lblBackGround
         '
         Me.lblBackGround.DataIdent = ""
-        Me.lblBackGround.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblBackGround.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblBackGround.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblBackGround.Location = New System.Drawing.Point(19, 366)
         Me.lblBackGround.Name = "lblBackGround"
@@ -269,7 +269,7 @@ Partial Public Class NormalForm
         'CheckBoxEx9
         '
         Me.CheckBoxEx9.DataIdent = "areaInv"
-        Me.CheckBoxEx9.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx9.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx9.Location = New System.Drawing.Point(194, 25)
         Me.CheckBoxEx9.Name = "CheckBoxEx9"
@@ -285,7 +285,7 @@ Partial Public Class NormalForm
         'chkAutomatic
         '
         Me.chkAutomatic.DataIdent = "extractImage"
-        Me.chkAutomatic.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.chkAutomatic.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAutomatic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAutomatic.Location = New System.Drawing.Point(19, 25)
         Me.chkAutomatic.Name = "chkAutomatic"
@@ -309,9 +309,9 @@ Partial Public Class NormalForm
         Me.colextColorArea.DataIdent_SUpp = "upperS0"
         Me.colextColorArea.DataIdent_VLow = "lowerV0"
         Me.colextColorArea.DataIdent_VUpp = "upperV0"
-        Me.colextColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.colextColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colextColorArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.colextColorArea.GetColorMode = FZ_CustomControl.ColorMode.HSV_MODE
+        Me.colextColorArea.GetColorMode = FZ_CustomControl.ColorMode.HSV
         Me.colextColorArea.H_Low = 0
         Me.colextColorArea.H_Upp = 359
         Me.colextColorArea.ImageWindow = Me.imgMain
@@ -347,7 +347,7 @@ Partial Public Class NormalForm
         'cmbImageKind
         '
         Me.cmbImageKind.DataIdent = "imageKind"
-        Me.cmbImageKind.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.cmbImageKind.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbImageKind.Items.Add("##MeasureImage")
         Me.cmbImageKind.Items.Add("##ExtractImage")
@@ -363,7 +363,7 @@ Partial Public Class NormalForm
         'lblImageKind
         '
         Me.lblImageKind.DataIdent = ""
-        Me.lblImageKind.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblImageKind.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblImageKind.Location = New System.Drawing.Point(19, 31)
         Me.lblImageKind.Name = "lblImageKind"
@@ -419,7 +419,7 @@ Partial Public Class NormalForm
         'chkColorSelect
         '
         Me.chkColorSelect.DataIdent = "multiSelect"
-        Me.chkColorSelect.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkColorSelect.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkColorSelect.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkColorSelect.Location = New System.Drawing.Point(8, 2)
         Me.chkColorSelect.Name = "chkColorSelect"
@@ -486,7 +486,7 @@ Partial Public Class NormalForm
         'CheckBoxEx5
         '
         Me.CheckBoxEx5.DataIdent = "flag7"
-        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx5.Location = New System.Drawing.Point(279, 106)
         Me.CheckBoxEx5.Name = "CheckBoxEx5"
@@ -501,7 +501,7 @@ Partial Public Class NormalForm
         'CheckBoxEx6
         '
         Me.CheckBoxEx6.DataIdent = "flag5"
-        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx6.Location = New System.Drawing.Point(279, 79)
         Me.CheckBoxEx6.Name = "CheckBoxEx6"
@@ -516,7 +516,7 @@ Partial Public Class NormalForm
         'CheckBoxEx7
         '
         Me.CheckBoxEx7.DataIdent = "flag3"
-        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx7.Location = New System.Drawing.Point(279, 52)
         Me.CheckBoxEx7.Name = "CheckBoxEx7"
@@ -531,7 +531,7 @@ Partial Public Class NormalForm
         'CheckBoxEx8
         '
         Me.CheckBoxEx8.DataIdent = "flag1"
-        Me.CheckBoxEx8.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx8.Location = New System.Drawing.Point(279, 25)
         Me.CheckBoxEx8.Name = "CheckBoxEx8"
@@ -546,7 +546,7 @@ Partial Public Class NormalForm
         'CheckBoxEx4
         '
         Me.CheckBoxEx4.DataIdent = "flag6"
-        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx4.Location = New System.Drawing.Point(117, 106)
         Me.CheckBoxEx4.Name = "CheckBoxEx4"
@@ -561,7 +561,7 @@ Partial Public Class NormalForm
         'CheckBoxEx3
         '
         Me.CheckBoxEx3.DataIdent = "flag4"
-        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx3.Location = New System.Drawing.Point(117, 79)
         Me.CheckBoxEx3.Name = "CheckBoxEx3"
@@ -576,7 +576,7 @@ Partial Public Class NormalForm
         'CheckBoxEx2
         '
         Me.CheckBoxEx2.DataIdent = "flag2"
-        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx2.Location = New System.Drawing.Point(117, 52)
         Me.CheckBoxEx2.Name = "CheckBoxEx2"
@@ -605,7 +605,7 @@ Partial Public Class NormalForm
         'CheckBoxEx1
         '
         Me.CheckBoxEx1.DataIdent = "flag0"
-        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.CheckBoxEx1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx1.Location = New System.Drawing.Point(117, 25)
         Me.CheckBoxEx1.Name = "CheckBoxEx1"
@@ -659,7 +659,7 @@ Partial Public Class NormalForm
         'rdArea7
         '
         Me.rdArea7.DataIdent = "colorSetArea"
-        Me.rdArea7.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea7.Location = New System.Drawing.Point(182, 106)
         Me.rdArea7.Name = "rdArea7"
@@ -676,7 +676,7 @@ Partial Public Class NormalForm
         'rdArea6
         '
         Me.rdArea6.DataIdent = "colorSetArea"
-        Me.rdArea6.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea6.Location = New System.Drawing.Point(19, 106)
         Me.rdArea6.Name = "rdArea6"
@@ -693,7 +693,7 @@ Partial Public Class NormalForm
         'rdArea5
         '
         Me.rdArea5.DataIdent = "colorSetArea"
-        Me.rdArea5.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea5.Location = New System.Drawing.Point(182, 79)
         Me.rdArea5.Name = "rdArea5"
@@ -710,7 +710,7 @@ Partial Public Class NormalForm
         'rdArea4
         '
         Me.rdArea4.DataIdent = "colorSetArea"
-        Me.rdArea4.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea4.Location = New System.Drawing.Point(19, 79)
         Me.rdArea4.Name = "rdArea4"
@@ -727,7 +727,7 @@ Partial Public Class NormalForm
         'rdArea3
         '
         Me.rdArea3.DataIdent = "colorSetArea"
-        Me.rdArea3.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea3.Location = New System.Drawing.Point(182, 52)
         Me.rdArea3.Name = "rdArea3"
@@ -744,7 +744,7 @@ Partial Public Class NormalForm
         'rdArea2
         '
         Me.rdArea2.DataIdent = "colorSetArea"
-        Me.rdArea2.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea2.Location = New System.Drawing.Point(19, 52)
         Me.rdArea2.Name = "rdArea2"
@@ -761,7 +761,7 @@ Partial Public Class NormalForm
         'rdArea1
         '
         Me.rdArea1.DataIdent = "colorSetArea"
-        Me.rdArea1.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea1.Location = New System.Drawing.Point(182, 25)
         Me.rdArea1.Name = "rdArea1"
@@ -779,7 +779,7 @@ Partial Public Class NormalForm
         '
         Me.rdArea0.Checked = True
         Me.rdArea0.DataIdent = "colorSetArea"
-        Me.rdArea0.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdArea0.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdArea0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdArea0.Location = New System.Drawing.Point(19, 25)
         Me.rdArea0.Name = "rdArea0"
@@ -795,9 +795,9 @@ Partial Public Class NormalForm
         'btnDispAllTab
         '
         Me.btnDispAllTab.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispAllTab.DataIdent = ""
-        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispAllTab.DropDownMenu = Nothing
         Me.btnDispAllTab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDispAllTab.Icon = Nothing
@@ -821,9 +821,9 @@ Partial Public Class NormalForm
         'btnMonoColor
         '
         Me.btnMonoColor.BorderColor = System.Drawing.Color.Empty
-        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMonoColor.DataIdent = ""
-        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMonoColor.DropDownMenu = Nothing
         Me.btnMonoColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMonoColor.Icon = Nothing
@@ -847,9 +847,9 @@ Partial Public Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -872,9 +872,9 @@ Partial Public Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -897,9 +897,9 @@ Partial Public Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -923,7 +923,7 @@ Partial Public Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -966,7 +966,7 @@ Partial Public Class NormalForm
         Me.limTwoValLevel.DataIdent = ""
         Me.limTwoValLevel.DataIdentLow = "lowerBinary"
         Me.limTwoValLevel.DataIdentUpp = "upperBinary"
-        Me.limTwoValLevel.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.limTwoValLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTwoValLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTwoValLevel.Location = New System.Drawing.Point(76, 28)
         Me.limTwoValLevel.LowValue = 0
@@ -984,7 +984,7 @@ Partial Public Class NormalForm
         'chkTwoReverse
         '
         Me.chkTwoReverse.DataIdent = "areaInv"
-        Me.chkTwoReverse.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkTwoReverse.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTwoReverse.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTwoReverse.Location = New System.Drawing.Point(9, 325)
         Me.chkTwoReverse.Name = "chkTwoReverse"
@@ -1000,9 +1000,9 @@ Partial Public Class NormalForm
         'btnAutoSetting
         '
         Me.btnAutoSetting.BorderColor = System.Drawing.Color.Empty
-        Me.btnAutoSetting.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnAutoSetting.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnAutoSetting.DataIdent = ""
-        Me.btnAutoSetting.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnAutoSetting.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnAutoSetting.DropDownMenu = Nothing
         Me.btnAutoSetting.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnAutoSetting.Icon = Nothing
@@ -1038,7 +1038,7 @@ Partial Public Class NormalForm
         Me.figsetColorArea.CircleMode = 0
         Me.figsetColorArea.DataIdent = ""
         Me.figsetColorArea.DataIdentNum_Figure = 0
-        Me.figsetColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.figsetColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetColorArea.DeleteDisable = False
         Me.figsetColorArea.FigureKind = 0
         Me.figsetColorArea.FigureMax = 1
@@ -1088,7 +1088,7 @@ Partial Public Class NormalForm
         '
         Me.numRefArea.BackColor = System.Drawing.SystemColors.Window
         Me.numRefArea.DataIdent = "referenceArea"
-        Me.numRefArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.numRefArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numRefArea.DecimalDigits = 0
         Me.numRefArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numRefArea.Location = New System.Drawing.Point(207, 23)
@@ -1108,7 +1108,7 @@ Partial Public Class NormalForm
         'lblReferenceArea
         '
         Me.lblReferenceArea.DataIdent = ""
-        Me.lblReferenceArea.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblReferenceArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblReferenceArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblReferenceArea.Location = New System.Drawing.Point(9, 26)
         Me.lblReferenceArea.Name = "lblReferenceArea"
@@ -1128,7 +1128,7 @@ Partial Public Class NormalForm
         Me.stdsetColorArea.DataIdent = ""
         Me.stdsetColorArea.DataIdentPosX = "referencePosX"
         Me.stdsetColorArea.DataIdentPosY = "referencePosY"
-        Me.stdsetColorArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.stdsetColorArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetColorArea.DecimalDigits = 0
         Me.stdsetColorArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetColorArea.ImageWindow = Me.imgMain
@@ -1156,7 +1156,7 @@ Partial Public Class NormalForm
         'lblReferencePos
         '
         Me.lblReferencePos.DataIdent = ""
-        Me.lblReferencePos.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblReferencePos.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblReferencePos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblReferencePos.Location = New System.Drawing.Point(9, 100)
         Me.lblReferencePos.Name = "lblReferencePos"
@@ -1201,7 +1201,7 @@ Partial Public Class NormalForm
         'chkExtractImage
         '
         Me.chkExtractImage.DataIdent = "extractImage"
-        Me.chkExtractImage.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.chkExtractImage.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkExtractImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkExtractImage.Location = New System.Drawing.Point(15, 29)
         Me.chkExtractImage.Name = "chkExtractImage"
@@ -1217,9 +1217,9 @@ Partial Public Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.NormalButton
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -1242,7 +1242,7 @@ Partial Public Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 422)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -1281,12 +1281,12 @@ Partial Public Class NormalForm
         '
         'limArea
         '
-        Me.limArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.limArea.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limArea.BackColor = System.Drawing.SystemColors.Window
         Me.limArea.DataIdent = ""
         Me.limArea.DataIdentLow = "lowerArea"
         Me.limArea.DataIdentUpp = "upperArea"
-        Me.limArea.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.limArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limArea.DecimalDigits = 4
         Me.limArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limArea.Location = New System.Drawing.Point(71, 46)
@@ -1307,7 +1307,7 @@ Partial Public Class NormalForm
         'lblMeasArea
         '
         Me.lblMeasArea.DataIdent = "area"
-        Me.lblMeasArea.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblMeasArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasArea.Location = New System.Drawing.Point(93, 26)
         Me.lblMeasArea.Name = "lblMeasArea"
@@ -1324,12 +1324,12 @@ Partial Public Class NormalForm
         '
         'lmtGravityX
         '
-        Me.lmtGravityX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.lmtGravityX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGravityX.BackColor = System.Drawing.SystemColors.Window
         Me.lmtGravityX.DataIdent = ""
         Me.lmtGravityX.DataIdentLow = "lowerGravityX"
         Me.lmtGravityX.DataIdentUpp = "upperGravityX"
-        Me.lmtGravityX.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lmtGravityX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtGravityX.DecimalDigits = 4
         Me.lmtGravityX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtGravityX.Location = New System.Drawing.Point(71, 99)
@@ -1349,12 +1349,12 @@ Partial Public Class NormalForm
         '
         'lmtGravityY
         '
-        Me.lmtGravityY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL
+        Me.lmtGravityY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.lmtGravityY.BackColor = System.Drawing.SystemColors.Window
         Me.lmtGravityY.DataIdent = ""
         Me.lmtGravityY.DataIdentLow = "lowerGravityY"
         Me.lmtGravityY.DataIdentUpp = "upperGravityY"
-        Me.lmtGravityY.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lmtGravityY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lmtGravityY.DecimalDigits = 4
         Me.lmtGravityY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lmtGravityY.Location = New System.Drawing.Point(71, 152)
@@ -1375,7 +1375,7 @@ Partial Public Class NormalForm
         'lblMeasY
         '
         Me.lblMeasY.DataIdent = "gravityY"
-        Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasY.Location = New System.Drawing.Point(93, 134)
         Me.lblMeasY.Name = "lblMeasY"
@@ -1393,7 +1393,7 @@ Partial Public Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(9, 134)
         Me.LabelEx6.Name = "LabelEx6"
@@ -1411,7 +1411,7 @@ Partial Public Class NormalForm
         'lblMeasX
         '
         Me.lblMeasX.DataIdent = "gravityX"
-        Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasX.Location = New System.Drawing.Point(93, 81)
         Me.lblMeasX.Name = "lblMeasX"
@@ -1429,7 +1429,7 @@ Partial Public Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 81)
         Me.LabelEx4.Name = "LabelEx4"
@@ -1447,7 +1447,7 @@ Partial Public Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx1.Name = "LabelEx1"
@@ -1482,7 +1482,7 @@ Partial Public Class NormalForm
         'rdoStopgap
         '
         Me.rdoStopgap.DataIdent = "edgeFill"
-        Me.rdoStopgap.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoStopgap.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoStopgap.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoStopgap.Location = New System.Drawing.Point(177, 74)
         Me.rdoStopgap.Name = "rdoStopgap"
@@ -1498,7 +1498,7 @@ Partial Public Class NormalForm
         'rdoEdgefill
         '
         Me.rdoEdgefill.DataIdent = "edgeFill"
-        Me.rdoEdgefill.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoEdgefill.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoEdgefill.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoEdgefill.Location = New System.Drawing.Point(177, 50)
         Me.rdoEdgefill.Name = "rdoEdgefill"
@@ -1514,7 +1514,7 @@ Partial Public Class NormalForm
         'rdoNothing
         '
         Me.rdoNothing.DataIdent = "edgeFill"
-        Me.rdoNothing.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoNothing.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoNothing.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoNothing.Location = New System.Drawing.Point(177, 26)
         Me.rdoNothing.Name = "rdoNothing"
@@ -1530,7 +1530,7 @@ Partial Public Class NormalForm
         'lblEdgeFill
         '
         Me.lblEdgeFill.DataIdent = ""
-        Me.lblEdgeFill.DataType = FZ_CustomControl.DATATYPE.OTHER
+        Me.lblEdgeFill.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEdgeFill.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEdgeFill.Location = New System.Drawing.Point(9, 26)
         Me.lblEdgeFill.Name = "lblEdgeFill"
@@ -1563,7 +1563,7 @@ Partial Public Class NormalForm
         Me.coorsetOutput.DataIdent = ""
         Me.coorsetOutput.DataIdentCalibrationMode = "calibration"
         Me.coorsetOutput.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.coorsetOutput.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetOutput.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetOutput.Location = New System.Drawing.Point(13, 15)
         Me.coorsetOutput.Name = "coorsetOutput"
@@ -1597,7 +1597,7 @@ Partial Public Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -1616,7 +1616,7 @@ Partial Public Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"

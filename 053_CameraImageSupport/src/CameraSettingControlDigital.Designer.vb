@@ -81,7 +81,7 @@ Partial Class CameraSettingControlDigital
         'lblCameraGainTitle
         '
         Me.lblCameraGainTitle.DataIdent = ""
-        Me.lblCameraGainTitle.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblCameraGainTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCameraGainTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCameraGainTitle.Location = New System.Drawing.Point(9, 105)
         Me.lblCameraGainTitle.Name = "lblCameraGainTitle"
@@ -99,7 +99,7 @@ Partial Class CameraSettingControlDigital
         'cmbShutterSpeedNormal
         '
         Me.cmbShutterSpeedNormal.DataIdent = ""
-        Me.cmbShutterSpeedNormal.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.cmbShutterSpeedNormal.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbShutterSpeedNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbShutterSpeedNormal.Location = New System.Drawing.Point(210, 46)
         Me.cmbShutterSpeedNormal.Name = "cmbShutterSpeedNormal"
@@ -111,7 +111,7 @@ Partial Class CameraSettingControlDigital
         'rdoDirect
         '
         Me.rdoDirect.DataIdent = ""
-        Me.rdoDirect.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.rdoDirect.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoDirect.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDirect.Location = New System.Drawing.Point(27, 72)
         Me.rdoDirect.Name = "rdoDirect"
@@ -129,7 +129,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.rdoNormal.Checked = True
         Me.rdoNormal.DataIdent = ""
-        Me.rdoNormal.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.rdoNormal.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoNormal.Location = New System.Drawing.Point(27, 46)
         Me.rdoNormal.Name = "rdoNormal"
@@ -146,7 +146,7 @@ Partial Class CameraSettingControlDigital
         'lblDirectSub
         '
         Me.lblDirectSub.DataIdent = ""
-        Me.lblDirectSub.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblDirectSub.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDirectSub.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDirectSub.Location = New System.Drawing.Point(182, 77)
         Me.lblDirectSub.Name = "lblDirectSub"
@@ -164,7 +164,7 @@ Partial Class CameraSettingControlDigital
         'lblDirectUnit2
         '
         Me.lblDirectUnit2.DataIdent = ""
-        Me.lblDirectUnit2.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblDirectUnit2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDirectUnit2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDirectUnit2.Location = New System.Drawing.Point(322, 79)
         Me.lblDirectUnit2.Name = "lblDirectUnit2"
@@ -183,7 +183,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.numShutterSpeedDirect.BackColor = System.Drawing.SystemColors.Window
         Me.numShutterSpeedDirect.DataIdent = ""
-        Me.numShutterSpeedDirect.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.numShutterSpeedDirect.DataType = FZ_CustomControl.DATATYPE.None
         Me.numShutterSpeedDirect.DecimalDigits = 0
         Me.numShutterSpeedDirect.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numShutterSpeedDirect.Location = New System.Drawing.Point(210, 72)
@@ -203,7 +203,7 @@ Partial Class CameraSettingControlDigital
         'lblNormalUnit2
         '
         Me.lblNormalUnit2.DataIdent = ""
-        Me.lblNormalUnit2.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblNormalUnit2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNormalUnit2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNormalUnit2.Location = New System.Drawing.Point(322, 51)
         Me.lblNormalUnit2.Name = "lblNormalUnit2"
@@ -221,7 +221,7 @@ Partial Class CameraSettingControlDigital
         'lblShutterSpeedTitle
         '
         Me.lblShutterSpeedTitle.DataIdent = ""
-        Me.lblShutterSpeedTitle.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblShutterSpeedTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblShutterSpeedTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblShutterSpeedTitle.Location = New System.Drawing.Point(9, 26)
         Me.lblShutterSpeedTitle.Name = "lblShutterSpeedTitle"
@@ -239,7 +239,7 @@ Partial Class CameraSettingControlDigital
         'sldCameraGain
         '
         Me.sldCameraGain.DataIdent = ""
-        Me.sldCameraGain.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.sldCameraGain.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldCameraGain.DecimalDigits = 0
         Me.sldCameraGain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldCameraGain.Interval = 100
@@ -284,7 +284,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.rdoField.Checked = True
         Me.rdoField.DataIdent = ""
-        Me.rdoField.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.rdoField.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoField.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoField.Location = New System.Drawing.Point(199, 34)
         Me.rdoField.Name = "rdoField"
@@ -302,7 +302,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.rdoFrame.Checked = True
         Me.rdoFrame.DataIdent = ""
-        Me.rdoFrame.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.rdoFrame.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoFrame.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFrame.Location = New System.Drawing.Point(15, 34)
         Me.rdoFrame.Name = "rdoFrame"
@@ -335,7 +335,7 @@ Partial Class CameraSettingControlDigital
         'lblPartialEnd
         '
         Me.lblPartialEnd.DataIdent = ""
-        Me.lblPartialEnd.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblPartialEnd.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPartialEnd.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPartialEnd.Location = New System.Drawing.Point(9, 86)
         Me.lblPartialEnd.Name = "lblPartialEnd"
@@ -353,7 +353,7 @@ Partial Class CameraSettingControlDigital
         'lblPartialStart
         '
         Me.lblPartialStart.DataIdent = ""
-        Me.lblPartialStart.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblPartialStart.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPartialStart.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPartialStart.Location = New System.Drawing.Point(9, 52)
         Me.lblPartialStart.Name = "lblPartialStart"
@@ -370,12 +370,12 @@ Partial Class CameraSettingControlDigital
         '
         'limsldPartial
         '
-        Me.limsldPartial.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Vertical
+        Me.limsldPartial.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limsldPartial.BackColor = System.Drawing.SystemColors.Window
         Me.limsldPartial.DataIdent = ""
         Me.limsldPartial.DataIdentLow = ""
         Me.limsldPartial.DataIdentUpp = ""
-        Me.limsldPartial.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.limsldPartial.DataType = FZ_CustomControl.DATATYPE.None
         Me.limsldPartial.DecimalDigits = 0
         Me.limsldPartial.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limsldPartial.Interval = 100
@@ -389,7 +389,7 @@ Partial Class CameraSettingControlDigital
         Me.limsldPartial.RefreshWindow = Nothing
         Me.limsldPartial.Size = New System.Drawing.Size(221, 80)
         Me.limsldPartial.SliderPosReverse = True
-        Me.limsldPartial.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Vertical
+        Me.limsldPartial.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limsldPartial.SmallChange = CType(2, Double)
         Me.limsldPartial.StopChangeEvent = True
         Me.limsldPartial.TabIndex = 46
@@ -428,7 +428,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.rdoPulseMinus.Checked = True
         Me.rdoPulseMinus.DataIdent = "pulsePolarity0"
-        Me.rdoPulseMinus.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.rdoPulseMinus.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoPulseMinus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoPulseMinus.Location = New System.Drawing.Point(238, 140)
         Me.rdoPulseMinus.Name = "rdoPulseMinus"
@@ -446,7 +446,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.rdoPulsePlus.Checked = True
         Me.rdoPulsePlus.DataIdent = "pulsePolarity0"
-        Me.rdoPulsePlus.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.rdoPulsePlus.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoPulsePlus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoPulsePlus.Location = New System.Drawing.Point(142, 140)
         Me.rdoPulsePlus.Name = "rdoPulsePlus"
@@ -463,7 +463,7 @@ Partial Class CameraSettingControlDigital
         'lblPulseWidthUnit
         '
         Me.lblPulseWidthUnit.DataIdent = ""
-        Me.lblPulseWidthUnit.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblPulseWidthUnit.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPulseWidthUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPulseWidthUnit.Location = New System.Drawing.Point(251, 82)
         Me.lblPulseWidthUnit.Name = "lblPulseWidthUnit"
@@ -481,7 +481,7 @@ Partial Class CameraSettingControlDigital
         'lblPulseWidthValue
         '
         Me.lblPulseWidthValue.DataIdent = ""
-        Me.lblPulseWidthValue.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblPulseWidthValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPulseWidthValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPulseWidthValue.Location = New System.Drawing.Point(206, 82)
         Me.lblPulseWidthValue.Name = "lblPulseWidthValue"
@@ -499,7 +499,7 @@ Partial Class CameraSettingControlDigital
         'lblStepDelayUnit
         '
         Me.lblStepDelayUnit.DataIdent = ""
-        Me.lblStepDelayUnit.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblStepDelayUnit.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStepDelayUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStepDelayUnit.Location = New System.Drawing.Point(251, 27)
         Me.lblStepDelayUnit.Name = "lblStepDelayUnit"
@@ -517,7 +517,7 @@ Partial Class CameraSettingControlDigital
         'lblStepDelayValue
         '
         Me.lblStepDelayValue.DataIdent = ""
-        Me.lblStepDelayValue.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblStepDelayValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStepDelayValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStepDelayValue.Location = New System.Drawing.Point(206, 27)
         Me.lblStepDelayValue.Name = "lblStepDelayValue"
@@ -535,7 +535,7 @@ Partial Class CameraSettingControlDigital
         'lblPulseWidth
         '
         Me.lblPulseWidth.DataIdent = ""
-        Me.lblPulseWidth.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblPulseWidth.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPulseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPulseWidth.Location = New System.Drawing.Point(9, 82)
         Me.lblPulseWidth.Name = "lblPulseWidth"
@@ -554,7 +554,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.numPulseWidth.BackColor = System.Drawing.SystemColors.Window
         Me.numPulseWidth.DataIdent = "pulseWidth0"
-        Me.numPulseWidth.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.numPulseWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numPulseWidth.DecimalDigits = 0
         Me.numPulseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numPulseWidth.Location = New System.Drawing.Point(239, 101)
@@ -574,7 +574,7 @@ Partial Class CameraSettingControlDigital
         'lblStepDelay
         '
         Me.lblStepDelay.DataIdent = ""
-        Me.lblStepDelay.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblStepDelay.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStepDelay.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStepDelay.Location = New System.Drawing.Point(9, 27)
         Me.lblStepDelay.Name = "lblStepDelay"
@@ -593,7 +593,7 @@ Partial Class CameraSettingControlDigital
         '
         Me.numStepDelay.BackColor = System.Drawing.SystemColors.Window
         Me.numStepDelay.DataIdent = "strobeDelay0"
-        Me.numStepDelay.DataType = FZ_CustomControl.DATATYPE.SwByte
+        Me.numStepDelay.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numStepDelay.DecimalDigits = 0
         Me.numStepDelay.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numStepDelay.Location = New System.Drawing.Point(239, 46)
@@ -613,7 +613,7 @@ Partial Class CameraSettingControlDigital
         'lblPulsePolarity
         '
         Me.lblPulsePolarity.DataIdent = ""
-        Me.lblPulsePolarity.DataType = FZ_CustomControl.DATATYPE.SwUnsignedByte
+        Me.lblPulsePolarity.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPulsePolarity.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPulsePolarity.Location = New System.Drawing.Point(9, 141)
         Me.lblPulsePolarity.Name = "lblPulsePolarity"

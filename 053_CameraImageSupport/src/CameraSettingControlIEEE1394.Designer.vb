@@ -63,7 +63,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.numShutterSpeedDirect.BackColor = System.Drawing.SystemColors.Window
         Me.numShutterSpeedDirect.DataIdent = ""
-        Me.numShutterSpeedDirect.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.numShutterSpeedDirect.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numShutterSpeedDirect.DecimalDigits = 0
         Me.numShutterSpeedDirect.Location = New System.Drawing.Point(210, 26)
         Me.numShutterSpeedDirect.MaxValue = 99999.0R
@@ -83,7 +83,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.numCameraGain.BackColor = System.Drawing.SystemColors.Window
         Me.numCameraGain.DataIdent = ""
-        Me.numCameraGain.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.numCameraGain.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numCameraGain.DecimalDigits = 0
         Me.numCameraGain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numCameraGain.Location = New System.Drawing.Point(210, 60)
@@ -103,7 +103,7 @@ Partial Class CameraSettingControlIEEE1394
         'lblCameraGainTitle
         '
         Me.lblCameraGainTitle.DataIdent = ""
-        Me.lblCameraGainTitle.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.lblCameraGainTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCameraGainTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCameraGainTitle.Location = New System.Drawing.Point(9, 60)
         Me.lblCameraGainTitle.Name = "lblCameraGainTitle"
@@ -121,7 +121,7 @@ Partial Class CameraSettingControlIEEE1394
         'lblShutterSpeedTitle
         '
         Me.lblShutterSpeedTitle.DataIdent = ""
-        Me.lblShutterSpeedTitle.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.lblShutterSpeedTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblShutterSpeedTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblShutterSpeedTitle.Location = New System.Drawing.Point(9, 26)
         Me.lblShutterSpeedTitle.Name = "lblShutterSpeedTitle"
@@ -157,7 +157,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.numBlue.BackColor = System.Drawing.SystemColors.Window
         Me.numBlue.DataIdent = ""
-        Me.numBlue.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.numBlue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numBlue.DecimalDigits = 0
         Me.numBlue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numBlue.Location = New System.Drawing.Point(209, 64)
@@ -177,7 +177,7 @@ Partial Class CameraSettingControlIEEE1394
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 64)
         Me.LabelEx1.Name = "LabelEx1"
@@ -196,7 +196,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.numRed.BackColor = System.Drawing.SystemColors.Window
         Me.numRed.DataIdent = ""
-        Me.numRed.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.numRed.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numRed.DecimalDigits = 0
         Me.numRed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numRed.Location = New System.Drawing.Point(209, 28)
@@ -216,7 +216,7 @@ Partial Class CameraSettingControlIEEE1394
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 28)
         Me.LabelEx4.Name = "LabelEx4"
@@ -255,7 +255,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.rdoPulseMinus.Checked = True
         Me.rdoPulseMinus.DataIdent = "pulsePolarity0"
-        Me.rdoPulseMinus.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.rdoPulseMinus.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoPulseMinus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoPulseMinus.Location = New System.Drawing.Point(250, 94)
         Me.rdoPulseMinus.Name = "rdoPulseMinus"
@@ -273,7 +273,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.rdoPulsePlus.Checked = True
         Me.rdoPulsePlus.DataIdent = "pulsePolarity0"
-        Me.rdoPulsePlus.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.rdoPulsePlus.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoPulsePlus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoPulsePlus.Location = New System.Drawing.Point(160, 95)
         Me.rdoPulsePlus.Name = "rdoPulsePlus"
@@ -290,7 +290,7 @@ Partial Class CameraSettingControlIEEE1394
         'lblPulseWidth
         '
         Me.lblPulseWidth.DataIdent = ""
-        Me.lblPulseWidth.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.lblPulseWidth.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPulseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPulseWidth.Location = New System.Drawing.Point(10, 61)
         Me.lblPulseWidth.Name = "lblPulseWidth"
@@ -309,7 +309,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.numPulseWidth.BackColor = System.Drawing.SystemColors.Window
         Me.numPulseWidth.DataIdent = "pulseWidth0"
-        Me.numPulseWidth.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.numPulseWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numPulseWidth.DecimalDigits = 0
         Me.numPulseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numPulseWidth.Location = New System.Drawing.Point(238, 61)
@@ -329,7 +329,7 @@ Partial Class CameraSettingControlIEEE1394
         'lblStepDelay
         '
         Me.lblStepDelay.DataIdent = ""
-        Me.lblStepDelay.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.lblStepDelay.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStepDelay.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStepDelay.Location = New System.Drawing.Point(9, 26)
         Me.lblStepDelay.Name = "lblStepDelay"
@@ -348,7 +348,7 @@ Partial Class CameraSettingControlIEEE1394
         '
         Me.numStepDelay.BackColor = System.Drawing.SystemColors.Window
         Me.numStepDelay.DataIdent = "strobeDelay0"
-        Me.numStepDelay.DataType = FZ_CustomControl.DATATYPE.INTEGER_32
+        Me.numStepDelay.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numStepDelay.DecimalDigits = 0
         Me.numStepDelay.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numStepDelay.Location = New System.Drawing.Point(239, 26)
@@ -368,7 +368,7 @@ Partial Class CameraSettingControlIEEE1394
         'lblPulsePolarity
         '
         Me.lblPulsePolarity.DataIdent = ""
-        Me.lblPulsePolarity.DataType = FZ_CustomControl.DATATYPE.ASCII
+        Me.lblPulsePolarity.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPulsePolarity.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPulsePolarity.Location = New System.Drawing.Point(10, 96)
         Me.lblPulsePolarity.Name = "lblPulsePolarity"

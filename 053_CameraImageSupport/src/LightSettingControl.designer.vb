@@ -91,7 +91,7 @@ Partial Class LightSettingControl
         'lblPatternNo
         '
         Me.lblPatternNo.DataIdent = ""
-        Me.lblPatternNo.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.lblPatternNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPatternNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPatternNo.Location = New System.Drawing.Point(139, 179)
         Me.lblPatternNo.Name = "lblPatternNo"
@@ -108,7 +108,7 @@ Partial Class LightSettingControl
         'lblPatternTitle
         '
         Me.lblPatternTitle.DataIdent = ""
-        Me.lblPatternTitle.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.lblPatternTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPatternTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPatternTitle.Location = New System.Drawing.Point(48, 177)
         Me.lblPatternTitle.Name = "lblPatternTitle"
@@ -125,7 +125,7 @@ Partial Class LightSettingControl
         'lblPartsNo
         '
         Me.lblPartsNo.DataIdent = ""
-        Me.lblPartsNo.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.lblPartsNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPartsNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPartsNo.Location = New System.Drawing.Point(98, 206)
         Me.lblPartsNo.Name = "lblPartsNo"
@@ -142,7 +142,7 @@ Partial Class LightSettingControl
         'lblPartsTitle
         '
         Me.lblPartsTitle.DataIdent = ""
-        Me.lblPartsTitle.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.lblPartsTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPartsTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPartsTitle.Location = New System.Drawing.Point(48, 206)
         Me.lblPartsTitle.Name = "lblPartsTitle"
@@ -159,7 +159,7 @@ Partial Class LightSettingControl
         'lblNotConnected
         '
         Me.lblNotConnected.DataIdent = ""
-        Me.lblNotConnected.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.lblNotConnected.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNotConnected.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNotConnected.Location = New System.Drawing.Point(20, 51)
         Me.lblNotConnected.Name = "lblNotConnected"
@@ -182,9 +182,9 @@ Partial Class LightSettingControl
         'btnTurn
         '
         Me.btnTurn.BorderColor = System.Drawing.Color.Empty
-        Me.btnTurn.ButtonStyle = FZ_CustomControl.ButtonStyle.ENABLED_IMAGE
+        Me.btnTurn.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnTurn.DataIdent = ""
-        Me.btnTurn.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.btnTurn.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnTurn.DropDownMenu = Nothing
         Me.btnTurn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnTurn.Icon = Nothing
@@ -207,9 +207,9 @@ Partial Class LightSettingControl
         'btnSelectPattern
         '
         Me.btnSelectPattern.BorderColor = System.Drawing.Color.Empty
-        Me.btnSelectPattern.ButtonStyle = FZ_CustomControl.ButtonStyle.ENABLED_IMAGE
+        Me.btnSelectPattern.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSelectPattern.DataIdent = ""
-        Me.btnSelectPattern.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.btnSelectPattern.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSelectPattern.DropDownMenu = Nothing
         Me.btnSelectPattern.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSelectPattern.Icon = Nothing
@@ -243,7 +243,7 @@ Partial Class LightSettingControl
         '
         Me.sldPartsValue.BackColor = System.Drawing.SystemColors.Window
         Me.sldPartsValue.DataIdent = ""
-        Me.sldPartsValue.DataType = FZ_CustomControl.DATATYPE.ANY
+        Me.sldPartsValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.sldPartsValue.DecimalDigits = 0
         Me.sldPartsValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldPartsValue.Interval = 10
@@ -256,7 +256,7 @@ Partial Class LightSettingControl
         Me.sldPartsValue.PushMargin = 500
         Me.sldPartsValue.RefreshWindow = Nothing
         Me.sldPartsValue.Size = New System.Drawing.Size(221, 70)
-        Me.sldPartsValue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Animation
+        Me.sldPartsValue.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldPartsValue.SmallChange = 1
         Me.sldPartsValue.StopChangeEvent = True
         Me.sldPartsValue.TabIndex = 33

@@ -28,7 +28,7 @@ Partial Class ChangeImageModeForm
         'lblImageMode
         '
         Me.lblImageMode.DataIdent = ""
-        Me.lblImageMode.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
+        Me.lblImageMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblImageMode.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblImageMode.Location = New System.Drawing.Point(30, 50)
         Me.lblImageMode.Name = "lblImageMode"
@@ -46,7 +46,7 @@ Partial Class ChangeImageModeForm
         'cmbImageMode
         '
         Me.cmbImageMode.DataIdent = ""
-        Me.cmbImageMode.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
+        Me.cmbImageMode.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbImageMode.Location = New System.Drawing.Point(211, 47)
         Me.cmbImageMode.Name = "cmbImageMode"
         Me.cmbImageMode.RefreshWindow = Nothing
@@ -59,7 +59,7 @@ Partial Class ChangeImageModeForm
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
         Me.btnOK.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -84,7 +84,7 @@ Partial Class ChangeImageModeForm
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
         Me.btnCancel.ButtonStyle = CType(0, FZ_CustomControl.ButtonStyle)
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing

@@ -31,9 +31,9 @@ Partial Class SceneGroupMaintenanceForm
         '
         Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnClose.BorderColor = System.Drawing.Color.Empty
-        Me.btnClose.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnClose.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClose.DataIdent = ""
-        Me.btnClose.DataType = FZ_CustomControl.DATATYPE.Flag
+        Me.btnClose.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClose.DropDownMenu = Nothing
         Me.btnClose.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClose.Icon = Nothing
@@ -57,9 +57,9 @@ Partial Class SceneGroupMaintenanceForm
         '
         Me.btnClear.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClear.DataIdent = ""
-        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.Flag
+        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClear.DropDownMenu = Nothing
         Me.btnClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClear.Icon = CType(resources.GetObject("btnClear.Icon"), System.Drawing.Image)
@@ -83,9 +83,9 @@ Partial Class SceneGroupMaintenanceForm
         '
         Me.btnPaste.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnPaste.BorderColor = System.Drawing.Color.Empty
-        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPaste.DataIdent = ""
-        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.Flag
+        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPaste.DropDownMenu = Nothing
         Me.btnPaste.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPaste.Icon = CType(resources.GetObject("btnPaste.Icon"), System.Drawing.Image)
@@ -109,9 +109,9 @@ Partial Class SceneGroupMaintenanceForm
         '
         Me.btnCopy.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnCopy.BorderColor = System.Drawing.Color.Empty
-        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCopy.DataIdent = ""
-        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.Flag
+        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCopy.DropDownMenu = Nothing
         Me.btnCopy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCopy.Icon = CType(resources.GetObject("btnCopy.Icon"), System.Drawing.Image)

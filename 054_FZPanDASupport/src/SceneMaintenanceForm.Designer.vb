@@ -47,9 +47,9 @@ Partial Class SceneMaintenanceForm
         '
         Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnClose.BorderColor = System.Drawing.Color.Empty
-        Me.btnClose.ButtonStyle = FZ_CustomControl.ButtonStyle.Full
+        Me.btnClose.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClose.DataIdent = ""
-        Me.btnClose.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.btnClose.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClose.DropDownMenu = Nothing
         Me.btnClose.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClose.Icon = Nothing
@@ -95,7 +95,7 @@ Partial Class SceneMaintenanceForm
         '
         Me.lblSceneGroupName.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.lblSceneGroupName.DataIdent = ""
-        Me.lblSceneGroupName.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lblSceneGroupName.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSceneGroupName.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSceneGroupName.Location = New System.Drawing.Point(20, 54)
         Me.lblSceneGroupName.Name = "lblSceneGroupName"
@@ -115,7 +115,7 @@ Partial Class SceneMaintenanceForm
         Me.skbSceneGroup.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.skbSceneGroup.Caption = " "
         Me.skbSceneGroup.DataIdent = ""
-        Me.skbSceneGroup.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.skbSceneGroup.DataType = FZ_CustomControl.DATATYPE.None
         Me.skbSceneGroup.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skbSceneGroup.ForFileName = False
         Me.skbSceneGroup.JapaneseEnabled = True
@@ -140,9 +140,9 @@ Partial Class SceneMaintenanceForm
         '
         Me.btnEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnEdit.BorderColor = System.Drawing.Color.Empty
-        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.Full
+        Me.btnEdit.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnEdit.DataIdent = ""
-        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.btnEdit.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnEdit.DropDownMenu = Nothing
         Me.btnEdit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnEdit.Icon = CType(resources.GetObject("btnEdit.Icon"), System.Drawing.Image)
@@ -177,9 +177,9 @@ Partial Class SceneMaintenanceForm
         '
         Me.btnSwitch.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnSwitch.BorderColor = System.Drawing.Color.Empty
-        Me.btnSwitch.ButtonStyle = FZ_CustomControl.ButtonStyle.Full
+        Me.btnSwitch.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSwitch.DataIdent = ""
-        Me.btnSwitch.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.btnSwitch.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSwitch.DropDownMenu = Nothing
         Me.btnSwitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSwitch.Icon = CType(resources.GetObject("btnSwitch.Icon"), System.Drawing.Image)
@@ -232,7 +232,7 @@ Partial Class SceneMaintenanceForm
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.skbNote.Caption = " "
         Me.skbNote.DataIdent = ""
-        Me.skbNote.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.skbNote.DataType = FZ_CustomControl.DATATYPE.None
         Me.skbNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skbNote.ForFileName = False
         Me.skbNote.JapaneseEnabled = True
@@ -258,7 +258,7 @@ Partial Class SceneMaintenanceForm
         Me.skbCreator.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.skbCreator.Caption = " "
         Me.skbCreator.DataIdent = ""
-        Me.skbCreator.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.skbCreator.DataType = FZ_CustomControl.DATATYPE.None
         Me.skbCreator.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skbCreator.ForFileName = False
         Me.skbCreator.JapaneseEnabled = True
@@ -283,7 +283,7 @@ Partial Class SceneMaintenanceForm
         '
         Me.lblCreator.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblCreator.DataIdent = ""
-        Me.lblCreator.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lblCreator.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCreator.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCreator.Location = New System.Drawing.Point(310, 90)
         Me.lblCreator.Name = "lblCreator"
@@ -302,7 +302,7 @@ Partial Class SceneMaintenanceForm
         '
         Me.lblNote.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblNote.DataIdent = ""
-        Me.lblNote.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lblNote.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNote.Location = New System.Drawing.Point(310, 130)
         Me.lblNote.Name = "lblNote"
@@ -321,7 +321,7 @@ Partial Class SceneMaintenanceForm
         '
         Me.lblNumberOfUnits.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblNumberOfUnits.DataIdent = ""
-        Me.lblNumberOfUnits.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lblNumberOfUnits.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNumberOfUnits.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNumberOfUnits.Location = New System.Drawing.Point(410, 315)
         Me.lblNumberOfUnits.Name = "lblNumberOfUnits"
@@ -341,7 +341,7 @@ Partial Class SceneMaintenanceForm
         '
         Me.lblSceneName.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.lblSceneName.DataIdent = ""
-        Me.lblSceneName.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.lblSceneName.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSceneName.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSceneName.Location = New System.Drawing.Point(20, 317)
         Me.lblSceneName.Name = "lblSceneName"
@@ -361,7 +361,7 @@ Partial Class SceneMaintenanceForm
         Me.skbScene.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.skbScene.Caption = " "
         Me.skbScene.DataIdent = ""
-        Me.skbScene.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.skbScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.skbScene.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.skbScene.ForFileName = False
         Me.skbScene.JapaneseEnabled = True
@@ -396,9 +396,9 @@ Partial Class SceneMaintenanceForm
         '
         Me.btnClear.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnClear.BorderColor = System.Drawing.Color.Empty
-        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.Full
+        Me.btnClear.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClear.DataIdent = ""
-        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.btnClear.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClear.DropDownMenu = Nothing
         Me.btnClear.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClear.Icon = CType(resources.GetObject("btnClear.Icon"), System.Drawing.Image)
@@ -422,9 +422,9 @@ Partial Class SceneMaintenanceForm
         '
         Me.btnPaste.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnPaste.BorderColor = System.Drawing.Color.Empty
-        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.Full
+        Me.btnPaste.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnPaste.DataIdent = ""
-        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.btnPaste.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnPaste.DropDownMenu = Nothing
         Me.btnPaste.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnPaste.Icon = CType(resources.GetObject("btnPaste.Icon"), System.Drawing.Image)
@@ -448,9 +448,9 @@ Partial Class SceneMaintenanceForm
         '
         Me.btnCopy.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnCopy.BorderColor = System.Drawing.Color.Empty
-        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.Full
+        Me.btnCopy.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCopy.DataIdent = ""
-        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.INT
+        Me.btnCopy.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCopy.DropDownMenu = Nothing
         Me.btnCopy.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCopy.Icon = CType(resources.GetObject("btnCopy.Icon"), System.Drawing.Image)

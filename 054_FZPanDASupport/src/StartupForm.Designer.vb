@@ -86,7 +86,7 @@ Partial Class StartupForm
         'cmbScene
         '
         Me.cmbScene.DataIdent = ""
-        Me.cmbScene.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.cmbScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbScene.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbScene.Location = New System.Drawing.Point(167, 86)
         Me.cmbScene.Name = "cmbScene"
@@ -98,7 +98,7 @@ Partial Class StartupForm
         'cmbSceneGroup
         '
         Me.cmbSceneGroup.DataIdent = ""
-        Me.cmbSceneGroup.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.cmbSceneGroup.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbSceneGroup.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSceneGroup.Location = New System.Drawing.Point(167, 56)
         Me.cmbSceneGroup.Name = "cmbSceneGroup"
@@ -110,7 +110,7 @@ Partial Class StartupForm
         'lblScene
         '
         Me.lblScene.DataIdent = ""
-        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.lblScene.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblScene.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblScene.Location = New System.Drawing.Point(20, 89)
         Me.lblScene.Name = "lblScene"
@@ -128,7 +128,7 @@ Partial Class StartupForm
         'lblSceneGroup
         '
         Me.lblSceneGroup.DataIdent = ""
-        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.lblSceneGroup.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSceneGroup.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSceneGroup.Location = New System.Drawing.Point(20, 59)
         Me.lblSceneGroup.Name = "lblSceneGroup"
@@ -182,9 +182,9 @@ Partial Class StartupForm
         '
         Me.btnHelp.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.BITMAP
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -208,9 +208,9 @@ Partial Class StartupForm
         '
         Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.BITMAP
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -234,9 +234,9 @@ Partial Class StartupForm
         '
         Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.BITMAP
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -387,7 +387,7 @@ Partial Class StartupForm
         'cmbModuleParallel
         '
         Me.cmbModuleParallel.DataIdent = ""
-        Me.cmbModuleParallel.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.cmbModuleParallel.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbModuleParallel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbModuleParallel.Location = New System.Drawing.Point(167, 81)
         Me.cmbModuleParallel.Name = "cmbModuleParallel"
@@ -400,7 +400,7 @@ Partial Class StartupForm
         'cmbModuleEther
         '
         Me.cmbModuleEther.DataIdent = ""
-        Me.cmbModuleEther.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.cmbModuleEther.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbModuleEther.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbModuleEther.Location = New System.Drawing.Point(167, 29)
         Me.cmbModuleEther.Name = "cmbModuleEther"
@@ -413,7 +413,7 @@ Partial Class StartupForm
         'cmbModuleSerial
         '
         Me.cmbModuleSerial.DataIdent = ""
-        Me.cmbModuleSerial.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.cmbModuleSerial.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbModuleSerial.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbModuleSerial.Location = New System.Drawing.Point(167, 55)
         Me.cmbModuleSerial.Name = "cmbModuleSerial"
@@ -426,7 +426,7 @@ Partial Class StartupForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(14, 81)
         Me.LabelEx3.Name = "LabelEx3"
@@ -444,7 +444,7 @@ Partial Class StartupForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(14, 29)
         Me.LabelEx2.Name = "LabelEx2"
@@ -462,7 +462,7 @@ Partial Class StartupForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(14, 55)
         Me.LabelEx1.Name = "LabelEx1"

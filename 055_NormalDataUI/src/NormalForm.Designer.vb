@@ -133,7 +133,7 @@ Partial Class NormalForm
         Me.calclist.DataIdentHeader_JdgLow = ""
         Me.calclist.DataIdentHeader_JdgUpp = ""
         Me.calclist.DataIdentHeader_Result = "resultData"
-        Me.calclist.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.calclist.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.calclist.DecimalDigits = 4
         Me.calclist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.calclist.JudgeEnabled = False
@@ -153,9 +153,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.SWITCH
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -178,9 +178,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.SWITCH
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -203,9 +203,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.SWITCH
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -281,7 +281,7 @@ Partial Class NormalForm
         'rdoFloatingPoint
         '
         Me.rdoFloatingPoint.DataIdent = "decOutputForm"
-        Me.rdoFloatingPoint.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoFloatingPoint.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoFloatingPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFloatingPoint.Location = New System.Drawing.Point(155, 3)
         Me.rdoFloatingPoint.Name = "rdoFloatingPoint"
@@ -299,7 +299,7 @@ Partial Class NormalForm
         '
         Me.rdoFixedPoint.Checked = True
         Me.rdoFixedPoint.DataIdent = "decOutputForm"
-        Me.rdoFixedPoint.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoFixedPoint.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoFixedPoint.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFixedPoint.Location = New System.Drawing.Point(4, 3)
         Me.rdoFixedPoint.Name = "rdoFixedPoint"
@@ -315,7 +315,7 @@ Partial Class NormalForm
         'lblDecimalOutputForm
         '
         Me.lblDecimalOutputForm.DataIdent = ""
-        Me.lblDecimalOutputForm.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblDecimalOutputForm.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDecimalOutputForm.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDecimalOutputForm.Location = New System.Drawing.Point(23, 24)
         Me.lblDecimalOutputForm.Name = "lblDecimalOutputForm"
@@ -369,7 +369,7 @@ Partial Class NormalForm
         '
         Me.numIpadress4.BackColor = System.Drawing.SystemColors.Window
         Me.numIpadress4.DataIdent = "iPAddress4"
-        Me.numIpadress4.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.numIpadress4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numIpadress4.DecimalDigits = 0
         Me.numIpadress4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numIpadress4.Location = New System.Drawing.Point(242, 29)
@@ -390,7 +390,7 @@ Partial Class NormalForm
         'lblIP
         '
         Me.lblIP.DataIdent = ""
-        Me.lblIP.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblIP.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblIP.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblIP.Location = New System.Drawing.Point(21, 5)
         Me.lblIP.Name = "lblIP"
@@ -409,7 +409,7 @@ Partial Class NormalForm
         '
         Me.numIpadress1.BackColor = System.Drawing.SystemColors.Window
         Me.numIpadress1.DataIdent = "iPAddress1"
-        Me.numIpadress1.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.numIpadress1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numIpadress1.DecimalDigits = 0
         Me.numIpadress1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numIpadress1.Location = New System.Drawing.Point(74, 29)
@@ -431,7 +431,7 @@ Partial Class NormalForm
         '
         Me.numIpadress2.BackColor = System.Drawing.SystemColors.Window
         Me.numIpadress2.DataIdent = "iPAddress2"
-        Me.numIpadress2.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.numIpadress2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numIpadress2.DecimalDigits = 0
         Me.numIpadress2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numIpadress2.Location = New System.Drawing.Point(130, 29)
@@ -453,7 +453,7 @@ Partial Class NormalForm
         '
         Me.numIpadress3.BackColor = System.Drawing.SystemColors.Window
         Me.numIpadress3.DataIdent = "iPAddress3"
-        Me.numIpadress3.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.numIpadress3.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numIpadress3.DecimalDigits = 0
         Me.numIpadress3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numIpadress3.Location = New System.Drawing.Point(186, 29)
@@ -474,7 +474,7 @@ Partial Class NormalForm
         'lblEternetTitle
         '
         Me.lblEternetTitle.DataIdent = ""
-        Me.lblEternetTitle.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblEternetTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblEternetTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblEternetTitle.Location = New System.Drawing.Point(3, 3)
         Me.lblEternetTitle.Name = "lblEternetTitle"
@@ -492,7 +492,7 @@ Partial Class NormalForm
         'rdoIpAdressDivInputIp
         '
         Me.rdoIpAdressDivInputIp.DataIdent = "iPAddressDiv"
-        Me.rdoIpAdressDivInputIp.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoIpAdressDivInputIp.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoIpAdressDivInputIp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoIpAdressDivInputIp.Location = New System.Drawing.Point(20, 55)
         Me.rdoIpAdressDivInputIp.Name = "rdoIpAdressDivInputIp"
@@ -510,7 +510,7 @@ Partial Class NormalForm
         '
         Me.rdoIpAdressDivSysData.Checked = True
         Me.rdoIpAdressDivSysData.DataIdent = "iPAddressDiv"
-        Me.rdoIpAdressDivSysData.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoIpAdressDivSysData.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoIpAdressDivSysData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoIpAdressDivSysData.Location = New System.Drawing.Point(20, 28)
         Me.rdoIpAdressDivSysData.Name = "rdoIpAdressDivSysData"
@@ -527,7 +527,7 @@ Partial Class NormalForm
         'rdoEthernet
         '
         Me.rdoEthernet.DataIdent = "comSelect"
-        Me.rdoEthernet.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoEthernet.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoEthernet.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoEthernet.Location = New System.Drawing.Point(202, 47)
         Me.rdoEthernet.Name = "rdoEthernet"
@@ -590,7 +590,7 @@ Partial Class NormalForm
         'rdo0SupOff
         '
         Me.rdo0SupOff.DataIdent = "zeroSuppress"
-        Me.rdo0SupOff.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdo0SupOff.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdo0SupOff.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdo0SupOff.Location = New System.Drawing.Point(103, 3)
         Me.rdo0SupOff.Name = "rdo0SupOff"
@@ -608,7 +608,7 @@ Partial Class NormalForm
         '
         Me.rdo0SupOn.Checked = True
         Me.rdo0SupOn.DataIdent = "zeroSuppress"
-        Me.rdo0SupOn.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdo0SupOn.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdo0SupOn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdo0SupOn.Location = New System.Drawing.Point(11, 3)
         Me.rdo0SupOn.Name = "rdo0SupOn"
@@ -625,7 +625,7 @@ Partial Class NormalForm
         'lbl0Sup
         '
         Me.lbl0Sup.DataIdent = ""
-        Me.lbl0Sup.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lbl0Sup.DataType = FZ_CustomControl.DATATYPE.None
         Me.lbl0Sup.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lbl0Sup.Location = New System.Drawing.Point(23, 155)
         Me.lbl0Sup.Name = "lbl0Sup"
@@ -658,7 +658,7 @@ Partial Class NormalForm
         'rdoeight
         '
         Me.rdoeight.DataIdent = "minusNum"
-        Me.rdoeight.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoeight.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoeight.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoeight.Location = New System.Drawing.Point(103, 3)
         Me.rdoeight.Name = "rdoeight"
@@ -676,7 +676,7 @@ Partial Class NormalForm
         '
         Me.rdoMinus.Checked = True
         Me.rdoMinus.DataIdent = "minusNum"
-        Me.rdoMinus.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoMinus.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoMinus.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoMinus.Location = New System.Drawing.Point(11, 3)
         Me.rdoMinus.Name = "rdoMinus"
@@ -693,7 +693,7 @@ Partial Class NormalForm
         'cmbInteger
         '
         Me.cmbInteger.DataIdent = ""
-        Me.cmbInteger.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.cmbInteger.DataType = FZ_CustomControl.DATATYPE.None
         Me.cmbInteger.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbInteger.Location = New System.Drawing.Point(230, 64)
         Me.cmbInteger.Name = "cmbInteger"
@@ -705,7 +705,7 @@ Partial Class NormalForm
         'lblDigits2
         '
         Me.lblDigits2.DataIdent = ""
-        Me.lblDigits2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblDigits2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDigits2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDigits2.Location = New System.Drawing.Point(288, 100)
         Me.lblDigits2.Name = "lblDigits2"
@@ -723,7 +723,7 @@ Partial Class NormalForm
         'cmbSmallNumber
         '
         Me.cmbSmallNumber.DataIdent = "decimalDigit"
-        Me.cmbSmallNumber.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.cmbSmallNumber.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSmallNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSmallNumber.Location = New System.Drawing.Point(230, 95)
         Me.cmbSmallNumber.Name = "cmbSmallNumber"
@@ -735,7 +735,7 @@ Partial Class NormalForm
         'lblDigits1
         '
         Me.lblDigits1.DataIdent = ""
-        Me.lblDigits1.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblDigits1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDigits1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDigits1.Location = New System.Drawing.Point(288, 69)
         Me.lblDigits1.Name = "lblDigits1"
@@ -753,7 +753,7 @@ Partial Class NormalForm
         'cmbField
         '
         Me.cmbField.DataIdent = "fieldSeparator"
-        Me.cmbField.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.cmbField.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbField.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbField.Location = New System.Drawing.Point(230, 183)
         Me.cmbField.Name = "cmbField"
@@ -765,7 +765,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(6, 10)
         Me.LabelEx2.Name = "LabelEx2"
@@ -783,7 +783,7 @@ Partial Class NormalForm
         'cmbRecord
         '
         Me.cmbRecord.DataIdent = "recordSeparator"
-        Me.cmbRecord.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.cmbRecord.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbRecord.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbRecord.Location = New System.Drawing.Point(230, 211)
         Me.cmbRecord.Name = "cmbRecord"
@@ -795,7 +795,7 @@ Partial Class NormalForm
         'lblRecord
         '
         Me.lblRecord.DataIdent = ""
-        Me.lblRecord.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblRecord.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRecord.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRecord.Location = New System.Drawing.Point(23, 213)
         Me.lblRecord.Name = "lblRecord"
@@ -813,7 +813,7 @@ Partial Class NormalForm
         'rdoBinary
         '
         Me.rdoBinary.DataIdent = "dataFormat"
-        Me.rdoBinary.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoBinary.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoBinary.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoBinary.Location = New System.Drawing.Point(256, 34)
         Me.rdoBinary.Name = "rdoBinary"
@@ -830,7 +830,7 @@ Partial Class NormalForm
         'lblField
         '
         Me.lblField.DataIdent = ""
-        Me.lblField.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblField.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblField.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblField.Location = New System.Drawing.Point(23, 185)
         Me.lblField.Name = "lblField"
@@ -849,7 +849,7 @@ Partial Class NormalForm
         '
         Me.rdoAscii.Checked = True
         Me.rdoAscii.DataIdent = "dataFormat"
-        Me.rdoAscii.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoAscii.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoAscii.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoAscii.Location = New System.Drawing.Point(164, 34)
         Me.rdoAscii.Name = "rdoAscii"
@@ -866,7 +866,7 @@ Partial Class NormalForm
         'lblNegativeNumber
         '
         Me.lblNegativeNumber.DataIdent = ""
-        Me.lblNegativeNumber.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblNegativeNumber.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblNegativeNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNegativeNumber.Location = New System.Drawing.Point(23, 127)
         Me.lblNegativeNumber.Name = "lblNegativeNumber"
@@ -884,7 +884,7 @@ Partial Class NormalForm
         'lblSmallNumber
         '
         Me.lblSmallNumber.DataIdent = ""
-        Me.lblSmallNumber.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblSmallNumber.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSmallNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSmallNumber.Location = New System.Drawing.Point(23, 95)
         Me.lblSmallNumber.Name = "lblSmallNumber"
@@ -902,7 +902,7 @@ Partial Class NormalForm
         'lblOutputData
         '
         Me.lblOutputData.DataIdent = ""
-        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOutputData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOutputData.Location = New System.Drawing.Point(23, 35)
         Me.lblOutputData.Name = "lblOutputData"
@@ -920,7 +920,7 @@ Partial Class NormalForm
         'lblInteger
         '
         Me.lblInteger.DataIdent = ""
-        Me.lblInteger.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblInteger.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblInteger.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblInteger.Location = New System.Drawing.Point(23, 64)
         Me.lblInteger.Name = "lblInteger"
@@ -939,7 +939,7 @@ Partial Class NormalForm
         '
         Me.rdoRS232.Checked = True
         Me.rdoRS232.DataIdent = "comSelect"
-        Me.rdoRS232.DataType = FZ_CustomControl.DATATYPE.SETUP
+        Me.rdoRS232.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoRS232.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoRS232.Location = New System.Drawing.Point(29, 47)
         Me.rdoRS232.Name = "rdoRS232"
@@ -956,7 +956,7 @@ Partial Class NormalForm
         'lblRSMethodTitle
         '
         Me.lblRSMethodTitle.DataIdent = ""
-        Me.lblRSMethodTitle.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblRSMethodTitle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblRSMethodTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblRSMethodTitle.Location = New System.Drawing.Point(9, 26)
         Me.lblRSMethodTitle.Name = "lblRSMethodTitle"
@@ -974,7 +974,7 @@ Partial Class NormalForm
         'lblPlcLinkSetting
         '
         Me.lblPlcLinkSetting.DataIdent = ""
-        Me.lblPlcLinkSetting.DataType = FZ_CustomControl.DATATYPE.NONE
+        Me.lblPlcLinkSetting.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblPlcLinkSetting.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblPlcLinkSetting.Location = New System.Drawing.Point(6, 3)
         Me.lblPlcLinkSetting.Name = "lblPlcLinkSetting"

@@ -189,7 +189,7 @@ Partial Class NormalForm
         'btnDispAllTab
         '
         Me.btnDispAllTab.BorderColor = System.Drawing.Color.Empty
-        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnDispAllTab.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDispAllTab.DataIdent = ""
         Me.btnDispAllTab.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDispAllTab.DropDownMenu = Nothing
@@ -215,7 +215,7 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
         Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
@@ -240,7 +240,7 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
         Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
@@ -265,7 +265,7 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
         Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
@@ -335,7 +335,7 @@ Partial Class NormalForm
         Me.figsetModel.CircleMode = 0
         Me.figsetModel.DataIdent = ""
         Me.figsetModel.DataIdentNum_Figure = 0
-        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.figsetModel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetModel.DeleteDisable = False
         Me.figsetModel.FigureKind = 0
         Me.figsetModel.FigureMax = 1
@@ -358,7 +358,7 @@ Partial Class NormalForm
         'btnMonoColor
         '
         Me.btnMonoColor.BorderColor = System.Drawing.Color.Empty
-        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnMonoColor.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMonoColor.DataIdent = ""
         Me.btnMonoColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMonoColor.DropDownMenu = Nothing
@@ -408,7 +408,7 @@ Partial Class NormalForm
         'chkEdgeSelectImg
         '
         Me.chkEdgeSelectImg.DataIdent = "colEmphasisDisp"
-        Me.chkEdgeSelectImg.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.chkEdgeSelectImg.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkEdgeSelectImg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkEdgeSelectImg.Location = New System.Drawing.Point(9, 436)
         Me.chkEdgeSelectImg.Name = "chkEdgeSelectImg"
@@ -434,7 +434,7 @@ Partial Class NormalForm
         Me.colsetEdge.DataIdent_GG = "colorDevG"
         Me.colsetEdge.DataIdent_GR = "colorDevR"
         Me.colsetEdge.DataIdent_R = "colorR"
-        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colsetEdge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colsetEdge.G = 0
         Me.colsetEdge.GB = 0
@@ -469,7 +469,7 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
         Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
@@ -529,9 +529,9 @@ Partial Class NormalForm
         '
         'valNoiseWidth
         '
-        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.valNoiseWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidth.DataIdent = "noiseWidth"
-        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.valNoiseWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidth.DecimalDigits = 0
         Me.valNoiseWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidth.Interval = 100
@@ -597,7 +597,7 @@ Partial Class NormalForm
         'sldNoiseLevel
         '
         Me.sldNoiseLevel.DataIdent = "noiseLevel"
-        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.sldNoiseLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevel.DecimalDigits = 0
         Me.sldNoiseLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldNoiseLevel.Interval = 100
@@ -610,7 +610,7 @@ Partial Class NormalForm
         Me.sldNoiseLevel.PushMargin = 500
         Me.sldNoiseLevel.RefreshWindow = Nothing
         Me.sldNoiseLevel.Size = New System.Drawing.Size(313, 45)
-        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.sldNoiseLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevel.SmallChange = 1
         Me.sldNoiseLevel.StopChangeEvent = True
         Me.sldNoiseLevel.TabIndex = 2
@@ -645,7 +645,7 @@ Partial Class NormalForm
         'chkGraphExpand
         '
         Me.chkGraphExpand.DataIdent = "graphExpand"
-        Me.chkGraphExpand.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.chkGraphExpand.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkGraphExpand.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkGraphExpand.Location = New System.Drawing.Point(15, 24)
         Me.chkGraphExpand.Name = "chkGraphExpand"
@@ -661,7 +661,7 @@ Partial Class NormalForm
         'btnRR
         '
         Me.btnRR.BorderColor = System.Drawing.Color.Empty
-        Me.btnRR.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnRR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnRR.DataIdent = ""
         Me.btnRR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnRR.DropDownMenu = Nothing
@@ -685,7 +685,7 @@ Partial Class NormalForm
         'btnR
         '
         Me.btnR.BorderColor = System.Drawing.Color.Empty
-        Me.btnR.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnR.DataIdent = ""
         Me.btnR.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnR.DropDownMenu = Nothing
@@ -709,7 +709,7 @@ Partial Class NormalForm
         'btnL
         '
         Me.btnL.BorderColor = System.Drawing.Color.Empty
-        Me.btnL.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnL.DataIdent = ""
         Me.btnL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnL.DropDownMenu = Nothing
@@ -733,7 +733,7 @@ Partial Class NormalForm
         'btnLL
         '
         Me.btnLL.BorderColor = System.Drawing.Color.Empty
-        Me.btnLL.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnLL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnLL.DataIdent = ""
         Me.btnLL.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnLL.DropDownMenu = Nothing
@@ -895,12 +895,12 @@ Partial Class NormalForm
         '
         'limAvePitch
         '
-        Me.limAvePitch.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limAvePitch.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAvePitch.BackColor = System.Drawing.SystemColors.Window
         Me.limAvePitch.DataIdent = ""
         Me.limAvePitch.DataIdentLow = "lowerAveragePitch"
         Me.limAvePitch.DataIdentUpp = "upperAveragePitch"
-        Me.limAvePitch.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limAvePitch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAvePitch.DecimalDigits = 4
         Me.limAvePitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAvePitch.Location = New System.Drawing.Point(58, 134)
@@ -938,12 +938,12 @@ Partial Class NormalForm
         '
         'limWidth
         '
-        Me.limWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limWidth.BackColor = System.Drawing.SystemColors.Window
         Me.limWidth.DataIdent = ""
         Me.limWidth.DataIdentLow = "lowerWidth"
         Me.limWidth.DataIdentUpp = "upperWidth"
-        Me.limWidth.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limWidth.DecimalDigits = 4
         Me.limWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limWidth.Location = New System.Drawing.Point(58, 181)
@@ -998,12 +998,12 @@ Partial Class NormalForm
         '
         'limAveWidth
         '
-        Me.limAveWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limAveWidth.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAveWidth.BackColor = System.Drawing.SystemColors.Window
         Me.limAveWidth.DataIdent = ""
         Me.limAveWidth.DataIdentLow = "lowerAverageWidth"
         Me.limAveWidth.DataIdentUpp = "upperAverageWidth"
-        Me.limAveWidth.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limAveWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAveWidth.DecimalDigits = 4
         Me.limAveWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAveWidth.Location = New System.Drawing.Point(58, 228)
@@ -1060,7 +1060,7 @@ Partial Class NormalForm
         'lblNumVal
         '
         Me.lblNumVal.DataIdent = "edgePitch"
-        Me.lblNumVal.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.lblNumVal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblNumVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNumVal.Location = New System.Drawing.Point(94, 22)
         Me.lblNumVal.Name = "lblNumVal"
@@ -1112,12 +1112,12 @@ Partial Class NormalForm
         '
         'limPitch
         '
-        Me.limPitch.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limPitch.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limPitch.BackColor = System.Drawing.SystemColors.Window
         Me.limPitch.DataIdent = ""
         Me.limPitch.DataIdentLow = "lowerPitch"
         Me.limPitch.DataIdentUpp = "upperPitch"
-        Me.limPitch.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limPitch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limPitch.DecimalDigits = 4
         Me.limPitch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limPitch.Location = New System.Drawing.Point(58, 87)
@@ -1137,12 +1137,12 @@ Partial Class NormalForm
         '
         'limNum
         '
-        Me.limNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limNum.BackColor = System.Drawing.SystemColors.Window
         Me.limNum.DataIdent = ""
         Me.limNum.DataIdentLow = "lowerNumOfPitch"
         Me.limNum.DataIdentUpp = "upperNumOfPitch"
-        Me.limNum.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limNum.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limNum.DecimalDigits = 0
         Me.limNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limNum.Location = New System.Drawing.Point(58, 40)
@@ -1224,7 +1224,7 @@ Partial Class NormalForm
         'sldColorLevel
         '
         Me.sldColorLevel.DataIdent = "colorLevel"
-        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.sldColorLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldColorLevel.DecimalDigits = 0
         Me.sldColorLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldColorLevel.Interval = 100
@@ -1237,7 +1237,7 @@ Partial Class NormalForm
         Me.sldColorLevel.PushMargin = 500
         Me.sldColorLevel.RefreshWindow = Nothing
         Me.sldColorLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.sldColorLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldColorLevel.SmallChange = 1
         Me.sldColorLevel.StopChangeEvent = True
         Me.sldColorLevel.TabIndex = 4
@@ -1254,7 +1254,7 @@ Partial Class NormalForm
         'sldEdgeLevel
         '
         Me.sldEdgeLevel.DataIdent = "edgeLevel"
-        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.sldEdgeLevel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevel.DecimalDigits = 0
         Me.sldEdgeLevel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevel.Interval = 100
@@ -1267,7 +1267,7 @@ Partial Class NormalForm
         Me.sldEdgeLevel.PushMargin = 500
         Me.sldEdgeLevel.RefreshWindow = Nothing
         Me.sldEdgeLevel.Size = New System.Drawing.Size(312, 45)
-        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.sldEdgeLevel.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevel.SmallChange = 1
         Me.sldEdgeLevel.StopChangeEvent = True
         Me.sldEdgeLevel.TabIndex = 1
@@ -1297,7 +1297,7 @@ Partial Class NormalForm
         'btnMeassureMono
         '
         Me.btnMeassureMono.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.Image
+        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassureMono.DataIdent = ""
         Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassureMono.DropDownMenu = Nothing
@@ -1478,12 +1478,12 @@ Partial Class NormalForm
         '
         'limAvePitchMono
         '
-        Me.limAvePitchMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limAvePitchMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAvePitchMono.BackColor = System.Drawing.SystemColors.Window
         Me.limAvePitchMono.DataIdent = ""
         Me.limAvePitchMono.DataIdentLow = "lowerAveragePitch"
         Me.limAvePitchMono.DataIdentUpp = "upperAveragePitch"
-        Me.limAvePitchMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limAvePitchMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAvePitchMono.DecimalDigits = 4
         Me.limAvePitchMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAvePitchMono.Location = New System.Drawing.Point(58, 134)
@@ -1521,12 +1521,12 @@ Partial Class NormalForm
         '
         'limWidthMono
         '
-        Me.limWidthMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limWidthMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limWidthMono.BackColor = System.Drawing.SystemColors.Window
         Me.limWidthMono.DataIdent = ""
         Me.limWidthMono.DataIdentLow = "lowerWidth"
         Me.limWidthMono.DataIdentUpp = "upperWidth"
-        Me.limWidthMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limWidthMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limWidthMono.DecimalDigits = 4
         Me.limWidthMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limWidthMono.Location = New System.Drawing.Point(58, 181)
@@ -1581,12 +1581,12 @@ Partial Class NormalForm
         '
         'limAveWidthMono
         '
-        Me.limAveWidthMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limAveWidthMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limAveWidthMono.BackColor = System.Drawing.SystemColors.Window
         Me.limAveWidthMono.DataIdent = ""
         Me.limAveWidthMono.DataIdentLow = "lowerAverageWidth"
         Me.limAveWidthMono.DataIdentUpp = "upperAverageWidth"
-        Me.limAveWidthMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limAveWidthMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limAveWidthMono.DecimalDigits = 4
         Me.limAveWidthMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limAveWidthMono.Location = New System.Drawing.Point(58, 228)
@@ -1643,7 +1643,7 @@ Partial Class NormalForm
         'lblNumValMono
         '
         Me.lblNumValMono.DataIdent = "edgePitch"
-        Me.lblNumValMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.lblNumValMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblNumValMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblNumValMono.Location = New System.Drawing.Point(94, 22)
         Me.lblNumValMono.Name = "lblNumValMono"
@@ -1695,12 +1695,12 @@ Partial Class NormalForm
         '
         'limPitchMono
         '
-        Me.limPitchMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limPitchMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limPitchMono.BackColor = System.Drawing.SystemColors.Window
         Me.limPitchMono.DataIdent = ""
         Me.limPitchMono.DataIdentLow = "lowerPitch"
         Me.limPitchMono.DataIdentUpp = "upperPitch"
-        Me.limPitchMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limPitchMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limPitchMono.DecimalDigits = 4
         Me.limPitchMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limPitchMono.Location = New System.Drawing.Point(58, 87)
@@ -1720,12 +1720,12 @@ Partial Class NormalForm
         '
         'limNumMono
         '
-        Me.limNumMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.limNumMono.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limNumMono.BackColor = System.Drawing.SystemColors.Window
         Me.limNumMono.DataIdent = ""
         Me.limNumMono.DataIdentLow = "lowerNumOfPitch"
         Me.limNumMono.DataIdentUpp = "upperNumOfPitch"
-        Me.limNumMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.limNumMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limNumMono.DecimalDigits = 0
         Me.limNumMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limNumMono.Location = New System.Drawing.Point(58, 40)
@@ -1768,7 +1768,7 @@ Partial Class NormalForm
         '
         Me.rdoFine.Checked = True
         Me.rdoFine.DataIdent = "mode"
-        Me.rdoFine.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.rdoFine.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoFine.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoFine.Location = New System.Drawing.Point(227, 53)
         Me.rdoFine.Name = "rdoFine"
@@ -1786,7 +1786,7 @@ Partial Class NormalForm
         '
         Me.rdoNormal.Checked = True
         Me.rdoNormal.DataIdent = "mode"
-        Me.rdoNormal.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.rdoNormal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoNormal.Location = New System.Drawing.Point(143, 53)
         Me.rdoNormal.Name = "rdoNormal"
@@ -1844,7 +1844,7 @@ Partial Class NormalForm
         '
         Me.rdoBlack.Checked = True
         Me.rdoBlack.DataIdent = "countColor"
-        Me.rdoBlack.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.rdoBlack.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoBlack.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoBlack.Location = New System.Drawing.Point(88, 3)
         Me.rdoBlack.Name = "rdoBlack"
@@ -1862,7 +1862,7 @@ Partial Class NormalForm
         '
         Me.rdoWhite.Checked = True
         Me.rdoWhite.DataIdent = "countColor"
-        Me.rdoWhite.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.rdoWhite.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoWhite.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoWhite.Location = New System.Drawing.Point(4, 3)
         Me.rdoWhite.Name = "rdoWhite"
@@ -1915,7 +1915,7 @@ Partial Class NormalForm
         'sldEdgeLevelMono
         '
         Me.sldEdgeLevelMono.DataIdent = "edgeLevel"
-        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.sldEdgeLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldEdgeLevelMono.DecimalDigits = 0
         Me.sldEdgeLevelMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldEdgeLevelMono.Interval = 100
@@ -1928,7 +1928,7 @@ Partial Class NormalForm
         Me.sldEdgeLevelMono.PushMargin = 500
         Me.sldEdgeLevelMono.RefreshWindow = Nothing
         Me.sldEdgeLevelMono.Size = New System.Drawing.Size(311, 45)
-        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.sldEdgeLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldEdgeLevelMono.SmallChange = 1
         Me.sldEdgeLevelMono.StopChangeEvent = True
         Me.sldEdgeLevelMono.TabIndex = 1
@@ -1962,9 +1962,9 @@ Partial Class NormalForm
         '
         'valNoiseWidthMono
         '
-        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.valNoiseWidthMono.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valNoiseWidthMono.DataIdent = "noiseWidth"
-        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.valNoiseWidthMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valNoiseWidthMono.DecimalDigits = 0
         Me.valNoiseWidthMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valNoiseWidthMono.Interval = 100
@@ -2030,7 +2030,7 @@ Partial Class NormalForm
         'sldNoiseLevelMono
         '
         Me.sldNoiseLevelMono.DataIdent = "noiseLevel"
-        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.sldNoiseLevelMono.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldNoiseLevelMono.DecimalDigits = 0
         Me.sldNoiseLevelMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.sldNoiseLevelMono.Interval = 100
@@ -2043,7 +2043,7 @@ Partial Class NormalForm
         Me.sldNoiseLevelMono.PushMargin = 500
         Me.sldNoiseLevelMono.RefreshWindow = Nothing
         Me.sldNoiseLevelMono.Size = New System.Drawing.Size(311, 45)
-        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE._1_64
+        Me.sldNoiseLevelMono.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.sldNoiseLevelMono.SmallChange = 1
         Me.sldNoiseLevelMono.StopChangeEvent = True
         Me.sldNoiseLevelMono.TabIndex = 2
@@ -2075,7 +2075,7 @@ Partial Class NormalForm
         Me.coorsetCalibration.DataIdent = ""
         Me.coorsetCalibration.DataIdentCalibrationMode = "calibration"
         Me.coorsetCalibration.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetCalibration.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.coorsetCalibration.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetCalibration.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetCalibration.Location = New System.Drawing.Point(13, 15)
         Me.coorsetCalibration.Name = "coorsetCalibration"
@@ -2108,7 +2108,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(198, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -2126,7 +2126,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.Steps
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"

@@ -136,7 +136,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.N
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1
@@ -159,9 +159,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Tact
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -184,9 +184,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Tact
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -209,9 +209,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Tact
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -235,7 +235,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -306,7 +306,7 @@ Partial Class NormalForm
         'sldAreaJudge
         '
         Me.sldAreaJudge.DataIdent = "areaJudge"
-        Me.sldAreaJudge.DataType = FZ_CustomControl.DATATYPE.N
+        Me.sldAreaJudge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldAreaJudge.DecimalDigits = 0
         Me.sldAreaJudge.Enabled = False
         Me.sldAreaJudge.Interval = 10
@@ -319,7 +319,7 @@ Partial Class NormalForm
         Me.sldAreaJudge.PushMargin = 500
         Me.sldAreaJudge.RefreshWindow = Me.imgMain
         Me.sldAreaJudge.Size = New System.Drawing.Size(271, 70)
-        Me.sldAreaJudge.SliderStyle = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.sldAreaJudge.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldAreaJudge.SmallChange = 1
         Me.sldAreaJudge.StopChangeEvent = True
         Me.sldAreaJudge.TabIndex = 14
@@ -336,7 +336,7 @@ Partial Class NormalForm
         'chkMeasArea
         '
         Me.chkMeasArea.DataIdent = "measArea"
-        Me.chkMeasArea.DataType = FZ_CustomControl.DATATYPE.N
+        Me.chkMeasArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkMeasArea.Enabled = False
         Me.chkMeasArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkMeasArea.Location = New System.Drawing.Point(8, 27)
@@ -353,9 +353,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.Tact
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -378,7 +378,7 @@ Partial Class NormalForm
         'lblMeasAreaCaution
         '
         Me.lblMeasAreaCaution.DataIdent = ""
-        Me.lblMeasAreaCaution.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblMeasAreaCaution.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasAreaCaution.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAreaCaution.ForeColor = System.Drawing.Color.Black
         Me.lblMeasAreaCaution.Location = New System.Drawing.Point(13, 256)
@@ -396,7 +396,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 456)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -433,7 +433,7 @@ Partial Class NormalForm
         '
         Me.numUpperArea.BackColor = System.Drawing.SystemColors.Window
         Me.numUpperArea.DataIdent = "upperArea"
-        Me.numUpperArea.DataType = FZ_CustomControl.DATATYPE.N
+        Me.numUpperArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numUpperArea.DecimalDigits = 4
         Me.numUpperArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numUpperArea.Location = New System.Drawing.Point(198, 107)
@@ -453,7 +453,7 @@ Partial Class NormalForm
         'lblUpperAreaValue
         '
         Me.lblUpperAreaValue.DataIdent = ""
-        Me.lblUpperAreaValue.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblUpperAreaValue.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUpperAreaValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUpperAreaValue.Location = New System.Drawing.Point(140, 87)
         Me.lblUpperAreaValue.Name = "lblUpperAreaValue"
@@ -470,7 +470,7 @@ Partial Class NormalForm
         'lblUpperArea
         '
         Me.lblUpperArea.DataIdent = ""
-        Me.lblUpperArea.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblUpperArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUpperArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUpperArea.Location = New System.Drawing.Point(9, 87)
         Me.lblUpperArea.Name = "lblUpperArea"
@@ -488,7 +488,7 @@ Partial Class NormalForm
         '
         Me.numJudge.BackColor = System.Drawing.SystemColors.Window
         Me.numJudge.DataIdent = "criteriaValue"
-        Me.numJudge.DataType = FZ_CustomControl.DATATYPE.N
+        Me.numJudge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numJudge.DecimalDigits = 0
         Me.numJudge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numJudge.Location = New System.Drawing.Point(198, 46)
@@ -508,7 +508,7 @@ Partial Class NormalForm
         'lblDefect
         '
         Me.lblDefect.DataIdent = ""
-        Me.lblDefect.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblDefect.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDefect.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDefect.Location = New System.Drawing.Point(140, 26)
         Me.lblDefect.Name = "lblDefect"
@@ -525,7 +525,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx4.Name = "LabelEx4"
@@ -559,7 +559,7 @@ Partial Class NormalForm
         'cmbLower
         '
         Me.cmbLower.DataIdent = "lowerDefect"
-        Me.cmbLower.DataType = FZ_CustomControl.DATATYPE.N
+        Me.cmbLower.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbLower.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbLower.Items.AddRange(New Object() {"4", "8", "12", "16", "24", "32", "64"})
         Me.cmbLower.Location = New System.Drawing.Point(245, 58)
@@ -572,7 +572,7 @@ Partial Class NormalForm
         'cmbUpper
         '
         Me.cmbUpper.DataIdent = "upperDefect"
-        Me.cmbUpper.DataType = FZ_CustomControl.DATATYPE.N
+        Me.cmbUpper.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbUpper.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbUpper.Items.AddRange(New Object() {"4", "8", "12", "16", "24", "32", "64"})
         Me.cmbUpper.Location = New System.Drawing.Point(245, 32)
@@ -585,7 +585,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(9, 58)
         Me.LabelEx2.Name = "LabelEx2"
@@ -602,7 +602,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(9, 32)
         Me.LabelEx1.Name = "LabelEx1"
@@ -633,9 +633,9 @@ Partial Class NormalForm
         'btnMeassureMono
         '
         Me.btnMeassureMono.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.Tact
+        Me.btnMeassureMono.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassureMono.DataIdent = ""
-        Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.btnMeassureMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassureMono.DropDownMenu = Nothing
         Me.btnMeassureMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassureMono.Icon = Nothing
@@ -658,7 +658,7 @@ Partial Class NormalForm
         'lblMeassurementMono
         '
         Me.lblMeassurementMono.DataIdent = ""
-        Me.lblMeassurementMono.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblMeassurementMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurementMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurementMono.Location = New System.Drawing.Point(20, 481)
         Me.lblMeassurementMono.Name = "lblMeassurementMono"
@@ -692,7 +692,7 @@ Partial Class NormalForm
         'sldAreaJudgeM
         '
         Me.sldAreaJudgeM.DataIdent = "areaJudge"
-        Me.sldAreaJudgeM.DataType = FZ_CustomControl.DATATYPE.N
+        Me.sldAreaJudgeM.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.sldAreaJudgeM.DecimalDigits = 0
         Me.sldAreaJudgeM.Enabled = False
         Me.sldAreaJudgeM.Interval = 100
@@ -705,7 +705,7 @@ Partial Class NormalForm
         Me.sldAreaJudgeM.PushMargin = 500
         Me.sldAreaJudgeM.RefreshWindow = Me.imgMain
         Me.sldAreaJudgeM.Size = New System.Drawing.Size(271, 70)
-        Me.sldAreaJudgeM.SliderStyle = FZ_CustomControl.ARRAYSTYLE.VERTICAL
+        Me.sldAreaJudgeM.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.sldAreaJudgeM.SmallChange = 1
         Me.sldAreaJudgeM.StopChangeEvent = True
         Me.sldAreaJudgeM.TabIndex = 15
@@ -722,7 +722,7 @@ Partial Class NormalForm
         'chkMeasAreaM
         '
         Me.chkMeasAreaM.DataIdent = "measArea"
-        Me.chkMeasAreaM.DataType = FZ_CustomControl.DATATYPE.N
+        Me.chkMeasAreaM.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkMeasAreaM.Enabled = False
         Me.chkMeasAreaM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkMeasAreaM.Location = New System.Drawing.Point(9, 75)
@@ -739,7 +739,7 @@ Partial Class NormalForm
         'lblDefectColor
         '
         Me.lblDefectColor.DataIdent = ""
-        Me.lblDefectColor.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblDefectColor.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDefectColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDefectColor.Location = New System.Drawing.Point(9, 35)
         Me.lblDefectColor.Name = "lblDefectColor"
@@ -756,7 +756,7 @@ Partial Class NormalForm
         'cmbColor
         '
         Me.cmbColor.DataIdent = "colorWound"
-        Me.cmbColor.DataType = FZ_CustomControl.DATATYPE.N
+        Me.cmbColor.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbColor.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbColor.Items.AddRange(New Object() {"白/黒キズの両方", "白キズのみ", "黒キズのみ"})
         Me.cmbColor.Location = New System.Drawing.Point(149, 35)
@@ -789,7 +789,7 @@ Partial Class NormalForm
         '
         Me.NumericBox2.BackColor = System.Drawing.SystemColors.Window
         Me.NumericBox2.DataIdent = "upperArea"
-        Me.NumericBox2.DataType = FZ_CustomControl.DATATYPE.N
+        Me.NumericBox2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.NumericBox2.DecimalDigits = 4
         Me.NumericBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.NumericBox2.Location = New System.Drawing.Point(198, 107)
@@ -809,7 +809,7 @@ Partial Class NormalForm
         'lblUpperAreaValueM
         '
         Me.lblUpperAreaValueM.DataIdent = ""
-        Me.lblUpperAreaValueM.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblUpperAreaValueM.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUpperAreaValueM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUpperAreaValueM.Location = New System.Drawing.Point(140, 81)
         Me.lblUpperAreaValueM.Name = "lblUpperAreaValueM"
@@ -826,7 +826,7 @@ Partial Class NormalForm
         'lblUpperAreaM
         '
         Me.lblUpperAreaM.DataIdent = ""
-        Me.lblUpperAreaM.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblUpperAreaM.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUpperAreaM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUpperAreaM.Location = New System.Drawing.Point(9, 81)
         Me.lblUpperAreaM.Name = "lblUpperAreaM"
@@ -844,7 +844,7 @@ Partial Class NormalForm
         '
         Me.numUpperAreaM.BackColor = System.Drawing.SystemColors.Window
         Me.numUpperAreaM.DataIdent = "criteriaValue"
-        Me.numUpperAreaM.DataType = FZ_CustomControl.DATATYPE.N
+        Me.numUpperAreaM.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.numUpperAreaM.DecimalDigits = 0
         Me.numUpperAreaM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numUpperAreaM.Location = New System.Drawing.Point(198, 46)
@@ -864,7 +864,7 @@ Partial Class NormalForm
         'lblDefectMono
         '
         Me.lblDefectMono.DataIdent = ""
-        Me.lblDefectMono.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblDefectMono.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDefectMono.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDefectMono.Location = New System.Drawing.Point(140, 26)
         Me.lblDefectMono.Name = "lblDefectMono"
@@ -881,7 +881,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(9, 26)
         Me.LabelEx5.Name = "LabelEx5"
@@ -898,7 +898,7 @@ Partial Class NormalForm
         'lblMeasAreaCautionM
         '
         Me.lblMeasAreaCautionM.DataIdent = ""
-        Me.lblMeasAreaCautionM.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblMeasAreaCautionM.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasAreaCautionM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAreaCautionM.ForeColor = System.Drawing.Color.Black
         Me.lblMeasAreaCautionM.Location = New System.Drawing.Point(13, 311)
@@ -933,7 +933,7 @@ Partial Class NormalForm
         'cmbLower2
         '
         Me.cmbLower2.DataIdent = "lowerDefect"
-        Me.cmbLower2.DataType = FZ_CustomControl.DATATYPE.N
+        Me.cmbLower2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbLower2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbLower2.Location = New System.Drawing.Point(245, 58)
         Me.cmbLower2.Name = "cmbLower2"
@@ -945,7 +945,7 @@ Partial Class NormalForm
         'cmbUpper2
         '
         Me.cmbUpper2.DataIdent = "upperDefect"
-        Me.cmbUpper2.DataType = FZ_CustomControl.DATATYPE.N
+        Me.cmbUpper2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbUpper2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.cmbUpper2.Location = New System.Drawing.Point(245, 32)
         Me.cmbUpper2.Name = "cmbUpper2"
@@ -957,7 +957,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(9, 58)
         Me.LabelEx6.Name = "LabelEx6"
@@ -974,7 +974,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(9, 32)
         Me.LabelEx7.Name = "LabelEx7"
@@ -1015,7 +1015,7 @@ Partial Class NormalForm
         '
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.N
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -1033,7 +1033,7 @@ Partial Class NormalForm
         '
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.N
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -1061,7 +1061,7 @@ Partial Class NormalForm
         '
         Me.numLabelNumber.BackColor = System.Drawing.SystemColors.Window
         Me.numLabelNumber.DataIdent = ""
-        Me.numLabelNumber.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.numLabelNumber.DataType = FZ_CustomControl.DATATYPE.None
         Me.numLabelNumber.DecimalDigits = 0
         Me.numLabelNumber.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.numLabelNumber.Location = New System.Drawing.Point(138, 58)
@@ -1091,7 +1091,7 @@ Partial Class NormalForm
         'lblOutputData
         '
         Me.lblOutputData.DataIdent = ""
-        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.Ignore
+        Me.lblOutputData.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblOutputData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblOutputData.Location = New System.Drawing.Point(13, 59)
         Me.lblOutputData.Name = "lblOutputData"

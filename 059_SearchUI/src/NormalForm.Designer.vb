@@ -203,7 +203,7 @@ Partial Class NormalForm
         'chkMakeModel
         '
         Me.chkMakeModel.DataIdent = "savemdlimg"
-        Me.chkMakeModel.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.chkMakeModel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkMakeModel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkMakeModel.Location = New System.Drawing.Point(0, 635)
         Me.chkMakeModel.Name = "chkMakeModel"
@@ -236,7 +236,7 @@ Partial Class NormalForm
         'lblModelRegMes
         '
         Me.lblModelRegMes.DataIdent = ""
-        Me.lblModelRegMes.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblModelRegMes.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblModelRegMes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblModelRegMes.ForeColor = System.Drawing.Color.Red
         Me.lblModelRegMes.Location = New System.Drawing.Point(9, 64)
@@ -255,9 +255,9 @@ Partial Class NormalForm
         'btnDel
         '
         Me.btnDel.BorderColor = System.Drawing.Color.Empty
-        Me.btnDel.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnDel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDel.DataIdent = ""
-        Me.btnDel.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnDel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDel.DropDownMenu = Nothing
         Me.btnDel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDel.Icon = Nothing
@@ -280,9 +280,9 @@ Partial Class NormalForm
         'btnReRegist
         '
         Me.btnReRegist.BorderColor = System.Drawing.Color.Empty
-        Me.btnReRegist.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnReRegist.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnReRegist.DataIdent = ""
-        Me.btnReRegist.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnReRegist.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnReRegist.DropDownMenu = Nothing
         Me.btnReRegist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnReRegist.Icon = Nothing
@@ -305,9 +305,9 @@ Partial Class NormalForm
         'btnModelDisp
         '
         Me.btnModelDisp.BorderColor = System.Drawing.Color.Empty
-        Me.btnModelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnModelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnModelDisp.DataIdent = ""
-        Me.btnModelDisp.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnModelDisp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnModelDisp.DropDownMenu = Nothing
         Me.btnModelDisp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnModelDisp.Icon = Nothing
@@ -351,7 +351,7 @@ Partial Class NormalForm
         'lblStabValue2
         '
         Me.lblStabValue2.DataIdent = "searchSpeed"
-        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue2.Location = New System.Drawing.Point(70, 139)
         Me.lblStabValue2.Name = "lblStabValue2"
         Me.lblStabValue2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -368,7 +368,7 @@ Partial Class NormalForm
         'trkSeido2
         '
         Me.trkSeido2.DataIdent = "searchSpeed"
-        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido2.DecimalDigits = 0
         Me.trkSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido2.Interval = CType(100, Short)
@@ -381,7 +381,7 @@ Partial Class NormalForm
         Me.trkSeido2.PushMargin = CType(500, Short)
         Me.trkSeido2.RefreshWindow = Nothing
         Me.trkSeido2.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.eSLIDER
+        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido2.SmallChange = 1
         Me.trkSeido2.StopChangeEvent = True
         Me.trkSeido2.TabIndex = 31
@@ -398,7 +398,7 @@ Partial Class NormalForm
         'lblStab2
         '
         Me.lblStab2.DataIdent = ""
-        Me.lblStab2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblStab2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab2.Location = New System.Drawing.Point(267, 139)
         Me.lblStab2.Name = "lblStab2"
@@ -416,7 +416,7 @@ Partial Class NormalForm
         'lblHighSpeed2
         '
         Me.lblHighSpeed2.DataIdent = ""
-        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed2.Location = New System.Drawing.Point(96, 139)
         Me.lblHighSpeed2.Name = "lblHighSpeed2"
@@ -434,7 +434,7 @@ Partial Class NormalForm
         'lblAntei2
         '
         Me.lblAntei2.DataIdent = ""
-        Me.lblAntei2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblAntei2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei2.Location = New System.Drawing.Point(9, 139)
         Me.lblAntei2.Name = "lblAntei2"
@@ -454,7 +454,7 @@ Partial Class NormalForm
         Me.chkTurn2.Checked = True
         Me.chkTurn2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkTurn2.DataIdent = ""
-        Me.chkTurn2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.chkTurn2.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkTurn2.Enabled = False
         Me.chkTurn2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn2.Location = New System.Drawing.Point(25, 42)
@@ -485,7 +485,7 @@ Partial Class NormalForm
         'lblTurnRange2
         '
         Me.lblTurnRange2.DataIdent = ""
-        Me.lblTurnRange2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblTurnRange2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange2.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange2.Name = "lblTurnRange2"
@@ -502,12 +502,12 @@ Partial Class NormalForm
         '
         'limTurnRange2
         '
-        Me.limTurnRange2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limTurnRange2.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange2.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange2.DataIdent = ""
         Me.limTurnRange2.DataIdentLow = ""
         Me.limTurnRange2.DataIdentUpp = ""
-        Me.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.None
         Me.limTurnRange2.DecimalDigits = 0
         Me.limTurnRange2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange2.Location = New System.Drawing.Point(109, 18)
@@ -543,7 +543,7 @@ Partial Class NormalForm
         'lblSearchMode2
         '
         Me.lblSearchMode2.DataIdent = ""
-        Me.lblSearchMode2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSearchMode2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchMode2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchMode2.Location = New System.Drawing.Point(3, 5)
         Me.lblSearchMode2.Name = "lblSearchMode2"
@@ -563,7 +563,7 @@ Partial Class NormalForm
         Me.rdoSou2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou2.Checked = True
         Me.rdoSou2.DataIdent = ""
-        Me.rdoSou2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.rdoSou2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoSou2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou2.Location = New System.Drawing.Point(123, 3)
         Me.rdoSou2.Name = "rdoSou2"
@@ -581,7 +581,7 @@ Partial Class NormalForm
         Me.rdoKei2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei2.Checked = True
         Me.rdoKei2.DataIdent = ""
-        Me.rdoKei2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.rdoKei2.DataType = FZ_CustomControl.DATATYPE.None
         Me.rdoKei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei2.Location = New System.Drawing.Point(193, 3)
         Me.rdoKei2.Name = "rdoKei2"
@@ -602,7 +602,7 @@ Partial Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1
@@ -650,9 +650,9 @@ Partial Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -675,9 +675,9 @@ Partial Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -700,9 +700,9 @@ Partial Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -726,7 +726,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -768,7 +768,7 @@ Partial Class NormalForm
         'lblSeidoValue
         '
         Me.lblSeidoValue.DataIdent = "accuracy"
-        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSeidoValue.Location = New System.Drawing.Point(70, 181)
         Me.lblSeidoValue.Name = "lblSeidoValue"
         Me.lblSeidoValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -785,7 +785,7 @@ Partial Class NormalForm
         'lblStabValue
         '
         Me.lblStabValue.DataIdent = "stability"
-        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue.Location = New System.Drawing.Point(70, 139)
         Me.lblStabValue.Name = "lblStabValue"
         Me.lblStabValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -802,7 +802,7 @@ Partial Class NormalForm
         'trkStab
         '
         Me.trkStab.DataIdent = "accuracy"
-        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkStab.DecimalDigits = 0
         Me.trkStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkStab.Interval = CType(100, Short)
@@ -815,7 +815,7 @@ Partial Class NormalForm
         Me.trkStab.PushMargin = CType(500, Short)
         Me.trkStab.RefreshWindow = Nothing
         Me.trkStab.Size = New System.Drawing.Size(131, 45)
-        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.eSLIDER
+        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkStab.SmallChange = 1
         Me.trkStab.StopChangeEvent = True
         Me.trkStab.TabIndex = 33
@@ -831,7 +831,7 @@ Partial Class NormalForm
         'trkSeido1
         '
         Me.trkSeido1.DataIdent = "stability"
-        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido1.DecimalDigits = 0
         Me.trkSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido1.Interval = CType(100, Short)
@@ -844,7 +844,7 @@ Partial Class NormalForm
         Me.trkSeido1.PushMargin = CType(500, Short)
         Me.trkSeido1.RefreshWindow = Nothing
         Me.trkSeido1.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.eSLIDER
+        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido1.SmallChange = 1
         Me.trkSeido1.StopChangeEvent = True
         Me.trkSeido1.TabIndex = 10
@@ -860,7 +860,7 @@ Partial Class NormalForm
         'lblStab
         '
         Me.lblStab.DataIdent = ""
-        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab.Location = New System.Drawing.Point(267, 139)
         Me.lblStab.Name = "lblStab"
@@ -878,7 +878,7 @@ Partial Class NormalForm
         'lblHighSpeed1A
         '
         Me.lblHighSpeed1A.DataIdent = ""
-        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1A.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1A.Location = New System.Drawing.Point(96, 139)
         Me.lblHighSpeed1A.Name = "lblHighSpeed1A"
@@ -896,7 +896,7 @@ Partial Class NormalForm
         'lblHighSeido1
         '
         Me.lblHighSeido1.DataIdent = ""
-        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido1.Location = New System.Drawing.Point(267, 181)
         Me.lblHighSeido1.Name = "lblHighSeido1"
@@ -914,7 +914,7 @@ Partial Class NormalForm
         'lblHighSpeed1
         '
         Me.lblHighSpeed1.DataIdent = ""
-        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1.Location = New System.Drawing.Point(96, 181)
         Me.lblHighSpeed1.Name = "lblHighSpeed1"
@@ -932,7 +932,7 @@ Partial Class NormalForm
         'lblAntei1
         '
         Me.lblAntei1.DataIdent = ""
-        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei1.Location = New System.Drawing.Point(9, 139)
         Me.lblAntei1.Name = "lblAntei1"
@@ -950,7 +950,7 @@ Partial Class NormalForm
         'lblSeido1
         '
         Me.lblSeido1.DataIdent = ""
-        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido1.Location = New System.Drawing.Point(9, 181)
         Me.lblSeido1.Name = "lblSeido1"
@@ -968,7 +968,7 @@ Partial Class NormalForm
         'chkTurn1
         '
         Me.chkTurn1.DataIdent = "rotation"
-        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTurn1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn1.Location = New System.Drawing.Point(25, 42)
         Me.chkTurn1.Name = "chkTurn1"
@@ -1001,7 +1001,7 @@ Partial Class NormalForm
         'lblChopAngle
         '
         Me.lblChopAngle.DataIdent = ""
-        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblChopAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblChopAngle.Location = New System.Drawing.Point(12, 45)
         Me.lblChopAngle.Name = "lblChopAngle"
@@ -1018,9 +1018,9 @@ Partial Class NormalForm
         '
         'valRotdeg
         '
-        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRotdeg.DataIdent = "angleSkip"
-        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRotdeg.DecimalDigits = 0
         Me.valRotdeg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRotdeg.Interval = CType(100, Short)
@@ -1043,7 +1043,7 @@ Partial Class NormalForm
         'lblTurnRange1
         '
         Me.lblTurnRange1.DataIdent = ""
-        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange1.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange1.Name = "lblTurnRange1"
@@ -1060,12 +1060,12 @@ Partial Class NormalForm
         '
         'limTurnRange1
         '
-        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limTurnRange1.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limTurnRange1.BackColor = System.Drawing.SystemColors.Window
         Me.limTurnRange1.DataIdent = ""
         Me.limTurnRange1.DataIdentLow = "startAngle"
         Me.limTurnRange1.DataIdentUpp = "endAngle"
-        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange1.DecimalDigits = 0
         Me.limTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange1.Location = New System.Drawing.Point(109, 18)
@@ -1085,7 +1085,7 @@ Partial Class NormalForm
         'chkSerch
         '
         Me.chkSerch.DataIdent = "smartMode"
-        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch.Location = New System.Drawing.Point(161, 66)
         Me.chkSerch.Name = "chkSerch"
@@ -1117,7 +1117,7 @@ Partial Class NormalForm
         'lblSearchMode1
         '
         Me.lblSearchMode1.DataIdent = ""
-        Me.lblSearchMode1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSearchMode1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchMode1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchMode1.Location = New System.Drawing.Point(3, 5)
         Me.lblSearchMode1.Name = "lblSearchMode1"
@@ -1137,7 +1137,7 @@ Partial Class NormalForm
         Me.rdoSou1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoSou1.Checked = True
         Me.rdoSou1.DataIdent = "searchMode"
-        Me.rdoSou1.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.rdoSou1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoSou1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoSou1.Location = New System.Drawing.Point(123, 3)
         Me.rdoSou1.Name = "rdoSou1"
@@ -1155,7 +1155,7 @@ Partial Class NormalForm
         Me.rdoKei1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoKei1.Checked = True
         Me.rdoKei1.DataIdent = "searchMode"
-        Me.rdoKei1.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.rdoKei1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoKei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoKei1.Location = New System.Drawing.Point(193, 3)
         Me.rdoKei1.Name = "rdoKei1"
@@ -1203,7 +1203,7 @@ Partial Class NormalForm
         Me.stdsetPos.DataIdent = ""
         Me.stdsetPos.DataIdentPosX = "detectionPosX"
         Me.stdsetPos.DataIdentPosY = "detectionPosY"
-        Me.stdsetPos.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.stdsetPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetPos.DecimalDigits = 0
         Me.stdsetPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetPos.ImageWindow = Nothing
@@ -1239,9 +1239,9 @@ Partial Class NormalForm
         'btnMeasureRef
         '
         Me.btnMeasureRef.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasureRef.DataIdent = ""
-        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasureRef.DropDownMenu = Nothing
         Me.btnMeasureRef.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasureRef.Icon = Nothing
@@ -1280,7 +1280,7 @@ Partial Class NormalForm
         Me.stdsetRefPos.DataIdent = ""
         Me.stdsetRefPos.DataIdentPosX = "referencePosX"
         Me.stdsetRefPos.DataIdentPosY = "referencePosY"
-        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetRefPos.DecimalDigits = 0
         Me.stdsetRefPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetRefPos.ImageWindow = Nothing
@@ -1341,7 +1341,7 @@ Partial Class NormalForm
         'chkMulti
         '
         Me.chkMulti.DataIdent = "isMulti"
-        Me.chkMulti.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.chkMulti.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkMulti.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkMulti.Location = New System.Drawing.Point(9, 81)
         Me.chkMulti.Name = "chkMulti"
@@ -1356,9 +1356,9 @@ Partial Class NormalForm
         '
         'valSearchNo
         '
-        Me.valSearchNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.valSearchNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valSearchNo.DataIdent = "searchNo"
-        Me.valSearchNo.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.valSearchNo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valSearchNo.DecimalDigits = 0
         Me.valSearchNo.Interval = CType(100, Short)
         Me.valSearchNo.Location = New System.Drawing.Point(188, 166)
@@ -1379,7 +1379,7 @@ Partial Class NormalForm
         'lblSearchNo
         '
         Me.lblSearchNo.DataIdent = ""
-        Me.lblSearchNo.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSearchNo.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchNo.Location = New System.Drawing.Point(33, 171)
         Me.lblSearchNo.Name = "lblSearchNo"
@@ -1397,7 +1397,7 @@ Partial Class NormalForm
         'lblSort
         '
         Me.lblSort.DataIdent = ""
-        Me.lblSort.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSort.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSort.Location = New System.Drawing.Point(33, 141)
         Me.lblSort.Name = "lblSort"
@@ -1415,7 +1415,7 @@ Partial Class NormalForm
         'cmbSort
         '
         Me.cmbSort.DataIdent = "sort"
-        Me.cmbSort.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.cmbSort.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.cmbSort.Location = New System.Drawing.Point(188, 137)
         Me.cmbSort.Name = "cmbSort"
         Me.cmbSort.RefreshWindow = Nothing
@@ -1425,9 +1425,9 @@ Partial Class NormalForm
         '
         'valDetailLv
         '
-        Me.valDetailLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.valDetailLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valDetailLv.DataIdent = "thersDetail"
-        Me.valDetailLv.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.valDetailLv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valDetailLv.DecimalDigits = 0
         Me.valDetailLv.Interval = CType(100, Short)
         Me.valDetailLv.Location = New System.Drawing.Point(188, 106)
@@ -1449,7 +1449,7 @@ Partial Class NormalForm
         'lblDetailLv
         '
         Me.lblDetailLv.DataIdent = ""
-        Me.lblDetailLv.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblDetailLv.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDetailLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDetailLv.Location = New System.Drawing.Point(33, 111)
         Me.lblDetailLv.Name = "lblDetailLv"
@@ -1467,7 +1467,7 @@ Partial Class NormalForm
         'lblCandidateLv
         '
         Me.lblCandidateLv.DataIdent = ""
-        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblCandidateLv.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblCandidateLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCandidateLv.Location = New System.Drawing.Point(9, 55)
         Me.lblCandidateLv.Name = "lblCandidateLv"
@@ -1484,9 +1484,9 @@ Partial Class NormalForm
         '
         'valCandidateLv
         '
-        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valCandidateLv.DataIdent = "candidateLevel"
-        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valCandidateLv.DecimalDigits = 0
         Me.valCandidateLv.Interval = CType(100, Short)
         Me.valCandidateLv.Location = New System.Drawing.Point(188, 50)
@@ -1508,7 +1508,7 @@ Partial Class NormalForm
         'chkSubPic
         '
         Me.chkSubPic.DataIdent = "subPixel"
-        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPic.Location = New System.Drawing.Point(9, 27)
         Me.chkSubPic.Name = "chkSubPic"
@@ -1524,9 +1524,9 @@ Partial Class NormalForm
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.Standard
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -1549,7 +1549,7 @@ Partial Class NormalForm
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 305)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -1595,7 +1595,7 @@ Partial Class NormalForm
         'lblSearchNumVal
         '
         Me.lblSearchNumVal.DataIdent = "count"
-        Me.lblSearchNumVal.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.lblSearchNumVal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSearchNumVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchNumVal.Location = New System.Drawing.Point(127, 22)
         Me.lblSearchNumVal.Name = "lblSearchNumVal"
@@ -1612,12 +1612,12 @@ Partial Class NormalForm
         '
         'limSearchNum
         '
-        Me.limSearchNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limSearchNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSearchNum.BackColor = System.Drawing.SystemColors.Window
         Me.limSearchNum.DataIdent = ""
         Me.limSearchNum.DataIdentLow = "lowerCount"
         Me.limSearchNum.DataIdentUpp = "upperCount"
-        Me.limSearchNum.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.limSearchNum.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSearchNum.DecimalDigits = 0
         Me.limSearchNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSearchNum.Location = New System.Drawing.Point(111, 44)
@@ -1637,7 +1637,7 @@ Partial Class NormalForm
         'lblSearchNum
         '
         Me.lblSearchNum.DataIdent = ""
-        Me.lblSearchNum.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSearchNum.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSearchNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSearchNum.Location = New System.Drawing.Point(9, 22)
         Me.lblSearchNum.Name = "lblSearchNum"
@@ -1654,12 +1654,12 @@ Partial Class NormalForm
         '
         'limValue
         '
-        Me.limValue.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limValue.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue.BackColor = System.Drawing.SystemColors.Window
         Me.limValue.DataIdent = ""
         Me.limValue.DataIdentLow = "lowerCorrelation"
         Me.limValue.DataIdentUpp = "upperCorrelation"
-        Me.limValue.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.limValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limValue.DecimalDigits = 0
         Me.limValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue.Location = New System.Drawing.Point(111, 266)
@@ -1679,7 +1679,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 244)
         Me.LabelEx3.Name = "LabelEx3"
@@ -1697,7 +1697,7 @@ Partial Class NormalForm
         'lblSoukanVal
         '
         Me.lblSoukanVal.DataIdent = "correlation"
-        Me.lblSoukanVal.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSoukanVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSoukanVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSoukanVal.Location = New System.Drawing.Point(127, 244)
         Me.lblSoukanVal.Name = "lblSoukanVal"
@@ -1715,7 +1715,7 @@ Partial Class NormalForm
         'lblSerchAngleVal
         '
         Me.lblSerchAngleVal.DataIdent = "angle"
-        Me.lblSerchAngleVal.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSerchAngleVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchAngleVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchAngleVal.Location = New System.Drawing.Point(127, 188)
         Me.lblSerchAngleVal.Name = "lblSerchAngleVal"
@@ -1733,7 +1733,7 @@ Partial Class NormalForm
         'lblSerchYVal
         '
         Me.lblSerchYVal.DataIdent = "positionY"
-        Me.lblSerchYVal.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSerchYVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchYVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchYVal.Location = New System.Drawing.Point(127, 131)
         Me.lblSerchYVal.Name = "lblSerchYVal"
@@ -1751,7 +1751,7 @@ Partial Class NormalForm
         'lblSerchXVal
         '
         Me.lblSerchXVal.DataIdent = "positionX"
-        Me.lblSerchXVal.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSerchXVal.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchXVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchXVal.Location = New System.Drawing.Point(127, 74)
         Me.lblSerchXVal.Name = "lblSerchXVal"
@@ -1768,12 +1768,12 @@ Partial Class NormalForm
         '
         'limSerchAngle
         '
-        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchAngle.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchAngle.DataIdent = ""
         Me.limSerchAngle.DataIdentLow = "lowerAngle"
         Me.limSerchAngle.DataIdentUpp = "upperAngle"
-        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchAngle.DecimalDigits = 0
         Me.limSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchAngle.Location = New System.Drawing.Point(111, 210)
@@ -1792,12 +1792,12 @@ Partial Class NormalForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchY.Location = New System.Drawing.Point(111, 153)
@@ -1817,12 +1817,12 @@ Partial Class NormalForm
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.eNOMAL
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(111, 96)
@@ -1843,7 +1843,7 @@ Partial Class NormalForm
         'lblSerchAngle
         '
         Me.lblSerchAngle.DataIdent = ""
-        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchAngle.Location = New System.Drawing.Point(9, 188)
         Me.lblSerchAngle.Name = "lblSerchAngle"
@@ -1861,7 +1861,7 @@ Partial Class NormalForm
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(9, 131)
         Me.lblSerchY.Name = "lblSerchY"
@@ -1879,7 +1879,7 @@ Partial Class NormalForm
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(9, 74)
         Me.lblSerchX.Name = "lblSerchX"
@@ -1923,7 +1923,7 @@ Partial Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -1942,7 +1942,7 @@ Partial Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -1964,7 +1964,7 @@ Partial Class NormalForm
         Me.coorsetpos.DataIdent = ""
         Me.coorsetpos.DataIdentCalibrationMode = "calibration"
         Me.coorsetpos.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.eNUM
+        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetpos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetpos.Location = New System.Drawing.Point(13, 5)
         Me.coorsetpos.Name = "coorsetpos"
@@ -1981,7 +1981,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(3, 7)
         Me.LabelEx1.Name = "LabelEx1"
@@ -1999,7 +1999,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx2.Checked = True
         Me.RadioButtonEx2.DataIdent = ""
-        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx2.Location = New System.Drawing.Point(212, 5)
         Me.RadioButtonEx2.Name = "RadioButtonEx2"
@@ -2017,7 +2017,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx1.Checked = True
         Me.RadioButtonEx1.DataIdent = ""
-        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx1.Location = New System.Drawing.Point(123, 8)
         Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -2034,7 +2034,7 @@ Partial Class NormalForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx4.Name = "LabelEx4"
@@ -2051,7 +2051,7 @@ Partial Class NormalForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx5.Name = "LabelEx5"
@@ -2069,7 +2069,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx3.Checked = True
         Me.RadioButtonEx3.DataIdent = ""
-        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx3.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
@@ -2087,7 +2087,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx4.Checked = True
         Me.RadioButtonEx4.DataIdent = ""
-        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx4.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx4.Name = "RadioButtonEx4"
         Me.RadioButtonEx4.RefreshWindow = Nothing
@@ -2103,7 +2103,7 @@ Partial Class NormalForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx6.Name = "LabelEx6"
@@ -2121,7 +2121,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx5.Checked = True
         Me.RadioButtonEx5.DataIdent = ""
-        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx5.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx5.Name = "RadioButtonEx5"
@@ -2139,7 +2139,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx6.Checked = True
         Me.RadioButtonEx6.DataIdent = ""
-        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx6.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx6.Name = "RadioButtonEx6"
         Me.RadioButtonEx6.RefreshWindow = Nothing
@@ -2155,7 +2155,7 @@ Partial Class NormalForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx7.Name = "LabelEx7"
@@ -2173,7 +2173,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx7.Checked = True
         Me.RadioButtonEx7.DataIdent = ""
-        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx7.Location = New System.Drawing.Point(123, 8)
         Me.RadioButtonEx7.Name = "RadioButtonEx7"
@@ -2191,7 +2191,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx8.Checked = True
         Me.RadioButtonEx8.DataIdent = ""
-        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx8.Location = New System.Drawing.Point(212, 5)
         Me.RadioButtonEx8.Name = "RadioButtonEx8"
@@ -2208,7 +2208,7 @@ Partial Class NormalForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx8.Name = "LabelEx8"
@@ -2226,7 +2226,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx9.Checked = True
         Me.RadioButtonEx9.DataIdent = ""
-        Me.RadioButtonEx9.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx9.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx9.Name = "RadioButtonEx9"
@@ -2244,7 +2244,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx10.Checked = True
         Me.RadioButtonEx10.DataIdent = ""
-        Me.RadioButtonEx10.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx10.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx10.Name = "RadioButtonEx10"
@@ -2261,7 +2261,7 @@ Partial Class NormalForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx9.Name = "LabelEx9"
@@ -2279,7 +2279,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx11.Checked = True
         Me.RadioButtonEx11.DataIdent = ""
-        Me.RadioButtonEx11.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx11.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx11.Name = "RadioButtonEx11"
@@ -2297,7 +2297,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx12.Checked = True
         Me.RadioButtonEx12.DataIdent = ""
-        Me.RadioButtonEx12.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx12.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx12.Name = "RadioButtonEx12"
@@ -2314,7 +2314,7 @@ Partial Class NormalForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx10.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx10.Name = "LabelEx10"
@@ -2332,7 +2332,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx13.Checked = True
         Me.RadioButtonEx13.DataIdent = ""
-        Me.RadioButtonEx13.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx13.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx13.Name = "RadioButtonEx13"
@@ -2350,7 +2350,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx14.Checked = True
         Me.RadioButtonEx14.DataIdent = ""
-        Me.RadioButtonEx14.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx14.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx14.Name = "RadioButtonEx14"
@@ -2367,7 +2367,7 @@ Partial Class NormalForm
         'LabelEx15
         '
         Me.LabelEx15.DataIdent = ""
-        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx15.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx15.Name = "LabelEx15"
@@ -2385,7 +2385,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx15.Checked = True
         Me.RadioButtonEx15.DataIdent = ""
-        Me.RadioButtonEx15.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx15.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx15.Name = "RadioButtonEx15"
@@ -2403,7 +2403,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx16.Checked = True
         Me.RadioButtonEx16.DataIdent = ""
-        Me.RadioButtonEx16.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx16.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx16.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx16.Name = "RadioButtonEx16"
@@ -2420,7 +2420,7 @@ Partial Class NormalForm
         'LabelEx17
         '
         Me.LabelEx17.DataIdent = ""
-        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx17.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx17.Name = "LabelEx17"
@@ -2438,7 +2438,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx17.Checked = True
         Me.RadioButtonEx17.DataIdent = ""
-        Me.RadioButtonEx17.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx17.Location = New System.Drawing.Point(123, 8)
         Me.RadioButtonEx17.Name = "RadioButtonEx17"
@@ -2456,7 +2456,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx18.Checked = True
         Me.RadioButtonEx18.DataIdent = ""
-        Me.RadioButtonEx18.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx18.Location = New System.Drawing.Point(212, 5)
         Me.RadioButtonEx18.Name = "RadioButtonEx18"
@@ -2473,7 +2473,7 @@ Partial Class NormalForm
         'LabelEx19
         '
         Me.LabelEx19.DataIdent = ""
-        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx19.Location = New System.Drawing.Point(3, 10)
         Me.LabelEx19.Name = "LabelEx19"
@@ -2491,7 +2491,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx21.Checked = True
         Me.RadioButtonEx21.DataIdent = ""
-        Me.RadioButtonEx21.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx21.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx21.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx21.Name = "RadioButtonEx21"
@@ -2509,7 +2509,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx22.Checked = True
         Me.RadioButtonEx22.DataIdent = ""
-        Me.RadioButtonEx22.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx22.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx22.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx22.Name = "RadioButtonEx22"
@@ -2526,7 +2526,7 @@ Partial Class NormalForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx20.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx20.Name = "LabelEx20"
@@ -2544,7 +2544,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx23.Checked = True
         Me.RadioButtonEx23.DataIdent = ""
-        Me.RadioButtonEx23.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx23.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx23.Name = "RadioButtonEx23"
@@ -2562,7 +2562,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx24.Checked = True
         Me.RadioButtonEx24.DataIdent = ""
-        Me.RadioButtonEx24.DataType = FZ_CustomControl.DATATYPE.eSTR
+        Me.RadioButtonEx24.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx24.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx24.Name = "RadioButtonEx24"

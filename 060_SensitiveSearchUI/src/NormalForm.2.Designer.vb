@@ -26,12 +26,12 @@ Private Sub InitializeComponentPart3()
         '
         'limSerchX
         '
-        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.ALL
+        Me.limSerchX.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchX.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchX.DataIdent = ""
         Me.limSerchX.DataIdentLow = "lowerX"
         Me.limSerchX.DataIdentUpp = "upperX"
-        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.limSerchX.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchX.DecimalDigits = 4
         Me.limSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchX.Location = New System.Drawing.Point(111, 48)
@@ -52,7 +52,7 @@ Private Sub InitializeComponentPart3()
         'lblSerchAngle
         '
         Me.lblSerchAngle.DataIdent = ""
-        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblSerchAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchAngle.Location = New System.Drawing.Point(9, 140)
         Me.lblSerchAngle.Name = "lblSerchAngle"
@@ -70,7 +70,7 @@ Private Sub InitializeComponentPart3()
         'lblSerchY
         '
         Me.lblSerchY.DataIdent = ""
-        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblSerchY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchY.Location = New System.Drawing.Point(9, 83)
         Me.lblSerchY.Name = "lblSerchY"
@@ -88,7 +88,7 @@ Private Sub InitializeComponentPart3()
         'lblSerchX
         '
         Me.lblSerchX.DataIdent = ""
-        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblSerchX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSerchX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSerchX.Location = New System.Drawing.Point(9, 26)
         Me.lblSerchX.Name = "lblSerchX"
@@ -106,9 +106,9 @@ Private Sub InitializeComponentPart3()
         'btnMeassure
         '
         Me.btnMeassure.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnMeassure.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeassure.DataIdent = ""
-        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnMeassure.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeassure.DropDownMenu = Nothing
         Me.btnMeassure.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeassure.Icon = Nothing
@@ -131,7 +131,7 @@ Private Sub InitializeComponentPart3()
         'lblMeassurement
         '
         Me.lblMeassurement.DataIdent = ""
-        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblMeassurement.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeassurement.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeassurement.Location = New System.Drawing.Point(22, 264)
         Me.lblMeassurement.Name = "lblMeassurement"
@@ -158,9 +158,9 @@ Private Sub InitializeComponentPart3()
         'btnMeasureRef
         '
         Me.btnMeasureRef.BorderColor = System.Drawing.Color.Empty
-        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnMeasureRef.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMeasureRef.DataIdent = ""
-        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnMeasureRef.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMeasureRef.DropDownMenu = Nothing
         Me.btnMeasureRef.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMeasureRef.Icon = Nothing
@@ -199,7 +199,7 @@ Private Sub InitializeComponentPart3()
         Me.stdsetRefPos.DataIdent = ""
         Me.stdsetRefPos.DataIdentPosX = "referencePosX"
         Me.stdsetRefPos.DataIdentPosY = "referencePosY"
-        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.stdsetRefPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetRefPos.DecimalDigits = 0
         Me.stdsetRefPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetRefPos.ImageWindow = Nothing
@@ -252,7 +252,7 @@ Private Sub InitializeComponentPart3()
         'lblAreaCautionMes
         '
         Me.lblAreaCautionMes.DataIdent = ""
-        Me.lblAreaCautionMes.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblAreaCautionMes.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAreaCautionMes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblAreaCautionMes.ForeColor = System.Drawing.Color.Red
         Me.lblAreaCautionMes.Location = New System.Drawing.Point(15, 636)
@@ -271,7 +271,7 @@ Private Sub InitializeComponentPart3()
         'chkDisableKeep
         '
         Me.chkDisableKeep.DataIdent = "disableKeepFlag"
-        Me.chkDisableKeep.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.chkDisableKeep.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkDisableKeep.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkDisableKeep.Location = New System.Drawing.Point(0, 615)
         Me.chkDisableKeep.Name = "chkDisableKeep"
@@ -287,7 +287,7 @@ Private Sub InitializeComponentPart3()
         'chkMakeModel
         '
         Me.chkMakeModel.DataIdent = "savemdlimg"
-        Me.chkMakeModel.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.chkMakeModel.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkMakeModel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkMakeModel.Location = New System.Drawing.Point(0, 635)
         Me.chkMakeModel.Name = "chkMakeModel"
@@ -320,7 +320,7 @@ Private Sub InitializeComponentPart3()
         'lblModelRegMes
         '
         Me.lblModelRegMes.DataIdent = ""
-        Me.lblModelRegMes.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblModelRegMes.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblModelRegMes.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblModelRegMes.ForeColor = System.Drawing.Color.Red
         Me.lblModelRegMes.Location = New System.Drawing.Point(9, 64)
@@ -339,9 +339,9 @@ Private Sub InitializeComponentPart3()
         'btnDel
         '
         Me.btnDel.BorderColor = System.Drawing.Color.Empty
-        Me.btnDel.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnDel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnDel.DataIdent = ""
-        Me.btnDel.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnDel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnDel.DropDownMenu = Nothing
         Me.btnDel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnDel.Icon = Nothing
@@ -364,9 +364,9 @@ Private Sub InitializeComponentPart3()
         'btnReRegist
         '
         Me.btnReRegist.BorderColor = System.Drawing.Color.Empty
-        Me.btnReRegist.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnReRegist.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnReRegist.DataIdent = ""
-        Me.btnReRegist.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnReRegist.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnReRegist.DropDownMenu = Nothing
         Me.btnReRegist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnReRegist.Icon = Nothing
@@ -389,9 +389,9 @@ Private Sub InitializeComponentPart3()
         'btnModelDisp
         '
         Me.btnModelDisp.BorderColor = System.Drawing.Color.Empty
-        Me.btnModelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnModelDisp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnModelDisp.DataIdent = ""
-        Me.btnModelDisp.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnModelDisp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnModelDisp.DropDownMenu = Nothing
         Me.btnModelDisp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnModelDisp.Icon = Nothing
@@ -444,7 +444,7 @@ Private Sub InitializeComponentPart3()
         'lblSeidoValue2
         '
         Me.lblSeidoValue2.DataIdent = "innerAccuracy"
-        Me.lblSeidoValue2.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblSeidoValue2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSeidoValue2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeidoValue2.Location = New System.Drawing.Point(69, 126)
         Me.lblSeidoValue2.Name = "lblSeidoValue2"
@@ -462,7 +462,7 @@ Private Sub InitializeComponentPart3()
         'lblStabValue2
         '
         Me.lblStabValue2.DataIdent = "innerStability"
-        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.lblStabValue2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStabValue2.Location = New System.Drawing.Point(69, 89)
         Me.lblStabValue2.Name = "lblStabValue2"
@@ -480,7 +480,7 @@ Private Sub InitializeComponentPart3()
         'trkStab2
         '
         Me.trkStab2.DataIdent = "innerAccuracy"
-        Me.trkStab2.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.trkStab2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkStab2.DecimalDigits = 0
         Me.trkStab2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkStab2.Interval = 100
@@ -493,7 +493,7 @@ Private Sub InitializeComponentPart3()
         Me.trkStab2.PushMargin = 500
         Me.trkStab2.RefreshWindow = Nothing
         Me.trkStab2.Size = New System.Drawing.Size(131, 45)
-        Me.trkStab2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.AUTO_HIDE
+        Me.trkStab2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkStab2.SmallChange = 1.0R
         Me.trkStab2.StopChangeEvent = True
         Me.trkStab2.TabIndex = 53
@@ -509,7 +509,7 @@ Private Sub InitializeComponentPart3()
         'trkSeido2
         '
         Me.trkSeido2.DataIdent = "innerStability"
-        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido2.DecimalDigits = 0
         Me.trkSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido2.Interval = 100
@@ -522,7 +522,7 @@ Private Sub InitializeComponentPart3()
         Me.trkSeido2.PushMargin = 500
         Me.trkSeido2.RefreshWindow = Nothing
         Me.trkSeido2.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.AUTO_HIDE
+        Me.trkSeido2.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido2.SmallChange = 1.0R
         Me.trkSeido2.StopChangeEvent = True
         Me.trkSeido2.TabIndex = 46
@@ -538,7 +538,7 @@ Private Sub InitializeComponentPart3()
         'lblStab2
         '
         Me.lblStab2.DataIdent = ""
-        Me.lblStab2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblStab2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab2.Location = New System.Drawing.Point(266, 89)
         Me.lblStab2.Name = "lblStab2"
@@ -556,7 +556,7 @@ Private Sub InitializeComponentPart3()
         'lblHighSpeed2A
         '
         Me.lblHighSpeed2A.DataIdent = ""
-        Me.lblHighSpeed2A.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblHighSpeed2A.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed2A.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed2A.Location = New System.Drawing.Point(95, 89)
         Me.lblHighSpeed2A.Name = "lblHighSpeed2A"
@@ -574,7 +574,7 @@ Private Sub InitializeComponentPart3()
         'lblHighSeido2
         '
         Me.lblHighSeido2.DataIdent = ""
-        Me.lblHighSeido2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblHighSeido2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido2.Location = New System.Drawing.Point(266, 126)
         Me.lblHighSeido2.Name = "lblHighSeido2"
@@ -592,7 +592,7 @@ Private Sub InitializeComponentPart3()
         'lblHighSpeed2
         '
         Me.lblHighSpeed2.DataIdent = ""
-        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblHighSpeed2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed2.Location = New System.Drawing.Point(95, 126)
         Me.lblHighSpeed2.Name = "lblHighSpeed2"
@@ -610,7 +610,7 @@ Private Sub InitializeComponentPart3()
         'lblAntei2
         '
         Me.lblAntei2.DataIdent = ""
-        Me.lblAntei2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblAntei2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei2.Location = New System.Drawing.Point(8, 89)
         Me.lblAntei2.Name = "lblAntei2"
@@ -628,7 +628,7 @@ Private Sub InitializeComponentPart3()
         'lblSeido2
         '
         Me.lblSeido2.DataIdent = ""
-        Me.lblSeido2.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblSeido2.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido2.Location = New System.Drawing.Point(8, 126)
         Me.lblSeido2.Name = "lblSeido2"
@@ -646,9 +646,9 @@ Private Sub InitializeComponentPart3()
         'btnClearNotArea
         '
         Me.btnClearNotArea.BorderColor = System.Drawing.Color.Empty
-        Me.btnClearNotArea.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnClearNotArea.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnClearNotArea.DataIdent = ""
-        Me.btnClearNotArea.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnClearNotArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnClearNotArea.DropDownMenu = Nothing
         Me.btnClearNotArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnClearNotArea.Icon = Nothing
@@ -671,9 +671,9 @@ Private Sub InitializeComponentPart3()
         'btnReturn
         '
         Me.btnReturn.BorderColor = System.Drawing.Color.Empty
-        Me.btnReturn.ButtonStyle = FZ_CustomControl.ButtonStyle.NORMAL
+        Me.btnReturn.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnReturn.DataIdent = ""
-        Me.btnReturn.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.btnReturn.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnReturn.DropDownMenu = Nothing
         Me.btnReturn.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnReturn.Icon = Nothing
@@ -696,7 +696,7 @@ Private Sub InitializeComponentPart3()
         'lblDivisionNumberY
         '
         Me.lblDivisionNumberY.DataIdent = ""
-        Me.lblDivisionNumberY.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblDivisionNumberY.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDivisionNumberY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDivisionNumberY.Location = New System.Drawing.Point(8, 58)
         Me.lblDivisionNumberY.Name = "lblDivisionNumberY"
@@ -714,7 +714,7 @@ Private Sub InitializeComponentPart3()
         'lblDivisionNumberX
         '
         Me.lblDivisionNumberX.DataIdent = ""
-        Me.lblDivisionNumberX.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.lblDivisionNumberX.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDivisionNumberX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDivisionNumberX.Location = New System.Drawing.Point(8, 27)
         Me.lblDivisionNumberX.Name = "lblDivisionNumberX"
@@ -732,7 +732,7 @@ Private Sub InitializeComponentPart3()
         'chkPlainAreaInspection
         '
         Me.chkPlainAreaInspection.DataIdent = "plainInspection"
-        Me.chkPlainAreaInspection.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.chkPlainAreaInspection.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkPlainAreaInspection.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkPlainAreaInspection.Location = New System.Drawing.Point(130, 165)
         Me.chkPlainAreaInspection.Name = "chkPlainAreaInspection"
@@ -747,9 +747,9 @@ Private Sub InitializeComponentPart3()
         '
         'ValueSetControl2
         '
-        Me.ValueSetControl2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ALL
+        Me.ValueSetControl2.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl2.DataIdent = "separateY"
-        Me.ValueSetControl2.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.ValueSetControl2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl2.DecimalDigits = 0
         Me.ValueSetControl2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValueSetControl2.Interval = 100
@@ -771,9 +771,9 @@ Private Sub InitializeComponentPart3()
         '
         'ValueSetControl1
         '
-        Me.ValueSetControl1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.ALL
+        Me.ValueSetControl1.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValueSetControl1.DataIdent = "separateX"
-        Me.ValueSetControl1.DataType = FZ_CustomControl.DATATYPE.DOUBLE
+        Me.ValueSetControl1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValueSetControl1.DecimalDigits = 0
         Me.ValueSetControl1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValueSetControl1.Interval = 100

@@ -66,7 +66,7 @@ Partial Public Class NormalForm
         Me.rdoNotDisp2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoNotDisp2.Checked = True
         Me.rdoNotDisp2.DataIdent = "outputSubArea"
-        Me.rdoNotDisp2.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoNotDisp2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoNotDisp2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoNotDisp2.Location = New System.Drawing.Point(235, 11)
         Me.rdoNotDisp2.Name = "rdoNotDisp2"
@@ -110,7 +110,7 @@ Partial Public Class NormalForm
         Me.rdoDisp2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDisp2.Checked = True
         Me.rdoDisp2.DataIdent = "outputSubArea"
-        Me.rdoDisp2.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoDisp2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDisp2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDisp2.Location = New System.Drawing.Point(126, 11)
         Me.rdoDisp2.Name = "rdoDisp2"
@@ -144,7 +144,7 @@ Partial Public Class NormalForm
         Me.rdoUndo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoUndo.Checked = True
         Me.rdoUndo.DataIdent = "overallJudge"
-        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoUndo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoUndo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
@@ -163,7 +163,7 @@ Partial Public Class NormalForm
         Me.rdoDo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDo.Checked = True
         Me.rdoDo.DataIdent = "overallJudge"
-        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDo.Location = New System.Drawing.Point(15, 34)
         Me.rdoDo.Name = "rdoDo"
@@ -185,7 +185,7 @@ Partial Public Class NormalForm
         Me.coorsetpos.DataIdent = ""
         Me.coorsetpos.DataIdentCalibrationMode = "calibration"
         Me.coorsetpos.DataIdentPositionMode = "outputCoordinate"
-        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.coorsetpos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.coorsetpos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.coorsetpos.Location = New System.Drawing.Point(13, 5)
         Me.coorsetpos.Name = "coorsetpos"
@@ -220,7 +220,7 @@ Partial Public Class NormalForm
         Me.rdoNotDisp1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoNotDisp1.Checked = True
         Me.rdoNotDisp1.DataIdent = "outputMainArea"
-        Me.rdoNotDisp1.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoNotDisp1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoNotDisp1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoNotDisp1.Location = New System.Drawing.Point(238, 34)
         Me.rdoNotDisp1.Name = "rdoNotDisp1"
@@ -257,7 +257,7 @@ Partial Public Class NormalForm
         Me.rdoDisp1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.rdoDisp1.Checked = True
         Me.rdoDisp1.DataIdent = "outputMainArea"
-        Me.rdoDisp1.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoDisp1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDisp1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDisp1.Location = New System.Drawing.Point(129, 34)
         Me.rdoDisp1.Name = "rdoDisp1"
@@ -304,7 +304,7 @@ Partial Public Class NormalForm
         'rdoAreaNum
         '
         Me.rdoAreaNum.DataIdent = "DisplayParameter"
-        Me.rdoAreaNum.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoAreaNum.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoAreaNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoAreaNum.Location = New System.Drawing.Point(173, 103)
         Me.rdoAreaNum.Name = "rdoAreaNum"
@@ -338,7 +338,7 @@ Partial Public Class NormalForm
         'rdoCorrelation
         '
         Me.rdoCorrelation.DataIdent = "DisplayParameter"
-        Me.rdoCorrelation.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoCorrelation.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoCorrelation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoCorrelation.Location = New System.Drawing.Point(173, 49)
         Me.rdoCorrelation.Name = "rdoCorrelation"
@@ -354,7 +354,7 @@ Partial Public Class NormalForm
         'rdoPosition
         '
         Me.rdoPosition.DataIdent = "DisplayParameter"
-        Me.rdoPosition.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoPosition.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoPosition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoPosition.Location = New System.Drawing.Point(173, 22)
         Me.rdoPosition.Name = "rdoPosition"
@@ -370,7 +370,7 @@ Partial Public Class NormalForm
         'rdoDeviation
         '
         Me.rdoDeviation.DataIdent = "DisplayParameter"
-        Me.rdoDeviation.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.rdoDeviation.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoDeviation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoDeviation.Location = New System.Drawing.Point(173, 76)
         Me.rdoDeviation.Name = "rdoDeviation"
@@ -417,9 +417,9 @@ Partial Public Class NormalForm
         '
         'ValAreaMargin
         '
-        Me.ValAreaMargin.AdjustMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.ValAreaMargin.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.ValAreaMargin.DataIdent = "areaMargin"
-        Me.ValAreaMargin.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.ValAreaMargin.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.ValAreaMargin.DecimalDigits = 0
         Me.ValAreaMargin.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.ValAreaMargin.Interval = 100
@@ -477,9 +477,9 @@ Partial Public Class NormalForm
         '
         'valCandidateLv
         '
-        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.valCandidateLv.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valCandidateLv.DataIdent = "candidateLevel"
-        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valCandidateLv.DecimalDigits = 0
         Me.valCandidateLv.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valCandidateLv.Interval = 100
@@ -502,7 +502,7 @@ Partial Public Class NormalForm
         'chkSubPic
         '
         Me.chkSubPic.DataIdent = "subPixel"
-        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.chkSubPic.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSubPic.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSubPic.Location = New System.Drawing.Point(9, 27)
         Me.chkSubPic.Name = "chkSubPic"
@@ -548,12 +548,12 @@ Partial Public Class NormalForm
         '
         'limCount
         '
-        Me.limCount.ArrayMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.limCount.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limCount.BackColor = System.Drawing.SystemColors.Window
         Me.limCount.DataIdent = ""
         Me.limCount.DataIdentLow = "lowerCount"
         Me.limCount.DataIdentUpp = "upperCount"
-        Me.limCount.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.limCount.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limCount.DecimalDigits = 0
         Me.limCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limCount.Location = New System.Drawing.Point(111, 326)
@@ -591,7 +591,7 @@ Partial Public Class NormalForm
         'lblCountVal
         '
         Me.lblCountVal.DataIdent = "count"
-        Me.lblCountVal.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.lblCountVal.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblCountVal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblCountVal.Location = New System.Drawing.Point(127, 304)
         Me.lblCountVal.Name = "lblCountVal"
@@ -608,12 +608,12 @@ Partial Public Class NormalForm
         '
         'limDeviation
         '
-        Me.limDeviation.ArrayMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.limDeviation.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limDeviation.BackColor = System.Drawing.SystemColors.Window
         Me.limDeviation.DataIdent = ""
         Me.limDeviation.DataIdentLow = "lowerDeviation"
         Me.limDeviation.DataIdentUpp = "upperDeviation"
-        Me.limDeviation.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.limDeviation.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limDeviation.DecimalDigits = 0
         Me.limDeviation.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limDeviation.Location = New System.Drawing.Point(112, 274)
@@ -668,12 +668,12 @@ Partial Public Class NormalForm
         '
         'limValue
         '
-        Me.limValue.ArrayMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.limValue.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limValue.BackColor = System.Drawing.SystemColors.Window
         Me.limValue.DataIdent = ""
         Me.limValue.DataIdentLow = "lowerCorrelation"
         Me.limValue.DataIdentUpp = "upperCorrelation"
-        Me.limValue.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.limValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limValue.DecimalDigits = 0
         Me.limValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limValue.Location = New System.Drawing.Point(111, 218)
@@ -782,12 +782,12 @@ Partial Public Class NormalForm
         '
         'limSerchAngle
         '
-        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.limSerchAngle.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchAngle.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchAngle.DataIdent = ""
         Me.limSerchAngle.DataIdentLow = "lowerAngle"
         Me.limSerchAngle.DataIdentUpp = "upperAngle"
-        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.limSerchAngle.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchAngle.DecimalDigits = 0
         Me.limSerchAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limSerchAngle.Location = New System.Drawing.Point(111, 162)
@@ -806,12 +806,12 @@ Partial Public Class NormalForm
         '
         'limSerchY
         '
-        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.DownToUp
+        Me.limSerchY.ArrayMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.limSerchY.BackColor = System.Drawing.SystemColors.Window
         Me.limSerchY.DataIdent = ""
         Me.limSerchY.DataIdentLow = "lowerY"
         Me.limSerchY.DataIdentUpp = "upperY"
-        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.Int
+        Me.limSerchY.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limSerchY.DecimalDigits = 4
         Me.limSerchY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
     End Sub

@@ -42,9 +42,9 @@ Partial Public Class NormalForm
         'btnSensitiveModelSetting
         '
         Me.btnSensitiveModelSetting.BorderColor = System.Drawing.Color.Empty
-        Me.btnSensitiveModelSetting.ButtonStyle = FZ_CustomControl.ButtonStyle.ToggleVer2
+        Me.btnSensitiveModelSetting.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSensitiveModelSetting.DataIdent = ""
-        Me.btnSensitiveModelSetting.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.btnSensitiveModelSetting.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSensitiveModelSetting.DropDownMenu = Nothing
         Me.btnSensitiveModelSetting.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSensitiveModelSetting.Icon = Nothing
@@ -67,7 +67,7 @@ Partial Public Class NormalForm
         'lblSeidoValue
         '
         Me.lblSeidoValue.DataIdent = "accuracy"
-        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.lblSeidoValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblSeidoValue.Location = New System.Drawing.Point(70, 156)
         Me.lblSeidoValue.Name = "lblSeidoValue"
         Me.lblSeidoValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -84,7 +84,7 @@ Partial Public Class NormalForm
         'lblStabValue
         '
         Me.lblStabValue.DataIdent = "stability"
-        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.lblStabValue.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.lblStabValue.Location = New System.Drawing.Point(70, 119)
         Me.lblStabValue.Name = "lblStabValue"
         Me.lblStabValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
@@ -101,7 +101,7 @@ Partial Public Class NormalForm
         'trkStab
         '
         Me.trkStab.DataIdent = "accuracy"
-        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.trkStab.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkStab.DecimalDigits = 0
         Me.trkStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkStab.Interval = 100
@@ -114,7 +114,7 @@ Partial Public Class NormalForm
         Me.trkStab.PushMargin = 500
         Me.trkStab.RefreshWindow = Nothing
         Me.trkStab.Size = New System.Drawing.Size(131, 45)
-        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Style2
+        Me.trkStab.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkStab.SmallChange = 1
         Me.trkStab.StopChangeEvent = True
         Me.trkStab.TabIndex = 33
@@ -130,7 +130,7 @@ Partial Public Class NormalForm
         'trkSeido1
         '
         Me.trkSeido1.DataIdent = "stability"
-        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.trkSeido1.DecimalDigits = 0
         Me.trkSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.trkSeido1.Interval = 100
@@ -143,7 +143,7 @@ Partial Public Class NormalForm
         Me.trkSeido1.PushMargin = 500
         Me.trkSeido1.RefreshWindow = Nothing
         Me.trkSeido1.Size = New System.Drawing.Size(131, 45)
-        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Style2
+        Me.trkSeido1.SliderStyle = FZ_CustomControl.ARRAYSTYLE.Horizontal
         Me.trkSeido1.SmallChange = 1
         Me.trkSeido1.StopChangeEvent = True
         Me.trkSeido1.TabIndex = 10
@@ -159,7 +159,7 @@ Partial Public Class NormalForm
         'lblStab
         '
         Me.lblStab.DataIdent = ""
-        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblStab.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblStab.Location = New System.Drawing.Point(267, 119)
         Me.lblStab.Name = "lblStab"
@@ -177,7 +177,7 @@ Partial Public Class NormalForm
         'lblHighSpeed1A
         '
         Me.lblHighSpeed1A.DataIdent = ""
-        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblHighSpeed1A.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1A.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1A.Location = New System.Drawing.Point(96, 119)
         Me.lblHighSpeed1A.Name = "lblHighSpeed1A"
@@ -195,7 +195,7 @@ Partial Public Class NormalForm
         'lblHighSeido1
         '
         Me.lblHighSeido1.DataIdent = ""
-        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblHighSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSeido1.Location = New System.Drawing.Point(267, 156)
         Me.lblHighSeido1.Name = "lblHighSeido1"
@@ -213,7 +213,7 @@ Partial Public Class NormalForm
         'lblHighSpeed1
         '
         Me.lblHighSpeed1.DataIdent = ""
-        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblHighSpeed1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblHighSpeed1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblHighSpeed1.Location = New System.Drawing.Point(96, 156)
         Me.lblHighSpeed1.Name = "lblHighSpeed1"
@@ -231,7 +231,7 @@ Partial Public Class NormalForm
         'lblAntei1
         '
         Me.lblAntei1.DataIdent = ""
-        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblAntei1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblAntei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblAntei1.Location = New System.Drawing.Point(9, 119)
         Me.lblAntei1.Name = "lblAntei1"
@@ -249,7 +249,7 @@ Partial Public Class NormalForm
         'lblSeido1
         '
         Me.lblSeido1.DataIdent = ""
-        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblSeido1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblSeido1.Location = New System.Drawing.Point(9, 156)
         Me.lblSeido1.Name = "lblSeido1"
@@ -267,7 +267,7 @@ Partial Public Class NormalForm
         'chkTurn1
         '
         Me.chkTurn1.DataIdent = "rotation"
-        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.chkTurn1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkTurn1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkTurn1.Location = New System.Drawing.Point(25, 22)
         Me.chkTurn1.Name = "chkTurn1"
@@ -300,7 +300,7 @@ Partial Public Class NormalForm
         'lblChopAngle
         '
         Me.lblChopAngle.DataIdent = ""
-        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblChopAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblChopAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblChopAngle.Location = New System.Drawing.Point(12, 45)
         Me.lblChopAngle.Name = "lblChopAngle"
@@ -319,7 +319,7 @@ Partial Public Class NormalForm
         '
         Me.valRotdeg.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valRotdeg.DataIdent = "angleSkip"
-        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valRotdeg.DecimalDigits = 0
         Me.valRotdeg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valRotdeg.Interval = 100
@@ -342,7 +342,7 @@ Partial Public Class NormalForm
         'lblTurnRange1
         '
         Me.lblTurnRange1.DataIdent = ""
-        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblTurnRange1.Location = New System.Drawing.Point(12, 20)
         Me.lblTurnRange1.Name = "lblTurnRange1"
@@ -364,7 +364,7 @@ Partial Public Class NormalForm
         Me.limTurnRange1.DataIdent = ""
         Me.limTurnRange1.DataIdentLow = "startAngle"
         Me.limTurnRange1.DataIdentUpp = "endAngle"
-        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.limTurnRange1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.limTurnRange1.DecimalDigits = 0
         Me.limTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.limTurnRange1.Location = New System.Drawing.Point(109, 18)
@@ -384,7 +384,7 @@ Partial Public Class NormalForm
         'chkSerch
         '
         Me.chkSerch.DataIdent = "smartMode"
-        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.chkSerch.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSerch.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSerch.Location = New System.Drawing.Point(161, 66)
         Me.chkSerch.Name = "chkSerch"
@@ -404,7 +404,7 @@ Partial Public Class NormalForm
         Me.figsetSetting.CircleMode = 0
         Me.figsetSetting.DataIdent = ""
         Me.figsetSetting.DataIdentNum_Figure = 0
-        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.figsetSetting.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetSetting.DeleteDisable = False
         Me.figsetSetting.FigureKind = 0
         Me.figsetSetting.FigureMax = 1
@@ -427,9 +427,9 @@ Partial Public Class NormalForm
         'btnHelp
         '
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
-        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.ToggleVer2
+        Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -452,9 +452,9 @@ Partial Public Class NormalForm
         'btnCancel
         '
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
-        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.ToggleVer2
+        Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -477,9 +477,9 @@ Partial Public Class NormalForm
         'btnOK
         '
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
-        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.ToggleVer2
+        Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -503,7 +503,7 @@ Partial Public Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
@@ -534,7 +534,7 @@ Partial Public Class NormalForm
         'CheckBoxEx4
         '
         Me.CheckBoxEx4.DataIdent = "smartMode"
-        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.CheckBoxEx4.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx4.Location = New System.Drawing.Point(199, 24)
         Me.CheckBoxEx4.Name = "CheckBoxEx4"
@@ -550,7 +550,7 @@ Partial Public Class NormalForm
         'CheckBoxEx5
         '
         Me.CheckBoxEx5.DataIdent = "smartMode"
-        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.CheckBoxEx5.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx5.Location = New System.Drawing.Point(68, 24)
         Me.CheckBoxEx5.Name = "CheckBoxEx5"
@@ -583,7 +583,7 @@ Partial Public Class NormalForm
         'LabelEx18
         '
         Me.LabelEx18.DataIdent = ""
-        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx18.Location = New System.Drawing.Point(12, 49)
         Me.LabelEx18.Name = "LabelEx18"
@@ -601,7 +601,7 @@ Partial Public Class NormalForm
         'LabelEx21
         '
         Me.LabelEx21.DataIdent = ""
-        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.INPUT
+        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx21.Location = New System.Drawing.Point(12, 26)
         Me.LabelEx21.Name = "LabelEx21"
@@ -636,7 +636,7 @@ Partial Public Class NormalForm
         Me.RadioButtonEx25.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.RadioButtonEx25.Checked = True
         Me.RadioButtonEx25.DataIdent = "overallJudge"
-        Me.RadioButtonEx25.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.RadioButtonEx25.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx25.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx25.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx25.Name = "RadioButtonEx25"
@@ -655,7 +655,7 @@ Partial Public Class NormalForm
         Me.RadioButtonEx26.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.RadioButtonEx26.Checked = True
         Me.RadioButtonEx26.DataIdent = "overallJudge"
-        Me.RadioButtonEx26.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.RadioButtonEx26.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx26.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx26.Location = New System.Drawing.Point(15, 34)
         Me.RadioButtonEx26.Name = "RadioButtonEx26"
@@ -677,7 +677,7 @@ Partial Public Class NormalForm
         Me.CoordinateSetControl1.DataIdent = ""
         Me.CoordinateSetControl1.DataIdentCalibrationMode = "calibration"
         Me.CoordinateSetControl1.DataIdentPositionMode = "outputCoordinate"
-        Me.CoordinateSetControl1.DataType = FZ_CustomControl.DATATYPE.OUTPUT
+        Me.CoordinateSetControl1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CoordinateSetControl1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CoordinateSetControl1.Location = New System.Drawing.Point(13, 5)
     End Sub

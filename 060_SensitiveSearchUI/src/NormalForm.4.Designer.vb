@@ -20,7 +20,7 @@ Partial Class NormalForm
         'CheckBoxEx6
         '
         Me.CheckBoxEx6.DataIdent = "smartMode"
-        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.IT_INT
+        Me.CheckBoxEx6.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx6.Location = New System.Drawing.Point(199, 24)
         Me.CheckBoxEx6.Name = "CheckBoxEx6"
@@ -36,7 +36,7 @@ Partial Class NormalForm
         'CheckBoxEx7
         '
         Me.CheckBoxEx7.DataIdent = "smartMode"
-        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.IT_INT
+        Me.CheckBoxEx7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CheckBoxEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CheckBoxEx7.Location = New System.Drawing.Point(68, 24)
         Me.CheckBoxEx7.Name = "CheckBoxEx7"
@@ -69,7 +69,7 @@ Partial Class NormalForm
         'LabelEx22
         '
         Me.LabelEx22.DataIdent = ""
-        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.IT_CHAR
+        Me.LabelEx22.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx22.Location = New System.Drawing.Point(12, 49)
         Me.LabelEx22.Name = "LabelEx22"
@@ -87,7 +87,7 @@ Partial Class NormalForm
         'LabelEx23
         '
         Me.LabelEx23.DataIdent = ""
-        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.IT_CHAR
+        Me.LabelEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx23.Location = New System.Drawing.Point(12, 26)
         Me.LabelEx23.Name = "LabelEx23"
@@ -122,7 +122,7 @@ Partial Class NormalForm
         Me.RadioButtonEx27.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.RadioButtonEx27.Checked = True
         Me.RadioButtonEx27.DataIdent = "overallJudge"
-        Me.RadioButtonEx27.DataType = FZ_CustomControl.DATATYPE.IT_INT
+        Me.RadioButtonEx27.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx27.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx27.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx27.Name = "RadioButtonEx27"
@@ -141,7 +141,7 @@ Partial Class NormalForm
         Me.RadioButtonEx28.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.RadioButtonEx28.Checked = True
         Me.RadioButtonEx28.DataIdent = "overallJudge"
-        Me.RadioButtonEx28.DataType = FZ_CustomControl.DATATYPE.IT_INT
+        Me.RadioButtonEx28.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx28.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx28.Location = New System.Drawing.Point(15, 34)
         Me.RadioButtonEx28.Name = "RadioButtonEx28"
@@ -163,7 +163,7 @@ Partial Class NormalForm
         Me.CoordinateSetControl2.DataIdent = ""
         Me.CoordinateSetControl2.DataIdentCalibrationMode = "calibration"
         Me.CoordinateSetControl2.DataIdentPositionMode = "outputCoordinate"
-        Me.CoordinateSetControl2.DataType = FZ_CustomControl.DATATYPE.IT_INT
+        Me.CoordinateSetControl2.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.CoordinateSetControl2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.CoordinateSetControl2.Location = New System.Drawing.Point(13, 5)
         Me.CoordinateSetControl2.Name = "CoordinateSetControl2"

@@ -215,7 +215,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(3, 7)
         Me.LabelEx1.Name = "LabelEx1"
@@ -233,7 +233,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx2.Checked = True
         Me.RadioButtonEx2.DataIdent = ""
-        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx2.Location = New System.Drawing.Point(212, 5)
         Me.RadioButtonEx2.Name = "RadioButtonEx2"
@@ -251,7 +251,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx1.Checked = True
         Me.RadioButtonEx1.DataIdent = ""
-        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx1.Location = New System.Drawing.Point(123, 8)
         Me.RadioButtonEx1.Name = "RadioButtonEx1"
@@ -268,7 +268,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx4
         '
         Me.LabelEx4.DataIdent = ""
-        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx4.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx4.Name = "LabelEx4"
@@ -285,7 +285,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx5
         '
         Me.LabelEx5.DataIdent = ""
-        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx5.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx5.Name = "LabelEx5"
@@ -303,7 +303,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx3.Checked = True
         Me.RadioButtonEx3.DataIdent = ""
-        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx3.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
@@ -321,7 +321,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx4.Checked = True
         Me.RadioButtonEx4.DataIdent = ""
-        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx4.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx4.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx4.Name = "RadioButtonEx4"
         Me.RadioButtonEx4.RefreshWindow = Nothing
@@ -337,7 +337,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx6
         '
         Me.LabelEx6.DataIdent = ""
-        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx6.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx6.Name = "LabelEx6"
@@ -355,7 +355,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx5.Checked = True
         Me.RadioButtonEx5.DataIdent = ""
-        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx5.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx5.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx5.Name = "RadioButtonEx5"
@@ -373,7 +373,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx6.Checked = True
         Me.RadioButtonEx6.DataIdent = ""
-        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx6.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx6.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx6.Name = "RadioButtonEx6"
         Me.RadioButtonEx6.RefreshWindow = Nothing
@@ -389,7 +389,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx7
         '
         Me.LabelEx7.DataIdent = ""
-        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx7.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx7.Name = "LabelEx7"
@@ -407,7 +407,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx7.Checked = True
         Me.RadioButtonEx7.DataIdent = ""
-        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx7.Location = New System.Drawing.Point(123, 8)
         Me.RadioButtonEx7.Name = "RadioButtonEx7"
@@ -425,7 +425,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx8.Checked = True
         Me.RadioButtonEx8.DataIdent = ""
-        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx8.Location = New System.Drawing.Point(212, 5)
         Me.RadioButtonEx8.Name = "RadioButtonEx8"
@@ -442,7 +442,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx8
         '
         Me.LabelEx8.DataIdent = ""
-        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx8.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx8.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx8.Name = "LabelEx8"
@@ -460,7 +460,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx9.Checked = True
         Me.RadioButtonEx9.DataIdent = ""
-        Me.RadioButtonEx9.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx9.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx9.Name = "RadioButtonEx9"
@@ -478,7 +478,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx10.Checked = True
         Me.RadioButtonEx10.DataIdent = ""
-        Me.RadioButtonEx10.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx10.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx10.Name = "RadioButtonEx10"
@@ -495,7 +495,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx9
         '
         Me.LabelEx9.DataIdent = ""
-        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx9.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx9.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx9.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx9.Name = "LabelEx9"
@@ -513,7 +513,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx11.Checked = True
         Me.RadioButtonEx11.DataIdent = ""
-        Me.RadioButtonEx11.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx11.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx11.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx11.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx11.Name = "RadioButtonEx11"
@@ -531,7 +531,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx12.Checked = True
         Me.RadioButtonEx12.DataIdent = ""
-        Me.RadioButtonEx12.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx12.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx12.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx12.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx12.Name = "RadioButtonEx12"
@@ -548,7 +548,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx10
         '
         Me.LabelEx10.DataIdent = ""
-        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx10.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx10.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx10.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx10.Name = "LabelEx10"
@@ -566,7 +566,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx13.Checked = True
         Me.RadioButtonEx13.DataIdent = ""
-        Me.RadioButtonEx13.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx13.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx13.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx13.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx13.Name = "RadioButtonEx13"
@@ -584,7 +584,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx14.Checked = True
         Me.RadioButtonEx14.DataIdent = ""
-        Me.RadioButtonEx14.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx14.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx14.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx14.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx14.Name = "RadioButtonEx14"
@@ -601,7 +601,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx15
         '
         Me.LabelEx15.DataIdent = ""
-        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx15.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx15.Name = "LabelEx15"
@@ -619,7 +619,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx15.Checked = True
         Me.RadioButtonEx15.DataIdent = ""
-        Me.RadioButtonEx15.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx15.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx15.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx15.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx15.Name = "RadioButtonEx15"
@@ -637,7 +637,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx16.Checked = True
         Me.RadioButtonEx16.DataIdent = ""
-        Me.RadioButtonEx16.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx16.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx16.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx16.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx16.Name = "RadioButtonEx16"
@@ -654,7 +654,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx17
         '
         Me.LabelEx17.DataIdent = ""
-        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx17.Location = New System.Drawing.Point(3, 8)
         Me.LabelEx17.Name = "LabelEx17"
@@ -672,7 +672,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx17.Checked = True
         Me.RadioButtonEx17.DataIdent = ""
-        Me.RadioButtonEx17.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx17.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx17.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx17.Location = New System.Drawing.Point(123, 8)
         Me.RadioButtonEx17.Name = "RadioButtonEx17"
@@ -690,7 +690,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx18.Checked = True
         Me.RadioButtonEx18.DataIdent = ""
-        Me.RadioButtonEx18.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx18.Location = New System.Drawing.Point(212, 5)
         Me.RadioButtonEx18.Name = "RadioButtonEx18"
@@ -707,7 +707,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx19
         '
         Me.LabelEx19.DataIdent = ""
-        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx19.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx19.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx19.Location = New System.Drawing.Point(3, 10)
         Me.LabelEx19.Name = "LabelEx19"
@@ -725,7 +725,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx21.Checked = True
         Me.RadioButtonEx21.DataIdent = ""
-        Me.RadioButtonEx21.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx21.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx21.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx21.Name = "RadioButtonEx21"
@@ -743,7 +743,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx22.Checked = True
         Me.RadioButtonEx22.DataIdent = ""
-        Me.RadioButtonEx22.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx22.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx22.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx22.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx22.Name = "RadioButtonEx22"
@@ -760,7 +760,7 @@ Inherits ProcItemForm.ProcItemForm
         'LabelEx20
         '
         Me.LabelEx20.DataIdent = ""
-        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.LabelEx20.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx20.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx20.Location = New System.Drawing.Point(3, 11)
         Me.LabelEx20.Name = "LabelEx20"
@@ -778,7 +778,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx23.Checked = True
         Me.RadioButtonEx23.DataIdent = ""
-        Me.RadioButtonEx23.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx23.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx23.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx23.Location = New System.Drawing.Point(123, 11)
         Me.RadioButtonEx23.Name = "RadioButtonEx23"
@@ -796,7 +796,7 @@ Inherits ProcItemForm.ProcItemForm
         '
         Me.RadioButtonEx24.Checked = True
         Me.RadioButtonEx24.DataIdent = ""
-        Me.RadioButtonEx24.DataType = FZ_CustomControl.DATATYPE.[String]
+        Me.RadioButtonEx24.DataType = FZ_CustomControl.DATATYPE.None
         Me.RadioButtonEx24.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx24.Location = New System.Drawing.Point(212, 6)
         Me.RadioButtonEx24.Name = "RadioButtonEx24"
@@ -868,7 +868,7 @@ Inherits ProcItemForm.ProcItemForm
         Me.stdsetPos.DataIdent = ""
         Me.stdsetPos.DataIdentPosX = "detectionPosX"
         Me.stdsetPos.DataIdentPosY = "detectionPosY"
-        Me.stdsetPos.DataType = FZ_CustomControl.DATATYPE.[Number]
+        Me.stdsetPos.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.stdsetPos.DecimalDigits = 0
         Me.stdsetPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.stdsetPos.ImageWindow = Nothing
