@@ -163,7 +163,7 @@ namespace FZ_CustomControl
 			this.btnJSa = new FZ_CustomControl.ImageButton();
 			this.btnJKa = new FZ_CustomControl.ImageButton();
 			this.btnJA = new FZ_CustomControl.ImageButton();
-			this.skbKeyboard = new FZ_CustomControl.SoftKeyboard2();
+			this.skbKeyboard = new FZ_CustomControl.SoftKeyboard();
 			this.lblTooLong = new FZ_CustomControl.LabelEx();
 			this.btnCancel = new FZ_CustomControl.ImageButton();
 			this.btnOK = new FZ_CustomControl.ImageButton();
@@ -264,7 +264,7 @@ namespace FZ_CustomControl
 			// btnUp
 			// 
 			this.btnUp.BorderColor = System.Drawing.Color.Empty;
-			this.btnUp.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnUp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnUp.DataIdent = "";
 			this.btnUp.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnUp.DropDownMenu = null;
@@ -289,7 +289,7 @@ namespace FZ_CustomControl
 			// btnRight
 			// 
 			this.btnRight.BorderColor = System.Drawing.Color.Empty;
-			this.btnRight.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnRight.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnRight.DataIdent = "";
 			this.btnRight.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnRight.DropDownMenu = null;
@@ -314,7 +314,7 @@ namespace FZ_CustomControl
 			// btnDown
 			// 
 			this.btnDown.BorderColor = System.Drawing.Color.Empty;
-			this.btnDown.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnDown.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnDown.DataIdent = "";
 			this.btnDown.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnDown.DropDownMenu = null;
@@ -339,7 +339,7 @@ namespace FZ_CustomControl
 			// btnLeft
 			// 
 			this.btnLeft.BorderColor = System.Drawing.Color.Empty;
-			this.btnLeft.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnLeft.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnLeft.DataIdent = "";
 			this.btnLeft.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnLeft.DropDownMenu = null;
@@ -364,7 +364,7 @@ namespace FZ_CustomControl
 			// btnSpace
 			// 
 			this.btnSpace.BorderColor = System.Drawing.Color.Empty;
-			this.btnSpace.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnSpace.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnSpace.DataIdent = "";
 			this.btnSpace.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnSpace.DropDownMenu = null;
@@ -390,7 +390,7 @@ namespace FZ_CustomControl
 			// btnReturn
 			// 
 			this.btnReturn.BorderColor = System.Drawing.Color.Empty;
-			this.btnReturn.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnReturn.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnReturn.DataIdent = "";
 			this.btnReturn.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnReturn.DropDownMenu = null;
@@ -416,7 +416,7 @@ namespace FZ_CustomControl
 			// btnCLR
 			// 
 			this.btnCLR.BorderColor = System.Drawing.Color.Empty;
-			this.btnCLR.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnCLR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCLR.DataIdent = "";
 			this.btnCLR.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCLR.DropDownMenu = null;
@@ -442,7 +442,7 @@ namespace FZ_CustomControl
 			// btnDEL
 			// 
 			this.btnDEL.BorderColor = System.Drawing.Color.Empty;
-			this.btnDEL.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnDEL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnDEL.DataIdent = "";
 			this.btnDEL.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnDEL.DropDownMenu = null;
@@ -468,7 +468,7 @@ namespace FZ_CustomControl
 			// btnBS
 			// 
 			this.btnBS.BorderColor = System.Drawing.Color.Empty;
-			this.btnBS.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnBS.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnBS.DataIdent = "";
 			this.btnBS.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnBS.DropDownMenu = null;
@@ -494,7 +494,7 @@ namespace FZ_CustomControl
 			// btnN9
 			// 
 			this.btnN9.BorderColor = System.Drawing.Color.Empty;
-			this.btnN9.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN9.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN9.DataIdent = "";
 			this.btnN9.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN9.DropDownMenu = null;
@@ -519,7 +519,7 @@ namespace FZ_CustomControl
 			// btnN8
 			// 
 			this.btnN8.BorderColor = System.Drawing.Color.Empty;
-			this.btnN8.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN8.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN8.DataIdent = "";
 			this.btnN8.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN8.DropDownMenu = null;
@@ -544,7 +544,7 @@ namespace FZ_CustomControl
 			// btnNDiv
 			// 
 			this.btnNDiv.BorderColor = System.Drawing.Color.Empty;
-			this.btnNDiv.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnNDiv.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnNDiv.DataIdent = "";
 			this.btnNDiv.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnNDiv.DropDownMenu = null;
@@ -569,7 +569,7 @@ namespace FZ_CustomControl
 			// btnN0
 			// 
 			this.btnN0.BorderColor = System.Drawing.Color.Empty;
-			this.btnN0.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN0.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN0.DataIdent = "";
 			this.btnN0.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN0.DropDownMenu = null;
@@ -594,7 +594,7 @@ namespace FZ_CustomControl
 			// btnN1
 			// 
 			this.btnN1.BorderColor = System.Drawing.Color.Empty;
-			this.btnN1.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN1.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN1.DataIdent = "";
 			this.btnN1.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN1.DropDownMenu = null;
@@ -619,7 +619,7 @@ namespace FZ_CustomControl
 			// btnN4
 			// 
 			this.btnN4.BorderColor = System.Drawing.Color.Empty;
-			this.btnN4.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN4.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN4.DataIdent = "";
 			this.btnN4.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN4.DropDownMenu = null;
@@ -644,7 +644,7 @@ namespace FZ_CustomControl
 			// btnN7
 			// 
 			this.btnN7.BorderColor = System.Drawing.Color.Empty;
-			this.btnN7.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN7.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN7.DataIdent = "";
 			this.btnN7.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN7.DropDownMenu = null;
@@ -669,7 +669,7 @@ namespace FZ_CustomControl
 			// btnN2
 			// 
 			this.btnN2.BorderColor = System.Drawing.Color.Empty;
-			this.btnN2.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN2.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN2.DataIdent = "";
 			this.btnN2.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN2.DropDownMenu = null;
@@ -694,7 +694,7 @@ namespace FZ_CustomControl
 			// btnN5
 			// 
 			this.btnN5.BorderColor = System.Drawing.Color.Empty;
-			this.btnN5.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN5.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN5.DataIdent = "";
 			this.btnN5.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN5.DropDownMenu = null;
@@ -719,7 +719,7 @@ namespace FZ_CustomControl
 			// btnNPlus
 			// 
 			this.btnNPlus.BorderColor = System.Drawing.Color.Empty;
-			this.btnNPlus.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnNPlus.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnNPlus.DataIdent = "";
 			this.btnNPlus.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnNPlus.DropDownMenu = null;
@@ -744,7 +744,7 @@ namespace FZ_CustomControl
 			// btnNCamma
 			// 
 			this.btnNCamma.BorderColor = System.Drawing.Color.Empty;
-			this.btnNCamma.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnNCamma.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnNCamma.DataIdent = "";
 			this.btnNCamma.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnNCamma.DropDownMenu = null;
@@ -769,7 +769,7 @@ namespace FZ_CustomControl
 			// btnNDot
 			// 
 			this.btnNDot.BorderColor = System.Drawing.Color.Empty;
-			this.btnNDot.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnNDot.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnNDot.DataIdent = "";
 			this.btnNDot.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnNDot.DropDownMenu = null;
@@ -794,7 +794,7 @@ namespace FZ_CustomControl
 			// btnNTimes
 			// 
 			this.btnNTimes.BorderColor = System.Drawing.Color.Empty;
-			this.btnNTimes.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnNTimes.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnNTimes.DataIdent = "";
 			this.btnNTimes.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnNTimes.DropDownMenu = null;
@@ -819,7 +819,7 @@ namespace FZ_CustomControl
 			// btnN6
 			// 
 			this.btnN6.BorderColor = System.Drawing.Color.Empty;
-			this.btnN6.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN6.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN6.DataIdent = "";
 			this.btnN6.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN6.DropDownMenu = null;
@@ -844,7 +844,7 @@ namespace FZ_CustomControl
 			// btnNMinus
 			// 
 			this.btnNMinus.BorderColor = System.Drawing.Color.Empty;
-			this.btnNMinus.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnNMinus.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnNMinus.DataIdent = "";
 			this.btnNMinus.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnNMinus.DropDownMenu = null;
@@ -869,7 +869,7 @@ namespace FZ_CustomControl
 			// btnN3
 			// 
 			this.btnN3.BorderColor = System.Drawing.Color.Empty;
-			this.btnN3.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnN3.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnN3.DataIdent = "";
 			this.btnN3.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnN3.DropDownMenu = null;
@@ -894,7 +894,7 @@ namespace FZ_CustomControl
 			// btnATrans
 			// 
 			this.btnATrans.BorderColor = System.Drawing.Color.Empty;
-			this.btnATrans.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnATrans.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnATrans.DataIdent = "";
 			this.btnATrans.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnATrans.DropDownMenu = null;
@@ -920,7 +920,7 @@ namespace FZ_CustomControl
 			// btnAR
 			// 
 			this.btnAR.BorderColor = System.Drawing.Color.Empty;
-			this.btnAR.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAR.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAR.DataIdent = "";
 			this.btnAR.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAR.DropDownMenu = null;
@@ -945,7 +945,7 @@ namespace FZ_CustomControl
 			// btnAI
 			// 
 			this.btnAI.BorderColor = System.Drawing.Color.Empty;
-			this.btnAI.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAI.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAI.DataIdent = "";
 			this.btnAI.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAI.DropDownMenu = null;
@@ -970,7 +970,7 @@ namespace FZ_CustomControl
 			// btnAZ
 			// 
 			this.btnAZ.BorderColor = System.Drawing.Color.Empty;
-			this.btnAZ.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAZ.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAZ.DataIdent = "";
 			this.btnAZ.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAZ.DropDownMenu = null;
@@ -995,7 +995,7 @@ namespace FZ_CustomControl
 			// btnAQ
 			// 
 			this.btnAQ.BorderColor = System.Drawing.Color.Empty;
-			this.btnAQ.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAQ.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAQ.DataIdent = "";
 			this.btnAQ.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAQ.DropDownMenu = null;
@@ -1020,7 +1020,7 @@ namespace FZ_CustomControl
 			// btnAH
 			// 
 			this.btnAH.BorderColor = System.Drawing.Color.Empty;
-			this.btnAH.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAH.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAH.DataIdent = "";
 			this.btnAH.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAH.DropDownMenu = null;
@@ -1045,7 +1045,7 @@ namespace FZ_CustomControl
 			// btnAY
 			// 
 			this.btnAY.BorderColor = System.Drawing.Color.Empty;
-			this.btnAY.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAY.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAY.DataIdent = "";
 			this.btnAY.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAY.DropDownMenu = null;
@@ -1070,7 +1070,7 @@ namespace FZ_CustomControl
 			// btnAP
 			// 
 			this.btnAP.BorderColor = System.Drawing.Color.Empty;
-			this.btnAP.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAP.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAP.DataIdent = "";
 			this.btnAP.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAP.DropDownMenu = null;
@@ -1095,7 +1095,7 @@ namespace FZ_CustomControl
 			// btnAG
 			// 
 			this.btnAG.BorderColor = System.Drawing.Color.Empty;
-			this.btnAG.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAG.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAG.DataIdent = "";
 			this.btnAG.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAG.DropDownMenu = null;
@@ -1120,7 +1120,7 @@ namespace FZ_CustomControl
 			// btnAX
 			// 
 			this.btnAX.BorderColor = System.Drawing.Color.Empty;
-			this.btnAX.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAX.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAX.DataIdent = "";
 			this.btnAX.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAX.DropDownMenu = null;
@@ -1145,7 +1145,7 @@ namespace FZ_CustomControl
 			// btnAO
 			// 
 			this.btnAO.BorderColor = System.Drawing.Color.Empty;
-			this.btnAO.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAO.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAO.DataIdent = "";
 			this.btnAO.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAO.DropDownMenu = null;
@@ -1170,7 +1170,7 @@ namespace FZ_CustomControl
 			// btnAF
 			// 
 			this.btnAF.BorderColor = System.Drawing.Color.Empty;
-			this.btnAF.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAF.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAF.DataIdent = "";
 			this.btnAF.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAF.DropDownMenu = null;
@@ -1195,7 +1195,7 @@ namespace FZ_CustomControl
 			// btnAW
 			// 
 			this.btnAW.BorderColor = System.Drawing.Color.Empty;
-			this.btnAW.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAW.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAW.DataIdent = "";
 			this.btnAW.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAW.DropDownMenu = null;
@@ -1220,7 +1220,7 @@ namespace FZ_CustomControl
 			// btnAN
 			// 
 			this.btnAN.BorderColor = System.Drawing.Color.Empty;
-			this.btnAN.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAN.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAN.DataIdent = "";
 			this.btnAN.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAN.DropDownMenu = null;
@@ -1245,7 +1245,7 @@ namespace FZ_CustomControl
 			// btnAE
 			// 
 			this.btnAE.BorderColor = System.Drawing.Color.Empty;
-			this.btnAE.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAE.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAE.DataIdent = "";
 			this.btnAE.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAE.DropDownMenu = null;
@@ -1270,7 +1270,7 @@ namespace FZ_CustomControl
 			// btnAV
 			// 
 			this.btnAV.BorderColor = System.Drawing.Color.Empty;
-			this.btnAV.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAV.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAV.DataIdent = "";
 			this.btnAV.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAV.DropDownMenu = null;
@@ -1295,7 +1295,7 @@ namespace FZ_CustomControl
 			// btnAM
 			// 
 			this.btnAM.BorderColor = System.Drawing.Color.Empty;
-			this.btnAM.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAM.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAM.DataIdent = "";
 			this.btnAM.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAM.DropDownMenu = null;
@@ -1320,7 +1320,7 @@ namespace FZ_CustomControl
 			// btnAD
 			// 
 			this.btnAD.BorderColor = System.Drawing.Color.Empty;
-			this.btnAD.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAD.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAD.DataIdent = "";
 			this.btnAD.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAD.DropDownMenu = null;
@@ -1345,7 +1345,7 @@ namespace FZ_CustomControl
 			// btnAU
 			// 
 			this.btnAU.BorderColor = System.Drawing.Color.Empty;
-			this.btnAU.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAU.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAU.DataIdent = "";
 			this.btnAU.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAU.DropDownMenu = null;
@@ -1370,7 +1370,7 @@ namespace FZ_CustomControl
 			// btnAL
 			// 
 			this.btnAL.BorderColor = System.Drawing.Color.Empty;
-			this.btnAL.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAL.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAL.DataIdent = "";
 			this.btnAL.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAL.DropDownMenu = null;
@@ -1395,7 +1395,7 @@ namespace FZ_CustomControl
 			// btnAC
 			// 
 			this.btnAC.BorderColor = System.Drawing.Color.Empty;
-			this.btnAC.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAC.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAC.DataIdent = "";
 			this.btnAC.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAC.DropDownMenu = null;
@@ -1420,7 +1420,7 @@ namespace FZ_CustomControl
 			// btnAT
 			// 
 			this.btnAT.BorderColor = System.Drawing.Color.Empty;
-			this.btnAT.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAT.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAT.DataIdent = "";
 			this.btnAT.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAT.DropDownMenu = null;
@@ -1445,7 +1445,7 @@ namespace FZ_CustomControl
 			// btnAK
 			// 
 			this.btnAK.BorderColor = System.Drawing.Color.Empty;
-			this.btnAK.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAK.DataIdent = "";
 			this.btnAK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAK.DropDownMenu = null;
@@ -1470,7 +1470,7 @@ namespace FZ_CustomControl
 			// btnAB
 			// 
 			this.btnAB.BorderColor = System.Drawing.Color.Empty;
-			this.btnAB.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAB.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAB.DataIdent = "";
 			this.btnAB.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAB.DropDownMenu = null;
@@ -1495,7 +1495,7 @@ namespace FZ_CustomControl
 			// btnAS
 			// 
 			this.btnAS.BorderColor = System.Drawing.Color.Empty;
-			this.btnAS.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAS.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAS.DataIdent = "";
 			this.btnAS.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAS.DropDownMenu = null;
@@ -1520,7 +1520,7 @@ namespace FZ_CustomControl
 			// btnAJ
 			// 
 			this.btnAJ.BorderColor = System.Drawing.Color.Empty;
-			this.btnAJ.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAJ.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAJ.DataIdent = "";
 			this.btnAJ.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAJ.DropDownMenu = null;
@@ -1545,7 +1545,7 @@ namespace FZ_CustomControl
 			// btnAA
 			// 
 			this.btnAA.BorderColor = System.Drawing.Color.Empty;
-			this.btnAA.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnAA.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnAA.DataIdent = "";
 			this.btnAA.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnAA.DropDownMenu = null;
@@ -1607,7 +1607,7 @@ namespace FZ_CustomControl
 			// btnS28
 			// 
 			this.btnS28.BorderColor = System.Drawing.Color.Empty;
-			this.btnS28.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS28.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS28.DataIdent = "";
 			this.btnS28.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS28.DropDownMenu = null;
@@ -1632,7 +1632,7 @@ namespace FZ_CustomControl
 			// btnS18
 			// 
 			this.btnS18.BorderColor = System.Drawing.Color.Empty;
-			this.btnS18.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS18.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS18.DataIdent = "";
 			this.btnS18.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS18.DropDownMenu = null;
@@ -1657,7 +1657,7 @@ namespace FZ_CustomControl
 			// btnS08
 			// 
 			this.btnS08.BorderColor = System.Drawing.Color.Empty;
-			this.btnS08.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS08.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS08.DataIdent = "";
 			this.btnS08.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS08.DropDownMenu = null;
@@ -1682,7 +1682,7 @@ namespace FZ_CustomControl
 			// btnS27
 			// 
 			this.btnS27.BorderColor = System.Drawing.Color.Empty;
-			this.btnS27.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS27.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS27.DataIdent = "";
 			this.btnS27.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS27.DropDownMenu = null;
@@ -1707,7 +1707,7 @@ namespace FZ_CustomControl
 			// btnS17
 			// 
 			this.btnS17.BorderColor = System.Drawing.Color.Empty;
-			this.btnS17.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS17.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS17.DataIdent = "";
 			this.btnS17.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS17.DropDownMenu = null;
@@ -1732,7 +1732,7 @@ namespace FZ_CustomControl
 			// btnS07
 			// 
 			this.btnS07.BorderColor = System.Drawing.Color.Empty;
-			this.btnS07.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS07.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS07.DataIdent = "";
 			this.btnS07.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS07.DropDownMenu = null;
@@ -1757,7 +1757,7 @@ namespace FZ_CustomControl
 			// btnS26
 			// 
 			this.btnS26.BorderColor = System.Drawing.Color.Empty;
-			this.btnS26.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS26.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS26.DataIdent = "";
 			this.btnS26.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS26.DropDownMenu = null;
@@ -1782,7 +1782,7 @@ namespace FZ_CustomControl
 			// btnS16
 			// 
 			this.btnS16.BorderColor = System.Drawing.Color.Empty;
-			this.btnS16.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS16.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS16.DataIdent = "";
 			this.btnS16.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS16.DropDownMenu = null;
@@ -1807,7 +1807,7 @@ namespace FZ_CustomControl
 			// btnS06
 			// 
 			this.btnS06.BorderColor = System.Drawing.Color.Empty;
-			this.btnS06.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS06.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS06.DataIdent = "";
 			this.btnS06.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS06.DropDownMenu = null;
@@ -1832,7 +1832,7 @@ namespace FZ_CustomControl
 			// btnS25
 			// 
 			this.btnS25.BorderColor = System.Drawing.Color.Empty;
-			this.btnS25.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS25.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS25.DataIdent = "";
 			this.btnS25.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS25.DropDownMenu = null;
@@ -1857,7 +1857,7 @@ namespace FZ_CustomControl
 			// btnS15
 			// 
 			this.btnS15.BorderColor = System.Drawing.Color.Empty;
-			this.btnS15.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS15.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS15.DataIdent = "";
 			this.btnS15.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS15.DropDownMenu = null;
@@ -1882,7 +1882,7 @@ namespace FZ_CustomControl
 			// btnS05
 			// 
 			this.btnS05.BorderColor = System.Drawing.Color.Empty;
-			this.btnS05.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS05.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS05.DataIdent = "";
 			this.btnS05.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS05.DropDownMenu = null;
@@ -1907,7 +1907,7 @@ namespace FZ_CustomControl
 			// btnS24
 			// 
 			this.btnS24.BorderColor = System.Drawing.Color.Empty;
-			this.btnS24.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS24.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS24.DataIdent = "";
 			this.btnS24.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS24.DropDownMenu = null;
@@ -1932,7 +1932,7 @@ namespace FZ_CustomControl
 			// btnS14
 			// 
 			this.btnS14.BorderColor = System.Drawing.Color.Empty;
-			this.btnS14.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS14.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS14.DataIdent = "";
 			this.btnS14.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS14.DropDownMenu = null;
@@ -1957,7 +1957,7 @@ namespace FZ_CustomControl
 			// btnS04
 			// 
 			this.btnS04.BorderColor = System.Drawing.Color.Empty;
-			this.btnS04.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS04.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS04.DataIdent = "";
 			this.btnS04.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS04.DropDownMenu = null;
@@ -1982,7 +1982,7 @@ namespace FZ_CustomControl
 			// btnS32
 			// 
 			this.btnS32.BorderColor = System.Drawing.Color.Empty;
-			this.btnS32.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS32.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS32.DataIdent = "";
 			this.btnS32.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS32.DropDownMenu = null;
@@ -2007,7 +2007,7 @@ namespace FZ_CustomControl
 			// btnS23
 			// 
 			this.btnS23.BorderColor = System.Drawing.Color.Empty;
-			this.btnS23.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS23.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS23.DataIdent = "";
 			this.btnS23.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS23.DropDownMenu = null;
@@ -2032,7 +2032,7 @@ namespace FZ_CustomControl
 			// btnS13
 			// 
 			this.btnS13.BorderColor = System.Drawing.Color.Empty;
-			this.btnS13.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS13.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS13.DataIdent = "";
 			this.btnS13.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS13.DropDownMenu = null;
@@ -2057,7 +2057,7 @@ namespace FZ_CustomControl
 			// btnS03
 			// 
 			this.btnS03.BorderColor = System.Drawing.Color.Empty;
-			this.btnS03.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS03.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS03.DataIdent = "";
 			this.btnS03.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS03.DropDownMenu = null;
@@ -2082,7 +2082,7 @@ namespace FZ_CustomControl
 			// btnS22
 			// 
 			this.btnS22.BorderColor = System.Drawing.Color.Empty;
-			this.btnS22.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS22.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS22.DataIdent = "";
 			this.btnS22.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS22.DropDownMenu = null;
@@ -2107,7 +2107,7 @@ namespace FZ_CustomControl
 			// btnS12
 			// 
 			this.btnS12.BorderColor = System.Drawing.Color.Empty;
-			this.btnS12.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS12.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS12.DataIdent = "";
 			this.btnS12.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS12.DropDownMenu = null;
@@ -2132,7 +2132,7 @@ namespace FZ_CustomControl
 			// btnS02
 			// 
 			this.btnS02.BorderColor = System.Drawing.Color.Empty;
-			this.btnS02.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS02.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS02.DataIdent = "";
 			this.btnS02.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS02.DropDownMenu = null;
@@ -2157,7 +2157,7 @@ namespace FZ_CustomControl
 			// btnS31
 			// 
 			this.btnS31.BorderColor = System.Drawing.Color.Empty;
-			this.btnS31.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS31.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS31.DataIdent = "";
 			this.btnS31.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS31.DropDownMenu = null;
@@ -2182,7 +2182,7 @@ namespace FZ_CustomControl
 			// btnS21
 			// 
 			this.btnS21.BorderColor = System.Drawing.Color.Empty;
-			this.btnS21.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS21.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS21.DataIdent = "";
 			this.btnS21.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS21.DropDownMenu = null;
@@ -2207,7 +2207,7 @@ namespace FZ_CustomControl
 			// btnS11
 			// 
 			this.btnS11.BorderColor = System.Drawing.Color.Empty;
-			this.btnS11.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS11.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS11.DataIdent = "";
 			this.btnS11.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS11.DropDownMenu = null;
@@ -2232,7 +2232,7 @@ namespace FZ_CustomControl
 			// btnS01
 			// 
 			this.btnS01.BorderColor = System.Drawing.Color.Empty;
-			this.btnS01.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS01.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS01.DataIdent = "";
 			this.btnS01.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS01.DropDownMenu = null;
@@ -2257,7 +2257,7 @@ namespace FZ_CustomControl
 			// btnS30
 			// 
 			this.btnS30.BorderColor = System.Drawing.Color.Empty;
-			this.btnS30.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS30.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS30.DataIdent = "";
 			this.btnS30.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS30.DropDownMenu = null;
@@ -2282,7 +2282,7 @@ namespace FZ_CustomControl
 			// btnS20
 			// 
 			this.btnS20.BorderColor = System.Drawing.Color.Empty;
-			this.btnS20.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS20.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS20.DataIdent = "";
 			this.btnS20.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS20.DropDownMenu = null;
@@ -2307,7 +2307,7 @@ namespace FZ_CustomControl
 			// btnS10
 			// 
 			this.btnS10.BorderColor = System.Drawing.Color.Empty;
-			this.btnS10.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS10.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS10.DataIdent = "";
 			this.btnS10.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS10.DropDownMenu = null;
@@ -2332,7 +2332,7 @@ namespace FZ_CustomControl
 			// btnS00
 			// 
 			this.btnS00.BorderColor = System.Drawing.Color.Empty;
-			this.btnS00.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnS00.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnS00.DataIdent = "";
 			this.btnS00.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnS00.DropDownMenu = null;
@@ -2419,7 +2419,7 @@ namespace FZ_CustomControl
 			// btnJEnter
 			// 
 			this.btnJEnter.BorderColor = System.Drawing.Color.Empty;
-			this.btnJEnter.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJEnter.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJEnter.DataIdent = "";
 			this.btnJEnter.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJEnter.DropDownMenu = null;
@@ -2445,7 +2445,7 @@ namespace FZ_CustomControl
 			// btnJTrans
 			// 
 			this.btnJTrans.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTrans.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTrans.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTrans.DataIdent = "";
 			this.btnJTrans.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTrans.DropDownMenu = null;
@@ -2471,7 +2471,7 @@ namespace FZ_CustomControl
 			// btnJChange
 			// 
 			this.btnJChange.BorderColor = System.Drawing.Color.Empty;
-			this.btnJChange.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJChange.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJChange.DataIdent = "";
 			this.btnJChange.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJChange.DropDownMenu = null;
@@ -2497,7 +2497,7 @@ namespace FZ_CustomControl
 			// btnJMaru
 			// 
 			this.btnJMaru.BorderColor = System.Drawing.Color.Empty;
-			this.btnJMaru.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJMaru.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJMaru.DataIdent = "";
 			this.btnJMaru.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJMaru.DropDownMenu = null;
@@ -2522,7 +2522,7 @@ namespace FZ_CustomControl
 			// btnJTen
 			// 
 			this.btnJTen.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTen.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTen.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTen.DataIdent = "";
 			this.btnJTen.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTen.DropDownMenu = null;
@@ -2547,7 +2547,7 @@ namespace FZ_CustomControl
 			// btnJPoint
 			// 
 			this.btnJPoint.BorderColor = System.Drawing.Color.Empty;
-			this.btnJPoint.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJPoint.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJPoint.DataIdent = "";
 			this.btnJPoint.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJPoint.DropDownMenu = null;
@@ -2572,7 +2572,7 @@ namespace FZ_CustomControl
 			// btnJRo
 			// 
 			this.btnJRo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJRo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJRo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJRo.DataIdent = "";
 			this.btnJRo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJRo.DropDownMenu = null;
@@ -2597,7 +2597,7 @@ namespace FZ_CustomControl
 			// btnJPeriod
 			// 
 			this.btnJPeriod.BorderColor = System.Drawing.Color.Empty;
-			this.btnJPeriod.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJPeriod.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJPeriod.DataIdent = "";
 			this.btnJPeriod.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJPeriod.DropDownMenu = null;
@@ -2622,7 +2622,7 @@ namespace FZ_CustomControl
 			// btnJMo
 			// 
 			this.btnJMo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJMo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJMo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJMo.DataIdent = "";
 			this.btnJMo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJMo.DropDownMenu = null;
@@ -2647,7 +2647,7 @@ namespace FZ_CustomControl
 			// btnJHo
 			// 
 			this.btnJHo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJHo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJHo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJHo.DataIdent = "";
 			this.btnJHo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJHo.DropDownMenu = null;
@@ -2672,7 +2672,7 @@ namespace FZ_CustomControl
 			// btnJLine
 			// 
 			this.btnJLine.BorderColor = System.Drawing.Color.Empty;
-			this.btnJLine.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJLine.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJLine.DataIdent = "";
 			this.btnJLine.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJLine.DropDownMenu = null;
@@ -2697,7 +2697,7 @@ namespace FZ_CustomControl
 			// btnJRe
 			// 
 			this.btnJRe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJRe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJRe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJRe.DataIdent = "";
 			this.btnJRe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJRe.DropDownMenu = null;
@@ -2722,7 +2722,7 @@ namespace FZ_CustomControl
 			// btnJCamma
 			// 
 			this.btnJCamma.BorderColor = System.Drawing.Color.Empty;
-			this.btnJCamma.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJCamma.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJCamma.DataIdent = "";
 			this.btnJCamma.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJCamma.DropDownMenu = null;
@@ -2747,7 +2747,7 @@ namespace FZ_CustomControl
 			// btnJMe
 			// 
 			this.btnJMe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJMe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJMe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJMe.DataIdent = "";
 			this.btnJMe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJMe.DropDownMenu = null;
@@ -2772,7 +2772,7 @@ namespace FZ_CustomControl
 			// btnJHe
 			// 
 			this.btnJHe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJHe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJHe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJHe.DataIdent = "";
 			this.btnJHe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJHe.DropDownMenu = null;
@@ -2797,7 +2797,7 @@ namespace FZ_CustomControl
 			// btnJNn
 			// 
 			this.btnJNn.BorderColor = System.Drawing.Color.Empty;
-			this.btnJNn.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJNn.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJNn.DataIdent = "";
 			this.btnJNn.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJNn.DropDownMenu = null;
@@ -2822,7 +2822,7 @@ namespace FZ_CustomControl
 			// btnJRu
 			// 
 			this.btnJRu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJRu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJRu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJRu.DataIdent = "";
 			this.btnJRu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJRu.DropDownMenu = null;
@@ -2847,7 +2847,7 @@ namespace FZ_CustomControl
 			// btnJYo
 			// 
 			this.btnJYo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJYo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJYo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJYo.DataIdent = "";
 			this.btnJYo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJYo.DropDownMenu = null;
@@ -2872,7 +2872,7 @@ namespace FZ_CustomControl
 			// btnJMu
 			// 
 			this.btnJMu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJMu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJMu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJMu.DataIdent = "";
 			this.btnJMu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJMu.DropDownMenu = null;
@@ -2897,7 +2897,7 @@ namespace FZ_CustomControl
 			// btnJHu
 			// 
 			this.btnJHu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJHu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJHu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJHu.DataIdent = "";
 			this.btnJHu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJHu.DropDownMenu = null;
@@ -2922,7 +2922,7 @@ namespace FZ_CustomControl
 			// btnJWo
 			// 
 			this.btnJWo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJWo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJWo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJWo.DataIdent = "";
 			this.btnJWo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJWo.DropDownMenu = null;
@@ -2947,7 +2947,7 @@ namespace FZ_CustomControl
 			// btnJRi
 			// 
 			this.btnJRi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJRi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJRi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJRi.DataIdent = "";
 			this.btnJRi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJRi.DropDownMenu = null;
@@ -2972,7 +2972,7 @@ namespace FZ_CustomControl
 			// btnJYu
 			// 
 			this.btnJYu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJYu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJYu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJYu.DataIdent = "";
 			this.btnJYu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJYu.DropDownMenu = null;
@@ -2997,7 +2997,7 @@ namespace FZ_CustomControl
 			// btnJMi
 			// 
 			this.btnJMi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJMi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJMi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJMi.DataIdent = "";
 			this.btnJMi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJMi.DropDownMenu = null;
@@ -3022,7 +3022,7 @@ namespace FZ_CustomControl
 			// btnJHi
 			// 
 			this.btnJHi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJHi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJHi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJHi.DataIdent = "";
 			this.btnJHi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJHi.DropDownMenu = null;
@@ -3047,7 +3047,7 @@ namespace FZ_CustomControl
 			// btnJWa
 			// 
 			this.btnJWa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJWa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJWa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJWa.DataIdent = "";
 			this.btnJWa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJWa.DropDownMenu = null;
@@ -3072,7 +3072,7 @@ namespace FZ_CustomControl
 			// btnJRa
 			// 
 			this.btnJRa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJRa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJRa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJRa.DataIdent = "";
 			this.btnJRa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJRa.DropDownMenu = null;
@@ -3097,7 +3097,7 @@ namespace FZ_CustomControl
 			// btnJYa
 			// 
 			this.btnJYa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJYa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJYa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJYa.DataIdent = "";
 			this.btnJYa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJYa.DropDownMenu = null;
@@ -3122,7 +3122,7 @@ namespace FZ_CustomControl
 			// btnJMa
 			// 
 			this.btnJMa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJMa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJMa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJMa.DataIdent = "";
 			this.btnJMa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJMa.DropDownMenu = null;
@@ -3147,7 +3147,7 @@ namespace FZ_CustomControl
 			// btnJHa
 			// 
 			this.btnJHa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJHa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJHa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJHa.DataIdent = "";
 			this.btnJHa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJHa.DropDownMenu = null;
@@ -3172,7 +3172,7 @@ namespace FZ_CustomControl
 			// btnJNo
 			// 
 			this.btnJNo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJNo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJNo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJNo.DataIdent = "";
 			this.btnJNo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJNo.DropDownMenu = null;
@@ -3197,7 +3197,7 @@ namespace FZ_CustomControl
 			// btnJTo
 			// 
 			this.btnJTo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTo.DataIdent = "";
 			this.btnJTo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTo.DropDownMenu = null;
@@ -3222,7 +3222,7 @@ namespace FZ_CustomControl
 			// btnJSo
 			// 
 			this.btnJSo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJSo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJSo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJSo.DataIdent = "";
 			this.btnJSo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJSo.DropDownMenu = null;
@@ -3247,7 +3247,7 @@ namespace FZ_CustomControl
 			// btnJKo
 			// 
 			this.btnJKo.BorderColor = System.Drawing.Color.Empty;
-			this.btnJKo.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJKo.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJKo.DataIdent = "";
 			this.btnJKo.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJKo.DropDownMenu = null;
@@ -3272,7 +3272,7 @@ namespace FZ_CustomControl
 			// btnJO
 			// 
 			this.btnJO.BorderColor = System.Drawing.Color.Empty;
-			this.btnJO.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJO.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJO.DataIdent = "";
 			this.btnJO.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJO.DropDownMenu = null;
@@ -3297,7 +3297,7 @@ namespace FZ_CustomControl
 			// btnJNe
 			// 
 			this.btnJNe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJNe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJNe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJNe.DataIdent = "";
 			this.btnJNe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJNe.DropDownMenu = null;
@@ -3322,7 +3322,7 @@ namespace FZ_CustomControl
 			// btnJTe
 			// 
 			this.btnJTe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTe.DataIdent = "";
 			this.btnJTe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTe.DropDownMenu = null;
@@ -3347,7 +3347,7 @@ namespace FZ_CustomControl
 			// btnJSe
 			// 
 			this.btnJSe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJSe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJSe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJSe.DataIdent = "";
 			this.btnJSe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJSe.DropDownMenu = null;
@@ -3372,7 +3372,7 @@ namespace FZ_CustomControl
 			// btnJKe
 			// 
 			this.btnJKe.BorderColor = System.Drawing.Color.Empty;
-			this.btnJKe.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJKe.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJKe.DataIdent = "";
 			this.btnJKe.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJKe.DropDownMenu = null;
@@ -3397,7 +3397,7 @@ namespace FZ_CustomControl
 			// btnJE
 			// 
 			this.btnJE.BorderColor = System.Drawing.Color.Empty;
-			this.btnJE.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJE.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJE.DataIdent = "";
 			this.btnJE.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJE.DropDownMenu = null;
@@ -3422,7 +3422,7 @@ namespace FZ_CustomControl
 			// btnJNu
 			// 
 			this.btnJNu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJNu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJNu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJNu.DataIdent = "";
 			this.btnJNu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJNu.DropDownMenu = null;
@@ -3447,7 +3447,7 @@ namespace FZ_CustomControl
 			// btnJTu
 			// 
 			this.btnJTu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTu.DataIdent = "";
 			this.btnJTu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTu.DropDownMenu = null;
@@ -3472,7 +3472,7 @@ namespace FZ_CustomControl
 			// btnJSu
 			// 
 			this.btnJSu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJSu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJSu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJSu.DataIdent = "";
 			this.btnJSu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJSu.DropDownMenu = null;
@@ -3497,7 +3497,7 @@ namespace FZ_CustomControl
 			// btnJKu
 			// 
 			this.btnJKu.BorderColor = System.Drawing.Color.Empty;
-			this.btnJKu.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJKu.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJKu.DataIdent = "";
 			this.btnJKu.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJKu.DropDownMenu = null;
@@ -3522,7 +3522,7 @@ namespace FZ_CustomControl
 			// btnJU
 			// 
 			this.btnJU.BorderColor = System.Drawing.Color.Empty;
-			this.btnJU.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJU.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJU.DataIdent = "";
 			this.btnJU.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJU.DropDownMenu = null;
@@ -3547,7 +3547,7 @@ namespace FZ_CustomControl
 			// btnJNi
 			// 
 			this.btnJNi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJNi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJNi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJNi.DataIdent = "";
 			this.btnJNi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJNi.DropDownMenu = null;
@@ -3572,7 +3572,7 @@ namespace FZ_CustomControl
 			// btnJTi
 			// 
 			this.btnJTi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTi.DataIdent = "";
 			this.btnJTi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTi.DropDownMenu = null;
@@ -3597,7 +3597,7 @@ namespace FZ_CustomControl
 			// btnJSi
 			// 
 			this.btnJSi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJSi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJSi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJSi.DataIdent = "";
 			this.btnJSi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJSi.DropDownMenu = null;
@@ -3622,7 +3622,7 @@ namespace FZ_CustomControl
 			// btnJKi
 			// 
 			this.btnJKi.BorderColor = System.Drawing.Color.Empty;
-			this.btnJKi.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJKi.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJKi.DataIdent = "";
 			this.btnJKi.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJKi.DropDownMenu = null;
@@ -3647,7 +3647,7 @@ namespace FZ_CustomControl
 			// btnJI
 			// 
 			this.btnJI.BorderColor = System.Drawing.Color.Empty;
-			this.btnJI.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJI.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJI.DataIdent = "";
 			this.btnJI.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJI.DropDownMenu = null;
@@ -3672,7 +3672,7 @@ namespace FZ_CustomControl
 			// btnJNa
 			// 
 			this.btnJNa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJNa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJNa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJNa.DataIdent = "";
 			this.btnJNa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJNa.DropDownMenu = null;
@@ -3697,7 +3697,7 @@ namespace FZ_CustomControl
 			// btnJTa
 			// 
 			this.btnJTa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJTa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJTa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJTa.DataIdent = "";
 			this.btnJTa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJTa.DropDownMenu = null;
@@ -3722,7 +3722,7 @@ namespace FZ_CustomControl
 			// btnJSa
 			// 
 			this.btnJSa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJSa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJSa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJSa.DataIdent = "";
 			this.btnJSa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJSa.DropDownMenu = null;
@@ -3747,7 +3747,7 @@ namespace FZ_CustomControl
 			// btnJKa
 			// 
 			this.btnJKa.BorderColor = System.Drawing.Color.Empty;
-			this.btnJKa.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJKa.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJKa.DataIdent = "";
 			this.btnJKa.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJKa.DropDownMenu = null;
@@ -3772,7 +3772,7 @@ namespace FZ_CustomControl
 			// btnJA
 			// 
 			this.btnJA.BorderColor = System.Drawing.Color.Empty;
-			this.btnJA.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnJA.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnJA.DataIdent = "";
 			this.btnJA.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnJA.DropDownMenu = null;
@@ -3847,7 +3847,7 @@ namespace FZ_CustomControl
 			// 
 			this.btnCancel.Anchor = System.Windows.Forms.AnchorStyles.Bottom;
 			this.btnCancel.BorderColor = System.Drawing.Color.Empty;
-			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnCancel.DataIdent = "";
 			this.btnCancel.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnCancel.DropDownMenu = null;
@@ -3874,7 +3874,7 @@ namespace FZ_CustomControl
 			// 
 			this.btnOK.Anchor = System.Windows.Forms.AnchorStyles.Bottom;
 			this.btnOK.BorderColor = System.Drawing.Color.Empty;
-			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.Push;
+			this.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton;
 			this.btnOK.DataIdent = "";
 			this.btnOK.DataType = FZ_CustomControl.DATATYPE.None;
 			this.btnOK.DropDownMenu = null;

@@ -17,7 +17,7 @@ namespace FZ_CustomControl
 		private Color foreColor;
 		private Color subtextColor;
 		internal ImageList imageList = null;
-		private UnitList parent;
+		private UnitFlow parent;
 		private bool indicator = false;
 		/// <summary>
 		/// Stays -1 until an image index is given by a constructor or the ImageIndex property.
@@ -287,7 +287,7 @@ namespace FZ_CustomControl
 		/// <summary>
 		/// Parent
 		/// </summary>
-		internal UnitList Parent
+		internal UnitFlow Parent
 		{
 			get
 			{
