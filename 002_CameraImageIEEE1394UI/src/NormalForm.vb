@@ -421,7 +421,7 @@ Public Class NormalForm
     Private Sub figSetArea_ModeChanged(ByVal sender As Object, ByVal e As FZ_CustomControl.FigEditModeEventArgs) Handles figSetArea.ModeChanged
         ' Live display is turned off while a figure is edited so the drawn figure stays on a still
         ' image.
-        If e.Mode = FZ_CustomControl.FigEditMode.GraphicMode Then
+        If e.Mode = FZ_CustomControl.FigEditMode.Editing Then
             ' ダイレクト表示ＯＦＦ
             imgMain.throughDisp = False
             ' 図形登録コントロールの画像コントロールを設定

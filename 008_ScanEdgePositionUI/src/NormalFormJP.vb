@@ -158,7 +158,7 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub figsetArea_ModeChanged(ByVal sender As Object, ByVal e As FZ_CustomControl.FigEditModeEventArgs) Handles figsetArea.ModeChanged
-        If e.Mode = FigEditMode.ANGLE_SETTING Then
+        If e.Mode = FigEditMode.Editing Then
             ' Saved here so that a cancelled figure edit can put the checkbox back.
             isFixScanLine = chkFixScanWidth.Checked
             chkFixScanWidth.Visible = True

@@ -663,7 +663,7 @@ Partial Public Class NormalForm
             Case 1
                 ' While a figure is being drawn, the mask and edit buttons are hidden. On leaving
                 ' that mode, the mask button's enabled state is recomputed from figure 3.
-                If e.Mode = FZ_CustomControl.FigEditMode.Figure Then
+                If e.Mode = FZ_CustomControl.FigEditMode.Editing Then
                     btnSmallMask.Visible = False
                     btnSmallEdit.Visible = False
                 Else
@@ -681,7 +681,7 @@ Partial Public Class NormalForm
                 End If
             Case 0
                 ' Same rule for the model tab, recomputed from figure 0.
-                If e.Mode = FZ_CustomControl.FigEditMode.Figure Then
+                If e.Mode = FZ_CustomControl.FigEditMode.Editing Then
                     btnMask.Visible = False
                     btnEdit.Visible = False
                 Else

@@ -336,7 +336,7 @@ Partial Public Class NormalForm
         'unitNo.0.1 - 放物線の頂点座標
         'unitNo.0.2 - 放物線の開始点座標
         'unitNo.0.3 - 放物線の終了点座標
-        If e.Mode = FigEditMode.approximateModeEnd Then
+        If e.Mode = FigEditMode.Editing Then
             ' Only the approximateModeEnd mode moves the highlighted sub number to base plus 2.
             ' Every other mode returns to the base key.
             imgMain.subNo = (innerUnitNo + 1) * Me.DATABOUNDARY + 2

@@ -320,8 +320,8 @@ namespace CameraImage_UI
         {
             imgMain.magnification = -1;
             imgMain.unitNo = unitNo;
-            iSelectCanmeraNo = System.Convert.ToInt32(System.Math.Round(get_UnitDataN("cameraNo")));
-            set_UnitDataN("cameraNo", 0);
+            iSelectCanmeraNo = System.Convert.ToInt32(System.Math.Round(this["cameraNo"]));
+            this["cameraNo"] = 0;
 
             // 画像ウィンドウ設定
             imgMain.throughDisp = true;
@@ -337,7 +337,7 @@ namespace CameraImage_UI
             DataLoad();
             // 拡大倍率および原点のデータ初期化
             int i;
-            double val = get_UnitDataN("SetupSampling");
+            double val = this["SetupSampling"];
             for (i = 0; i < 4; i++)
             {
                 bSelectIndex[i] = 0;
@@ -353,7 +353,7 @@ namespace CameraImage_UI
                 return;
 
             DataSave();
-            double wwork = get_UnitDataN("initialSampling");
+            double wwork = this["initialSampling"];
             lbcLineBright.VisibleChanged(false);
             DialogResult = System.Windows.Forms.DialogResult.OK;
             FZ_FormBase.FZ_FormBase.ImageUpdate();
@@ -365,7 +365,7 @@ namespace CameraImage_UI
             if (bInit == false)
                 return;
 
-            double wwork = get_UnitDataN("initialSampling");
+            double wwork = this["initialSampling"];
             lbcLineBright.VisibleChanged(false);
             DialogResult = System.Windows.Forms.DialogResult.Cancel;
             Close();
@@ -385,7 +385,7 @@ namespace CameraImage_UI
                 return;
 
             lstPointSet.Items.Clear();
-            set_UnitDataN("samplingPointNum", 0);
+            this["samplingPointNum"] = 0;
             int iPage = tcNormal.SelectedIndex;
             if (iPage >= 0 && iPage < 4)
             {
@@ -400,7 +400,7 @@ namespace CameraImage_UI
                 btnOK.Location = new System.Drawing.Point(201, 645);
                 btnCancel.Location = new System.Drawing.Point(287, 645);
                 iCameraNo = iPage;
-                set_UnitDataN("cameraNo", iPage);
+                this["cameraNo"] = iPage;
                 FZ_FormBase.FZ_FormBase.ImageUpdate();
                 DataLoad();
                 imgMain.Refresh();
@@ -449,7 +449,7 @@ namespace CameraImage_UI
             btnOK.Location = new System.Drawing.Point(201, 645);
             btnCancel.Location = new System.Drawing.Point(287, 645);
 
-            bSelectIndex[System.Convert.ToInt32(System.Math.Round(get_UnitDataN("cameraNo")))] = i;
+            bSelectIndex[System.Convert.ToInt32(System.Math.Round(this["cameraNo"]))] = i;
 
             if (i == 2)
             {
@@ -494,16 +494,16 @@ namespace CameraImage_UI
             {
                 if (rdoSampling.Checked == true)
                 {
-                    set_UnitDataN("operateSamplingNo", 0);
+                    this["operateSamplingNo"] = 0;
                 }
                 else
                 {
-                    set_UnitDataN("operateSamplingNo", -1);
+                    this["operateSamplingNo"] = -1;
                 }
             }
             else
             {
-                set_UnitDataN("operateSamplingNo", -1);
+                this["operateSamplingNo"] = -1;
             }
         }
 
@@ -689,7 +689,7 @@ namespace CameraImage_UI
 
         private void DataSave()
         {
-            set_UnitDataN("cameraNo", iSelectCanmeraNo);
+            this["cameraNo"] = iSelectCanmeraNo;
         }
 
         private void DataLoad()
@@ -726,7 +726,7 @@ namespace CameraImage_UI
 
                 // 輝度ライン
                 lbcLineBright.DataLoad(iCameraNo);
-                iLenzkind = System.Convert.ToInt32(System.Math.Round(get_UnitDataN("checkLenz" + iCameraNo.ToString())));
+                iLenzkind = System.Convert.ToInt32(System.Math.Round(this["checkLenz" + iCameraNo.ToString()]));
                 string s = get_UnitDataS("whiteBalance" + iCameraNo.ToString());
                 var s2Array = Strings.Split(s, ",");
                 if (s2Array.Length == 3)
@@ -736,8 +736,8 @@ namespace CameraImage_UI
                     sldBlue.Measurement = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(s2Array[2]);
                 }
 
-                sldZoom.Measurement = (int)System.Math.Round(get_UnitDataN("zoom" + iCameraNo.ToString()));
-                sldFocus.Measurement = (int)System.Math.Round(get_UnitDataN("focus" + iCameraNo.ToString()));
+                sldZoom.Measurement = (int)System.Math.Round(this["zoom" + iCameraNo.ToString()]);
+                sldFocus.Measurement = (int)System.Math.Round(this["focus" + iCameraNo.ToString()]);
                 sldAilis.DataIdent = "iris" + iCameraNo.ToString();
                 rdoPoint.Checked = true;
                 grpPointSet.TitleText = GetText("PointAppointment");
@@ -765,7 +765,7 @@ namespace CameraImage_UI
 
         private void ChangeTabDispay()
         {
-            int curno = System.Convert.ToInt32(System.Math.Round(get_UnitDataN("cameraNo")));
+            int curno = System.Convert.ToInt32(System.Math.Round(this["cameraNo"]));
             int iSelNo = bSelectIndex[curno];
             int i = iSelNo;
 
@@ -837,13 +837,13 @@ namespace CameraImage_UI
         private void DispCameraSelect()
         {
             cmbCameraNo.SelectedIndex = iSelectCanmeraNo;
-            set_UnitDataN("cameraNo", iSelectCanmeraNo);
+            this["cameraNo"] = iSelectCanmeraNo;
         }
 
         private void cmbCameraNo_SelectedIndexChanged(object sender, System.EventArgs e)
         {
             iSelectCanmeraNo = cmbCameraNo.SelectedIndex;
-            set_UnitDataN("cameraNo", iSelectCanmeraNo);
+            this["cameraNo"] = iSelectCanmeraNo;
             SelectedCameraChanged(cmbCameraNo.SelectedIndex);
         }
 
@@ -913,7 +913,7 @@ namespace CameraImage_UI
                     CheckSamplingFase();
                 }
 
-                set_UnitDataN("operateSamplingNo", 0);
+                this["operateSamplingNo"] = 0;
             }
 
             tsbNormal2.Enabled = true;
