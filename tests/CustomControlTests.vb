@@ -15,71 +15,66 @@ Public Class CustomControlTests
     End Function
 
     ''' <summary>
-    ''' A setup form of unit 2 (its own ProcItemForm) with controls bound to that unit (UnitNo -1)
-    ''' and one unbound box.
+    ''' 058's setup form for unit 2, opened as its Main opens it (through its own ProcItemForm).
     ''' </summary>
-    Private Shared Function NewSetupForm(ByRef num As NumericBox, ByRef chk As CheckBoxEx, ByRef cmb As ComboBoxEx, ByRef free As NumericBox) As ProcItemForm.ProcItemForm
+    Private Shared Function OpenDefectForm(Optional ByVal extra As Control = Nothing) As Defect_UI.NormalForm
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "checkMeasurementType", 1.0)
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "criteriaValue", 120.0)
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "measArea", 1.0)
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "upperDefect", 3.0)
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "lowerDefect", 0.0)
         ProcItemForm.Initialize.unitNo = UNIT
-        Dim form As New ProcItemForm.ProcItemForm()
-        Dim grp As New GroupPanel()
-        num = New NumericBox() With {.DataType = DATATYPE.UnitData, .UnitNo = -1, .DataIdent = "gain", .MaxValue = 100, .DecimalDigits = 1}
-        chk = New CheckBoxEx() With {.DataType = DATATYPE.UnitData, .UnitNo = -1, .DataIdent = "reverse", .ValueOn = 1, .ValueOff = 0}
-        cmb = New ComboBoxEx() With {.DataType = DATATYPE.UnitData, .UnitNo = -1, .DataIdent = "kind"}
-        cmb.Items.AddRange(New Object() {"A", "B", "C"})
-        free = New NumericBox() With {.DataType = DATATYPE.None, .UnitNo = -1, .DataIdent = "gainFree", .MaxValue = 100}
-        grp.Controls.Add(num)
-        grp.Controls.Add(chk)
-        grp.Controls.Add(cmb)
-        grp.Controls.Add(free)
-        form.Controls.Add(grp)
+        Dim form As New Defect_UI.NormalForm()
+        If extra IsNot Nothing Then form.Controls.Add(extra)
+        form.Show()
         Return form
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
     <Fact>
     Public Sub BoundControlsReadOnLoadAndWriteBack()
-        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "gain", 12.5)
-        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "reverse", 1.0)
-        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "kind", 2.0)
-        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "gainFree", 7.0)
-        Dim num As NumericBox = Nothing, chk As CheckBoxEx = Nothing, cmb As ComboBoxEx = Nothing, free As NumericBox = Nothing
-        Using form As ProcItemForm.ProcItemForm = NewSetupForm(num, chk, cmb, free)
-            form.Show()
-
-            Assert.Equal(12.5, num.Value)
-            Assert.True(chk.Checked)
-            Assert.Equal(2, cmb.SelectedIndex)
+        ' An unbound box on the same form, with the ident of a bound one.
+        Dim free As New NumericBox() With {.DataType = DATATYPE.None, .UnitNo = -1, .DataIdent = "criteriaValue", .MaxValue = 999}
+        Using form As Defect_UI.NormalForm = OpenDefectForm(free)
+            Dim numJudge As NumericBox = Find(Of NumericBox)(form, "numJudge")
+            Dim chkMeasArea As CheckBoxEx = Find(Of CheckBoxEx)(form, "chkMeasArea")
+            Dim cmbUpper As ComboBoxEx = Find(Of ComboBoxEx)(form, "cmbUpper")
+            Assert.Equal(120.0, numJudge.Value)
+            Assert.True(chkMeasArea.Checked)
+            Assert.Equal(3, cmbUpper.SelectedIndex)
             Assert.Equal(0.0, free.Value)
 
-            num.Value = 40.5
-            chk.Checked = False
-            cmb.SelectedIndex = 1
+            numJudge.Value = 200
+            chkMeasArea.Checked = False
+            cmbUpper.SelectedIndex = 5
             free.Value = 55
 
-            Assert.Equal(40.5, GetN("gain"))
-            Assert.Equal(0.0, GetN("reverse"))
-            Assert.Equal(1.0, GetN("kind"))
-            Assert.Equal(7.0, GetN("gainFree"))
+            Assert.Equal(200.0, GetN("criteriaValue"))
+            Assert.Equal(0.0, GetN("measArea"))
+            Assert.Equal(5.0, GetN("upperDefect"))
+            Assert.Equal(0.0, GetN("lowerDefect"))
             form.Close()
         End Using
     End Sub
 
     <Fact>
     Public Sub StopChangeEventHoldsCodeWrites()
-        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "gain", 3.0)
-        Dim num As NumericBox = Nothing, chk As CheckBoxEx = Nothing, cmb As ComboBoxEx = Nothing, free As NumericBox = Nothing
-        Using form As ProcItemForm.ProcItemForm = NewSetupForm(num, chk, cmb, free)
-            form.Show()
+        Using form As Defect_UI.NormalForm = OpenDefectForm()
+            Dim num As NumericBox = Find(Of NumericBox)(form, "numJudge")
             Dim raised As Integer = 0
             AddHandler num.ValueChanged, Sub(s, e) raised += 1
 
             num.StopChangeEvent = True
             num.Value = 9
             num.StopChangeEvent = False
-            Assert.Equal(3.0, GetN("gain"))
+            Assert.Equal(120.0, GetN("criteriaValue"))
             Assert.Equal(0, raised)
 
             num.Value = 8
-            Assert.Equal(8.0, GetN("gain"))
+            Assert.Equal(8.0, GetN("criteriaValue"))
             Assert.Equal(1, raised)
             form.Close()
         End Using
