@@ -32,7 +32,7 @@ Partial Public Class FZ_FlowForm
             ttl = GetText("FlowErrorTitle")
             msg = GetText("FlowError1") & vbCrLf & GetText("FlowError2")
 
-            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -47,7 +47,7 @@ Partial Public Class FZ_FlowForm
 
                 ttl = GetText("FlowErrorTitle")
                 msg = GetText("FlowWarnMsg6")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
 
                 Exit Sub
             End If
@@ -59,7 +59,7 @@ Partial Public Class FZ_FlowForm
 
                 ttl = GetText("FlowWarnTitle")
                 msg = GetText("FlowWarnMsg1") & vbCrLf & GetText("FlowWarnMsg2")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
             'フォルダ貼付時の親フォルダのレベル確認
@@ -71,7 +71,7 @@ Partial Public Class FZ_FlowForm
 
                     ttl = GetText("FlowWarnTitle")
                     msg = GetText("FlowWarnMsg5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
             Next
@@ -85,13 +85,13 @@ Partial Public Class FZ_FlowForm
 
                 ttl = GetText("FlowErrorTitle")
                 msg = GetText("FlowError1") & vbCrLf & GetText("FlowError2")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Else
                 ' FlowWarnMsg9 is shown after a successful multi-unit insert as well.
                 OpenTextData("FZ-Flow")
                 ttl = GetText("FlowWarnTitle")
                 msg = GetText("FlowWarnMsg9")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
         Else
             ' Only nodes with a non-negative ImageIndex are inserted, and that ImageIndex is the
@@ -106,7 +106,7 @@ Partial Public Class FZ_FlowForm
 
                     ttl = GetText("FlowErrorTitle")
                     msg = GetText("FlowWarnMsg6")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
 
@@ -138,7 +138,7 @@ Partial Public Class FZ_FlowForm
 
             Dim ttl As String = GetText("FlowErrorTitle")
             Dim msg As String = GetText("FlowError1") & vbCrLf & GetText("FlowError2")
-            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -153,7 +153,7 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowErrorTitle")
                 Dim msg As String = GetText("FlowWarnMsg6")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
 
                 Exit Sub
             End If
@@ -167,12 +167,12 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowErrorTitle")
                 Dim msg As String = GetText("FlowError1") & vbCrLf & GetText("FlowError2")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Else
                 OpenTextData("FZ-Flow")
                 Dim ttl As String = GetText("FlowWarnTitle")
                 Dim msg As String = GetText("FlowWarnMsg9")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
 
             End If
         Else
@@ -212,7 +212,7 @@ Partial Public Class FZ_FlowForm
             OpenTextData("FZ-Flow")
             Dim ttl As String = GetText("FlowErrorTitle")
             Dim msg As String = GetText("FlowError1") & vbCrLf & GetText("FlowError2")
-            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -224,7 +224,7 @@ Partial Public Class FZ_FlowForm
 
             Dim ttl As String = GetText("FlowErrorTitle")
             Dim msg As String = GetText("FlowWarnMsg6")
-            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -269,7 +269,7 @@ Partial Public Class FZ_FlowForm
             OpenTextData("FZ-Flow")
             Dim ttl As String = GetText("FlowWarnTitle")
             Dim msg As String = GetText("FlowWarnMsg5")
-            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -286,7 +286,7 @@ Partial Public Class FZ_FlowForm
 
             Dim ttl As String = GetText("FlowErrorTitle")
             Dim msg As String = GetText("FlowWarnMsg6")
-            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -328,7 +328,7 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowErrorTitle")
                 Dim msg As String = GetText("FlowWarnMsg6")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             End If
 
@@ -339,7 +339,7 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowWarnTitle")
                 Dim msg As String = GetText("FlowWarnMsg1") & vbCrLf & GetText("FlowWarnMsg2")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
             If UnitFlow1.SelectItem.isFolder = True Then
@@ -351,7 +351,7 @@ Partial Public Class FZ_FlowForm
 
                     Dim ttl As String = GetText("FlowWarnTitle")
                     Dim msg As String = GetText("FlowWarnMsg5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
                 ' When CheckMoveUnitCount fails, the user can still confirm. Any answer other than
@@ -373,7 +373,7 @@ Partial Public Class FZ_FlowForm
 
                     Dim ttl As String = GetText("FlowErrorTitle")
                     Dim msg As String = GetText("FlowError5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 End If
             Else
                 '選択位置を入れ替え
@@ -382,7 +382,7 @@ Partial Public Class FZ_FlowForm
 
                     Dim ttl As String = GetText("FlowErrorTitle")
                     Dim msg As String = GetText("FlowError5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 End If
             End If
 
@@ -418,7 +418,7 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowErrorTitle")
                 Dim msg As String = GetText("FlowWarnMsg6")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             End If
 
@@ -429,7 +429,7 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowWarnTitle")
                 Dim msg As String = GetText("FlowWarnMsg1") & vbCrLf & GetText("FlowWarnMsg2")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
             If UnitFlow1.SelectItem.isFolder = True Then
@@ -445,7 +445,7 @@ Partial Public Class FZ_FlowForm
 
                     Dim ttl As String = GetText("FlowWarnTitle")
                     Dim msg As String = GetText("FlowWarnMsg5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
 
@@ -469,7 +469,7 @@ Partial Public Class FZ_FlowForm
 
                     Dim ttl As String = GetText("FlowErrorTitle")
                     Dim msg As String = GetText("FlowError5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 End If
             Else
                 '選択位置を入れ替え
@@ -478,7 +478,7 @@ Partial Public Class FZ_FlowForm
 
                     Dim ttl As String = GetText("FlowErrorTitle")
                     Dim msg As String = GetText("FlowError5")
-                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 End If
             End If
 
@@ -514,7 +514,7 @@ Partial Public Class FZ_FlowForm
 
                 Dim ttl As String = GetText("FlowErrorTitle")
                 Dim msg As String = GetText("FlowWarnMsg6")
-                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(ttl, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             End If
 

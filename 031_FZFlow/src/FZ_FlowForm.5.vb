@@ -52,7 +52,7 @@ Partial Public Class FZ_FlowForm
             Me.PasteFlg = False
 
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -66,14 +66,14 @@ Partial Public Class FZ_FlowForm
             If isCameraImageUnit(0) Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
             '連続選択かつ先頭のアイテムが選択されている場合
         ElseIf chkSelCnt.Checked = True And m_CopyItemArray(0) = 0 Then
             If isCameraImageUnit(0) Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
         End If
 
@@ -82,14 +82,14 @@ Partial Public Class FZ_FlowForm
             If m_UnitNo = GetUnitCount() Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             Else
                 FindNode = UnitFlow1.GetUnitFlowItem(m_UnitNo)
                 If FindNode.ItemIdent = FOLDER_ED Then
                     Me.OpenTextData("FZ-Flow")
                     FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                    Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                    Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
             End If
@@ -152,14 +152,14 @@ Partial Public Class FZ_FlowForm
         If UnitFlow1.SelectedItemArray.Count = 0 Or (chkSelCnt.Checked = False And UnitFlow1.SelectUnitNo = GetUnitCount()) Then
             Me.PasteFlg = False '2007.1.23 add
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False) '2007.1.15 add
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False) '2007.1.15 add
             Call SetButtonControl()
             Exit Sub
         End If
 
         If ChkSelectedItemArray() = False Then
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg3"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False) '2007.1.15 add
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg3"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False) '2007.1.15 add
             Call SetButtonControl()
             Exit Sub
         End If
@@ -181,7 +181,7 @@ Partial Public Class FZ_FlowForm
         'ユニット数は10000が限界
         If GetUnitCount() > MaxUnitCount Then
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -189,7 +189,7 @@ Partial Public Class FZ_FlowForm
             ' A SelectUnitNo of -1 means nothing is selected, so there is no paste target.
             If UnitFlow1.SelectUnitNo = -1 Then
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             End If
             m_UnitNo = UnitFlow1.SelectItem.UnitNo
@@ -197,12 +197,12 @@ Partial Public Class FZ_FlowForm
             If m_UnitNo = 0 And isCameraImageUnit(0) Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
             'ｺﾋﾟｰアイテムが選択されていない場合
             If m_CopyItemCount <= 0 Then
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False) '2007.1.15 add
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False) '2007.1.15 add
                 Exit Sub
             End If
 
@@ -210,7 +210,7 @@ Partial Public Class FZ_FlowForm
             For i = 0 To m_CopyItemCount - 1
                 If ChkPasteToChild(m_CopyItemArray(i), m_UnitNo) = False Then
                     Me.OpenTextData("FZ-Flow")
-                    FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg4"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False) '2007.2.7 add
+                    FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg4"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False) '2007.2.7 add
                     Exit Sub
                 End If
             Next
@@ -218,7 +218,7 @@ Partial Public Class FZ_FlowForm
             For i = 0 To m_CopyItemCount - 1
                 If Not ChkPasteUnitLevel(m_CopyItemArray(i), m_UnitNo) Then
                     Me.OpenTextData("FZ-Flow")
-                    FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
             Next
@@ -226,7 +226,7 @@ Partial Public Class FZ_FlowForm
             If m_CopyItemArray.Length > 1 Or ChkFolderSelected(m_CopyItemArray(0)) Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                     Me.GetText("FlowWarnMsg9"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                     Me.GetText("FlowWarnMsg9"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
 
@@ -235,7 +235,7 @@ Partial Public Class FZ_FlowForm
             '選択されているアイテムをコピー
             If Not AddItemArray(m_UnitNo) Then
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
             UnitFlow1.RefreshEnabled = False
@@ -278,7 +278,7 @@ Partial Public Class FZ_FlowForm
            (ToNode.UnitNo = 0 And isCameraImageUnit(0)) Then
             Me.OpenTextData("FZ-Flow")
             FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                            Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                            Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
         End If
 
         '最後のアイテムか判定
@@ -286,14 +286,14 @@ Partial Public Class FZ_FlowForm
             If FromNode.UnitNo = GetUnitCount() Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             Else
                 Dim m_SelItem = UnitFlow1.GetUnitFlowItem(FromNode.UnitNo)
                 If m_SelItem.ItemIdent = FOLDER_ED Then
                     Me.OpenTextData("FZ-Flow")
                     FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                    Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                    Me.GetText("FlowWarnMsg8"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
             End If
@@ -303,14 +303,14 @@ Partial Public Class FZ_FlowForm
         'ペースト先をチェックする　フォルダ開始～終了間のレベルが違う単品ユニットは移動できない
         If ChkPasteToChild(FromNode.UnitNo, ToNode.UnitNo) = False Then
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg4"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg4"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
         'フォルダー
         If Not ChkPasteUnitLevel(FromNode.UnitNo, ToNode.UnitNo) Then
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -324,7 +324,7 @@ Partial Public Class FZ_FlowForm
                 Me.OpenTextData("FZ-Flow")
                 If FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
                                           Me.GetText("MoveUnitConfirm1") + vbCrLf + Me.GetText("MoveUnitConfirm2") _
-                                          , FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.CANCEL_OK, False) <> Windows.Forms.DialogResult.OK Then
+                                          , FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) <> Windows.Forms.DialogResult.OK Then
                     UnitFlow1.RefreshEnabled = True
                     Exit Sub
                 End If
@@ -336,7 +336,7 @@ Partial Public Class FZ_FlowForm
             ' stays at ToNode.UnitNo.
             If MoveUnitFolder(FromNode.UnitNo, lto2) < 0 Then
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
         ElseIf ToNode.UnitNo = FromNode.UnitNo + 1 Then
@@ -347,7 +347,7 @@ Partial Public Class FZ_FlowForm
                 Me.OpenTextData("FZ-Flow")
                 If FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
                                           Me.GetText("MoveUnitConfirm1") + vbCrLf + Me.GetText("MoveUnitConfirm2") _
-                                          , FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.CANCEL_OK, False) <> Windows.Forms.DialogResult.OK Then
+                                          , FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) <> Windows.Forms.DialogResult.OK Then
                     UnitFlow1.RefreshEnabled = True
                     Exit Sub
                 End If
@@ -361,7 +361,7 @@ Partial Public Class FZ_FlowForm
                 lTo = ToNode.UnitNo - lDef
             Else
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
         End If
@@ -417,7 +417,7 @@ Partial Public Class FZ_FlowForm
         ''' ユニット数は10001以上にはならない
         If GetUnitCount() > MaxUnitCount Then
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -458,7 +458,7 @@ Partial Public Class FZ_FlowForm
         ''' ユニット数は10001以上にはならない
         If GetUnitCount() > MaxUnitCount Then
             Me.OpenTextData("FZ-Flow")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Exit Sub
         End If
 
@@ -494,14 +494,14 @@ Partial Public Class FZ_FlowForm
             If m_UnitNo = 0 And isCameraImageUnit(0) Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                Me.GetText("FlowWarnMsg1") + vbCrLf + Me.GetText("FlowWarnMsg2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
 
             'コピーアイテムが選択されていない場合
             If m_DragItemCount <= 0 Then
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowWarnMsg6"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                 Exit Sub
             End If
 
@@ -512,7 +512,7 @@ Partial Public Class FZ_FlowForm
                 ' UnitFlow1's own folder ranges.
                 If ChkPasteUnitLevel2(m_DragItemArray(i), m_UnitNo) = False Then
                     Me.OpenTextData("FZ-Flow")
-                    FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                    FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
                 End If
             Next
@@ -522,11 +522,11 @@ Partial Public Class FZ_FlowForm
             '選択されているアイテムをコピー
             If Not AddItemArray2(m_UnitNo) Then
                 Me.OpenTextData("FZ-Flow")
-                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Else
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), _
-                     Me.GetText("FlowWarnMsg9"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                     Me.GetText("FlowWarnMsg9"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
 

@@ -143,7 +143,7 @@ Partial Public Class FZ_AdjustmentForm
 
             Dim aTitle As String = Me.GetText("ErrorTitle")
             Dim aMsg As String = Me.GetText("ErrorMemory1") + vbCrLf + Me.GetText("ErrorMemory2")
-            FZ_PanDASupport.FZ_SharedClass.ShowMsg(aTitle, aMsg, ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            FZ_PanDASupport.FZ_SharedClass.ShowMsg(aTitle, aMsg, ConfirmForm.BUTTON_TYPE.OK, False)
         End Try
     End Sub
 
@@ -167,7 +167,7 @@ Partial Public Class FZ_AdjustmentForm
             aTitle = Me.GetText("CameraTitle")
             aMsg = Me.GetText("CameraError2")
             FZ_PanDASupport.FZ_SharedClass.ShowMsg(aTitle, aMsg, _
-                                                    ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                                    ConfirmForm.BUTTON_TYPE.OK, False)
         End If
 
         If (CheckSystemDate() = False) Then
@@ -175,7 +175,7 @@ Partial Public Class FZ_AdjustmentForm
             aMsg = Me.GetText("ErrorTime1") + vbCrLf + _
                    Me.GetText("ErrorTime2")
             FZ_PanDASupport.FZ_SharedClass.ShowMsg(aTitle, aMsg, _
-                                                   ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                                                   ConfirmForm.BUTTON_TYPE.OK, False)
         End If
 
         HideBackground(False, False)
@@ -453,7 +453,7 @@ Partial Public Class FZ_AdjustmentForm
                     Exit For
                 End If
                 If wndImage(index).Visible And _
-                   wndImage(index).ImageMode = IMG_MODE.LAST_TAKEN Then
+                   wndImage(index).ImageMode = IMG_MODE.LastNG Then
                     modeCurrent = 2
                 End If
             Next
@@ -468,7 +468,7 @@ Partial Public Class FZ_AdjustmentForm
                 Case 1
                     aMode = IMG_MODE.FREEZE
                 Case 2
-                    aMode = IMG_MODE.LAST_TAKEN
+                    aMode = IMG_MODE.LastNG
                 Case Else
                     result = -2
                     Exit Sub

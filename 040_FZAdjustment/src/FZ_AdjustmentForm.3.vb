@@ -26,7 +26,7 @@ Partial Public Class FZ_AdjustmentForm
     Private Sub miViewLastNG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miViewLastNG.Click
         ' False applies LAST_NG only to the active window, unlike the combo box, which follows
         ' chkApplyAll.
-        ChangeImageMode(FZ_PanDASupport.FZ_SharedClass.IMG_MODE.LAST_NG, False)
+        ChangeImageMode(FZ_PanDASupport.FZ_SharedClass.IMG_MODE.LastNG, False)
     End Sub
 
     '【機能】
@@ -708,7 +708,7 @@ Partial Public Class FZ_AdjustmentForm
         ElseIf cmbImgMode.SelectedIndex = 1 Then
             ChangeImageMode(FZ_SharedClass.IMG_MODE.FREEZE, chkApplyAll.Checked)
         ElseIf cmbImgMode.SelectedIndex = 2 Then
-            ChangeImageMode(FZ_SharedClass.IMG_MODE.LAST_NG, chkApplyAll.Checked)
+            ChangeImageMode(FZ_SharedClass.IMG_MODE.LastNG, chkApplyAll.Checked)
         End If
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class FZ_AdjustmentForm
 
         Dim Captin As String = GetText("CrearMeasurementTitle")
         Dim Text As String = GetText("CrearMeasurementConfirm")
-        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OKCancel) = Windows.Forms.DialogResult.OK Then
+        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK_CANCEL) = Windows.Forms.DialogResult.OK Then
             ClearMeasureData()
             RefreshTextWindow()
             RefreshJudgeWindow()
@@ -61,7 +61,7 @@ Partial Public Class FZ_AdjustmentForm
 
         Dim Captin As String = GetText("CrearLoggingImageTitle")
         Dim Text As String = GetText("CrearLoggingImageConfirm")
-        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OKCancel) = Windows.Forms.DialogResult.OK Then
+        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK_CANCEL) = Windows.Forms.DialogResult.OK Then
             ClearImageLogCount()
             ' A logged image chosen for remeasuring would no longer exist after the log is
             ' cleared, so select-image mode is switched off.
@@ -91,7 +91,7 @@ Partial Public Class FZ_AdjustmentForm
             OpenTextData("FZ-PanDASupport")   'テキスト読込
             Dim Captin As String = GetText("ErrorTitle")
             Dim Text As String = GetText("ErrorMemory1") & vbCrLf & GetText("ErrorMemory2")
-            Call ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.Err)
+            Call ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK)
         End Try
 
         HideBackground(False)
@@ -103,7 +103,7 @@ Partial Public Class FZ_AdjustmentForm
 
         Dim Captin As String = GetText("SaveDataTitle")
         Dim Text As String = GetText("SaveDataConfirm")
-        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.YesNo) = Windows.Forms.DialogResult.Yes Then
+        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.YES_NO) = Windows.Forms.DialogResult.Yes Then
             With New SaveProgressForm(AddressOf SaveSettingProcess)
                 .ShowDialog()
                 .Dispose()
@@ -503,7 +503,7 @@ Partial Public Class FZ_AdjustmentForm
                 MeasureStop()
                 Dim Captin As String = GetText("MenuRemeasure")
                 Dim Text As String = GetText("SelectImageErrorAccess1") & vbCrLf & GetText("SelectImageErrorAccess2")
-                ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.Err)
+                ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK)
                 SetRemeasFilePath("")
                 chkMeasSelectImg.Checked = False
                 ChangeEnableControlSelectImg(False)

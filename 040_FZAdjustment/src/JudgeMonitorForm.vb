@@ -67,7 +67,7 @@ Public Class JudgeMonitorForm
             Case 1 : ｌblResultMsg.Text = GetText("JudgeMonitor1") + "OK" + GetText("JudgeMonitor2")
             Case -1 : ｌblResultMsg.Text = GetText("JudgeMonitor1") + "NG" + GetText("JudgeMonitor2")
         End Select
-        FolderBrowser1.RootFolder = FZ_Main.FZ_MainForm.GetFolderPath(FZ_PanDASupport.FZ_SharedClass.FOLDERNAME.ORIGINAL)
+        FolderBrowser1.RootFolder = FZ_Main.FZ_MainForm.GetFolderPath(FZ_PanDASupport.FZ_SharedClass.FOLDERNAME.Root)
         btnAdjust.Text = GetText("JudgeMonitorBtn0")
         btnMoveImage.Text = GetText("JudgeMonitorBtn1")
         btnVoid.Text = GetText("JudgeMonitorBtn2")

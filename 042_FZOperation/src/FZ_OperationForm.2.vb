@@ -82,7 +82,7 @@ Partial Public Class FZ_OperationForm
             OpenTextData(IDENT_FZMAIN)
             Dim strTitle As String = GetText("ErrorTitle")
             Dim strMsg As String = GetText("ErrorMemory1") & vbCrLf & GetText("ErrorMemory2")
-            ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+            ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK, False)
         End Try
     End Sub
 
@@ -100,14 +100,14 @@ Partial Public Class FZ_OperationForm
             If CheckCameraConnection() = False Then
                 Dim strTitle As String = GetText("CameraTitle")
                 Dim strMsg As String = GetText("CameraError2")
-                ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
             ' システム日時をチェックする
             If CheckSystemDate() = False Then
                 Dim strTitle As String = GetText("ErrorTitle")
                 Dim strMsg As String = GetText("ErrorTime1") & vbCrLf & GetText("ErrorTime2")
-                ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK_ONLY, False)
+                ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
             HideBackground(False)                                                       ' T02.02 低解像度用
@@ -380,13 +380,13 @@ Partial Public Class FZ_OperationForm
         If argumentCount = 0 Then
             '現在表示している画像の内、一枚目の画像のモードを適用
             For i As Integer = 1 To 4
-                If wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.MD_THR Then
+                If wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.Through Then
                     mode = 0
                     Exit For
-                ElseIf wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.MD_FRE Then
+                ElseIf wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.Freeze Then
                     mode = 1
                     Exit For
-                ElseIf wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.MD_LAS Then
+                ElseIf wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.LastNG Then
                     mode = 2
                     Exit For
                 End If
@@ -397,11 +397,11 @@ Partial Public Class FZ_OperationForm
             Dim imgMode As IMG_MODE
             Select Case CInt(argumentVisual(0))
                 Case 0
-                    imgMode = IMG_MODE.MD_THR
+                    imgMode = IMG_MODE.Through
                 Case 1
-                    imgMode = IMG_MODE.MD_FRE
+                    imgMode = IMG_MODE.Freeze
                 Case 2
-                    imgMode = IMG_MODE.MD_LAS
+                    imgMode = IMG_MODE.LastNG
                 ' Any other value returns -2 and leaves the image mode unchanged.
                 Case Else
                     result = -2
@@ -430,7 +430,7 @@ Partial Public Class FZ_OperationForm
 
     Private Sub btnAdjustForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If PasswordEntry(PASSWORD_BIT.BIT_OPERATION) = False Then Exit Sub
+        If PasswordEntry(PASSWORD_BIT.SwitchAdjust) = False Then Exit Sub
         ExitCode = -1                                                                   ' フォーム終了コードを「画面遷移」にセット
         Me.Close()
 
@@ -579,7 +579,7 @@ Partial Public Class FZ_OperationForm
             ' In full view the mode label comes from window 1. Any mode other than through is
             ' shown as freeze.
             Select Case wndImage(1).ImageMode                                           ' ダミーイメージウィンドウ０を作ったので、全画面表示中の画像モードは１へ移動
-                Case IMG_MODE.MD_THR
+                Case IMG_MODE.Through
                     lblImgMode.Text = GetText("MenuThrough")
                 Case Else
                     lblImgMode.Text = GetText("MenuFreeze")
@@ -597,17 +597,17 @@ Partial Public Class FZ_OperationForm
     End Sub
 
     Private Sub btnPanelCtrl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanelCtrl.Click
-        If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = False Then Exit Sub
+        If PasswordEntry(PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
         PnlCtrlOnButton()
     End Sub
 
     Private Sub btnPanel0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel0.Click
-        If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = False Then Exit Sub
+        If PasswordEntry(PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
         PreviewOnButton()
     End Sub
 
     Private Sub btnPanel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel1.Click
-        If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = False Then Exit Sub
+        If PasswordEntry(PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
         FlowOnButton()
     End Sub
 
@@ -652,7 +652,7 @@ Partial Public Class FZ_OperationForm
             ' panel. A larger movement is a drag. If the password is refused, the size stored at
             ' MouseDown is restored.
             If pnl_move_Y < 3 And pnl_move_Y > -3 Then
-                If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = True Then
+                If PasswordEntry(PASSWORD_BIT.ChangeLayout) = True Then
                     DetailOnButton()
                 Else
                     RestorePanelSize(2)
@@ -660,7 +660,7 @@ Partial Public Class FZ_OperationForm
                 End If
 
             ElseIf pnl_move_Y >= 3 Or pnl_move_Y <= -3 Then
-                If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = True Then
+                If PasswordEntry(PASSWORD_BIT.ChangeLayout) = True Then
                     CalcPnlMove(e.Y)
                 Else
                     RestorePanelSize(2)
@@ -671,7 +671,7 @@ Partial Public Class FZ_OperationForm
     End Sub
 
     Private Sub btnPanel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel3.Click
-        If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = False Then Exit Sub
+        If PasswordEntry(PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
         WindowNaviOnButton()
     End Sub
 
@@ -680,9 +680,9 @@ Partial Public Class FZ_OperationForm
         ' When panel 4 is already open, the adjustment-set password is required. Otherwise the
         ' adjustment-execution password is required.
         If m_pnlOpened(4) Then
-            If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_SET) = False Then Exit Sub
+            If PasswordEntry(PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
         Else
-            If PasswordEntry(PASSWORD_BIT.BIT_ADJUSTMENT_EXECUTION) = False Then Exit Sub
+            If PasswordEntry(PASSWORD_BIT.ToolBox) = False Then Exit Sub
         End If
         AdjustmentOnButton()
     End Sub
@@ -755,9 +755,9 @@ Partial Public Class FZ_OperationForm
     Private Sub SetImageModeControl(ByVal mode As IMG_MODE)
         OpenTextData(IDENT_FZMAIN)
         Select Case mode
-            Case IMG_MODE.MD_THR
+            Case IMG_MODE.Through
                 lblImgMode.Text = GetText("MenuThrough")
-            Case IMG_MODE.MD_FRE
+            Case IMG_MODE.Freeze
                 lblImgMode.Text = GetText("MenuFreeze")
             Case Else
                 lblImgMode.Text = GetText("MenuLastNG")

@@ -212,7 +212,7 @@ Partial Public Class FZ_OperationForm
 		Dim pnlNo As Integer = CInt(Val(Replace(strBtnName, BTN_SHORTCUT_NAME, "")))
 		strFuncID = m_FuncID(pnlNo)
 		If strFuncID = "SC_NONSTOP" Then
-			If PasswordEntry(PASSWORD_BIT.AutoAdjustment) = False Then
+			If PasswordEntry(PASSWORD_BIT.NonStopAdjust) = False Then
 				Exit Sub
 			End If
 
@@ -249,7 +249,7 @@ Partial Public Class FZ_OperationForm
 
 			Select Case strFuncID
 				Case "SC_OPERATION"
-					If PasswordEntry(PASSWORD_BIT.Operation) = False Then
+					If PasswordEntry(PASSWORD_BIT.SwitchAdjust) = False Then
 						Exit Sub
 					End If
 					Me.ExitCode = -1
@@ -284,7 +284,7 @@ Partial Public Class FZ_OperationForm
 					Call HideBackground(True, False)
 					strTitle = GetText("SaveDataTitle")
 					strMessage = GetText("SaveDataConfirm")
-					If ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.YesNo, False) = Windows.Forms.DialogResult.Yes Then
+					If ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.YES_NO, False) = Windows.Forms.DialogResult.Yes Then
 						obj = New SaveProgressForm(AddressOf SaveSettingProcess, Nothing, 1, 1)
 						obj.ShowDialog()
 						obj.Dispose()
@@ -327,7 +327,7 @@ Partial Public Class FZ_OperationForm
 					Call HideBackground(True, False)
 					strTitle = GetText("CrearMeasurementTitle")
 					strMessage = GetText("CrearMeasurementConfirm")
-					If ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.OKCancel, False) = Windows.Forms.DialogResult.OK Then
+					If ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) = Windows.Forms.DialogResult.OK Then
 						Call ClearMeasureData()
 						Call RefreshTextWindow()
 						Call RefreshJudgeWindow()
@@ -342,7 +342,7 @@ Partial Public Class FZ_OperationForm
 					Call HideBackground(True, False)
 					strTitle = GetText("CrearLoggingImageTitle")
 					strMessage = GetText("CrearLoggingImageConfirm")
-					If ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.OKCancel, False) = Windows.Forms.DialogResult.OK Then
+					If ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) = Windows.Forms.DialogResult.OK Then
 						Call ClearImageLogCount()
 					End If
 					Call HideBackground(False, False)
@@ -429,7 +429,7 @@ Partial Public Class FZ_OperationForm
 		Dim privilege As Boolean
 		Dim systemdata As Main_SystemData
 
-		privilege = PasswordProtected(PASSWORD_BIT.PasswordForPanel)
+		privilege = PasswordProtected(PASSWORD_BIT.ToolBox)
 		systemdata = New Main_SystemData()
 		systemdata.Load()
 		m_pnlCtrlOpened = systemdata.PanelControlOpened()

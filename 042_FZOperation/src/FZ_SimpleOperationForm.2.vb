@@ -344,7 +344,7 @@ Partial Public Class FZ_SimpleOperationForm
                 Case "SC_OPERATION"
                     ' Leaving requires the start/stop measurement password; if it is refused,
                     ' nothing changes.
-                    If FZ_SharedClass.PasswordEntry(FZ_PanDASupport.FZ_SharedClass.PASSWORD_BIT.pasBIT1_START_STOP_MEASURE) = False Then Exit Sub
+                    If FZ_SharedClass.PasswordEntry(FZ_PanDASupport.FZ_SharedClass.PASSWORD_BIT.SwitchAdjust) = False Then Exit Sub
 
                     ' ExitCode is set before Close so it is already in place when closing is
                     ' handled.
@@ -386,7 +386,7 @@ Partial Public Class FZ_SimpleOperationForm
                     Call HideBackground(True, False)
                     Dim title As String = GetText("SaveDataTitle")             'パラメータ保存
                     Dim msg As String = GetText("SaveDataConfirm")             'システムに記憶されている現在のパラメータを保存します。
-                    If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.btYesNo, False) = Windows.Forms.DialogResult.Yes Then
+                    If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.YES_NO, False) = Windows.Forms.DialogResult.Yes Then
                         ' The save runs inside a progress dialog that calls SaveSettingProcess.
                         Dim fm As New FZ_PanDASupport.SaveProgressForm(AddressOf SaveSettingProcess, Nothing, 1, 1)
                         fm.ShowDialog()
@@ -435,7 +435,7 @@ Partial Public Class FZ_SimpleOperationForm
                     Call HideBackground(True, False)
                     Dim title As String = GetText("CrearMeasurementTitle")     '検査データクリア
                     Dim msg As String = GetText("CrearMeasurementConfirm")     '全ての検査データをクリアします。
-                    If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.btOkCancel, False) = Windows.Forms.DialogResult.OK Then
+                    If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) = Windows.Forms.DialogResult.OK Then
                         MainForm.ClearMeasureData()                        '検査データ削除
                         ' Both windows are refreshed after clearing so they stop showing the
                         ' removed data.
@@ -451,7 +451,7 @@ Partial Public Class FZ_SimpleOperationForm
                     Call HideBackground(True, False)
                     Dim title As String = GetText("CrearLoggingImageTitle")    '全ログ記録用画像クリア
                     Dim msg As String = GetText("CrearLoggingImageConfirm")    '全てのログ記録用画像をクリアします。
-                    If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.btOkCancel, False) = Windows.Forms.DialogResult.OK Then
+                    If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) = Windows.Forms.DialogResult.OK Then
                         ClearImageLogCount()
                     End If
                     Call HideBackground(False, False)

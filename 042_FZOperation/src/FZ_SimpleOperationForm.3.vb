@@ -8,7 +8,7 @@ Partial Public Class FZ_SimpleOperationForm
     Private Sub LoadOperationPnl()
         'パネルの有効性、開閉状態、初期状態での大きさを設定する
 
-        Dim Forbidden_to_close As Boolean = PasswordProtected(PASSWORD_BIT.Ope)
+        Dim Forbidden_to_close As Boolean = PasswordProtected(PASSWORD_BIT.ToolBox)
         Dim dataCls As FZ_PanDASupport.Main_SystemData
 
         dataCls = New FZ_PanDASupport.Main_SystemData

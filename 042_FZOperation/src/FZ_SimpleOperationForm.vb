@@ -87,7 +87,7 @@ Partial Public Class FZ_SimpleOperationForm
       strTitle = Me.GetText("ErrorTitle")
       strVisual = Me.GetText("ErrorMemory1") & vbCrLf & Me.GetText("ErrorMemory2")
 
-      Call FZ_SharedClass.ShowMsg(strTitle, strVisual, ConfirmForm.BUTTON_TYPE.FZ_BUTTON_TYPE_OK, False)
+      Call FZ_SharedClass.ShowMsg(strTitle, strVisual, ConfirmForm.BUTTON_TYPE.OK, False)
 
     End Try
 
@@ -107,13 +107,13 @@ Partial Public Class FZ_SimpleOperationForm
       If CheckCameraConnection() = False Then
         Dim strTitle As String = Me.GetText("CameraTitle")
         Dim strVisual As String = Me.GetText("CameraError2")
-        FZ_SharedClass.ShowMsg(strTitle, strVisual, ConfirmForm.BUTTON_TYPE.FZ_BUTTON_TYPE_OK, False)
+        FZ_SharedClass.ShowMsg(strTitle, strVisual, ConfirmForm.BUTTON_TYPE.OK, False)
       End If
 
       If CheckSystemDate() = False Then
         Dim strTitle As String = Me.GetText("ErrorTitle")
         Dim strVisual As String = Me.GetText("ErrorTime1") & vbCrLf & Me.GetText("ErrorTime2")
-        FZ_SharedClass.ShowMsg(strTitle, strVisual, ConfirmForm.BUTTON_TYPE.FZ_BUTTON_TYPE_OK, False)
+        FZ_SharedClass.ShowMsg(strTitle, strVisual, ConfirmForm.BUTTON_TYPE.OK, False)
       End If
       Call HideBackground(False)
       ' Output is enabled, then measurement starts, then parallel I/O goes on. The Closed handler
@@ -404,11 +404,11 @@ Partial Public Class FZ_SimpleOperationForm
 
       Select Case CInt(argumentVisual(0))
         Case 0
-          IntImageMode = FZ_SharedClass.IMG_MODE.FZ_NG_IMAGE
+          IntImageMode = FZ_SharedClass.IMG_MODE.Through
         Case 1
-          IntImageMode = FZ_SharedClass.IMG_MODE.FZ_DETECTION_IMAGE
+          IntImageMode = FZ_SharedClass.IMG_MODE.Freeze
         Case 2
-          IntImageMode = FZ_SharedClass.IMG_MODE.FZ_INSPECTED_IMAGE
+          IntImageMode = FZ_SharedClass.IMG_MODE.LastNG
         ' An out-of-range code leaves the image mode unchanged and returns -2.
         Case Else
           '例外設定
@@ -439,7 +439,7 @@ Partial Public Class FZ_SimpleOperationForm
 
 
   Private Sub btnAdjustForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCallExt_base.Click
-    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_PARAMETER_ADJUSTMENT) = False Then Exit Sub
+    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.SwitchAdjust) = False Then Exit Sub
     ExitCode = -1
     Me.Close()
   End Sub
@@ -615,18 +615,18 @@ Partial Public Class FZ_SimpleOperationForm
   End Sub
 
   Private Sub btnPanelCtrl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanelCtrl.Click
-    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = False Then Exit Sub
+    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
     PnlCtrlOnButton()
 
   End Sub
 
   Private Sub btnPanel0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel0.Click
-    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = False Then Exit Sub
+    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
     PreviewOnButton()
   End Sub
 
   Private Sub btnPanel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel1.Click
-    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = False Then Exit Sub
+    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
     FlowOnButton()
   End Sub
 
@@ -675,7 +675,7 @@ Partial Public Class FZ_SimpleOperationForm
       ' A move under 3 px counts as a click and toggles the detail size. A larger move is a drag.
       ' In both cases a refused password restores the size stored at MouseDown.
       If intPnlMove < 3 And intPnlMove > -3 Then        '3pixel未満ならサイズ切換
-        If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = True Then
+        If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = True Then
           DetailOnButton()
         Else
           RestorePanelSize(2)
@@ -684,7 +684,7 @@ Partial Public Class FZ_SimpleOperationForm
 
       ElseIf intPnlMove >= 3 Or intPnlMove <= -3 Then   '3pixel以上なら移動する
 
-        If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = True Then
+        If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = True Then
           CalcPnlMove(e.Y)
         Else
           RestorePanelSize(2)
@@ -697,16 +697,16 @@ Partial Public Class FZ_SimpleOperationForm
   End Sub
 
   Private Sub btnPanel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel3.Click
-    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = False Then Exit Sub
+    If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
     WindowNaviOnButton()
   End Sub
 
   Private Sub btnPanel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel4.Click
     ' Closing panel 4 needs the operator password. Opening it needs the adjustment password.
     If m_pnlOpened(4) = True Then
-      If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_OPERATOR) = False Then Exit Sub
+      If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
     Else
-      If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.PASSWORD_BIT_RUNNING_ADJUSTMENT) = False Then Exit Sub
+      If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ToolBox) = False Then Exit Sub
     End If
     AdjustmentOnButton()
   End Sub

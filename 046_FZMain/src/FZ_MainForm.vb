@@ -335,10 +335,10 @@ Partial Public Class FZ_MainForm
     End Sub
 
     Private Function GetCameraShutterMode(ByVal mode As FZ_SharedClass.IMG_MODE) As FZ_SharedClass.IMG_MODE
-        If mode = FZ_SharedClass.IMG_MODE.MS Then
-            Return FZ_SharedClass.IMG_MODE.MS
+        If mode = FZ_SharedClass.IMG_MODE.Through Then
+            Return FZ_SharedClass.IMG_MODE.Through
         End If
-        Return FZ_SharedClass.IMG_MODE.AS
+        Return FZ_SharedClass.IMG_MODE.Freeze
     End Function
 
     Friend Sub SetWndImageMode(ByVal mode As FZ_SharedClass.IMG_MODE, Optional ByVal all As Boolean = False)
@@ -349,37 +349,37 @@ Partial Public Class FZ_MainForm
         newmode = GetCameraShutterMode(mode)
 
         Select Case mode
-            Case FZ_SharedClass.IMG_MODE.MS
-                wndImage(m_WndActiveNo).ImageMode = FZ_SharedClass.IMG_MODE.MS
+            Case FZ_SharedClass.IMG_MODE.Through
+                wndImage(m_WndActiveNo).ImageMode = FZ_SharedClass.IMG_MODE.Through
                 For LoopIndex As Integer = 1 To NUM_OF_DISPLAYS
-                    If wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.MS Then
-                        wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.MS
+                    If wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.Through Then
+                        wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.Through
                     End If
                 Next LoopIndex
-            Case FZ_SharedClass.IMG_MODE.AS
-                wndImage(m_WndActiveNo).ImageMode = FZ_SharedClass.IMG_MODE.AS
+            Case FZ_SharedClass.IMG_MODE.Freeze
+                wndImage(m_WndActiveNo).ImageMode = FZ_SharedClass.IMG_MODE.Freeze
                 For LoopIndex As Integer = 1 To NUM_OF_DISPLAYS
-                    If wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.AS Then
+                    If wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.Freeze Then
                         If All = False And _
-                           wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.MS Then
+                           wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.Through Then
                             'なにもしない
                         Else
-                            wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.AS
+                            wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.Freeze
                         End If
                     End If
                 Next LoopIndex
             Case Else
-                wndImage(m_WndActiveNo).ImageMode = FZ_SharedClass.IMG_MODE.IS
+                wndImage(m_WndActiveNo).ImageMode = FZ_SharedClass.IMG_MODE.LastNG
                 For LoopIndex As Integer = 1 To NUM_OF_DISPLAYS
-                    If wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.IS Then
+                    If wndImage(LoopIndex).ImageMode <> FZ_SharedClass.IMG_MODE.LastNG Then
                         If All = False And _
-                           wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.AS Then
+                           wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.Freeze Then
                             'なにもしない
                         Else
-                            If All = False And wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.MS Then
-                                wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.AS
+                            If All = False And wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.Through Then
+                                wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.Freeze
                             Else
-                                wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.IS
+                                wndImage(LoopIndex).ImageMode = FZ_SharedClass.IMG_MODE.LastNG
                             End If
                         End If
                     End If
@@ -435,7 +435,7 @@ Partial Public Class FZ_MainForm
             OpenTextData(FZ_SharedClass.IDENT_FZMAIN)
             Dim title As String = GetText("CameraTitle")
             Dim msg As String = GetText("CameraError2")
-            Dim ret As Integer = ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.ModelessOK, False)
+            Dim ret As Integer = ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
 
         End If
     End Sub
@@ -447,7 +447,7 @@ Partial Public Class FZ_MainForm
 
             title = GetText("ErrorTitle")
             msg = GetText("ErrorTime1") & vbCrLf & GetText("ErrorTime2")
-            Dim Result As Integer = FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.ModelessOK, False)
+            Dim Result As Integer = FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
 
         End If
     End Sub
@@ -475,7 +475,7 @@ Partial Public Class FZ_MainForm
                 Else
                     Dim title As String = GetText("PasswordEntry")
                     Dim msg As String = GetText("PasswordIncorrect")
-                    Dim Result As Integer = FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.ModelessOK, False)
+                    Dim Result As Integer = FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
 
                     key.TextString = ""
                 End If

@@ -125,6 +125,8 @@ Public Class FZ_SharedClass
         INI = 7
         BKD = 8
         LOGIMG = 9
+        OP = 10     '運用パネルのファイル
+        MDL = 11    'モデルのファイル
     End Enum
 
     'ルートフォルダー
