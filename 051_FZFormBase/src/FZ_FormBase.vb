@@ -843,6 +843,10 @@ Public Class FZ_FormBase
         ColorMode = 10
         ResolutionX = 11
         ResolutionY = 12
+        ' 0 when the camera offers the frame/field choice (053 CameraSettingControlDigital shows that group).
+        iCamFrameField = 13
+        ' Active lines of the normal sync (053 CameraSettingControlAnalog bounds the partial-scan lines by it).
+        NORMAL_SYNC_ACTIVE_LINES = 14
 		LightType = 100
 		LenzType = 101
         ' Non-zero when the white balance of the camera can be changed (024 shows its white balance tab).

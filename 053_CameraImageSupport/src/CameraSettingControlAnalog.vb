@@ -139,7 +139,7 @@ Public Class CameraSettingControlAnalog
 
         Me.iCameraNo = cameraNo
 
-        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
             ' Only this model shows the line-count list.
             Case CameraKind.F160_S2
 
@@ -206,7 +206,7 @@ Public Class CameraSettingControlAnalog
 
         ' Only these three models get a shutter list. Other models return here and keep the combo
         ' unchanged.
-        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
             Case CameraKind.F150_S1A, CameraKind.F160_S1, CameraKind.F160_S2
             Case Else
                 Exit Sub
@@ -217,7 +217,7 @@ Public Class CameraSettingControlAnalog
             .Items.Clear()
             .BeginUpdate()
 
-            Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+            Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
                 Case CameraKind.F150_S1A
 
                     .Items.Add("1/100")
@@ -270,7 +270,7 @@ Public Class CameraSettingControlAnalog
 
         ' These models use the line-count list or show no partial range, so the slider is bound
         ' only for the other models.
-        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
             Case CameraKind.F150_S1A, CameraKind.F160_S1, CameraKind.F160_S2
                 Exit Sub
             Case Else
@@ -296,7 +296,7 @@ Public Class CameraSettingControlAnalog
 
     Private Sub LoadPartialLine()
 
-        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
             Case CameraKind.F160_S2
             Case Else
                 Exit Sub
@@ -348,7 +348,7 @@ Public Class CameraSettingControlAnalog
 
     Public Sub SavePartialLine()
 
-        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
             Case CameraKind.F160_S2
             Case Else
                 Exit Sub
@@ -374,7 +374,7 @@ Public Class CameraSettingControlAnalog
     Private Function GetCoefficient() As Double
 
         Dim ret As Double = 63.6
-        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CAMERA_TYPE, -1)
+        Select Case FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.CameraType, -1)
             Case CameraKind.F160_S1, CameraKind.F160_S2, CameraKind.DOUBLE_SYNC
                 ret = 31.8
         End Select

@@ -120,7 +120,7 @@ Public Class CameraSettingControlDigital
             ' The camera's line count overrides the slider here. A count from 1800 up to 2043
             ' always forces the end line to count - 1 (1944 gives 1943). A count of 2044 or more
             ' raises any end line below 1921 to 1921.
-            cicMaxLine = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.iCamMaxLine, -1)
+            cicMaxLine = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.ResolutionY, -1)
             If cicMaxLine >= 1800 And cicMaxLine < 2044 Then
                 iU = cicMaxLine - 1
             ElseIf cicMaxLine >= 2044 AndAlso iU < 1921 Then
@@ -373,8 +373,8 @@ Public Class CameraSettingControlDigital
         Dim iCamMaxSample As Integer
         Dim dEndY As Double
         Dim dStartY As Double
-        iCamMaxSample = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.iCamMaxSample, -1)
-        iCamMaxLine = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.iCamMaxLine, -1)
+        iCamMaxSample = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.ResolutionX, -1)
+        iCamMaxLine = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.ResolutionY, -1)
         dEndY = parentForm.UnitDataN("endY" & iCameraNo)
         dStartY = parentForm.UnitDataN("startY" & iCameraNo)
 

@@ -352,7 +352,7 @@ Public Class LightSettingControl
 
 
         '照明情報を取得
-        iLightKind = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, CameraInfoKind.LIGHTINFO, -1)
+        iLightKind = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, CameraInfoKind.LightType, -1)
 
         Select Case iLightKind
             Case LightKind.Intel_4, LightKind.Intel_8, LightKind.LTC20, LightKind.LTC50, LightKind.MG_WAVE

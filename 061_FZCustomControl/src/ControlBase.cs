@@ -103,15 +103,6 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
-		/// The caption TextIdent localises: Text, unless the control shows its caption elsewhere.
-		/// </summary>
-		protected virtual string CaptionText
-		{
-			get { return Text; }
-			set { Text = value; }
-		}
-
-		/// <summary>
 		/// Top-left position that centres form on the screen it is on.
 		/// </summary>
 		public static Point SetCenterScreen(Form form)
@@ -283,7 +274,7 @@ namespace FZ_CustomControl
 			try
 			{
 				if( textIdent.Length > 0 )
-					CaptionText = GetText(textIdent, CaptionText);
+					Text = GetText(textIdent, Text);
 				stopChangeEvent = true;
 				try { GetDataProc(); }
 				catch { }
