@@ -1,0 +1,150 @@
+Imports System.Reflection
+
+''' <summary>
+''' Issues 14 and 15: a setup program's form opened on a unit of its kind as its Main opens it,
+''' its buttons pressed, and the unit's data read back through the stand-in.
+''' </summary>
+Friend Module SetupUITest
+
+    ''' <summary>
+    ''' Scene: the camera image unit 0 and, as unit 1, a unit of the kind under test.
+    ''' </summary>
+    Function NewUnit(ByVal ident As String) As Integer
+        FZ_PanDAForm.FZ_PanDAForm.ClearScene(FZ_PanDAForm.FZ_PanDAForm.GetSceneNo())
+        FZ_PanDAForm.FZ_PanDAForm.InsertUnit(1, ident)
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Begins the setup of the unit as "&lt;ident&gt;_UI.exe unitNo" does, then shows the form.
+    ''' </summary>
+    Function Open(Of T As Form)(ByVal unitNo As Integer, ByVal make As Func(Of T)) As T
+        Environment.SetEnvironmentVariable("FZSTUB_ARGS", unitNo.ToString())
+        Environment.SetEnvironmentVariable("FZSTUB_PID", Process.GetCurrentProcess().Id.ToString())
+        Assert.Equal(ProcItemForm.Initialize.operateNormal, ProcItemForm.Initialize.BeginSetupUnit())
+        Dim form As T = make()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' Opens the form on a new unit of the kind (prepare sets its data first), lets change work on
+    ''' the form, presses the button and ends the setup; returns the unit.
+    ''' </summary>
+    Function Run(Of T As Form)(ByVal ident As String, ByVal make As Func(Of T), ByVal change As Action(Of T), _
+                               Optional ByVal button As String = "btnOK", Optional ByVal prepare As Action(Of Integer) = Nothing) As Integer
+        Dim unitNo As Integer = NewUnit(ident)
+        If prepare IsNot Nothing Then prepare(unitNo)
+        Dim form As T = Open(unitNo, make)
+        change(form)
+        Finish(form, button)
+        Return unitNo
+    End Function
+
+    ''' <summary>
+    ''' Draws a rectangle with the mouse on the image window through the figure control and
+    ''' registers it with the control's own OK.
+    ''' </summary>
+    Sub DrawRegion(ByVal figset As FZ_CustomControl.FigureSetControl, ByVal img As FZ_CustomControl.SetupImageWindow)
+        If Not Find(Of RadioButton)(figset, "rdoKind0").Enabled Then figset.SwitchEditMode()
+        Find(Of RadioButton)(figset, "rdoKind0").PerformClick()
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        For Each ev As String() In {New String() {"OnMouseDown", "100", "80"}, New String() {"OnMouseMove", "200", "160"}, New String() {"OnMouseUp", "300", "240"}}
+            GetType(Control).GetMethod(ev(0), flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, CInt(ev(1)), CInt(ev(2)), 0)})
+        Next
+        Find(Of Button)(figset, "btnOK").PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Function StoredFigure(ByVal unitNo As Integer, ByVal figureNo As Integer) As Integer()
+        Dim fig(0) As Integer
+        Dim type As Integer
+        FZ_FormBase.FZ_FormBase.GetUnitFigure(unitNo, figureNo, type, fig)
+        Return fig
+    End Function
+
+    ''' <summary>
+    ''' Runs act, which opens a modal dialog, and answers the dialog from the message loop.
+    ''' </summary>
+    Sub AnswerDialog(ByVal act As Action, ByVal answer As Action(Of Form))
+        Dim answered As Boolean = False
+        Dim idle As EventHandler = Sub(s, e)
+                                       If answered Then Return
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                           If f.Modal AndAlso f.Visible Then
+                                               answered = True
+                                               answer(f)
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+        AddHandler Application.Idle, idle
+        Try
+            act()
+        Finally
+            RemoveHandler Application.Idle, idle
+        End Try
+        Assert.True(answered)
+    End Sub
+
+    ''' <summary>
+    ''' Enters an expression in a CalculationBox through its edit dialog.
+    ''' </summary>
+    Sub EnterExpression(ByVal box As FZ_CustomControl.CalculationBox, ByVal expression As String)
+        AnswerDialog(Sub() Click(box.Controls(0)), Sub(dlg)
+                                                       CType(dlg, FZ_CustomControl.CalcDialog).CalculateStr = expression
+                                                       Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Presses the form's button (OK or Cancel) and ends the setup as Main does after the form.
+    ''' </summary>
+    Sub Finish(ByVal form As Form, ByVal button As String)
+        ' 051's ImageWindowS keeps its live-display timer after it is disposed (its Timer is not in
+        ' the components container): live display is turned off before the form goes.
+        StopLiveDisplay(form)
+        ' The form's own button, not the plain Button of the same name inside a figure control.
+        Dim found As Control() = form.Controls.Find(button, True)
+        Click(If(found.FirstOrDefault(Function(c) Not TypeOf c Is Button), found(0)))
+        form.Dispose()
+        ProcItemForm.Initialize.EndSetupUnit()
+    End Sub
+
+    Private Sub StopLiveDisplay(ByVal parent As Control)
+        For Each ctl As Control In parent.Controls
+            If TypeOf ctl Is FZ_FormBase.ImageWindowS Then CType(ctl, FZ_FormBase.ImageWindowS).throughDisp = False
+            StopLiveDisplay(ctl)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a control the way a user does (ImageButton has no PerformClick).
+    ''' </summary>
+    Sub Click(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        Return CType(parent.Controls.Find(name, True)(0), T)
+    End Function
+
+    Function GetN(ByVal unitNo As Integer, ByVal ident As String) As Double
+        Dim value As Double
+        FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, ident, value)
+        Return value
+    End Function
+
+    Function GetS(ByVal unitNo As Integer, ByVal ident As String) As String
+        Dim value As String = ""
+        FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, ident, value)
+        Return value
+    End Function
+
+    Sub SetN(ByVal unitNo As Integer, ByVal ident As String, ByVal value As Double)
+        FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, ident, value)
+    End Sub
+
+End Module
