@@ -11,7 +11,7 @@ if [ "$1" = "test" ]; then
   cd "$BIN"
   export MONO_IOMAP=all
   set +e
-  xvfb-run -a mono xunit.console.exe FZ_Tests.dll -parallel none -noshadow 2>&1 | tee test.log
+  timeout -k 10 ${FZTEST_TIMEOUT:-1800} xvfb-run -a mono xunit.console.exe FZ_Tests.dll -parallel none -noshadow "${@:2}" 2>&1 | tee test.log
   rc=$?
   set -e
   line=$(grep -E 'Total: [0-9]+' test.log | tail -1)
