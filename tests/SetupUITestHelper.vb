@@ -49,11 +49,19 @@ Friend Module SetupUITest
     Sub DrawRegion(ByVal figset As FZ_CustomControl.FigureSetControl, ByVal img As FZ_CustomControl.SetupImageWindow)
         If Not Find(Of RadioButton)(figset, "rdoKind0").Enabled Then figset.SwitchEditMode()
         Find(Of RadioButton)(figset, "rdoKind0").PerformClick()
-        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-        For Each ev As String() In {New String() {"OnMouseDown", "100", "80"}, New String() {"OnMouseMove", "200", "160"}, New String() {"OnMouseUp", "300", "240"}}
-            GetType(Control).GetMethod(ev(0), flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, CInt(ev(1)), CInt(ev(2)), 0)})
-        Next
+        Drag(img, 100, 80, 300, 240)
         Find(Of Button)(figset, "btnOK").PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Presses, drags and releases the left button on the image window, as the user does.
+    ''' </summary>
+    Sub Drag(ByVal img As FZ_CustomControl.SetupImageWindow, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        GetType(Control).GetMethod("OnMouseDown", flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x1, y1, 0)})
+        GetType(Control).GetMethod("OnMouseMove", flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 0, (x1 + x2) \ 2, (y1 + y2) \ 2, 0)})
+        GetType(Control).GetMethod("OnMouseUp", flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x2, y2, 0)})
         Application.DoEvents()
     End Sub
 
