@@ -322,7 +322,7 @@ Public Class FZ_AppMgrForm
         Dim dlg As New SubConfirmForm(GetText("ErrorTitle"), SubConfirmForm.BUTTON_TYPE.OK)
 
         Select Case errorKind
-            Case FZ_PanDAForm.ErrorProc.ErrorKind.CoreRAError 'CoreRA エラー　すでに計測中に起きているエラー
+            Case FZ_PanDAForm.ErrorProc.ErrorKind.CameraError 'CoreRA エラー　すでに計測中に起きているエラー
                 dlg.Message = GetText("ErrorCamera1")
 
             Case FZ_PanDAForm.ErrorProc.ErrorKind.IllumConError
@@ -331,7 +331,7 @@ Public Class FZ_AppMgrForm
             Case FZ_PanDAForm.ErrorProc.ErrorKind.FanError
                 dlg.Message = GetText("ErrorFan")
 
-            Case FZ_PanDAForm.ErrorProc.ErrorKind.ChangingCameraError
+            Case FZ_PanDAForm.ErrorProc.ErrorKind.CameraChanged
                 dlg.Message = GetText("ErrorCameraChange1") + vbCrLf + GetText("ErrorCameraChange2")
 
             Case FZ_PanDAForm.ErrorProc.ErrorKind.DataLoadError

@@ -860,6 +860,7 @@ Public Class FZ_FormBase
         PioType = 3
         ControllerModel = 4
         CameraType = 5
+        IlluminationType = 6
         bspVersion = 10
         fpgaVersion = 11
     End Enum

@@ -284,11 +284,14 @@ Public Class ErrorProc
     Public Enum ErrorKind
         SystemError = 0
         FanError = 1
+        CoreRAStartError = 2
+        CoreRAInternalError = 3
         CameraError = 10
         CameraChanged = 11
         ImageLoggingError = 20
         ParallelIoTimeout = 30
         PlcLinkError = 31
+        IllumConError = 32
         DataLoadError = 40
     End Enum
     Public Event ErrorProc(ByVal errorKind As ErrorKind)
