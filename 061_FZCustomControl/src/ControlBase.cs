@@ -103,6 +103,15 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
+		/// The caption TextIdent localises: Text, unless the control shows its caption elsewhere.
+		/// </summary>
+		protected virtual string CaptionText
+		{
+			get { return Text; }
+			set { Text = value; }
+		}
+
+		/// <summary>
 		/// Top-left position that centres form on the screen it is on.
 		/// </summary>
 		public static Point SetCenterScreen(Form form)
@@ -274,7 +283,7 @@ namespace FZ_CustomControl
 			try
 			{
 				if( textIdent.Length > 0 )
-					Text = GetText(textIdent, Text);
+					CaptionText = GetText(textIdent, CaptionText);
 				stopChangeEvent = true;
 				try { GetDataProc(); }
 				catch { }

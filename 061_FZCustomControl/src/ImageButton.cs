@@ -25,6 +25,9 @@ namespace FZ_CustomControl
 
 		public ImageButton() : base()
 		{
+			// A click leaves the focus where it is (keys of the on-screen keyboards type into
+			// the focused text box).
+			SetStyle(ControlStyles.Selectable, false);
 		}
 
 		#region プロパティ

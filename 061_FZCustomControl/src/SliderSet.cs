@@ -9,8 +9,8 @@ namespace FZ_CustomControl
 	/// スライダー (タイトル・トラックバー・数値ボックス)。Measurement is the value; the track
 	/// bar works in steps of 10^-DecimalDigits. SliderStyle Normal puts title, track bar and
 	/// value box on one row, Horizontal gives the track bar its own row; TrackBarOnly shows the
-	/// track bar alone. Each change is written back when bound and reported by ValueChanged,
-	/// unless StopChangeEvent is set.
+	/// track bar alone; TextChanged follows the shown value. Each change is written back when
+	/// bound and reported by ValueChanged, unless StopChangeEvent is set.
 	/// </summary>
 	public class SliderSet : ControlBase
 	{
@@ -101,6 +101,12 @@ namespace FZ_CustomControl
 		{
 			get { return lblTitle.Text; }
 			set { lblTitle.Text = value; }
+		}
+
+		protected override string CaptionText
+		{
+			get { return Title; }
+			set { Title = value; }
 		}
 
 		public bool TrackBarOnly
@@ -197,6 +203,7 @@ namespace FZ_CustomControl
 		private void numValue_ValueChanged(object sender, EventArgs e)
 		{
 			UpdateTrack();
+			OnTextChanged(EventArgs.Empty);
 			if( StopChangeEvent )
 				return;
 			bool rejected;
@@ -213,6 +220,7 @@ namespace FZ_CustomControl
 			numValue.Value = v;
 			numValue.StopChangeEvent = false;
 			UpdateTrack();
+			OnTextChanged(EventArgs.Empty);
 		}
 
 		protected override void GetDataProc()
