@@ -55,9 +55,10 @@ Friend Module SetupUITest
     End Sub
 
     ''' <summary>
-    ''' Presses, drags and releases the left button on the image window, as the user does.
+    ''' Presses, drags and releases the left button on a control (an image window, a colour pad), as
+    ''' the user does.
     ''' </summary>
-    Sub Drag(ByVal img As FZ_CustomControl.SetupImageWindow, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+    Sub Drag(ByVal img As Control, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
         Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         GetType(Control).GetMethod("OnMouseDown", flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x1, y1, 0)})
         GetType(Control).GetMethod("OnMouseMove", flags).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 0, (x1 + x2) \ 2, (y1 + y2) \ 2, 0)})
