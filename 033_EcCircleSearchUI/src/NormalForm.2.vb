@@ -568,7 +568,7 @@ Partial Public Class NormalForm
         If intTabNo = 0 Then      'タブNoが図形設定のタブ
             ' On the figure tab, btnEdge is disabled only while the draw mode is
             ' EM_DRAW_ADD_NOTONLY.
-            If e.Mode = FIGEDITMODE.EM_DRAW_ADD_NOTONLY Then
+            If e.Mode = FIGEDITMODE.Editing Then
                 Me.btnEdge.Enabled = False
             Else
                 Me.btnEdge.Enabled = True

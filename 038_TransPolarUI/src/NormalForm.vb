@@ -124,7 +124,7 @@ Public Class NormalForm
         Dim val As Double
         val = UnitDataN("dispTransImage")
         ' While registering, the circle settings and converted-image display are disabled.
-        If e.Mode = FigEditMode.Register Then
+        If e.Mode = FigEditMode.Editing Then
             figsetSetting.ImageWindow = imgMain
             imgMain.subNo = 0
             sldCutOut.Enabled = False

@@ -293,7 +293,7 @@ Partial Public Class NormalForm
         ' Edit mode changes are handled only on tab 2, the dictionary registration tab.
         If tcNormal.SelectedIndex = 2 Then
 
-            If e.Mode = FigEditMode.Normal Then
+            If e.Mode = FigEditMode.View Then
 
                 editMode = 1
                 Me.rbModel.Enabled = True

@@ -153,7 +153,7 @@ Partial Public Class NormalForm
 
     Private Sub figsetModel_ModeChanged(ByVal sender As Object, ByVal e As FZ_CustomControl.FigEditModeEventArgs) Handles figsetModel.ModeChanged
         ' Area parameters stay locked while a figure is being added.
-        If e.Mode = FigEditMode.ADD_FIGURE Then
+        If e.Mode = FigEditMode.Editing Then
             Me.grpAreaPara.Enabled = False
         Else
             Me.grpAreaPara.Enabled = True

@@ -233,7 +233,7 @@ Partial Public Class NormalForm
 
         ' Entering edit mode captures savemdlimg, which the cancel handler restores into
         ' chkMakeModel.
-        If e.Mode = FigEditMode.Edit Then
+        If e.Mode = FigEditMode.Editing Then
             btnModelDisp.Enabled = False
             btnReRegist.Enabled = False
             chkMakeModel.Visible = True

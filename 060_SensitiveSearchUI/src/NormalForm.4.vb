@@ -558,7 +558,7 @@ Partial Public Class NormalForm
         Dim selno As Integer = tcNormal.SelectedIndex
 
         If selno = 0 Then
-            If e.Mode = FZ_CustomControl.FigEditMode.LookMode Then
+            If e.Mode = FZ_CustomControl.FigEditMode.Editing Then
                 lblAreaCautionMes.Visible = False
                 btnModelDisp.Enabled = False
                 btnReRegist.Enabled = False
