@@ -114,9 +114,7 @@ Friend Module SetupUITest
         ' 051's ImageWindowS keeps its live-display timer after it is disposed (its Timer is not in
         ' the components container): live display is turned off before the form goes.
         StopLiveDisplay(form)
-        ' The form's own button, not the plain Button of the same name inside a figure control.
-        Dim found As Control() = form.Controls.Find(button, True)
-        Click(If(found.FirstOrDefault(Function(c) Not TypeOf c Is Button), found(0)))
+        Click(OwnButton(form, button))
         form.Dispose()
         ProcItemForm.Initialize.EndSetupUnit()
     End Sub
@@ -127,6 +125,14 @@ Friend Module SetupUITest
             StopLiveDisplay(ctl)
         Next
     End Sub
+
+    ''' <summary>
+    ''' The form's own button, not the plain Button of the same name inside a figure control.
+    ''' </summary>
+    Function OwnButton(ByVal form As Form, ByVal name As String) As Control
+        Dim found As Control() = form.Controls.Find(name, True)
+        Return If(found.FirstOrDefault(Function(c) Not TypeOf c Is Button), found(0))
+    End Function
 
     ''' <summary>
     ''' Clicks a control the way a user does (ImageButton has no PerformClick).
