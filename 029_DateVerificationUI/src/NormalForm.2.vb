@@ -38,14 +38,28 @@ Partial Public Class NormalForm
     End Sub
 
     ''' <summary>
-    ''' Joins every code keyboard (skcNN) to CodeChanged, so an edited code string is stored in the
-    ''' unit, and shows the unit's expression, field flags and code strings.
+    ''' Creates the code table of the string tab, the caption lblcNN and the code keyboard skcNN for
+    ''' the values 00 to 99 (five columns of twenty), joins each keyboard to CodeChanged so an edited
+    ''' code string is stored in the unit, and shows the unit's expression, field flags and codes.
     ''' </summary>
     Private Sub SetControls()
-        For Each ctrl As Control In pnlDetailString.Controls
-            If ctrl.Name.StartsWith("skc") Then
-                AddHandler DirectCast(ctrl, FZ_CustomControl.SoftKeyboard).ValueChanged, AddressOf CodeChanged
-            End If
+        For i As Integer = 0 To 99
+            Dim x As Integer = 15 + (i \ 20) * 160
+            Dim y As Integer = 80 + (i Mod 20) * 27
+
+            Dim lbl As New FZ_CustomControl.LabelEx()
+            lbl.Name = "lblc" & i.ToString("00")
+            lbl.Location = New Point(x, y + 4)
+            lbl.Size = New Size(35, 18)
+            pnlDetailString.Controls.Add(lbl)
+
+            Dim sb As New FZ_CustomControl.SoftKeyboard()
+            sb.Name = "skc" & i.ToString("00")
+            sb.Location = New Point(x + 35, y)
+            sb.Size = New Size(120, 24)
+            sb.StopChangeEvent = False
+            AddHandler sb.ValueChanged, AddressOf CodeChanged
+            pnlDetailString.Controls.Add(sb)
         Next
 
         lblExpression.Text = UnitDataS("targetString")
