@@ -7,13 +7,13 @@ Public Class PointSetting
 
     Private frmParent As NormalForm
 
-    Friend WithEvents stdPoint As New PointSetControl
-    Friend WithEvents numActualX As New NumericUpDown
-    Friend WithEvents numActualY As New NumericUpDown
-    Friend WithEvents lblPoint As New Label
-    Friend WithEvents lblActual As New Label
-    Friend WithEvents btnOK As New Button
-    Friend WithEvents btnCancel As New Button
+    Friend WithEvents stdPoint As New PointSetControl With {.Name = "stdPoint"}
+    Friend WithEvents numActualX As New NumericUpDown With {.Name = "numActualX"}
+    Friend WithEvents numActualY As New NumericUpDown With {.Name = "numActualY"}
+    Friend WithEvents lblPoint As New Label With {.Name = "lblPoint"}
+    Friend WithEvents lblActual As New Label With {.Name = "lblActual"}
+    Friend WithEvents btnOK As New Button With {.Name = "btnOK"}
+    Friend WithEvents btnCancel As New Button With {.Name = "btnCancel"}
 
     ''' <summary>
     ''' pointX/pointY: 画像上の座標、actualX/actualY: 実寸値、maxX/maxY: 実寸値の上限 (絶対値)

@@ -5,7 +5,7 @@
 Public Class Progress
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label1 As New Label
+    Friend WithEvents Label1 As New Label With {.Name = "Label1"}
 
     Public Sub New()
         Me.FormBorderStyle = FormBorderStyle.FixedDialog

@@ -8,11 +8,11 @@ Public Class Sampling
     Public positionX As Double = 0.0
     Public positionY As Double = 0.0
 
-    Friend WithEvents lblActual As New Label
-    Friend WithEvents numPositionX As New NumericUpDown
-    Friend WithEvents numPositionY As New NumericUpDown
-    Friend WithEvents btnOK As New Button
-    Friend WithEvents btnCancel As New Button
+    Friend WithEvents lblActual As New Label With {.Name = "lblActual"}
+    Friend WithEvents numPositionX As New NumericUpDown With {.Name = "numPositionX"}
+    Friend WithEvents numPositionY As New NumericUpDown With {.Name = "numPositionY"}
+    Friend WithEvents btnOK As New Button With {.Name = "btnOK"}
+    Friend WithEvents btnCancel As New Button With {.Name = "btnCancel"}
 
     Public Sub New()
         Me.FormBorderStyle = FormBorderStyle.FixedDialog
