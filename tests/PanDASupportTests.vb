@@ -10,6 +10,20 @@ Imports FZ_PanDASupport.FZ_SharedClass
 ''' </summary>
 Public Class PanDASupportTests
 
+    ''' <summary>
+    ''' A screen that an earlier test closed stays the event window of 056's components (a running
+    ''' program keeps its main form open), and every dialog's Load would touch its handle; it is
+    ''' dropped so these dialogs load.
+    ''' </summary>
+    Public Sub New()
+        For Each t As Type In GetType(FZ_PanDAForm.MeasureInit).Assembly.GetTypes()
+            Dim fld As FieldInfo = t.GetField("_userForm", BindingFlags.Static Or BindingFlags.NonPublic)
+            If fld IsNot Nothing AndAlso TypeOf fld.GetValue(Nothing) Is Form AndAlso CType(fld.GetValue(Nothing), Form).IsDisposed Then
+                fld.SetValue(Nothing, Nothing)
+            End If
+        Next
+    End Sub
+
     Private Shared Function Find(ByVal form As Form, ByVal name As String) As Control
         Return form.Controls.Find(name, True)(0)
     End Function
