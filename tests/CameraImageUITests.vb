@@ -1,0 +1,48 @@
+Imports FZ_CustomControl
+
+''' <summary>
+''' 024 CameraImage: camera settings of the camera image unit (the camera's own settings, lens,
+''' camera selection).
+''' </summary>
+Public Class CameraImageUITests
+
+    Private Shared Function Make() As CameraImage_UI.NormalForm
+        Return New CameraImage_UI.NormalForm()
+    End Function
+
+    <Fact>
+    Public Sub CameraGainIsKeptOnOkAndDroppedOnCancel()
+        For Each button As String In {"btnCancel", "btnOK"}
+            ' The stand-in's controller has digital cameras (camera type 0).
+            Dim unit As Integer = Run("CameraImage", AddressOf Make,
+                                      Sub(f) Find(Of SliderSet)(Find(Of Control)(f, "ctrlCameraSettingDigital"), "sldCameraGain").Measurement = 200,
+                                      button, Sub(u) SetN(u, "gain0", 100))
+            Assert.Equal(If(button = "btnOK", 200.0, 100.0), GetN(unit, "gain0"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LensZoomIsWrittenOnceTheSliderRests()
+        Dim unit As Integer = Run("CameraImage", AddressOf Make,
+                                  Sub(f)
+                                      Find(Of TabControl)(f, "tcNormal2").SelectedIndex = 1
+                                      Find(Of SliderSet)(f, "sldZoom").Measurement = 500
+                                      Dim limit As DateTime = DateTime.Now.AddSeconds(5)
+                                      While GetN(ProcItemForm.Initialize.unitNo, "zoom0") <> 500 AndAlso DateTime.Now < limit
+                                          Application.DoEvents()
+                                          Threading.Thread.Sleep(20)
+                                      End While
+                                  End Sub, prepare:=Sub(u) SetN(u, "checkLenz0", 1))
+        Assert.Equal(500.0, GetN(unit, "zoom0"))
+    End Sub
+
+    <Fact>
+    Public Sub SelectedCameraIsKept()
+        Dim unit As Integer = Run("CameraImage", AddressOf Make, Sub(f)
+                                                                    Find(Of TabControl)(f, "tcNormal").SelectedIndex = 4
+                                                                    Find(Of ComboBox)(f, "cmbCameraNo").SelectedIndex = 3
+                                                                End Sub, prepare:=Sub(u) SetN(u, "cameraNo", 0))
+        Assert.Equal(3.0, GetN(unit, "cameraNo"))
+    End Sub
+
+End Class
