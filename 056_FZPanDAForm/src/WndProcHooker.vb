@@ -5,7 +5,9 @@ Namespace Global.WndProcHooker
     ''' <summary>
     ''' Hooks window messages of a control, so that the controller's events (measure, scene change,
     ''' serial and parallel commands) reach their components. Written for Windows Forms under Mono:
-    ''' a NativeWindow subclasses the control's handle, assigned when the handle is created.
+    ''' the control's window target is wrapped, so a hooked message reaches its callback before the
+    ''' control and the callback's result is the message's result (under Mono, a second NativeWindow
+    ''' on the same handle only runs after the control, and its result is dropped).
     ''' </summary>
     Public Class WndProcHooker
 
@@ -27,17 +29,21 @@ Namespace Global.WndProcHooker
         End Sub
 
         Private Class HookedWindow
-            Inherits NativeWindow
+            Implements IWindowTarget
 
             Public ReadOnly callbacks As New Dictionary(Of UInteger, WndProcCallback)
+            Private ReadOnly target As IWindowTarget
 
             Public Sub New(ByVal ctl As Control)
-                AddHandler ctl.HandleCreated, Sub(sender As Object, e As EventArgs) AssignHandle(ctl.Handle)
-                AddHandler ctl.HandleDestroyed, Sub(sender As Object, e As EventArgs) ReleaseHandle()
-                If ctl.IsHandleCreated Then AssignHandle(ctl.Handle)
+                target = ctl.WindowTarget
+                ctl.WindowTarget = Me
             End Sub
 
-            Protected Overrides Sub WndProc(ByRef m As Message)
+            Public Sub OnHandleChange(ByVal newHandle As IntPtr) Implements IWindowTarget.OnHandleChange
+                target.OnHandleChange(newHandle)
+            End Sub
+
+            Public Sub OnMessage(ByRef m As Message) Implements IWindowTarget.OnMessage
                 Dim callback As WndProcCallback = Nothing
                 If callbacks.TryGetValue(CUInt(m.Msg), callback) Then
                     Dim handled As Boolean = False
@@ -47,7 +53,7 @@ Namespace Global.WndProcHooker
                         Return
                     End If
                 End If
-                MyBase.WndProc(m)
+                target.OnMessage(m)
             End Sub
         End Class
 
