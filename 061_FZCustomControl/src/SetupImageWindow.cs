@@ -308,6 +308,17 @@ namespace FZ_CustomControl
 
 		#endregion
 
+		/// <summary>
+		/// Live display is switched off first: its timer would otherwise go on asking for the
+		/// handle of the disposed window.
+		/// </summary>
+		protected override void Dispose(bool disposing)
+		{
+			if( disposing && base.throughDisp )
+				base.throughDisp = false;
+			base.Dispose(disposing);
+		}
+
 		#region 描画
 
 		protected override void OnPaintBackground(PaintEventArgs e)
