@@ -1,0 +1,192 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EthernetForm
+    Inherits FZ_PanDAForm.FZ_PanDAForm
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblIpAddress = New FZ_CustomControl.LabelEx
+        Me.txtIpAddress = New System.Windows.Forms.TextBox
+        Me.lblSubnetMask = New FZ_CustomControl.LabelEx
+        Me.txtSubnetMask = New System.Windows.Forms.TextBox
+        Me.lblDefaultGateway = New FZ_CustomControl.LabelEx
+        Me.txtDefaultGateway = New System.Windows.Forms.TextBox
+        Me.lblDestinationAddress = New FZ_CustomControl.LabelEx
+        Me.txtDestinationAddress = New System.Windows.Forms.TextBox
+        Me.lblInputPort = New FZ_CustomControl.LabelEx
+        Me.numInputPort = New System.Windows.Forms.NumericUpDown
+        Me.lblOutputPort = New FZ_CustomControl.LabelEx
+        Me.numOutputPort = New System.Windows.Forms.NumericUpDown
+        Me.btnOK = New FZ_CustomControl.ImageButton
+        Me.btnCancel = New FZ_CustomControl.ImageButton
+        CType(Me.numInputPort, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.numOutputPort, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lblIpAddress
+        '
+        Me.lblIpAddress.Location = New System.Drawing.Point(20, 22)
+        Me.lblIpAddress.Name = "lblIpAddress"
+        Me.lblIpAddress.Size = New System.Drawing.Size(170, 20)
+        Me.lblIpAddress.TabIndex = 0
+        Me.lblIpAddress.Text = "IP address"
+        '
+        'txtIpAddress
+        '
+        Me.txtIpAddress.Location = New System.Drawing.Point(200, 20)
+        Me.txtIpAddress.Name = "txtIpAddress"
+        Me.txtIpAddress.Size = New System.Drawing.Size(180, 22)
+        Me.txtIpAddress.TabIndex = 1
+        '
+        'lblSubnetMask
+        '
+        Me.lblSubnetMask.Location = New System.Drawing.Point(20, 57)
+        Me.lblSubnetMask.Name = "lblSubnetMask"
+        Me.lblSubnetMask.Size = New System.Drawing.Size(170, 20)
+        Me.lblSubnetMask.TabIndex = 2
+        Me.lblSubnetMask.Text = "Subnet mask"
+        '
+        'txtSubnetMask
+        '
+        Me.txtSubnetMask.Location = New System.Drawing.Point(200, 55)
+        Me.txtSubnetMask.Name = "txtSubnetMask"
+        Me.txtSubnetMask.Size = New System.Drawing.Size(180, 22)
+        Me.txtSubnetMask.TabIndex = 3
+        '
+        'lblDefaultGateway
+        '
+        Me.lblDefaultGateway.Location = New System.Drawing.Point(20, 92)
+        Me.lblDefaultGateway.Name = "lblDefaultGateway"
+        Me.lblDefaultGateway.Size = New System.Drawing.Size(170, 20)
+        Me.lblDefaultGateway.TabIndex = 4
+        Me.lblDefaultGateway.Text = "Default gateway"
+        '
+        'txtDefaultGateway
+        '
+        Me.txtDefaultGateway.Location = New System.Drawing.Point(200, 90)
+        Me.txtDefaultGateway.Name = "txtDefaultGateway"
+        Me.txtDefaultGateway.Size = New System.Drawing.Size(180, 22)
+        Me.txtDefaultGateway.TabIndex = 5
+        '
+        'lblDestinationAddress
+        '
+        Me.lblDestinationAddress.Location = New System.Drawing.Point(20, 127)
+        Me.lblDestinationAddress.Name = "lblDestinationAddress"
+        Me.lblDestinationAddress.Size = New System.Drawing.Size(170, 20)
+        Me.lblDestinationAddress.TabIndex = 6
+        Me.lblDestinationAddress.Text = "Destination IP address"
+        '
+        'txtDestinationAddress
+        '
+        Me.txtDestinationAddress.Location = New System.Drawing.Point(200, 125)
+        Me.txtDestinationAddress.Name = "txtDestinationAddress"
+        Me.txtDestinationAddress.Size = New System.Drawing.Size(180, 22)
+        Me.txtDestinationAddress.TabIndex = 7
+        '
+        'lblInputPort
+        '
+        Me.lblInputPort.Location = New System.Drawing.Point(20, 162)
+        Me.lblInputPort.Name = "lblInputPort"
+        Me.lblInputPort.Size = New System.Drawing.Size(170, 20)
+        Me.lblInputPort.TabIndex = 8
+        Me.lblInputPort.Text = "Input port"
+        '
+        'numInputPort
+        '
+        Me.numInputPort.Location = New System.Drawing.Point(200, 160)
+        Me.numInputPort.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.numInputPort.Name = "numInputPort"
+        Me.numInputPort.Size = New System.Drawing.Size(180, 22)
+        Me.numInputPort.TabIndex = 9
+        '
+        'lblOutputPort
+        '
+        Me.lblOutputPort.Location = New System.Drawing.Point(20, 197)
+        Me.lblOutputPort.Name = "lblOutputPort"
+        Me.lblOutputPort.Size = New System.Drawing.Size(170, 20)
+        Me.lblOutputPort.TabIndex = 10
+        Me.lblOutputPort.Text = "Output port"
+        '
+        'numOutputPort
+        '
+        Me.numOutputPort.Location = New System.Drawing.Point(200, 195)
+        Me.numOutputPort.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.numOutputPort.Name = "numOutputPort"
+        Me.numOutputPort.Size = New System.Drawing.Size(180, 22)
+        Me.numOutputPort.TabIndex = 11
+        '
+        'btnOK
+        '
+        Me.btnOK.Location = New System.Drawing.Point(210, 235)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(80, 40)
+        Me.btnOK.TabIndex = 12
+        Me.btnOK.Text = "OK"
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(300, 235)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(80, 40)
+        Me.btnCancel.TabIndex = 13
+        Me.btnCancel.Text = "Cancel"
+        '
+        'EthernetForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
+        Me.ClientSize = New System.Drawing.Size(400, 290)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.lblIpAddress)
+        Me.Controls.Add(Me.txtIpAddress)
+        Me.Controls.Add(Me.lblSubnetMask)
+        Me.Controls.Add(Me.txtSubnetMask)
+        Me.Controls.Add(Me.lblDefaultGateway)
+        Me.Controls.Add(Me.txtDefaultGateway)
+        Me.Controls.Add(Me.lblDestinationAddress)
+        Me.Controls.Add(Me.txtDestinationAddress)
+        Me.Controls.Add(Me.lblInputPort)
+        Me.Controls.Add(Me.numInputPort)
+        Me.Controls.Add(Me.lblOutputPort)
+        Me.Controls.Add(Me.numOutputPort)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.btnCancel)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "EthernetForm"
+        Me.Text = "EthernetForm"
+        CType(Me.numInputPort, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.numOutputPort, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lblIpAddress As FZ_CustomControl.LabelEx
+    Friend WithEvents txtIpAddress As System.Windows.Forms.TextBox
+    Friend WithEvents lblSubnetMask As FZ_CustomControl.LabelEx
+    Friend WithEvents txtSubnetMask As System.Windows.Forms.TextBox
+    Friend WithEvents lblDefaultGateway As FZ_CustomControl.LabelEx
+    Friend WithEvents txtDefaultGateway As System.Windows.Forms.TextBox
+    Friend WithEvents lblDestinationAddress As FZ_CustomControl.LabelEx
+    Friend WithEvents txtDestinationAddress As System.Windows.Forms.TextBox
+    Friend WithEvents lblInputPort As FZ_CustomControl.LabelEx
+    Friend WithEvents numInputPort As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblOutputPort As FZ_CustomControl.LabelEx
+    Friend WithEvents numOutputPort As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnOK As FZ_CustomControl.ImageButton
+    Friend WithEvents btnCancel As FZ_CustomControl.ImageButton
+End Class
