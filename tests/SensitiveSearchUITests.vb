@@ -1,0 +1,88 @@
+Imports FZ_CustomControl
+
+''' <summary>
+''' 060 SensitiveSearch: model, sub-areas, search, display parameter.
+''' </summary>
+Public Class SensitiveSearchUITests
+
+    Private Shared Function Make() As SensitiveSearch_UI.NormalForm
+        Return New SensitiveSearch_UI.NormalForm()
+    End Function
+
+    <Fact>
+    Public Sub ModelIsRegisteredOnOkAndDroppedOnCancel()
+        For Each button As String In {"btnCancel", "btnOK"}
+            Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
+                                      Sub(f)
+                                          ' The core reports the model it made from the region.
+                                          SetN(ProcItemForm.Initialize.unitNo, "ModelExistState", 1)
+                                          DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"))
+                                      End Sub, button)
+            Assert.Equal(If(button = "btnOK", 1, 0), StoredFigure(unit, 0)(0) >> 16)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SubAreasAreSetOnTheSensitiveModelPage()
+        Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
+                                  Sub(f)
+                                      Dim u As Integer = ProcItemForm.Initialize.unitNo
+                                      Click(Find(Of Control)(f, "btnSensitiveModelSetting"))
+                                      Assert.True(Find(Of Control)(f, "grpPanelPage2").Visible)
+                                      Find(Of ValueSetControl)(f, "ValueSetControl1").Value = 4
+                                      Find(Of SliderSet)(f, "trkSeido2").Measurement = 6
+                                      ' Clearing the disabled sub-areas turns every item on again.
+                                      Click(Find(Of Control)(f, "btnClearNotArea"))
+                                      Assert.Equal(100.0 * &H10000 + 1, GetN(u, "SetAreaEnabled"))
+                                      Assert.True(Find(Of Control)(f, "lblAreaCautionMes").Visible)
+                                      ' With plain inspection one call clears them.
+                                      Find(Of CheckBox)(f, "chkPlainAreaInspection").CheckState = CheckState.Checked
+                                      Click(Find(Of Control)(f, "btnClearNotArea"))
+                                      Assert.Equal(0.0, GetN(u, "ClearAreaDisable"))
+                                      Click(Find(Of Control)(f, "btnReturn"))
+                                      Assert.True(Find(Of Control)(f, "grpPanelPage1").Visible)
+                                  End Sub, prepare:=Sub(u)
+                                                        SetN(u, "plainInspection", 0)
+                                                        SetN(u, "ClearAreaDisable", -1)
+                                                    End Sub)
+        Assert.Equal(4.0, GetN(unit, "separateX"))
+        Assert.Equal(6.0, GetN(unit, "innerStability"))
+        Assert.Equal(1.0, GetN(unit, "plainInspection"))
+    End Sub
+
+    <Fact>
+    Public Sub SearchParametersAreKept()
+        Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
+                                  Sub(f)
+                                      Find(Of SliderSet)(f, "trkSeido1").Measurement = 9
+                                      Find(Of CheckBox)(f, "chkTurn1").CheckState = CheckState.Checked
+                                      Find(Of ValueSetControl)(f, "valRotdeg").Value = 2
+                                      Find(Of TabControl)(f, "tcNormal").SelectedIndex = 4
+                                      Find(Of LimitBox)(f, "limDeviation").UppValue = 50
+                                  End Sub)
+        Assert.Equal(9.0, GetN(unit, "stability"))
+        Assert.Equal(1.0, GetN(unit, "rotation"))
+        Assert.Equal(2.0, GetN(unit, "angleSkip"))
+        Assert.Equal(50.0, GetN(unit, "upperDeviation"))
+    End Sub
+
+    <Fact>
+    Public Sub DisplayParameterFollowsTheChoiceOnItsPage()
+        Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
+                                  Sub(f)
+                                      Dim u As Integer = ProcItemForm.Initialize.unitNo
+                                      Dim tabs As TabControl = Find(Of TabControl)(f, "tcNormal")
+                                      tabs.SelectedIndex = 4
+                                      Find(Of RadioButton)(f, "rdoDeviation").PerformClick()
+                                      Assert.Equal(2.0, GetN(u, "displayParameter"))
+                                      ' Other pages show positions; coming back shows the choice again.
+                                      tabs.SelectedIndex = 5
+                                      Assert.Equal(0.0, GetN(u, "displayParameter"))
+                                      tabs.SelectedIndex = 4
+                                      Assert.Equal(2.0, GetN(u, "displayParameter"))
+                                  End Sub)
+        ' OK leaves the unit showing positions.
+        Assert.Equal(0.0, GetN(unit, "displayParameter"))
+    End Sub
+
+End Class
