@@ -32,7 +32,7 @@ Module FZ_PanDA
         Try
             Do While Not False
                 Select Case StartScreen
-                    Case 0 'スタートアップスクリーンをオペレーション画面とする
+                    Case 0 'スタートアップスクリーンを調整画面とする
 
                         Dim TargetProc As Process = Process.Start(SubProcess, "0 CoreRA=" & FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo().ToString)
 
@@ -50,16 +50,16 @@ Module FZ_PanDA
                             End If
                         Loop
 
-                        ' A non-zero exit from the operation screen reopens on the configuration
+                        ' A non-zero exit from the adjustment screen reopens on the operation
                         ' screen.
                         StartScreen = 1
-                    Case Else 'スタートアップスクリーンをコンフィグ画面とする
+                    Case Else 'スタートアップスクリーンをオペレーション画面とする
                         'システムデータの読み込み
                         SystemDataManager.Instance.Clear()
                         SystemData.Load()
 
                         ' Adds 1 to the stored operation screen, so a stored 2 is passed as "3
-                        ' CoreRA=n". The operation-screen start passes "0".
+                        ' CoreRA=n". The adjustment-screen start passes "0".
                         Dim OpScreen As Integer = SystemData.OperationScreen + 1
 
                         Dim TargetProc As Process = Process.Start(SubProcess, OpScreen & " CoreRA=" & FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo().ToString)
@@ -76,7 +76,7 @@ Module FZ_PanDA
                             End If
                         Loop
 
-                        ' A non-zero exit from the configuration screen goes back to the operation
+                        ' A non-zero exit from the operation screen goes back to the adjustment
                         ' screen.
                         StartScreen = 0
                 End Select

@@ -127,7 +127,7 @@ Partial Public Class FZ_AdjustmentForm
             miViewFlowSize.Checked = GetSystemDataBool("PanDA", "FlowItemSize", True)
 
             '/// SysSetup:System Ç≈ÉXÉeÉbÉvêMçÜÉtÉBÉãÉ^ê›íË
-            If FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.IoFirmVer) < 200 Then
+            If FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.fpgaVersion) < 200 Then
                 Me.miSysCont.MenuItems.Remove(Me.miSTEPSignalFilterSetting)
                 Me.miSTEPSignalFilterSetting.Dispose()
             Else
@@ -272,7 +272,7 @@ Partial Public Class FZ_AdjustmentForm
         End If
 
         Select Case errorKind
-            Case FZ_PanDAForm.ErrorProc.ErrorKind.LoggingError
+            Case FZ_PanDAForm.ErrorProc.ErrorKind.ImageLoggingError
                 If (lblLogError.Visible = False) Then
                     lblLogError.Visible = True
                 End If
@@ -281,7 +281,7 @@ Partial Public Class FZ_AdjustmentForm
                 m_ImageLoggingErrorTime = Date.Now
                 timLogging.Enabled = True
 
-            Case FZ_PanDAForm.ErrorProc.ErrorKind.PLCUnknown
+            Case FZ_PanDAForm.ErrorProc.ErrorKind.PlcLinkError
                 If (lblPLCError.Visible = False) Then
                     lblPLCError.Visible = True
                 End If

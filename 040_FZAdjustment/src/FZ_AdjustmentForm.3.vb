@@ -58,7 +58,7 @@ Partial Public Class FZ_AdjustmentForm
     '【履歴】
     '   2008.xx.xx
     Private Sub miView1Image_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miView1Image.Click
-        ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_1)
+        ChangeNumOfDispImages(FZ_Main.DISP_NUM.OneImage)
         ChangeImageLayout(pnlImageWindow)
         ' After the layout shrinks, an active window that is no longer shown is deselected. For
         ' one image, any window above 1 is reset.
@@ -72,7 +72,7 @@ Partial Public Class FZ_AdjustmentForm
     '【履歴】
     '   2008.xx.xx
     Private Sub miView2Images_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miView2Images.Click
-        ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_2)
+        ChangeNumOfDispImages(FZ_Main.DISP_NUM.TwoImages)
         ChangeImageLayout(pnlImageWindow)
         If ActiveImageNo > 2 Then
             ImageWindow_Click(0)
@@ -86,7 +86,7 @@ Partial Public Class FZ_AdjustmentForm
     Private Sub miView4Images_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miView4Images.Click
         ' The four-image item uses NUM_3. This matches combo index 2 in
         ' cmbDispNum_SelectedIndexChanged.
-        ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_3)
+        ChangeNumOfDispImages(FZ_Main.DISP_NUM.FourImages)
         ChangeImageLayout(pnlImageWindow)
         If ActiveImageNo > 4 Then
             ImageWindow_Click(0)
@@ -98,7 +98,7 @@ Partial Public Class FZ_AdjustmentForm
     '【履歴】
     '   2008.xx.xx
     Private Sub miViewThumbnail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miViewThumbnail.Click
-        ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_4)
+        ChangeNumOfDispImages(FZ_Main.DISP_NUM.Thumbnail)
         ChangeImageLayout(pnlImageWindow)
         ' Only windows 1 to 4 can be active, so the thumbnail layout uses the same bound of 4.
         If ActiveImageNo > 4 Then
@@ -253,9 +253,11 @@ Partial Public Class FZ_AdjustmentForm
     '   FTP設定ボタンの押下時処理
     '【履歴】
     '   2008.xx.xx
+#If False Then 'FTP設定画面(FTPForm)はこの版に無い(メニュー項目も無い)
     Private Sub miSysFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ShowFTPWindow()
     End Sub
+#End If
 
     '【機能】
     '   日時データ交換ボタンの押下時処理
@@ -535,25 +537,25 @@ Partial Public Class FZ_AdjustmentForm
         ' The indexes follow the order of the items added in SetupMenuLabel: one, two, four,
         ' thumbnail. Any other index, including -1, falls through to the thumbnail branch.
         If cmbDispNum.SelectedIndex = 0 Then
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_1)
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.OneImage)
             ChangeImageLayout(pnlImageWindow)
             If ActiveImageNo > 1 Then
                 ImageWindow_Click(0)
             End If
         ElseIf cmbDispNum.SelectedIndex = 1 Then
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_2)
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.TwoImages)
             ChangeImageLayout(pnlImageWindow)
             If ActiveImageNo > 2 Then
                 ImageWindow_Click(0)
             End If
         ElseIf cmbDispNum.SelectedIndex = 2 Then
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_3)
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.FourImages)
             ChangeImageLayout(pnlImageWindow)
             If ActiveImageNo > 4 Then
                 ImageWindow_Click(0)
             End If
         Else
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.NUM_4)
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.Thumbnail)
             ChangeImageLayout(pnlImageWindow)
             If ActiveImageNo > 4 Then
                 ImageWindow_Click(0)

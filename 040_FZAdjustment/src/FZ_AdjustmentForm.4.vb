@@ -189,7 +189,7 @@ Partial Public Class FZ_AdjustmentForm
         MeasureStart()
     End Sub
     Friend Sub ShowCameraSettingWindow()
-        Dim ModuleType As Integer = GetSystemInfo(SystemInfoKind.DR_Module)
+        Dim ModuleType As Integer = GetSystemInfo(SystemInfoKind.CameraType)
         MeasureStop()
         HideBackground(True)
         ' Module types other than 0, 1 and 2 open no dialog, but measuring is still stopped and
@@ -305,6 +305,7 @@ Partial Public Class FZ_AdjustmentForm
         ' Runs after the dialog has closed and measuring has restarted.
         RunOut("ParallelIo", 0)
     End Sub
+#If False Then 'FTP設定画面(FTPForm)はこの版に無い(メニュー項目も無い)
     Friend Sub ShowFTPWindow()
         With New FTPForm
             MeasureStop()
@@ -315,6 +316,7 @@ Partial Public Class FZ_AdjustmentForm
             MeasureStart()
         End With
     End Sub
+#End If
 
     Friend Sub ShowDateTimeSettingWindow()
         With New DateTimeSettingForm
@@ -478,7 +480,7 @@ Partial Public Class FZ_AdjustmentForm
 #Region "---Measuring Settings Controls Control---"
 
     Friend Sub MeasureOnButton()
-        Call Measure(MeasureWait.Request)
+        Call Measure(MeasureWait.NoWait)
     End Sub
 
     Private Function CheckImageMode() As FZ_SharedClass.IMG_MODE
@@ -524,7 +526,7 @@ Partial Public Class FZ_AdjustmentForm
             End If
 
             Dim imagefile As String = GetRemeasFilePath()
-            Measure(GetRemeasFilePath(), MeasureWait.Request)
+            Measure(GetRemeasFilePath(), MeasureWait.NoWait)
 
             Dim retFlg As Boolean = True
             If chkMonitorJG.Checked = True And chkRepeatMeas.Checked = True And Timpoll = True Then   '指定モニタが有効で、繰返し有効、計測前はタイマー稼動
@@ -599,10 +601,10 @@ Partial Public Class FZ_AdjustmentForm
                         chkMeasSelectImg.Checked = False
                         ChangeEnableControlSelectImg(False)
                         lblImgName.Text = GetRemeasFilePath()
-                        Measure("", MeasureWait.Request)
+                        Measure("", MeasureWait.NoWait)
                     ElseIf RemeasCounter > RemeasFileCount Then
                         RepeatMeasOnButton()
-                        Measure(GetRemeasFilePath(), MeasureWait.Request)
+                        Measure(GetRemeasFilePath(), MeasureWait.NoWait)
                     End If
                 End If
             End If
@@ -614,7 +616,7 @@ Partial Public Class FZ_AdjustmentForm
             End If
             ' A negative index means no logged image is selected, and no measurement is taken.
             If LoggingFileIndex >= 0 Then
-                Measure(LoggingFileIndex, MeasureWait.Request)
+                Measure(LoggingFileIndex, MeasureWait.NoWait)
             End If
 
             Dim retFlg As Boolean = True
@@ -642,7 +644,7 @@ Partial Public Class FZ_AdjustmentForm
                 ' until the user stops. The start image is then measured once more.
                 If LoggingFileIndex = m_RepeatRemeasStartLoggingIndex Or retFlg = False Then
                     RepeatMeasOnButton()
-                    Measure(LoggingFileIndex, MeasureWait.Request)
+                    Measure(LoggingFileIndex, MeasureWait.NoWait)
                 End If
             End If
         End If

@@ -18,22 +18,22 @@ Partial Public Class FZ_AdjustmentForm
         miViewThumbnail.Checked = False
 
         Select Case num
-            Case FZ_Main.DISP_NUM.ONE_IMAGE
+            Case FZ_Main.DISP_NUM.OneImage
                 miView1Image.Checked = True
                 cmbDispNum.SelectedItem = miView1Image.Text
-                Me.ImageLayout = FZ_Main.DISP_NUM.ONE_IMAGE
-            Case FZ_Main.DISP_NUM.TWO_IMAGES
+                Me.ImageLayout = FZ_Main.DISP_NUM.OneImage
+            Case FZ_Main.DISP_NUM.TwoImages
                 miView2Images.Checked = True
                 cmbDispNum.SelectedItem = miView2Images.Text
-                Me.ImageLayout = FZ_Main.DISP_NUM.TWO_IMAGES
-            Case FZ_Main.DISP_NUM.FOUR_IMAGES
+                Me.ImageLayout = FZ_Main.DISP_NUM.TwoImages
+            Case FZ_Main.DISP_NUM.FourImages
                 miView4Images.Checked = True
                 cmbDispNum.SelectedItem = miView4Images.Text
-                Me.ImageLayout = FZ_Main.DISP_NUM.FOUR_IMAGES
+                Me.ImageLayout = FZ_Main.DISP_NUM.FourImages
             Case Else
                 miViewThumbnail.Checked = True
                 cmbDispNum.SelectedItem = miViewThumbnail.Text
-                Me.ImageLayout = FZ_Main.DISP_NUM.THUMBNAIL
+                Me.ImageLayout = FZ_Main.DISP_NUM.Thumbnail
         End Select
     End Sub
 
@@ -72,12 +72,12 @@ Partial Public Class FZ_AdjustmentForm
             ' that clears the re-measure path, and ChangeEnableControlSelectImg then disables the
             ' select buttons.
             SetRemeasFilePath(filePath)
-        ElseIf LoggingFileIndex < GetImageLogInfo(ImageLogInfoKind.ImageCount) - 1 Then
+        ElseIf LoggingFileIndex < GetImageLogInfo(ImageLogInfoKind.ImageLogCount) - 1 Then
             ' In log mode "previous" raises the index and wraps from the last entry back to 0.
             ' Index 0 always shows LoggingList1 instead of a numbered label.
             LoggingFileIndex = LoggingFileIndex + 1
             lblImgName.Text = Me.GetText("LoggingList2") & LoggingFileIndex & Me.GetText("LoggingList3")
-        ElseIf LoggingFileIndex = GetImageLogInfo(ImageLogInfoKind.ImageCount) - 1 Then
+        ElseIf LoggingFileIndex = GetImageLogInfo(ImageLogInfoKind.ImageLogCount) - 1 Then
             lblImgName.Text = Me.GetText("LoggingList1")
             LoggingFileIndex = 0
         End If
@@ -91,12 +91,12 @@ Partial Public Class FZ_AdjustmentForm
             Dim filePath As String = SearchFilePath(GetRemeasFilePath(), 1)
             lblImgName.Text = filePath
             SetRemeasFilePath(filePath)
-        ElseIf GetImageLogInfo(ImageLogInfoKind.ImageCount) <= 1 Then
+        ElseIf GetImageLogInfo(ImageLogInfoKind.ImageLogCount) <= 1 Then
             lblImgName.Text = Me.GetText("LoggingList1")
         ElseIf LoggingFileIndex = 0 Then
             ' "Next" lowers the log index and wraps from 0 to the last entry. With one image or
             ' none, only the label is set and the index is left as it is.
-            LoggingFileIndex = GetImageLogInfo(ImageLogInfoKind.ImageCount) - 1
+            LoggingFileIndex = GetImageLogInfo(ImageLogInfoKind.ImageLogCount) - 1
             lblImgName.Text = Me.GetText("LoggingList2") & LoggingFileIndex & Me.GetText("LoggingList3")
         Else
             LoggingFileIndex = LoggingFileIndex - 1
@@ -245,15 +245,15 @@ Partial Public Class FZ_AdjustmentForm
         ' falls back to one image.
         Select Case visibleCount
             Case 1
-                ChangeNumOfDispImages(FZ_Main.DISP_NUM.ONE_IMAGE)
+                ChangeNumOfDispImages(FZ_Main.DISP_NUM.OneImage)
             Case 2
-                ChangeNumOfDispImages(FZ_Main.DISP_NUM.TWO_IMAGES)
+                ChangeNumOfDispImages(FZ_Main.DISP_NUM.TwoImages)
             Case 4
-                ChangeNumOfDispImages(FZ_Main.DISP_NUM.FOUR_IMAGES)
+                ChangeNumOfDispImages(FZ_Main.DISP_NUM.FourImages)
             Case 5
-                ChangeNumOfDispImages(FZ_Main.DISP_NUM.THUMBNAIL)
+                ChangeNumOfDispImages(FZ_Main.DISP_NUM.Thumbnail)
             Case Else
-                ChangeNumOfDispImages(FZ_Main.DISP_NUM.ONE_IMAGE)
+                ChangeNumOfDispImages(FZ_Main.DISP_NUM.OneImage)
         End Select
 
         ChangeImageLayout(pnlImageWindow)

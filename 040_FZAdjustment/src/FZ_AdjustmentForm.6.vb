@@ -18,10 +18,7 @@ Partial Public Class FZ_AdjustmentForm
     End Enum
 
 #Region "PanelCtrl Data"
-    ''' <summary>
-    ''' Panels start at X 730.
-    ''' </summary>
-    Private Const PNL_OFFSET_X As Integer = 80 + 650
+    'PNL_OFFSET_X (Panels start at X 730) is declared in FZ_AdjustmentForm.vb.
 
 #End Region
 
@@ -48,7 +45,7 @@ Partial Public Class FZ_AdjustmentForm
         m_pnlInitSizeY(0) = 50 + 124
 
         ' NoneFixedEnabledTop ends at the last panel that is enabled, open and not fixed.
-        For i As Integer = 0 To FZ_CustomControl.MAX_UNIT_TYPE - 1
+        For i As Integer = 0 To FZ_CustomControl.UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(i) And Not m_pnlFixed(i) And m_pnlOpened(i) Then
                 NoneFixedEnabledCount += 1
                 NoneFixedEnabledTop = i
@@ -66,7 +63,7 @@ Partial Public Class FZ_AdjustmentForm
             SumHeight = m_pnlInitSizeY(NoneFixedEnabledTop) / (m_pnlInitSizeY(NoneFixedEnabledTop - 1) + m_pnlInitSizeY(NoneFixedEnabledTop))
         End If
 
-        For i As Integer = 0 To MAX_UNIT_TYPE - 1
+        For i As Integer = 0 To UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(i) Then
                 If Not m_pnlOpened(i) Then
                     ' A closed panel keeps a 20-pixel height whether fixed or not.
@@ -133,7 +130,7 @@ Partial Public Class FZ_AdjustmentForm
 
         ' Each enabled panel is stacked below the panel SearchPnlPrevEnabled returns, using that
         ' panel's position and height. A negative result puts it at PNL_OFFSET_Y.
-        For iPnlNo As Integer = 0 To FZ_CustomControl.MAX_UNIT_TYPE - 1
+        For iPnlNo As Integer = 0 To FZ_CustomControl.UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(iPnlNo) Then
                 NextPnlNo = SearchPnlPrevEnabled(iPnlNo)
                 If NextPnlNo >= 0 Then  'if fixed mode or extawin unit is enabled?
@@ -155,7 +152,7 @@ Partial Public Class FZ_AdjustmentForm
         Dim NoneFixedEnabledCount As Integer = 0
         Dim NoneFixedEnabledTop As Integer
 
-        For i As Integer = 0 To FZ_CustomControl.MAX_UNIT_TYPE - 1
+        For i As Integer = 0 To FZ_CustomControl.UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(i) And Not m_pnlFixed(i) And m_pnlOpened(i) Then
                 NoneFixedEnabledCount += 1
                 NoneFixedEnabledTop = i
@@ -264,7 +261,7 @@ Partial Public Class FZ_AdjustmentForm
 
         Dim VSizeTotal As Integer = 0
 
-        For iPnlNo As Integer = 0 To FZ_CustomControl.MAX_UNIT_TYPE - 1
+        For iPnlNo As Integer = 0 To FZ_CustomControl.UnitFlow.MAX_UNIT_TYPE - 1
 
             If m_pnlEnabled(iPnlNo) Then
 
@@ -298,7 +295,7 @@ Partial Public Class FZ_AdjustmentForm
 
         Dim NoneFixdEnabledTop As Integer
 
-        For iPnlNo As Integer = 0 To MAX_UNIT_TYPE - 1
+        For iPnlNo As Integer = 0 To UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(iPnlNo) And Not m_pnlFixed(iPnlNo) And m_pnlOpened(iPnlNo) Then
                 NoneFixdEnabledTop = iPnlNo
                 Exit For

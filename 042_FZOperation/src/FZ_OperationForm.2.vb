@@ -117,7 +117,7 @@ Partial Public Class FZ_OperationForm
             SetMeasureOut(1)                                                            ' T04.03 コードシグナル   運転再開時にONに設定する
             MeasureStart()
             RunOut("ParallelIo", 1)
-            lstUnitList.Mode = UnitFlowMode.WireCut Or UnitFlowMode.Roof Or UnitFlowMode.WireCutEx
+            lstUnitList.Mode = UnitFlowMode.ShowName Or UnitFlowMode.ShowSubText Or UnitFlowMode.ShowIcon
         End If
     End Sub
 
@@ -185,7 +185,7 @@ Partial Public Class FZ_OperationForm
 
     Private Sub ErrorProc1_ErrorProc(ByVal errorKind As FZ_PanDAForm.ErrorProc.ErrorKind) Handles ErrorProc1.ErrorProc
         Select Case errorKind
-            Case FZ_PanDAForm.ErrorProc.ErrorKind.EK_LOGFILE
+            Case FZ_PanDAForm.ErrorProc.ErrorKind.ImageLoggingError
                 If blnErrorVisible Then
                     If Not lblLogError.Visible Then
                         lblLogError.Visible = True
@@ -197,7 +197,7 @@ Partial Public Class FZ_OperationForm
                 ' measured from the most recent error, not the first.
                 m_ImageLoggingErrorTime = DateTime.Now
                 timLogging.Enabled = True
-            Case FZ_PanDAForm.ErrorProc.ErrorKind.EK_PLCLINK
+            Case FZ_PanDAForm.ErrorProc.ErrorKind.PlcLinkError
                 If blnErrorPLCVisible Then
                     lblPLCError.Visible = True
                 Else
@@ -439,21 +439,21 @@ Partial Public Class FZ_OperationForm
     Private Sub cmbDispNum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDispNum.SelectedIndexChanged
 
         If cmbDispNum.SelectedIndex = 0 Then
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.DISP_ONE)                            ' 1画面表示
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.OneImage)                            ' 1画面表示
             ChangeImageLayout(pnlImageWindow)
             ' If the active window is not among those now shown, the detail window 0 becomes the
             ' selection. Thumbnail view uses the same limit of 4 as the four-image view.
             If ActiveImageNo > 1 Then ImageWindow_Click(0)
         ElseIf cmbDispNum.SelectedIndex = 1 Then
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.DISP_TWO)                            ' 2画面表示
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.TwoImages)                            ' 2画面表示
             ChangeImageLayout(pnlImageWindow)
             If ActiveImageNo > 2 Then ImageWindow_Click(0)
         ElseIf cmbDispNum.SelectedIndex = 2 Then
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.DISP_FOUR)                           ' 4画面表示
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.FourImages)                           ' 4画面表示
             ChangeImageLayout(pnlImageWindow)
             If ActiveImageNo > 4 Then ImageWindow_Click(0)
         Else
-            ChangeNumOfDispImages(FZ_Main.DISP_NUM.DISP_MORE)                           ' サムネイル表示
+            ChangeNumOfDispImages(FZ_Main.DISP_NUM.Thumbnail)                           ' サムネイル表示
             ChangeImageLayout(pnlImageWindow)                                           ' ウィンドウレイアウト変更 (T02.00)
             If ActiveImageNo > 4 Then ImageWindow_Click(0)
         End If
@@ -536,7 +536,7 @@ Partial Public Class FZ_OperationForm
             m_DisplayExecuted = False
             ' NotWait returns without waiting for the result. The next request comes from the
             ' timer after MeasureDisp sets the flag again.
-            Measure(FZ_PanDAForm.FZ_PanDAForm.MeasureWait.NotWait)
+            Measure(FZ_PanDAForm.FZ_PanDAForm.MeasureWait.NoWait)
         End If
     End Sub
 

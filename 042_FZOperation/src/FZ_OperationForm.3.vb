@@ -22,17 +22,17 @@ Partial Public Class FZ_OperationForm
         OpenTextData(IDENT_FZMAIN)
 
         Select Case num
-            Case DISP_NUM.Only1
+            Case DISP_NUM.OneImage
                 cmbDispNum.SelectedItem = GetText("MenuOneImage")
-                Me.ImageLayout = DISP_NUM.Only1
+                Me.ImageLayout = DISP_NUM.OneImage
 
-            Case DISP_NUM.Latter2
+            Case DISP_NUM.TwoImages
                 cmbDispNum.SelectedItem = GetText("MenuTwoImages")
-                Me.ImageLayout = DISP_NUM.Latter2
+                Me.ImageLayout = DISP_NUM.TwoImages
 
-            Case DISP_NUM.Only4
+            Case DISP_NUM.FourImages
                 cmbDispNum.SelectedItem = GetText("MenuFourImages")
-                Me.ImageLayout = DISP_NUM.Only4
+                Me.ImageLayout = DISP_NUM.FourImages
 
             Case Else
                 cmbDispNum.SelectedItem = GetText("MenuThumbnail")
@@ -157,15 +157,15 @@ Partial Public Class FZ_OperationForm
 		' Three visible windows or none have no layout of their own and fall back to one image.
 		Select Case DisplayedWindowCnt
 			Case 1
-				Call ChangeNumOfDispImages(DISP_NUM.Only1)
+				Call ChangeNumOfDispImages(DISP_NUM.OneImage)
 			Case 2
-				Call ChangeNumOfDispImages(DISP_NUM.Latter2)
+				Call ChangeNumOfDispImages(DISP_NUM.TwoImages)
 			Case 4
-				Call ChangeNumOfDispImages(DISP_NUM.Only4)
+				Call ChangeNumOfDispImages(DISP_NUM.FourImages)
 			Case 5
 				Call ChangeNumOfDispImages(DISP_NUM.Thumbnail)
 			Case Else
-				Call ChangeNumOfDispImages(DISP_NUM.Only1)
+				Call ChangeNumOfDispImages(DISP_NUM.OneImage)
 		End Select
 		Call ChangeImageLayout(pnlImageWindow)
 
@@ -256,7 +256,7 @@ Partial Public Class FZ_OperationForm
 					Me.Close()
 				Case "SC_MEASURE"
 					Try
-						Call Measure(MeasureWait.Wait)
+						Call Measure(MeasureWait.WaitMeasureProc)
                     Catch ex As Exception
                         Dim strTitle As String = GetText("ErrorTitle")
                         Dim strMessage As String = GetText("ErrorMemory1") & vbNewLine & GetText("ErrorMemory2")

@@ -41,7 +41,7 @@ Partial Public Class FZ_OperationForm
         Dim TotalSizeY As Integer
 
         TotalSizeY = 0
-        For i As Integer = 0 To m_pnlCount - 1
+        For i As Integer = 0 To MAX_UNIT_TYPE - 1
             If m_pnlEnabled(i) = True Then
                 pnlPos.X = m_pnlPosX(i)
                 pnlPos.Y = m_pnlPosY(i)
@@ -72,7 +72,7 @@ Partial Public Class FZ_OperationForm
 
         '必要な開始位置のパネル番号を求める
         index = 0
-        For i As Integer = 0 To m_pnlCount - 1
+        For i As Integer = 0 To MAX_UNIT_TYPE - 1
             If m_pnlEnabled(i) = True And m_pnlFixed(i) = False And m_pnlOpened(i) = True Then
                 index = i
                 Exit For

@@ -103,9 +103,9 @@ Partial Public Class FZ_SimpleOperationForm
 
         '表示数
         Select Case ImageLayout
-            Case DISP_NUM.DispOne   '1画面表示
+            Case DISP_NUM.OneImage   '1画面表示
                 intCnt = 0
-            Case DISP_NUM.DispTwo   '2画面表示
+            Case DISP_NUM.TwoImages   '2画面表示
                 intCnt = 1
             Case Else
                 intCnt = 3
@@ -127,15 +127,15 @@ Partial Public Class FZ_SimpleOperationForm
         ' added in SetupMenuLabel. Any layout other than one or two, including thumbnail, becomes
         ' four images.
         Select Case num
-            Case DISP_NUM.DispOne
+            Case DISP_NUM.OneImage
                 cmbDispNum.SelectedItem = GetText("MenuOneImage")             '1画面
-                ImageLayout = DISP_NUM.DispOne
-            Case DISP_NUM.DispTwo
+                ImageLayout = DISP_NUM.OneImage
+            Case DISP_NUM.TwoImages
                 cmbDispNum.SelectedItem = GetText("MenuTwoImages")            '2画面
-                ImageLayout = DISP_NUM.DispTwo
+                ImageLayout = DISP_NUM.TwoImages
             Case Else
                 cmbDispNum.SelectedItem = GetText("MenuFourImages")           '4画面
-                ImageLayout = DISP_NUM.DispFour
+                ImageLayout = DISP_NUM.FourImages
         End Select
     End Sub
 
@@ -239,18 +239,18 @@ Partial Public Class FZ_SimpleOperationForm
         '表示レイアウトの設定
         Select Case WndVisible
             Case 1
-                Call ChangeNumOfDispImages(DISP_NUM.DispOne)
+                Call ChangeNumOfDispImages(DISP_NUM.OneImage)
                 Call DispImageMode(0)
             Case 2
-                Call ChangeNumOfDispImages(DISP_NUM.DispTwo)
+                Call ChangeNumOfDispImages(DISP_NUM.TwoImages)
                 Call DispImageMode(1)
             ' Five visible windows also count as the four-image layout, since window 0 is the
             ' detail view beside windows 1 to 4.
             Case 4, 5
-                Call ChangeNumOfDispImages(DISP_NUM.DispFour)
+                Call ChangeNumOfDispImages(DISP_NUM.FourImages)
                 Call DispImageMode(3)
             Case Else
-                Call ChangeNumOfDispImages(DISP_NUM.DispOne)
+                Call ChangeNumOfDispImages(DISP_NUM.OneImage)
                 Call DispImageMode(1)
         End Select
         '②  表示数に沿ってイメージウィンドウのレイアウトの設定
@@ -354,7 +354,7 @@ Partial Public Class FZ_SimpleOperationForm
                     '単位検査
                 Case "SC_MEASURE"                 '単位検査
                     Try
-                        MainForm.Measure(0)
+                        FZ_MainForm.Measure(0)
                     Catch ex As Exception
                         Dim title As String = GetText("ErrorTitle")
                         Dim msg As String = GetText("ErrorMemory1") & vbCrLf & GetText("ErrorMemory2")
@@ -367,14 +367,14 @@ Partial Public Class FZ_SimpleOperationForm
                     ' Measurement is stopped while the modal form is open and restarted after it
                     ' closes, whatever the user chose. Every dialog case below uses the same stop,
                     ' hide, show, restore, start order.
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     Call HideBackground(True, False)
                     myForm.ShowDialog()
                     ' Forms shown with ShowDialog are not disposed when closed, so each one is
                     ' disposed here.
                     myForm.Dispose()
                     Call HideBackground(False, False)
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     '煮詰/ﾊﾟﾗﾒｰﾀチェック
                 Case "SC_NONSTOP"       'Btn Comment･･･
@@ -382,7 +382,7 @@ Partial Public Class FZ_SimpleOperationForm
 
                     'パラメータ保存
                 Case "SC_DATASAVE"
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     Call HideBackground(True, False)
                     Dim title As String = GetText("SaveDataTitle")             'パラメータ保存
                     Dim msg As String = GetText("SaveDataConfirm")             'システムに記憶されている現在のパラメータを保存します。
@@ -393,14 +393,14 @@ Partial Public Class FZ_SimpleOperationForm
                         fm.Dispose()
                     End If
                     Call HideBackground(False, False)
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     'ﾛｸﾞ記録画像保存
                 Case "SC_SAVELOGIMG"
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     ' Measurement is paused while the last logged image is saved.
                     FZ_PanDASupport.SaveLastLoggingImage.SaveImage()
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     '画像取込モード
                 Case "SC_IMAGEMODE"
@@ -431,23 +431,23 @@ Partial Public Class FZ_SimpleOperationForm
 
                     '検査データのクリア
                 Case "SC_CLRMEASURE"
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     Call HideBackground(True, False)
                     Dim title As String = GetText("CrearMeasurementTitle")     '検査データクリア
                     Dim msg As String = GetText("CrearMeasurementConfirm")     '全ての検査データをクリアします。
                     If FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK_CANCEL, False) = Windows.Forms.DialogResult.OK Then
-                        MainForm.ClearMeasureData()                        '検査データ削除
+                        FZ_MainForm.ClearMeasureData()                        '検査データ削除
                         ' Both windows are refreshed after clearing so they stop showing the
                         ' removed data.
                         RefreshTextWindow()                                'テキストウィンドウをクリアする
                         RefreshJudgeWindow()                               'Judgeウィンドウをクリアする
                     End If
                     Call HideBackground(False, False)
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     'ﾛｸﾞ記録画像クリア
                 Case "SC_CLRLOGIMAGE"
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     Call HideBackground(True, False)
                     Dim title As String = GetText("CrearLoggingImageTitle")    '全ログ記録用画像クリア
                     Dim msg As String = GetText("CrearLoggingImageConfirm")    '全てのログ記録用画像をクリアします。
@@ -455,27 +455,27 @@ Partial Public Class FZ_SimpleOperationForm
                         ClearImageLogCount()
                     End If
                     Call HideBackground(False, False)
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     'システム情報
                 Case "SC_SYSTEMINFO"
                     Dim myform As New FZ_PanDASupport.InformationForm
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     Call HideBackground(True, False)
                     myform.ShowDialog()
                     myform.Dispose()
                     Call HideBackground(False, False)
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     '再起動
                 Case "SC_REBOOT"
                     Dim myForm As New FZ_PanDASupport.RestartForm
-                    MainForm.MeasureStop()                                 'システム停止
+                    FZ_MainForm.MeasureStop()                                 'システム停止
                     Call HideBackground(True, False)
                     myForm.ShowDialog()
                     myForm.Dispose()
                     Call HideBackground(False, False)
-                    MainForm.MeasureStart()                                'システム実行
+                    FZ_MainForm.MeasureStart()                                'システム実行
 
                     '繰り返し検査
                 Case "SC_MEASURE_C"
@@ -535,7 +535,7 @@ Partial Public Class FZ_SimpleOperationForm
             m_DisplayExecuted = False
 
             '繰り返し検査
-            MainForm.Measure(0)
+            FZ_MainForm.Measure(0)
 
         End If
 

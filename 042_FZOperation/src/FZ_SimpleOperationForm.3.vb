@@ -16,31 +16,31 @@ Partial Public Class FZ_SimpleOperationForm
 
         m_pnlCtrlOpened = dataCls.PanelControlOpened
 
-        m_pnlEnabled(CTRL_PNL_PREVIEW) = dataCls.PanelEnabled_Preview
-        m_pnlOpened(CTRL_PNL_PREVIEW) = dataCls.PanelOpened_Preview
-        m_pnlInitSizeY(CTRL_PNL_PREVIEW) = dataCls.PanelSize_Preview
+        m_pnlEnabled(OPE_PNLCTRL.Preview) = dataCls.PanelEnabled_Preview
+        m_pnlOpened(OPE_PNLCTRL.Preview) = dataCls.PanelOpened_Preview
+        m_pnlInitSizeY(OPE_PNLCTRL.Preview) = dataCls.PanelSize_Preview
 
-        m_pnlEnabled(CTRL_PNL_FLOW) = dataCls.PanelEnabled_Flow
-        m_pnlOpened(CTRL_PNL_FLOW) = dataCls.PanelOpened_Flow
-        m_pnlInitSizeY(CTRL_PNL_FLOW) = dataCls.PanelSize_Flow
+        m_pnlEnabled(OPE_PNLCTRL.Flow) = dataCls.PanelEnabled_Flow
+        m_pnlOpened(OPE_PNLCTRL.Flow) = dataCls.PanelOpened_Flow
+        m_pnlInitSizeY(OPE_PNLCTRL.Flow) = dataCls.PanelSize_Flow
 
-        m_pnlEnabled(CTRL_PNL_DETAIL) = dataCls.PanelEnabled_Detail
-        m_pnlOpened(CTRL_PNL_DETAIL) = dataCls.PanelOpened_Detail
-        m_pnlInitSizeY(CTRL_PNL_DETAIL) = dataCls.PanelSize_Detail
+        m_pnlEnabled(OPE_PNLCTRL.Detail) = dataCls.PanelEnabled_Detail
+        m_pnlOpened(OPE_PNLCTRL.Detail) = dataCls.PanelOpened_Detail
+        m_pnlInitSizeY(OPE_PNLCTRL.Detail) = dataCls.PanelSize_Detail
 
-        m_pnlEnabled(CTRL_PNL_WINODWNAVI) = dataCls.PanelEnabled_WindowNavi
-        m_pnlOpened(CTRL_PNL_WINODWNAVI) = dataCls.PanelOpened_WindowNavi
-        m_pnlInitSizeY(CTRL_PNL_WINODWNAVI) = dataCls.PanelSize_WindowNavi
+        m_pnlEnabled(OPE_PNLCTRL.WindowNavi) = dataCls.PanelEnabled_WindowNavi
+        m_pnlOpened(OPE_PNLCTRL.WindowNavi) = dataCls.PanelOpened_WindowNavi
+        m_pnlInitSizeY(OPE_PNLCTRL.WindowNavi) = dataCls.PanelSize_WindowNavi
 
-        m_pnlEnabled(CTRL_PNL_ADJUSTMENT) = dataCls.PanelEnabled_Adjustment
-        m_pnlInitSizeY(CTRL_PNL_ADJUSTMENT) = dataCls.PanelSize_Adjustment
+        m_pnlEnabled(OPE_PNLCTRL.Adjustment) = dataCls.PanelEnabled_Adjustment
+        m_pnlInitSizeY(OPE_PNLCTRL.Adjustment) = dataCls.PanelSize_Adjustment
 
         ' While the operation password bit is set, the Adjustment panel always starts closed,
         ' whatever state was stored.
         If Forbidden_to_close Then
-            m_pnlOpened(CTRL_PNL_ADJUSTMENT) = False
+            m_pnlOpened(OPE_PNLCTRL.Adjustment) = False
         Else
-            m_pnlOpened(CTRL_PNL_ADJUSTMENT) = dataCls.PanelOpened_Adjustment
+            m_pnlOpened(OPE_PNLCTRL.Adjustment) = dataCls.PanelOpened_Adjustment
         End If
 
         Call Me.UnitListSize(dataCls.FlowItemSize)
@@ -57,25 +57,25 @@ Partial Public Class FZ_SimpleOperationForm
 
         dataCls.PanelControlOpened = m_pnlCtrlOpened
 
-        dataCls.PanelEnabled_Preview = m_pnlEnabled(CTRL_PNL_PREVIEW)
-        dataCls.PanelOpened_Preview = m_pnlOpened(CTRL_PNL_PREVIEW)
-        dataCls.PanelSize_Preview = m_pnlInitSizeY(CTRL_PNL_PREVIEW)
+        dataCls.PanelEnabled_Preview = m_pnlEnabled(OPE_PNLCTRL.Preview)
+        dataCls.PanelOpened_Preview = m_pnlOpened(OPE_PNLCTRL.Preview)
+        dataCls.PanelSize_Preview = m_pnlInitSizeY(OPE_PNLCTRL.Preview)
 
-        dataCls.PanelEnabled_Flow = m_pnlEnabled(CTRL_PNL_FLOW)
-        dataCls.PanelOpened_Flow = m_pnlOpened(CTRL_PNL_FLOW)
-        dataCls.PanelSize_Flow = m_pnlInitSizeY(CTRL_PNL_FLOW)
+        dataCls.PanelEnabled_Flow = m_pnlEnabled(OPE_PNLCTRL.Flow)
+        dataCls.PanelOpened_Flow = m_pnlOpened(OPE_PNLCTRL.Flow)
+        dataCls.PanelSize_Flow = m_pnlInitSizeY(OPE_PNLCTRL.Flow)
 
-        dataCls.PanelEnabled_Detail = m_pnlEnabled(CTRL_PNL_DETAIL)
-        dataCls.PanelOpened_Detail = m_pnlOpened(CTRL_PNL_DETAIL)
-        dataCls.PanelSize_Detail = m_pnlInitSizeY(CTRL_PNL_DETAIL)
+        dataCls.PanelEnabled_Detail = m_pnlEnabled(OPE_PNLCTRL.Detail)
+        dataCls.PanelOpened_Detail = m_pnlOpened(OPE_PNLCTRL.Detail)
+        dataCls.PanelSize_Detail = m_pnlInitSizeY(OPE_PNLCTRL.Detail)
 
-        dataCls.PanelEnabled_WindowNavi = m_pnlEnabled(CTRL_PNL_WINODWNAVI)
-        dataCls.PanelOpened_WindowNavi = m_pnlOpened(CTRL_PNL_WINODWNAVI)
-        dataCls.PanelSize_WindowNavi = m_pnlInitSizeY(CTRL_PNL_WINODWNAVI)
+        dataCls.PanelEnabled_WindowNavi = m_pnlEnabled(OPE_PNLCTRL.WindowNavi)
+        dataCls.PanelOpened_WindowNavi = m_pnlOpened(OPE_PNLCTRL.WindowNavi)
+        dataCls.PanelSize_WindowNavi = m_pnlInitSizeY(OPE_PNLCTRL.WindowNavi)
 
-        dataCls.PanelEnabled_Adjustment = m_pnlEnabled(CTRL_PNL_ADJUSTMENT)
-        dataCls.PanelOpened_Adjustment = m_pnlOpened(CTRL_PNL_ADJUSTMENT)
-        dataCls.PanelSize_Adjustment = m_pnlInitSizeY(CTRL_PNL_ADJUSTMENT)
+        dataCls.PanelEnabled_Adjustment = m_pnlEnabled(OPE_PNLCTRL.Adjustment)
+        dataCls.PanelOpened_Adjustment = m_pnlOpened(OPE_PNLCTRL.Adjustment)
+        dataCls.PanelSize_Adjustment = m_pnlInitSizeY(OPE_PNLCTRL.Adjustment)
 
         dataCls.Save()
 
@@ -111,20 +111,20 @@ Partial Public Class FZ_SimpleOperationForm
 
     Private Sub InitPnlEnabled()
         'パネルの有効状態を初期化
-        m_pnlEnabled(CTRL_PNL_PREVIEW) = False
-        m_pnlEnabled(CTRL_PNL_FLOW) = False
-        m_pnlEnabled(CTRL_PNL_DETAIL) = True
-        m_pnlEnabled(CTRL_PNL_WINODWNAVI) = False
-        m_pnlEnabled(CTRL_PNL_ADJUSTMENT) = True
+        m_pnlEnabled(OPE_PNLCTRL.Preview) = False
+        m_pnlEnabled(OPE_PNLCTRL.Flow) = False
+        m_pnlEnabled(OPE_PNLCTRL.Detail) = True
+        m_pnlEnabled(OPE_PNLCTRL.WindowNavi) = False
+        m_pnlEnabled(OPE_PNLCTRL.Adjustment) = True
 
     End Sub
     Private Sub InitPnlFixed()
         'パネルの固定状態を初期化
-        m_pnlFixed(CTRL_PNL_PREVIEW) = True
-        m_pnlFixed(CTRL_PNL_FLOW) = False
-        m_pnlFixed(CTRL_PNL_DETAIL) = False
-        m_pnlFixed(CTRL_PNL_WINODWNAVI) = True
-        m_pnlFixed(CTRL_PNL_ADJUSTMENT) = True
+        m_pnlFixed(OPE_PNLCTRL.Preview) = True
+        m_pnlFixed(OPE_PNLCTRL.Flow) = False
+        m_pnlFixed(OPE_PNLCTRL.Detail) = False
+        m_pnlFixed(OPE_PNLCTRL.WindowNavi) = True
+        m_pnlFixed(OPE_PNLCTRL.Adjustment) = True
 
     End Sub
 
@@ -132,12 +132,12 @@ Partial Public Class FZ_SimpleOperationForm
         'パネルの位置初期値を設定
         Dim i As Integer
 
-        m_pnlPosY(CTRL_PNL_PREVIEW) = 0
+        m_pnlPosY(OPE_PNLCTRL.Preview) = 0
         ' Every panel starts at X 750, and Y steps by PNL_HEIGHT_INIT: 0, 70, 140, 210, 280. The
         ' loop reads the slot above, so Preview must be the first index.
-        For i = CTRL_PNL_PREVIEW To CTRL_PNL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             m_pnlPosX(i) = 730 + 20
-            If i <> CTRL_PNL_PREVIEW Then
+            If i <> OPE_PNLCTRL.Preview Then
                 m_pnlPosY(i) = m_pnlPosY(i - 1) + PNL_HEIGHT_INIT
             End If
         Next
@@ -146,11 +146,11 @@ Partial Public Class FZ_SimpleOperationForm
     Private Sub InitPnlHeight()
         'パネルの初期Y軸サイズを設定
 
-        m_pnlInitSizeY(CTRL_PNL_FLOW) = 100
-        m_pnlInitSizeY(CTRL_PNL_DETAIL) = 100
-        m_pnlInitSizeY(CTRL_PNL_PREVIEW) = 150
-        m_pnlInitSizeY(CTRL_PNL_WINODWNAVI) = 200
-        m_pnlInitSizeY(CTRL_PNL_ADJUSTMENT) = 100
+        m_pnlInitSizeY(OPE_PNLCTRL.Flow) = 100
+        m_pnlInitSizeY(OPE_PNLCTRL.Detail) = 100
+        m_pnlInitSizeY(OPE_PNLCTRL.Preview) = 150
+        m_pnlInitSizeY(OPE_PNLCTRL.WindowNavi) = 200
+        m_pnlInitSizeY(OPE_PNLCTRL.Adjustment) = 100
 
     End Sub
 
@@ -159,7 +159,7 @@ Partial Public Class FZ_SimpleOperationForm
         'パネルのサイズ値を設定
         Dim i As Integer
 
-        For i = CTRL_PNL_PREVIEW To CTRL_PNL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             m_pnlSizeX(i) = 274
             m_pnlSizeY(i) = m_pnlInitSizeY(i)
             ' A movable panel is never sized below 70, the same step used for the initial
@@ -181,15 +181,15 @@ Partial Public Class FZ_SimpleOperationForm
         pnlSiz.Height = 20
         pnlSiz.Width = 274
 
-        For i = CTRL_PNL_PREVIEW To CTRL_PNL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             Call SetPnlBtnPosAndSize(i, pnlPos, pnlSiz)
         Next
 
-        btnPanel0.Text = GetPnlBtnString(CTRL_PNL_PREVIEW)
-        btnPanel1.Text = GetPnlBtnString(CTRL_PNL_FLOW)
-        btnPanel2.Text = GetPnlBtnString(CTRL_PNL_DETAIL)
-        btnPanel3.Text = GetPnlBtnString(CTRL_PNL_WINODWNAVI)
-        btnPanel4.Text = GetPnlBtnString(CTRL_PNL_ADJUSTMENT)
+        btnPanel0.Text = GetPnlBtnString(OPE_PNLCTRL.Preview)
+        btnPanel1.Text = GetPnlBtnString(OPE_PNLCTRL.Flow)
+        btnPanel2.Text = GetPnlBtnString(OPE_PNLCTRL.Detail)
+        btnPanel3.Text = GetPnlBtnString(OPE_PNLCTRL.WindowNavi)
+        btnPanel4.Text = GetPnlBtnString(OPE_PNLCTRL.Adjustment)
 
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class FZ_SimpleOperationForm
     Private Function SearchPnlStartEnabled() As Integer
         Dim i As Integer
 
-        For i = PANEL_PREVIEW To PANEL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             If m_pnlEnabled(i) Then
                 Return i
             End If
@@ -297,7 +297,7 @@ Partial Public Class FZ_SimpleOperationForm
 
         ' Returns -1 when the number is invalid or no enabled panel lies above it, so the first
         ' slot always gives -1.
-        For i = pnlNo - 1 To PANEL_PREVIEW Step -1
+        For i = pnlNo - 1 To OPE_PNLCTRL.Preview Step -1
             If m_pnlEnabled(i) Then
                 Return i
             End If
@@ -315,7 +315,7 @@ Partial Public Class FZ_SimpleOperationForm
             Return -1
         End If
 
-        For i = pnlNo + 1 To PANEL_ADJUSTMENT
+        For i = pnlNo + 1 To OPE_PNLCTRL.Adjustment
             If m_pnlEnabled(i) Then
                 Return i
             End If
@@ -351,7 +351,7 @@ Partial Public Class FZ_SimpleOperationForm
         sumINIT = 0
 
         '初期化
-        For i = PANEL_PREVIEW To PANEL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             ' Counts only panels that are enabled, open and not fixed. sumINIT adds their init
             ' heights for the Flow share below.
             If m_pnlEnabled(i) And Not m_pnlFixed(i) Then
@@ -367,14 +367,14 @@ Partial Public Class FZ_SimpleOperationForm
         ' The ratio is Flow's share of the movable init heights. Example: Flow 100 and Detail 100
         ' give 0.5. With one movable panel it stays 0 and is not used.
         If moveableCnt > 1 Then
-            Flw_Dtl_ratio = m_pnlInitSizeY(PANEL_FLOW) / sumINIT
+            Flw_Dtl_ratio = m_pnlInitSizeY(OPE_PNLCTRL.Flow) / sumINIT
         End If
 
         '計算用配列を設定
-        ReDim calcAry(PANEL_ADJUSTMENT)
+        ReDim calcAry(OPE_PNLCTRL.Adjustment)
 
         'パネルサイズ一時計算（固定パネルを含む）
-        For i = PANEL_PREVIEW To PANEL_WINODWNAVI
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.WindowNavi
             ' This loop stops before the Adjustment panel, which is sized separately below. Open
             ' movable panels get 0 here and are filled in after the fixed heights are known.
             If m_pnlEnabled(i) Then
@@ -395,39 +395,39 @@ Partial Public Class FZ_SimpleOperationForm
         Next
 
         'スプリッタによって動かされる上限値を設定
-        tempSize = m_pnlSumHeight - calcAry(PANEL_WINODWNAVI)
+        tempSize = m_pnlSumHeight - calcAry(OPE_PNLCTRL.WindowNavi)
 
         '設定後固定されるパネルを考慮してスプリッタが動く可用範囲を設定
-        If m_pnlEnabled(PANEL_FLOW) Then
+        If m_pnlEnabled(OPE_PNLCTRL.Flow) Then
             ' Height for Flow and Detail is held back here (their minimum if open, a title bar if
             ' closed), so the Adjustment panel cannot squeeze them below that.
-            If m_pnlOpened(PANEL_FLOW) Then
-                tempSize = tempSize - m_pnlMinSizeY(PANEL_FLOW)
+            If m_pnlOpened(OPE_PNLCTRL.Flow) Then
+                tempSize = tempSize - m_pnlMinSizeY(OPE_PNLCTRL.Flow)
             Else
                 tempSize = tempSize - PNL_TITLE_HEIGHT
             End If
         End If
-        If m_pnlEnabled(PANEL_DETAIL) Then
-            If m_pnlOpened(PANEL_DETAIL) Then
-                tempSize = tempSize - m_pnlMinSizeY(PANEL_DETAIL)
+        If m_pnlEnabled(OPE_PNLCTRL.Detail) Then
+            If m_pnlOpened(OPE_PNLCTRL.Detail) Then
+                tempSize = tempSize - m_pnlMinSizeY(OPE_PNLCTRL.Detail)
             Else
                 tempSize = tempSize - PNL_TITLE_HEIGHT
             End If
         End If
 
         'パネルサイズ一時計算（可変パネルを含む）
-        If m_pnlOpened(PANEL_ADJUSTMENT) Then
+        If m_pnlOpened(OPE_PNLCTRL.Adjustment) Then
             ' Adjustment keeps its init height unless that exceeds the room left, in which case it
             ' takes exactly the room left.
-            If m_pnlInitSizeY(PANEL_ADJUSTMENT) > tempSize Then
-                calcAry(PANEL_ADJUSTMENT) = tempSize
+            If m_pnlInitSizeY(OPE_PNLCTRL.Adjustment) > tempSize Then
+                calcAry(OPE_PNLCTRL.Adjustment) = tempSize
             Else
-                calcAry(PANEL_ADJUSTMENT) = m_pnlInitSizeY(PANEL_ADJUSTMENT)
+                calcAry(OPE_PNLCTRL.Adjustment) = m_pnlInitSizeY(OPE_PNLCTRL.Adjustment)
             End If
         Else
-            calcAry(PANEL_ADJUSTMENT) = PNL_TITLE_HEIGHT
+            calcAry(OPE_PNLCTRL.Adjustment) = PNL_TITLE_HEIGHT
         End If
-        fixedSize = fixedSize + calcAry(PANEL_ADJUSTMENT)
+        fixedSize = fixedSize + calcAry(OPE_PNLCTRL.Adjustment)
 
         '展開対象パネルの張りの高さを計算
         tempSize = m_pnlSumHeight - fixedSize
@@ -444,44 +444,44 @@ Partial Public Class FZ_SimpleOperationForm
             wkiPos = 0
 
             'Flowパネルの設定
-            If m_pnlOpened(PANEL_FLOW) Then
+            If m_pnlOpened(OPE_PNLCTRL.Flow) Then
                 ' Assigning a Double to an Integer rounds to the nearest whole number, ties to
                 ' even. Example: free 401 * 0.5 = 200.5 gives 200.
                 wkiPos = tempSize * Flw_Dtl_ratio
                 '移動可能サイズの最小値を下回らない時
-                If wkiPos >= m_pnlMinSizeY(PANEL_FLOW) Then
-                    calcAry(PANEL_FLOW) = wkiPos
+                If wkiPos >= m_pnlMinSizeY(OPE_PNLCTRL.Flow) Then
+                    calcAry(OPE_PNLCTRL.Flow) = wkiPos
 
                     '下回る時
                 Else
-                    calcAry(PANEL_FLOW) = m_pnlMinSizeY(PANEL_FLOW)
+                    calcAry(OPE_PNLCTRL.Flow) = m_pnlMinSizeY(OPE_PNLCTRL.Flow)
                 End If
             Else
-                calcAry(PANEL_FLOW) = PNL_TITLE_HEIGHT
+                calcAry(OPE_PNLCTRL.Flow) = PNL_TITLE_HEIGHT
             End If
 
             'Detail Resultパネルの設定
-            If m_pnlOpened(PANEL_DETAIL) Then
+            If m_pnlOpened(OPE_PNLCTRL.Detail) Then
                 ' Detail is the remainder after Flow, also floored at its minimum, so the two
                 ' together can exceed the free height when both minimums apply.
-                wkiPos = tempSize - calcAry(PANEL_FLOW)
+                wkiPos = tempSize - calcAry(OPE_PNLCTRL.Flow)
                 '移動可能サイズの最小値を下回らない時
-                If wkiPos >= m_pnlMinSizeY(PANEL_DETAIL) Then
-                    calcAry(PANEL_DETAIL) = wkiPos
+                If wkiPos >= m_pnlMinSizeY(OPE_PNLCTRL.Detail) Then
+                    calcAry(OPE_PNLCTRL.Detail) = wkiPos
 
                     '下回る時
                 Else
-                    calcAry(PANEL_DETAIL) = m_pnlMinSizeY(PANEL_DETAIL)
+                    calcAry(OPE_PNLCTRL.Detail) = m_pnlMinSizeY(OPE_PNLCTRL.Detail)
                 End If
             Else
-                calcAry(PANEL_DETAIL) = PNL_TITLE_HEIGHT
+                calcAry(OPE_PNLCTRL.Detail) = PNL_TITLE_HEIGHT
             End If
         End If
 
         ' Stacks the enabled panels top to bottom: each starts where the nearest enabled panel
         ' above it ends. The first enabled panel sits at 0, and disabled panels keep their size
         ' with Y 0.
-        For i = PANEL_PREVIEW To PANEL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             If m_pnlEnabled(i) Then
                 wkiPos = SearchPnlPrevEnabled(i)
                 If wkiPos >= 0 Then
@@ -517,7 +517,7 @@ Partial Public Class FZ_SimpleOperationForm
 
         '上下に開かれたパネルが存在するか調べる
         moveableCnt = 0
-        For i = PANEL_PREVIEW To PANEL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             If m_pnlEnabled(i) And Not m_pnlFixed(i) And m_pnlOpened(i) Then
                 moveableCnt += 1
                 moveablePnl = i
@@ -592,13 +592,13 @@ Partial Public Class FZ_SimpleOperationForm
 
 
     Private Sub SwitchPnlVisible(ByVal fg As Boolean)
-        If m_pnlEnabled(PANEL_PREVIEW) Then gplPanel0.Visible = fg
-        If m_pnlEnabled(PANEL_FLOW) Then gplPanel1.Visible = fg
-        If m_pnlEnabled(PANEL_DETAIL) Then gplPanel2.Visible = fg
+        If m_pnlEnabled(OPE_PNLCTRL.Preview) Then gplPanel0.Visible = fg
+        If m_pnlEnabled(OPE_PNLCTRL.Flow) Then gplPanel1.Visible = fg
+        If m_pnlEnabled(OPE_PNLCTRL.Detail) Then gplPanel2.Visible = fg
         ' In a single-line If, the statement after the colon is also conditional. pnlDetailResult
         ' is enabled or disabled only when the WindowNavi panel is enabled.
-        If m_pnlEnabled(PANEL_WINODWNAVI) Then gplPanel3.Visible = fg : Me.pnlDetailResult.Enabled = fg
-        If m_pnlEnabled(PANEL_ADJUSTMENT) Then gplPanel4.Visible = fg
+        If m_pnlEnabled(OPE_PNLCTRL.WindowNavi) Then gplPanel3.Visible = fg : Me.pnlDetailResult.Enabled = fg
+        If m_pnlEnabled(OPE_PNLCTRL.Adjustment) Then gplPanel4.Visible = fg
         ' iplPanel follows fg every time. Disabled panels are skipped above and keep their current
         ' visibility.
         iplPanel.Visible = fg     'iplPanelはトグルコントロールのため
@@ -616,7 +616,7 @@ Partial Public Class FZ_SimpleOperationForm
         i = 0
         wkHeight = 0
 
-        For i = PANEL_PREVIEW To PANEL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             If m_pnlEnabled(i) Then
                 pnlPos.X = m_pnlPosX(i)
                 pnlPos.Y = m_pnlPosY(i)
@@ -648,7 +648,7 @@ Partial Public Class FZ_SimpleOperationForm
         i = 0
         wkiPos = 0
 
-        For i = PANEL_PREVIEW To PANEL_ADJUSTMENT
+        For i = OPE_PNLCTRL.Preview To OPE_PNLCTRL.Adjustment
             If m_pnlEnabled(i) And Not m_pnlFixed(i) And m_pnlOpened(i) Then
                 wkiPos = i
                 Exit For
@@ -707,36 +707,36 @@ Partial Public Class FZ_SimpleOperationForm
         If ChkPnlNo(pnlNo) And m_pnlEnabled(pnlNo) Then
             ' The icon follows m_pnlOpened. Disabled panels keep whatever icon they had.
             Select Case pnlNo
-                Case CTRL_PNL_PREVIEW
-                    If m_pnlOpened(PANEL_PREVIEW) Then
+                Case OPE_PNLCTRL.Preview
+                    If m_pnlOpened(OPE_PNLCTRL.Preview) Then
                         Me.btnPanel0.Icon = GetTmpTriangleIcon(1)
                     Else
                         Me.btnPanel0.Icon = GetTmpTriangleIcon(0)
                     End If
                     Exit Select
-                Case CTRL_PNL_FLOW
-                    If m_pnlOpened(PANEL_FLOW) Then
+                Case OPE_PNLCTRL.Flow
+                    If m_pnlOpened(OPE_PNLCTRL.Flow) Then
                         Me.btnPanel1.Icon = GetTmpTriangleIcon(1)
                     Else
                         Me.btnPanel1.Icon = GetTmpTriangleIcon(0)
                     End If
                     Exit Select
-                Case CTRL_PNL_DETAIL
-                    If m_pnlOpened(PANEL_DETAIL) Then
+                Case OPE_PNLCTRL.Detail
+                    If m_pnlOpened(OPE_PNLCTRL.Detail) Then
                         Me.btnPanel2.Icon = GetTmpTriangleIcon(1)
                     Else
                         Me.btnPanel2.Icon = GetTmpTriangleIcon(0)
                     End If
                     Exit Select
-                Case CTRL_PNL_WINODWNAVI
-                    If m_pnlOpened(PANEL_WINODWNAVI) Then
+                Case OPE_PNLCTRL.WindowNavi
+                    If m_pnlOpened(OPE_PNLCTRL.WindowNavi) Then
                         Me.btnPanel3.Icon = GetTmpTriangleIcon(1)
                     Else
                         Me.btnPanel3.Icon = GetTmpTriangleIcon(0)
                     End If
                     Exit Select
-                Case CTRL_PNL_ADJUSTMENT
-                    If m_pnlOpened(PANEL_ADJUSTMENT) Then
+                Case OPE_PNLCTRL.Adjustment
+                    If m_pnlOpened(OPE_PNLCTRL.Adjustment) Then
                         Me.btnPanel4.Icon = GetTmpTriangleIcon(1)
                     Else
                         Me.btnPanel4.Icon = GetTmpTriangleIcon(0)
@@ -770,16 +770,16 @@ Partial Public Class FZ_SimpleOperationForm
         End If
 
         Select Case pnlNo
-            Case CTRL_PNL_PREVIEW
+            Case OPE_PNLCTRL.Preview
                 Return GetText("OpePnlBtnPreview")
 
-            Case CTRL_PNL_FLOW
+            Case OPE_PNLCTRL.Flow
                 Return GetText("OpePnlBtnFlow")
 
-            Case CTRL_PNL_DETAIL
+            Case OPE_PNLCTRL.Detail
                 Return GetText("OpePnlBtnDetail")
 
-            Case CTRL_PNL_WINODWNAVI
+            Case OPE_PNLCTRL.WindowNavi
                 Return GetText("OpePnlBtnWndNavi")
 
             Case Else
@@ -799,33 +799,33 @@ Partial Public Class FZ_SimpleOperationForm
                              ByVal pos As Point, ByVal siz As Size)
         'パネルの場所と大きさをセット
         Select Case pnlNo
-            Case PANEL_PREVIEW
+            Case OPE_PNLCTRL.Preview
                 gplPanel0.Visible = enabled
-                If m_pnlEnabled(PANEL_PREVIEW) Then
+                If m_pnlEnabled(OPE_PNLCTRL.Preview) Then
                     gplPanel0.Location = pos
                     gplPanel0.Size = siz
                 End If
-            Case PANEL_FLOW
+            Case OPE_PNLCTRL.Flow
                 gplPanel1.Visible = enabled
-                If m_pnlEnabled(PANEL_FLOW) Then
+                If m_pnlEnabled(OPE_PNLCTRL.Flow) Then
                     gplPanel1.Location = pos
                     gplPanel1.Size = siz
                 End If
-            Case PANEL_DETAIL
+            Case OPE_PNLCTRL.Detail
                 gplPanel2.Visible = enabled
-                If m_pnlEnabled(PANEL_DETAIL) Then
+                If m_pnlEnabled(OPE_PNLCTRL.Detail) Then
                     gplPanel2.Location = pos
                     gplPanel2.Size = siz
                 End If
-            Case PANEL_WINODWNAVI
+            Case OPE_PNLCTRL.WindowNavi
                 gplPanel3.Visible = enabled
-                If m_pnlEnabled(PANEL_WINODWNAVI) Then
+                If m_pnlEnabled(OPE_PNLCTRL.WindowNavi) Then
                     gplPanel3.Location = pos
                     gplPanel3.Size = siz
                 End If
             Case Else
                 gplPanel4.Visible = enabled
-                If m_pnlEnabled(PANEL_ADJUSTMENT) Then
+                If m_pnlEnabled(OPE_PNLCTRL.Adjustment) Then
                     gplPanel4.Location = pos
                     gplPanel4.Size = siz
                 End If
@@ -838,16 +838,16 @@ Partial Public Class FZ_SimpleOperationForm
         'パネルボタンの場所と大きさをセット
         If ChkPnlNo(pnlNo) Then
             Select Case pnlNo
-                Case CTRL_PNL_PREVIEW
+                Case OPE_PNLCTRL.Preview
                     Me.btnPanel0.Location = pos
                     Me.btnPanel0.Size = siz
-                Case CTRL_PNL_FLOW
+                Case OPE_PNLCTRL.Flow
                     Me.btnPanel1.Location = pos
                     Me.btnPanel1.Size = siz
-                Case CTRL_PNL_DETAIL
+                Case OPE_PNLCTRL.Detail
                     Me.btnPanel2.Location = pos
                     Me.btnPanel2.Size = siz
-                Case CTRL_PNL_WINODWNAVI
+                Case OPE_PNLCTRL.WindowNavi
                     Me.btnPanel3.Location = pos
                     Me.btnPanel3.Size = siz
                 Case Else
@@ -874,7 +874,7 @@ Partial Public Class FZ_SimpleOperationForm
     Private Sub SetPnlUnitListSize()
         'ユニットリストの大きさを設定
 
-        If (m_pnlSizeY(PANEL_FLOW) - PNL_TITLE_HEIGHT) = 0 Then
+        If (m_pnlSizeY(OPE_PNLCTRL.Flow) - PNL_TITLE_HEIGHT) = 0 Then
             pnlFlow.Visible = False
         Else
             Call InitUnitListPos()
@@ -882,7 +882,7 @@ Partial Public Class FZ_SimpleOperationForm
 
             ' Content starts below the title bar, so its height is the panel height minus
             ' PNL_TITLE_HEIGHT.
-            Me.pnlFlow.Size = New Size(m_pnlSizeX(PANEL_FLOW), m_pnlSizeY(PANEL_FLOW) - PNL_TITLE_HEIGHT)
+            Me.pnlFlow.Size = New Size(m_pnlSizeX(OPE_PNLCTRL.Flow), m_pnlSizeY(OPE_PNLCTRL.Flow) - PNL_TITLE_HEIGHT)
             Me.lstUnitList.Size = Me.pnlFlow.Size
             Me.lstUnitList.Refresh()
         End If
@@ -894,7 +894,7 @@ Partial Public Class FZ_SimpleOperationForm
         'ディテイル＆リザルトの大きさを設定
         Call InitDetailResultPos()
 
-        Me.pnlDetailResult.Size = New Size(m_pnlSizeX(PANEL_DETAIL), m_pnlSizeY(PANEL_DETAIL) - PNL_TITLE_HEIGHT)
+        Me.pnlDetailResult.Size = New Size(m_pnlSizeX(OPE_PNLCTRL.Detail), m_pnlSizeY(OPE_PNLCTRL.Detail) - PNL_TITLE_HEIGHT)
 
     End Sub
 
@@ -902,7 +902,7 @@ Partial Public Class FZ_SimpleOperationForm
 
         ' Saves the pair index - 1 and index, the two panels either side of a splitter. The lower
         ' bound keeps index - 1 inside the arrays.
-        If index > PANEL_PREVIEW And index <= PANEL_ADJUSTMENT Then
+        If index > OPE_PNLCTRL.Preview And index <= OPE_PNLCTRL.Adjustment Then
             m_TempPosY(index) = m_pnlPosY(index)
             m_TempInitSizeY(index - 1) = m_pnlInitSizeY(index - 1)
             m_TempInitSizeY(index) = m_pnlInitSizeY(index)
@@ -914,7 +914,7 @@ Partial Public Class FZ_SimpleOperationForm
 
     Private Sub RestorePanelSize(ByVal index As Integer)
 
-        If index > PANEL_PREVIEW And index <= PANEL_ADJUSTMENT Then
+        If index > OPE_PNLCTRL.Preview And index <= OPE_PNLCTRL.Adjustment Then
             m_pnlPosY(index) = m_TempPosY(index)
             m_pnlInitSizeY(index - 1) = m_TempInitSizeY(index - 1)
             m_pnlInitSizeY(index) = m_TempInitSizeY(index)
@@ -996,7 +996,7 @@ Partial Public Class FZ_SimpleOperationForm
         Next
 
         '最終位置をセット
-        m_pnlInitSizeY(PANEL_ADJUSTMENT) = (btnCallExt_base.Location.Y + (btnCallExt_base.Height + adjV) * (m_FuncCount + 1))
+        m_pnlInitSizeY(OPE_PNLCTRL.Adjustment) = (btnCallExt_base.Location.Y + (btnCallExt_base.Height + adjV) * (m_FuncCount + 1))
 
     End Sub
 

@@ -200,7 +200,7 @@ Partial Public Class FZ_SimpleOperationForm
   Private Sub ErrorProc1_ErrorProc(ByVal errorKind As ErrorProc.ErrorKind) Handles ErrorProc1.ErrorProc
 
     Select Case errorKind
-      Case ErrorProc.ErrorKind.ERROR_KIND_IMAGE_LOGGING_ERROR
+      Case ErrorProc.ErrorKind.ImageLoggingError
         ' ロギングエラー
         If blnErrorVisible = True Then
           If Me.lblLogError.Visible = False Then
@@ -216,7 +216,7 @@ Partial Public Class FZ_SimpleOperationForm
 
         Me.timLogging.Enabled = True
 
-      Case ErrorProc.ErrorKind.ERROR_KIND_PLC_LINK_ERROR
+      Case ErrorProc.ErrorKind.PlcLinkError
         'PLCリンクエラー
         If blnErrorPLCVisible = True Then
           If Me.lblPLCError.Visible = False Then Me.lblPLCError.Visible = True
@@ -452,7 +452,7 @@ Partial Public Class FZ_SimpleOperationForm
     ' ImageWindow_Click(0) clears the active selection.
     If cmbDispNum.SelectedIndex = 0 Then
       '主画面以外の画面をすべて消す
-      ChangeNumOfDispImages(DISP_NUM.SIMPLE)
+      ChangeNumOfDispImages(DISP_NUM.OneImage)
 
       'レイアウト
       ChangeImageLayout(Me.pnlImageWindow)
@@ -462,21 +462,21 @@ Partial Public Class FZ_SimpleOperationForm
       End If
     ElseIf cmbDispNum.SelectedIndex = 1 Then
       '１番目と２番目以外の画面をすべて消す
-      ChangeNumOfDispImages(DISP_NUM.TWO)
+      ChangeNumOfDispImages(DISP_NUM.TwoImages)
       'レイアウト
       ChangeImageLayout(Me.pnlImageWindow)
       If ActiveImageNo > 2 Then
         ImageWindow_Click(0)
       End If
     ElseIf cmbDispNum.SelectedIndex = 2 Then
-      ChangeNumOfDispImages(DISP_NUM.DETAIL)
+      ChangeNumOfDispImages(DISP_NUM.FourImages)
       'レイアウト
       ChangeImageLayout(Me.pnlImageWindow)
       If ActiveImageNo > 4 Then
         ImageWindow_Click(0)
       End If
     Else
-      ChangeNumOfDispImages(DISP_NUM.MAX)
+      ChangeNumOfDispImages(DISP_NUM.Thumbnail)
       'レイアウト
       ChangeImageLayout(Me.pnlImageWindow)
       If ActiveImageNo > 4 Then

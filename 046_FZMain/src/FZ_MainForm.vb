@@ -27,7 +27,7 @@ Partial Public Class FZ_MainForm
 
     Protected m_IsExecuted As Boolean = False
 
-    Friend wndImage() As ImageWindowControl
+    Friend wndImage(NUM_OF_DISPLAYS) As ImageWindowControl
     Private m_ActiveNo As Integer = 0
     Protected Property ActiveImageNo() As Integer
         Get
@@ -398,9 +398,9 @@ Partial Public Class FZ_MainForm
     End Sub
 
 
-    Protected Sub CheckCameraConnection()
-        Dim connector As Integer = GetSystemInfo(SystemInfoKind.connector)
-        Dim connectType As Integer = GetSystemInfo(SystemInfoKind.connectType)
+    Protected Function CheckCameraConnection() As Boolean
+        Dim connector As Integer = GetSystemInfo(SystemInfoKind.CameraType)
+        Dim connectType As Integer = GetSystemInfo(SystemInfoKind.ControllerModel)
         Dim i As Integer
 
         Dim needConnection As Boolean = False
@@ -431,26 +431,14 @@ Partial Public Class FZ_MainForm
 
         End Select
 
-        If needConnection = True Then
-            OpenTextData(FZ_SharedClass.IDENT_FZMAIN)
-            Dim title As String = GetText("CameraTitle")
-            Dim msg As String = GetText("CameraError2")
-            Dim ret As Integer = ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
+        '接続エラーの表示は呼び出し側で行う
+        Return Not needConnection
+    End Function
 
-        End If
-    End Sub
-
-    Protected Sub CheckSystemDate()
-        Dim msg As String
-        Dim title As String
-        If (Today.Year <= 2005) And (Today.Month = 1) And (Today.Day = 1) Then
-
-            title = GetText("ErrorTitle")
-            msg = GetText("ErrorTime1") & vbCrLf & GetText("ErrorTime2")
-            Dim Result As Integer = FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
-
-        End If
-    End Sub
+    Protected Function CheckSystemDate() As Boolean
+        '日付エラーの表示は呼び出し側で行う
+        Return Not ((Today.Year <= 2005) And (Today.Month = 1) And (Today.Day = 1))
+    End Function
 
     Protected Function PasswordEntry(ByVal kind As PASSWORD_BIT) As Boolean
         Dim data As Password_SystemData = New Password_SystemData
@@ -498,41 +486,42 @@ Partial Public Class FZ_MainForm
         Return True
     End Function
 
-    Public Function GetFolderPath(ByVal name As FOLDERNAME) As String
+    Public Shared Function GetFolderPath(ByVal name As FOLDERNAME) As String
         Return FZ_SharedClass.GetFolderPath(name)
     End Function
 
-    Friend Function SaveBackupDataFile(ByVal str As String) As Integer
+    Friend Shared Function SaveBackupDataFile(ByVal str As String) As Integer
         Return FZ_PanDASupport.SaveLoad.SaveBackupDataFile(str)
     End Function
 
 
-    Friend Function LoadBackupDataFile(ByVal str As String) As Integer
+    Friend Shared Function LoadBackupDataFile(ByVal str As String) As Integer
         Return FZ_PanDASupport.SaveLoad.LoadBackupDataFile(str)
     End Function
 
 
-    Friend Function SaveSystemDataFile(ByVal str As String) As Integer
+    Friend Shared Function SaveSystemDataFile(ByVal str As String) As Integer
         Return FZ_PanDASupport.SaveLoad.SaveSystemDataFile(str)
     End Function
 
 
-    Friend Function LoadSystemDataFile(ByVal str As String) As Integer
+    Friend Shared Function LoadSystemDataFile(ByVal str As String) As Integer
         Return FZ_PanDASupport.SaveLoad.LoadSystemDataFile(str)
     End Function
 
 
-    Friend Function SaveSettingToFlash() As Integer
+    Friend Shared Function SaveSettingToFlash() As Integer
         Return FZ_PanDASupport.SaveLoad.SaveSettingToFlash()
     End Function
 
     '取得関数を作成する
-    Protected Function GetSystemDataBool(ByVal str1 As String, ByVal str2 As String) As Boolean
+    Protected Function GetSystemDataBool(ByVal str1 As String, ByVal str2 As String, ByVal def As Boolean) As Boolean
         Dim tmp As String = ""
         GetSystemData(str1, str2, tmp)
         If tmp = "True" Then
             Return True
         End If
+        If tmp = "" Then Return def
         Return False
     End Function
 
@@ -560,7 +549,7 @@ Partial Public Class FZ_MainForm
         Select Case argumentCount
             Case 1
                 If System.IO.File.Exists(argumentVisual(0)) = True Then
-                    If Measure(argumentVisual(0), MeasureWait.ResultDelay) = 0 Then
+                    If Measure(argumentVisual(0), MeasureWait.WaitMeasureProc) = 0 Then
                         result = 0
                     End If
                 End If
