@@ -1,5 +1,8 @@
 Imports System.IO
 Imports System.Reflection
+Imports FZ_Adjustment
+Imports FZ_PanDASupport
+Imports FZ_Tests.MainScreen
 
 ''' <summary>
 ''' The screens of FZ-Main.exe (040, 042 on 046's FZ_MainForm), opened as FZ-Main opens them,
@@ -40,7 +43,8 @@ Friend NotInheritable Class MainScreen
         Else
             GetType(Control).GetMethod("OnClick", Flags).Invoke(item, New Object() {EventArgs.Empty})
         End If
-        Pump(50)
+        ' A button that closed its screen leaves the message loop to that screen's end.
+        If Not (TypeOf item Is Control AndAlso CType(item, Control).IsDisposed) Then Pump(50)
     End Sub
 
     Shared Sub Pump(Optional ByVal ms As Integer = 200)
@@ -168,5 +172,525 @@ Friend NotInheritable Class MainScreen
     Shared Function LogCount() As Integer
         Return FZ_FormBase.FZ_FormBase.GetImageLogInfo(FZ_FormBase.FZ_FormBase.ImageLogInfoKind.ImageLogCount)
     End Function
+
+End Class
+
+''' <summary>
+''' Issue 9: FZ-Main.exe's start (FZ_Application.Main) and the adjustment screen (040), driven
+''' through its buttons, menu items and dialogs.
+''' </summary>
+Public Class FZMainTests
+
+    ''' <summary>
+    ''' Scene: the camera image unit 0 and unit 1 of the given kind; the panel column, the test
+    ''' measurement, Flow and Detail panels open.
+    ''' </summary>
+    Private Shared Function OpenAdjustment(Optional ByVal unit As String = "Wait") As FZ_AdjustmentForm
+        FZ_PanDAForm.FZ_PanDAForm.ClearScene(FZ_PanDAForm.FZ_PanDAForm.GetSceneNo())
+        FZ_PanDAForm.FZ_PanDAForm.InsertUnit(1, unit)
+        Dim layout As New Main_SystemData
+        layout.Load()
+        layout.PanelControlOpened = True
+        layout.PanelOpened_TestSetting = True
+        layout.PanelOpened_Flow = True
+        layout.PanelOpened_Detail = True
+        layout.Save()
+        Return OpenScreen(Function() New FZ_AdjustmentForm())
+    End Function
+
+    ''' <summary>
+    ''' FZ_Application.Main as FZ-Main.exe runs it; act gets the screen once it is up.
+    ''' </summary>
+    Private Shared Function RunMain(ByVal arg As String, ByVal act As Action(Of FZ_Main.FZ_MainForm)) As Integer
+        Dim shown As FZ_Main.FZ_MainForm = Nothing
+        Dim tmr As New Timer() With {.Interval = 300}
+        AddHandler tmr.Tick, Sub(s, e)
+                                 shown = Application.OpenForms.OfType(Of FZ_Main.FZ_MainForm)().FirstOrDefault()
+                                 If shown IsNot Nothing Then
+                                     tmr.Stop()
+                                     act(shown)
+                                 End If
+                             End Sub
+        tmr.Start()
+        Try
+            Return FZ_Application.Main(New String() {arg, "CoreRA=0"})
+        Finally
+            tmr.Dispose()
+            If shown IsNot Nothing Then CloseScreen(shown)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub MainOpensTheScreenItsFirstArgumentNames()
+        Dim opened As New List(Of Type)
+        For Each arg As String In {"0", "1", "2"}
+            Assert.Equal(0, RunMain(arg, Sub(f)
+                                             opened.Add(f.GetType())
+                                             f.Close()
+                                         End Sub))
+        Next
+        Assert.Equal({GetType(FZ_AdjustmentForm), GetType(FZ_Operation.FZ_OperationForm), GetType(FZ_Operation.FZ_SimpleOperationForm)}, opened)
+    End Sub
+
+    <Fact>
+    Public Sub OperationButtonEndsTheAdjustmentScreenWithMinusOne()
+        Assert.Equal(-1, RunMain("0", Sub(f) Press(Ctl(Of Control)(f, "btnOperationForm"))))
+    End Sub
+
+    <Fact>
+    Public Sub MeasureButtonMeasuresOnceAndMarksTheFlowList()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "lowerX", 10.0)
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "upperX", 0.0)
+            Dim before As Integer = LogCount()
+            Press(Ctl(Of Control)(form, "btnMeas"))
+            Assert.Equal(before + 1, LogCount())
+            Dim flow As FZ_CustomControl.UnitFlow = CType(Member(form, "lstUnitList"), FZ_CustomControl.UnitFlow)
+            Assert.True(PumpUntil(Function() flow.GetUnitFlowItem(1).SubText = "NG"))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RepeatMeasureRunsUntilTheButtonIsPressedAgain()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim button As Control = Ctl(Of Control)(form, "btnMeas")
+            Dim mouseDown As Action = Sub() GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            FZ_FormBase.FZ_FormBase.ClearImageLogCount()
+            Ctl(Of CheckBox)(form, "chkRepeatMeas").Checked = True
+            mouseDown()
+            Assert.True(PumpUntil(Function() LogCount() >= 3))
+            Assert.Equal("MenuStopMeasure", button.Text)
+            mouseDown()
+            Assert.Equal("MenuExecuteMeasure", button.Text)
+            Dim stopped As Integer = LogCount()
+            Pump(300)
+            Assert.Equal(stopped, LogCount())
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Three images in one folder; the first is chosen in the select-image dialog.
+    ''' </summary>
+    Private Shared Function ChooseImage(ByVal form As Form) As String()
+        Dim folder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzmain-images")
+        Directory.CreateDirectory(folder)
+        Dim files As String() = {"a.bmp", "b.bmp", "c.bmp"}.Select(Function(n) Path.Combine(folder, n)).ToArray()
+        For Each f As String In files
+            File.WriteAllText(f, "image")
+        Next
+        Using dialog As Timer = Answer(Of SelectImageForm)(Sub(d)
+                                                               Ctl(Of FZ_CustomControl.FileDialog)(d, "fdlImage").FileName = files(0)
+                                                               Press(Ctl(Of Control)(d, "btnOK"))
+                                                           End Sub)
+            Press(Ctl(Of Control)(form, "btnSelectImg"))
+        End Using
+        Return files
+    End Function
+
+    <Fact>
+    Public Sub ReMeasureUsesTheChosenImageAndStepsThroughItsFolder()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim files As String() = ChooseImage(form)
+            Dim name As Control = Ctl(Of Control)(form, "lblImgName")
+            Assert.Equal(files(0), name.Text)
+            Ctl(Of CheckBox)(form, "chkMeasSelectImg").Checked = True
+            Ctl(Of CheckBox)(form, "chkAutoReMeasure").Checked = True
+            Dim before As Integer = LogCount()
+            Press(Ctl(Of Control)(form, "btnSelectImgNext"))
+            Assert.Equal(files(1), name.Text)
+            Assert.Equal(before + 1, LogCount())
+            ' Re-measuring a stored image freezes the live windows.
+            Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.Freeze), Window(1)(2))
+            Press(Ctl(Of Control)(form, "btnSelectImgPrev"))
+            Press(Ctl(Of Control)(form, "btnSelectImgPrev"))
+            Assert.Equal(files(2), name.Text)
+            Press(Ctl(Of Control)(form, "btnMeas"))
+            Assert.Equal(before + 4, LogCount())
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub JudgeMonitorMovesAnNGImageAwayWhileReMeasuring()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim files As String() = ChooseImage(form)
+            Dim moved As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzmain-moved")
+            Directory.CreateDirectory(moved)
+            File.Delete(Path.Combine(moved, "a.bmp"))
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "lowerX", 10.0)
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "upperX", 0.0)
+            Ctl(Of CheckBox)(form, "chkMeasSelectImg").Checked = True
+            Ctl(Of CheckBox)(form, "chkMonitorJG").Checked = True
+            Ctl(Of ComboBox)(form, "cmbMonitorJG_Type").SelectedIndex = 1
+            Ctl(Of CheckBox)(form, "chkRepeatMeas").Checked = True
+            Dim seen As New List(Of Form)
+            ' The first NG image goes to the other folder; at the next the user stops to adjust.
+            Using monitor As Timer = Answer(Of JudgeMonitorForm)(Sub(d)
+                                                                     If seen.Count = 1 Then
+                                                                         d.MovePath = moved
+                                                                         Press(Ctl(Of Control)(d, "btnMoveImage"))
+                                                                     Else
+                                                                         Press(Ctl(Of Control)(d, "btnAdjust"))
+                                                                     End If
+                                                                 End Sub, seen)
+                Dim button As Control = Ctl(Of Control)(form, "btnMeas")
+                GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                Assert.True(PumpUntil(Function() button.Text = "MenuExecuteMeasure"))
+            End Using
+            Assert.False(File.Exists(files(0)))
+            Assert.Equal("image", File.ReadAllText(Path.Combine(moved, "a.bmp")))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OutputSignalCheckBoxSwitchesTheMeasureOutput()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim signal As CheckBox = Ctl(Of CheckBox)(form, "chkOutSignal")
+            For Each turn As Integer In {1, 2}
+                Press(signal)
+                Assert.Equal(If(signal.Checked, 1, 0), FZ_PanDAForm.FZ_PanDAForm.GetMeasureOut())
+            Next
+            Dim stored As String = ""
+            FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "OutPutEnabled", stored)
+            Assert.Equal(signal.Checked.ToString(), stored)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClearMeasurementMenuClearsTheJudgementsAfterOk()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "lowerX", 10.0)
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "upperX", 0.0)
+            Press(Ctl(Of Control)(form, "btnMeas"))
+            Assert.Equal(-1, FZ_FormBase.FZ_FormBase.GetTotalJudge())
+            Using ok As Timer = Confirm("btnOK")
+                Press(Member(form, "miMeasClear"))
+            End Using
+            Assert.Equal(0, FZ_FormBase.FZ_FormBase.GetTotalJudge())
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClearLoggedImagesMenuEmptiesTheImageLog()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Press(Ctl(Of Control)(form, "btnMeas"))
+            Assert.True(LogCount() > 0)
+            Using ok As Timer = Confirm("btnOK")
+                Press(Member(form, "miLoggingImageClear"))
+            End Using
+            Assert.Equal(0, LogCount())
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveLastLoggedImageMenuCopiesTheImage()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Dim logged As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzmain-last.bmp")
+        Dim copy As String = FZ_SharedClass.GetFolderPath(FZ_SharedClass.FOLDERNAME.USBDisk).Replace("\", "/") & "fzmain-last.bmp"
+        Try
+            File.WriteAllText(logged, "last")
+            Directory.CreateDirectory(Path.GetDirectoryName(copy))
+            File.Delete(copy)
+            FZ_FormBase.FZ_FormBase.ImageLogging(logged)
+            Press(Member(form, "miSaveLastLoggingImage"))
+            Assert.Equal("last", File.ReadAllText(copy))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EditFlowButtonRunsTheFlowEditor()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Using ok As Timer = Confirm("btnOK")
+                Assert.EndsWith("FZ-Flow.exe", FZOperationTests.StartedChild(Sub() Press(Ctl(Of Control)(form, "btnEditFlow")), "FZ-Flow.exe"))
+            End Using
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SceneButtonSwitchesTheScene()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Dim scene As Integer = FZ_PanDAForm.FZ_PanDAForm.GetSceneNo()
+        Try
+            Using dialog As Timer = Answer(Of SceneSwitchForm)(Sub(f)
+                                                                   Ctl(Of ComboBox)(f, "cmbScene").SelectedIndex = If(scene = 1, 2, 1)
+                                                                   Press(Ctl(Of Control)(f, "btnOK"))
+                                                               End Sub)
+                Press(Ctl(Of Control)(form, "btnScnChange"))
+            End Using
+            Assert.Equal(If(scene = 1, 2, 1), FZ_PanDAForm.FZ_PanDAForm.GetSceneNo())
+        Finally
+            CloseScreen(form)
+            FZ_PanDAForm.FZ_PanDAForm.ChangeScene(scene)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SceneMaintenanceMenuRenamesTheScene()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Dim scene As Integer = FZ_PanDAForm.FZ_PanDAForm.GetSceneNo()
+        Try
+            Using keys As Timer = Answer(Of FZ_CustomControl.Keyboard)(Sub(k)
+                                                                          k.TextString = "Maintained"
+                                                                          k.DialogResult = DialogResult.OK
+                                                                      End Sub),
+                  dialog As Timer = Answer(Of SceneMaintenanceForm)(Sub(f)
+                                                                        Press(Ctl(Of Control)(f, "skbScene").Controls.OfType(Of TextBox)().First())
+                                                                        f.Close()
+                                                                    End Sub)
+                Press(Member(form, "miScnMaint"))
+            End Using
+            Assert.Equal("Maintained", FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(scene))
+            Assert.EndsWith("Maintained", Ctl(Of Control)(form, "lblScene").Text)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnitSettingsOpenFromTheFlowListTheMenuAndTheImageWindow()
+        ' A unit whose setup program stays open until it is ended.
+        Dim form As FZ_AdjustmentForm = OpenAdjustment("ScanEdgePosition")
+        Try
+            Dim flow As FZ_CustomControl.UnitFlow = CType(Member(form, "lstUnitList"), FZ_CustomControl.UnitFlow)
+            Dim tree As Control = CType(Member(flow, "tree"), Control)
+            ' Unit 1's row as the list shows it now (the list is rebuilt when measuring restarts).
+            Dim mouseDown As Action(Of Integer) = Sub(x)
+                                                      Dim item As Rectangle = CType(flow.GetUnitFlowItem(1), TreeNode).Bounds
+                                                      GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tree, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, item.Top + item.Height \ 2, 0)})
+                                                  End Sub
+            Dim program As String = "ScanEdgePosition_UI.exe"
+            ' The ended program counts as failed: its error message is answered.
+            Dim errors As Timer = Confirm("btnOK")
+
+            Assert.EndsWith(program & " 1", FZOperationTests.StartedChild(Sub() mouseDown(tree.ClientSize.Width - 5), program))
+            ' Selecting a unit (its name) shows it in the detail window and the text window.
+            FZ_PanDAForm.FZ_PanDAForm.SetTextWindow(0, 1)
+            flow.UnitSelect(0)
+            mouseDown(30)
+            Assert.Equal(1.0, Window(0)(0))
+            Dim textUnit, textVisible As Integer
+            FZ_PanDAForm.FZ_PanDAForm.GetTextWindow(textUnit, textVisible)
+            Assert.Equal(1, textUnit)
+            Assert.EndsWith(program & " 1", FZOperationTests.StartedChild(Sub() Press(Member(form, "miScnProperty")), program))
+            Dim wnd As Object = CType(Member(form, "wndImage"), Array).GetValue(1)
+            Assert.EndsWith(program & " 1", FZOperationTests.StartedChild(Sub() Press(Member(wnd, "btnTitle")), program))
+            errors.Dispose()
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    Private Shared Function Opened(ByVal form As Form, ByVal panel As Integer) As Boolean
+        Return CType(Member(form, "m_pnlOpened"), Boolean())(panel)
+    End Function
+
+    <Fact>
+    Public Sub PanelButtonsToggleTheColumnAndEachPanel()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim image As Control = Ctl(Of Control)(form, "pnlImageWindow")
+            Dim width As Integer = image.Width
+            Press(Ctl(Of Control)(form, "btnPanelCtrl"))
+            Assert.NotEqual(width, image.Width)
+            Press(Member(form, "miViewPanelDisp"))
+            Assert.Equal(width, image.Width)
+            For Each p As KeyValuePair(Of String, Integer) In {New KeyValuePair(Of String, Integer)("btnPanel0", 0), New KeyValuePair(Of String, Integer)("btnPanel2", 2), New KeyValuePair(Of String, Integer)("btnPanel4", 4)}
+                Dim before As Boolean = Opened(form, p.Value)
+                Press(Ctl(Of Control)(form, p.Key))
+                Assert.NotEqual(before, Opened(form, p.Value))
+            Next
+            ' Detail: a click on its title toggles it.
+            Dim detail As Control = Ctl(Of Control)(form, "btnPanel3")
+            Dim wasOpen As Boolean = Opened(form, 3)
+            For Each name As String In {"OnMouseDown", "OnMouseUp"}
+                GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(detail, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Next
+            Assert.NotEqual(wasOpen, Opened(form, 3))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ImageLayoutMenuShowsOneTwoFourImagesOrThumbnails()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim visible As Func(Of String) = Function() String.Join("", Enumerable.Range(0, 5).Select(Function(n) Window(n)(4).ToString()))
+            Press(Member(form, "miView2Images"))
+            Assert.Equal("01100", visible())
+            Press(Member(form, "miView4Images"))
+            Assert.Equal("01111", visible())
+            Press(Member(form, "miViewThumbnail"))
+            Assert.Equal("11111", visible())
+            Ctl(Of ComboBox)(form, "cmbDispNum").SelectedIndex = 0
+            Assert.Equal("01000", visible())
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ImageModeMenuSetsTheActiveWindowsMode()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            ClickImage(form, 1)
+            Press(Member(form, "miViewFreeze"))
+            Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.Freeze), Window(1)(2))
+            Press(Member(form, "miViewLastNG"))
+            Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.LastNG), Window(1)(2))
+            Press(Member(form, "miViewThrough"))
+            Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.Through), Window(1)(2))
+            Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.Through), Window(0)(2))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ActiveWindowTakesPositionViewOrASubImage()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Press(Member(form, "miView4Images"))
+            ClickImage(form, 3)
+            Assert.Equal(3, CInt(Member(form, "ActiveImageNo")))
+            Dim before As Double = Window(3)(1)
+            Press(Member(form, "miViewPosDisp"))
+            Assert.NotEqual(before, Window(3)(1))
+            Assert.Equal(Window(3)(1), Window(0)(1))
+            Dim subImage As ComboBox = Ctl(Of ComboBox)(form, "cmbSubImage")
+            subImage.Focus()
+            subImage.SelectedIndex = 2
+            Pump(50)
+            Assert.Equal(2.0, Window(3)(1))
+            Assert.Equal(2.0, Window(0)(1))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ZoomMenuLetsATouchMagnifyTheWindow()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim before As Double = Math.Max(Window(1)(3), 1.0)
+            ClickImage(form, 1, New Point(10, 10))
+            Assert.Equal(before, Math.Max(Window(1)(3), 1.0))
+            Press(Member(form, "miViewImgZoom"))
+            ClickImage(form, 1, New Point(10, 10))
+            Assert.Equal(before * 2, Window(1)(3))
+            Assert.Equal(before * 2, Window(0)(3))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveButtonAsksThenSavesThePanelLayout()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Press(Ctl(Of Control)(form, "btnPanel2"))
+            Dim seen As New List(Of Form)
+            Using yes As Timer = Confirm("btnYes", seen)
+                Press(Ctl(Of Control)(form, "btnSave"))
+                PumpUntil(Function() Not Application.OpenForms.OfType(Of SaveProgressForm)().Any())
+            End Using
+            Assert.Equal(1, seen.Count)
+            SystemDataManager.Instance.Clear()
+            Dim data As New Main_SystemData
+            data.Load()
+            Assert.Equal(Opened(form, 2), data.PanelOpened_Flow)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DataMenuSavesSystemDataToAFileAndLoadsItBack()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Dim saved As String = Nothing
+        Try
+            FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "FZMainTestValue", "saved")
+            Using dialog As Timer = Answer(Of FileSaveForm)(Sub(f)
+                                                                Ctl(Of TextBox)(f, "txtFileName").Text = "fzmain-test"
+                                                                saved = FZ_SharedClass.SetTerminateBackslash(Ctl(Of FZ_CustomControl.FolderBrowser)(f, "fbrSaveFolder").FolderName) & "fzmain-test.ini"
+                                                                Press(Ctl(Of Control)(f, "btnOK"))
+                                                            End Sub)
+                Press(Member(form, "miDataSave"))
+            End Using
+            Assert.True(File.Exists(saved.Replace("\", "/")))
+
+            FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "FZMainTestValue", "changed")
+            Using dialog As Timer = Answer(Of FileLoadForm)(Sub(f)
+                                                                Ctl(Of FZ_CustomControl.FileDialog)(f, "fdlFilePath").FileName = saved
+                                                                Press(Ctl(Of Control)(f, "btnOK"))
+                                                            End Sub)
+                Press(Member(form, "miDataLoad"))
+            End Using
+            Dim value As String = ""
+            FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "FZMainTestValue", value)
+            Assert.Equal("saved", value)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CaptureMenuTakesAScreenCaptureWithoutError()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim seen As New List(Of Form)
+            Using errors As Timer = Confirm("btnOK", seen)
+                Press(Member(form, "miSysCaptExe"))
+                Pump(200)
+            End Using
+            Assert.Empty(seen)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact(Skip:="stand-in: after a serial command is delivered, the next garbage collection in the process never ends (fzstub.c deliver_thread)")>
+    Public Sub SerialCommandsSwitchTheScreenAndSetTheImageMode()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Dim folder As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()
+        Try
+            Assert.Contains("DISPCOND 2 -> 0", Serial("SERIAL DISPCOND 2"))
+            Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.LastNG), Window(1)(2))
+            Assert.Contains("SendString SerialNormal 2", Serial("SERIAL DISPCOND"))
+            Dim file As String = Path.Combine(folder, "fzmain-adj.ini")
+            Assert.Contains("SYSSAVE " & file & " -> 0", Serial("SERIAL SYSSAVE " & file))
+            Assert.Contains("SYSLOAD " & file & " -> 0", Serial("SERIAL SYSLOAD " & file))
+            Assert.Contains("DATASAVE -> 0", Serial("SERIAL DATASAVE"))
+            Assert.Contains("SCRSWITCH -> 0", Serial("SERIAL SCRSWITCH"))
+            Assert.Equal(-1, CInt(Member(form, "ExitCode")))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
 
 End Class

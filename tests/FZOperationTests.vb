@@ -22,6 +22,8 @@ Public Class FZOperationTests
         layout.PanelControlOpened = True
         layout.PanelOpened_Flow = True
         layout.PanelOpened_Detail = True
+        layout.PanelSize_Flow = 200
+        layout.PanelSize_Detail = 200
         layout.Save()
         Return OpenScreen(Function() New FZ_OperationForm())
     End Function
@@ -175,12 +177,13 @@ Public Class FZOperationTests
     Public Sub ZoomShortcutLetsATouchMagnifyTheWindow()
         Dim form As FZ_OperationForm = OpenOperation()
         Try
+            Dim before As Double = Math.Max(Window(1)(3), 1.0)
             ClickImage(form, 1, New Point(10, 10))
-            Assert.True(Window(1)(3) <= 1.0)
+            Assert.Equal(before, Math.Max(Window(1)(3), 1.0))
             Shortcut(form, FZ_SharedClass.SC_FUNC.SC_IMAGEZOOM)
             ClickImage(form, 1, New Point(10, 10))
-            Assert.Equal(2.0, Window(1)(3))
-            Assert.Equal(2.0, Window(0)(3))
+            Assert.Equal(before * 2, Window(1)(3))
+            Assert.Equal(before * 2, Window(0)(3))
         Finally
             CloseScreen(form)
         End Try

@@ -545,7 +545,7 @@ Partial Public Class FZ_AdjustmentForm
                     If MonitorJudgeMovePath = "" Then
                         ' On first use, the move folder defaults to the image's own folder. The
                         ' folder chosen in the dialog is kept for later moves.
-                        MonitorJudgeMovePath = fileName.Substring(0, fileName.LastIndexOf("\"))
+                        MonitorJudgeMovePath = fileName.Substring(0, fileName.LastIndexOfAny("\/".ToCharArray()))
                     End If
                     Using jgImgDlg As New JudgeMonitorForm(fileName, closeflg)
                         jgImgDlg.MovePath = MonitorJudgeMovePath

@@ -139,7 +139,7 @@ Public Class JudgeMonitorForm
         Dim ss() As String
         ' A path without "\" comes back whole, and a trailing "\" gives "". For example,
         ' "C:\img\a.bmp" gives "a.bmp".
-        ss = FullPath.Split("\".ToCharArray())
+        ss = FullPath.Split("\/".ToCharArray())
 
         Try
             Return ss(ss.Length - 1)
