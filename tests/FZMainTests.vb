@@ -237,6 +237,30 @@ Public Class FZMainTests
         Assert.Equal(-1, RunMain("0", Sub(f) Press(Ctl(Of Control)(f, "btnOperationForm"))))
     End Sub
 
+    ''' <summary>
+    ''' The core reports a runtime error with a window message to the screen (the stand-in has no
+    ''' error of its own to report, so the message is posted here as the core posts it); the
+    ''' screen shows it until the next measurement starts.
+    ''' </summary>
+    <Fact>
+    Public Sub RuntimeErrorsShowUntilTheNextMeasurementStarts()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+            Dim msg As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+            For Each kind As FZ_PanDAForm.ErrorProc.ErrorKind In {FZ_PanDAForm.ErrorProc.ErrorKind.ImageLoggingError, FZ_PanDAForm.ErrorProc.ErrorKind.PlcLinkError}
+                xplat.GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, New Type() {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, New Object() {form.Handle, [Enum].ToObject(msg, FZ_PanDAForm.SharedData.WM_ERRORPROC), New IntPtr(CInt(kind)), IntPtr.Zero})
+            Next
+            Dim logError As Control = Ctl(Of Control)(form, "lblLogError")
+            Dim plcError As Control = Ctl(Of Control)(form, "lblPLCError")
+            Assert.True(PumpUntil(Function() logError.Visible AndAlso plcError.Visible))
+            FZ_PanDAForm.FZ_PanDAForm.ChangeScene(FZ_PanDAForm.FZ_PanDAForm.GetSceneNo())
+            Assert.True(PumpUntil(Function() Not logError.Visible AndAlso Not plcError.Visible))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub MeasureButtonMeasuresOnceAndMarksTheFlowList()
         Dim form As FZ_AdjustmentForm = OpenAdjustment()
