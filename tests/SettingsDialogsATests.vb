@@ -3,9 +3,11 @@ Imports System.Reflection
 Imports FZ_PanDASupport
 
 ''' <summary>
-''' Issue 8 (first half): the settings dialogs of the adjustment screen's Measure, Data and Camera
-''' menus, opened modally as the screen opens them, a setting changed, OK pressed, and the stored
-''' value read back through the stand-in.
+''' Issue 8 (first half): the settings dialogs of the adjustment screen's Measure, Data and System
+''' (camera) menus, opened from their menu items on the adjustment screen, a setting changed, OK
+''' pressed, and the stored value read back through the stand-in. The analog and IEEE1394 camera
+''' dialogs, which the screen opens only for another camera module than the stand-in's, are
+''' opened modally on their own.
 ''' </summary>
 Public Class SettingsDialogsATests
 
@@ -25,23 +27,49 @@ Public Class SettingsDialogsATests
     End Sub
 
     ''' <summary>
-    ''' Shows the dialog modally and answers it from the message loop; a dialog the answer left
-    ''' open is closed, and a failure inside the answer is raised once the dialog is gone.
+    ''' Runs open, which shows a dialog modally, and answers the dialog from the message loop; a
+    ''' dialog the answer left open is closed, and a failure inside the answer is raised once the
+    ''' dialog is gone.
     ''' </summary>
-    Private Shared Function Run(Of T As Form)(ByVal form As T, ByVal answer As Action(Of T)) As DialogResult
+    Private Shared Function Answer(Of T As Form)(ByVal open As Action, ByVal change As Action(Of T)) As DialogResult
         Dim failure As Exception = Nothing
+        Dim result As DialogResult = DialogResult.None
+        SetupUITest.AnswerDialog(open, Sub(f)
+                                           Try
+                                               Application.DoEvents()
+                                               change(CType(f, T))
+                                           Catch ex As Exception
+                                               failure = ex
+                                           End Try
+                                           If f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Abort
+                                           result = f.DialogResult
+                                       End Sub)
+        If failure IsNot Nothing Then Throw failure
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Opens the adjustment screen as FZ-Main does, presses the menu item and answers the dialog
+    ''' it opens; check then looks at the screen.
+    ''' </summary>
+    Private Shared Function ViaMenu(Of T As Form)(ByVal item As String, ByVal change As Action(Of T), _
+                                                  Optional ByVal check As Action(Of Form) = Nothing) As DialogResult
+        Dim screen As Form = MainScreen.OpenScreen(Function() New FZ_Adjustment.FZ_AdjustmentForm())
         Try
-            SetupUITest.AnswerDialog(Sub() form.ShowDialog(), Sub(f)
-                                                                   Try
-                                                                       Application.DoEvents()
-                                                                       answer(CType(f, T))
-                                                                   Catch ex As Exception
-                                                                       failure = ex
-                                                                   End Try
-                                                                   If f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Abort
-                                                               End Sub)
-            If failure IsNot Nothing Then Throw failure
-            Return form.DialogResult
+            Dim result As DialogResult = Answer(Sub() MainScreen.Press(MainScreen.Member(screen, item)), change)
+            If check IsNot Nothing Then check(screen)
+            Return result
+        Finally
+            MainScreen.CloseScreen(screen)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Shows the dialog modally on its own and answers it.
+    ''' </summary>
+    Private Shared Function Run(Of T As Form)(ByVal form As T, ByVal change As Action(Of T)) As DialogResult
+        Try
+            Return Answer(Sub() form.ShowDialog(), change)
         Finally
             form.Dispose()
         End Try
@@ -59,46 +87,52 @@ Public Class SettingsDialogsATests
 
     <Fact>
     Public Sub MeasureSettingSwitchesTheMeasureOutputOn()
+        Dim shown As Boolean = False
+        ' the screen starts with the output off
+        FZ_FormBase.FZ_FormBase.SetSystemData(Pan, "OutPutEnabled", "False")
         FZ_PanDAForm.FZ_PanDAForm.SetMeasureOut(0)
-        Dim result As DialogResult = Run(New MeasureSettingForm, Sub(f)
-                                                                     Dim chk As CheckBox = SetupUITest.Find(Of CheckBox)(f, "chkMeasureOut")
-                                                                     Assert.False(chk.Checked)
-                                                                     chk.Checked = True
-                                                                     OK(f)
-                                                                 End Sub)
-        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal(DialogResult.OK, ViaMenu(Of MeasureSettingForm)("miMeasSetting", _
+            Sub(f)
+                Dim chk As CheckBox = SetupUITest.Find(Of CheckBox)(f, "chkMeasureOut")
+                Assert.False(chk.Checked)
+                chk.Checked = True
+                OK(f)
+            End Sub, _
+            Sub(screen) shown = MainScreen.Ctl(Of CheckBox)(screen, "chkOutSignal").Checked))
         Assert.Equal(1, FZ_PanDAForm.FZ_PanDAForm.GetMeasureOut())
+        ' the screen reloads the output signal after OK
+        Assert.True(shown)
     End Sub
 
     <Fact>
     Public Sub LoggingSettingStoresTheImageLoggingCondition()
         SystemDataManager.Instance.Clear()
         FZ_FormBase.FZ_FormBase.SetSystemData(Pan, "ImageLogging", "2")
-        Run(New LoggingSettingForm, Sub(f)
-                                        Assert.True(SetupUITest.Find(Of RadioButton)(f, "rdoLoggingAll").Checked)
-                                        SetupUITest.Find(Of RadioButton)(f, "rdoLoggingNG").Checked = True
-                                        OK(f)
-                                    End Sub)
+        ViaMenu(Of LoggingSettingForm)("miMeasLogging", Sub(f)
+                                                            Assert.True(SetupUITest.Find(Of RadioButton)(f, "rdoLoggingAll").Checked)
+                                                            SetupUITest.Find(Of RadioButton)(f, "rdoLoggingNG").Checked = True
+                                                            OK(f)
+                                                        End Sub)
         Assert.Equal("1", Stored("ImageLogging"))
     End Sub
 
     <Fact>
     Public Sub SetEncoderDataStoresTheEncoderTrigger()
-        Run(New SetEncoderDataForm, Sub(f)
-                                        SetupUITest.Find(Of CheckBox)(f, "chkEncoderTrigger").Checked = True
-                                        SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numEncoderPitch").Measurement = 250
-                                        OK(f)
-                                    End Sub)
+        ViaMenu(Of SetEncoderDataForm)("miEncTriggerSetting", Sub(f)
+                                                                  SetupUITest.Find(Of CheckBox)(f, "chkEncoderTrigger").Checked = True
+                                                                  SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numEncoderPitch").Measurement = 250
+                                                                  OK(f)
+                                                              End Sub)
         Assert.Equal("1", Stored("EncoderTrigger"))
         Assert.Equal("250", Stored("EncoderPitch"))
     End Sub
 
     <Fact>
     Public Sub STEPSettingStoresTheSignalFilter()
-        Run(New STEPSettingForm, Sub(f)
-                                     SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numSTEPFilter").Measurement = 30
-                                     OK(f)
-                                 End Sub)
+        ViaMenu(Of STEPSettingForm)("miSTEPSignalFilterSetting", Sub(f)
+                                                                     SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numSTEPFilter").Measurement = 30
+                                                                     OK(f)
+                                                                 End Sub)
         Assert.Equal("30", Stored("STEPSignalFilter"))
     End Sub
 
@@ -108,22 +142,28 @@ Public Class SettingsDialogsATests
         Directory.CreateDirectory(folder)
         Try
             Dim sceneNo As Integer = FZ_PanDAForm.FZ_PanDAForm.GetSceneNo()
-            FZ_PanDAForm.FZ_PanDAForm.SetSceneTitle(sceneNo, "Saved scene")
-
-            Dim save As New FileSaveForm With {.SaveFolder = folder}
-            Assert.Equal(DialogResult.OK, Run(save, Sub(f)
-                                                        SetupUITest.Find(Of RadioButton)(f, "rdoScene").Checked = True
-                                                        OK(f)
-                                                    End Sub))
             Dim file As String = Path.Combine(folder, "Scene" & sceneNo & ".scn")
+            FZ_PanDAForm.FZ_PanDAForm.SetSceneTitle(sceneNo, "Saved scene")
+            Dim savePath As String = ""
+            Assert.Equal(DialogResult.OK, ViaMenu(Of FileSaveForm)("miDataSave", _
+                Sub(f)
+                    SetupUITest.Find(Of FZ_CustomControl.FolderBrowser)(f, "fbrSaveFolder").FolderName = folder
+                    SetupUITest.Find(Of RadioButton)(f, "rdoScene").Checked = True
+                    OK(f)
+                End Sub, _
+                Sub(screen) savePath = CStr(MainScreen.Member(screen, "fileSavePath"))))
             Assert.True(IO.File.Exists(file))
-            Assert.Equal(folder, save.SaveFolder)
+            ' the screen offers the folder again next time
+            Assert.Equal(folder, savePath)
 
             FZ_PanDAForm.FZ_PanDAForm.SetSceneTitle(sceneNo, "Changed")
-            Dim load As New FileLoadForm With {.FilePath = file}
-            Assert.Equal(DialogResult.OK, Run(load, Sub(f) OK(f)))
+            Assert.Equal(DialogResult.OK, ViaMenu(Of FileLoadForm)("miDataLoad", _
+                Sub(f)
+                    SetupUITest.Find(Of FZ_CustomControl.FileDialog)(f, "fdlFilePath").FileName = file
+                    OK(f)
+                    Assert.Equal(FZ_SharedClass.FILE_EXT.SCN, f.Kind)
+                End Sub))
             Assert.Equal("Saved scene", FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(sceneNo))
-            Assert.Equal(FZ_SharedClass.FILE_EXT.SCN, load.Kind)
         Finally
             Directory.Delete(folder, True)
         End Try
@@ -133,12 +173,12 @@ Public Class SettingsDialogsATests
     Public Sub CameraConnectAssignsAListedCamera()
         SystemDataManager.Instance.Clear()
         FZ_FormBase.FZ_FormBase.SetSystemData(Pan, "cameraID1", "")
-        Run(New CameraConnectForm, Sub(f)
-                                       Dim cmb As ComboBox = SetupUITest.Find(Of ComboBox)(f, "cmbCamera1")
-                                       Assert.Equal(0, cmb.SelectedIndex)
-                                       cmb.SelectedIndex = 1
-                                       OK(f)
-                                   End Sub)
+        ViaMenu(Of CameraConnectForm)("miSysCameraConnect", Sub(f)
+                                                                Dim cmb As ComboBox = SetupUITest.Find(Of ComboBox)(f, "cmbCamera1")
+                                                                Assert.Equal(0, cmb.SelectedIndex)
+                                                                cmb.SelectedIndex = 1
+                                                                OK(f)
+                                                            End Sub)
         ' The stand-in lists one camera, ID "0".
         Assert.Equal("0", Stored("cameraID1"))
     End Sub
@@ -146,24 +186,24 @@ Public Class SettingsDialogsATests
     <Fact>
     Public Sub CameraSettingStoresTheStrobeWidthOfTheCameraUnit()
         SetupUITest.SetN(0, "pulseWidth0", 5)
-        Run(New CameraSettingForm, Sub(f)
-                                       Dim num As FZ_CustomControl.NumericBox = SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numPulseWidth")
-                                       Assert.Equal(5.0, num.Measurement)
-                                       num.Measurement = 20
-                                       OK(f)
-                                   End Sub)
+        ViaMenu(Of CameraSettingForm)("miSysCameraSetting", Sub(f)
+                                                                Dim num As FZ_CustomControl.NumericBox = SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numPulseWidth")
+                                                                Assert.Equal(5.0, num.Measurement)
+                                                                num.Measurement = 20
+                                                                OK(f)
+                                                            End Sub)
         Assert.Equal(20.0, SetupUITest.GetN(0, "pulseWidth0"))
     End Sub
 
     <Fact>
     Public Sub CameraSettingCancelPutsTheCameraUnitBack()
         SetupUITest.SetN(0, "pulseWidth0", 5)
-        Run(New CameraSettingForm, Sub(f)
-                                       SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numPulseWidth").Measurement = 20
-                                       ' the control writes at once; Cancel must undo it
-                                       Assert.Equal(20.0, SetupUITest.GetN(0, "pulseWidth0"))
-                                       SetupUITest.Click(SetupUITest.Find(Of Control)(f, "btnCancel"))
-                                   End Sub)
+        ViaMenu(Of CameraSettingForm)("miSysCameraSetting", Sub(f)
+                                                                SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numPulseWidth").Measurement = 20
+                                                                ' the control writes at once; Cancel must undo it
+                                                                Assert.Equal(20.0, SetupUITest.GetN(0, "pulseWidth0"))
+                                                                SetupUITest.Click(SetupUITest.Find(Of Control)(f, "btnCancel"))
+                                                            End Sub)
         Assert.Equal(5.0, SetupUITest.GetN(0, "pulseWidth0"))
     End Sub
 
