@@ -1317,6 +1317,7 @@ EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
 
 EXPORT const uint16_t *GetCoreRAPath(void) { init_bin_dir(); return intern16(bin_dir); }
 
+static void usb_disk(const char *root);
 EXPORT int32_t GetFzPath(int32_t kind, uint16_t *pathName)
 {
     char root[4200];
@@ -1324,6 +1325,7 @@ EXPORT int32_t GetFzPath(int32_t kind, uint16_t *pathName)
     init_bin_dir();
     bin_path("FZData/", root, sizeof root);
     mkdir(root, 0777);
+    usb_disk(root);                      /* P. below */
     put16(pathName, root);
     return 0;
 }
@@ -1341,8 +1343,6 @@ EXPORT int32_t SetCoreRATopWindow(int32_t coreRANo, void *hWnd)
     if (coreRANo >= 0 && coreRANo < 8) topWindow[coreRANo] = (intptr_t)hWnd;
     return 0;
 }
-EXPORT int32_t GetMultiLineCount(void) { return 1; }
-EXPORT int32_t SetCurrentCoreRA(int32_t coreRANo) { currentCoreRA = coreRANo; return 0; }
 
 /* ------------------------------------------------------------------------------------------ */
 /* B. system data and profile data                                                              */
@@ -2148,7 +2148,6 @@ EXPORT int32_t ImageLogging(const uint16_t *fileName)
     free(f);
     return 0;
 }
-EXPORT int32_t ScreenCapture(const uint16_t *fileName) { (void)fileName; return 0; }
 EXPORT int32_t CopyImageFile(const char *src, const char *dest)
 {
     char *a = resolve_path(src), *b = resolve_path(dest), buf[65536];
@@ -2167,6 +2166,7 @@ EXPORT int32_t SaveImage(int32_t preImageNo, const char *fileName) { (void)preIm
 /* ------------------------------------------------------------------------------------------ */
 /* K. event registration                                                                        */
 
+static void start_error_poller(void);     /* P. below */
 EXPORT int32_t AddEventWindow(int32_t kind, void *handle)
 {
     int i;
@@ -2194,6 +2194,7 @@ EXPORT int32_t AddEventWindow(int32_t kind, void *handle)
         pthread_sigmask(SIG_SETMASK, &old, NULL);
     }
     pthread_mutex_unlock(&reg_mu);
+    if (kind == EV_ERRORPROC) start_error_poller();
     return 0;
 }
 EXPORT int32_t RemoveEventWindow(int32_t kind, void *handle) { reg_drop(kind, (intptr_t)handle); return 0; }
@@ -2305,8 +2306,6 @@ EXPORT int32_t GetDensityProfile1(void *block) { low_free(block); return 0; }
 /* ------------------------------------------------------------------------------------------ */
 /* O. miscellaneous device calls and the OS call                                                */
 
-EXPORT int32_t ShowHelp(const uint16_t *fileName) { (void)fileName; return 0; }
-EXPORT int32_t SetLcdBacklight(int32_t state) { (void)state; return 0; }
 EXPORT int32_t SystemReset(void) { return 0; }                  /* the stand-in does not reboot */
 
 /* kernel32.dll / CoreDLL.dll: the path of the program mono runs */
@@ -2318,4 +2317,110 @@ EXPORT int32_t GetModuleFileName(int32_t hModule, uint16_t *path, int32_t size)
     if (!exe || !realpath(exe, real)) snprintf(real, sizeof real, "%s", exe ? exe : "");
     if (!path || size <= 0) return 0;
     return (int32_t)u8to16(real, path, (size_t)size);
+}
+
+/* ------------------------------------------------------------------------------------------ */
+/* P. tool bar (036 FZ-Sub) and flow editor (031 FZ-Flow): screen capture, LCD backlight, line   */
+/*    switch, help, and the errors the core reports                                            */
+/*
+ * ScreenCapture writes a blank 1024x768 24-bit BMP to the file; -1 when it cannot be written (its
+ * folder is missing).  The data folder holds the USB disk's folder "USBDisk" (the default capture
+ * folder).  SetLcdBacklight, SetCurrentCoreRA and ShowHelp leave a line
+ * "<call> <argument>" in fzstub-reply.txt.  GetMultiLineCount: the number of lines (CoreRA
+ * instances) is FZSTUB_LINES from the environment, 1 when unset.
+ * Errors: each line "<kind>" written to fzstub-error.txt in the build folder is reported to the
+ * newest ErrorProc window of the process that takes the file (message WM_USER+6, wParam = kind as
+ * 056 ErrorProc.ErrorKind: 1 fan, 10 camera, 32 illumination controller, ...); the result goes to
+ * fzstub-reply.txt as "ERROR <kind> -> <result>".
+ */
+
+#define ERROR_FILE "fzstub-error.txt"
+static int lcdBacklight = 1;
+
+/* the USB disk (054 FOLDERNAME.USBDisk, the capture folder by default) is inserted */
+static void usb_disk(const char *root)
+{
+    char usb[4300];
+    snprintf(usb, sizeof usb, "%sUSBDisk", root);
+    mkdir(usb, 0777);
+}
+
+EXPORT int32_t ScreenCapture(const uint16_t *fileName)
+{
+    static const int w = 1024, h = 768;
+    char *f8 = u16to8(fileName), *path = resolve_path(f8);
+    uint32_t row = (uint32_t)w * 3, size = 54 + row * h;
+    unsigned char hdr[54] = { 'B', 'M' }, *line = calloc(1, row);
+    FILE *f = fopen(path, "wb");
+    int r = f ? 0 : -1, y;
+    memcpy(hdr + 2, &size, 4);
+    hdr[10] = 54; hdr[14] = 40;
+    memcpy(hdr + 18, &w, 4); memcpy(hdr + 22, &h, 4);
+    hdr[26] = 1; hdr[28] = 24;
+    if (f && fwrite(hdr, 1, 54, f) != 54) r = -1;
+    for (y = 0; f && r == 0 && y < h; y++)
+        if (fwrite(line, 1, row, f) != row) r = -1;
+    if (f && fclose(f) != 0) r = -1;
+    free(line); free(path); free(f8);
+    return r;
+}
+
+EXPORT int32_t SetLcdBacklight(int32_t state) { lcdBacklight = state; reply("SetLcdBacklight %d", lcdBacklight); return 0; }
+EXPORT int32_t SetCurrentCoreRA(int32_t coreRANo) { currentCoreRA = coreRANo; reply("SetCurrentCoreRA %d", coreRANo); return 0; }
+EXPORT int32_t GetMultiLineCount(void) { const char *n = getenv("FZSTUB_LINES"); return n && atoi(n) > 0 ? atoi(n) : 1; }
+EXPORT int32_t ShowHelp(const uint16_t *fileName)
+{
+    char *f = u16to8(fileName);
+    reply("ShowHelp %s", f);
+    free(f);
+    return 0;
+}
+
+static void do_error(int kind)
+{
+    Reg w;
+    intptr_t result = 0;
+    int sent = -1;
+    while (M.ok && take_window(EV_ERRORPROC, &w)) {
+        sent = deliver(&w, ev_msg[EV_ERRORPROC], kind, 0, &result);
+        if (sent != -1) break;
+        reg_drop(EV_ERRORPROC, w.hwnd);             /* gone: the next newest */
+    }
+    if (sent == 0) reply("ERROR %d -> %d", kind, (int)(int32_t)result);
+    else reply("ERROR %d -> not delivered", kind);
+}
+
+static void *poll_errors(void *unused)
+{
+    char in[4200], mine[4300];
+    (void)unused;
+    init_bin_dir();
+    bin_path(ERROR_FILE, in, sizeof in);
+    snprintf(mine, sizeof mine, "%s.%d", in, (int)getpid());
+    for (;;) {
+        FILE *f;
+        char *line = NULL;
+        size_t cap = 0;
+        usleep(100 * 1000);
+        if (!has_window(EV_ERRORPROC) || rename(in, mine) != 0) continue;
+        f = fopen(mine, "r");
+        while (f && getline(&line, &cap, f) > 0)
+            if (line[strspn(line, " \t")] >= '0' && line[strspn(line, " \t")] <= '9') do_error(atoi(line));
+        free(line);
+        if (f) fclose(f);
+        unlink(mine);
+    }
+    return NULL;
+}
+
+static void start_error_poller(void)
+{
+    static pthread_t t;
+    static int started;
+    sigset_t all, old;
+    if (started) return;
+    sigfillset(&all);
+    pthread_sigmask(SIG_SETMASK, &all, &old);       /* signals stay with Mono's threads */
+    if (pthread_create(&t, NULL, poll_errors, NULL) == 0) { pthread_detach(t); started = 1; }
+    pthread_sigmask(SIG_SETMASK, &old, NULL);
 }

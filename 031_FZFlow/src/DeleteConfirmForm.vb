@@ -53,7 +53,7 @@ Public Class DeleteConfirmForm
     ''' <remarks></remarks>
     Friend Sub SetupMenuLabel()
         '表示テキストの設定
-        Call OpenTextData("LORLANIA-Flow")
+        Call OpenTextData("FZ-Flow")
 
         ' GetText reads from the text data opened just above, so that call must come first.
         Me.Text = GetText("DeleteTitle")

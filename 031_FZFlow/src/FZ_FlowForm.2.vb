@@ -58,9 +58,9 @@ Partial Public Class FZ_FlowForm
             Me.btnAdd.Enabled = False
             Me.btnSearchDown.Enabled = False
 
-            Me.chkShowGuide.Checked = False
+            Me.chkShowGuide.CheckState = CheckState.Unchecked
 
-            Me.chkUseOtherScene.Checked = False
+            Me.chkUseOtherScene.CheckState = CheckState.Unchecked
             Me.cmbScene.Hide()
 
             Me.tvwItemList.ImageList = Me.IconList24

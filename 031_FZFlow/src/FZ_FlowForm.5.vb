@@ -605,9 +605,9 @@ Partial Public Class FZ_FlowForm
         If tvwItemList.SelectedNode.ImageIndex <> m_ImageMax Then
             item = manager.GetItem(tvwItemList.SelectedNode.ImageIndex)
 
-            ' GetCoreRAPath is joined with no added separator, so its result must end in one. A
-            ' missing file just leaves the panel empty.
-            filePath = GetCoreRAPath() & "ITEM_GUIDE\" & Me.GetText("GuideImageFolder") & "\" & item.ItemIdent & ".png"
+            ' Joined with the system's own separator (a native image load takes no backslash
+            ' path off Windows). A missing file just leaves the panel empty.
+            filePath = System.IO.Path.Combine(GetCoreRAPath(), "ITEM_GUIDE", Me.GetText("GuideImageFolder"), item.ItemIdent & ".png")
 
             If System.IO.File.Exists(filePath) Then
                 ImagePanel1.PanelImage = New System.Drawing.Bitmap(filePath)
