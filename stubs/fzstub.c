@@ -1260,6 +1260,8 @@ EXPORT int32_t GetCommandArg(int32_t argNo, uint16_t *argv)
     return 0;
 }
 
+static void child_start(void);           /* P. below */
+static void child_end(void);
 /* Runs a managed program with the mono of this process, in the same environment and working
    folder, and waits for it. 0 = it ran; -1 = no such program or it could not start. */
 EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
@@ -1295,6 +1297,7 @@ EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
     /* the child reports its own status; one that dies first leaves -1 */
     wr(); S.setupStatus = -1; wr_end(1);
 
+    child_start();                      /* P. below */
     pid = fork();
     if (pid == 0) {
         /* only plain memory writes before exec: the child's id goes into FZSTUB_PID */
@@ -1307,6 +1310,7 @@ EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
     if (pid > 0) {
         pid_t r;
         while ((r = waitpid(pid, &status, 0)) < 0 && errno == EINTR) {}
+        child_end();
         if (r < 0) status = 0;          /* reaped elsewhere: it ran */
     }
     free(exe8); free(args8); free(path); free(envargs); free(envpid); free(envp);
@@ -2042,7 +2046,8 @@ EXPORT int32_t ReMeasure1(const char *fileName, int32_t wait)
     }
     return measure();
 }
-EXPORT int32_t MeasureStart(void) { wr(); S.running = 1; wr_end(1); return 0; }
+static void measure_restart(void);      /* P. below */
+EXPORT int32_t MeasureStart(void) { wr(); S.running = 1; wr_end(1); measure_restart(); return 0; }
 EXPORT int32_t MeasureStop(void) { wr(); S.running = 0; wr_end(1); return 0; }
 EXPORT int32_t SetMeasureOut(int32_t mode) { wr(); S.measureOut = mode; wr_end(1); return 0; }
 EXPORT int32_t GetMeasureOut(void) { int r; rd(); r = S.measureOut; rd_end(); return r; }
@@ -2332,6 +2337,7 @@ EXPORT int32_t GetModuleFileName(int32_t hModule, uint16_t *path, int32_t size)
  * newest ErrorProc window of the process that takes the file (message WM_USER+6, wParam = kind as
  * 056 ErrorProc.ErrorKind: 1 fan, 10 camera, 32 illumination controller, ...); the result goes to
  * fzstub-reply.txt as "ERROR <kind> -> <result>".
+ * After a program run by Execute changed the settings, MeasureStart posts MeasureInit.
  */
 
 #define ERROR_FILE "fzstub-error.txt"
@@ -2423,4 +2429,34 @@ static void start_error_poller(void)
     pthread_sigmask(SIG_SETMASK, &all, &old);       /* signals stay with Mono's threads */
     if (pthread_create(&t, NULL, poll_errors, NULL) == 0) { pthread_detach(t); started = 1; }
     pthread_sigmask(SIG_SETMASK, &old, NULL);
+}
+
+/* A program run by Execute (FZ-Flow, a setup program) that changed the settings: the next
+   MeasureStart of this process initializes the measurement again (MeasureInit), so its screen
+   reads the scene anew (040 rebuilds its flow list). */
+static struct stat beforeChild;
+static int childChanged;
+
+static void child_start(void)
+{
+    char path[4200];
+    state_path(path, sizeof path);
+    if (stat(path, &beforeChild) != 0) memset(&beforeChild, 0, sizeof beforeChild);
+}
+
+static void child_end(void)
+{
+    char path[4200];
+    struct stat st;
+    state_path(path, sizeof path);
+    if (stat(path, &st) == 0 && (st.st_size != beforeChild.st_size || st.st_mtim.tv_sec != beforeChild.st_mtim.tv_sec ||
+                                 st.st_mtim.tv_nsec != beforeChild.st_mtim.tv_nsec))
+        childChanged = 1;
+}
+
+static void measure_restart(void)
+{
+    if (!childChanged) return;
+    childChanged = 0;
+    post_event(EV_MEASUREINIT, 0);
 }
