@@ -93,7 +93,11 @@ namespace FZ_CustomControl
 
 		protected override void OnCheckedChanged(EventArgs e)
 		{
-			if( !StopChangeEvent && Checked && dataType == DATATYPE.UnitData )
+			// As in ComboBoxEx, no change is written or reported while StopChangeEvent holds (the
+			// Designer building the form, the stored value being read).
+			if( StopChangeEvent )
+				return;
+			if( Checked && dataType == DATATYPE.UnitData )
 			{
 				if( FZInterface.TrySetData(link.Form, dataType, unitNo, dataIdent, value) != 0 )
 					GetDataProc();
