@@ -10,6 +10,9 @@ dotnet build FZ.sln -nologo -v:q -p:FzBin="$BIN" ${FZOBJ:+-p:FzObj="$FZOBJ"}
 if [ "$1" = "test" ]; then
   cd "$BIN"
   export MONO_IOMAP=all
+  # The stand-in calls into Mono from native code (the core's events); with preemptive suspend no
+  # thread-state transition of Mono's hybrid mode can trip over it.
+  export MONO_THREADS_SUSPEND=preemptive
   set +e
   timeout -k 10 ${FZTEST_TIMEOUT:-1800} xvfb-run -a mono xunit.console.exe FZ_Tests.dll -parallel none -noshadow "${@:2}" 2>&1 | tee test.log
   rc=$?
