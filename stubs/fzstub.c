@@ -467,6 +467,11 @@ static void unit_new(Unit *u, int item)
     memset(u, 0, sizeof *u);
     u->ident = xstrdup(items[item].ident);
     u->title = xstrdup(items[item].title);
+    if (!strcmp(u->ident, "ModelDictionary")) {    /* its 36 characters (3 keyboards of 12), blank */
+        Data *d = data_get(u, "string");
+        d->isStr = 1;
+        set_str(&d->str, "                                    ");
+    }
 }
 
 static Unit *scene_insert(Scene *sc, int at)
