@@ -237,20 +237,15 @@ Public Class FZMainTests
         Assert.Equal(-1, RunMain("0", Sub(f) Press(Ctl(Of Control)(f, "btnOperationForm"))))
     End Sub
 
-    ''' <summary>
-    ''' The core reports a runtime error with a window message to the screen (the stand-in has no
-    ''' error of its own to report, so the message is posted here as the core posts it); the
-    ''' screen shows it until the next measurement starts.
-    ''' </summary>
     <Fact>
     Public Sub RuntimeErrorsShowUntilTheNextMeasurementStarts()
         Dim form As FZ_AdjustmentForm = OpenAdjustment()
         Try
-            Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
-            Dim msg As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
-            For Each kind As FZ_PanDAForm.ErrorProc.ErrorKind In {FZ_PanDAForm.ErrorProc.ErrorKind.ImageLoggingError, FZ_PanDAForm.ErrorProc.ErrorKind.PlcLinkError}
-                xplat.GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, New Type() {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, New Object() {form.Handle, [Enum].ToObject(msg, FZ_PanDAForm.SharedData.WM_ERRORPROC), New IntPtr(CInt(kind)), IntPtr.Zero})
-            Next
+            Dim folder As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()
+            Dim reply As String = Path.Combine(folder, "fzstub-reply.txt")
+            File.Delete(reply)
+            ' The core's error report (056 ErrorKind numbers) through the stand-in's error file.
+            File.WriteAllText(Path.Combine(folder, "fzstub-error.txt"), CInt(FZ_PanDAForm.ErrorProc.ErrorKind.ImageLoggingError) & vbLf & CInt(FZ_PanDAForm.ErrorProc.ErrorKind.PlcLinkError) & vbLf)
             Dim logError As Control = Ctl(Of Control)(form, "lblLogError")
             Dim plcError As Control = Ctl(Of Control)(form, "lblPLCError")
             Assert.True(PumpUntil(Function() logError.Visible AndAlso plcError.Visible))
@@ -684,21 +679,42 @@ Public Class FZMainTests
     End Sub
 
     <Fact>
-    Public Sub CaptureMenuTakesAScreenCaptureWithoutError()
+    Public Sub CaptureMenuSavesTheScreenInTheCaptureFolder()
         Dim form As FZ_AdjustmentForm = OpenAdjustment()
         Try
+            Dim folder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzmain-capture")
+            Directory.CreateDirectory(folder)
+            Dim capture As New Captuer_SystemData
+            capture.Load()
+            capture.captureDirectory = folder
+            capture.Save()
+            Dim before As Integer = Directory.GetFiles(folder, "*.bmp").Length
             Dim seen As New List(Of Form)
             Using errors As Timer = Confirm("btnOK", seen)
                 Press(Member(form, "miSysCaptExe"))
                 Pump(200)
             End Using
             Assert.Empty(seen)
+            Assert.Equal(before + 1, Directory.GetFiles(folder, "*.bmp").Length)
         Finally
             CloseScreen(form)
         End Try
     End Sub
 
-    <Fact(Skip:="stand-in: after a serial command is delivered, the next garbage collection in the process never ends (fzstub.c deliver_thread)")>
+    <Fact>
+    Public Sub ManualMenuOpensTheHelpNamedInTheTextData()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Dim reply As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzstub-reply.txt")
+        Try
+            File.Delete(reply)
+            Press(Member(form, "miHelpManual"))
+            Assert.Contains("ShowHelp HelpIndex", File.ReadAllText(reply))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SerialCommandsSwitchTheScreenAndSetTheImageMode()
         Dim form As FZ_AdjustmentForm = OpenAdjustment()
         Dim folder As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()

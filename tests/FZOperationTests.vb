@@ -428,7 +428,7 @@ Public Class FZOperationTests
         End Try
     End Sub
 
-    <Fact(Skip:="stand-in: after a serial command is delivered, the next garbage collection in the process never ends (fzstub.c deliver_thread)")>
+    <Fact>
     Public Sub SerialCommandsSetAndReportTheImageModeAndSaveAndLoadFiles()
         Dim form As FZ_OperationForm = OpenOperation()
         Dim folder As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()
@@ -454,6 +454,11 @@ Public Class FZOperationTests
             IO.File.WriteAllText(image, "image")
             Assert.Contains("MEASIMAGE " & image & " -> 0", Serial("SERIAL MEASIMAGE " & image))
             Assert.Equal(before + 1, LogCount())
+
+            Dim shot As String = Path.Combine(folder, "fzmain-capture.bmp")
+            IO.File.Delete(shot)
+            Assert.Contains("CAPTURE " & shot & " -> 0", Serial("SERIAL CAPTURE " & shot))
+            Assert.True(IO.File.Exists(shot))
 
             Assert.Contains("SCRSWITCH -> 0", Serial("SERIAL SCRSWITCH"))
             Assert.Equal(-1, CInt(Member(form, "ExitCode")))
