@@ -1,4 +1,3 @@
-Imports System.CodeDom.Compiler
 Imports System.IO
 Imports System.Reflection
 
@@ -20,8 +19,7 @@ Public Class FZPanDATests
             " System.IO.File.AppendAllText(d + ""fake-main.log"", string.Join("" "", a) + ""\n"");" &
             " int n = System.IO.File.ReadAllLines(d + ""fake-main.log"").Length;" &
             " return int.Parse(System.IO.File.ReadAllLines(d + ""fake-main.codes"")[n - 1]); } }"
-        Dim options As New CompilerParameters With {.GenerateExecutable = True, .OutputAssembly = fake}
-        Assert.False(New Microsoft.CSharp.CSharpCodeProvider().CompileAssemblyFromSource(options, source).Errors.HasErrors)
+        TestProgram.Compile(fake, source)
         Try
             Dim main As MethodInfo = Assembly.Load("FZ-PanDA").GetType("FZ_PanDA.FZ_PanDA").GetMethod("Main")
             If answerLanguage Then

@@ -59,6 +59,24 @@ Public Class StandInTests
     ''' holds the component; an empty judgement range makes the unit and the scene NG.
     ''' </summary>
     <Fact>
+    Public Sub UnitDataWrittenByAProgramStartedWithExecuteIsReadByItsStarter()
+        Dim folder As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()
+        Dim child As String = Path.Combine(folder, "fzstub-child.exe")
+        TestProgram.Compile(child, "class P { static void Main(string[] a) {" &
+                            " FZ_FormBase.FZ_FormBase.SetUnitData(int.Parse(a[0]), ""fromChild"", 42.0); } }",
+                            Path.Combine(folder, "FZ_FormBase.dll"), "System.Windows.Forms.dll", "System.dll")
+        Try
+            FZ_FormBase.FZ_FormBase.SetUnitData(0, "fromChild", 0.0)
+            Assert.Equal(0, FZ_FormBase.FZ_FormBase.Execute(child, "0"))
+            Dim value As Double
+            FZ_FormBase.FZ_FormBase.GetUnitData(0, "fromChild", value)
+            Assert.Equal(42.0, value)
+        Finally
+            File.Delete(child)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MeasureJudgesTheUnitsAndRaisesMeasureDisp()
         Dim displayed As Integer = 0
         Dim disp As New FZ_PanDAForm.MeasureDisp
