@@ -1,10 +1,13 @@
 Imports System.Reflection
 Imports FZ_PanDASupport
 Imports FZ_PanDASupport.FZ_SharedClass
+Imports FZ_Adjustment
+Imports FZ_Tests.MainScreen
 
 ''' <summary>
-''' Issue 8, System menu: each settings dialog that the adjustment screen opens shows the stored
-''' settings, stores what was changed on OK where its callers read it, and nothing on Cancel.
+''' Issue 8, System menu: each settings dialog, opened through its menu item on the adjustment
+''' screen, shows the stored settings, stores what was changed on OK where its callers read it, and
+''' nothing on Cancel.
 ''' </summary>
 Public Class SettingsDialogsBTests
 
@@ -26,29 +29,47 @@ Public Class SettingsDialogsBTests
     End Function
 
     ''' <summary>
-    ''' Opens the dialog modally as the adjustment screen does (New, ShowDialog, Dispose), lets
-    ''' change work on it, then presses the button (ImageButton has no PerformClick).
+    ''' Opens the adjustment screen as FZ-Main does, chooses the menu item, lets change work on the
+    ''' dialog of type T that opens, presses the button (ImageButton has no PerformClick), and
+    ''' closes the screen.
     ''' </summary>
-    Private Shared Sub Run(Of T As Form)(ByVal make As Func(Of T), ByVal change As Action(Of T), Optional ByVal button As String = "btnOK")
-        Dim result As DialogResult = DialogResult.None
+    Private Shared Sub Run(Of T As Form)(ByVal menuItem As String, ByVal change As Action(Of T), Optional ByVal button As String = "btnOK")
+        Dim screen As FZ_AdjustmentForm = OpenScreen(Function() New FZ_AdjustmentForm())
         Dim failure As Exception = Nothing
-        AnswerDialog(Sub()
-                         Using dlg As T = make()
-                             result = dlg.ShowDialog()
-                         End Using
-                     End Sub,
-                     Sub(f)
-                         Try
-                             change(CType(f, T))
-                             GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Find(Of Control)(f, button), New Object() {EventArgs.Empty})
-                         Catch ex As Exception
-                             ' A failed check closes the dialog too, so the test never hangs.
-                             failure = ex
-                             f.DialogResult = DialogResult.Abort
-                         End Try
-                     End Sub)
+        Dim shown As Form = Nothing
+        Try
+            AnswerDialog(Sub() Press(Member(screen, menuItem)),
+                         Sub(f)
+                             shown = f
+                             Try
+                                 change(CType(f, T))
+                                 GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Find(Of Control)(f, button), New Object() {EventArgs.Empty})
+                             Catch ex As Exception
+                                 ' A failed check closes the dialog too, so the test never hangs.
+                                 failure = ex
+                                 f.DialogResult = DialogResult.Abort
+                             End Try
+                         End Sub)
+        Finally
+            CloseScreen(screen)
+        End Try
         If failure IsNot Nothing Then Throw New Exception("in the dialog", failure)
-        Assert.Equal(If(button = "btnOK", DialogResult.OK, DialogResult.Cancel), result)
+        Assert.IsType(Of T)(shown)
+        Assert.True(shown.IsDisposed)
+        Assert.Equal(If(button = "btnOK", DialogResult.OK, DialogResult.Cancel), shown.DialogResult)
+    End Sub
+
+    ''' <summary>
+    ''' The communication dialogs open by the I/O module chosen in the start-up settings.
+    ''' </summary>
+    Private Shared Sub RunWithModule(Of T As Form)(ByVal key As String, ByVal ioIdent As String, ByVal menuItem As String, ByVal change As Action(Of T))
+        Dim before As String = SystemData("IoModule", key)
+        FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", key, ioIdent)
+        Try
+            Run(menuItem, change)
+        Finally
+            FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", key, before)
+        End Try
     End Sub
 
     Private Shared Function SystemData(ByVal section As String, ByVal key As String) As String
@@ -60,7 +81,7 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub EthernetFormStoresTheAddressesAndPorts()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "outputPort", "9600")
-        Run(Function() New EthernetForm(), Sub(f)
+        RunWithModule(Of EthernetForm)("ioIdent2", "UdpNormal", "miSysEthernet", Sub(f)
                                                Assert.Equal(9600D, Find(Of NumericUpDown)(f, "numOutputPort").Value)
                                                Find(Of TextBox)(f, "txtIpAddress").Text = "192.0.2.10"
                                                Find(Of TextBox)(f, "txtDestinationAddress").Text = "192.0.2.20"
@@ -76,7 +97,7 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub EtherPLCLinkFormStoresThePlcAddressAndKeepsTheOutputDestination()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "destinationAddress", "192.0.2.20")
-        Run(Function() New EtherPLCLinkForm(), Sub(f)
+        RunWithModule(Of EtherPLCLinkForm)("ioIdent2", "UdpPlcLink", "miSysEthernet", Sub(f)
                                                    Find(Of TextBox)(f, "txtPlcAddress").Text = "192.0.2.30"
                                                    Find(Of NumericUpDown)(f, "numPlcPort").Value = 9610
                                                End Sub)
@@ -88,7 +109,7 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub SerialFormStoresTheLineSettings()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "baudRate", "38400")
-        Run(Function() New SerialForm(), Sub(f)
+        RunWithModule(Of SerialForm)("ioIdent1", "SerialNormal", "miSysRS232C", Sub(f)
                                              Assert.Equal("38400", Find(Of ComboBox)(f, "cmbBaudRate").Text)
                                              Find(Of ComboBox)(f, "cmbBaudRate").SelectedIndex = 2
                                              Find(Of ComboBox)(f, "cmbParity").SelectedIndex = 2
@@ -102,7 +123,7 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub SerialPLCLinkFormStoresTheLineSettingsUnderItsOwnTitle()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "stopBits", "1")
-        Run(Function() New SerialPLCLinkForm(), Sub(f)
+        RunWithModule(Of SerialPLCLinkForm)("ioIdent1", "SerialPlcLink", "miSysRS232C", Sub(f)
                                                     Assert.Equal("SerialPLCLinkTitle", f.Text)
                                                     Find(Of ComboBox)(f, "cmbStopBits").SelectedIndex = 1
                                                 End Sub)
@@ -112,7 +133,7 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub ParallelFormStoresHandshakeAndOutputTime()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "handshake", "0")
-        Run(Function() New ParallelForm(), Sub(f)
+        Run(Of ParallelForm)("miSysParallel", Sub(f)
                                                Find(Of ComboBox)(f, "cmbHandshake").SelectedIndex = 1
                                                Find(Of NumericUpDown)(f, "numOutputTime").Value = 500
                                            End Sub)
@@ -124,7 +145,7 @@ Public Class SettingsDialogsBTests
 
     <Fact>
     Public Sub DateTimeSettingFormShowsTheControllersDate()
-        Run(Function() New DateTimeSettingForm(), Sub(f) Assert.Equal(Today, Find(Of DateTimePicker)(f, "dtpDate").Value.Date))
+        Run(Of DateTimeSettingForm)("miSysDate", Sub(f) Assert.Equal(Today, Find(Of DateTimePicker)(f, "dtpDate").Value.Date))
     End Sub
 
     <Fact>
@@ -132,7 +153,7 @@ Public Class SettingsDialogsBTests
         Dim data As New Fan_SystemData
         data.FanControl = 0
         data.Save()
-        Run(Function() New FanControlForm(), Sub(f)
+        Run(Of FanControlForm)("miSysFanControl", Sub(f)
                                                  Assert.True(Find(Of RadioButton)(f, "rdoFanAuto").Checked)
                                                  Find(Of RadioButton)(f, "rdoFanOn").Checked = True
                                              End Sub)
@@ -145,19 +166,30 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub InitializeFormClearsTheSettingData()
         FZ_PanDAForm.FZ_PanDAForm.SetSceneTitle(0, "Changed")
-        Run(Function() New InitializeForm(), Sub(f)
+        Run(Of InitializeForm)("miSysInit", Sub(f)
                                              End Sub)
         Assert.Equal("Scene 0", FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(0))
     End Sub
 
     <Fact>
     Public Sub CaptureSettingFormStoresTheCaptureDirectory()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "capture")
-        Run(Function() New CaptureSettingForm(), Sub(f) Find(Of TextBox)(f, "txtDirectory").Text = folder)
-        SystemDataManager.Instance.Clear()
         Dim data As New Captuer_SystemData
         data.Load()
-        Assert.Equal(folder, data.captureDirectory)
+        Dim before As String = data.captureDirectory
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "capture")
+        Try
+            Run(Of CaptureSettingForm)("miSysCaptSet", Sub(f)
+                                                           Assert.Equal(before, Find(Of TextBox)(f, "txtDirectory").Text)
+                                                           Find(Of TextBox)(f, "txtDirectory").Text = folder
+                                                       End Sub)
+            SystemDataManager.Instance.Clear()
+            data.Load()
+            Assert.Equal(folder, data.captureDirectory)
+        Finally
+            ' The capture menu's test captures into the folder stored before.
+            data.captureDirectory = before
+            data.Save()
+        End Try
     End Sub
 
     <Fact>
@@ -166,12 +198,12 @@ Public Class SettingsDialogsBTests
         data.Load()
         data.OperationScreen = 0
         data.Save()
-        Run(Function() New OperationSwitchForm(), Sub(f) Find(Of RadioButton)(f, "rdoSimpleOperation").Checked = True)
+        Run(Of OperationSwitchForm)("miSysOpeSwch", Sub(f) Find(Of RadioButton)(f, "rdoSimpleOperation").Checked = True)
         SystemDataManager.Instance.Clear()
         data.Load()
         Assert.Equal(1, data.OperationScreen)
 
-        Run(Function() New OperationSwitchForm(), Sub(f)
+        Run(Of OperationSwitchForm)("miSysOpeSwch", Sub(f)
                                                       Assert.True(Find(Of RadioButton)(f, "rdoSimpleOperation").Checked)
                                                       Find(Of RadioButton)(f, "rdoOperation").Checked = True
                                                   End Sub, "btnCancel")
@@ -184,7 +216,7 @@ Public Class SettingsDialogsBTests
 
     <Fact>
     Public Sub ShortCutSettingFormStoresTheCheckedFunctionsInOrder()
-        Run(Function() New ShortCutSettingForm(), Sub(f)
+        Run(Of ShortCutSettingForm)("miSysCreShrtcut", Sub(f)
                                                       Dim list As CheckedListBox = Find(Of CheckedListBox)(f, "clbShortcut")
                                                       Assert.Equal(GetShortcutCount(), list.Items.Count)
                                                       For i As Integer = 0 To list.Items.Count - 1
@@ -199,7 +231,7 @@ Public Class SettingsDialogsBTests
     <Fact>
     Public Sub PasswordSettingFormStoresWhatPasswordEntryChecks()
         Try
-            Run(Function() New PasswordSettingForm(), Sub(f)
+            Run(Of PasswordSettingForm)("miSysPassword", Sub(f)
                                                           Find(Of CheckBox)(f, "chkPasswordUsed").Checked = True
                                                           Find(Of CheckBox)(f, "chkToolBox").Checked = True
                                                           Find(Of TextBox)(f, "txtPassword").Text = "abc"
@@ -226,7 +258,7 @@ Public Class SettingsDialogsBTests
         startup.Save()
         Try
             ' Row 0 is the judgement result, row 4 the scene title.
-            Run(Function() New OperationViewSettingForm(), Sub(f)
+            Run(Of OperationViewSettingForm)("miSysOpeView", Sub(f)
                                                                Find(Of CheckBox)(f, "chkVisible0").Checked = False
                                                                Find(Of NumericUpDown)(f, "numLeft4").Value = 600
                                                                Find(Of ComboBox)(f, "cmbSize4").SelectedIndex = 2
