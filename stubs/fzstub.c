@@ -238,7 +238,7 @@ static void init_bin_dir(void)
 }
 
 /* A Windows-style path from the screens: backslashes become slashes and each existing part is
-   looked up ignoring case (the code says "FZ-Main.Exe", "<ident>_UI.exe"). */
+   looked up ignoring case (a name in the code may differ in case from the file). */
 static char *resolve_path(const char *in)
 {
     char *p = xstrdup(in), *out, *q, *part, *save = NULL;
@@ -1594,9 +1594,11 @@ EXPORT int32_t MoveUnit(int32_t src, int32_t dest)
 /* ------------------------------------------------------------------------------------------ */
 /* E. unit data (by ident and by number "#<n>") and figures                                    */
 
+static int32_t unit_command(Unit *u, const char *key, const double *num, const char *str);   /* Q. below */
 static int32_t data_set(int unitNo, const char *key, const double *num, const char *str)
 {
     Unit *u;
+    int32_t r = -1;
     wr();
     u = cur_unit(unitNo);
     if (u) {
@@ -1604,9 +1606,10 @@ static int32_t data_set(int unitNo, const char *key, const double *num, const ch
         d->isStr = str != NULL;
         if (str) set_str(&d->str, str);
         else { free(d->str); d->str = NULL; d->num = *num; }
+        r = unit_command(u, key, num, str);
     }
     wr_end(u != NULL);
-    return u ? 0 : -1;
+    return r;
 }
 static int32_t data_num(int unitNo, const char *key, double *out)
 {
@@ -2464,4 +2467,212 @@ static void measure_restart(void)
     if (!childChanged) return;
     childChanged = 0;
     post_event(EV_MEASUREINIT, 0);
+}
+
+/* ------------------------------------------------------------------------------------------ */
+/* Q. command idents of SetUnitData (native.md 3.4): writing them makes the core act on the     */
+/*    unit, and SetUnitData returns the command's answer instead of a status.  The value        */
+/*    written stays stored as well, as for any ident.                                          */
+
+static void data_del(Unit *u, int i)
+{
+    free(u->d[i].key); free(u->d[i].str);
+    memmove(&u->d[i], &u->d[i + 1], (u->nd - i - 1) * sizeof(Data));
+    u->nd--;
+}
+static void data_setnum(Unit *u, const char *key, double v)
+{
+    Data *d = data_get(u, key);
+    d->isStr = 0; free(d->str); d->str = NULL; d->num = v;
+}
+static double data_val(Unit *u, const char *key)
+{
+    Data *d = data_find(u, key);
+    return !d ? 0 : d->isStr ? parse_num(d->str, NULL) : d->num;
+}
+
+/* -- display items of 021 ResultDisplay: slot n (0..99) is "ident<n>", "title<n>", the data
+      "<n>.<name>" and the figures (n+1)*1000 .. (n+1)*1000+999 -- */
+#define DISP_SLOTS 100
+#define DISP_BOUNDARY 1000
+
+/* the name of key in slot n moved to slot m (m < 0: does key belong to slot n) */
+static int disp_key(const char *key, int n, int m, char *out, size_t size)
+{
+    char pre[32];
+    const char *base[2] = { "ident", "title" };
+    int i;
+    for (i = 0; i < 2; i++) {
+        snprintf(pre, sizeof pre, "%s%d", base[i], n);
+        if (!strcasecmp(key, pre)) { if (out) snprintf(out, size, "%s%d", base[i], m); return 1; }
+    }
+    snprintf(pre, sizeof pre, "%d.", n);
+    if (strncmp(key, pre, strlen(pre))) return 0;
+    if (out) snprintf(out, size, "%d.%s", m, key + strlen(pre));
+    return 1;
+}
+static int disp_fig(int no, int n) { return no >= (n + 1) * DISP_BOUNDARY && no < (n + 2) * DISP_BOUNDARY; }
+
+static void disp_clear(Unit *u, int n)
+{
+    int i;
+    for (i = u->nd - 1; i >= 0; i--)
+        if (disp_key(u->d[i].key, n, -1, NULL, 0)) data_del(u, i);
+    for (i = u->nf - 1; i >= 0; i--)
+        if (disp_fig(u->f[i].no, n)) {
+            free(u->f[i].w);
+            memmove(&u->f[i], &u->f[i + 1], (u->nf - i - 1) * sizeof(Fig));
+            u->nf--;
+        }
+}
+static int32_t disp_copy(Unit *u, int src, int dst)
+{
+    int i, nd, nf;
+    char key[300];
+    if (src < 0 || src >= DISP_SLOTS || dst < 0 || dst >= DISP_SLOTS || src == dst) return -1;
+    disp_clear(u, dst);
+    nd = u->nd; nf = u->nf;
+    for (i = 0; i < nd; i++)
+        if (disp_key(u->d[i].key, src, dst, key, sizeof key) && strlen(key) < sizeof key - 1) {
+            Data *d = data_get(u, key), *s = &u->d[i];    /* data_get may move u->d: take s after */
+            d->isStr = s->isStr; d->num = s->num;
+            free(d->str); d->str = s->str ? xstrdup(s->str) : NULL;
+        }
+    for (i = 0; i < nf; i++)
+        if (disp_fig(u->f[i].no, src)) {
+            Fig *f = fig_get(u, u->f[i].no + (dst - src) * DISP_BOUNDARY);
+            fig_set(f, u->f[i].w, u->f[i].n);
+        }
+    return 0;
+}
+
+/* -- areas.  008 ScanEdgePosition / 048 ScanEdgeWidth: MakeScanArea divides the region
+      (figure 0) into "scanLines" equal columns, areas 0..n-1, all enabled.  060 SensitiveSearch:
+      the model region (figure 0) is divided into a grid of "separateX" x "separateY" sub-areas,
+      numbered 1..n row by row, each enabled with item kind 0 until set.  The table is the unit's
+      data "area.count", "area<n>.enabled", "area<n>.kind" (060's item kind 0/1/2). -- */
+
+/* the bounds of the region's first figure item; 0 when no item is registered */
+static int region_bounds(Unit *u, int *l, int *t, int *r, int *b)
+{
+    Fig *f = fig_find(u, 0);
+    int32_t *p;
+    if (!f || f->n < 2 || ((uint32_t)f->w[0] >> 16) == 0) return 0;
+    p = f->w + 2;
+    switch (f->w[1] & 0xFFFF) {
+    case 8:  if (f->n < 6) return 0; *l = p[0]; *t = p[1]; *r = p[2]; *b = p[3]; break;
+    case 4:  if (f->n < 7) return 0; *l = p[0] < p[2] ? p[0] : p[2]; *r = p[0] < p[2] ? p[2] : p[0];
+             *t = p[1] < p[3] ? p[1] : p[3]; *b = p[1] < p[3] ? p[3] : p[1]; break;
+    case 16: if (f->n < 6) return 0; *l = p[0] - p[2]; *r = p[0] + p[2]; *t = p[1] - p[3]; *b = p[1] + p[3]; break;
+    case 32: case 64: if (f->n < 5) return 0; *l = p[0] - p[2]; *r = p[0] + p[2]; *t = p[1] - p[2]; *b = p[1] + p[2]; break;
+    default: return 0;
+    }
+    if (*l > *r) { int x = *l; *l = *r; *r = x; }
+    if (*t > *b) { int x = *t; *t = *b; *b = x; }
+    return 1;
+}
+static int grid_areas(Unit *u) { return !strcasecmp(u->ident, "SensitiveSearch"); }
+/* is n an area of the unit */
+static int area_exists(Unit *u, int n)
+{
+    if (grid_areas(u)) return n >= 1 && n <= (int)data_val(u, "separateX") * (int)data_val(u, "separateY");
+    return n >= 0 && n < (int)data_val(u, "area.count");
+}
+static void area_set(Unit *u, int n, const char *what, double v)
+{
+    char key[64];
+    snprintf(key, sizeof key, "area%d.%s", n, what);
+    data_setnum(u, key, v);
+}
+static double area_get(Unit *u, int n, const char *what)
+{
+    char key[64];
+    snprintf(key, sizeof key, "area%d.%s", n, what);
+    return data_find(u, key) ? data_val(u, key) : !strcmp(what, "enabled");
+}
+static int32_t make_scan_area(Unit *u)
+{
+    int l, t, r, b, n, i;
+    if (!region_bounds(u, &l, &t, &r, &b)) return -1;        /* no region: no area to divide */
+    n = (int)data_val(u, "scanLines");
+    if (n < 1) n = 1;
+    data_setnum(u, "area.count", n);
+    for (i = 0; i < n; i++) { area_set(u, i, "enabled", 1); area_set(u, i, "kind", 0); }
+    return 0;
+}
+/* the area whose column holds the point x*65536+y, -1 outside the region or with no areas;
+   048's areas are made of two edge windows each, numbered 2n and 2n+1, and it asks for the
+   window (the first of the area's two) */
+static int32_t area_at(Unit *u, int32_t xy)
+{
+    int l, t, r, b, x = (uint32_t)xy >> 16, y = xy & 0xFFFF;
+    int nx = grid_areas(u) ? (int)data_val(u, "separateX") : (int)data_val(u, "area.count");
+    int ny = grid_areas(u) ? (int)data_val(u, "separateY") : 1, a;
+    if (nx < 1 || ny < 1 || !region_bounds(u, &l, &t, &r, &b)) return -1;
+    if (x < l || x > r || y < t || y > b) return -1;
+    a = (int)((int64_t)(y - t) * ny / (b - t + 1)) * nx + (int)((int64_t)(x - l) * nx / (r - l + 1));
+    if (grid_areas(u)) return a + 1;
+    return !strcasecmp(u->ident, "ScanEdgeWidth") ? 2 * a : a;
+}
+
+/* -- saveData(path) of 047 TrendMonitor: the unit's measurement history as CSV; the stand-in
+      holds the unit's latest measurement only, so that is its one row.  Non-0: not written. -- */
+static int32_t save_history(Unit *u, const char *path)
+{
+    char *p = resolve_path(path), num[64];
+    FILE *f = fopen(p, "w");
+    free(p);
+    if (!f) return -1;
+    fputs("No,Judge,MeasureCount,Measurement\n", f);
+    if (data_val(u, "measureCount") > 0) {
+        fmt_num(num, sizeof num, data_val(u, "measurement"));
+        fprintf(f, "1,%s,%d,%s\n", u->judge == 1 ? "OK" : "NG", (int)data_val(u, "measureCount"), num);
+    }
+    return fclose(f) ? -1 : 0;
+}
+
+/* the command's answer; 0 for an ident that is no command */
+static int32_t unit_command(Unit *u, const char *key, const double *num, const char *str)
+{
+    double v = num ? *num : parse_num(str, NULL);
+    int32_t iv = (int32_t)v, n = (uint32_t)iv >> 16, i;
+    if (!strncasecmp(key, "assign", 6) && isdigit((unsigned char)key[6])) {
+        int slot = atoi(key + 6);
+        char k[32];
+        if (slot < 0 || slot >= DISP_SLOTS) return -1;
+        disp_clear(u, slot);
+        snprintf(k, sizeof k, "ident%d", slot);
+        set_str(&data_get(u, k)->str, str ? str : "");
+        data_get(u, k)->isStr = 1;
+        return 0;
+    }
+    if (!strncasecmp(key, "delete", 6) && isdigit((unsigned char)key[6])) {
+        int slot = atoi(key + 6);
+        if (slot < 0 || slot >= DISP_SLOTS) return -1;
+        disp_clear(u, slot);
+        return 0;
+    }
+    if (!strcasecmp(key, "copy")) return disp_copy(u, iv / 10000, iv % 10000);
+    if (!strcasecmp(key, "autoMeasure")) {          /* the test measurement of this unit (rule at the top) */
+        u->judge = judge_unit(u);
+        data_setnum(u, "judge", u->judge);
+        return 0;
+    }
+    if (!strcasecmp(key, "saveData")) return save_history(u, str ? str : "");
+    if (!strcasecmp(key, "MakeScanArea")) return make_scan_area(u);
+    if (!strcasecmp(key, "SetAreaEnabled") || !strcasecmp(key, "SetAreaItemKind")) {
+        if (!area_exists(u, n)) return -1;
+        area_set(u, n, key[7] == 'E' || key[7] == 'e' ? "enabled" : "kind", iv & 0xFFFF);
+        return 0;
+    }
+    if (!strcasecmp(key, "GetAreaEnabled")) return area_exists(u, iv) ? (int32_t)area_get(u, iv, "enabled") : 0;
+    if (!strcasecmp(key, "GetAreaItemKind")) return area_exists(u, iv) ? (int32_t)area_get(u, iv, "kind") : -1;
+    if (!strcasecmp(key, "ClearAreaDisable")) {                 /* every area enabled again */
+        int last = grid_areas(u) ? (int)data_val(u, "separateX") * (int)data_val(u, "separateY") : (int)data_val(u, "area.count");
+        for (i = 0; i <= last; i++) if (area_exists(u, i)) area_set(u, i, "enabled", 1);
+        return 0;
+    }
+    if (!strcasecmp(key, "Position2AreaNo") || !strcasecmp(key, "PositionAreaNo")) return area_at(u, iv);
+    if (!strcasecmp(key, "GetDeviation")) return -1;            /* nothing measured: no deviation */
+    return 0;
 }

@@ -3,24 +3,24 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The launcher FZ-PanDA.exe (012): which screen it starts FZ-Main on, and the switch on a non-zero
-''' exit. Its Main runs here; "FZ-Main.Exe", the name it starts, is for the test a small program that
-''' notes its arguments and exits with the codes the test gives it.
+''' exit. Its Main runs here; FZ-Main.exe, the program it starts, is for the test a small program that
+''' notes its arguments and exits with the codes the test gives it (the real one is put back after).
 ''' </summary>
 Public Class FZPanDATests
 
     Private Shared ReadOnly binDir As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()
 
     Private Shared Function RunLauncher(ByVal exitCodes As Integer(), Optional ByVal answerLanguage As Boolean = False) As String()
-        Dim fake As String = binDir & "FZ-Main.Exe"
+        Dim fake As String = binDir & "FZ-Main.exe"
         Dim log As String = binDir & "fake-main.log"
         File.WriteAllLines(binDir & "fake-main.codes", exitCodes.Select(Function(c) c.ToString()).ToArray())
         File.Delete(log)
-        Dim source As String = "class P { static int Main(string[] a) { string d = System.AppDomain.CurrentDomain.BaseDirectory;" &
-            " System.IO.File.AppendAllText(d + ""fake-main.log"", string.Join("" "", a) + ""\n"");" &
-            " int n = System.IO.File.ReadAllLines(d + ""fake-main.log"").Length;" &
-            " return int.Parse(System.IO.File.ReadAllLines(d + ""fake-main.codes"")[n - 1]); } }"
-        TestProgram.Compile(fake, source)
+        File.Move(fake, fake & ".real")
         Try
+            TestProgram.Compile(fake, "class P { static int Main(string[] a) { string d = System.AppDomain.CurrentDomain.BaseDirectory;" &
+                " System.IO.File.AppendAllText(d + ""fake-main.log"", string.Join("" "", a) + ""\n"");" &
+                " int n = System.IO.File.ReadAllLines(d + ""fake-main.log"").Length;" &
+                " return int.Parse(System.IO.File.ReadAllLines(d + ""fake-main.codes"")[n - 1]); } }")
             Dim main As MethodInfo = Assembly.Load("FZ-PanDA").GetType("FZ_PanDA.FZ_PanDA").GetMethod("Main")
             If answerLanguage Then
                 SetupUITest.AnswerDialog(Sub() main.Invoke(Nothing, Nothing),
@@ -31,6 +31,7 @@ Public Class FZPanDATests
             Return File.ReadAllLines(log)
         Finally
             File.Delete(fake)
+            File.Move(fake & ".real", fake)
             File.Delete(log)
             File.Delete(binDir & "fake-main.codes")
         End Try

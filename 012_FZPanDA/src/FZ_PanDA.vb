@@ -13,7 +13,7 @@ Module FZ_PanDA
         StartScreen = CInt(SystemData.ConfigScreenSetting)
 
         'Panda-FZ側の処理
-        Dim SubProcess As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "FZ-Main.Exe"
+        Dim SubProcess As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "FZ-Main.exe"
 
         ' The first-start fan and language setup runs only when the CoreRA number is 0.
         If FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo() = 0 Then
