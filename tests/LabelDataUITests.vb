@@ -50,9 +50,13 @@ Public Class LabelDataUITests
         Dim form As LabelData_UI.NormalForm = Open(unit, AddressOf Make)
         SetN(unit, "area", 123.5)
         SetN(unit, "gravityX", 4)
+        SetN(unit, "lowerArea", 0)
+        SetN(unit, "upperArea", 100)
         Click(Find(Of Control)(form, "btnMeassure"))
         Assert.Equal("123.5000", Find(Of Control)(form, "lblArea").Text)
         Assert.Equal("4.0000", Find(Of Control)(form, "lblPointX").Text)
+        ' The test measurement judged the unit: its area lies above its upper limit.
+        Assert.Equal(-1, FZ_FormBase.FZ_FormBase.GetUnitJudge(unit))
         Finish(form, "btnCancel")
     End Sub
 

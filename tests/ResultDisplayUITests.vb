@@ -31,27 +31,40 @@ Public Class ResultDisplayUITests
                                                           list.Items(1).Selected = True
                                                           Click(Find(Of Control)(dlg, "btnOK"))
                                                       End Sub))
-        Assert.Equal("DisplayLine", GetS(unit, "assign0"))
+        ' The core makes the slot the item chosen; the list shows it as "0.<name>".
+        Assert.Equal("DisplayLine", GetS(unit, "ident0"))
     End Sub
 
     <Fact>
-    Public Sub DeleteAndPasteAreSentToTheUnit()
+    Public Sub PasteCopiesTheItemAndDeleteEmptiesItsSlot()
         Dim unit As Integer = Run("ResultDisplay", AddressOf Make,
                                   Sub(f)
-                                      Click(Find(Of Control)(f, "btnCopy"))
                                       Dim list As ListView = Find(Of ListView)(f, "listDisplay")
+                                      Dim boxRow As String = list.Items(0).Text
+                                      Click(Find(Of Control)(f, "btnCopy"))
                                       list.Focus()
                                       list.Items(2).Focused = True
                                       list.Items(2).Selected = True
                                       Click(Find(Of Control)(f, "btnPaste"))
+                                      Assert.Equal(boxRow.Replace("0.", "2."), list.Items(2).Text)
+                                      Assert.Equal("Mark", list.Items(2).SubItems(1).Text)
+                                      list.Items(0).Focused = True
+                                      list.Items(0).Selected = True
                                       Click(Find(Of Control)(f, "btnClear"))
+                                      Assert.Equal("0.", list.Items(0).Text)
                                   End Sub, prepare:=Sub(u)
                                                         FZ_FormBase.FZ_FormBase.SetUnitData(u, "ident0", "DisplayBox")
-                                                        FZ_FormBase.FZ_FormBase.SetUnitData(u, "delete2", "x")
+                                                        FZ_FormBase.FZ_FormBase.SetUnitData(u, "title0", "Mark")
+                                                        FZ_FormBase.FZ_FormBase.SetUnitData(u, "0.calcstr0", "U0.X")
+                                                        FZ_FormBase.FZ_FormBase.SetUnitFigure(u, 1000, New Integer() {(1 << 16) Or 24, 8, 1, 2, 3, 4})
                                                     End Sub)
-        ' Item 0 pasted onto item 2, then item 2 deleted.
-        Assert.Equal(2.0, GetN(unit, "copy"))
-        Assert.Equal("", GetS(unit, "delete2"))
+        ' Item 0 pasted onto slot 2 with its data and figure, then item 0 deleted.
+        Assert.Equal("DisplayBox", GetS(unit, "ident2"))
+        Assert.Equal("U0.X", GetS(unit, "2.calcstr0"))
+        Assert.Equal(New Integer() {(1 << 16) Or 24, 8, 1, 2, 3, 4}, StoredFigure(unit, 3000))
+        Assert.Equal("", GetS(unit, "ident0"))
+        Assert.Equal("", GetS(unit, "0.calcstr0"))
+        Assert.Equal(New Integer() {0}, StoredFigure(unit, 1000))
     End Sub
 
     <Fact>

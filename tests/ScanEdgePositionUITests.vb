@@ -39,6 +39,27 @@ Public Class ScanEdgePositionUITests
     End Sub
 
     <Fact>
+    Public Sub ScanAreasAreMadeAndOneIsSwitchedOff()
+        Dim unit As Integer = Run("ScanEdgePosition", AddressOf Make,
+                                  Sub(f)
+                                      Dim areaNo As ValueSetControl = Find(Of ValueSetControl)(f, "valAreaNoC")
+                                      Dim enabled As CheckBox = Find(Of CheckBox)(f, "chkAreaEnabledC")
+                                      Find(Of ValueSetControl)(f, "valsetScanLine").Value = 4
+                                      areaNo.Value = 2
+                                      Assert.True(enabled.Checked)
+                                      enabled.CheckState = CheckState.Unchecked
+                                      areaNo.Value = 1
+                                      Assert.True(enabled.Checked)
+                                      areaNo.Value = 2
+                                      Assert.False(enabled.Checked)
+                                  End Sub, prepare:=Sub(u) FZ_FormBase.FZ_FormBase.SetUnitFigure(u, 0, New Integer() {(1 << 16) Or 24, 8, 100, 80, 499, 239}))
+        ' The region 100..499 in four columns of 100: the point (350, 100) lies in area 2, which is off.
+        Assert.Equal(2, FZ_FormBase.FZ_FormBase.SetUnitData(unit, "Position2AreaNo", 350.0 * 65536 + 100))
+        Assert.Equal(-1, FZ_FormBase.FZ_FormBase.SetUnitData(unit, "Position2AreaNo", 50.0 * 65536 + 100))
+        Assert.Equal(0, FZ_FormBase.FZ_FormBase.SetUnitData(unit, "GetAreaEnabled", 2.0))
+    End Sub
+
+    <Fact>
     Public Sub EdgeSettingsAreKept()
         Dim unit As Integer = Run("ScanEdgePosition", AddressOf Make, Sub(f)
                                                                          Find(Of CheckBox)(f, "chkSpec").CheckState = CheckState.Checked

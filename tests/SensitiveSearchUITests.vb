@@ -31,9 +31,10 @@ Public Class SensitiveSearchUITests
                                       Assert.True(Find(Of Control)(f, "grpPanelPage2").Visible)
                                       Find(Of ValueSetControl)(f, "ValueSetControl1").Value = 4
                                       Find(Of SliderSet)(f, "trkSeido2").Measurement = 6
-                                      ' Clearing the disabled sub-areas turns every item on again.
+                                      ' Clearing the disabled sub-areas turns every item on again: the last of the
+                                      ' 4 x 3 sub-areas is 12.
                                       Click(Find(Of Control)(f, "btnClearNotArea"))
-                                      Assert.Equal(100.0 * &H10000 + 1, GetN(u, "SetAreaEnabled"))
+                                      Assert.Equal(12.0 * &H10000 + 1, GetN(u, "SetAreaEnabled"))
                                       Assert.True(Find(Of Control)(f, "lblAreaCautionMes").Visible)
                                       ' With plain inspection one call clears them.
                                       Find(Of CheckBox)(f, "chkPlainAreaInspection").CheckState = CheckState.Checked
@@ -43,6 +44,7 @@ Public Class SensitiveSearchUITests
                                       Assert.True(Find(Of Control)(f, "grpPanelPage1").Visible)
                                   End Sub, prepare:=Sub(u)
                                                         SetN(u, "plainInspection", 0)
+                                                        SetN(u, "separateY", 3)
                                                         SetN(u, "ClearAreaDisable", -1)
                                                     End Sub)
         Assert.Equal(4.0, GetN(unit, "separateX"))

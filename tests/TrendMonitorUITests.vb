@@ -83,16 +83,26 @@ Public Class TrendMonitorUITests
         Dim unit As Integer = Run("TrendMonitor", AddressOf Make,
                                   Sub(f)
                                       folder = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.PrmDir)
+                                      ' The file of an earlier run would ask to be overwritten.
+                                      IO.File.Delete(IO.Path.Combine(IO.Path.GetFullPath(folder), "trend.csv"))
                                       Find(Of TabControl)(f, "tcNormal").SelectedIndex = 4
                                       AnswerDialog(Sub() Click(Find(Of Control)(f, "btnSaveData")),
                                                    Sub(dlg)
                                                        Find(Of TextBox)(dlg, "txtFile").Text = "trend.csv"
                                                        Find(Of Button)(dlg, "btnOK").PerformClick()
                                                    End Sub)
-                                  End Sub, prepare:=AddressOf Prepare)
+                                  End Sub, prepare:=Sub(u)
+                                                        Prepare(u)
+                                                        SetN(u, "measureCount", 1)
+                                                        SetN(u, "measurement", 42.5)
+                                                    End Sub)
         Dim saved As String = GetS(unit, "saveData")
         Assert.EndsWith("trend.csv", saved)
         Assert.StartsWith(IO.Path.GetFullPath(folder).TrimEnd("/"c), saved)
+        ' The core wrote the unit's history there.
+        Dim lines() As String = IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetFullPath(folder), "trend.csv"))
+        Assert.Equal(2, lines.Length)
+        Assert.EndsWith(",1,42.5", lines(1))
     End Sub
 
 End Class
