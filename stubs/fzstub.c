@@ -40,6 +40,9 @@
  *   - the total judge is NG (-1) when any unit is NG, else OK (1).
  * Each measurement also sets the measure time (ms it took, at least 1) and adds one image to the
  * image log (up to IMAGE_LOG_MAX).
+ *
+ * Some unit-data idents are commands to the core (display items, areas, test measurement, saving,
+ * sampling): block Q. at the end says what each does.
  */
 
 #define _GNU_SOURCE
@@ -1647,8 +1650,16 @@ EXPORT int32_t SetUnitDataS2(int32_t unitNo, const uint16_t *ident, const uint16
 { char *k = u16to8(ident), *v = u16to8(data); int r = data_set(unitNo, k, NULL, v); free(k); free(v); return r; }
 EXPORT int32_t GetUnitDataN(int32_t unitNo, int32_t dataNo, double *data)
 { char *k = no_key(dataNo); int r = data_num(unitNo, k, data); free(k); return r; }
+static double execute_sampling(int unitNo);      /* Q. below */
 EXPORT int32_t GetUnitDataN2(int32_t unitNo, const uint16_t *ident, double *data)
-{ char *k = u16to8(ident); int r = data_num(unitNo, k, data); free(k); return r; }
+{
+    char *k = u16to8(ident);
+    int r = 0;
+    if (!strcasecmp(k, "executeSampling")) *data = execute_sampling(unitNo);
+    else r = data_num(unitNo, k, data);
+    free(k);
+    return r;
+}
 EXPORT int32_t GetUnitDataS(int32_t unitNo, int32_t dataNo, uint16_t *data)
 { char *k = no_key(dataNo); int r = data_text(unitNo, k, data); free(k); return r; }
 EXPORT int32_t GetUnitDataS2(int32_t unitNo, const uint16_t *ident, uint16_t *data)
@@ -2552,10 +2563,10 @@ static int32_t disp_copy(Unit *u, int src, int dst)
       numbered 1..n row by row, each enabled with item kind 0 until set.  The table is the unit's
       data "area.count", "area<n>.enabled", "area<n>.kind" (060's item kind 0/1/2). -- */
 
-/* the bounds of the region's first figure item; 0 when no item is registered */
-static int region_bounds(Unit *u, int *l, int *t, int *r, int *b)
+/* the bounds of the first item of figure no; 0 when no item is registered */
+static int figure_bounds(Unit *u, int no, int *l, int *t, int *r, int *b)
 {
-    Fig *f = fig_find(u, 0);
+    Fig *f = fig_find(u, no);
     int32_t *p;
     if (!f || f->n < 2 || ((uint32_t)f->w[0] >> 16) == 0) return 0;
     p = f->w + 2;
@@ -2571,6 +2582,7 @@ static int region_bounds(Unit *u, int *l, int *t, int *r, int *b)
     if (*t > *b) { int x = *t; *t = *b; *b = x; }
     return 1;
 }
+static int region_bounds(Unit *u, int *l, int *t, int *r, int *b) { return figure_bounds(u, 0, l, t, r, b); }
 static int grid_areas(Unit *u) { return !strcasecmp(u->ident, "SensitiveSearch"); }
 /* is n an area of the unit */
 static int area_exists(Unit *u, int n)
@@ -2629,6 +2641,25 @@ static int32_t save_history(Unit *u, const char *path)
         fprintf(f, "1,%s,%d,%s\n", u->judge == 1 ? "OK" : "NG", (int)data_val(u, "measureCount"), num);
     }
     return fclose(f) ? -1 : 0;
+}
+
+/* -- executeSampling, read by 002/024 (calibration by sampling): one more sampling point, at the
+      place the model (figure 10) is found; this stand-in finds it where it was taught, the centre
+      of its figure.  Reads -1 and adds nothing without a model. -- */
+static double execute_sampling(int unitNo)
+{
+    Unit *u;
+    int l, t, r, b, ok;
+    wr();
+    u = cur_unit(unitNo);
+    ok = u && figure_bounds(u, 10, &l, &t, &r, &b);
+    if (ok) {
+        data_setnum(u, "samplingPointNum", data_val(u, "samplingPointNum") + 1);
+        data_setnum(u, "samplingPositionX", (l + r) / 2.0);
+        data_setnum(u, "samplingPositionY", (t + b) / 2.0);
+    }
+    wr_end(ok);
+    return ok ? 0 : -1;
 }
 
 /* the command's answer; 0 for an ident that is no command */

@@ -96,6 +96,11 @@ Public Class CameraImageIEEE1394UITests
         Assert.Equal(1, StoredFigure(unit, 10)(0) >> 16)
         Assert.Equal(1, StoredFigure(unit, 11)(0) >> 16)
         Assert.Equal(7.0, GetN(unit, "realPositionX"))
+        ' The point was sampled where the model lies: the centre of its rectangle.
+        Dim model() As Integer = StoredFigure(unit, 10)
+        Assert.Equal(1.0, GetN(unit, "samplingPointNum"))
+        Assert.Equal((model(2) + model(4)) / 2, GetN(unit, "samplingPositionX"))
+        Assert.Equal((model(3) + model(5)) / 2, GetN(unit, "samplingPositionY"))
     End Sub
 
 End Class
