@@ -1651,11 +1651,13 @@ EXPORT int32_t SetUnitDataS2(int32_t unitNo, const uint16_t *ident, const uint16
 EXPORT int32_t GetUnitDataN(int32_t unitNo, int32_t dataNo, double *data)
 { char *k = no_key(dataNo); int r = data_num(unitNo, k, data); free(k); return r; }
 static double execute_sampling(int unitNo);      /* Q. below */
+static double disabled_areas(int unitNo);
 EXPORT int32_t GetUnitDataN2(int32_t unitNo, const uint16_t *ident, double *data)
 {
     char *k = u16to8(ident);
     int r = 0;
     if (!strcasecmp(k, "executeSampling")) *data = execute_sampling(unitNo);
+    else if (!strcasecmp(k, "DisableAreaCount")) *data = disabled_areas(unitNo);
     else r = data_num(unitNo, k, data);
     free(k);
     return r;
@@ -2641,6 +2643,21 @@ static int32_t save_history(Unit *u, const char *path)
         fprintf(f, "1,%s,%d,%s\n", u->judge == 1 ? "OK" : "NG", (int)data_val(u, "measureCount"), num);
     }
     return fclose(f) ? -1 : 0;
+}
+
+/* DisableAreaCount, read by 060: the number of its areas switched off */
+static double disabled_areas(int unitNo)
+{
+    Unit *u;
+    int i, last, n = 0;
+    rd();
+    u = cur_unit(unitNo);
+    if (u) {
+        last = grid_areas(u) ? (int)data_val(u, "separateX") * (int)data_val(u, "separateY") : (int)data_val(u, "area.count");
+        for (i = 0; i <= last; i++) if (area_exists(u, i) && !area_get(u, i, "enabled")) n++;
+    }
+    rd_end();
+    return n;
 }
 
 /* -- executeSampling, read by 002/024 (calibration by sampling): one more sampling point, at the

@@ -53,6 +53,27 @@ Public Class SensitiveSearchUITests
     End Sub
 
     <Fact>
+    Public Sub ASubAreaSwitchedOffFromItsMenuTakesTheCautionAway()
+        Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
+                                  Sub(f)
+                                      Click(Find(Of Control)(f, "btnSensitiveModelSetting"))
+                                      Click(Find(Of Control)(f, "btnClearNotArea"))
+                                      Assert.True(Find(Of Control)(f, "lblAreaCautionMes").Visible)
+                                      ' The menu of the sub-area clicked: its title shows the number less 1.
+                                      Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                      CType(f.GetType().GetProperty("MenuItemTitle", flags).GetValue(f), MenuItem).Text = "AREA:2"
+                                      CType(f.GetType().GetProperty("MenuItemOFF", flags).GetValue(f), MenuItem).PerformClick()
+                                      Assert.False(Find(Of Control)(f, "lblAreaCautionMes").Visible)
+                                  End Sub, prepare:=Sub(u)
+                                                        SetN(u, "plainInspection", 0)
+                                                        SetN(u, "separateX", 2)
+                                                        SetN(u, "separateY", 2)
+                                                    End Sub)
+        Assert.Equal(0, FZ_FormBase.FZ_FormBase.SetUnitData(unit, "GetAreaEnabled", 3.0))
+        Assert.Equal(1, FZ_FormBase.FZ_FormBase.SetUnitData(unit, "GetAreaEnabled", 4.0))
+    End Sub
+
+    <Fact>
     Public Sub SearchParametersAreKept()
         Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
                                   Sub(f)
