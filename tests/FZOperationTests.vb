@@ -86,10 +86,14 @@ Public Class FZOperationTests
             Assert.NotEqual(before, Opened(form, 2))
             If Not Opened(form, 2) Then mouse("MouseDown", 5) : mouse("MouseUp", 5)
 
-            Dim sizes As Integer() = CType(CType(Member(form, "m_pnlSizeY"), Integer()).Clone(), Integer())
+            ' A drag moves the Flow/Detail border up, or down when Flow is already at its smallest.
+            Dim size As Integer = CType(Member(form, "m_pnlSizeY"), Integer())(2)
             mouse("MouseDown", 5) : mouse("MouseMove", -35) : mouse("MouseUp", -35)
+            If CType(Member(form, "m_pnlSizeY"), Integer())(2) = size Then
+                mouse("MouseDown", 5) : mouse("MouseMove", 45) : mouse("MouseUp", 45)
+            End If
             Assert.True(Opened(form, 2))
-            Assert.NotEqual(sizes(2), CType(Member(form, "m_pnlSizeY"), Integer())(2))
+            Assert.NotEqual(size, CType(Member(form, "m_pnlSizeY"), Integer())(2))
         Finally
             CloseScreen(form)
         End Try
@@ -474,6 +478,8 @@ Public Class FZOperationTests
         Dim form As FZ_SimpleOperationForm = OpenScreen(Function() New FZ_SimpleOperationForm())
         Try
             Ctl(Of ComboBox)(form, "cmbDispNum").SelectedIndex = 2
+            ' Every window through (DISPCOND 0), then the last NG mode for window 3 only.
+            Assert.Contains("DISPCOND 0 -> 0", Serial("SERIAL DISPCOND 0"))
             ClickImage(form, 3)
             Using dialog As Timer = Answer(Of ChangeImageModeForm)(Sub(f)
                                                                        Ctl(Of ComboBox)(f, "cmbImageMode").SelectedValue = CInt(FZ_SharedClass.IMG_MODE.LastNG)
