@@ -86,6 +86,9 @@ Public Class FZOperationTests
             Assert.NotEqual(before, Opened(form, 2))
             If Not Opened(form, 2) Then mouse("MouseDown", 5) : mouse("MouseUp", 5)
 
+            ' Navigation and Adjustment panels closed, so Flow and Detail share the column.
+            If Opened(form, 3) Then Press(Ctl(Of Control)(form, "btnPanel3"))
+            If Opened(form, 4) Then Press(Ctl(Of Control)(form, "btnPanel4"))
             ' A drag moves the Flow/Detail border up, or down when Flow is already at its smallest.
             Dim size As Integer = CType(Member(form, "m_pnlSizeY"), Integer())(2)
             mouse("MouseDown", 5) : mouse("MouseMove", -35) : mouse("MouseUp", -35)
