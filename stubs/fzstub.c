@@ -25,7 +25,7 @@
  * Serial commands and parallel inputs a PLC would send: write lines to fzstub-input.txt in the
  * build folder.  A thread polls it (every 100 ms, in a process that has a serial/parallel window):
  *     SERIAL <command> [<argument> ...]     -> WM_COPYDATA to the SerialCommand window
- *     PARALLEL <bit pattern>                -> message WM_USER+8 to the ParallelCommand window
+ *     PARALLEL <bit pattern>                -> message WM_USER+8 (sent as WM_APP+8) to the ParallelCommand window
  * Each line's result is appended to fzstub-reply.txt as "<line> -> <result>"; SendString output
  * goes there too.
  *
@@ -81,10 +81,13 @@
 /* window messages of 056 SharedData.vb */
 #define WM_COPYDATA 0x4A
 #define WM_USER 0x400
+/* Mono's Windows Forms uses WM_USER+n itself (mouse enter, Control.Invoke), so the core's WM_USER+n
+   events go out as WM_APP+n; 056's WndProcHooker hands them to the callbacks as WM_USER+n */
+#define WM_APP 0x8000
 enum { EV_MEASUREINIT, EV_MEASUREPROC, EV_MEASUREOUT, EV_MEASUREDISP, EV_SCENECHANGE,
        EV_ERRORPROC, EV_SERIALCOMMAND, EV_PARALLELCOMMAND };
-static const int ev_msg[8] = { WM_USER + 1, WM_USER + 2, WM_USER + 3, WM_USER + 4, WM_USER + 5,
-                               WM_USER + 6, WM_COPYDATA, WM_USER + 8 };
+static const int ev_msg[8] = { WM_APP + 1, WM_APP + 2, WM_APP + 3, WM_APP + 4, WM_APP + 5,
+                               WM_APP + 6, WM_COPYDATA, WM_APP + 8 };
 
 /* ------------------------------------------------------------------------------------------ */
 /* strings                                                                                      */
@@ -1145,7 +1148,7 @@ static void do_parallel(const char *line, char **tok, int nt)
     if (nt < 2) { reply("%s -> no bit pattern", line); return; }
     bits = (uint32_t)strtoul(tok[1], NULL, 0);
     if (!M.ok || !take_window(EV_PARALLELCOMMAND, &w)) { reply("%s -> no window", line); return; }
-    sent = deliver(&w, WM_USER + 8, (intptr_t)bits, 0, &result);
+    sent = deliver(&w, ev_msg[EV_PARALLELCOMMAND], (intptr_t)bits, 0, &result);
     if (sent == 0) reply("%s -> %d", line, (int)(int32_t)result);
     else { if (sent == -1) reg_drop(EV_PARALLELCOMMAND, w.hwnd); reply("%s -> not delivered", line); }
 }
@@ -2355,7 +2358,7 @@ EXPORT int32_t GetModuleFileName(int32_t hModule, uint16_t *path, int32_t size)
  * "<call> <argument>" in fzstub-reply.txt.  GetMultiLineCount: the number of lines (CoreRA
  * instances) is FZSTUB_LINES from the environment, 1 when unset.
  * Errors: each line "<kind>" written to fzstub-error.txt in the build folder is reported to the
- * newest ErrorProc window of the process that takes the file (message WM_USER+6, wParam = kind as
+ * newest ErrorProc window of the process that takes the file (message WM_USER+6 as WM_APP+6, wParam = kind as
  * 056 ErrorProc.ErrorKind: 1 fan, 10 camera, 32 illumination controller, ...); the result goes to
  * fzstub-reply.txt as "ERROR <kind> -> <result>".
  * After a program run by Execute changed the settings, MeasureStart posts MeasureInit.

@@ -54,10 +54,6 @@ Public Class StandInTests
         Next
     End Sub
 
-    ''' <summary>
-    ''' A measurement judges the units by their data and raises MeasureDisp on the form that
-    ''' holds the component; an empty judgement range makes the unit and the scene NG.
-    ''' </summary>
     <Fact>
     Public Sub UnitDataWrittenByAProgramStartedWithExecuteIsReadByItsStarter()
         Dim folder As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath()
@@ -76,6 +72,34 @@ Public Class StandInTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A scene change raises MeasureInit on the form that holds the component; Mono's own message
+    ''' of the same number (the pointer entering the form) does not.
+    ''' </summary>
+    <Fact>
+    Public Sub SceneChangeRaisesMeasureInitAndThePointerDoesNot()
+        Dim inits As Integer = 0
+        Dim init As New FZ_PanDAForm.MeasureInit
+        AddHandler init.MeasureInit, Sub() inits += 1
+        init.userForm = HostForm()
+        FZ_PanDAForm.MeasureInit.OnFormLoad()
+
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim msgType As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+        xplat.GetMethod("SendMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing,
+                        New Type() {GetType(IntPtr), msgType, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(
+                            Nothing, New Object() {HostForm().Handle, [Enum].ToObject(msgType, 1025), IntPtr.Zero, IntPtr.Zero})
+        Application.DoEvents()
+        Assert.Equal(0, inits)
+
+        Assert.Equal(0, FZ_PanDAForm.FZ_PanDAForm.ChangeScene(FZ_PanDAForm.FZ_PanDAForm.GetSceneNo()))
+        Assert.True(PumpUntil(Function() inits = 1))
+    End Sub
+
+    ''' <summary>
+    ''' A measurement judges the units by their data and raises MeasureDisp on the form that
+    ''' holds the component; an empty judgement range makes the unit and the scene NG.
+    ''' </summary>
     <Fact>
     Public Sub MeasureJudgesTheUnitsAndRaisesMeasureDisp()
         Dim displayed As Integer = 0

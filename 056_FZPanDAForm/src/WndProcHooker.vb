@@ -16,6 +16,14 @@ Namespace Global.WndProcHooker
         Private Shared ReadOnly windows As New Dictionary(Of Control, HookedWindow)
 
         ''' <summary>
+        ''' Mono's Windows Forms uses WM_USER+n for its own messages (1025 is its mouse enter, 1027 the
+        ''' message Control.Invoke runs on), so the core's WM_USER+n events travel as WM_APP+n here
+        ''' (the stand-in posts them so); a callback still gets the WM_USER+n it was hooked for.
+        ''' </summary>
+        Private Const WM_USER As UInteger = &H400UI
+        Private Const WM_APP As UInteger = &H8000UI
+
+        ''' <summary>
         ''' One callback per window and message: hooking the same message again replaces the callback.
         ''' </summary>
         Public Shared Sub HookWndProc(ByVal ctl As Control, ByVal callback As WndProcCallback, ByVal msg As UInteger)
@@ -25,7 +33,7 @@ Namespace Global.WndProcHooker
                 window = New HookedWindow(ctl)
                 windows(ctl) = window
             End If
-            window.callbacks(msg) = callback
+            window.callbacks(If(msg >= WM_USER AndAlso msg < WM_APP, msg - WM_USER + WM_APP, msg)) = callback
         End Sub
 
         Private Class HookedWindow
@@ -47,7 +55,9 @@ Namespace Global.WndProcHooker
                 Dim callback As WndProcCallback = Nothing
                 If callbacks.TryGetValue(CUInt(m.Msg), callback) Then
                     Dim handled As Boolean = False
-                    Dim result As Int32 = callback(m.HWnd, CUInt(m.Msg), CUInt(m.WParam.ToInt64() And &HFFFFFFFFL), BitConverter.ToInt32(BitConverter.GetBytes(m.LParam.ToInt64()), 0), handled)
+                    Dim msg As UInteger = CUInt(m.Msg)
+                    If msg >= WM_APP Then msg = msg - WM_APP + WM_USER
+                    Dim result As Int32 = callback(m.HWnd, msg, CUInt(m.WParam.ToInt64() And &HFFFFFFFFL), BitConverter.ToInt32(BitConverter.GetBytes(m.LParam.ToInt64()), 0), handled)
                     If handled Then
                         m.Result = New IntPtr(result)
                         Return
