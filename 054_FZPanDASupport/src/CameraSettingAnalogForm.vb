@@ -1,87 +1,11 @@
 ''' <summary>
-''' カメラ設定(アナログカメラ)。053 の CameraSettingControlAnalog で、シーンのカメラ画像入力ユニット(ユニット0)の
-''' カメラ番号ごとの設定を編集する。コントロールは編集のたびにユニットデータへ書くので、
-''' 開いたときにコアのユニット設定を始め(BeginSetupUnit)、OK で確定、キャンセルで元に戻す
-''' (EndSetupUnit)。
+''' カメラ設定(アナログカメラ)。CameraSettingForm を 053 の CameraSettingControlAnalog で開く。
 ''' </summary>
 Public Class CameraSettingAnalogForm
-
-#Region "定数定義"
-    ''' <summary>
-    ''' カメラ画像入力ユニット(シーンの先頭のユニット)
-    ''' </summary>
-    Private Const CAMERA_UNIT_NO As Integer = 0
-    ''' <summary>
-    ''' カメラ番号の数(起動時のカメラ接続チェックと同じ 0～3)
-    ''' </summary>
-    Private Const CAMERA_COUNT As Integer = 4
-#End Region
-
-#Region "API定義"
-    Private Declare Unicode Function BeginSetupUnit Lib "FZ-VBSupport.dll" (ByVal unitNo As Integer) As Integer
-    Private Declare Unicode Function EndSetupUnit Lib "FZ-VBSupport.dll" (ByVal exitMode As Integer) As Integer
-#End Region
+    Inherits CameraSettingForm
 
     Public Sub New()
-        ' この呼び出しは、Windows フォーム デザイナで必要です。
-        InitializeComponent()
-
-        ' コントロールはフォームのユニットのデータを読み書きする
-        Me.unitNo = CAMERA_UNIT_NO
-    End Sub
-
-#Region "フォームのイベント処理"
-    Private Sub CameraSettingAnalogForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim scr As Rectangle = Screen.PrimaryScreen.Bounds
-        Me.Location = New Point(CInt((scr.Width - Me.Width) / 2), CInt((scr.Height - Me.Height) / 2))
-        Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
-
-        ' ここからの変更はキャンセルで元に戻る
-        BeginSetupUnit(CAMERA_UNIT_NO)
-
-        SetupMenuLabel()
-
-        ctrlCameraSettingAnalog.InitControl(Me)
-        For no As Integer = 0 To CAMERA_COUNT - 1
-            cmbCameraNo.Items.Add(no.ToString())
-        Next
-        ' カメラ0の設定を読む(読込み中のコンボは SelectedIndexChanged を出さないのでここで読む)
-        cmbCameraNo.SelectedIndex = 0
-        ctrlCameraSettingAnalog.DataLoad(0)
-    End Sub
-
-    Private Sub cmbCameraNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCameraNo.SelectedIndexChanged
-        ctrlCameraSettingAnalog.DataLoad(cmbCameraNo.SelectedIndex)
-    End Sub
-
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' 変更を確定する
-        EndSetupUnit(1)
-
-        ' ProcItemForm.DialogResult はユニット設定プログラムの終了モードも変えるので Form のものを使う
-        CType(Me, Form).DialogResult = Windows.Forms.DialogResult.OK
-        Me.Close()
-    End Sub
-
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        ' 開いたときの設定に戻す
-        EndSetupUnit(0)
-
-        CType(Me, Form).DialogResult = Windows.Forms.DialogResult.Cancel
-        Me.Close()
-    End Sub
-#End Region
-
-    ''' <summary>
-    ''' 各ラベルのテキスト設定
-    ''' </summary>
-    Friend Sub SetupMenuLabel()
-        OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
-
-        Me.Text = GetText("CameraSettingTitle")
-        lblCameraNo.Text = GetText("CameraNo")
-        btnOK.Text = GetText("MenuOK")
-        btnCancel.Text = GetText("MenuCancel")
+        MyBase.New(New CameraImageSupport.CameraSettingControlAnalog)
     End Sub
 
 End Class

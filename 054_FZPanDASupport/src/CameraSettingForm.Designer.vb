@@ -21,7 +21,6 @@ Partial Class CameraSettingForm
     Private Sub InitializeComponent()
         Me.lblCameraNo = New FZ_CustomControl.LabelEx
         Me.cmbCameraNo = New FZ_CustomControl.ComboBoxEx
-        Me.ctrlCameraSettingDigital = New CameraImageSupport.CameraSettingControlDigital
         Me.btnOK = New FZ_CustomControl.ImageButton
         Me.btnCancel = New FZ_CustomControl.ImageButton
         Me.SuspendLayout()
@@ -41,13 +40,6 @@ Partial Class CameraSettingForm
         Me.cmbCameraNo.Name = "cmbCameraNo"
         Me.cmbCameraNo.Size = New System.Drawing.Size(120, 20)
         Me.cmbCameraNo.TabIndex = 1
-        '
-        'ctrlCameraSettingDigital
-        '
-        Me.ctrlCameraSettingDigital.Location = New System.Drawing.Point(10, 40)
-        Me.ctrlCameraSettingDigital.Name = "ctrlCameraSettingDigital"
-        Me.ctrlCameraSettingDigital.Size = New System.Drawing.Size(460, 450)
-        Me.ctrlCameraSettingDigital.TabIndex = 2
         '
         'btnOK
         '
@@ -73,7 +65,6 @@ Partial Class CameraSettingForm
         Me.ControlBox = False
         Me.Controls.Add(Me.lblCameraNo)
         Me.Controls.Add(Me.cmbCameraNo)
-        Me.Controls.Add(Me.ctrlCameraSettingDigital)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.btnCancel)
         Me.MaximizeBox = False
@@ -85,7 +76,6 @@ Partial Class CameraSettingForm
     End Sub
     Friend WithEvents lblCameraNo As FZ_CustomControl.LabelEx
     Friend WithEvents cmbCameraNo As FZ_CustomControl.ComboBoxEx
-    Friend WithEvents ctrlCameraSettingDigital As CameraImageSupport.CameraSettingControlDigital
     Friend WithEvents btnOK As FZ_CustomControl.ImageButton
     Friend WithEvents btnCancel As FZ_CustomControl.ImageButton
 End Class

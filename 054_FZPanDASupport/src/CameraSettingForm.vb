@@ -1,6 +1,7 @@
 ''' <summary>
-''' カメラ設定(デジタルカメラ)。053 の CameraSettingControlDigital で、シーンのカメラ画像入力ユニット(ユニット0)の
-''' カメラ番号ごとの設定を編集する。コントロールは編集のたびにユニットデータへ書くので、
+''' カメラ設定。053 のカメラの種類ごとの設定コントロール(この画面はデジタルカメラの CameraSettingControlDigital、
+''' CameraSettingAnalogForm と CameraSettingIEEE1394Form はそれぞれのコントロール)で、シーンのカメラ画像入力ユニット
+''' (ユニット0)のカメラ番号ごとの設定を編集する。コントロールは編集のたびにユニットデータへ書くので、
 ''' 開いたときにコアのユニット設定を始め(BeginSetupUnit)、OK で確定、キャンセルで元に戻す
 ''' (EndSetupUnit)。
 ''' </summary>
@@ -22,9 +23,24 @@ Public Class CameraSettingForm
     Private Declare Unicode Function EndSetupUnit Lib "FZ-VBSupport.dll" (ByVal exitMode As Integer) As Integer
 #End Region
 
+    ''' <summary>
+    ''' カメラの種類の設定コントロール(InitControl, DataLoad を持つ 053 のコントロール)
+    ''' </summary>
+    Private ReadOnly cameraControl As Object
+
     Public Sub New()
+        Me.New(New CameraImageSupport.CameraSettingControlDigital)
+    End Sub
+
+    Protected Sub New(ByVal control As UserControl)
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
+
+        control.Location = New System.Drawing.Point(10, 40)
+        control.Size = New System.Drawing.Size(460, 450)
+        control.TabIndex = 2
+        Me.Controls.Add(control)
+        cameraControl = control
 
         ' コントロールはフォームのユニットのデータを読み書きする
         Me.unitNo = CAMERA_UNIT_NO
@@ -41,17 +57,17 @@ Public Class CameraSettingForm
 
         SetupMenuLabel()
 
-        ctrlCameraSettingDigital.InitControl(Me)
+        cameraControl.InitControl(Me)
         For no As Integer = 0 To CAMERA_COUNT - 1
             cmbCameraNo.Items.Add(no.ToString())
         Next
         ' カメラ0の設定を読む(読込み中のコンボは SelectedIndexChanged を出さないのでここで読む)
         cmbCameraNo.SelectedIndex = 0
-        ctrlCameraSettingDigital.DataLoad(0)
+        cameraControl.DataLoad(0)
     End Sub
 
     Private Sub cmbCameraNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCameraNo.SelectedIndexChanged
-        ctrlCameraSettingDigital.DataLoad(cmbCameraNo.SelectedIndex)
+        cameraControl.DataLoad(cmbCameraNo.SelectedIndex)
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
