@@ -38,8 +38,9 @@
  *     range, lower > upper, is always NG), OK (1) when it has conditions and all pass, and has no
  *     result (0) when it has no condition;
  *   - the total judge is NG (-1) when any unit is NG, else OK (1).
- * Each measurement also sets the measure time (ms it took, at least 1) and adds one image to the
- * image log (up to IMAGE_LOG_MAX).
+ * Each measurement also sets the measure time (ms it took, at least 1) and, by the image-logging
+ * condition ("PanDA" "ImageLogging": 0 none, 1 NG only, 2 all), logs its image: a blank BMP in
+ * FZData/RAMDisk counted in the image log (up to IMAGE_LOG_MAX), which GetImageLogFile names.
  *
  * Some unit-data idents are commands to the core (display items, areas, test measurement, saving,
  * sampling): block Q. at the end says what each does.
@@ -2034,6 +2035,26 @@ static int judge_unit(Unit *u)
     return ng ? -1 : conditions ? 1 : 0;
 }
 
+/* The image log: by the image-logging condition of 054 LoggingSettingForm (system data "PanDA"
+   "ImageLogging": 0 none, 1 NG only, 2 all) the measured image, blank as ScreenCapture writes one,
+   is logged as FZData/RAMDisk/LogImage<n>.bmp (n the log count) and recorded as the last logged file. */
+EXPORT int32_t ScreenCapture(const uint16_t *fileName);    /* P. below */
+static void log_image(int total)
+{
+    KV *e = kvs_find(&S.sys, "PanDA", "ImageLogging", "");
+    int condition = e ? atoi(e->v) : 0;
+    char file[4300], name[32];
+    uint16_t file16[4300];
+    if (condition != 2 && !(condition == 1 && total == -1)) return;
+    if (S.logCount < IMAGE_LOG_MAX) S.logCount++;
+    init_bin_dir();
+    mkdir(bin_path("FZData", file, sizeof file), 0777);
+    mkdir(bin_path("FZData/RAMDisk", file, sizeof file), 0777);
+    snprintf(name, sizeof name, "FZData/RAMDisk/LogImage%03d.bmp", S.logCount);
+    u8to16(bin_path(name, file, sizeof file), file16, sizeof file16 / 2);
+    if (ScreenCapture(file16) == 0) set_str(&S.logFile, file);
+}
+
 static int32_t measure(void)
 {
     Scene *sc;
@@ -2049,7 +2070,7 @@ static int32_t measure(void)
     S.totalJudge = total;
     S.measureTime = (int)(now_ms() - t0 + 0.999);
     if (S.measureTime < 1) S.measureTime = 1;
-    if (S.logCount < IMAGE_LOG_MAX) S.logCount++;
+    log_image(total);
     wr_end(1);
     for (i = 0; i < nu; i++) post_event(EV_MEASUREPROC, i);
     post_event(EV_MEASUREOUT, 0);

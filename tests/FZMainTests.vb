@@ -70,6 +70,8 @@ Friend NotInheritable Class MainScreen
     ''' </summary>
     Shared Function OpenScreen(Of T As Form)(ByVal make As Func(Of T)) As T
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "SHORTCUT_COUNT", "14")
+        ' Logging all: each measurement adds its image to the image log.
+        FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "ImageLogging", "2")
         For i As Integer = 0 To 13
             FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "SHORTCUT_FUNC" & i, FZ_PanDASupport.FZ_SharedClass.GetShortcutID(i))
         Next
@@ -422,17 +424,38 @@ Public Class FZMainTests
     End Sub
 
     <Fact>
-    Public Sub SaveLastLoggedImageMenuCopiesTheImage()
+    Public Sub SaveLastLoggedImageMenuCopiesTheImageTheMeasurementLogged()
         Dim form As FZ_AdjustmentForm = OpenAdjustment()
-        Dim logged As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzmain-last.bmp")
-        Dim copy As String = FZ_SharedClass.GetFolderPath(FZ_SharedClass.FOLDERNAME.USBDisk).Replace("\", "/") & "fzmain-last.bmp"
         Try
-            File.WriteAllText(logged, "last")
-            Directory.CreateDirectory(Path.GetDirectoryName(copy))
+            ' Nothing logged yet; logging all (OpenScreen): the measurement logs its image.
+            FZ_FormBase.FZ_FormBase.ImageLogging("")
+            Press(Ctl(Of Control)(form, "btnMeas"))
+            Dim logged As String = FZ_FormBase.FZ_FormBase.GetImageLogFile()
+            Dim copy As String = FZ_SharedClass.GetFolderPath(FZ_SharedClass.FOLDERNAME.USBDisk).Replace("\", "/") & Path.GetFileName(logged)
             File.Delete(copy)
-            FZ_FormBase.FZ_FormBase.ImageLogging(logged)
             Press(Member(form, "miSaveLastLoggingImage"))
-            Assert.Equal("last", File.ReadAllText(copy))
+            Assert.Equal(File.ReadAllBytes(logged), File.ReadAllBytes(copy))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MeasurementLogsItsImageByTheLoggingCondition()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim logged As Func(Of String, Integer) = Function(condition)
+                                                         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "ImageLogging", condition)
+                                                         FZ_FormBase.FZ_FormBase.ClearImageLogCount()
+                                                         Press(Ctl(Of Control)(form, "btnMeas"))
+                                                         Return LogCount()
+                                                     End Function
+            Assert.Equal(0, logged("0"))
+            ' NG only: an OK measurement logs nothing, an NG one its image.
+            Assert.Equal(0, logged("1"))
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "lowerX", 10.0)
+            FZ_FormBase.FZ_FormBase.SetUnitData(1, "upperX", 0.0)
+            Assert.Equal(1, logged("1"))
         Finally
             CloseScreen(form)
         End Try
