@@ -43,7 +43,8 @@
  * FZData/RAMDisk counted in the image log (up to IMAGE_LOG_MAX), which GetImageLogFile names.
  *
  * Some unit-data idents are commands to the core (display items, areas, test measurement, saving,
- * sampling): block Q. at the end says what each does.
+ * sampling, the date code table kept per index and saved/loaded as CSV): block Q. at the end says
+ * what each does.
  */
 
 #define _GNU_SOURCE
@@ -1668,8 +1669,9 @@ EXPORT int32_t GetUnitDataN2(int32_t unitNo, const uint16_t *ident, double *data
 }
 EXPORT int32_t GetUnitDataS(int32_t unitNo, int32_t dataNo, uint16_t *data)
 { char *k = no_key(dataNo); int r = data_text(unitNo, k, data); free(k); return r; }
+static int code_text(int unitNo, const char *key, uint16_t *out);    /* Q. below */
 EXPORT int32_t GetUnitDataS2(int32_t unitNo, const uint16_t *ident, uint16_t *data)
-{ char *k = u16to8(ident); int r = data_text(unitNo, k, data); free(k); return r; }
+{ char *k = u16to8(ident); int r = code_text(unitNo, k, data) ? 0 : data_text(unitNo, k, data); free(k); return r; }
 
 /* Figures: the caller copies its words into the block without telling their number; word 0
    holds the record's byte length in its low 16 bits, so a block of 64 KiB holds any record. */
@@ -2703,6 +2705,86 @@ static double execute_sampling(int unitNo)
     return ok ? 0 : -1;
 }
 
+/* -- the code table of 029 DateVerification: its code strings "string<Field><1|2>" are kept per
+      index (data "<ident>.<n>"), the index register "operateStringNo" naming the one a read or
+      write is at.  savefile(path) writes the table as CSV, a header "No,<ident>,..." and one row
+      per index 0..99; loadfile(path) reads such a file back.  Non-0: no file. -- */
+static const char *const code_fields[] = { "stringYear1", "stringYear2", "stringMonth1", "stringMonth2", "stringDay1",
+                                           "stringDay2", "stringHour1", "stringHour2", "stringMinute1", "stringMinute2" };
+#define CODE_FIELDS 10
+#define CODE_INDICES 100
+static int code_field(const char *key)
+{
+    int i;
+    for (i = 0; i < CODE_FIELDS; i++) if (!strcasecmp(key, code_fields[i])) return i;
+    return -1;
+}
+static Data *code_at(Unit *u, const char *field, int no, int make)
+{
+    char key[64];
+    snprintf(key, sizeof key, "%s.%d", field, no < 0 ? (int)data_val(u, "operateStringNo") : no);
+    return make ? data_get(u, key) : data_find(u, key);
+}
+static void code_set(Unit *u, const char *field, int no, const char *str)
+{
+    Data *d = code_at(u, field, no, 1);
+    d->isStr = 1;
+    set_str(&d->str, str);
+}
+/* a code string read at the index register; 0 when key is no code string */
+static int code_text(int unitNo, const char *key, uint16_t *out)
+{
+    Unit *u;
+    Data *d = NULL;
+    if (code_field(key) < 0) return 0;
+    rd();
+    u = cur_unit(unitNo);
+    if (u) d = code_at(u, key, -1, 0);
+    put16(out, d && d->str ? d->str : "");
+    rd_end();
+    return 1;
+}
+static int32_t save_codes(Unit *u, const char *path)
+{
+    char *p = resolve_path(path);
+    FILE *f = fopen(p, "w");
+    int i, no;
+    free(p);
+    if (!f) return -1;
+    fputs("No", f);
+    for (i = 0; i < CODE_FIELDS; i++) fprintf(f, ",%s", code_fields[i]);
+    for (no = 0; no < CODE_INDICES; no++) {
+        fprintf(f, "\n%d", no);
+        for (i = 0; i < CODE_FIELDS; i++) {
+            Data *d = code_at(u, code_fields[i], no, 0);
+            fprintf(f, ",%s", d && d->str ? d->str : "");
+        }
+    }
+    fputc('\n', f);
+    return fclose(f) ? -1 : 0;
+}
+static int32_t load_codes(Unit *u, const char *path)
+{
+    char *p = resolve_path(path), line[8192], *rest, *cell;
+    FILE *f = fopen(p, "r");
+    int field[CODE_FIELDS + 1], n, no;
+    free(p);
+    if (!f) return -1;
+    for (n = 0; n <= CODE_FIELDS; n++) field[n] = -1;
+    if (fgets(line, sizeof line, f))                            /* the header names the columns */
+        for (rest = line, n = 0; (cell = strsep(&rest, ",\r\n")) && n <= CODE_FIELDS; n++)
+            if (n > 0) field[n] = code_field(cell);
+    while (fgets(line, sizeof line, f)) {
+        rest = line;
+        no = atoi(strsep(&rest, ","));
+        for (n = 1; (cell = strsep(&rest, ",\r\n")) && n <= CODE_FIELDS; n++)
+            if (field[n] >= 0 && no >= 0 && no < CODE_INDICES && (*cell || code_at(u, code_fields[field[n]], no, 0)))
+                code_set(u, code_fields[field[n]], no, cell);
+    }
+    fclose(f);
+    return 0;
+}
+
 /* the command's answer; 0 for an ident that is no command */
 static int32_t unit_command(Unit *u, const char *key, const double *num, const char *str)
 {
@@ -2731,6 +2813,14 @@ static int32_t unit_command(Unit *u, const char *key, const double *num, const c
         return 0;
     }
     if (!strcasecmp(key, "saveData")) return save_history(u, str ? str : "");
+    if (code_field(key) >= 0) {
+        char text[64];
+        if (!str) fmt_num(text, sizeof text, v);
+        code_set(u, key, -1, str ? str : text);
+        return 0;
+    }
+    if (!strcasecmp(key, "savefile")) return save_codes(u, str ? str : "");
+    if (!strcasecmp(key, "loadfile")) return load_codes(u, str ? str : "");
     if (!strcasecmp(key, "MakeScanArea")) return make_scan_area(u);
     if (!strcasecmp(key, "SetAreaEnabled") || !strcasecmp(key, "SetAreaItemKind")) {
         if (!area_exists(u, n)) return -1;

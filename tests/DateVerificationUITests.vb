@@ -46,6 +46,42 @@ Public Class DateVerificationUITests
         Assert.Equal("E", GetS(unit, "stringMonth1"))
     End Sub
 
+    Private Shared Sub EnterCode(ByVal f As Form, ByVal keyboard As String, ByVal code As String)
+        AnswerDialog(Sub() Click(Find(Of SoftKeyboard)(f, keyboard).Controls(0)), Sub(dlg)
+                                                                                    CType(dlg, Keyboard).TextString = code
+                                                                                    Click(Find(Of Control)(dlg, "btnOK"))
+                                                                                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Picks code.csv in the data folder through the save or load button's file explorer.
+    ''' </summary>
+    Private Shared Sub CodeFile(ByVal f As Form, ByVal button As String)
+        AnswerDialog(Sub() Click(Find(Of Control)(f, button)), Sub(dlg)
+                                                                  Find(Of TextBox)(dlg, "txtFile").Text = "code.csv"
+                                                                  Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CodesAreKeptPerIndexAndSavedToAndLoadedFromTheCodeFile()
+        IO.File.Delete(IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.common), "code.csv"))
+        Dim unit As Integer = Run("DateVerification", AddressOf Make,
+                                  Sub(f)
+                                      Find(Of RadioButton)(f, "rbMonth1").PerformClick()
+                                      EnterCode(f, "skc00", "JA")
+                                      EnterCode(f, "skc01", "FE")
+                                      CodeFile(f, "btnSaveFile")
+                                  End Sub, prepare:=Sub(u) SetN(u, "flagMonth1", 1))
+        Dim form As DateVerification_UI.NormalForm = Open(unit, AddressOf Make)
+        Find(Of RadioButton)(form, "rbMonth1").PerformClick()
+        Assert.Equal({"JA", "FE"}, {Find(Of SoftKeyboard)(form, "skc00").TextString, Find(Of SoftKeyboard)(form, "skc01").TextString})
+        EnterCode(form, "skc00", "X")
+        CodeFile(form, "btnLoadFile")
+        Assert.Equal("JA", Find(Of SoftKeyboard)(form, "skc00").TextString)
+        Finish(form, "btnCancel")
+    End Sub
+
     <Fact>
     Public Sub DateSettingsAreKept()
         Dim unit As Integer = Run("DateVerification", AddressOf Make,
