@@ -17,4 +17,15 @@ Public Class GetUnitFigureUITests
         Next
     End Sub
 
+    <Fact>
+    Public Sub UnitListOffersEveryUnit()
+        ' The designer leaves MaxUnitNo at 0; the list still holds every unit of the scene.
+        Dim unit As Integer = Run("GetUnitFigure", Function() New GetUnitFigure_UI.NormalForm(),
+                                  Sub(f)
+                                      Dim list As ComboBox = CType(Find(Of UnitComboBox)(f, "cmbUnitNo").Controls(0), ComboBox)
+                                      list.SelectedIndex = list.Items.Count - 1
+                                  End Sub, prepare:=Sub(u) FZ_PanDAForm.FZ_PanDAForm.InsertUnit(2, "Search"))
+        Assert.Equal(2.0, GetN(unit, "unitNo"))
+    End Sub
+
 End Class

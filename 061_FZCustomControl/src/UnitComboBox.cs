@@ -134,7 +134,10 @@ namespace FZ_CustomControl
 				cmbUnit.Items.Add(nothingString);
 				unitNos.Add(-1);
 			}
-			int last = Math.Min(maxUnitNo, FZ_FormBase.FZ_FormBase.GetUnitCount() - 1);
+			// MaxUnitNo 0 is the designer's unset value: no upper bound then
+			int last = FZ_FormBase.FZ_FormBase.GetUnitCount() - 1;
+			if( maxUnitNo > 0 )
+				last = Math.Min(maxUnitNo, last);
 			for( int unit = Math.Max(0, minUnitNo); unit <= last; unit++ )
 			{
 				if( !Matches(unit) )
