@@ -45,4 +45,20 @@ Public Class CameraImageUITests
         Assert.Equal(3.0, GetN(unit, "cameraNo"))
     End Sub
 
+    <Fact>
+    Public Sub AdjustmentAreaAndSamplingModelAreKept()
+        Dim unit As Integer = Run("CameraImage", AddressOf Make,
+                                  Sub(f)
+                                      Dim img As SetupImageWindow = Find(Of SetupImageWindow)(f, "imgMain")
+                                      Find(Of TabControl)(f, "tcNormal2").SelectedIndex = 1
+                                      Click(Find(Of Control)(f, "btnAreaSet"))
+                                      DrawRegion(Find(Of FigureSetControl)(f, "figSetArea"), img)
+                                      Find(Of TabControl)(f, "tcNormal2").SelectedIndex = 3
+                                      Click(Find(Of Control)(f, "btnModel"))
+                                      DrawRegion(Find(Of FigureSetControl)(f, "figSetArea"), img)
+                                  End Sub)
+        Assert.Equal(1, StoredFigure(unit, 0)(0) >> 16)
+        Assert.Equal(1, StoredFigure(unit, 10)(0) >> 16)
+    End Sub
+
 End Class

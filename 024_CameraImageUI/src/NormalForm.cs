@@ -265,6 +265,7 @@ namespace CameraImage_UI
             grpLenSet3.Controls.AddRange(new Control[] { lblIrisDensity, lblDensityComment1, lblDensityComment2, lblAdjustArea, btnAreaSet, lblAreaComment1, lblAreaComment2 });
             figSetArea.SetBounds(10, 20, 320, 410);
             figSetArea.ImageWindow = imgMain;
+            figSetArea.DataType = FZ_CustomControl.DATATYPE.UnitData;
             figSetArea.Visible = false;
 
             // ホワイトバランス
@@ -284,6 +285,7 @@ namespace CameraImage_UI
             rdoPoint.SetBounds(15, 22, 150, 22);
             rdoVal.SetBounds(170, 22, 150, 22);
             rdoSampling.SetBounds(15, 47, 150, 22);
+            rdoSampling.TextIdent = "Sampling";
             GroupPanel6.Controls.AddRange(new Control[] { rdoPoint, rdoVal, rdoSampling });
             grpPointSet.SetBounds(13, 93, 341, 298);
             lstPointSet.SetBounds(8, 23, 323, 130);
@@ -291,6 +293,9 @@ namespace CameraImage_UI
             btnSampling.SetBounds(8, 180, 100, 28);
             btnModel.SetBounds(115, 180, 100, 28);
             btnRegion.SetBounds(222, 180, 100, 28);
+            btnSampling.TextIdent = "btnSampling";
+            btnModel.TextIdent = "btnModel";
+            btnRegion.TextIdent = "btnRegion";
             btnEdit.SetBounds(8, 215, 100, 28);
             btnDelete.SetBounds(115, 215, 100, 28);
             btnMakeCalib.SetBounds(8, 255, 323, 32);
