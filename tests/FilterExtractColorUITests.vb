@@ -91,4 +91,12 @@ Public Class FilterExtractColorUITests
         Assert.Equal(2.0, GetN(unit, "imageKind"))
     End Sub
 
+    <Fact>
+    Public Sub ClearedRangeIsKept()
+        Dim unit As Integer = Run("FilterExtractColor", AddressOf Make,
+                                  Sub(f) Click(Find(Of Control)(f, "btnClear")),
+                                  prepare:=Sub(u) SetN(u, "upperH0", 10))
+        Assert.Equal(359.0, GetN(unit, "upperH0"))
+    End Sub
+
 End Class

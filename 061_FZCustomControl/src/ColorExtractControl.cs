@@ -136,12 +136,19 @@ namespace FZ_CustomControl
 
 		#region データ読み書き
 
+		/// <summary>
+		/// A value set from code is written and reported like one set with the mouse.
+		/// </summary>
 		private void SetValue(int index, int value)
 		{
 			int max = index <= H_UPP ? H_MAX : SV_MAX;
-			values[index] = Math.Max(0, Math.Min(max, value));
+			value = Math.Max(0, Math.Min(max, value));
+			bool changed = values[index] != value;
+			values[index] = value;
 			picPad.Invalidate();
 			picValue.Invalidate();
+			if( changed )
+				WriteRange(index, index);
 		}
 
 		private void SetIdent(int index, string value)
