@@ -285,6 +285,7 @@ namespace CameraImage_UI
             rdoPoint.SetBounds(15, 22, 150, 22);
             rdoVal.SetBounds(170, 22, 150, 22);
             rdoSampling.SetBounds(15, 47, 150, 22);
+            rdoSampling.Text = "サンプリング";
             rdoSampling.TextIdent = "Sampling";
             GroupPanel6.Controls.AddRange(new Control[] { rdoPoint, rdoVal, rdoSampling });
             grpPointSet.SetBounds(13, 93, 341, 298);
@@ -293,8 +294,11 @@ namespace CameraImage_UI
             btnSampling.SetBounds(8, 180, 100, 28);
             btnModel.SetBounds(115, 180, 100, 28);
             btnRegion.SetBounds(222, 180, 100, 28);
+            btnSampling.Text = "サンプリング計測";
             btnSampling.TextIdent = "btnSampling";
+            btnModel.Text = "モデル登録";
             btnModel.TextIdent = "btnModel";
+            btnRegion.Text = "サーチ領域";
             btnRegion.TextIdent = "btnRegion";
             btnEdit.SetBounds(8, 215, 100, 28);
             btnDelete.SetBounds(115, 215, 100, 28);
