@@ -2,12 +2,13 @@
  * fzstub.c - a stand-in for the controller's core.
  *
  * The controller's measurement core (FZ-VBSupport.dll, FZ-SharedData.dll, ParallelAPI.dll and the
- * OS call GetModuleFileName of kernel32.dll / CoreDLL.dll) is a device with its own camera and
- * renderer; it is not rebuilt here.  This plain C library takes its place under Mono so that the
- * screens can run: Mono dllmap entries map all five DLL names onto it (see build.sh).  It measures
- * nothing and draws nothing into image windows; it keeps the controller's state (scene groups,
- * scenes, units, unit data, figures, system and profile data, status values) and answers the calls
- * the screens make.
+ * OS calls GetModuleFileName, SetLocalTime and GetLocalTime of kernel32.dll / CoreDLL.dll) is a
+ * device with its own camera and renderer; it is not rebuilt here.  This plain C library takes its
+ * place under Mono so that the screens can run: Mono dllmap entries map all five DLL names onto it
+ * (see build.sh).  It measures nothing and draws nothing into image windows; it keeps the
+ * controller's state (scene groups, scenes, units, unit data, figures, system and profile data,
+ * status values, the clock as an offset from the system's) and answers the calls the screens make.
+ * It is a controller with the STEP input (FPGA version 200); other system information is 0.
  *
  * State file: fzstub-state.txt beside this library (the build folder, also GetCoreRAPath).  Every
  * change is saved at once and every call reloads the file when another process changed it, so
@@ -324,6 +325,7 @@ typedef struct {
     int curG, curS;
     KVS sys, prof, port;
     int setupStatus, measureOut, totalJudge, measureTime, logCount, running;
+    long clockOffset;                   /* seconds the controller's clock (SetLocalTime) runs ahead */
     char *logFile;
     Group *lastGroup;                   /* set while parsing: the group/scene read last */
     Scene *lastScene;
@@ -664,6 +666,7 @@ static void write_state(FILE *f, const State *st)
     fprintf(f, "status %d %d %d %d %d %d\n", st->setupStatus, st->measureOut, st->totalJudge,
             st->measureTime, st->logCount, st->running);
     fputs("logfile", f); put_tok(f, st->logFile); fputc('\n', f);
+    fprintf(f, "clock %ld\n", st->clockOffset);
     write_sys(f, st);
     for (i = 0; i < st->prof.n; i++) {
         fputs("profile", f); put_tok(f, st->prof.e[i].k[0]); put_tok(f, st->prof.e[i].k[1]);
@@ -703,6 +706,7 @@ static int read_state(const char *path, State *st)
             st->measureTime = atoi(tok[4]); st->logCount = atoi(tok[5]); st->running = atoi(tok[6]);
         }
         else if (!strcmp(tok[0], "logfile") && nt >= 2) set_str(&st->logFile, tok[1]);
+        else if (!strcmp(tok[0], "clock") && nt >= 2) st->clockOffset = atol(tok[1]);
         else if (!strcmp(tok[0], "sys") && nt >= 4) kvs_set(&st->sys, tok[1], tok[2], "", tok[3]);
         else if (!strcmp(tok[0], "profile") && nt >= 5) kvs_set(&st->prof, tok[1], tok[2], tok[3], tok[4]);
         else if (!strcmp(tok[0], "port") && nt >= 4) kvs_set(&st->port, tok[1], tok[2], "", tok[3]);
@@ -1271,8 +1275,6 @@ EXPORT int32_t GetCommandArg(int32_t argNo, uint16_t *argv)
     return 0;
 }
 
-static void child_start(void);           /* P. below */
-static void child_end(void);
 /* Runs a managed program with the mono of this process, in the same environment and working
    folder, and waits for it. 0 = it ran; -1 = no such program or it could not start. */
 EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
@@ -1308,7 +1310,6 @@ EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
     /* the child reports its own status; one that dies first leaves -1 */
     wr(); S.setupStatus = -1; wr_end(1);
 
-    child_start();                      /* P. below */
     pid = fork();
     if (pid == 0) {
         /* only plain memory writes before exec: the child's id goes into FZSTUB_PID */
@@ -1321,7 +1322,6 @@ EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
     if (pid > 0) {
         pid_t r;
         while ((r = waitpid(pid, &status, 0)) < 0 && errno == EINTR) {}
-        child_end();
         if (r < 0) status = 0;          /* reaped elsewhere: it ran */
     }
     free(exe8); free(args8); free(path); free(envargs); free(envpid); free(envp);
@@ -1801,9 +1801,11 @@ EXPORT const uint16_t *GetText(void *handle, const uint16_t *textIdent)
 /* ------------------------------------------------------------------------------------------ */
 /* G. scenes, scene groups, saving and loading                                                  */
 
+static int flow_shown(void);             /* P. below */
 static void scene_events(void)
 {
     post_event(EV_SCENECHANGE, 0);
+    flow_shown();
     post_event(EV_MEASUREINIT, 0);
 }
 
@@ -2196,9 +2198,10 @@ EXPORT int32_t SaveImage(int32_t preImageNo, const char *fileName) { (void)preIm
 /* K. event registration                                                                        */
 
 static void start_error_poller(void);     /* P. below */
+static void flow_forget(void);
 EXPORT int32_t AddEventWindow(int32_t kind, void *handle)
 {
-    int i;
+    int i, fresh = 1;
     void *dom = NULL;
     if (kind < 0 || kind > 7) return -1;
     mono_ready();
@@ -2208,6 +2211,7 @@ EXPORT int32_t AddEventWindow(int32_t kind, void *handle)
         if (regs[i].kind == kind && regs[i].hwnd == (intptr_t)handle) {
             memmove(&regs[i], &regs[i + 1], (nregs - i - 1) * sizeof(Reg));
             nregs--;
+            fresh = 0;
             break;
         }
     if (nregs == 256) { memmove(&regs[0], &regs[1], 255 * sizeof(Reg)); nregs--; }
@@ -2224,6 +2228,7 @@ EXPORT int32_t AddEventWindow(int32_t kind, void *handle)
     }
     pthread_mutex_unlock(&reg_mu);
     if (kind == EV_ERRORPROC) start_error_poller();
+    if (kind == EV_MEASUREINIT && fresh) flow_forget();
     return 0;
 }
 EXPORT int32_t RemoveEventWindow(int32_t kind, void *handle) { reg_drop(kind, (intptr_t)handle); return 0; }
@@ -2256,7 +2261,8 @@ EXPORT int32_t GetCameraList0(int32_t *count, void **commData)
 EXPORT int32_t GetCameraList1(void *commData) { low_free(commData); return 0; }
 EXPORT int32_t GetMemoryInfo(int32_t kind) { (void)kind; return 256 * 1024 * 1024; }
 EXPORT int32_t GetMemoryInfo2(int32_t kind) { (void)kind; return 256 * 1024 * 1024; }
-EXPORT int32_t GetSystemInfo2(int32_t kind) { (void)kind; return 0; }
+/* a controller with the STEP input: FPGA version (kind 11) 200; 0 for every other kind */
+EXPORT int32_t GetSystemInfo2(int32_t kind) { return kind == 11 ? 200 : 0; }
 EXPORT int32_t GetApplicationVersion(int32_t kind, uint16_t *info) { (void)kind; put16(info, "0.0.0"); return 0; }
 
 /* ------------------------------------------------------------------------------------------ */
@@ -2348,6 +2354,34 @@ EXPORT int32_t GetModuleFileName(int32_t hModule, uint16_t *path, int32_t size)
     return (int32_t)u8to16(real, path, (size_t)size);
 }
 
+/* kernel32.dll / CoreDLL.dll: the controller's clock, the system's local time moved by the offset
+   that SetLocalTime keeps in the state (SYSTEMTIME: eight 16-bit fields) */
+typedef struct { uint16_t year, month, dayOfWeek, day, hour, minute, second, milliseconds; } SystemTime;
+EXPORT int32_t SetLocalTime(const SystemTime *t)
+{
+    struct tm tm;
+    time_t set;
+    memset(&tm, 0, sizeof tm);
+    tm.tm_year = t->year - 1900; tm.tm_mon = t->month - 1; tm.tm_mday = t->day;
+    tm.tm_hour = t->hour; tm.tm_min = t->minute; tm.tm_sec = t->second; tm.tm_isdst = -1;
+    set = mktime(&tm);
+    if (set == (time_t)-1) return 0;    /* BOOL: 0 = failed */
+    wr(); S.clockOffset = (long)(set - time(NULL)); wr_end(1);
+    return 1;
+}
+EXPORT void GetLocalTime(SystemTime *t)
+{
+    struct timespec now;
+    struct tm tm;
+    time_t s;
+    rd(); s = S.clockOffset; rd_end();
+    clock_gettime(CLOCK_REALTIME, &now);
+    s += now.tv_sec;
+    localtime_r(&s, &tm);
+    t->year = tm.tm_year + 1900; t->month = tm.tm_mon + 1; t->dayOfWeek = tm.tm_wday; t->day = tm.tm_mday;
+    t->hour = tm.tm_hour; t->minute = tm.tm_min; t->second = tm.tm_sec; t->milliseconds = now.tv_nsec / 1000000;
+}
+
 /* ------------------------------------------------------------------------------------------ */
 /* P. tool bar (036 FZ-Sub) and flow editor (031 FZ-Flow): screen capture, LCD backlight, line   */
 /*    switch, help, and the errors the core reports                                            */
@@ -2361,7 +2395,7 @@ EXPORT int32_t GetModuleFileName(int32_t hModule, uint16_t *path, int32_t size)
  * newest ErrorProc window of the process that takes the file (message WM_USER+6 as WM_APP+6, wParam = kind as
  * 056 ErrorProc.ErrorKind: 1 fan, 10 camera, 32 illumination controller, ...); the result goes to
  * fzstub-reply.txt as "ERROR <kind> -> <result>".
- * After a program run by Execute changed the settings, MeasureStart posts MeasureInit.
+ * MeasureStart posts MeasureInit when the flow changed or a new window takes MeasureInit (below).
  */
 
 #define ERROR_FILE "fzstub-error.txt"
@@ -2455,34 +2489,44 @@ static void start_error_poller(void)
     pthread_sigmask(SIG_SETMASK, &old, NULL);
 }
 
-/* A program run by Execute (FZ-Flow, a setup program) that changed the settings: the next
-   MeasureStart of this process initializes the measurement again (MeasureInit), so its screen
+/* MeasureStart initializes the measurement again (MeasureInit) when the windows that take it have
+   not seen the current flow: a window registered since the last MeasureInit (a screen's first
+   MeasureStart: 042's simple screen lays out its image windows then), or the current scene or its
+   units changed since (a scene cleared, FZ-Flow or a setup program run by Execute), so the screen
    reads the scene anew (040 rebuilds its flow list). */
-static struct stat beforeChild;
-static int childChanged;
+static char *initFlow;                  /* the flow the last MeasureInit showed (under state_mu) */
 
-static void child_start(void)
+/* records the current scene's flow as shown; 1 when it differs from the one shown before */
+static int flow_shown(void)
 {
-    char path[4200];
-    state_path(path, sizeof path);
-    if (stat(path, &beforeChild) != 0) memset(&beforeChild, 0, sizeof beforeChild);
+    char *now = NULL;
+    size_t n = 0;
+    int i, changed;
+    FILE *f = open_memstream(&now, &n);
+    Scene *sc;
+    rd();
+    sc = scene_at(-1);
+    fprintf(f, "%d %d", S.curG, S.curS);
+    for (i = 0; i < sc->nu; i++) { put_tok(f, sc->u[i].ident); put_tok(f, sc->u[i].title); }
+    fclose(f);
+    changed = !initFlow || strcmp(now, initFlow);
+    free(initFlow);
+    initFlow = now;
+    rd_end();
+    return changed;
 }
 
-static void child_end(void)
+static void flow_forget(void)
 {
-    char path[4200];
-    struct stat st;
-    state_path(path, sizeof path);
-    if (stat(path, &st) == 0 && (st.st_size != beforeChild.st_size || st.st_mtim.tv_sec != beforeChild.st_mtim.tv_sec ||
-                                 st.st_mtim.tv_nsec != beforeChild.st_mtim.tv_nsec))
-        childChanged = 1;
+    pthread_mutex_lock(&state_mu);
+    free(initFlow);
+    initFlow = NULL;
+    pthread_mutex_unlock(&state_mu);
 }
 
 static void measure_restart(void)
 {
-    if (!childChanged) return;
-    childChanged = 0;
-    post_event(EV_MEASUREINIT, 0);
+    if (flow_shown()) post_event(EV_MEASUREINIT, 0);
 }
 
 /* ------------------------------------------------------------------------------------------ */

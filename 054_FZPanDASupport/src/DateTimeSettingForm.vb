@@ -1,7 +1,6 @@
 ''' <summary>
-''' 日付・時刻の設定ダイアログ。開くときにコントローラーの現在の日付・時刻(調整画面の CheckSystemDate と
-''' 同じ時計)を表示する。コアに日付・時刻を設定する呼出しはこの版には宣言されていないので、OK は
-''' 時計を変えずに閉じる。
+''' 日付・時刻の設定ダイアログ。開くときにコントローラーの時計(OS のローカル時刻)を表示し、OK で
+''' 選んだ日付・時刻をその時計に設定する。
 ''' </summary>
 Public Class DateTimeSettingForm
 
@@ -19,12 +18,15 @@ Public Class DateTimeSettingForm
         btnOK.Text = GetText("MenuOK")
         btnCancel.Text = GetText("MenuCancel")
 
-        ' 現在の日付・時刻
-        dtpDate.Value = Now
-        dtpTime.Value = Now
+        ' コントローラーの日付・時刻
+        Dim clock As DateTime = FZ_SharedClass.LocalTime
+        dtpDate.Value = clock
+        dtpTime.Value = clock
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        ' コントローラーの時計を設定する
+        FZ_SharedClass.LocalTime = dtpDate.Value.Date + dtpTime.Value.TimeOfDay
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -334,6 +334,64 @@ Public Class FZ_SharedClass
     Private Shared Function GetModuleFileName_CE(ByVal hModule As Integer, ByVal pathName As Text.StringBuilder, ByVal size As Integer) As Integer
     End Function
 
+    'SetLocalTime / GetLocalTime が受け渡す時刻
+    <StructLayout(LayoutKind.Sequential)> _
+    Private Structure SYSTEMTIME
+        Public wYear As Short
+        Public wMonth As Short
+        Public wDayOfWeek As Short
+        Public wDay As Short
+        Public wHour As Short
+        Public wMinute As Short
+        Public wSecond As Short
+        Public wMilliseconds As Short
+    End Structure
+
+    '32Bit OS Windows XP
+    <DllImport("kernel32.dll", EntryPoint:="SetLocalTime", CharSet:=CharSet.Unicode)> _
+    Private Shared Function SetLocalTime_XP(ByRef systemTime As SYSTEMTIME) As Integer
+    End Function
+    <DllImport("kernel32.dll", EntryPoint:="GetLocalTime", CharSet:=CharSet.Unicode)> _
+    Private Shared Sub GetLocalTime_XP(ByRef systemTime As SYSTEMTIME)
+    End Sub
+
+    '32Bit OS Windows CE
+    <DllImport("CoreDLL.dll", EntryPoint:="SetLocalTime", CharSet:=CharSet.Unicode)> _
+    Private Shared Function SetLocalTime_CE(ByRef systemTime As SYSTEMTIME) As Integer
+    End Function
+    <DllImport("CoreDLL.dll", EntryPoint:="GetLocalTime", CharSet:=CharSet.Unicode)> _
+    Private Shared Sub GetLocalTime_CE(ByRef systemTime As SYSTEMTIME)
+    End Sub
+
+    ''' <summary>
+    ''' コントローラーの時計(OS のローカル時刻)。
+    ''' </summary>
+    Public Shared Property LocalTime() As DateTime
+        Get
+            Dim st As New SYSTEMTIME
+            If (Environment.OSVersion.Platform() = PlatformID.WinCE) Then
+                GetLocalTime_CE(st)
+            Else
+                GetLocalTime_XP(st)
+            End If
+            Return New DateTime(st.wYear, st.wMonth, st.wDay, st.wHour, st.wMinute, st.wSecond, st.wMilliseconds)
+        End Get
+        Set(ByVal value As DateTime)
+            Dim st As New SYSTEMTIME
+            st.wYear = CShort(value.Year)
+            st.wMonth = CShort(value.Month)
+            st.wDay = CShort(value.Day)
+            st.wHour = CShort(value.Hour)
+            st.wMinute = CShort(value.Minute)
+            st.wSecond = CShort(value.Second)
+            If (Environment.OSVersion.Platform() = PlatformID.WinCE) Then
+                SetLocalTime_CE(st)
+            Else
+                SetLocalTime_XP(st)
+            End If
+        End Set
+    End Property
+
     Public Const ENCODER_ANGLE_COUNT As Integer = 6
     Public Const ENCODER_COUNT As Integer = 2
 
