@@ -491,6 +491,27 @@ Public Class FZMainTests
     End Sub
 
     <Fact>
+    Public Sub SceneMaintenanceClearEmptiesTheFlowList()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim flow As FZ_CustomControl.UnitFlow = CType(Member(form, "lstUnitList"), FZ_CustomControl.UnitFlow)
+            Assert.NotNull(flow.GetUnitFlowItem(1))
+            Using yes As Timer = Confirm("btnYes"),
+                  dialog As Timer = Answer(Of SceneMaintenanceForm)(Sub(f)
+                                                                        Press(Ctl(Of Control)(f, "btnClear"))
+                                                                        f.Close()
+                                                                    End Sub)
+                Press(Member(form, "miScnMaint"))
+            End Using
+            ' Only the camera image unit that a cleared scene holds.
+            Assert.True(PumpUntil(Function() flow.GetUnitFlowItem(1) Is Nothing))
+            Assert.Equal("Camera Image", flow.GetUnitFlowItem(0).Text)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnitSettingsOpenFromTheFlowListTheMenuAndTheImageWindow()
         ' A unit whose setup program stays open until it is ended.
         Dim form As FZ_AdjustmentForm = OpenAdjustment("ScanEdgePosition")

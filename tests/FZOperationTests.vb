@@ -475,6 +475,20 @@ Public Class FZOperationTests
     End Sub
 
     <Fact>
+    Public Sub SimpleScreenShowsItsImageWindowsAtStart()
+        SetPassword(False, 0)
+        Dim form As FZ_SimpleOperationForm = OpenScreen(Function() New FZ_SimpleOperationForm())
+        Try
+            Dim windows As ImageWindowControl() = CType(Member(form, "wndImage"), ImageWindowControl())
+            ' The screen comes to the front (under Xvfb with no window manager, Activated is raised here).
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, New Object() {EventArgs.Empty})
+            Assert.True(PumpUntil(Function() windows.Any(Function(w) w.Visible)))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SimpleScreenShowsEachWindowsModeAndGoesToAdjustmentBehindThePassword()
         FZ_PanDAForm.FZ_PanDAForm.ClearScene(FZ_PanDAForm.FZ_PanDAForm.GetSceneNo())
         SetPassword(False, 0)

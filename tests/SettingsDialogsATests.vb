@@ -127,12 +127,16 @@ Public Class SettingsDialogsATests
         Assert.Equal("250", Stored("EncoderPitch"))
     End Sub
 
+    ''' <summary>
+    ''' The controller has the STEP input (FPGA version 200 or more), so the item stays on the menu.
+    ''' </summary>
     <Fact>
     Public Sub STEPSettingStoresTheSignalFilter()
         ViaMenu(Of STEPSettingForm)("miSTEPSignalFilterSetting", Sub(f)
                                                                      SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numSTEPFilter").Measurement = 30
                                                                      OK(f)
-                                                                 End Sub)
+                                                                 End Sub, _
+            Sub(screen) Assert.True(CType(MainScreen.Member(screen, "miSysCont"), MenuItem).MenuItems.Contains(CType(MainScreen.Member(screen, "miSTEPSignalFilterSetting"), MenuItem))))
         Assert.Equal("30", Stored("STEPSignalFilter"))
     End Sub
 

@@ -144,8 +144,17 @@ Public Class SettingsDialogsBTests
     End Sub
 
     <Fact>
-    Public Sub DateTimeSettingFormShowsTheControllersDate()
-        Run(Of DateTimeSettingForm)("miSysDate", Sub(f) Assert.Equal(Today, Find(Of DateTimePicker)(f, "dtpDate").Value.Date))
+    Public Sub DateTimeSettingFormSetsTheControllersClock()
+        Dim clock As New DateTime(2030, 5, 6, 7, 8, 9)
+        Run(Of DateTimeSettingForm)("miSysDate", Sub(f)
+                                                     Find(Of DateTimePicker)(f, "dtpDate").Value = clock
+                                                     Find(Of DateTimePicker)(f, "dtpTime").Value = clock
+                                                 End Sub)
+        ' Reopened, it shows the controller's clock, gone on since.
+        Run(Of DateTimeSettingForm)("miSysDate", Sub(f)
+                                                     Assert.Equal(clock.Date, Find(Of DateTimePicker)(f, "dtpDate").Value.Date)
+                                                     Assert.InRange(Find(Of DateTimePicker)(f, "dtpTime").Value.TimeOfDay, clock.TimeOfDay, clock.AddMinutes(1).TimeOfDay)
+                                                 End Sub, "btnCancel")
     End Sub
 
     <Fact>
