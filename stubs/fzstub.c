@@ -325,7 +325,7 @@ typedef struct {
     int curG, curS;
     KVS sys, prof, port;
     int setupStatus, measureOut, totalJudge, measureTime, logCount, running;
-    long clockOffset;                   /* seconds the controller's clock (SetLocalTime) runs ahead */
+    long clockOffset;                   /* seconds the clock SetLocalTime set is ahead of the system's */
     char *logFile;
     Group *lastGroup;                   /* set while parsing: the group/scene read last */
     Scene *lastScene;
@@ -2491,9 +2491,9 @@ static void start_error_poller(void)
 
 /* MeasureStart initializes the measurement again (MeasureInit) when the windows that take it have
    not seen the current flow: a window registered since the last MeasureInit (a screen's first
-   MeasureStart: 042's simple screen lays out its image windows then), or the current scene or its
-   units changed since (a scene cleared, FZ-Flow or a setup program run by Execute), so the screen
-   reads the scene anew (040 rebuilds its flow list). */
+   MeasureStart: 042's simple screen lays out its image windows then), or the current scene, its
+   units or their titles changed since (a scene cleared, units edited by FZ-Flow or a setup program
+   run by Execute), so the screen reads the scene anew (040 rebuilds its flow list). */
 static char *initFlow;                  /* the flow the last MeasureInit showed (under state_mu) */
 
 /* records the current scene's flow as shown; 1 when it differs from the one shown before */
