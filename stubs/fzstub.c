@@ -902,7 +902,7 @@ static struct {
     void *(*method_desc_search_in_class)(void *, void *);
     void *swf;                          /* System.Windows.Forms image */
     void *xplat, *control, *msgClass, *wndProcType, *postMessage, *sendMessage, *fromHandle,
-         *invoke, *createDelegate;
+         *invoke, *createDelegate, *grabInfo, *ungrabWindow;
 } M;
 
 static void find_swf(void *assembly, void *unused)
@@ -1239,6 +1239,24 @@ EXPORT int32_t EndSetupUnit(int32_t exitMode)
     return 0;
 }
 
+/* Let go of the pointer grab Mono's X11 driver took on a mouse press (XplatUI.UngrabWindow, as
+   Capture = False does; the control hears WM_CAPTURECHANGED), so that the program Execute starts
+   from a press or click handler gets its own pointer input instead of the blocked caller. */
+static void release_pointer(void)
+{
+    intptr_t hwnd = 0;
+    uint8_t confined = 0;
+    int32_t area[4];
+    void *args[3] = { &hwnd, &confined, area }, *exc = NULL;
+    if (!mono_ready()) return;
+    if (!M.grabInfo) M.grabInfo = M.class_get_method_from_name(M.xplat, "GrabInfo", 3);
+    if (!M.ungrabWindow) M.ungrabWindow = M.class_get_method_from_name(M.xplat, "UngrabWindow", 1);
+    if (!M.grabInfo || !M.ungrabWindow) return;
+    M.runtime_invoke(M.grabInfo, NULL, args, &exc);
+    if (exc || !hwnd) return;
+    M.runtime_invoke(M.ungrabWindow, NULL, args, &exc);
+}
+
 EXPORT int32_t SetSetupUnitStatus(int32_t status) { wr(); S.setupStatus = status; wr_end(1); return 0; }
 EXPORT int32_t GetSetupUnitStatus(void) { int32_t r; rd(); r = S.setupStatus; rd_end(); return r; }
 
@@ -1309,6 +1327,7 @@ EXPORT int32_t Execute(const uint16_t *exeName, const uint16_t *argument)
     wr(); S.setupStatus = -1; wr_end(1);
 
     child_start();                      /* P. below */
+    release_pointer();
     pid = fork();
     if (pid == 0) {
         /* only plain memory writes before exec: the child's id goes into FZSTUB_PID */

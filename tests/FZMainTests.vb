@@ -524,6 +524,42 @@ Public Class FZMainTests
         End Try
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11" (ByVal display As IntPtr) As IntPtr
+    Private Declare Function XGrabPointer Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal ownerEvents As Boolean, ByVal eventMask As Integer,
+                                                        ByVal pointerMode As Integer, ByVal keyboardMode As Integer, ByVal confineTo As IntPtr, ByVal cursor As IntPtr, ByVal time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (ByVal display As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Issue 20: a press on the flow list's item button (Mono grabs the pointer for the pressed
+    ''' list) starts the setup program with the pointer free for it, and the list holds no capture after.
+    ''' </summary>
+    <Fact>
+    Public Sub SetupProgramStartedByAPressGetsThePointer()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment("ScanEdgePosition")
+        Try
+            Dim flow As FZ_CustomControl.UnitFlow = CType(Member(form, "lstUnitList"), FZ_CustomControl.UnitFlow)
+            Dim tree As Control = CType(Member(flow, "tree"), Control)
+            Dim item As Rectangle = CType(flow.GetUnitFlowItem(1), TreeNode).Bounds
+            Dim press As Message = Message.Create(tree.Handle, &H201, New IntPtr(1), New IntPtr((item.Top + item.Height \ 2) << 16 Or (tree.ClientSize.Width - 5)))
+            ' Another client tries to take the pointer while the program runs: 0 = it could.
+            Dim grab As Integer = -1
+            Dim tryGrab As Action = Sub()
+                                        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+                                        grab = XGrabPointer(display, XDefaultRootWindow(display), False, 4, 1, 1, IntPtr.Zero, IntPtr.Zero, IntPtr.Zero)
+                                        XCloseDisplay(display)
+                                    End Sub
+            Using errors As Timer = Confirm("btnOK")
+                Assert.NotNull(FZOperationTests.StartedChild(Sub() GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tree, New Object() {press}),
+                                                             "ScanEdgePosition_UI.exe", tryGrab))
+            End Using
+            Assert.Equal(0, grab)
+            Assert.False(tree.Capture)
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
     Private Shared Function Opened(ByVal form As Form, ByVal panel As Integer) As Boolean
         Return CType(Member(form, "m_pnlOpened"), Boolean())(panel)
     End Function

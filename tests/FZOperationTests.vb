@@ -198,9 +198,9 @@ Public Class FZOperationTests
 
     ''' <summary>
     ''' Runs act and records the command line of the child program whose command line contains
-    ''' match, ending that program (a setup program waits for its user).
+    ''' match, ending that program (a setup program waits for its user) after running meanwhile.
     ''' </summary>
-    Friend Shared Function StartedChild(ByVal act As Action, ByVal match As String) As String
+    Friend Shared Function StartedChild(ByVal act As Action, ByVal match As String, Optional ByVal meanwhile As Action = Nothing) As String
         Dim seen As String = Nothing
         Dim done As Boolean = False
         Dim watcher As New Threading.Thread(Sub()
@@ -212,6 +212,7 @@ Public Class FZOperationTests
                                                             Dim cmd As String = File.ReadAllText(dir & "/cmdline").Replace(ChrW(0), " ")
                                                             If cmd.Contains(match) AndAlso id <> Process.GetCurrentProcess().Id Then
                                                                 Threading.Thread.Sleep(1000)
+                                                                If meanwhile IsNot Nothing Then meanwhile()
                                                                 seen = cmd.Trim()
                                                                 Process.GetProcessById(id).Kill()
                                                             End If
