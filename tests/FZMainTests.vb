@@ -337,36 +337,65 @@ Public Class FZMainTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Repeats re-measuring the chosen images with the judgement monitor on NG (every image judged
+    ''' NG); respond gets each monitor opened. Gives the images.
+    ''' </summary>
+    Private Shared Function MonitorNGWhileReMeasuring(ByVal form As Form, ByVal respond As Action(Of JudgeMonitorForm)) As String()
+        Dim files As String() = ChooseImage(form)
+        FZ_FormBase.FZ_FormBase.SetUnitData(1, "lowerX", 10.0)
+        FZ_FormBase.FZ_FormBase.SetUnitData(1, "upperX", 0.0)
+        Ctl(Of CheckBox)(form, "chkMeasSelectImg").Checked = True
+        Ctl(Of CheckBox)(form, "chkMonitorJG").Checked = True
+        Ctl(Of ComboBox)(form, "cmbMonitorJG_Type").SelectedIndex = 1
+        Ctl(Of CheckBox)(form, "chkRepeatMeas").Checked = True
+        Using monitor As Timer = Answer(respond)
+            Dim button As Control = Ctl(Of Control)(form, "btnMeas")
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Assert.True(PumpUntil(Function() button.Text = "MenuExecuteMeasure"))
+        End Using
+        Return files
+    End Function
+
     <Fact>
     Public Sub JudgeMonitorMovesAnNGImageAwayWhileReMeasuring()
         Dim form As FZ_AdjustmentForm = OpenAdjustment()
         Try
-            Dim files As String() = ChooseImage(form)
             Dim moved As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "fzmain-moved")
             Directory.CreateDirectory(moved)
             File.Delete(Path.Combine(moved, "a.bmp"))
-            FZ_FormBase.FZ_FormBase.SetUnitData(1, "lowerX", 10.0)
-            FZ_FormBase.FZ_FormBase.SetUnitData(1, "upperX", 0.0)
-            Ctl(Of CheckBox)(form, "chkMeasSelectImg").Checked = True
-            Ctl(Of CheckBox)(form, "chkMonitorJG").Checked = True
-            Ctl(Of ComboBox)(form, "cmbMonitorJG_Type").SelectedIndex = 1
-            Ctl(Of CheckBox)(form, "chkRepeatMeas").Checked = True
-            Dim seen As New List(Of Form)
+            Dim seen As Integer = 0
             ' The first NG image goes to the other folder; at the next the user stops to adjust.
-            Using monitor As Timer = Answer(Of JudgeMonitorForm)(Sub(d)
-                                                                     If seen.Count = 1 Then
-                                                                         d.MovePath = moved
-                                                                         Press(Ctl(Of Control)(d, "btnMoveImage"))
-                                                                     Else
-                                                                         Press(Ctl(Of Control)(d, "btnAdjust"))
-                                                                     End If
-                                                                 End Sub, seen)
-                Dim button As Control = Ctl(Of Control)(form, "btnMeas")
-                GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-                Assert.True(PumpUntil(Function() button.Text = "MenuExecuteMeasure"))
-            End Using
+            Dim files As String() = MonitorNGWhileReMeasuring(form, Sub(d)
+                                                                        seen += 1
+                                                                        If seen = 1 Then
+                                                                            d.MovePath = moved
+                                                                            Press(Ctl(Of Control)(d, "btnMoveImage"))
+                                                                        Else
+                                                                            Press(Ctl(Of Control)(d, "btnAdjust"))
+                                                                        End If
+                                                                    End Sub)
             Assert.False(File.Exists(files(0)))
             Assert.Equal("image", File.ReadAllText(Path.Combine(moved, "a.bmp")))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub JudgeMonitorRefusesToMoveAnImageIntoItsOwnFolder()
+        Dim form As FZ_AdjustmentForm = OpenAdjustment()
+        Try
+            Dim refused As New List(Of Form)
+            Using ok As Timer = Answer(Of FZ_CustomControl.MessageDialog)(Sub(m) Press(m.AcceptButton), refused)
+                ' Move into the default folder, the image's own; refused, the user stops to adjust.
+                Dim files As String() = MonitorNGWhileReMeasuring(form, Sub(d)
+                                                                            Press(Ctl(Of Control)(d, "btnMoveImage"))
+                                                                            If d.Visible Then Press(Ctl(Of Control)(d, "btnAdjust"))
+                                                                        End Sub)
+                Assert.Equal("image", File.ReadAllText(files(0)))
+            End Using
+            Assert.Single(refused)
         Finally
             CloseScreen(form)
         End Try

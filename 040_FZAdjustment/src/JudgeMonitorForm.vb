@@ -47,7 +47,7 @@ Public Class JudgeMonitorForm
     ''' <returns>String</returns>
     Public ReadOnly Property MoveFileName() As String
         Get
-            Return FolderBrowser1.FolderName & "\" + GetFileName(ImageFile)
+            Return IO.Path.Combine(FolderBrowser1.FolderName, GetFileName(ImageFile))
         End Get
     End Property
 
