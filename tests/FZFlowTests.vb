@@ -88,7 +88,7 @@ Public Class FZFlowTests
     End Function
 
     <Fact>
-    Public Sub InsertPutsTheTreeItemAtTheSelectionByButtonAndByDrag()
+    Public Sub InsertPutsTheTreeItemAtTheSelection()
         MakeScene("Wait", "Wait")
         Dim form As FZ_FlowForm = OpenFlow()
         Try
@@ -97,14 +97,26 @@ Public Class FZFlowTests
             PressEnabled(form, "btnInsert")
             Assert.Equal({"Wait", "Search", "Wait"}, Units())
             Assert.Equal(2, Selected(form))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
 
-            ' Dragged from the tree and dropped on unit 1.
+    <Fact>
+    Public Sub TreeItemDraggedOntoTheFlowLandsOnTheRowItIsDroppedOn()
+        MakeScene("Wait", "Wait")
+        Dim form As FZ_FlowForm = OpenFlow()
+        Try
             Dim tree As Control = Ctl(Of Control)(form, "tvwItemList")
-            PickItem(form, "Scroll")
             Dim flow As UnitFlow = Ctl(Of UnitFlow)(form, "UnitFlow1")
+            PickItem(form, "Scroll")
             Mouse(tree, "OnMouseDown", Point.Empty)
-            Mouse(tree, "OnMouseUp", tree.PointToClient(flow.PointToScreen(RowPoint(flow, 1))))
-            Assert.Equal({"Scroll", "Wait", "Search", "Wait"}, Units())
+            ' Released on unit 2: after a drag out of the tree Mono reports the mouse-up at Y = -1.
+            Cursor.Position = flow.PointToScreen(RowPoint(flow, 2))
+            Using ok As Timer = Confirm("btnOK")
+                Mouse(tree, "OnMouseUp", New Point(tree.PointToClient(Cursor.Position).X, -1))
+            End Using
+            Assert.Equal({"Wait", "Scroll", "Wait"}, Units())
         Finally
             CloseScreen(form)
         End Try

@@ -381,7 +381,8 @@ Partial Public Class FZ_FlowForm
         Dim m_UnitNo As Integer
         If SelItem Is Nothing Then Exit Sub
 
-        p = tvwItemList.PointToScreen(New Point(e.X, e.Y))              '座標制御取得
+        ' The pointer's own position: after a drag out of the tree Mono gives the mouse-up Y = -1.
+        p = Control.MousePosition                                       '座標制御取得
         p = UnitFlow1.PointToClient(p)                                  'ポイントをクライアント座標に変換
 
         If UnitFlow1.Left < p.X Then
