@@ -81,6 +81,38 @@ Public Class PanDASupportTests
     End Sub
 
     <Fact>
+    Public Sub StartupFormListsTheModulesAndStoresTheOneChosen()
+        FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "ioIdent2", "UdpNormal")
+        Using tmr As Timer = AnswerConfirm("btnOK", New List(Of String))
+            Using form As New StartupForm("FZ2")
+                form.Show()
+                Dim ether As ComboBox = CType(Find(form, "cmbModuleEther"), ComboBox)
+                Assert.Equal(New Object() {"UdpNormal", "UdpNormal2", "UdpPlcLink"}, ether.Items.Cast(Of Object)().ToArray())
+                ether.SelectedIndex = 2
+                Click(Find(form, "btnOK"))
+            End Using
+        End Using
+        Dim stored As String = ""
+        FZ_FormBase.FZ_FormBase.GetSystemData("IoModule", "ioIdent2", stored)
+        Assert.Equal("UdpPlcLink", stored)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageSettingFormListsTheLanguagesAndStoresTheOneChosen()
+        Using form As New LanguageSettingForm()
+            form.Show()
+            Dim languages As ComboBox = CType(Find(form, "cmbLanguage"), ComboBox)
+            Assert.Equal(New Object() {"Japanese", "English"}, languages.Items.Cast(Of Object)().ToArray())
+            languages.SelectedIndex = 1
+            Click(Find(form, "btnOK"))
+        End Using
+        SystemDataManager.Instance.Clear()
+        Dim data As New Language_SystemData
+        data.Load()
+        Assert.Equal(1, data.Language)
+    End Sub
+
+    <Fact>
     Public Sub SceneMaintenanceFormRenamesTheScene()
         Dim sceneNo As Integer = FZ_PanDAForm.FZ_PanDAForm.GetSceneNo()
         FZ_PanDAForm.FZ_PanDAForm.SetSceneTitle(sceneNo, "Before")

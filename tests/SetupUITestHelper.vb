@@ -66,6 +66,26 @@ Friend Module SetupUITest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Releases the button on the image window at (x, y) and chooses the named item of the context
+    ''' menu that opens there; Mono's popup menu runs its own message loop until it is closed.
+    ''' </summary>
+    Sub ChooseFromMenu(ByVal form As Form, ByVal img As Control, ByVal x As Integer, ByVal y As Integer, ByVal itemName As String)
+        Dim item As MenuItem = CType(MainScreen.Member(form, itemName), MenuItem)
+        Dim failure As Exception = Nothing
+        ' Runs at the first message the menu's loop takes.
+        form.BeginInvoke(New MethodInvoker(Sub()
+                                               Try
+                                                   item.PerformClick()
+                                               Catch ex As Exception
+                                                   failure = ex
+                                               End Try
+                                               GetType(ContextMenu).GetMethod("Hide", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item.GetContextMenu(), Nothing)
+                                           End Sub))
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        If failure IsNot Nothing Then Throw New Exception("in the menu", failure)
+    End Sub
+
     Function StoredFigure(ByVal unitNo As Integer, ByVal figureNo As Integer) As Integer()
         Dim fig(0) As Integer
         Dim type As Integer
