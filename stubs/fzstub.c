@@ -9,6 +9,9 @@
  * scenes, units, unit data, figures, system and profile data, status values) and answers the calls
  * the screens make.
  *
+ * A fresh controller (no state file) has its I/O modules fitted: system data IoModule ioIdent0/1/2
+ * hold the parallel, serial and Ethernet modules ParallelIo, SerialNormal and UdpNormal.
+ *
  * State file: fzstub-state.txt beside this library (the build folder, also GetCoreRAPath).  Every
  * change is saved at once and every call reloads the file when another process changed it, so
  * FZ-PanDA, FZ-Main and the setup programs they start see the same data.  Execute runs the managed
@@ -582,7 +585,8 @@ static void state_free(State *st)
 }
 
 /* a fresh controller: every scene has a camera image unit; scene 0 of group 0 also holds one unit
-   of every other item, so that each setup program can be reached */
+   of every other item, so that each setup program can be reached; its I/O modules are fitted, the
+   first of each list of the start-up settings (054's text data) */
 static void state_seed(State *st)
 {
     int g, i;
@@ -591,6 +595,9 @@ static void state_seed(State *st)
     for (i = 0; i < NITEMS; i++)
         if (items[i].kind >= 0 && strcmp(items[i].ident, "CameraImage"))
             unit_new(scene_insert(&st->g[0].sc[0], -1), i);
+    kvs_set(&st->sys, "IoModule", "ioIdent0", "", "ParallelIo");
+    kvs_set(&st->sys, "IoModule", "ioIdent1", "", "SerialNormal");
+    kvs_set(&st->sys, "IoModule", "ioIdent2", "", "UdpNormal");
     st->measureOut = 1;
     st->totalJudge = 0;
     st->logFile = xstrdup("");

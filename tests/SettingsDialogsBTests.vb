@@ -78,6 +78,23 @@ Public Class SettingsDialogsBTests
         Return value
     End Function
 
+    ''' <summary>
+    ''' A new controller comes with its I/O modules fitted. The stand-in reads an empty state file
+    ''' as a new controller; the state is put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub AFreshControllerOpensTheEthernetAndRS232CDialogs()
+        Dim state As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "fzstub-state.txt"
+        Dim saved As String = IO.File.ReadAllText(state)
+        IO.File.WriteAllText(state, "")
+        Try
+            Run(Of EthernetForm)("miSysEthernet", Sub(f) Exit Sub, "btnCancel")
+            Run(Of SerialForm)("miSysRS232C", Sub(f) Exit Sub, "btnCancel")
+        Finally
+            IO.File.WriteAllText(state, saved)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EthernetFormStoresTheAddressesAndPorts()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "outputPort", "9600")
