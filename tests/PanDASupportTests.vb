@@ -94,6 +94,8 @@ Public Class PanDASupportTests
         End Using
         Dim stored As String = ""
         FZ_FormBase.FZ_FormBase.GetSystemData("IoModule", "ioIdent2", stored)
+        ' Setup programs (055) read the module too: the fitted one is put back.
+        FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "ioIdent2", "UdpNormal")
         Assert.Equal("UdpPlcLink", stored)
     End Sub
 

@@ -45,15 +45,12 @@ Public Class ScanEdgeWidthUITests
     Public Sub AnAreaIsSwitchedOffAndOnFromItsMenu()
         Run("ScanEdgeWidth", AddressOf Make,
             Sub(f)
-                Dim u As Integer = ProcItemForm.Initialize.unitNo
                 Dim img As SetupImageWindow = Find(Of SetupImageWindow)(f, "imgMain")
                 DrawRegion(Find(Of FigureSetControl)(f, "figsetArea"), img)
                 Find(Of ValueSetControl)(f, "valsetScanLine").Value = 4
                 ' x 170 lies in area 1 of the four columns across the region (x 100 to 300).
-                ChooseFromMenu(f, img, 170, 150, "MenuItemOff")
-                Assert.Equal(0, FZ_FormBase.FZ_FormBase.SetUnitData(u, "GetAreaEnabled", 1.0))
-                ChooseFromMenu(f, img, 170, 150, "MenuItemOn")
-                Assert.Equal(1, FZ_FormBase.FZ_FormBase.SetUnitData(u, "GetAreaEnabled", 1.0))
+                Assert.Equal(0, SwitchArea(f, img, 170, 150, "MenuItemOff", 1))
+                Assert.Equal(1, SwitchArea(f, img, 170, 150, "MenuItemOn", 1))
             End Sub)
     End Sub
 

@@ -77,14 +77,11 @@ Public Class SensitiveSearchUITests
     Public Sub ASubAreaIsSwitchedOffAndOnFromItsMenu()
         Run("SensitiveSearch", AddressOf Make,
             Sub(f)
-                Dim u As Integer = ProcItemForm.Initialize.unitNo
                 Dim img As SetupImageWindow = Find(Of SetupImageWindow)(f, "imgMain")
                 DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), img)
                 ' (150, 120) lies in sub-area 1, the first of the 2 x 2 over the region.
-                ChooseFromMenu(f, img, 150, 120, "MenuItemOFF")
-                Assert.Equal(0, FZ_FormBase.FZ_FormBase.SetUnitData(u, "GetAreaEnabled", 1.0))
-                ChooseFromMenu(f, img, 150, 120, "MenuItemSearch")
-                Assert.Equal(1, FZ_FormBase.FZ_FormBase.SetUnitData(u, "GetAreaEnabled", 1.0))
+                Assert.Equal(0, SwitchArea(f, img, 150, 120, "MenuItemOFF", 1))
+                Assert.Equal(1, SwitchArea(f, img, 150, 120, "MenuItemSearch", 1))
             End Sub, prepare:=Sub(u)
                                   SetN(u, "separateX", 2)
                                   SetN(u, "separateY", 2)

@@ -67,10 +67,11 @@ Friend Module SetupUITest
     End Sub
 
     ''' <summary>
-    ''' Releases the button on the image window at (x, y) and chooses the named item of the context
-    ''' menu that opens there; Mono's popup menu runs its own message loop until it is closed.
+    ''' Releases the button on the image window at (x, y), chooses the named item of the area menu
+    ''' that opens there (Mono's popup menu runs its own message loop until it is closed) and returns
+    ''' what the core answers for the area: 1 enabled, 0 disabled.
     ''' </summary>
-    Sub ChooseFromMenu(ByVal form As Form, ByVal img As Control, ByVal x As Integer, ByVal y As Integer, ByVal itemName As String)
+    Function SwitchArea(ByVal form As Form, ByVal img As Control, ByVal x As Integer, ByVal y As Integer, ByVal itemName As String, ByVal area As Integer) As Integer
         Dim item As MenuItem = CType(MainScreen.Member(form, itemName), MenuItem)
         Dim failure As Exception = Nothing
         ' Runs at the first message the menu's loop takes.
@@ -84,7 +85,8 @@ Friend Module SetupUITest
                                            End Sub))
         GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
         If failure IsNot Nothing Then Throw New Exception("in the menu", failure)
-    End Sub
+        Return FZ_FormBase.FZ_FormBase.SetUnitData(ProcItemForm.Initialize.unitNo, "GetAreaEnabled", CDbl(area))
+    End Function
 
     Function StoredFigure(ByVal unitNo As Integer, ByVal figureNo As Integer) As Integer()
         Dim fig(0) As Integer
