@@ -42,6 +42,19 @@ Public Class ScanEdgeWidthUITests
     End Sub
 
     <Fact>
+    Public Sub AnAreaIsSwitchedOffAndOnFromItsMenu()
+        Run("ScanEdgeWidth", AddressOf Make,
+            Sub(f)
+                Dim img As SetupImageWindow = Find(Of SetupImageWindow)(f, "imgMain")
+                DrawRegion(Find(Of FigureSetControl)(f, "figsetArea"), img)
+                Find(Of ValueSetControl)(f, "valsetScanLine").Value = 4
+                ' x 170 lies in area 1 of the four columns across the region (x 100 to 300).
+                Assert.Equal(0, SwitchArea(f, img, 170, 150, "MenuItemOff", 1))
+                Assert.Equal(1, SwitchArea(f, img, 170, 150, "MenuItemOn", 1))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EdgeColourPickedFromTheImageIsKept()
         Dim unit As Integer = Run("ScanEdgeWidth", AddressOf Make,
                                   Sub(f)
