@@ -35,6 +35,23 @@ Public Class LabelDataUITests
     End Sub
 
     <Fact>
+    Public Sub TypedLimitIsTakenByAClickOnOkAndDroppedByCancel()
+        ' Issue 26: typed into the upper area box, no Enter, then the button clicked (the focus
+        ' stays in the box).
+        For Each button As String In {"btnCancel", "btnOK"}
+            Dim unit As Integer = Run("LabelData", AddressOf Make, Sub(f)
+                                                                      Dim upper As NumericBox = Find(Of LimitBox)(f, "limArea").Controls.OfType(Of NumericBox)().Last()
+                                                                      Dim typed As TextBox = upper.Controls.OfType(Of TextBox)().First()
+                                                                      f.Activate()
+                                                                      typed.Focus()
+                                                                      typed.Text = "77"
+                                                                      Assert.True(typed.Focused)
+                                                                  End Sub, button, Sub(u) SetN(u, "upperArea", 100))
+            Assert.Equal(If(button = "btnOK", 77.0, 100.0), GetN(unit, "upperArea"))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub OutputSettingsAreKept()
         Dim unit As Integer = Run("LabelData", AddressOf Make, Sub(f)
                                                                   Find(Of RadioButton)(f, "rdoCalibOn").PerformClick()

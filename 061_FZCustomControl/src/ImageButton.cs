@@ -123,6 +123,11 @@ namespace FZ_CustomControl
 
 		protected override void OnClick(EventArgs e)
 		{
+			// The click leaves the focus in a box being typed into, so its value is taken here,
+			// before the button's handler reads it.
+			Form form = FindForm();
+			if( form != null )
+				NumericBox.CommitFocused(form);
 			base.OnClick(e);
 			if( dropDownMenu != null )
 				dropDownMenu.Show(this, new Point(0, Height));

@@ -7,7 +7,7 @@ namespace FZ_CustomControl
 {
 	/// <summary>
 	/// 数値入力ボックス。Value (also called Measurement) is shown with DecimalDigits; a typed
-	/// value is taken on Enter or when the box loses focus, limited to MinValue..MaxValue. Each
+	/// value is taken on Enter, when the box loses focus or when an ImageButton is clicked, limited to MinValue..MaxValue. Each
 	/// change is written back when bound (red when the unit refuses it) and reported by
 	/// ValueChanged, unless StopChangeEvent is set.
 	/// </summary>
@@ -132,6 +132,21 @@ namespace FZ_CustomControl
 				Value = v;
 			}
 			ShowValue();
+		}
+
+		/// <summary>
+		/// Takes the typed value of the focused box under parent (an ImageButton click).
+		/// </summary>
+		internal static void CommitFocused(Control parent)
+		{
+			foreach( Control c in parent.Controls )
+			{
+				NumericBox box = c as NumericBox;
+				if( box != null && box.txtValue.Focused )
+					box.Commit();
+				else
+					CommitFocused(c);
+			}
 		}
 
 		private void txtValue_KeyDown(object sender, KeyEventArgs e)
