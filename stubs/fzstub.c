@@ -1683,13 +1683,14 @@ EXPORT int32_t GetUnitDataN(int32_t unitNo, int32_t dataNo, double *data)
 { char *k = no_key(dataNo); int r = data_num(unitNo, k, data); free(k); return r; }
 static double execute_sampling(int unitNo);      /* Q. below */
 static double disabled_areas(int unitNo);
+static int figure_type(int unitNo, const char *key, double *out);
 EXPORT int32_t GetUnitDataN2(int32_t unitNo, const uint16_t *ident, double *data)
 {
     char *k = u16to8(ident);
     int r = 0;
     if (!strcasecmp(k, "executeSampling")) *data = execute_sampling(unitNo);
     else if (!strcasecmp(k, "DisableAreaCount")) *data = disabled_areas(unitNo);
-    else r = data_num(unitNo, k, data);
+    else if (!figure_type(unitNo, k, data)) r = data_num(unitNo, k, data);
     free(k);
     return r;
 }
@@ -2773,6 +2774,45 @@ static double execute_sampling(int unitNo)
     }
     wr_end(ok);
     return ok ? 0 : -1;
+}
+
+/* -- figureType<i> and figureType, read by 041 SetUnitFigure: the kind of item i (of item
+      "targetFigureNo") of figure "registFigureNo" of unit "targetUnitNo", in the figure record
+      061's FigureSetControl writes; 0 when there is none.  The items are walked as that control
+      reads them, by the number of values of their kind (041's kinds; a polygon's is not in the
+      record, so the walk stops at one). -- */
+static int kind_values(int kind)
+{
+    switch (kind) {
+    case 1: return 2;
+    case 2: case 8: case 16: case 64: return 4;
+    case 4: case 128: return 5;
+    case 32: return 3;
+    case 256: return 6;
+    }
+    return -1;
+}
+/* 1 when key is such an ident of a SetUnitFigure unit, its kind in *out */
+static int figure_type(int unitNo, const char *key, double *out)
+{
+    Unit *u, *t = NULL;
+    Fig *f = NULL;
+    int item, i, n, pos = 1;
+    if (strncasecmp(key, "figureType", 10) || strspn(key + 10, "0123456789") != strlen(key + 10)) return 0;
+    rd();
+    u = cur_unit(unitNo);
+    if (!u || strcasecmp(u->ident, "SetUnitFigure")) { rd_end(); return 0; }
+    item = key[10] ? atoi(key + 10) : (int)data_val(u, "targetFigureNo");
+    t = cur_unit((int)data_val(u, "targetUnitNo"));
+    if (t) f = fig_find(t, (int)data_val(u, "registFigureNo"));
+    *out = 0;
+    for (i = 0; f && i < (int)((uint32_t)f->w[0] >> 16) && pos < f->n; i++, pos += n + 1) {
+        n = kind_values(f->w[pos] & 0xFFFF);
+        if (n < 0 || pos + n >= f->n) break;
+        if (i == item) { *out = f->w[pos] & 0xFFFF; break; }
+    }
+    rd_end();
+    return 1;
 }
 
 /* -- the code table of 029 DateVerification: its code strings "string<Field><1|2>" are kept per

@@ -26,11 +26,11 @@ Public Class SetUnitFigureUITests
                                       Find(Of ValueSetControl)(f, "valRegistNo").Value = 3
                                       ' The slot list shows the kind of each slot's figure.
                                       Dim slots As ListView = Find(Of ListView)(f, "listTarget")
-                                      Assert.Equal(f.GetText("Circle"), slots.Items(5).SubItems(1).Text)
+                                      Assert.Equal(f.GetText("Circle"), slots.Items(0).SubItems(1).Text)
                                       slots.Focus()
                                       slots.Items(5).Focused = True
                                       slots.Items(5).Selected = True
-                                  End Sub, prepare:=Sub(u) SetN(u, "figureType5", 32))
+                                  End Sub, prepare:=Sub(u) FZ_FormBase.FZ_FormBase.SetUnitFigure(0, 3, New Integer() {(1 << 16) Or 20, 32, 320, 240, 50}))
         Assert.Equal(3.0, GetN(unit, "registFigureNo"))
         Assert.Equal(5.0, GetN(unit, "targetFigureNo"))
     End Sub
@@ -51,8 +51,29 @@ Public Class SetUnitFigureUITests
                                                        Find(Of Button)(dlg, "btnOK").PerformClick()
                                                    End Sub)
                                       Assert.Equal("U1.X+5", data.Items(2).SubItems(1).Text)
-                                  End Sub, prepare:=Sub(u) SetN(u, "figureType", 8))
+                                  End Sub, prepare:=Sub(u) FZ_FormBase.FZ_FormBase.SetUnitFigure(0, 0, New Integer() {(1 << 16) Or 24, 8, 10, 20, 110, 120}))
         Assert.Equal("U1.X+5", GetS(unit, "setupData2"))
+    End Sub
+
+    <Fact>
+    Public Sub ShapesOfTheChosenUnitsFigureAreListed()
+        Run("SetUnitFigure", AddressOf Make,
+            Sub(f)
+                Find(Of UnitComboBox)(f, "UnitcmbUnit").ItemNo = 2
+                Dim slots As ListView = Find(Of ListView)(f, "listTarget")
+                Assert.Equal({f.GetText("Box"), f.GetText("Circle"), f.GetText("Undefined")},
+                             {slots.Items(0).SubItems(1).Text, slots.Items(1).SubItems(1).Text, slots.Items(2).SubItems(1).Text})
+                slots.Focus()
+                slots.Items(1).Focused = True
+                slots.Items(1).Selected = True
+                ' A circle has its centre and radius.
+                Dim data As ListView = Find(Of ListView)(f, "listSetData")
+                Assert.Equal({f.GetText("CenterX"), f.GetText("CenterY"), f.GetText("Radius")}, data.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            End Sub, prepare:=Sub(u)
+                                  ' The Search unit's region as its figure control registers it: a rectangle and a NOT circle.
+                                  FZ_PanDAForm.FZ_PanDAForm.InsertUnit(2, "Search")
+                                  FZ_FormBase.FZ_FormBase.SetUnitFigure(2, 0, New Integer() {(2 << 16) Or 40, 8, 10, 20, 110, 120, &H10020, 60, 70, 15})
+                              End Sub)
     End Sub
 
 End Class
