@@ -46,6 +46,24 @@ Public Class CameraImageUITests
     End Sub
 
     <Fact>
+    Public Sub ButtonsAndGroupsLieInsideTheShownPage()
+        Run("CameraImage", AddressOf Make,
+            Sub(f)
+                Dim inner As TabControl = Find(Of TabControl)(f, "tcNormal2")
+                Assert.True(inner.Parent.ClientRectangle.Contains(inner.Bounds))
+                ' the inner pages of camera 0, then the camera selection page (-1)
+                For Each page As Integer In {0, 1, 2, 3, -1}
+                    If page < 0 Then Find(Of TabControl)(f, "tcNormal").SelectedIndex = 4 Else inner.SelectedIndex = page
+                    Application.DoEvents()
+                    Dim shown As Control = Find(Of Control)(f, "btnOK").Parent
+                    For Each c As Control In shown.Controls
+                        If c.Visible Then Assert.True(shown.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString() & " outside " & shown.Name)
+                    Next
+                Next
+            End Sub, "btnCancel")
+    End Sub
+
+    <Fact>
     Public Sub AdjustmentAreaAndSamplingModelAreKept()
         Dim unit As Integer = Run("CameraImage", AddressOf Make,
                                   Sub(f)

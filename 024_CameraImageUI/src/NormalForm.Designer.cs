@@ -396,9 +396,9 @@ namespace CameraImage_UI
                 tcNormal2.TabPages[tcNormal2.SelectedIndex].Controls.Add(btnHelp);
                 tcNormal2.TabPages[tcNormal2.SelectedIndex].Controls.Add(imgMain);
                 tcNormal2.TabPages[tcNormal2.SelectedIndex].Controls.Add(zoomMain);
-                btnHelp.Location = new System.Drawing.Point(3, 645);
-                btnOK.Location = new System.Drawing.Point(201, 645);
-                btnCancel.Location = new System.Drawing.Point(287, 645);
+                btnHelp.Location = new System.Drawing.Point(3, 616);
+                btnOK.Location = new System.Drawing.Point(201, 616);
+                btnCancel.Location = new System.Drawing.Point(287, 616);
                 iCameraNo = iPage;
                 this["cameraNo"] = iPage;
                 FZ_FormBase.FZ_FormBase.ImageUpdate();
@@ -416,9 +416,9 @@ namespace CameraImage_UI
                 tcNormal.TabPages[iPage].Controls.Add(btnHelp);
                 tcNormal.TabPages[iPage].Controls.Add(imgMain);
                 tcNormal.TabPages[iPage].Controls.Add(zoomMain);
-                btnHelp.Location = new System.Drawing.Point(3, 675);
-                btnOK.Location = new System.Drawing.Point(201, 675);
-                btnCancel.Location = new System.Drawing.Point(287, 675);
+                btnHelp.Location = new System.Drawing.Point(3, 656);
+                btnOK.Location = new System.Drawing.Point(201, 656);
+                btnCancel.Location = new System.Drawing.Point(287, 656);
                 lbcLineBright.VisibleChanged(false);
                 DispCameraSelect();
             }
@@ -445,9 +445,9 @@ namespace CameraImage_UI
             tcNormal2.TabPages[i].Controls.Add(btnHelp);
             tcNormal2.TabPages[i].Controls.Add(imgMain);
             tcNormal2.TabPages[i].Controls.Add(zoomMain);
-            btnHelp.Location = new System.Drawing.Point(3, 645);
-            btnOK.Location = new System.Drawing.Point(201, 645);
-            btnCancel.Location = new System.Drawing.Point(287, 645);
+            btnHelp.Location = new System.Drawing.Point(3, 616);
+            btnOK.Location = new System.Drawing.Point(201, 616);
+            btnCancel.Location = new System.Drawing.Point(287, 616);
 
             bSelectIndex[System.Convert.ToInt32(System.Math.Round(this["cameraNo"]))] = i;
 

@@ -209,19 +209,19 @@ namespace CameraImage_UI
 
             // 内側タブ: カメラ設定、画面調整、ホワイトバランス、キャリブレーション
             tcNormal2.Font = font;
-            tcNormal2.SetBounds(0, 16, 1016, 690);
+            tcNormal2.SetBounds(0, 16, 1016, 684);
             tcNormal2.TabPages.AddRange(new TabPage[] { TabPage1, TabPage3, TabPage4, TabPage5 });
-            tsbNormal2.SetBounds(0, -2, 1016, 40);
+            tsbNormal2.SetBounds(0, 0, 1016, 40);
             tsbNormal2.ButtonWidth = 120;
             tabMenu1.Controls.Add(tsbNormal2);
             tabMenu1.Controls.Add(tcNormal2);
 
-            imgMain.SetBounds(373, 15, 640, 480);
-            zoomMain.SetBounds(373, 505, 290, 130);
+            imgMain.SetBounds(369, 15, 640, 480);
+            zoomMain.SetBounds(369, 505, 290, 130);
             zoomMain.ImageWindow = imgMain;
-            btnHelp.SetBounds(3, 645, 80, 40);
-            btnOK.SetBounds(201, 645, 80, 40);
-            btnCancel.SetBounds(287, 645, 80, 40);
+            btnHelp.SetBounds(3, 616, 80, 40);
+            btnOK.SetBounds(201, 616, 80, 40);
+            btnCancel.SetBounds(287, 616, 80, 40);
             btnOK.Text = "OK";
             btnCancel.Text = "キャンセル";
             btnHelp.Text = "ヘルプ";
@@ -229,8 +229,8 @@ namespace CameraImage_UI
 
             // カメラ設定
             foreach (Control c in new Control[] { ctrlCameraSettingAnalog, ctrlCameraSettingDigital, ctrlCameraSettingIEEE1394 })
-                c.SetBounds(13, 15, 343, 344);
-            ctrlLightSetting.SetBounds(13, 365, 343, 110);
+                c.SetBounds(13, 15, 343, 570);
+            ctrlLightSetting.SetBounds(668, 500, 341, 156);
             TabPage1.Controls.AddRange(new Control[] { ctrlCameraSettingAnalog, ctrlCameraSettingDigital, ctrlCameraSettingIEEE1394, ctrlLightSetting });
 
             // 画面調整: レンズ制御、輝度ライン、共通設定 (調整領域)
@@ -254,7 +254,7 @@ namespace CameraImage_UI
             grppnlFigureSetC.Visible = false;
             TabPage3.Controls.AddRange(new Control[] { grpLenSet2, lbcLineBright, grpDispImage, grppnlImageSetC, grppnlFigureSetC });
 
-            grpLenSet3.SetBounds(13, 465, 341, 170);
+            grpLenSet3.SetBounds(13, 425, 341, 170);
             lblIrisDensity.SetBounds(8, 22, 325, 20);
             lblDensityComment1.SetBounds(8, 44, 325, 20);
             lblDensityComment2.SetBounds(8, 64, 325, 20);
@@ -343,6 +343,9 @@ namespace CameraImage_UI
 
             AutoScaleMode = AutoScaleMode.Dpi;
             ClientSize = new Size(1022, 743);
+            // With its window frame the form fills a 1024x768 screen: it opens at the top left.
+            StartPosition = FormStartPosition.Manual;
+            Location = new Point(0, 0);
             ControlBox = false;
             Controls.Add(tcNormal);
             Controls.Add(tsbNormal);
