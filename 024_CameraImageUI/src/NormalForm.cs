@@ -231,6 +231,8 @@ namespace CameraImage_UI
             foreach (Control c in new Control[] { ctrlCameraSettingAnalog, ctrlCameraSettingDigital, ctrlCameraSettingIEEE1394 })
                 c.SetBounds(13, 15, 343, 570);
             ctrlLightSetting.SetBounds(668, 500, 341, 156);
+            // 照明設定 (341x288) scrolls in the room left beside the zoom window.
+            ctrlLightSetting.AutoScroll = true;
             TabPage1.Controls.AddRange(new Control[] { ctrlCameraSettingAnalog, ctrlCameraSettingDigital, ctrlCameraSettingIEEE1394, ctrlLightSetting });
 
             // 画面調整: レンズ制御、輝度ライン、共通設定 (調整領域)
