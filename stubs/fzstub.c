@@ -1062,8 +1062,9 @@ static void post_event(int kind, intptr_t wp)
 
 /* -- serial commands and parallel inputs from fzstub-input.txt -- */
 
-static pthread_t poller;
-static int poller_started;
+/* a file in bin/ that other programs write lines to: taken whole every 100 ms while its windows
+   are registered, each line handed to take */
+typedef struct { const char *name; int (*ready)(void); void (*take)(char *line); pthread_t t; int started; } Poller;
 
 static void reply(const char *fmt, ...) __attribute__((format(printf, 1, 2)));
 #include <stdarg.h>
@@ -1166,38 +1167,52 @@ static void do_parallel(const char *line, char **tok, int nt)
     else { if (sent == -1) reg_drop(EV_PARALLELCOMMAND, w.hwnd); reply("%s -> not delivered", line); }
 }
 
-static void *poll_input(void *unused)
+static void input_line(char *line)
 {
+    char copy[4096], work[4096], *tok[1024], *save = NULL, *t;
+    int nt = 0;
+    line[strcspn(line, "\r\n")] = 0;
+    snprintf(copy, sizeof copy, "%s", line);
+    snprintf(work, sizeof work, "%s", line);
+    for (t = strtok_r(work, " \t", &save); t && nt < 1024; t = strtok_r(NULL, " \t", &save)) tok[nt++] = t;
+    if (!nt || tok[0][0] == '#') return;
+    if (!strcasecmp(tok[0], "SERIAL") && nt >= 2) do_serial(copy, tok, nt);
+    else if (!strcasecmp(tok[0], "PARALLEL")) do_parallel(copy, tok, nt);
+    else reply("%s -> unknown line", copy);
+}
+static int input_ready(void) { return has_window(EV_SERIALCOMMAND) || has_window(EV_PARALLELCOMMAND); }
+static Poller inputPoller = { INPUT_FILE, input_ready, input_line };
+
+static void *poll_file(void *arg)
+{
+    Poller *p = arg;
     char in[4200], mine[4300];
-    (void)unused;
     init_bin_dir();
-    bin_path(INPUT_FILE, in, sizeof in);
+    bin_path(p->name, in, sizeof in);
     snprintf(mine, sizeof mine, "%s.%d", in, (int)getpid());
     for (;;) {
         FILE *f;
         char *line = NULL;
         size_t cap = 0;
         usleep(100 * 1000);
-        if (!has_window(EV_SERIALCOMMAND) && !has_window(EV_PARALLELCOMMAND)) continue;
-        if (rename(in, mine) != 0) continue;        /* take the whole file; writers make a new one */
+        if (!p->ready() || rename(in, mine) != 0) continue;     /* take the whole file; writers make a new one */
         f = fopen(mine, "r");
-        while (f && getline(&line, &cap, f) > 0) {
-            char copy[4096], work[4096], *tok[1024], *save = NULL, *t;
-            int nt = 0;
-            line[strcspn(line, "\r\n")] = 0;
-            snprintf(copy, sizeof copy, "%s", line);
-            snprintf(work, sizeof work, "%s", line);
-            for (t = strtok_r(work, " \t", &save); t && nt < 1024; t = strtok_r(NULL, " \t", &save)) tok[nt++] = t;
-            if (!nt || tok[0][0] == '#') continue;
-            if (!strcasecmp(tok[0], "SERIAL") && nt >= 2) do_serial(copy, tok, nt);
-            else if (!strcasecmp(tok[0], "PARALLEL")) do_parallel(copy, tok, nt);
-            else reply("%s -> unknown line", copy);
-        }
+        while (f && getline(&line, &cap, f) > 0) p->take(line);
         free(line);
         if (f) fclose(f);
         unlink(mine);
     }
     return NULL;
+}
+
+static void start_poller(Poller *p)
+{
+    sigset_t all, old;
+    if (p->started) return;
+    sigfillset(&all);
+    pthread_sigmask(SIG_SETMASK, &all, &old);       /* signals stay with Mono's threads */
+    if (pthread_create(&p->t, NULL, poll_file, p) == 0) { pthread_detach(p->t); p->started = 1; }
+    pthread_sigmask(SIG_SETMASK, &old, NULL);
 }
 
 /* ------------------------------------------------------------------------------------------ */
@@ -2269,13 +2284,7 @@ EXPORT int32_t AddEventWindow(int32_t kind, void *handle)
     regs[nregs].hwnd = (intptr_t)handle;
     regs[nregs].domain = dom;
     nregs++;
-    if ((kind == EV_SERIALCOMMAND || kind == EV_PARALLELCOMMAND) && !poller_started) {
-        sigset_t all, old;
-        sigfillset(&all);
-        pthread_sigmask(SIG_SETMASK, &all, &old);   /* signals stay with Mono's threads */
-        if (pthread_create(&poller, NULL, poll_input, NULL) == 0) { pthread_detach(poller); poller_started = 1; }
-        pthread_sigmask(SIG_SETMASK, &old, NULL);
-    }
+    if (kind == EV_SERIALCOMMAND || kind == EV_PARALLELCOMMAND) start_poller(&inputPoller);
     pthread_mutex_unlock(&reg_mu);
     if (kind == EV_ERRORPROC) start_error_poller();
     if (kind == EV_MEASUREINIT && fresh) flow_forget();
@@ -2504,40 +2513,14 @@ static void do_error(int kind)
     else reply("ERROR %d -> not delivered", kind);
 }
 
-static void *poll_errors(void *unused)
+static void error_line(char *line)
 {
-    char in[4200], mine[4300];
-    (void)unused;
-    init_bin_dir();
-    bin_path(ERROR_FILE, in, sizeof in);
-    snprintf(mine, sizeof mine, "%s.%d", in, (int)getpid());
-    for (;;) {
-        FILE *f;
-        char *line = NULL;
-        size_t cap = 0;
-        usleep(100 * 1000);
-        if (!has_window(EV_ERRORPROC) || rename(in, mine) != 0) continue;
-        f = fopen(mine, "r");
-        while (f && getline(&line, &cap, f) > 0)
-            if (line[strspn(line, " \t")] >= '0' && line[strspn(line, " \t")] <= '9') do_error(atoi(line));
-        free(line);
-        if (f) fclose(f);
-        unlink(mine);
-    }
-    return NULL;
+    if (line[strspn(line, " \t")] >= '0' && line[strspn(line, " \t")] <= '9') do_error(atoi(line));
 }
+static int error_ready(void) { return has_window(EV_ERRORPROC); }
+static Poller errorPoller = { ERROR_FILE, error_ready, error_line };
 
-static void start_error_poller(void)
-{
-    static pthread_t t;
-    static int started;
-    sigset_t all, old;
-    if (started) return;
-    sigfillset(&all);
-    pthread_sigmask(SIG_SETMASK, &all, &old);       /* signals stay with Mono's threads */
-    if (pthread_create(&t, NULL, poll_errors, NULL) == 0) { pthread_detach(t); started = 1; }
-    pthread_sigmask(SIG_SETMASK, &old, NULL);
-}
+static void start_error_poller(void) { start_poller(&errorPoller); }
 
 /* MeasureStart initializes the measurement again (MeasureInit) when the windows that take it have
    not seen the current flow: a window registered since the last MeasureInit (a screen's first
