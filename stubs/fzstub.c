@@ -8,7 +8,9 @@
  * (see build.sh).  It measures nothing and draws nothing into image windows; it keeps the
  * controller's state (scene groups, scenes, units, unit data, figures, system and profile data,
  * status values, the clock as an offset from the system's) and answers the calls the screens make.
- * It is a controller with the STEP input (FPGA version 200); other system information is 0.
+ * The device it reports is read from the state (lines "caminfo <camera> <kind> <value>" and
+ * "sysinfo <kind> <value>"); without them one mono 640x480 camera and a controller with the STEP
+ * input (FPGA version 200), every other camera and system information 0.
  *
  * A fresh controller (no state file) has its I/O modules fitted: system data IoModule ioIdent0/1/2
  * hold the parallel, serial and Ethernet modules ParallelIo, SerialNormal and UdpNormal.
@@ -329,6 +331,7 @@ typedef struct {
     Group g[NGROUP];
     int curG, curS;
     KVS sys, prof, port;
+    KVS dev;                            /* the device reported: caminfo <camera> <kind>, sysinfo <kind> */
     int setupStatus, measureOut, totalJudge, measureTime, logCount, running;
     long clockOffset;                   /* seconds the clock SetLocalTime set is ahead of the system's */
     char *logFile;
@@ -583,7 +586,7 @@ static void state_free(State *st)
         for (s = 0; s < NSCENE; s++) scene_free(&st->g[g].sc[s]);
         free(st->g[g].title);
     }
-    kvs_free(&st->sys); kvs_free(&st->prof); kvs_free(&st->port);
+    kvs_free(&st->sys); kvs_free(&st->prof); kvs_free(&st->port); kvs_free(&st->dev);
     free(st->logFile);
     memset(st, 0, sizeof *st);
 }
@@ -685,6 +688,11 @@ static void write_state(FILE *f, const State *st)
         fputs("port", f); put_tok(f, st->port.e[i].k[0]); put_tok(f, st->port.e[i].k[1]);
         put_tok(f, st->port.e[i].v); fputc('\n', f);
     }
+    for (i = 0; i < st->dev.n; i++) {
+        fputs(st->dev.e[i].k[0], f); put_tok(f, st->dev.e[i].k[1]);
+        if (*st->dev.e[i].k[2]) put_tok(f, st->dev.e[i].k[2]);
+        put_tok(f, st->dev.e[i].v); fputc('\n', f);
+    }
     for (i = 0; i < NGROUP; i++) write_group(f, &st->g[i], i);
 }
 
@@ -719,6 +727,8 @@ static int read_state(const char *path, State *st)
         else if (!strcmp(tok[0], "sys") && nt >= 4) kvs_set(&st->sys, tok[1], tok[2], "", tok[3]);
         else if (!strcmp(tok[0], "profile") && nt >= 5) kvs_set(&st->prof, tok[1], tok[2], tok[3], tok[4]);
         else if (!strcmp(tok[0], "port") && nt >= 4) kvs_set(&st->port, tok[1], tok[2], "", tok[3]);
+        else if (!strcmp(tok[0], "caminfo") && nt >= 4) kvs_set(&st->dev, tok[0], tok[1], tok[2], tok[3]);
+        else if (!strcmp(tok[0], "sysinfo") && nt >= 3) kvs_set(&st->dev, tok[0], tok[1], "", tok[2]);
         else if (!strcmp(tok[0], "group") && nt >= 3) {
             int g = atoi(tok[1]);
             if (g < 0 || g >= NGROUP) g = 0;
@@ -834,6 +844,21 @@ static void sync_state(void)
 
 static void rd(void) { pthread_mutex_lock(&state_mu); sync_state(); }
 static void rd_end(void) { pthread_mutex_unlock(&state_mu); }
+
+/* the device the core reports: the state's line "caminfo <no> <kind> <value>" or "sysinfo <no> <value>"
+   (kind < 0), def when it has none */
+static int32_t dev_info(const char *what, int32_t no, int32_t kind, int32_t def)
+{
+    char a[16], b[16];
+    KV *e;
+    snprintf(a, sizeof a, "%d", no);
+    if (kind < 0) b[0] = 0; else snprintf(b, sizeof b, "%d", kind);
+    rd();
+    e = kvs_find(&S.dev, what, a, b);
+    if (e && e->v) def = (int32_t)strtol(e->v, NULL, 10);
+    rd_end();
+    return def;
+}
 static void wr(void)
 {
     char path[4200];
@@ -2161,7 +2186,9 @@ EXPORT int32_t GetMeasureTime(void) { int r; rd(); r = S.measureTime; rd_end(); 
 /* ------------------------------------------------------------------------------------------ */
 /* I. images and display windows: recorded, nothing is drawn                                   */
 
-EXPORT int32_t GetImageFormat(int32_t unitNo, int32_t imageNo) { (void)unitNo; (void)imageNo; return 1; }
+/* 2 (colour) when camera 0 has a colour mode (camera information 10), else 1 (mono) */
+EXPORT int32_t GetImageFormat(int32_t unitNo, int32_t imageNo)
+{ (void)unitNo; (void)imageNo; return dev_info("caminfo", 0, 10, 0) ? 2 : 1; }
 EXPORT int32_t GetImageSize2(int32_t unitNo, int32_t imageNo, int32_t *x, int32_t *y)
 {
     (void)unitNo; (void)imageNo;
@@ -2299,8 +2326,8 @@ EXPORT int32_t DeleteMessage(uint32_t message) { (void)message; return 0; }
 
 EXPORT int32_t GetCameraInfo2(int32_t cameraNo, int32_t kind, int32_t multiLineNo)
 {
-    (void)cameraNo; (void)multiLineNo;
-    return kind == 11 ? 640 : kind == 12 ? 480 : 0;     /* ResolutionX, ResolutionY */
+    (void)multiLineNo;
+    return dev_info("caminfo", cameraNo, kind, kind == 11 ? 640 : kind == 12 ? 480 : 0);  /* ResolutionX, ResolutionY */
 }
 EXPORT int32_t GetCameraType(int32_t cameraNo, int32_t multiLineNo, uint16_t *type)
 { (void)cameraNo; (void)multiLineNo; put16(type, "Stand-in"); return 0; }
@@ -2320,8 +2347,8 @@ EXPORT int32_t GetCameraList0(int32_t *count, void **commData)
 EXPORT int32_t GetCameraList1(void *commData) { low_free(commData); return 0; }
 EXPORT int32_t GetMemoryInfo(int32_t kind) { (void)kind; return 256 * 1024 * 1024; }
 EXPORT int32_t GetMemoryInfo2(int32_t kind) { (void)kind; return 256 * 1024 * 1024; }
-/* a controller with the STEP input: FPGA version (kind 11) 200; 0 for every other kind */
-EXPORT int32_t GetSystemInfo2(int32_t kind) { return kind == 11 ? 200 : 0; }
+/* unless the state says otherwise, a controller with the STEP input: FPGA version (kind 11) 200; 0 for every other kind */
+EXPORT int32_t GetSystemInfo2(int32_t kind) { return dev_info("sysinfo", kind, -1, kind == 11 ? 200 : 0); }
 EXPORT int32_t GetApplicationVersion(int32_t kind, uint16_t *info) { (void)kind; put16(info, "0.0.0"); return 0; }
 
 /* ------------------------------------------------------------------------------------------ */

@@ -5,9 +5,8 @@ Imports FZ_PanDASupport
 ''' <summary>
 ''' Issue 8 (first half): the settings dialogs of the adjustment screen's Measure, Data and System
 ''' (camera) menus, opened from their menu items on the adjustment screen, a setting changed, OK
-''' pressed, and the stored value read back through the stand-in. The analog and IEEE1394 camera
-''' dialogs, which the screen opens only for another camera module than the stand-in's, are
-''' opened modally on their own.
+''' pressed, and the stored value read back through the stand-in. The IEEE1394 camera dialog is
+''' opened modally on its own.
 ''' </summary>
 Public Class SettingsDialogsATests
 
@@ -213,11 +212,12 @@ Public Class SettingsDialogsATests
 
     <Fact>
     Public Sub CameraSettingAnalogStoresTheStepDelayOfTheChosenCamera()
-        Run(New CameraSettingAnalogForm, Sub(f)
+        ' an analog camera module (system information 5, CameraType, 1) opens the analog dialog
+        SetupUITest.WithDevice(Sub() ViaMenu(Of CameraSettingAnalogForm)("miSysCameraSetting", Sub(f)
                                              SetupUITest.Find(Of ComboBox)(f, "cmbCameraNo").SelectedIndex = 1
                                              SetupUITest.Find(Of FZ_CustomControl.NumericBox)(f, "numStepDelay").Measurement = 10
                                              OK(f)
-                                         End Sub)
+                                         End Sub), "sysinfo 5 1")
         Assert.Equal(10.0, SetupUITest.GetN(0, "strobeDelay1"))
     End Sub
 

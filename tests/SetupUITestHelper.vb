@@ -184,4 +184,18 @@ Friend Module SetupUITest
         FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, ident, value)
     End Sub
 
+    ''' <summary>
+    ''' Runs act with the stand-in reporting the device of the given state lines ("caminfo 0 10 1",
+    ''' "sysinfo 5 1"); those lines are taken out again after.
+    ''' </summary>
+    Sub WithDevice(ByVal act As Action, ByVal ParamArray lines As String())
+        Dim state As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "fzstub-state.txt"
+        IO.File.AppendAllLines(state, lines)
+        Try
+            act()
+        Finally
+            IO.File.WriteAllLines(state, IO.File.ReadAllLines(state).Where(Function(l) Not l.StartsWith("caminfo ") AndAlso Not l.StartsWith("sysinfo ")))
+        End Try
+    End Sub
+
 End Module
