@@ -19,6 +19,7 @@ namespace FZ_CustomControl
 		private NumericUpDown numLow, numUpp;
 		private Label lblValue;
 		private double judgementValue = 0;
+		private string judgeTaken = "";
 		private bool changing = false;
 
 		public event EventHandler ValueChanged;
@@ -39,7 +40,7 @@ namespace FZ_CustomControl
 
 			txtJudge = new TextBox();
 			txtJudge.SetBounds(5, 60, 250, 22);
-			txtJudge.Leave += new EventHandler(OnChange);
+			txtJudge.Leave += new EventHandler(TakeJudge);
 			Controls.Add(txtJudge);
 			numLow = NewNumber(5, 88, -999999999, 999999999, 0);
 			numUpp = NewNumber(90, 88, -999999999, 999999999, 0);
@@ -67,6 +68,36 @@ namespace FZ_CustomControl
 		{
 			RefreshEnabled();
 			if( !changing && ValueChanged != null ) ValueChanged(this, EventArgs.Empty);
+		}
+
+		/// <summary>
+		/// 入力された色判定文字列を取る。取ったとき・コードから設定したときのままなら何もしない
+		/// （パネルの Cancel で戻したあとの Leave が、入力を書き戻さないように）。
+		/// </summary>
+		private void TakeJudge(object sender, EventArgs e)
+		{
+			if( txtJudge.Text == judgeTaken ) return;
+			judgeTaken = txtJudge.Text;
+			OnChange(sender, e);
+		}
+
+		/// <summary>
+		/// DisplaySet・TextStyleSet の子 c に入力された値を取る（ImageButton のクリック、NumericBox.CommitFocused）。
+		/// NumericUpDown は Value を読むと入力された文字を取り込み、ValueChanged を起こす。
+		/// </summary>
+		internal static void Take(Control c)
+		{
+			StyleColorPanel panel = c as StyleColorPanel;
+			if( panel != null )
+			{
+				panel.TakeJudge(panel, EventArgs.Empty);
+				foreach( Control child in panel.Controls )
+					Take(child);
+			}
+			else if( c is NumericUpDown )
+			{
+				decimal typed = ((NumericUpDown)c).Value;
+			}
 		}
 
 		private void RefreshEnabled()
@@ -116,7 +147,7 @@ namespace FZ_CustomControl
 		public string JudgementString
 		{
 			get { return txtJudge.Text; }
-			set { Set(delegate { txtJudge.Text = value == null ? "" : value; }); }
+			set { Set(delegate { txtJudge.Text = judgeTaken = value == null ? "" : value; }); }
 		}
 
 		/// <summary>
