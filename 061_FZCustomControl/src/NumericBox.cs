@@ -135,7 +135,8 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
-		/// Takes the typed value of the focused box under parent (an ImageButton click).
+		/// Takes the typed value of the focused box under parent (an ImageButton click), and what was
+		/// typed into a DisplaySet or TextStyleSet (StyleColorPanel.Take).
 		/// </summary>
 		internal static void CommitFocused(Control parent)
 		{
@@ -144,6 +145,8 @@ namespace FZ_CustomControl
 				NumericBox box = c as NumericBox;
 				if( box != null && box.txtValue.Focused )
 					box.Commit();
+				else if( parent is DisplaySet || parent is TextStyleSet )
+					StyleColorPanel.Take(c);
 				else
 					CommitFocused(c);
 			}
