@@ -97,4 +97,23 @@ Public Class ResultDisplayUITests
         Assert.Equal("Lot", GetS(unit, "0.setString"))
     End Sub
 
+    <Fact>
+    Public Sub TypedJudgementIsTakenByAClickOnPanelOk()
+        ' Issue 31: the judgement string and the lower limit typed, no Enter or Tab, then the panel's
+        ' OK and the program's OK clicked (the focus stays in the string box).
+        Dim unit As Integer = Run("ResultDisplay", AddressOf Make,
+                                  Sub(f)
+                                      Click(OwnButton(f, "btnEdit"))
+                                      Dim color As Panel = Find(Of DisplaySet)(f, "displaySetF").Controls.OfType(Of Panel)().First()
+                                      Dim judge As TextBox = color.Controls.OfType(Of TextBox)().First()
+                                      color.Controls.OfType(Of NumericUpDown)().ElementAt(3).Text = "4"
+                                      f.Activate()
+                                      judge.Focus()
+                                      judge.Text = "10+5"
+                                      Click(Find(Of Control)(f, "btnPanelFOK"))
+                                  End Sub, prepare:=Sub(u) FZ_FormBase.FZ_FormBase.SetUnitData(u, "ident0", "DisplayCircle"))
+        Assert.Equal("10+5", GetS(unit, "0.colorStr"))
+        Assert.Equal(4.0, GetN(unit, "0.colorLow"))
+    End Sub
+
 End Class
