@@ -2186,14 +2186,14 @@ EXPORT int32_t GetMeasureTime(void) { int r; rd(); r = S.measureTime; rd_end(); 
 /* ------------------------------------------------------------------------------------------ */
 /* I. images and display windows: recorded, nothing is drawn                                   */
 
-/* 2 (colour) when camera 0 has a colour mode (camera information 10), else 1 (mono) */
+/* 2 (colour) when camera 0 has a colour mode (camera information 10), else 1 (mono); the image is camera 0's size */
 EXPORT int32_t GetImageFormat(int32_t unitNo, int32_t imageNo)
 { (void)unitNo; (void)imageNo; return dev_info("caminfo", 0, 10, 0) ? 2 : 1; }
 EXPORT int32_t GetImageSize2(int32_t unitNo, int32_t imageNo, int32_t *x, int32_t *y)
 {
     (void)unitNo; (void)imageNo;
-    if (x) *x = 640;
-    if (y) *y = 480;
+    if (x) *x = dev_info("caminfo", 0, 11, 640);       /* camera 0's resolution */
+    if (y) *y = dev_info("caminfo", 0, 12, 480);
     return 0;
 }
 EXPORT int32_t ImageUpdate(void) { return 0; }
