@@ -211,6 +211,18 @@ Public Class SettingsDialogsATests
     End Sub
 
     <Fact>
+    Public Sub CameraSettingScrollsToTheStrobeSettingBelowItsHeight()
+        ' the digital camera's groups (570 px) are taller than the place the dialog gives them (450)
+        ViaMenu(Of CameraSettingForm)("miSysCameraSetting", Sub(f)
+                                                                Dim grp As Control = SetupUITest.Find(Of Control)(f, "grpStrobeSetting")
+                                                                Dim ctl As ScrollableControl = CType(grp.Parent, ScrollableControl)
+                                                                ctl.ScrollControlIntoView(grp)
+                                                                Assert.InRange(grp.Bottom, 0, ctl.ClientSize.Height)
+                                                                OK(f)
+                                                            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CameraSettingAnalogStoresTheStepDelayOfTheChosenCamera()
         ' an analog camera module (system information 5, CameraType, 1) opens the analog dialog
         SetupUITest.WithDevice(Sub() ViaMenu(Of CameraSettingAnalogForm)("miSysCameraSetting", Sub(f)

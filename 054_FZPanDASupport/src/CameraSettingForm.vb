@@ -38,6 +38,8 @@ Public Class CameraSettingForm
 
         control.Location = New System.Drawing.Point(10, 40)
         control.Size = New System.Drawing.Size(460, 450)
+        ' グループがこの高さを超える(デジタルカメラの閃光設定は 570 まで)ときはスクロールで届かせる
+        control.AutoScroll = True
         control.TabIndex = 2
         Me.Controls.Add(control)
         cameraControl = control
