@@ -79,4 +79,23 @@ Public Class CameraImageUITests
         Assert.Equal(1, StoredFigure(unit, 10)(0) >> 16)
     End Sub
 
+    <Fact>
+    Public Sub LightPatternIsStoredOnAUnitWithoutLightSetting()
+        ' an Intel_8 light (camera information 100, LightType, 1) on camera 0
+        Dim unit As Integer
+        WithDevice(Sub() unit = Run("CameraImage", AddressOf Make, Sub(f) Click(Find(Of Control)(f, "btnSelectPattern"))), "caminfo 0 100 1")
+        Assert.Equal("8080808080808080", GetS(unit, "lightGain0"))
+    End Sub
+
+    <Fact>
+    Public Sub WhiteBalanceIsStored()
+        Dim unit As Integer
+        WithDevice(Sub() unit = Run("CameraImage", AddressOf Make,
+                                    Sub(f)
+                                        Find(Of TabControl)(f, "tcNormal2").SelectedIndex = 2
+                                        Find(Of SliderSet)(f, "sldRed").Measurement = 1.5
+                                    End Sub), "caminfo 0 102 1")
+        Assert.StartsWith("1.5,", GetS(unit, "whiteBalance0"))
+    End Sub
+
 End Class

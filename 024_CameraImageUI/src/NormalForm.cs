@@ -340,6 +340,9 @@ namespace CameraImage_UI
             tcNormal.SelectedIndexChanged += tcNormal_SelectedIndexChanged;
             tcNormal2.SelectedIndexChanged += tcNormal2_SelectedIndexChanged;
             cmbCameraNo.SelectedIndexChanged += cmbCameraNo_SelectedIndexChanged;
+            sldRed.ValueChanged += sldWhiteBalance_ValueChanged;
+            sldGleen.ValueChanged += sldWhiteBalance_ValueChanged;
+            sldBlue.ValueChanged += sldWhiteBalance_ValueChanged;
             figSetArea.FigureChanged += figSetArea_EditFinished;
             figSetArea.FigureCanceled += figSetArea_EditFinished;
 
@@ -452,6 +455,13 @@ namespace CameraImage_UI
                 sldGleen.Measurement = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(rgb[1]);
                 sldBlue.Measurement = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(rgb[2]);
             }
+        }
+
+        // The white balance of the shown camera is written as "r,g,b" at each slider change.
+        private void sldWhiteBalance_ValueChanged(object sender, EventArgs e)
+        {
+            if (bInit)
+                set_UnitDataS("whiteBalance" + iCameraNo.ToString(), sldRed.Measurement + "," + sldGleen.Measurement + "," + sldBlue.Measurement);
         }
         #endregion
 

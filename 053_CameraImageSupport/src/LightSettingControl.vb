@@ -483,11 +483,11 @@ Public Class LightSettingControl
                 Dim hexData As Int32
 
                 .Items.Clear()
+                ' A unit with no setting yet (an empty string) shows and saves its parts at 0.
+                listString = listString.PadRight(maxPartsNum * 2, "0"c)
 
                 For i = 0 To maxPartsNum - 1
-                    ' Each part is read as two hex characters at offset i*2. A string shorter than
-                    ' 2*maxPartsNum makes Substring throw, the Catch below swallows it, and the
-                    ' list stays partly filled with nothing saved.
+                    ' Each part is read as two hex characters at offset i*2.
                     hexData = Convert.ToInt32(listString.Substring(i * 2, 2), 16)
                     ' Stored values are clamped to the slider range set above, so an "FF" read for
                     ' an LTC light becomes 7.
