@@ -356,18 +356,19 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
-		/// Marks the colour of the clicked pixel of the window's image.
+		/// Marks the colour of the clicked pixel of the window's image; where the core draws the
+		/// image (the window has no Image of its own) the core answers it as DataIdent (0xRRGGBB).
 		/// </summary>
 		private void ImageWindow_MouseDown(object sender, MouseEventArgs e)
 		{
 			Bitmap bmp = imageWindow.Image as Bitmap;
-			if( e.Button != MouseButtons.Left || bmp == null )
+			if( e.Button != MouseButtons.Left || (bmp == null && !IsBound) )
 				return;
 			Point p = imageWindow.GetLawPoint(e.X, e.Y);
-			if( p.X < 0 || p.Y < 0 || p.X >= bmp.Width || p.Y >= bmp.Height )
+			if( bmp != null && (p.X < 0 || p.Y < 0 || p.X >= bmp.Width || p.Y >= bmp.Height) )
 				return;
 			int h, s, v;
-			ColorToHsv(bmp.GetPixel(p.X, p.Y), out h, out s, out v);
+			ColorToHsv(bmp != null ? bmp.GetPixel(p.X, p.Y) : Color.FromArgb(GetData(DataIdent, 0)), out h, out s, out v);
 			protPoints.Add(new int[] { h, s, v });
 			if( autoSetting )
 			{
