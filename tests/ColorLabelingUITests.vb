@@ -83,6 +83,19 @@ Public Class ColorLabelingUITests
     End Sub
 
     <Fact>
+    Public Sub AutomaticSettingTakesTheColourTheCoreAnswersAtTheClickedPixel()
+        WithDevice(Sub()
+                       Dim unit As Integer = Run("ColorLabeling", AddressOf Make,
+                                                 Sub(f)
+                                                     Find(Of CheckBox)(f, "chkAutomatic").CheckState = CheckState.Checked
+                                                     Drag(Find(Of SetupImageWindow)(f, "imgMain"), 200, 150, 200, 150)
+                                                 End Sub, prepare:=Sub(u) SetN(u, "tempPixelColor", &HFF0000))
+                       Assert.Equal(255.0, GetN(unit, "lowerS0"))
+                       Assert.Equal(255.0, GetN(unit, "lowerV0"))
+                   End Sub, "caminfo 0 10 1")
+    End Sub
+
+    <Fact>
     Public Sub OutputSettingsAreKept()
         Dim unit As Integer = Run("ColorLabeling", AddressOf Make, Sub(f)
                                                                       Find(Of RadioButton)(f, "rdoCalibOn").PerformClick()
