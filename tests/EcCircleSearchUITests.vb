@@ -39,6 +39,20 @@ Public Class EcCircleSearchUITests
     End Sub
 
     <Fact>
+    Public Sub TypedColourSetsWhetherTheCircleIsTheBrighter()
+        WithDevice(Sub()
+                       Dim unit As Integer = Run("EcCircleSearch", AddressOf Make,
+                                                 Sub(f)
+                                                     Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
+                                                     Find(Of CheckBox)(f, "chkColorUmu").CheckState = CheckState.Checked
+                                                     Find(Of ColorSetControl)(f, "ColorSetControl1").R = 50
+                                                 End Sub)
+                       Assert.Equal(50.0, GetN(unit, "colorBakR"))
+                       Assert.Equal(0.0, GetN(unit, "ObjectVal"))
+                   End Sub, "caminfo 0 10 1")
+    End Sub
+
+    <Fact>
     Public Sub TestMeasurementShowsTheResults()
         Run("EcCircleSearch", AddressOf Make, Sub(f)
                                                  Dim u As Integer = ProcItemForm.Initialize.unitNo

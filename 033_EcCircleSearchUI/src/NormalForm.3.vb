@@ -92,7 +92,7 @@ Partial Public Class NormalForm
     ''' background colour.
     ''' </summary>
     Private Sub colsetReference_Click( _
-                 ByVal sender As Object, ByVal e As System.EventArgs) Handles colsetReference.Click
+                 ByVal sender As Object, ByVal e As System.EventArgs) Handles colsetReference.Click, colsetReference.ValueChanged
         With colsetReference
             .G = UnitDataN("colorObjG")
             .B = UnitDataN("colorObjB")
@@ -140,7 +140,7 @@ Partial Public Class NormalForm
     ''' the reference colour click.
     ''' </summary>
     Private Sub ColorSetControl1_Click( _
-                ByVal sender As Object, ByVal e As System.EventArgs) Handles ColorSetControl1.Click
+                ByVal sender As Object, ByVal e As System.EventArgs) Handles ColorSetControl1.Click, ColorSetControl1.ValueChanged
         With ColorSetControl1
             .G = UnitDataN("colorBakG")
             .B = UnitDataN("colorBakB")
