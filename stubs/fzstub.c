@@ -49,8 +49,8 @@
  * FZData/RAMDisk counted in the image log (up to IMAGE_LOG_MAX), which GetImageLogFile names.
  *
  * Some unit-data idents are commands to the core (display items, areas, test measurement, saving,
- * sampling, the date code table kept per index and saved/loaded as CSV): block Q. at the end says
- * what each does.
+ * sampling, the date code table kept per index and saved/loaded as CSV, a pixel's colour): block Q.
+ * at the end says what each does.
  */
 
 #define _GNU_SOURCE
@@ -2736,6 +2736,24 @@ static int32_t area_at(Unit *u, int32_t xy)
     return !strcasecmp(u->ident, "ScanEdgeWidth") ? 2 * a : a;
 }
 
+/* -- tempPixelColor(x*65536+y), asked by 061's ColorExtractControl (007, 034, 052) for the colour
+      of an image pixel.  Nothing is measured: by the rule at the top each pixel has the measured
+      H, S, V of the colour area being set ("colorSetArea" n), "H<n>" when the unit holds it, else
+      the middle of [lowerH<n>, upperH<n>] (S, V alike).  Answer H*65536 + S*256 + V. -- */
+static int32_t pixel_color(Unit *u)
+{
+    char name[32], lo[40], hi[40];
+    int i, n = (int)data_val(u, "colorSetArea");
+    int32_t c = 0;
+    for (i = 0; i < 3; i++) {
+        snprintf(name, sizeof name, "%c%d", "HSV"[i], n);
+        snprintf(lo, sizeof lo, "lower%s", name);
+        snprintf(hi, sizeof hi, "upper%s", name);
+        c = c * 256 + (int32_t)((data_find(u, name) ? data_val(u, name) : (data_val(u, lo) + data_val(u, hi)) / 2) + 0.5);
+    }
+    return c;
+}
+
 /* -- saveData(path) of 047 TrendMonitor: the unit's measurement history as CSV; the stand-in
       holds the unit's latest measurement only, so that is its one row.  Non-0: not written. -- */
 static int32_t save_history(Unit *u, const char *path)
@@ -2956,5 +2974,6 @@ static int32_t unit_command(Unit *u, const char *key, const double *num, const c
     }
     if (!strcasecmp(key, "Position2AreaNo") || !strcasecmp(key, "PositionAreaNo")) return area_at(u, iv);
     if (!strcasecmp(key, "GetDeviation")) return -1;            /* nothing measured: no deviation */
+    if (!strcasecmp(key, "tempPixelColor")) return pixel_color(u);
     return 0;
 }
