@@ -208,14 +208,6 @@ namespace FZ_CustomControl
 			return Color.FromArgb((int)Math.Round((r + m) * 255), (int)Math.Round((g + m) * 255), (int)Math.Round((b + m) * 255));
 		}
 
-		private static void ColorToHsv(Color c, out int h, out int s, out int v)
-		{
-			int max = Math.Max(c.R, Math.Max(c.G, c.B)), min = Math.Min(c.R, Math.Min(c.G, c.B));
-			v = max;
-			s = max == 0 ? 0 : (int)Math.Round(255.0 * (max - min) / max);
-			h = (int)Math.Round(c.GetHue()) % 360;
-		}
-
 		#endregion
 
 		#region 画面
@@ -356,19 +348,20 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
-		/// Marks the colour of the clicked pixel of the window's image.
+		/// Marks the colour of the clicked pixel of the window's image. The image is the core's: it
+		/// answers DataIdent written with the pixel (x * 65536 + y) with its colour, H * 65536 +
+		/// S * 256 + V.
 		/// </summary>
 		private void ImageWindow_MouseDown(object sender, MouseEventArgs e)
 		{
-			Bitmap bmp = imageWindow.Image as Bitmap;
-			if( e.Button != MouseButtons.Left || bmp == null )
+			Size size = imageWindow.GetImageSize();
+			if( e.Button != MouseButtons.Left || !IsBound || DataIdent.Length == 0 )
 				return;
 			Point p = imageWindow.GetLawPoint(e.X, e.Y);
-			if( p.X < 0 || p.Y < 0 || p.X >= bmp.Width || p.Y >= bmp.Height )
+			if( p.X < 0 || p.Y < 0 || p.X >= size.Width || p.Y >= size.Height )
 				return;
-			int h, s, v;
-			ColorToHsv(bmp.GetPixel(p.X, p.Y), out h, out s, out v);
-			protPoints.Add(new int[] { h, s, v });
+			int c = TrySetData(DataIdent, p.X * 65536 + p.Y);
+			protPoints.Add(new int[] { c >> 16, (c >> 8) & 0xFF, c & 0xFF });
 			if( autoSetting )
 			{
 				int[] lo = { H_MAX, SV_MAX, SV_MAX }, hi = { 0, 0, 0 };
