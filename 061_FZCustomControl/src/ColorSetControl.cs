@@ -234,7 +234,7 @@ namespace FZ_CustomControl
 				pnlColor.SetBounds(gap, gap, w - 2 * gap, row);
 				y += row + gap;
 			}
-			int colW = (w - x0 - gap) / 2;
+			int colW = (w - x0 - gap) / (colorRangeSupport ? 2 : 1);
 			for( int i = 0; i < 3; i++ )
 			{
 				lblValue[i].SetBounds(x0, y + i * (row + gap), 40, row);
