@@ -67,4 +67,16 @@ Public Class FilterHighContrastUITests
         Finish(form, "btnCancel")
     End Sub
 
+    <Fact>
+    Public Sub ColourSetControlLiesOnTopAndShowsThreeDigits()
+        WithDevice(Sub()
+                       Dim form As FilterHighContrast_UI.NormalForm = Open(NewUnit("FilterHighContrast"), AddressOf Make)
+                       Dim colSet As ColorSetControl = Find(Of ColorSetControl)(form, "colSet")
+                       Dim numR As Control = Find(Of Control)(colSet, "numR")
+                       Assert.Same(colSet, colSet.Parent.GetChildAtPoint(colSet.Location + New Size(colSet.Width \ 2, colSet.Height \ 2)))
+                       Assert.True(numR.Width > TextRenderer.MeasureText("255", numR.Font).Width + SystemInformation.VerticalScrollBarWidth)
+                       Finish(form, "btnCancel")
+                   End Sub, "caminfo 0 10 1")
+    End Sub
+
 End Class

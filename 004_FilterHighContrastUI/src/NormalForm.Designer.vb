@@ -83,6 +83,7 @@ Partial Class NormalForm
         '
         'tabMenu1
         '
+        Me.tabMenu1.Controls.Add(Me.colSet)
         Me.tabMenu1.Controls.Add(Me.GroupPanel1)
         Me.tabMenu1.Controls.Add(Me.imgMain)
         Me.tabMenu1.Controls.Add(Me.grpDispImage)
@@ -90,7 +91,6 @@ Partial Class NormalForm
         Me.tabMenu1.Controls.Add(Me.btnCancel)
         Me.tabMenu1.Controls.Add(Me.btnOK)
         Me.tabMenu1.Controls.Add(Me.zoomMain)
-        Me.tabMenu1.Controls.Add(Me.colSet)
         Me.tabMenu1.Controls.Add(Me.grpColor)
         Me.tabMenu1.Controls.Add(Me.grpGray)
         Me.tabMenu1.Location = New System.Drawing.Point(4, 22)
