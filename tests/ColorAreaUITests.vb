@@ -84,4 +84,22 @@ Public Class ColorAreaUITests
                                         End Sub, prepare:=Sub(u) SetN(u, "autoMeasure", -1))
     End Sub
 
+    <Fact>
+    Public Sub AutomaticSettingTakesTheClickedColourAgainAfterThePageSwitch()
+        WithDevice(Sub()
+                       Dim unit As Integer = Run("ColorArea", AddressOf Make,
+                                                 Sub(f)
+                                                     Find(Of TabControl)(f, "tcNormal").SelectedIndex = 2
+                                                     Find(Of TabControl)(f, "tcNormal").SelectedIndex = 0
+                                                     Find(Of CheckBox)(f, "chkAutomatic").CheckState = CheckState.Checked
+                                                     Drag(Find(Of SetupImageWindow)(f, "imgMain"), 50, 50, 50, 50)
+                                                 End Sub, prepare:=Sub(u)
+                                                                       SetN(u, "lowerV0", 20)
+                                                                       SetN(u, "upperV0", 60)
+                                                                   End Sub)
+                       Assert.Equal(40.0, GetN(unit, "lowerV0"))
+                       Assert.Equal(40.0, GetN(unit, "upperV0"))
+                   End Sub, "caminfo 0 10 1")
+    End Sub
+
 End Class

@@ -99,4 +99,21 @@ Public Class FilterExtractColorUITests
         Assert.Equal(359.0, GetN(unit, "upperH0"))
     End Sub
 
+    <Fact>
+    Public Sub AutomaticSettingTakesTheColourOfTheClickedPixel()
+        WithDevice(Sub()
+                       Dim unit As Integer = Run("FilterExtractColor", AddressOf Make,
+                                                 Sub(f)
+                                                     Find(Of CheckBox)(f, "chkAutomatic").CheckState = CheckState.Checked
+                                                     Drag(Find(Of SetupImageWindow)(f, "imgMain"), 50, 50, 50, 50)
+                                                 End Sub, prepare:=Sub(u)
+                                                                       SetN(u, "lowerH0", 100)
+                                                                       SetN(u, "upperH0", 200)
+                                                                   End Sub)
+                       ' The stand-in's pixel has the middle of the range, its measured value.
+                       Assert.Equal(150.0, GetN(unit, "lowerH0"))
+                       Assert.Equal(150.0, GetN(unit, "upperH0"))
+                   End Sub, "caminfo 0 10 1")
+    End Sub
+
 End Class
