@@ -89,7 +89,11 @@ Public Class ColorLabelingUITests
                                                  Sub(f)
                                                      Find(Of CheckBox)(f, "chkAutomatic").CheckState = CheckState.Checked
                                                      Drag(Find(Of SetupImageWindow)(f, "imgMain"), 200, 150, 200, 150)
-                                                 End Sub, prepare:=Sub(u) SetN(u, "tempPixelColor", &HFF0000))
+                                                 End Sub, prepare:=Sub(u)
+                                                                       ' the core's measured saturation and value of area 0
+                                                                       SetN(u, "S0", 255)
+                                                                       SetN(u, "V0", 255)
+                                                                   End Sub)
                        Assert.Equal(255.0, GetN(unit, "lowerS0"))
                        Assert.Equal(255.0, GetN(unit, "lowerV0"))
                    End Sub, "caminfo 0 10 1")
