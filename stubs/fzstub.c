@@ -2086,12 +2086,20 @@ EXPORT int32_t ClearSettingData(void)
 EXPORT void StartTimer(double *start) { if (start) *start = now_ms(); }
 EXPORT void GetTimer(double start, double *t) { if (t) *t = now_ms() - start; }
 
+/* the measured value of <name> by the rule at the top of this file: the unit's data <name> when it
+   has one, else the middle of [lo, hi] */
+static double measured(Unit *u, const char *name, double lo, double hi)
+{
+    Data *val = data_find(u, name);
+    return !val ? (lo + hi) / 2 : val->isStr ? parse_num(val->str, NULL) : val->num;
+}
+
 /* the judgement rule written at the top of this file */
 static int judge_unit(Unit *u)
 {
     int i, conditions = 0, ng = 0;
     for (i = 0; i < u->nd; i++) {
-        Data *lo = &u->d[i], *hi, *val;
+        Data *lo = &u->d[i], *hi;
         char key[512];
         double v;
         if (lo->isStr || !starts_ci(lo->key, "lower") || !lo->key[5]) continue;
@@ -2099,8 +2107,7 @@ static int judge_unit(Unit *u)
         hi = data_find(u, key);
         if (!hi || hi->isStr) continue;
         conditions++;
-        val = data_find(u, lo->key + 5);
-        v = !val ? (lo->num + hi->num) / 2 : val->isStr ? parse_num(val->str, NULL) : val->num;
+        v = measured(u, lo->key + 5, lo->num, hi->num);
         if (v < lo->num || v > hi->num) ng = 1;
     }
     return ng ? -1 : conditions ? 1 : 0;
@@ -2749,7 +2756,7 @@ static int32_t pixel_color(Unit *u)
         snprintf(name, sizeof name, "%c%d", "HSV"[i], n);
         snprintf(lo, sizeof lo, "lower%s", name);
         snprintf(hi, sizeof hi, "upper%s", name);
-        c = c * 256 + (int32_t)((data_find(u, name) ? data_val(u, name) : (data_val(u, lo) + data_val(u, hi)) / 2) + 0.5);
+        c = c * 256 + (int32_t)(measured(u, name, data_val(u, lo), data_val(u, hi)) + 0.5);
     }
     return c;
 }

@@ -354,9 +354,9 @@ namespace FZ_CustomControl
 		/// </summary>
 		private void ImageWindow_MouseDown(object sender, MouseEventArgs e)
 		{
-			Size size = imageWindow.GetImageSize();
 			if( e.Button != MouseButtons.Left || !IsBound || DataIdent.Length == 0 )
 				return;
+			Size size = imageWindow.GetImageSize();
 			Point p = imageWindow.GetLawPoint(e.X, e.Y);
 			if( p.X < 0 || p.Y < 0 || p.X >= size.Width || p.Y >= size.Height )
 				return;
