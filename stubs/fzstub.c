@@ -1088,8 +1088,9 @@ static void post_event(int kind, intptr_t wp)
 /* -- serial commands and parallel inputs from fzstub-input.txt -- */
 
 /* a file in bin/ that other programs write lines to: taken whole every 100 ms while its windows
-   are registered, each line handed to take */
-typedef struct { const char *name; int (*ready)(void); void (*take)(char *line); pthread_t t; int started; } Poller;
+   are registered, each line handed to take; with a log, the lines taken are appended to it and every
+   process hands on each line of the log written since its poller started */
+typedef struct { const char *name; int (*ready)(void); void (*take)(char *line); const char *log; pthread_t t; int started; } Poller;
 
 static void reply(const char *fmt, ...) __attribute__((format(printf, 1, 2)));
 #include <stdarg.h>
@@ -1211,21 +1212,37 @@ static Poller inputPoller = { INPUT_FILE, input_ready, input_line };
 static void *poll_file(void *arg)
 {
     Poller *p = arg;
-    char in[4200], mine[4300];
+    char in[4200], mine[4300], log[4200];
+    struct stat st;
+    long seen = 0;
     init_bin_dir();
     bin_path(p->name, in, sizeof in);
     snprintf(mine, sizeof mine, "%s.%d", in, (int)getpid());
+    if (p->log && stat(bin_path(p->log, log, sizeof log), &st) == 0) seen = (long)st.st_size;
     for (;;) {
-        FILE *f;
+        FILE *f, *out;
         char *line = NULL;
         size_t cap = 0;
+        ssize_t n;
         usleep(100 * 1000);
-        if (!p->ready() || rename(in, mine) != 0) continue;     /* take the whole file; writers make a new one */
-        f = fopen(mine, "r");
-        while (f && getline(&line, &cap, f) > 0) p->take(line);
+        if (!p->ready()) continue;
+        if (rename(in, mine) == 0) {                            /* take the whole file; writers make a new one */
+            f = fopen(mine, "r");
+            out = p->log ? fopen(log, "a") : NULL;
+            while (f && (n = getline(&line, &cap, f)) > 0)
+                if (!p->log) p->take(line);
+                else if (out) fprintf(out, "%s%s", line, line[n - 1] == '\n' ? "" : "\n");
+            if (out) fclose(out);
+            if (f) fclose(f);
+            unlink(mine);
+        }
+        if (p->log && (f = fopen(log, "r")) != NULL) {          /* the log's new whole lines */
+            if (fstat(fileno(f), &st) == 0 && st.st_size < seen) seen = 0;  /* removed: a new log */
+            fseek(f, seen, SEEK_SET);
+            while ((n = getline(&line, &cap, f)) > 0 && line[n - 1] == '\n') { seen += n; p->take(line); }
+            fclose(f);
+        }
         free(line);
-        if (f) fclose(f);
-        unlink(mine);
     }
     return NULL;
 }
@@ -2484,14 +2501,17 @@ EXPORT void GetLocalTime(SystemTime *t)
  * folder).  SetLcdBacklight, SetCurrentCoreRA and ShowHelp leave a line
  * "<call> <argument>" in fzstub-reply.txt.  GetMultiLineCount: the number of lines (CoreRA
  * instances) is FZSTUB_LINES from the environment, 1 when unset.
- * Errors: each line "<kind>" written to fzstub-error.txt in the build folder is reported to the
- * newest ErrorProc window of the process that takes the file (message WM_USER+6 as WM_APP+6, wParam = kind as
- * 056 ErrorProc.ErrorKind: 1 fan, 10 camera, 32 illumination controller, ...); the result goes to
- * fzstub-reply.txt as "ERROR <kind> -> <result>".
+ * Errors: each line "<kind>" written to fzstub-error.txt in the build folder is reported, as the
+ * core reports it to every program, to the newest ErrorProc window of each process that has one
+ * (message WM_USER+6 as WM_APP+6, wParam = kind as 056 ErrorProc.ErrorKind: 1 fan, 10 camera, 32
+ * illumination controller, ...): the process that takes the file appends its lines to
+ * fzstub-error.log, which each such process reads on from where it stood when its first error window
+ * registered.  Each result goes to fzstub-reply.txt as "ERROR <kind> -> <result>".
  * MeasureStart posts MeasureInit when the flow changed or a new window takes MeasureInit (below).
  */
 
 #define ERROR_FILE "fzstub-error.txt"
+#define ERROR_LOG "fzstub-error.log"
 static int lcdBacklight = 1;
 
 /* the USB disk (054 FOLDERNAME.USBDisk, the capture folder by default) is inserted */
@@ -2552,7 +2572,7 @@ static void error_line(char *line)
     if (line[strspn(line, " \t")] >= '0' && line[strspn(line, " \t")] <= '9') do_error(atoi(line));
 }
 static int error_ready(void) { return has_window(EV_ERRORPROC); }
-static Poller errorPoller = { ERROR_FILE, error_ready, error_line };
+static Poller errorPoller = { ERROR_FILE, error_ready, error_line, ERROR_LOG };
 
 static void start_error_poller(void) { start_poller(&errorPoller); }
 

@@ -178,6 +178,30 @@ Public Class FZSubTests
     End Sub
 
     ''' <summary>
+    ''' Issue 39: the core reports an error to every running program with an error window, not only
+    ''' to the first that reads it: with a second FZ-Sub.exe running, one error line is answered twice.
+    ''' </summary>
+    <Fact>
+    Public Sub CoreErrorReachesEveryRunningProgram()
+        Dim form As FZ_AppMgrForm = OpenBar()
+        Dim other As Process = Process.Start("mono", Path.Combine(Folder, "FZ-Sub.exe"))
+        Try
+            Dim twice As Boolean = False
+            For attempt As Integer = 1 To 30
+                File.Delete(ReplyFile)
+                ' A start error: both bars answer it without a dialog.
+                File.WriteAllText(Path.Combine(Folder, "fzstub-error.txt"), CInt(FZ_PanDAForm.ErrorProc.ErrorKind.CoreRAStartError) & vbLf)
+                twice = PumpUntil(Function() Noted().Count(Function(l) l.StartsWith("ERROR 2 -> ")) = 2, 2)
+                If twice Then Exit For
+            Next
+            Assert.True(twice)
+        Finally
+            other.Kill()
+            CloseAndForget(form)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Whether the stand-in measures (MeasureStart/MeasureStop), from its state file.
     ''' </summary>
     Private Shared Function Measuring() As Integer
