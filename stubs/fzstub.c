@@ -49,8 +49,10 @@
  * FZData/RAMDisk counted in the image log (up to IMAGE_LOG_MAX), which GetImageLogFile names.
  *
  * Some unit-data idents are commands to the core (display items, areas, test measurement, saving,
- * sampling, the date code table kept per index and saved/loaded as CSV, a pixel's colour): block Q.
- * at the end says what each does.
+ * sampling, the date code table kept per index and saved/loaded as CSV, a pixel's colour), and some
+ * are values it works out from the unit's figures (the model registered with figure 0,
+ * ModelExistState; the kind of the region, CheckCircle and checkMeasurementType): block Q. at the
+ * end says what each does.
  */
 
 #define _GNU_SOURCE
@@ -1724,13 +1726,15 @@ EXPORT int32_t GetUnitDataN(int32_t unitNo, int32_t dataNo, double *data)
 static double execute_sampling(int unitNo);      /* Q. below */
 static double disabled_areas(int unitNo);
 static int figure_type(int unitNo, const char *key, double *out);
+static int region_kind(int unitNo, const char *key, double *out);
+static void model_figure(Unit *u, int figureNo);
 EXPORT int32_t GetUnitDataN2(int32_t unitNo, const uint16_t *ident, double *data)
 {
     char *k = u16to8(ident);
     int r = 0;
     if (!strcasecmp(k, "executeSampling")) *data = execute_sampling(unitNo);
     else if (!strcasecmp(k, "DisableAreaCount")) *data = disabled_areas(unitNo);
-    else if (!figure_type(unitNo, k, data)) r = data_num(unitNo, k, data);
+    else if (!figure_type(unitNo, k, data) && !region_kind(unitNo, k, data)) r = data_num(unitNo, k, data);
     free(k);
     return r;
 }
@@ -1765,7 +1769,7 @@ EXPORT int32_t SetUnitFigure1(int32_t unitNo, int32_t figureNo, void *commData, 
     if (n > max) n = max;
     wr();
     u = cur_unit(unitNo);
-    if (u) fig_set(fig_get(u, figureNo), w, n);
+    if (u) { fig_set(fig_get(u, figureNo), w, n); model_figure(u, figureNo); }
     wr_end(u != NULL);
     return u ? 0 : -1;
 }
@@ -2599,7 +2603,9 @@ static void measure_restart(void)
 /* ------------------------------------------------------------------------------------------ */
 /* Q. command idents of SetUnitData (native.md 3.4): writing them makes the core act on the     */
 /*    unit, and SetUnitData returns the command's answer instead of a status.  The value        */
-/*    written stays stored as well, as for any ident.                                          */
+/*    written stays stored as well, as for any ident.  Also the idents whose value the core     */
+/*    works out (executeSampling, DisableAreaCount, figureType, ModelExistState, CheckCircle,   */
+/*    checkMeasurementType).                                                                    */
 
 static void data_del(Unit *u, int i)
 {
@@ -2850,6 +2856,39 @@ static int figure_type(int unitNo, const char *key, double *out)
     return 1;
 }
 
+/* -- ModelExistState, read by 033, 059 and 060: the core registers the unit's model when its model
+      figure (figure 0) is set with items and drops it when it is set empty or on autoModelDelete;
+      kept as the unit's data "ModelExistState" (1 registered, 0 not). -- */
+static void model_figure(Unit *u, int figureNo)
+{
+    if (figureNo == 0) data_setnum(u, "ModelExistState", ((uint32_t)fig_find(u, 0)->w[0] >> 16) != 0);
+}
+
+/* -- CheckCircle, read by 038, and checkMeasurementType, read by 030 and 058: the kind of the
+      unit's region (figure 0), its items walked as for figureType.  CheckCircle is 1 when every
+      item is a circle (32); checkMeasurementType is 1 when every item is an area, a rectangle (8),
+      ellipse (16) or circle (32), and 0 with a line (4) or ring (64) with width, which the core
+      inspects along the line.  Both are 0 with no item. -- */
+static int region_kind(int unitNo, const char *key, double *out)
+{
+    Unit *u;
+    Fig *f = NULL;
+    int i, n, pos = 1, kinds = 0, allowed;
+    if (strcasecmp(key, "CheckCircle") && strcasecmp(key, "checkMeasurementType")) return 0;
+    allowed = !strcasecmp(key, "checkMeasurementType") ? 8 | 16 | 32 : 32;
+    rd();
+    u = cur_unit(unitNo);
+    if (u) f = fig_find(u, 0);
+    for (i = 0; f && i < (int)((uint32_t)f->w[0] >> 16) && pos < f->n; i++, pos += n + 1) {
+        n = kind_values(f->w[pos] & 0xFFFF);
+        if (n < 0 || pos + n >= f->n) break;
+        kinds |= f->w[pos] & 0xFFFF;
+    }
+    *out = kinds && !(kinds & ~allowed);
+    rd_end();
+    return 1;
+}
+
 /* -- the code table of 029 DateVerification: its code strings "string<Field><1|2>" are kept per
       index (data "<ident>.<n>"), the index register "operateStringNo" naming the one a read or
       write is at.  savefile(path) writes the table as CSV, a header "No,<ident>,..." and one row
@@ -2952,6 +2991,7 @@ static int32_t unit_command(Unit *u, const char *key, const double *num, const c
         return 0;
     }
     if (!strcasecmp(key, "copy")) return disp_copy(u, iv / 10000, iv % 10000);
+    if (!strcasecmp(key, "autoModelDelete")) { data_setnum(u, "ModelExistState", 0); return 0; }
     if (!strcasecmp(key, "autoMeasure")) {          /* the test measurement of this unit (rule at the top) */
         u->judge = judge_unit(u);
         data_setnum(u, "judge", u->judge);

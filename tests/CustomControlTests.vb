@@ -13,7 +13,8 @@ Public Class CustomControlTests
     ''' </summary>
     Private Shared Function OpenDefectForm(ByRef unitNo As Integer, Optional ByVal extra As Control = Nothing) As Form
         unitNo = SetupUITest.NewUnit("Defect")
-        FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, "checkMeasurementType", 1.0)
+        ' A rectangle region, in which the core measures areas.
+        FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, 0, New Integer() {&H10018, 8, 100, 80, 300, 240})
         FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, "criteriaValue", 120.0)
         FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, "measArea", 1.0)
         FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, "upperDefect", 3.0)

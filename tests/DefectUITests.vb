@@ -37,6 +37,8 @@ Public Class DefectUITests
     Public Sub CriteriaAndAreaAreKept()
         Dim unit As Integer = Run("Defect", AddressOf Make,
                                   Sub(f)
+                                      ' A rectangle region: the core measures areas in region inspection.
+                                      DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"))
                                       Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
                                       Find(Of NumericBox)(f, "numJudge").Value = 300
                                       Dim measArea As CheckBox = Find(Of CheckBox)(f, "chkMeasArea")
@@ -47,14 +49,23 @@ Public Class DefectUITests
                                       Assert.True(Find(Of SliderSet)(f, "sldAreaJudge").Enabled)
                                       Find(Of SliderSet)(f, "sldAreaJudge").Measurement = 35
                                       Find(Of NumericBox)(f, "numUpperArea").Value = 900
-                                  End Sub, prepare:=Sub(u)
-                                                        SetN(u, "checkMeasurementType", 1)
-                                                        FZ_FormBase.FZ_FormBase.SetUnitFigure(u, 0, New Integer() {&H10008, &H8})
-                                                    End Sub)
+                                  End Sub)
         Assert.Equal(300.0, GetN(unit, "criteriaValue"))
         Assert.Equal(1.0, GetN(unit, "measArea"))
         Assert.Equal(35.0, GetN(unit, "areaJudge"))
         Assert.Equal(900.0, GetN(unit, "upperArea"))
+    End Sub
+
+    <Fact>
+    Public Sub ALineRegionTurnsAreaMeasurementOff()
+        Dim unit As Integer = Run("Defect", AddressOf Make,
+                                  Sub(f)
+                                      ' A line with width is inspected along the line: no area to measure.
+                                      DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"), 2)
+                                      Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+                                      Assert.False(Find(Of CheckBox)(f, "chkMeasArea").Enabled)
+                                  End Sub, prepare:=Sub(u) SetN(u, "measArea", 1))
+        Assert.Equal(0.0, GetN(unit, "measArea"))
     End Sub
 
     <Fact>

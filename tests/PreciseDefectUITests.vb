@@ -35,12 +35,15 @@ Public Class PreciseDefectUITests
     Public Sub AreaJudgementIsKept()
         Dim unit As Integer = Run("PreciseDefect", AddressOf Make, Sub(f)
                                                                       Dim slider As SliderSet = Find(Of SliderSet)(f, "sldAreaJudge")
+                                                                      ' Areas are measured in a region of areas, here a rectangle.
+                                                                      DrawRegion(Find(Of FigureSetControl)(f, "figRegion"), Find(Of SetupImageWindow)(f, "imgMain"))
                                                                       Assert.False(slider.Enabled)
+                                                                      Assert.True(Find(Of CheckBox)(f, "chkMeasArea").Enabled)
                                                                       Find(Of CheckBox)(f, "chkMeasArea").CheckState = CheckState.Checked
                                                                       Assert.True(slider.Enabled)
                                                                       slider.Measurement = 40
                                                                       Find(Of NumericBox)(f, "numAreaJudge").Value = 250
-                                                                  End Sub, prepare:=Sub(u) SetN(u, "checkMeasurementType", 1))
+                                                                  End Sub)
         Assert.Equal(1.0, GetN(unit, "measArea"))
         Assert.Equal(40.0, GetN(unit, "areaJudge"))
         Assert.Equal(250.0, GetN(unit, "upperArea"))

@@ -14,10 +14,12 @@ Public Class SearchUITests
         For Each button As String In {"btnCancel", "btnOK"}
             Dim unit As Integer = Run("Search", AddressOf Make,
                                       Sub(f)
-                                          ' The core reports the model it made from the region.
-                                          SetN(ProcItemForm.Initialize.unitNo, "ModelExistState", 1)
+                                          ' The core registers the model from the region drawn; deleting it (Yes)
+                                          ' drops it again.
                                           DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"))
                                           Assert.True(Find(Of Control)(f, "btnDel").Enabled)
+                                          AnswerDialog(Sub() Click(Find(Of Control)(f, "btnDel")), Sub(dlg) Find(Of Button)(dlg, "btnYes").PerformClick())
+                                          Assert.False(Find(Of Control)(f, "btnDel").Enabled)
                                       End Sub, button, Sub(u) FZ_FormBase.FZ_FormBase.SetUnitFigure(u, 0, New Integer() {4}))
             Assert.Equal(If(button = "btnOK", 1, 0), StoredFigure(unit, 0)(0) >> 16)
         Next

@@ -14,8 +14,6 @@ Public Class SensitiveSearchUITests
         For Each button As String In {"btnCancel", "btnOK"}
             Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
                                       Sub(f)
-                                          ' The core reports the model it made from the region.
-                                          SetN(ProcItemForm.Initialize.unitNo, "ModelExistState", 1)
                                           DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"))
                                       End Sub, button)
             Assert.Equal(If(button = "btnOK", 1, 0), StoredFigure(unit, 0)(0) >> 16)

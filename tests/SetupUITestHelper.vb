@@ -43,12 +43,13 @@ Friend Module SetupUITest
     End Function
 
     ''' <summary>
-    ''' Draws a rectangle with the mouse on the image window through the figure control and
-    ''' registers it with the control's own OK.
+    ''' Draws a figure with the mouse on the image window through the figure control and
+    ''' registers it with the control's own OK; kind is its kind button (0 rectangle, 2 line with
+    ''' width, 3 circle).
     ''' </summary>
-    Sub DrawRegion(ByVal figset As FZ_CustomControl.FigureSetControl, ByVal img As FZ_CustomControl.SetupImageWindow)
+    Sub DrawRegion(ByVal figset As FZ_CustomControl.FigureSetControl, ByVal img As FZ_CustomControl.SetupImageWindow, Optional ByVal kind As Integer = 0)
         If Not Find(Of RadioButton)(figset, "rdoKind0").Enabled Then figset.SwitchEditMode()
-        Find(Of RadioButton)(figset, "rdoKind0").PerformClick()
+        Find(Of RadioButton)(figset, "rdoKind" & kind).PerformClick()
         Drag(img, 100, 80, 300, 240)
         Find(Of Button)(figset, "btnOK").PerformClick()
         Application.DoEvents()

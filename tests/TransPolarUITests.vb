@@ -24,17 +24,14 @@ Public Class TransPolarUITests
                                           ' A new unit opens in region drawing, which locks the parameters; the
                                           ' circle parameters are open for a circle region only.
                                           Assert.False(Find(Of SliderSet)(f, "sldCutOut").Enabled)
-                                          DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"))
+                                          DrawRegion(Find(Of FigureSetControl)(f, "figsetSetting"), Find(Of SetupImageWindow)(f, "imgMain"), 3)
                                           Assert.True(Find(Of SliderSet)(f, "sldCutOut").Enabled)
                                           Find(Of SliderSet)(f, "sldCutOut").Measurement = 90
                                           Find(Of ValueSetControl)(f, "vsetOverlapStart").Value = 10
                                           Find(Of ValueSetControl)(f, "vsetOverlapEnd").Value = 20
                                           ' Each change asks the core for a new converted image.
                                           Assert.Equal(0.0, GetN(ProcItemForm.Initialize.unitNo, "ImageRefresh"))
-                                      End Sub, button, Sub(u)
-                                                           SetN(u, "CheckCircle", 1)
-                                                           SetN(u, "ImageRefresh", -1)
-                                                       End Sub)
+                                      End Sub, button, Sub(u) SetN(u, "ImageRefresh", -1))
             Dim kept As Boolean = button = "btnOK"
             Assert.Equal(If(kept, 90.0, 0.0), GetN(unit, "cutOutAngle"))
             Assert.Equal(If(kept, 10.0, 0.0), GetN(unit, "overlapStart"))
@@ -51,7 +48,7 @@ Public Class TransPolarUITests
                                       Find(Of CheckBox)(f, "chkTransImage").CheckState = CheckState.Checked
                                       ' The region cannot be edited on the converted image.
                                       Assert.Null(Find(Of FigureSetControl)(f, "figsetSetting").ImageWindow)
-                                  End Sub, prepare:=Sub(u) SetN(u, "CheckCircle", 1))
+                                  End Sub)
         Assert.Equal(1.0, GetN(unit, "dispTransImage"))
     End Sub
 
