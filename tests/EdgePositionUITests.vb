@@ -48,6 +48,20 @@ Public Class EdgePositionUITests
     End Sub
 
     <Fact>
+    Public Sub OneDigitColourWidthIsTakenOnTab()
+        ' Issue 37: "5" typed into the R width over the 0 shown, then Tab.
+        Run("EdgePosition", AddressOf Make,
+            Sub(f)
+                Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+                Find(Of CheckBox)(f, "chkSpec").CheckState = CheckState.Checked
+                Dim width As NumericUpDown = Find(Of NumericUpDown)(f, "numGR")
+                TypeInto(f, width, "5")
+                Post(width.Controls.OfType(Of TextBox)().First(), &H100, Keys.Tab)
+                Assert.Equal(5.0, GetN(ProcItemForm.Initialize.unitNo, "colorDevR"))
+            End Sub, prepare:=AddressOf WithRegion)
+    End Sub
+
+    <Fact>
     Public Sub ReferenceIsTakenFromTheCore()
         Dim unit As Integer = Run("EdgePosition", AddressOf Make,
                                   Sub(f)

@@ -396,6 +396,25 @@ Public Class FZFlowTests
     End Sub
 
     <Fact>
+    Public Sub OneDigitTypedShiftMovesTheFigures()
+        ' Issue 37: "5" typed over the 0 shown, then MenuOK pressed with the mouse.
+        MakeScene("Search")
+        FZ_FormBase.FZ_FormBase.SetUnitFigure(1, 0, New Integer() {(1 << 16) Or 24, 8, 100, 106, 300, 306})
+        Dim form As FZ_FlowForm = OpenFlow()
+        Try
+            AnswerDialog(Sub() Press(Ctl(Of Control)(form, "btnChangeAllFigureLocate")),
+                         Sub(dlg)
+                             SetupUITest.TypeInto(dlg, Ctl(Of NumericUpDown)(dlg, "nudMoveX"), "5")
+                             SetupUITest.Post(Ctl(Of Control)(dlg, "btnOK"), &H201)
+                             SetupUITest.Post(Ctl(Of Control)(dlg, "btnOK"), &H202)
+                         End Sub)
+            Assert.Equal({(1 << 16) Or 24, 8, 105, 106, 305, 306}, SetupUITest.StoredFigure(1, 0))
+        Finally
+            CloseScreen(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HelpShowsTheFlowEditorsHelp()
         Dim form As FZ_FlowForm = OpenFlow()
         Try

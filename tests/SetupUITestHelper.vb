@@ -164,6 +164,29 @@ Friend Module SetupUITest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Types text into a NumericUpDown as the user does over the value shown: its edit box gets
+    ''' the focus and the new text.
+    ''' </summary>
+    Sub TypeInto(ByVal form As Form, ByVal box As NumericUpDown, ByVal text As String)
+        Dim edit As TextBox = box.Controls.OfType(Of TextBox)().First()
+        form.Activate()
+        edit.Focus()
+        edit.Text = text
+    End Sub
+
+    ''' <summary>
+    ''' Posts a mouse or key message (WM_LBUTTONDOWN &amp;H201, WM_KEYDOWN &amp;H100 ...) to the control
+    ''' through Mono's message queue, where a user's press comes in, and lets it work.
+    ''' </summary>
+    Sub Post(ByVal ctl As Control, ByVal msg As Integer, Optional ByVal wParam As Integer = 0)
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim msgType As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+        xplat.GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing, New Type() {GetType(IntPtr), msgType, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(
+            Nothing, New Object() {ctl.Handle, [Enum].ToObject(msgType, msg), New IntPtr(wParam), IntPtr.Zero})
+        Application.DoEvents()
+    End Sub
+
     Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True)(0), T)
     End Function

@@ -28,6 +28,11 @@ namespace FZ_CustomControl
 		private bool stopChangeEvent = true;
 		protected FZ_FormBase.FZ_FormBase parentForm = null;
 
+		static ControlBase()
+		{
+			Application.AddMessageFilter(new NumericBox.TypedUpDownFilter());
+		}
+
 		public ControlBase() : base()
 		{
 			SetStyle(ControlStyles.SupportsTransparentBackColor | ControlStyles.OptimizedDoubleBuffer

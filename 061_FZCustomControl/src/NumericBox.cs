@@ -152,6 +152,36 @@ namespace FZ_CustomControl
 			}
 		}
 
+		/// <summary>
+		/// Mono's NumericUpDown takes the first text change after it wrote its own text unchanged (a new
+		/// box, a value set to the one shown, a value just taken) for its own, so a value typed as one
+		/// character was taken neither on Tab, nor on a click elsewhere or on OK. Put in by ControlBase for
+		/// the process: before a Tab or a press of the mouse button reaches its control, the focused
+		/// NumericUpDown takes what is typed into it (a press inside the box itself leaves it be).
+		/// </summary>
+		internal class TypedUpDownFilter : IMessageFilter
+		{
+			public bool PreFilterMessage(ref Message m)
+			{
+				const int WM_KEYDOWN = 0x0100, WM_LBUTTONDOWN = 0x0201;
+				bool tab = m.Msg == WM_KEYDOWN && (Keys)(int)m.WParam == Keys.Tab;
+				Control c = tab || m.Msg == WM_LBUTTONDOWN ? Control.FromHandle(m.HWnd) : null;
+				NumericUpDown box = c != null && c.FindForm() != null ? FocusedUpDown(c.FindForm()) : null;
+				decimal v;
+				if( box != null && (tab || !box.Contains(c)) && decimal.TryParse(box.Text, out v) )
+					box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, v));
+				return false;
+			}
+
+			private static NumericUpDown FocusedUpDown(Control parent)
+			{
+				foreach( Control c in parent.Controls )
+					if( c.ContainsFocus )
+						return c as NumericUpDown ?? FocusedUpDown(c);
+				return null;
+			}
+		}
+
 		private void txtValue_KeyDown(object sender, KeyEventArgs e)
 		{
 			if( e.KeyCode == Keys.Enter )
