@@ -385,30 +385,13 @@ Public Class FZFlowTests
         Try
             AnswerDialog(Sub() Press(Ctl(Of Control)(form, "btnChangeAllFigureLocate")),
                          Sub(dlg)
-                             Ctl(Of NumericUpDown)(dlg, "nudMoveX").Value = 5
-                             Ctl(Of NumericUpDown)(dlg, "nudMoveY").Value = -3
-                             Press(Ctl(Of Control)(dlg, "btnOK"))
-                         End Sub)
-            Assert.Equal({(1 << 16) Or 24, 8, 15, 17, 115, 117}, SetupUITest.StoredFigure(1, 0))
-        Finally
-            CloseScreen(form)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub OneDigitTypedShiftMovesTheFigures()
-        ' Issue 37: "5" typed over the 0 shown, then MenuOK pressed with the mouse.
-        MakeScene("Search")
-        FZ_FormBase.FZ_FormBase.SetUnitFigure(1, 0, New Integer() {(1 << 16) Or 24, 8, 100, 106, 300, 306})
-        Dim form As FZ_FlowForm = OpenFlow()
-        Try
-            AnswerDialog(Sub() Press(Ctl(Of Control)(form, "btnChangeAllFigureLocate")),
-                         Sub(dlg)
+                             ' Issue 37: "5" typed over the 0 shown, then MenuOK pressed with the mouse.
                              SetupUITest.TypeInto(dlg, Ctl(Of NumericUpDown)(dlg, "nudMoveX"), "5")
+                             Ctl(Of NumericUpDown)(dlg, "nudMoveY").Value = -3
                              SetupUITest.Post(Ctl(Of Control)(dlg, "btnOK"), &H201)
                              SetupUITest.Post(Ctl(Of Control)(dlg, "btnOK"), &H202)
                          End Sub)
-            Assert.Equal({(1 << 16) Or 24, 8, 105, 106, 305, 306}, SetupUITest.StoredFigure(1, 0))
+            Assert.Equal({(1 << 16) Or 24, 8, 15, 17, 115, 117}, SetupUITest.StoredFigure(1, 0))
         Finally
             CloseScreen(form)
         End Try
