@@ -2853,12 +2853,23 @@ static int kind_values(int kind)
     }
     return -1;
 }
+/* the kind of item i of the figure record f, 0 when there is none */
+static int item_kind(const Fig *f, int item)
+{
+    int i, n, pos = 1;
+    for (i = 0; f && i < (int)((uint32_t)f->w[0] >> 16) && pos < f->n; i++, pos += n + 1) {
+        n = kind_values(f->w[pos] & 0xFFFF);
+        if (n < 0 || pos + n >= f->n) break;
+        if (i == item) return f->w[pos] & 0xFFFF;
+    }
+    return 0;
+}
 /* 1 when key is such an ident of a SetUnitFigure unit, its kind in *out */
 static int figure_type(int unitNo, const char *key, double *out)
 {
     Unit *u, *t = NULL;
     Fig *f = NULL;
-    int item, i, n, pos = 1;
+    int item;
     if (strncasecmp(key, "figureType", 10) || strspn(key + 10, "0123456789") != strlen(key + 10)) return 0;
     rd();
     u = cur_unit(unitNo);
@@ -2866,12 +2877,7 @@ static int figure_type(int unitNo, const char *key, double *out)
     item = key[10] ? atoi(key + 10) : (int)data_val(u, "targetFigureNo");
     t = cur_unit((int)data_val(u, "targetUnitNo"));
     if (t) f = fig_find(t, (int)data_val(u, "registFigureNo"));
-    *out = 0;
-    for (i = 0; f && i < (int)((uint32_t)f->w[0] >> 16) && pos < f->n; i++, pos += n + 1) {
-        n = kind_values(f->w[pos] & 0xFFFF);
-        if (n < 0 || pos + n >= f->n) break;
-        if (i == item) { *out = f->w[pos] & 0xFFFF; break; }
-    }
+    *out = item_kind(f, item);
     rd_end();
     return 1;
 }
@@ -2885,7 +2891,7 @@ static void model_figure(Unit *u, int figureNo)
 }
 
 /* -- CheckCircle, read by 038, and checkMeasurementType, read by 030 and 058: the kind of the
-      unit's region (figure 0), its items walked as for figureType.  CheckCircle is 1 when every
+      unit's region (figure 0), the kinds of its items.  CheckCircle is 1 when every
       item is a circle (32); checkMeasurementType is 1 when every item is an area, a rectangle (8),
       ellipse (16) or circle (32), and 0 with a line (4) or ring (64) with width, which the core
       inspects along the line.  Both are 0 with no item. -- */
@@ -2893,17 +2899,13 @@ static int region_kind(int unitNo, const char *key, double *out)
 {
     Unit *u;
     Fig *f = NULL;
-    int i, n, pos = 1, kinds = 0, allowed;
+    int i, k, kinds = 0, allowed;
     if (strcasecmp(key, "CheckCircle") && strcasecmp(key, "checkMeasurementType")) return 0;
     allowed = !strcasecmp(key, "checkMeasurementType") ? 8 | 16 | 32 : 32;
     rd();
     u = cur_unit(unitNo);
     if (u) f = fig_find(u, 0);
-    for (i = 0; f && i < (int)((uint32_t)f->w[0] >> 16) && pos < f->n; i++, pos += n + 1) {
-        n = kind_values(f->w[pos] & 0xFFFF);
-        if (n < 0 || pos + n >= f->n) break;
-        kinds |= f->w[pos] & 0xFFFF;
-    }
+    for (i = 0; (k = item_kind(f, i)) != 0; i++) kinds |= k;
     *out = kinds && !(kinds & ~allowed);
     rd_end();
     return 1;
