@@ -106,8 +106,8 @@ Public Class ResultDisplayUITests
                                       Click(OwnButton(f, "btnEdit"))
                                       Dim color As Panel = Find(Of DisplaySet)(f, "displaySetF").Controls.OfType(Of Panel)().First()
                                       Dim judge As TextBox = color.Controls.OfType(Of TextBox)().First()
-                                      color.Controls.OfType(Of NumericUpDown)().ElementAt(3).Text = "4"
-                                      f.Activate()
+                                      TypeInto(f, color.Controls.OfType(Of NumericUpDown)().ElementAt(3), "4")
+                                      Post(judge, &H201)
                                       judge.Focus()
                                       judge.Text = "10+5"
                                       Click(Find(Of Control)(f, "btnPanelFOK"))

@@ -82,22 +82,15 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
-		/// DisplaySet・TextStyleSet の子 c に入力された値を取る（ImageButton のクリック、NumericBox.CommitFocused）。
-		/// NumericUpDown は Value を読むと入力された文字を取り込み、ValueChanged を起こす。
+		/// DisplaySet・TextStyleSet の子 c が色判定パネルなら、入力された色判定文字列を取る（ImageButton のクリック、
+		/// NumericBox.CommitFocused）。NumericUpDown に入力された値はマウスのボタンを押したときに取られる
+		/// （NumericBox.TypedUpDownFilter）。
 		/// </summary>
 		internal static void Take(Control c)
 		{
 			StyleColorPanel panel = c as StyleColorPanel;
 			if( panel != null )
-			{
 				panel.TakeJudge(panel, EventArgs.Empty);
-				foreach( Control child in panel.Controls )
-					Take(child);
-			}
-			else if( c is NumericUpDown )
-			{
-				decimal typed = ((NumericUpDown)c).Value;
-			}
 		}
 
 		private void RefreshEnabled()
