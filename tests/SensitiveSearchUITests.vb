@@ -21,6 +21,22 @@ Public Class SensitiveSearchUITests
     End Sub
 
     <Fact>
+    Public Sub TheFigureButtonsAreNotUnderTheFormsOwnControls()
+        Run("SensitiveSearch", AddressOf Make,
+            Sub(f)
+                Dim figset As FigureSetControl = Find(Of FigureSetControl)(f, "figsetSetting")
+                ' A new unit opens in edit mode, with the form's MakeModel check box over the box.
+                Dim delete As Button = Find(Of Button)(figset, "btnDelete")
+                Assert.Same(delete, ControlAtCentre(delete))
+                ' With a model registered the red area caution shows over it.
+                DrawRegion(figset, Find(Of SetupImageWindow)(f, "imgMain"))
+                Assert.True(Find(Of Control)(f, "lblAreaCautionMes").Visible)
+                Dim edit As Button = Find(Of Button)(figset, "btnEdit")
+                Assert.Same(edit, ControlAtCentre(edit))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SubAreasAreSetOnTheSensitiveModelPage()
         Dim unit As Integer = Run("SensitiveSearch", AddressOf Make,
                                   Sub(f)

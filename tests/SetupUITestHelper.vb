@@ -188,6 +188,20 @@ Friend Module SetupUITest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' The control a click at the centre of ctl reaches: the topmost visible control of its form there.
+    ''' </summary>
+    Function ControlAtCentre(ByVal ctl As Control) As Control
+        Dim at As Control = ctl.FindForm()
+        Dim pt As Point = ctl.PointToScreen(New Point(ctl.Width \ 2, ctl.Height \ 2))
+        Do
+            Dim inner As Point = at.PointToClient(pt)
+            Dim child As Control = at.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.Visible AndAlso c.Bounds.Contains(inner))
+            If child Is Nothing Then Return at
+            at = child
+        Loop
+    End Function
+
     Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True)(0), T)
     End Function

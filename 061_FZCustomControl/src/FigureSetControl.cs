@@ -38,6 +38,12 @@ namespace FZ_CustomControl
 		private const int HANDLE = 4;
 
 		/// <summary>
+		/// Height the buttons, rows and list are laid out in: 059 and 060 put their own controls
+		/// over the box from 276 px down.
+		/// </summary>
+		private const int LAYOUT_HEIGHT = 272;
+
+		/// <summary>
 		/// Kinds offered by the kind buttons, in FigureKind order (0 rectangle, 1 ellipse, 2 line,
 		/// 3 circle).
 		/// </summary>
@@ -136,6 +142,7 @@ namespace FZ_CustomControl
 		private int newKind = KIND_RECT;
 		private SetupImageWindow imageWindow = null;
 		private SetupImageWindow registeredWindow = null;
+		private Control layoutParent = null;
 
 		/// <summary>
 		/// Items shown and edited; backup holds them as they were when editing started.
@@ -534,31 +541,74 @@ namespace FZ_CustomControl
 		}
 
 		/// <summary>
-		/// Caution on top, the item list, then a row of kind buttons and NOT, then Delete / Edit
-		/// or OK / Cancel.
+		/// Caution on top, then Delete / Edit or OK / Cancel and the row of kind buttons and NOT,
+		/// below what the host form shows over the box there, then the item list, all within the
+		/// upper LAYOUT_HEIGHT pixels.
 		/// </summary>
 		protected override void OnLayout(LayoutEventArgs e)
 		{
 			base.OnLayout(e);
 			if( lstFigure == null )
 				return;
-			int w = ClientSize.Width, h = ClientSize.Height;
+			int w = ClientSize.Width, h = Math.Min(ClientSize.Height, LAYOUT_HEIGHT);
 			int top = lblCaution.Visible ? lblCaution.Height : 0;
 			int row = 32, gap = 4;
-			int listH = Math.Max(row, h - top - 2 * (row + gap) - gap);
-			lstFigure.SetBounds(gap, top + gap, w - 2 * gap, listH);
-			int y = top + gap + listH + gap;
+			int y = ClearTop(top + gap, 2 * row + gap);
+			int bw2 = (w - gap * 4) / 3;
+			btnDelete.SetBounds(gap, y, bw2, row);
+			btnEdit.SetBounds(gap + 2 * (bw2 + gap), y, bw2, row);
+			btnOK.SetBounds(gap + (bw2 + gap), y, bw2, row);
+			btnCancel.SetBounds(gap + 2 * (bw2 + gap), y, bw2, row);
+			y += row + gap;
 			int n = rdoKind.Length + 1;
 			int bw = (w - gap * (n + 1)) / n;
 			for( int i = 0; i < rdoKind.Length; i++ )
 				rdoKind[i].SetBounds(gap + i * (bw + gap), y, bw, row);
 			chkNot.SetBounds(gap + rdoKind.Length * (bw + gap), y, bw, row);
 			y += row + gap;
-			int bw2 = (w - gap * 4) / 3;
-			btnDelete.SetBounds(gap, y, bw2, row);
-			btnEdit.SetBounds(gap + 2 * (bw2 + gap), y, bw2, row);
-			btnOK.SetBounds(gap + (bw2 + gap), y, bw2, row);
-			btnCancel.SetBounds(gap + 2 * (bw2 + gap), y, bw2, row);
+			lstFigure.SetBounds(gap, y, w - 2 * gap, Math.Max(row, h - y - gap));
+		}
+
+		/// <summary>
+		/// First y from y on where a band of the height lies clear of the visible controls the
+		/// parent shows over the box (010's and 045's buttons beside it, 059's and 060's below
+		/// it). Controls reaching below LAYOUT_HEIGHT are left out: those over the whole box are
+		/// shown in its place (002), and the rest lie below the band.
+		/// </summary>
+		private int ClearTop(int y, int height)
+		{
+			if( Parent == null )
+				return y;
+			int index = Parent.Controls.GetChildIndex(this);
+			for( int i = 0; i < index; i++ )
+			{
+				Control c = Parent.Controls[i];
+				Rectangle r = new Rectangle(c.Left - Left, c.Top - Top, c.Width, c.Height);
+				if( c.Visible && r.Bottom < LAYOUT_HEIGHT && r.IntersectsWith(new Rectangle(0, y, Width, height)) )
+				{
+					y = r.Bottom + 4;
+					i = -1;
+				}
+			}
+			return y;
+		}
+
+		/// <summary>
+		/// The host shows, hides or moves its own controls over the box: the rows follow.
+		/// </summary>
+		private void Parent_Layout(object sender, LayoutEventArgs e)
+		{
+			PerformLayout();
+		}
+
+		protected override void OnParentChanged(EventArgs e)
+		{
+			base.OnParentChanged(e);
+			if( layoutParent != null )
+				layoutParent.Layout -= new LayoutEventHandler(Parent_Layout);
+			layoutParent = Parent;
+			if( layoutParent != null )
+				layoutParent.Layout += new LayoutEventHandler(Parent_Layout);
 		}
 
 		private void UpdateButtons()
