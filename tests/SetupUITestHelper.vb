@@ -195,8 +195,7 @@ Friend Module SetupUITest
         Dim at As Control = ctl.FindForm()
         Dim pt As Point = ctl.PointToScreen(New Point(ctl.Width \ 2, ctl.Height \ 2))
         Do
-            Dim inner As Point = at.PointToClient(pt)
-            Dim child As Control = at.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.Visible AndAlso c.Bounds.Contains(inner))
+            Dim child As Control = at.GetChildAtPoint(at.PointToClient(pt), GetChildAtPointSkip.Invisible)
             If child Is Nothing Then Return at
             at = child
         Loop
