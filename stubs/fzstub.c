@@ -1745,6 +1745,7 @@ static double disabled_areas(int unitNo);
 static int figure_type(int unitNo, const char *key, double *out);
 static int region_kind(int unitNo, const char *key, double *out);
 static void model_figure(Unit *u, int figureNo);
+static int item_kind(const Fig *f, int item);
 EXPORT int32_t GetUnitDataN2(int32_t unitNo, const uint16_t *ident, double *data)
 {
     char *k = u16to8(ident);
@@ -1802,7 +1803,7 @@ EXPORT int32_t GetUnitFigure0(int32_t unitNo, int32_t figureNo, int32_t *type, i
     if (f && f->n > 0) { w = f->w; n = f->n; }      /* a figure never set is one word 0 */
     block = low_alloc(n * sizeof(int32_t));
     if (block) memcpy(block, w, n * sizeof(int32_t));
-    if (type) *type = (uint32_t)w[0] >> 16;
+    if (type) *type = item_kind(f, 0);                /* the kind of its first item, as FigureKind takes it */
     if (figureSize) *figureSize = block ? n * 4 : 0;
     if (commData) *commData = block;
     rd_end();

@@ -69,6 +69,13 @@ Public Class DefectUITests
     End Sub
 
     <Fact>
+    Public Sub AStoredRectangleRegionReopensWithTheRectangleKind()
+        Run("Defect", AddressOf Make,
+            Sub(f) Assert.True(Find(Of RadioButton)(Find(Of FigureSetControl)(f, "figsetSetting"), "rdoKind0").Checked),
+            prepare:=Sub(u) FZ_FormBase.FZ_FormBase.SetUnitFigure(u, 0, New Integer() {(1 << 16) Or 24, 8, 100, 80, 300, 240}))
+    End Sub
+
+    <Fact>
     Public Sub TestMeasurementShowsTheResults()
         Run("Defect", AddressOf Make, Sub(f)
                                          Dim u As Integer = ProcItemForm.Initialize.unitNo
