@@ -211,7 +211,7 @@ Partial Public Class NormalForm
                 End If
 
                 ' コンテクストメニューを表示
-                ContextAreaEnabled.Show(imgMain, Me.PointToClient(New Point(e.X, e.Y)))
+                ContextAreaEnabled.Show(imgMain, New Point(e.X, e.Y))
             End If
         End If
     End Sub
