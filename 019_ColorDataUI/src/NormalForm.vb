@@ -45,11 +45,11 @@ Public Class NormalForm
             ' カラー
             MonoColor = 1
             Me.cbStandard.Visible = False
-            Me.btnMonoColor.Text = "カラーに変更"
+            Me.btnMonoColor.Text = "モノクロに変更"
         Else
             MonoColor = 0
             Me.cbStandard.Visible = True
-            Me.btnMonoColor.Text = "モノクロに変更"
+            Me.btnMonoColor.Text = "カラーに変更"
         End If
 
         ' ユーザ情報セット
