@@ -355,6 +355,7 @@ Partial Public Class NormalForm
         ' example, copying slot 5 to slot 12 sends 50012, and slots up to 99 never collide.
         MyClass.UnitDataN("copy") = copyFromUnitNo * 10000 + innerUnitNo
         RefreshListView()
+        imgMain.Refresh()
     End Sub
 #End Region
 
