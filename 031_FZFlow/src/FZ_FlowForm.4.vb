@@ -452,7 +452,7 @@ Partial Public Class FZ_FlowForm
             ' When the last unit is not a folder end, only the folder start is removed, and 1
             ' is counted.
             If GetUnitItemIdent(m_UnitItem.last_unitno) <> FOLDER_ED Then
-                DeleteUnit(m_UnitItem.UnitNo)
+                If DeleteUnit(m_UnitItem.UnitNo) <> 0 Then Return 0
                 m_Result = 1
                 Return m_Result
             Else
