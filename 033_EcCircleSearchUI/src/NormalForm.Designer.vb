@@ -1324,7 +1324,7 @@ Partial Public Class NormalForm
         '
         'lblMeasAngle
         '
-        Me.lblMeasAngle.DataIdent = "correlation"
+        Me.lblMeasAngle.DataIdent = "radius"
         Me.lblMeasAngle.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblMeasAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAngle.Location = New System.Drawing.Point(139, 169)
