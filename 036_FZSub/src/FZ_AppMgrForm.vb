@@ -133,6 +133,7 @@ Public Class FZ_AppMgrForm
             ' LCDバックライトを消します。
             SetLcdBacklight(0)
             lcdOK.ShowDialog()
+            lcdOK.Dispose()
 
         End If
         lcdDlg.Dispose()
