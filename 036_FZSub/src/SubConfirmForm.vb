@@ -51,6 +51,7 @@ Public Class SubConfirmForm
         ' The text is measured in the label's own font, so changing the font changes the form
         ' size.
         Dim s As System.Drawing.SizeF = Gr.MeasureString(lblMessage.Text, lblMessage.Font)
+        Gr.Dispose()
 
         ' ボタンに収まる程度のサイズをセットする
         If s.Width < 220 Then s.Width = 220
