@@ -462,7 +462,17 @@ Partial Public Class FZ_AdjustmentForm
             result = 0
         ElseIf argumentCount > 0 Then
             '/// éÛêM
-            Select Case CInt(argumentVisual(0))
+            Dim aValue As Integer
+            Try
+                aValue = CInt(argumentVisual(0))
+            Catch ex As InvalidCastException
+                result = -2
+                Exit Sub
+            Catch ex As OverflowException
+                result = -2
+                Exit Sub
+            End Try
+            Select Case aValue
                 Case 0
                     aMode = IMG_MODE.THROUGH
                 Case 1
