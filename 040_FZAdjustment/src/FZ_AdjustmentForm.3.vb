@@ -933,6 +933,7 @@ Partial Public Class FZ_AdjustmentForm
         Me.lblPLCError.Text = GetText("ErrorPLCLink")
 
         Me.lblImgLayout.Text = GetText("MenuDisplayNumber")
+        Me.cmbDispNum.Items.Clear()
         Me.cmbDispNum.Items.Add(GetText("MenuOneImage"))
         Me.cmbDispNum.Items.Add(GetText("MenuTwoImages"))
         Me.cmbDispNum.Items.Add(GetText("MenuFourImages"))
@@ -947,6 +948,7 @@ Partial Public Class FZ_AdjustmentForm
         Me.lblSubImageMsg.Text = GetText("ImageDisplaySubImage")
         ' The item order must match the index tests in cmbImgMode_SelectedIndexChanged: 0 THROUGH,
         ' 1 FREEZE, 2 LAST_NG.
+        Me.cmbImgMode.Items.Clear()
         Me.cmbImgMode.Items.Add(GetText("MenuThrough"))
         Me.cmbImgMode.Items.Add(GetText("MenuFreeze"))
         Me.cmbImgMode.Items.Add(GetText("MenuLastNG"))
@@ -955,6 +957,7 @@ Partial Public Class FZ_AdjustmentForm
         Me.lblPosition.Text = GetText("MenuPositionView")
         ' The loop is inclusive, so ViewSubImageCount 4 gives five entries numbered 0 to 4. This
         ' lets any SubNo up to ViewSubImageCount be used as an index.
+        cmbSubImage.Items.Clear()
         For j As Integer = 0 To ViewSubImageCount
             cmbSubImage.Items.Add(GetText("ImgaeDisplaySubImgNo") & j)
         Next
