@@ -171,6 +171,7 @@ Partial Public Class FZ_OperationForm
         w = CInt(g.MeasureString(lblScene.Text, lblScene.Font).Width)
         Me.lblScene.Left = width2 - w
         Me.lblScene.Width = w
+        g.Dispose()
 
     End Sub
 
@@ -395,7 +396,14 @@ Partial Public Class FZ_OperationForm
             result = 0
         ElseIf argumentCount > 0 Then
             Dim imgMode As IMG_MODE
-            Select Case CInt(argumentVisual(0))
+            Dim argMode As Integer
+            Try
+                argMode = CInt(argumentVisual(0))
+            Catch ex As Exception
+                result = -2
+                Exit Sub
+            End Try
+            Select Case argMode
                 Case 0
                     imgMode = IMG_MODE.Through
                 Case 1
