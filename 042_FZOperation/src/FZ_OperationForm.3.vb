@@ -260,6 +260,7 @@ Partial Public Class FZ_OperationForm
                     Catch ex As Exception
                         Dim strTitle As String = GetText("ErrorTitle")
                         Dim strMessage As String = GetText("ErrorMemory1") & vbNewLine & GetText("ErrorMemory2")
+                        ShowMsg(strTitle, strMessage, ConfirmForm.BUTTON_TYPE.OK, False)
                     End Try
                 Case "SC_SCNCHANGE"
 					Dim objChangeForm As New FZ_PanDASupport.SceneSwitchForm
