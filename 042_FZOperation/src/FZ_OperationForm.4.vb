@@ -456,12 +456,12 @@ Partial Public Class FZ_OperationForm
         End If
         ' ReDim n makes n + 1 slots, room for the spare plus tmpCount entries.
         ReDim m_FuncID(tmpCount)
+        ReDim m_FuncName(tmpCount)
 
         '予備機能を追加
         m_FuncID(0) = GetShortcutID(-1)
         m_FuncName(0) = GetText(m_FuncID(0))
-        ' From here on m_FuncCount counts filled entries, not known functions. The m_FuncName size
-        ' above used the earlier meaning.
+        ' From here on m_FuncCount counts filled entries, not known functions.
         m_FuncCount = 1
 
         '設定からキーを参照し、機能と対応付けしていく
@@ -594,6 +594,7 @@ Partial Public Class FZ_OperationForm
         sizeY = g.MeasureString(lblPLCError.Text, lblPLCError.Font)
         lblPLCError.Width = CInt(sizeY.Width)
         lblPLCError.Height = CInt(sizeY.Height)
+        g.Dispose()
 
         ' Both error labels were hidden above. Their configured visibility is only kept here in
         ' the flags for later use.
@@ -635,6 +636,7 @@ Partial Public Class FZ_OperationForm
         x = CInt(g1.MeasureString(lblScene.Text, lblScene.Font).Width)
         lblScene.Left = edges2 - x
         lblScene.Width = x
+        g1.Dispose()
     End Sub
 
     ''' <summary>
