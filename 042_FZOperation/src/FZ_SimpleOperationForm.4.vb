@@ -200,6 +200,7 @@ Partial Public Class FZ_SimpleOperationForm
         SinLblFnt = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode3.Font)
         lblImageMode3.Width = SinLblFnt.Width
         lblImageMode3.Height = SinLblFnt.Height
+        DGraph.Dispose()
 
         'エラー表示フラグ
         blnErrorVisible = Ctlpro.ErrorFastVisible
