@@ -194,6 +194,7 @@ Partial Public Class FZ_SimpleOperationForm
     intLabelWidth = CInt(grSceneGroup.MeasureString(Me.lblScene.Text, Me.lblScene.Font).Width)
     Me.lblScene.Left = intSceneRight - intLabelWidth
     Me.lblScene.Width = intLabelWidth
+    grSceneGroup.Dispose()
 
   End Sub
 
@@ -402,7 +403,18 @@ Partial Public Class FZ_SimpleOperationForm
       '開くべきイメージ
       Dim IntImageMode As FZ_SharedClass.IMG_MODE
 
-      Select Case CInt(argumentVisual(0))
+      Dim intCode As Integer
+      Try
+        intCode = CInt(argumentVisual(0))
+      Catch ex As InvalidCastException
+        result = -2
+        Exit Sub
+      Catch ex As OverflowException
+        result = -2
+        Exit Sub
+      End Try
+
+      Select Case intCode
         Case 0
           IntImageMode = FZ_SharedClass.IMG_MODE.Through
         Case 1
