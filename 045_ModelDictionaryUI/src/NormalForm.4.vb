@@ -147,9 +147,12 @@ Partial Public Class NormalForm
         UnitDataN("operateIndexNo") = Me.paramIndex
         ' These controls' ValueChanged handlers write values back into UnitDataN. With cbAllSet
         ' checked, a change raised here is copied to every character.
-        Me.vsCorr.Value = UnitDataN("lowerCorrelation")
-        Me.vsRCand.Value = UnitDataN("roughCandidate")
-        Me.vsDCand.Value = UnitDataN("detailCandidate")
+        Dim dCorr As Double = UnitDataN("lowerCorrelation")
+        Dim dRCand As Double = UnitDataN("roughCandidate")
+        Dim dDCand As Double = UnitDataN("detailCandidate")
+        Me.vsCorr.Value = dCorr
+        Me.vsRCand.Value = dRCand
+        Me.vsDCand.Value = dDCand
 
     End Sub
 
