@@ -255,7 +255,7 @@ Partial Public Class NormalForm
             If areano >= 0 Then
 
                 '演算窓のエリア有効無効を取得する
-                areano = areano / 2
+                areano = areano \ 2
                 ' MenuItemOff_Click and MenuItemOn_Click read the area number back from this
                 ' title. They take the text after the first colon, so the "AREA" text must end
                 ' with a colon, or Integer.Parse fails.
@@ -270,7 +270,7 @@ Partial Public Class NormalForm
                     Me.MenuItemOff.Checked = False
                     Me.MenuItemOn.Checked = True
                 End If
-                Me.ContextAreaEnabled.Show(Me.imgMain, Me.PointToClient(New Point(e.X, e.Y)))
+                Me.ContextAreaEnabled.Show(Me.imgMain, New Point(e.X, e.Y))
 
             End If
         End If
