@@ -259,10 +259,12 @@ Public Class FZ_FormBase
     End Function
 
     ''' <summary>
-    ''' Closes the handle held in textHandle. The field keeps its value after closing.
+    ''' Closes the handle held in textHandle. The field is reset to IntPtr.Zero after closing.
     ''' </summary>
     Public Function CloseTextData() As Integer
-        Return CloseTextData(textHandle)
+        Dim result As Integer = CloseTextData(textHandle)
+        textHandle = IntPtr.Zero
+        Return result
     End Function
 
     ''' <summary>
