@@ -71,6 +71,7 @@ Public Class SceneGroupMaintenanceForm
             ' Set last, so Paste starts disabled until Copy is pressed.
             CopySceneGroupNo = -1
         Catch ex As Exception
+            CopySceneGroupNo = -1
             Me.OpenTextData("LORLANIA-PanDASupport")
             ResourceTitle = Me.GetText("ErrorTitle")
             ResourceText = Me.GetText("ErrorMemory1") + vbNewLine + Me.GetText("ErrorMemory2")
