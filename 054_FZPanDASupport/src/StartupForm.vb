@@ -57,6 +57,7 @@ Public Class StartupForm
                 GetText("ErrorMemory2")
 
             FZ_SharedClass.ShowMsg(strCaption, strBody, ConfirmForm.BUTTON_TYPE.OK, False)
+            Me.Close()
         End Try
     End Sub
 
