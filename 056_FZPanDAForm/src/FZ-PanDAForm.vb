@@ -181,8 +181,7 @@ Public Class FZ_PanDAForm
     End Function
 
     Public Shared Function ClearMeasureData() As Integer
-        ClearMeasureData(-1)
-        Return Nothing
+        Return ClearMeasureData(-1)
     End Function
     Public Shared Function SetTextWindow(ByVal unitNo As Integer, ByVal visible As Integer) As Integer
         ' subNo and update are always passed as 0.
@@ -220,9 +219,16 @@ Public Class MeasureDisp
     Private Shared loadFlag As Boolean = False
 
     Public Sub New()
-        ' Instances are added to a shared list and never removed, so every instance created keeps
-        ' receiving events.
+        ' Instances are added to a shared list and stay there, receiving events, until they are
+        ' disposed.
         instance.Add(Me)
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            instance.Remove(Me)
+        End If
+        MyBase.Dispose(disposing)
     End Sub
 
 
