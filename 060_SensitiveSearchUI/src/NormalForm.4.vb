@@ -495,10 +495,10 @@ Partial Public Class NormalForm
             ' branch only runs when it did not, so only one message is shown.
             If DeformResions And Not (reg_result = 1) Then
                 ' 元に戻す
-                figsetSetting.SetFigureData(iFigSetting)
                 Dim iFigKind2 As Integer
                 GetUnitFigure(0, iFigKind2, iFigSetting)
                 figsetSetting.FigureKind = iFigKind2
+                figsetSetting.SetFigureData(iFigSetting)
 
                 FZ_CustomControl.MessageDialog.Show( _
                     GetText("Message2"), _
