@@ -286,7 +286,7 @@ Partial Public Class NormalForm
                     MenuItemColorData.Checked = 0
                     MenuItemOFF.Checked = 1
                 End If
-                ContextAreaEnabled.Show(imgMain, PointToClient(New Point(e.X + 35, e.Y + 35)))
+                ContextAreaEnabled.Show(imgMain, New Point(e.X + 35, e.Y + 35))
             End If
         End If
     End Sub
