@@ -358,6 +358,7 @@ Partial Public Class FZ_SimpleOperationForm
                     Catch ex As Exception
                         Dim title As String = GetText("ErrorTitle")
                         Dim msg As String = GetText("ErrorMemory1") & vbCrLf & GetText("ErrorMemory2")
+                        FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     End Try
 
 
