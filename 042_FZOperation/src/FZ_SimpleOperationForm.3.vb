@@ -1020,6 +1020,7 @@ Partial Public Class FZ_SimpleOperationForm
         ' Slot 0 plus up to rec configured entries fit in rec + 1 slots. An empty SHORTCUT_COUNT
         ' gives rec 0, leaving only the favourite.
         ReDim m_FuncID(rec)
+        ReDim m_FuncName(rec)
 
         ' Slot 0 is always the favourite. The count restarts at 1, so configured shortcuts follow
         ' it.
