@@ -831,6 +831,8 @@ Public Class FZMainTests
             Assert.Contains("DISPCOND 2 -> 0", Serial("SERIAL DISPCOND 2"))
             Assert.Equal(CDbl(FZ_SharedClass.IMG_MODE.LastNG), Window(1)(2))
             Assert.Contains("SendString SerialNormal 2", Serial("SERIAL DISPCOND"))
+            ' A mode that is no number is refused like an unknown one.
+            Assert.Contains("DISPCOND x -> -2", Serial("SERIAL DISPCOND x"))
             Dim file As String = Path.Combine(folder, "fzmain-adj.ini")
             Assert.Contains("SYSSAVE " & file & " -> 0", Serial("SERIAL SYSSAVE " & file))
             Assert.Contains("SYSLOAD " & file & " -> 0", Serial("SERIAL SYSLOAD " & file))

@@ -446,6 +446,7 @@ Public Class FZOperationTests
             Assert.Contains("SendString", Serial("SERIAL DISPCOND"))
             Assert.Contains(" 1" & vbLf, File.ReadAllText(Path.Combine(folder, "fzstub-reply.txt")).Split({"SERIAL"}, StringSplitOptions.None)(0))
             Assert.Contains("DISPCOND 5 -> -2", Serial("SERIAL DISPCOND 5"))
+            Assert.Contains("DISPCOND x -> -2", Serial("SERIAL DISPCOND x"))
 
             For Each pair As String() In {New String() {"SYSSAVE", "SYSLOAD", "fzmain-sys.ini"}, New String() {"BKDSAVE", "BKDLOAD", "fzmain.bkd"}}
                 Dim file As String = Path.Combine(folder, pair(2))
@@ -498,6 +499,7 @@ Public Class FZOperationTests
             Ctl(Of ComboBox)(form, "cmbDispNum").SelectedIndex = 2
             ' Every window through (DISPCOND 0), then the last NG mode for window 3 only.
             Assert.Contains("DISPCOND 0 -> 0", Serial("SERIAL DISPCOND 0"))
+            Assert.Contains("DISPCOND x -> -2", Serial("SERIAL DISPCOND x"))
             ClickImage(form, 3)
             Using dialog As Timer = Answer(Of ChangeImageModeForm)(Sub(f)
                                                                        Ctl(Of ComboBox)(f, "cmbImageMode").SelectedValue = CInt(FZ_SharedClass.IMG_MODE.LastNG)
