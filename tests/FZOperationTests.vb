@@ -277,6 +277,29 @@ Public Class FZOperationTests
     End Sub
 
     <Fact>
+    Public Sub EveryShortcutEntryGetsAButtonAlsoWhenAFunctionIsListedTwice()
+        ' The 14 functions, then the measure function twice more (the simple screen leaves out SC_NONSTOP).
+        For Each pair As Tuple(Of Func(Of Form), Integer) In {Tuple.Create(Of Func(Of Form), Integer)(Function() New FZ_OperationForm(), 16),
+                                                              Tuple.Create(Of Func(Of Form), Integer)(Function() New FZ_SimpleOperationForm(), 15)}
+            Dim make As Func(Of Form) = pair.Item1
+            Dim form As Form
+            Using errors As Timer = Confirm("btnOK")
+                form = OpenScreen(Function()
+                                      FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "SHORTCUT_FUNC14", "SC_MEASURE")
+                                      FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "SHORTCUT_FUNC15", "SC_MEASURE")
+                                      FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "SHORTCUT_COUNT", "16")
+                                      Return make()
+                                  End Function)
+            End Using
+            Try
+                Assert.NotEmpty(form.Controls.Find("btnCallExtFnc" & pair.Item2, True))
+            Finally
+                CloseScreen(form)
+            End Try
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SceneChangeShortcutSwitchesTheScene()
         Dim form As FZ_OperationForm = OpenOperation()
         Dim scene As Integer = FZ_PanDAForm.FZ_PanDAForm.GetSceneNo()
