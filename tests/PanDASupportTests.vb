@@ -81,6 +81,33 @@ Public Class PanDASupportTests
     End Sub
 
     <Fact>
+    Public Sub StartupFormThatCannotLoadTheStoredSettingsClosesAfterTheError()
+        Dim data As New Startup_SystemData
+        data.Load()
+        Dim scene As Integer = data.InitialSceneNo
+        data.InitialSceneNo = 999
+        data.Save()
+        Dim shown As New List(Of String)
+        Dim leftOpen As Boolean = False
+        Try
+            Using tmr As Timer = AnswerConfirm("btnOK", shown), form As New StartupForm("FZ2"), late As New Timer() With {.Interval = 2000}
+                AddHandler late.Tick, Sub()
+                                          late.Stop()
+                                          leftOpen = form.Visible
+                                          form.Close()
+                                      End Sub
+                late.Start()
+                form.ShowDialog()
+            End Using
+        Finally
+            data.InitialSceneNo = scene
+            data.Save()
+        End Try
+        Assert.Equal(1, shown.Count)
+        Assert.False(leftOpen)
+    End Sub
+
+    <Fact>
     Public Sub StartupFormListsTheModulesAndStoresTheOneChosen()
         FZ_FormBase.FZ_FormBase.SetSystemData("IoModule", "ioIdent2", "UdpNormal")
         Using tmr As Timer = AnswerConfirm("btnOK", New List(Of String))
