@@ -49,7 +49,7 @@ Public Class EdgePositionUITests
 
     <Fact>
     Public Sub OneDigitColourWidthIsTakenOnTab()
-        ' Issue 37: "5" typed into the R width over the 0 shown, then Tab.
+        ' "5" typed into the R width over the 0 shown, then Tab.
         Run("EdgePosition", AddressOf Make,
             Sub(f)
                 Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1

@@ -5,7 +5,7 @@ Imports FZ_CustomControl
 Imports FZ_Tests.MainScreen
 
 ''' <summary>
-''' Issue 12: FZ-Flow.exe's flow editor (031 FZ_FlowForm) on the stand-in's current scene, driven
+''' FZ-Flow.exe's flow editor (031 FZ_FlowForm) on the stand-in's current scene, driven
 ''' through its buttons, check boxes, item tree and flow lists as the user drives them, and read
 ''' back through the stand-in.
 ''' </summary>
@@ -385,7 +385,7 @@ Public Class FZFlowTests
         Try
             AnswerDialog(Sub() Press(Ctl(Of Control)(form, "btnChangeAllFigureLocate")),
                          Sub(dlg)
-                             ' Issue 37: "5" typed over the 0 shown, then MenuOK pressed with the mouse.
+                             ' "5" typed over the 0 shown, then MenuOK pressed with the mouse.
                              SetupUITest.TypeInto(dlg, Ctl(Of NumericUpDown)(dlg, "nudMoveX"), "5")
                              Ctl(Of NumericUpDown)(dlg, "nudMoveY").Value = -3
                              SetupUITest.Post(Ctl(Of Control)(dlg, "btnOK"), &H201)

@@ -178,7 +178,7 @@ Friend NotInheritable Class MainScreen
 End Class
 
 ''' <summary>
-''' Issue 9: FZ-Main.exe's start (FZ_Application.Main) and the adjustment screen (040), driven
+''' FZ-Main.exe's start (FZ_Application.Main) and the adjustment screen (040), driven
 ''' through its buttons, menu items and dialogs.
 ''' </summary>
 Public Class FZMainTests
@@ -604,7 +604,7 @@ Public Class FZMainTests
     Private Declare Function XCloseDisplay Lib "libX11" (ByVal display As IntPtr) As Integer
 
     ''' <summary>
-    ''' Issue 20: a press on the flow list's item button (Mono grabs the pointer for the pressed
+    ''' A press on the flow list's item button (Mono grabs the pointer for the pressed
     ''' list) starts the setup program with the pointer free for it, and the list holds no capture after.
     ''' </summary>
     <Fact>

@@ -4,7 +4,7 @@ Imports FZ_PanDASupport
 Imports FZ_Tests.MainScreen
 
 ''' <summary>
-''' Issue 10: the operation screens of FZ-Main (042), FZ_OperationForm and FZ_SimpleOperationForm,
+''' The operation screens of FZ-Main (042), FZ_OperationForm and FZ_SimpleOperationForm,
 ''' driven through their panel buttons, image windows, shortcut buttons and serial commands.
 ''' </summary>
 Public Class FZOperationTests

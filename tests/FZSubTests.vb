@@ -5,7 +5,7 @@ Imports FZ_PanDASupport
 Imports FZ_Tests.MainScreen
 
 ''' <summary>
-''' Issue 13: FZ-Sub.exe's bar (036 FZ_AppMgrForm) driven through its buttons and through an error
+''' FZ-Sub.exe's bar (036 FZ_AppMgrForm) driven through its buttons and through an error
 ''' the stand-in reports, read back through the stand-in (system data, ports, capture folder, and
 ''' the device calls it notes in fzstub-reply.txt).
 ''' </summary>
@@ -178,7 +178,7 @@ Public Class FZSubTests
     End Sub
 
     ''' <summary>
-    ''' Issue 39: the core reports an error to every running program with an error window, not only
+    ''' The core reports an error to every running program with an error window, not only
     ''' to the first that reads it: with a second FZ-Sub.exe running, one error line is answered twice.
     ''' </summary>
     <Fact>

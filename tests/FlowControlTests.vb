@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FZ_CustomControl
 
 ''' <summary>
-''' 061 (issue 6): the flow list made from the stand-in's scene, typing on the keyboard screen, and
+''' 061: the flow list made from the stand-in's scene, typing on the keyboard screen, and
 ''' an expression entered in a CalculationBox stored in the unit.
 ''' </summary>
 Public Class FlowControlTests

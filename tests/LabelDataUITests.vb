@@ -36,7 +36,7 @@ Public Class LabelDataUITests
 
     <Fact>
     Public Sub TypedLimitIsTakenByAClickOnOkAndDroppedByCancel()
-        ' Issue 26: typed into the upper area box, no Enter, then the button clicked (the focus
+        ' Typed into the upper area box, no Enter, then the button clicked (the focus
         ' stays in the box).
         For Each button As String In {"btnCancel", "btnOK"}
             Dim unit As Integer = Run("LabelData", AddressOf Make, Sub(f)

@@ -99,7 +99,7 @@ Public Class ResultDisplayUITests
 
     <Fact>
     Public Sub TypedJudgementIsTakenByAClickOnPanelOk()
-        ' Issue 31: the judgement string and the lower limit typed, no Enter or Tab, then the panel's
+        ' The judgement string and the lower limit typed, no Enter or Tab, then the panel's
         ' OK and the program's OK clicked (the focus stays in the string box).
         Dim unit As Integer = Run("ResultDisplay", AddressOf Make,
                                   Sub(f)

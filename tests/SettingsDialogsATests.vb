@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports FZ_PanDASupport
 
 ''' <summary>
-''' Issue 8 (first half): the settings dialogs of the adjustment screen's Measure, Data and System
+''' The settings dialogs of the adjustment screen's Measure, Data and System
 ''' (camera) menus, opened from their menu items on the adjustment screen, a setting changed, OK
 ''' pressed, and the stored value read back through the stand-in. The IEEE1394 camera dialog is
 ''' opened modally on its own.

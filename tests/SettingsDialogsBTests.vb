@@ -5,7 +5,7 @@ Imports FZ_Adjustment
 Imports FZ_Tests.MainScreen
 
 ''' <summary>
-''' Issue 8, System menu: each settings dialog, opened through its menu item on the adjustment
+''' System menu: each settings dialog, opened through its menu item on the adjustment
 ''' screen, shows the stored settings, stores what was changed on OK where its callers read it, and
 ''' nothing on Cancel.
 ''' </summary>

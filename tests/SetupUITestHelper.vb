@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Issues 14 and 15: a setup program's form opened on a unit of its kind as its Main opens it,
+''' A setup program's form opened on a unit of its kind as its Main opens it,
 ''' its buttons pressed, and the unit's data read back through the stand-in.
 ''' </summary>
 Friend Module SetupUITest
