@@ -670,7 +670,7 @@ Partial Public Class FZ_AdjustmentForm
     '   画像表示部のクリック処理
     '【履歴】
     '   2008.xx.xx
-    Private Sub pnlImageWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnlDetailResult.Click
+    Private Sub pnlDetailResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnlDetailResult.Click
         ' A click on this panel clears the active window selection.
         ImageWindow_Click(0)
     End Sub
