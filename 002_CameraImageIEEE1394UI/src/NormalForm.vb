@@ -450,15 +450,15 @@ Public Class NormalForm
         Dim correctFlag As Boolean
         ' データ数が一致するかチェックする
         correctFlag = True
-        Dim aryNum As Integer
-        Dim index As Integer
+        Dim oldSize As Integer
+        Dim newSize As Integer
         ' The low 16 bits of element 0 hold the data count, and both figure states must have the
         ' same count before their elements are compared.
-        aryNum = oldData(0) And &HFFFF
-        index = newData(0) And &HFFFF
-        If aryNum = index Then
+        oldSize = oldData(0) And &HFFFF
+        newSize = newData(0) And &HFFFF
+        If oldSize = newSize Then
             ' 図形登録項目数のデータ数だけチェックする（面積、暫定中心座標、輪郭コード、内接円）
-            Dim cnt As Integer = Math.Ceiling(index / 4)
+            Dim cnt As Integer = Math.Ceiling(newSize / 4)
             For i As Integer = 0 To cnt - 1
                 If oldData(i) <> newData(i) Then
                     correctFlag = False
@@ -480,7 +480,7 @@ Public Class NormalForm
     End Sub
 
     ' 指定法変更
-    Private Sub rdoPoint_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoPoint.CheckedChanged, rdoVal.CheckedChanged, rdoSampling.CheckedChanged
+    Private Sub rdoCalibMethod_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoPoint.CheckedChanged, rdoVal.CheckedChanged, rdoSampling.CheckedChanged
         ' DataLoad sets rdoPoint.Checked while bInit is still False. This guard stops that from
         ' clearing the list and writing unit data during load.
         If bInit = False Then
@@ -653,7 +653,7 @@ Public Class NormalForm
         If bInit = False Then
             Exit Sub
         End If
-        Dim iNum As Integer
+        Dim ret As Integer
         Dim sParam As String
         If rdoPoint.Checked Or rdoSampling.Checked Then
             Dim strValue As String
@@ -669,8 +669,8 @@ Public Class NormalForm
             Next
             ' A non-zero return means the calibration failed. The message is shown, and
             ' UpdateCalibPara still runs afterwards.
-            iNum = SetUnitData("calibSpecifyingPoint", sParam)
-            If iNum <> 0 Then
+            ret = SetUnitData("calibSpecifyingPoint", sParam)
+            If ret <> 0 Then
                 FZ_CustomControl.MessageDialog.Show(GetText("FailedCalib"), GetText("MsgboxTitle"), Windows.Forms.MessageBoxButtons.OK)      '失敗：キャリブレーション作成
             End If
         ElseIf rdoVal.Checked Then
@@ -678,8 +678,8 @@ Public Class NormalForm
             ' for example "1,0,1" for the left-hand system, the upper-left origin and a
             ' magnification of 1.
             sParam = cmbPoint.SelectedIndex & "," & cmbOriginPoint.SelectedIndex & "," & numBai.Value
-            iNum = SetUnitData("calibParameterInput", sParam)
-            If iNum <> 0 Then
+            ret = SetUnitData("calibParameterInput", sParam)
+            If ret <> 0 Then
                 FZ_CustomControl.MessageDialog.Show(GetText("FailedCalib"), GetText("MsgboxTitle"), Windows.Forms.MessageBoxButtons.OK)      '失敗：キャリブレーション作成
             End If
         End If
@@ -694,11 +694,11 @@ Public Class NormalForm
             Exit Sub
         End If
 
-        Dim iMode As Integer
-        iMode = tcNormal.SelectedIndex
+        Dim pageIndex As Integer
+        pageIndex = tcNormal.SelectedIndex
         Dim stdPoint As System.Drawing.Point
         ' SelectedIndex is -1 when no tab is selected, and that case leaves here.
-        If iMode < 0 Or iMode >= MAX_CAMERA Then
+        If pageIndex < 0 Or pageIndex >= MAX_CAMERA Then
             Exit Sub
         End If
         ' 最大数以上の場合
