@@ -8,7 +8,7 @@ Imports CameraImageSupport
 Imports System.Windows.Forms
 ''' <summary>
 ''' Setup dialog with three tabs: camera settings, calibration and camera selection. Unit data is
-''' read and written through get_UnitData and set_UnitData keys.
+''' read and written through the UnitDataN/UnitDataS properties and SetUnitData.
 ''' </summary>
 Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
@@ -452,8 +452,8 @@ Public Class NormalForm
         correctFlag = True
         Dim oldSize As Integer
         Dim newSize As Integer
-        ' The low 16 bits of element 0 hold the data count, and both figure states must have the
-        ' same count before their elements are compared.
+        ' The low 16 bits of element 0 hold the data size in bytes, and both figure states must
+        ' have the same size before their elements are compared.
         oldSize = oldData(0) And &HFFFF
         newSize = newData(0) And &HFFFF
         If oldSize = newSize Then
@@ -782,9 +782,9 @@ Public Class NormalForm
             ' 座標系の文字列から、X座標とY座標を取得する
             strWork1 = Me.lstPointSet.Items(Num).SubItems(1).Text.Replace("(", "")
             strWork2 = strWork1.Replace(")", "")
-            ' InStr is 1-based, so InStr - 1 is both the length of the X part and the 0-based
-            ' start of the Y part. For "12.5,30", InStr is 5, X is Substring(0, 4) = "12.5" and Y
-            ' is Substring(5, 2) = "30".
+            ' InStr is 1-based, so InStr - 1 is the length of the X part; InStr itself is the
+            ' 0-based start of the Y part. For "12.5,30", InStr is 5, X is Substring(0, 4) =
+            ' "12.5" and Y is Substring(5, 2) = "30".
             iPositionX = Val(strWork2.Substring(0, InStr(strWork2, ",") - 1))
             iPositionY = Val(strWork2.Substring(InStr(strWork2, ","), strWork2.Length - InStr(strWork2, ",")))
 
