@@ -380,8 +380,6 @@ Public Class NormalForm
         End If
 
         ' 図形登録終了
-        Dim iMode As Integer
-        iMode = tcNormal.SelectedIndex
 
         '前のコントロールを表示
         '「キャリブレーションパラメータ」表示
@@ -705,7 +703,7 @@ Public Class NormalForm
         With lstPointSet
             ' Clicked points are limited to 3. Clicks only add points on the calibration tab in
             ' point mode.
-            If .Items.Count >= 3 Or tcNormal.SelectedIndex <> CALIBRATION_INDEX Or rdoPoint.Checked = False Then
+            If .Items.Count >= MAX_POINT Or tcNormal.SelectedIndex <> CALIBRATION_INDEX Or rdoPoint.Checked = False Then
                 Exit Sub
             End If
         End With
@@ -875,8 +873,8 @@ Public Class NormalForm
             ' While the point dialog is open, a single cross follows the dialog's point.
             ' Otherwise, each listed point gets a cross with 10-pixel arms.
             If Not IsNothing(selectDlg) Then
-                x = DirectCast(selectDlg.stdPoint, PointSetControl).PositionX
-                y = DirectCast(selectDlg.stdPoint, PointSetControl).PositionY
+                x = selectDlg.stdPoint.PositionX
+                y = selectDlg.stdPoint.PositionY
                 imgMain.DrawLine(x - 10, y, x + 10, y)
                 imgMain.DrawLine(x, y - 10, x, y + 10)
             Else
