@@ -560,8 +560,7 @@ namespace SetUnitData_UI
 
             InitControl();
 
-            // Fills the controls from stored step data; it currently leaves the designer defaults
-            // (data number 0, empty expression, unit -1).
+            // DataLoad is empty; the bound controls read their own unit data when the form loads.
             DataLoad();
 
             // The tab control is attached to the switch buttons only after captions are localized
@@ -585,8 +584,8 @@ namespace SetUnitData_UI
         {
             //キャンセルボタンクリック処理
             DialogResult = System.Windows.Forms.DialogResult.Cancel;
-            // Cancel skips DataSave, so edits in the controls are dropped and the caller sees
-            // DialogResult.Cancel.
+            // Cancel gives exit mode 0, so EndSetupUnit restores the unit; the bound controls wrote
+            // each edit as it was made (DataSave is empty).
             this.Close();
 
         }
