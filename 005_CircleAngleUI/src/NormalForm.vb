@@ -191,7 +191,7 @@ Public Class NormalForm
 
     End Sub
 
-    Private Sub valboxthing_ValueChanged(sender As System.Object, e As System.EventArgs) Handles valAngle.ValueChanged
+    Private Sub valAngle_ValueChanged(sender As System.Object, e As System.EventArgs) Handles valAngle.ValueChanged
         figsetAria.CautionMessage = GetText("Message1")  '== "図形を登録してください" 
         figsetAria.Caution()
     End Sub
@@ -204,14 +204,14 @@ Public Class NormalForm
     '== モデル登録タイミングコントロール == 
     Private Sub CheckModelRegister()
 
-        Dim bDiff As Boolean
+        Dim bSame As Boolean
         Dim Figure(0) As Integer, Fig(0) As Integer
         Call figsetAria.GetFigureData(Figure)    '== まだ登録されていないもの 
         Dim type As Integer, Cnt As Integer
 
         Call GetUnitFigure(0, type, Fig)         '== 最後に登録された図形 
 
-        bDiff = True
+        bSame = True
 
         ' The low 16 bits of the first word are compared as a count. If the counts differ, the
         ' figures are treated as different without comparing further words.
@@ -228,18 +228,18 @@ Public Class NormalForm
             For i = 0 To Cnt - 1
 
                 If Figure(i) <> Fig(i) Then
-                    bDiff = False
+                    bSame = False
                     Exit For
                 End If
 
             Next
         Else
-            bDiff = False
+            bSame = False
         End If
 
         ' On any difference, the control is reset to the figure last stored in unit data, and
         ' Message2 is shown.
-        If bDiff = False Then
+        If bSame = False Then
 
             figsetAria.FigureKind = type
             figsetAria.SetFigureData(Fig)
