@@ -58,17 +58,17 @@ Public Class NormalForm
     '*     コントロールをタブページへ張り付ける
     '**************************************************************************
     Private Sub tcNormal_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcNormal.SelectedIndexChanged
-        Dim ia As Integer
+        Dim pageIndex As Integer
 
         '//////コントロールをタブページへ張り付ける
         '
-        ia = Me.tcNormal.SelectedIndex
-        If 0 <= ia Then
+        pageIndex = Me.tcNormal.SelectedIndex
+        If 0 <= pageIndex Then
             ' A control has only one parent, so adding the shared buttons to the selected page
             ' moves them there. The -1 check skips the case where no tab is selected.
-            Me.tcNormal.TabPages(ia).Controls.Add(Me.btnOK)
-            Me.tcNormal.TabPages(ia).Controls.Add(Me.btnCancel)
-            Me.tcNormal.TabPages(ia).Controls.Add(Me.btnHelp)
+            Me.tcNormal.TabPages(pageIndex).Controls.Add(Me.btnOK)
+            Me.tcNormal.TabPages(pageIndex).Controls.Add(Me.btnCancel)
+            Me.tcNormal.TabPages(pageIndex).Controls.Add(Me.btnHelp)
         End If
 
     End Sub
@@ -182,7 +182,7 @@ Public Class NormalForm
     '**************************************************************************
     '*  処理概要：ダイレクト「ただいま」画像／フリーズ画像　モード切替ボタン
     '**************************************************************************
-    Private Sub btnDispMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDispChange.Click
+    Private Sub btnDispChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDispChange.Click
         'ダイレクト「ただいま」画像／フリーズ画像　モード切替
         Me.imgMain.throughDisp = Not Me.imgMain.throughDisp
 
