@@ -166,7 +166,7 @@ Partial Public Class NormalForm
         Me.cmbImageKind.Items.Add(Me.GetText("ExtractImage"))
         Me.cmbImageKind.Items.Add(Me.GetText("ExtractImage_Select"))
         Me.cmbImageKind.Items.Add(Me.GetText("ExtractImage_Bin"))
-        ' The index must be 0..3 to match the four items just added and the n table in
+        ' The index must be 0..3 to match the four items just added and the subNoByKind table in
         ' ImageKindUpdate. A stored imageKind outside that range makes this assignment throw.
         Me.cmbImageKind.SelectedIndex = Me.UnitDataN("imageKind")
 
@@ -500,13 +500,13 @@ Partial Public Class NormalForm
         Dim set_cnt As Integer
         Dim fig_cnt As Integer
         Dim GOT_dat(0) As Int32
-        Dim setNum As Integer
+        Dim figureKind As Integer
 
-        Me.GetUnitFigure(0, setNum, GOT_dat)
+        Me.GetUnitFigure(0, figureKind, GOT_dat)
 
         'チェック開始
         registerOK = True
-        Dim dis_num As Integer
+        Dim i As Integer
 
         '対象面数
         set_cnt = dat(0) And &HFFFF
@@ -518,8 +518,8 @@ Partial Public Class NormalForm
             ' / is floating-point division here, so Ceiling rounds up: 5 figures give
             ' Ceiling(1.25) = 2 and words 0 and 1 are compared. With 0 figures the loop does not
             ' run and the check passes.
-            For dis_num = 0 To CInt(System.Math.Ceiling(fig_cnt / 4)) - 1
-                If dat(dis_num) <> GOT_dat(dis_num) Then
+            For i = 0 To CInt(System.Math.Ceiling(fig_cnt / 4)) - 1
+                If dat(i) <> GOT_dat(i) Then
                     registerOK = False
                     Exit For
                 End If
@@ -642,17 +642,17 @@ Partial Public Class NormalForm
     '各タブの表示画像の設定をする 
     Private Sub ImageKindUpdate()
 
-        Dim n(3) As Int32
+        Dim subNoByKind(3) As Int32
 
-        n(0) = 0
-        n(1) = 5
-        ' n has one entry per cmbImageKind item, in the same order: measure 0, extract 5, selected
-        ' colour 10 + area (area 3 gives 13), binary 20.
-        n(2) = 10 + UnitDataN("colorSetArea")
-        n(3) = 20
+        subNoByKind(0) = 0
+        subNoByKind(1) = 5
+        ' subNoByKind has one entry per cmbImageKind item, in the same order: measure 0, extract
+        ' 5, selected colour 10 + area (area 3 gives 13), binary 20.
+        subNoByKind(2) = 10 + UnitDataN("colorSetArea")
+        subNoByKind(3) = 20
 
         ' With no selection (-1) the displayed image is left unchanged.
-        If Me.cmbImageKind.SelectedIndex <> -1 Then imgMain.subNo = n(Me.cmbImageKind.SelectedIndex)
+        If Me.cmbImageKind.SelectedIndex <> -1 Then imgMain.subNo = subNoByKind(Me.cmbImageKind.SelectedIndex)
 
     End Sub
 
@@ -691,7 +691,7 @@ Partial Public Class NormalForm
 
     End Sub
 
-    Private Sub CheckBoxEx1_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub chkAreaFlag_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles CheckBoxEx1.CheckStateChanged, CheckBoxEx2.CheckStateChanged, CheckBoxEx3.CheckStateChanged, CheckBoxEx4.CheckStateChanged, CheckBoxEx5.CheckStateChanged, CheckBoxEx6.CheckStateChanged, CheckBoxEx7.CheckStateChanged, CheckBoxEx8.CheckStateChanged
 
         ColorUpdate()
