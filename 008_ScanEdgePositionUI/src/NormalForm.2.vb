@@ -134,7 +134,7 @@ Partial Public Class NormalForm
         imgMain.Refresh()
     End Sub
 
-    Private Sub chkAreaEnabled_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAreaEnabledC.CheckStateChanged
+    Private Sub chkAreaEnabledC_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAreaEnabledC.CheckStateChanged
         ' Shared guard for both area checkboxes and area-number fields: setting Checked in the
         ' area-number handlers raises this event, which would otherwise write the state straight
         ' back.

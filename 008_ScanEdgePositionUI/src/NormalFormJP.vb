@@ -63,9 +63,9 @@ Partial Public Class NormalForm
         Me.lblMeasureMode.Text = GetText("MeasureType")
         Me.rdoProj.Text = GetText("projection")
         Me.rdoDiff.Text = GetText("derivation")
-        Dim figNo As Integer
+        Dim figureKind As Integer
         Dim figPara(0) As Integer
-        GetUnitFigure(0, figNo, figPara)
+        GetUnitFigure(0, figureKind, figPara)
         ' &HFFFF0000 is an Integer literal here, so this tests whether the upper 16 bits of the
         ' first figure parameter are all zero. Only then is the area editor switched to its other
         ' edit mode at load.
