@@ -235,7 +235,7 @@ Partial Class NormalForm
         'chkFixScanWidth
         '
         Me.chkFixScanWidth.DataIdent = "separateType"
-        Me.chkFixScanWidth.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.chkFixScanWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkFixScanWidth.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkFixScanWidth.Location = New System.Drawing.Point(14, 403)
         Me.chkFixScanWidth.Name = "chkFixScanWidth"
@@ -256,7 +256,7 @@ Partial Class NormalForm
         Me.figsetArea.CircleMode = 0
         Me.figsetArea.DataIdent = ""
         Me.figsetArea.DataIdentNum_Figure = 0
-        Me.figsetArea.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.figsetArea.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.figsetArea.DeleteDisable = True
         Me.figsetArea.FigureKind = 0
         Me.figsetArea.FigureMax = 1
@@ -306,7 +306,7 @@ Partial Class NormalForm
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
         Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -331,7 +331,7 @@ Partial Class NormalForm
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
         Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -356,7 +356,7 @@ Partial Class NormalForm
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
         Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -380,7 +380,7 @@ Partial Class NormalForm
         '
         Me.zoomMain.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.zoomMain.DataIdent = ""
-        Me.zoomMain.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.zoomMain.DataType = FZ_CustomControl.DATATYPE.None
         Me.zoomMain.ImageWindow = Me.imgMain
         Me.zoomMain.Location = New System.Drawing.Point(373, 505)
         Me.zoomMain.Name = "zoomMain"
@@ -415,7 +415,7 @@ Partial Class NormalForm
         Me.btnMakeArea.BorderColor = System.Drawing.Color.Empty
         Me.btnMakeArea.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnMakeArea.DataIdent = ""
-        Me.btnMakeArea.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnMakeArea.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnMakeArea.DropDownMenu = Nothing
         Me.btnMakeArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnMakeArea.Icon = Nothing
@@ -439,7 +439,7 @@ Partial Class NormalForm
         'LabelEx2
         '
         Me.LabelEx2.DataIdent = ""
-        Me.LabelEx2.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx2.Location = New System.Drawing.Point(15, 73)
         Me.LabelEx2.Name = "LabelEx2"
@@ -457,7 +457,7 @@ Partial Class NormalForm
         'LabelEx1
         '
         Me.LabelEx1.DataIdent = ""
-        Me.LabelEx1.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.LabelEx1.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx1.Location = New System.Drawing.Point(15, 42)
         Me.LabelEx1.Name = "LabelEx1"
@@ -476,7 +476,7 @@ Partial Class NormalForm
         '
         Me.valsetScanWidth.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valsetScanWidth.DataIdent = "scanWidth"
-        Me.valsetScanWidth.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.valsetScanWidth.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valsetScanWidth.DecimalDigits = 0
         Me.valsetScanWidth.Interval = 100
         Me.valsetScanWidth.Location = New System.Drawing.Point(144, 67)
@@ -499,7 +499,7 @@ Partial Class NormalForm
         '
         Me.valsetScanLine.AdjustMode = FZ_CustomControl.ARRAYSTYLE.Normal
         Me.valsetScanLine.DataIdent = "scanLines"
-        Me.valsetScanLine.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.valsetScanLine.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.valsetScanLine.DecimalDigits = 0
         Me.valsetScanLine.Interval = 100
         Me.valsetScanLine.Location = New System.Drawing.Point(144, 36)
@@ -547,7 +547,7 @@ Partial Class NormalForm
         'chkSpec
         '
         Me.chkSpec.DataIdent = "colorSpecification"
-        Me.chkSpec.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.chkSpec.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.chkSpec.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkSpec.Location = New System.Drawing.Point(9, 31)
         Me.chkSpec.Name = "chkSpec"
@@ -563,7 +563,7 @@ Partial Class NormalForm
         'LabelEx3
         '
         Me.LabelEx3.DataIdent = ""
-        Me.LabelEx3.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.LabelEx3.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx3.Location = New System.Drawing.Point(9, 431)
         Me.LabelEx3.Name = "LabelEx3"
@@ -596,7 +596,7 @@ Partial Class NormalForm
         'rdoOut
         '
         Me.rdoOut.DataIdent = "detectionMode"
-        Me.rdoOut.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.rdoOut.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoOut.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoOut.Location = New System.Drawing.Point(147, 6)
         Me.rdoOut.Name = "rdoOut"
@@ -614,7 +614,7 @@ Partial Class NormalForm
         '
         Me.rdoIN.Checked = True
         Me.rdoIN.DataIdent = "detectionMode"
-        Me.rdoIN.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.rdoIN.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.rdoIN.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.rdoIN.Location = New System.Drawing.Point(19, 6)
         Me.rdoIN.Name = "rdoIN"
@@ -640,7 +640,7 @@ Partial Class NormalForm
         Me.colsetEdge.DataIdent_GG = "colorDevG"
         Me.colsetEdge.DataIdent_GR = "colorDevR"
         Me.colsetEdge.DataIdent_R = "colorR"
-        Me.colsetEdge.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.colsetEdge.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.colsetEdge.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.colsetEdge.G = 0
         Me.colsetEdge.GB = 0
@@ -672,7 +672,7 @@ Partial Class NormalForm
         Me.btnSetStdPos.BorderColor = System.Drawing.Color.Empty
         Me.btnSetStdPos.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnSetStdPos.DataIdent = ""
-        Me.btnSetStdPos.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnSetStdPos.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnSetStdPos.DropDownMenu = Nothing
         Me.btnSetStdPos.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnSetStdPos.Icon = Nothing
@@ -711,7 +711,7 @@ Partial Class NormalForm
         Me.StandardSet1.DataIdent = ""
         Me.StandardSet1.DataIdentPosX = "referencePosX"
         Me.StandardSet1.DataIdentPosY = "referencePosY"
-        Me.StandardSet1.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.StandardSet1.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.StandardSet1.DecimalDigits = 0
         Me.StandardSet1.ImageWindow = Me.imgMain
         Me.StandardSet1.Interval = 100
@@ -767,7 +767,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx8.Checked = True
         Me.RadioButtonEx8.DataIdent = "noisePointCut"
-        Me.RadioButtonEx8.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.RadioButtonEx8.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx8.Location = New System.Drawing.Point(136, 34)
         Me.RadioButtonEx8.Name = "RadioButtonEx8"
@@ -784,7 +784,7 @@ Partial Class NormalForm
         'LabelEx21
         '
         Me.LabelEx21.DataIdent = ""
-        Me.LabelEx21.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.LabelEx21.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx21.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx21.Location = New System.Drawing.Point(10, 38)
         Me.LabelEx21.Name = "LabelEx21"
@@ -803,7 +803,7 @@ Partial Class NormalForm
         '
         Me.RadioButtonEx7.Checked = True
         Me.RadioButtonEx7.DataIdent = "noisePointCut"
-        Me.RadioButtonEx7.DataType = CType(1, FZ_CustomControl.DATATYPE)
+        Me.RadioButtonEx7.DataType = FZ_CustomControl.DATATYPE.UnitData
         Me.RadioButtonEx7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.RadioButtonEx7.Location = New System.Drawing.Point(249, 34)
         Me.RadioButtonEx7.Name = "RadioButtonEx7"
@@ -836,7 +836,7 @@ Partial Class NormalForm
         'chkAreaEnabledC
         '
         Me.chkAreaEnabledC.DataIdent = ""
-        Me.chkAreaEnabledC.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.chkAreaEnabledC.DataType = FZ_CustomControl.DATATYPE.None
         Me.chkAreaEnabledC.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.chkAreaEnabledC.Location = New System.Drawing.Point(184, 64)
         Me.chkAreaEnabledC.Name = "chkAreaEnabledC"
@@ -852,7 +852,7 @@ Partial Class NormalForm
         'LabelEx18
         '
         Me.LabelEx18.DataIdent = ""
-        Me.LabelEx18.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.LabelEx18.DataType = FZ_CustomControl.DATATYPE.None
         Me.LabelEx18.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.LabelEx18.Location = New System.Drawing.Point(11, 37)
         Me.LabelEx18.Name = "LabelEx18"
