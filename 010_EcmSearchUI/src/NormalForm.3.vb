@@ -10,37 +10,37 @@ Partial Public Class NormalForm
     Private Sub CheckFigureRegister(ByRef pFigure As FigureSetControl, piFigNo As Integer)
         If pFigure Is Nothing Then Exit Sub
 
-        Dim lpbIP(0) As Integer
-        pFigure.GetFigureData(lpbIP)
-        Dim lp(0) As Integer
+        Dim ctrlFigure(0) As Integer
+        pFigure.GetFigureData(ctrlFigure)
+        Dim unitFigure(0) As Integer
         Dim iCheckFigKind As Integer
-        GetUnitFigure(piFigNo, iCheckFigKind, lp)
-        Dim bCopy As Boolean = True
+        GetUnitFigure(piFigNo, iCheckFigKind, unitFigure)
+        Dim bSame As Boolean = True
 
         Dim iTotalSize2 As Integer
         Dim iTotalSize As Integer
 
         ' The low 16 bits of the first word are used as a byte count, so a size of 10 compares
         ' Ceiling(10 / 4) = 3 words.
-        iTotalSize = lpbIP(0) And &HFFFF
-        iTotalSize2 = lp(0) And &HFFFF
+        iTotalSize = ctrlFigure(0) And &HFFFF
+        iTotalSize2 = unitFigure(0) And &HFFFF
 
         ' When the sizes differ, the contents are not compared and the stored figure always wins.
         If iTotalSize = iTotalSize2 Then
             Dim iRoopC As Integer
             For iRoopC = 0 To CInt(Math.Ceiling(iTotalSize2 / 4)) - 1
-                If lpbIP(iRoopC) <> lp(iRoopC) Then
-                    bCopy = False
+                If ctrlFigure(iRoopC) <> unitFigure(iRoopC) Then
+                    bSame = False
                     Exit For
                 End If
             Next
         Else
-            bCopy = False
+            bSame = False
         End If
 
-        If bCopy = False Then
+        If bSame = False Then
             pFigure.FigureKind = iCheckFigKind
-            pFigure.SetFigureData(lp)
+            pFigure.SetFigureData(unitFigure)
             ' Figures 0 and 3 share one message, figure 1 has its own, and every other number gets
             ' a third.
             If piFigNo = 0 Or piFigNo = 3 Then
@@ -206,9 +206,9 @@ Partial Public Class NormalForm
             If btnSmallEdit.Visible = True Then
                 btnSmallMask.Visible = True
 
-                Dim piX As Integer
+                Dim figKind As Integer
                 Dim lpFig(0) As Integer
-                GetUnitFigure(3, piX, lpFig)
+                GetUnitFigure(3, figKind, lpFig)
                 ' Same figure 3 upper-bit rule as DemodelDisp before the mask button is
                 ' re-enabled.
                 If (lpFig(0) And &HFFFF0000) <> 0 Then
