@@ -166,12 +166,12 @@ Partial Public Class NormalForm
             Case 2
                 tcNormal.TabPages(tabNo).Controls.Add(Me.figsetSetting)
                 figsetSetting.Location = New Point(13, 15)
-                ' Only the reference tab turns deletion off. Cases 0 and 1 set it back to False
+                ' Only the area-setting tab turns deletion off. Cases 0 and 1 set it back to False
                 ' when the user returns.
                 figsetSetting.DeleteDisable = True
                 figsetSetting.FigureMax = 1
-                ' The reference figure is ident 1 with at most one figure. CheckFigureRegister in
-                ' FigureChanged uses the same ident for this tab.
+                ' The region figure (FIGURE_NO_REGION) is ident 1 with at most one figure.
+                ' CheckFigureRegister in FigureChanged uses the same ident for this tab.
                 figsetSetting.DataIdentNum_Figure = 1
                 figsetSetting.Enabled = True
                 figsetSetting.NotOnlyFigureEnabled = False
@@ -179,8 +179,8 @@ Partial Public Class NormalForm
 
                 '角度シート
             Case 3
-                ' The angle tab uses image layer 6 and leaves the figure editor where the previous
-                ' tab put it.
+                ' The detection-point tab uses image layer 6 and leaves the figure editor where the
+                ' previous tab put it.
                 imgMain.subNo = 6
 
 
