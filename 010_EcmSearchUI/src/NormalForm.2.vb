@@ -138,7 +138,7 @@ Partial Public Class NormalForm
 
         Select Case tabNo
             'モデル登録,モデル表示
-            Case 0
+            Case MODELREG_TAB
                 ' The same figure editor is shared by every tab. Each case re-parents it and
                 ' resets its location, delete flag and figure ident.
                 grpModelRegist.Controls.Add(Me.figsetSetting)
@@ -148,22 +148,22 @@ Partial Public Class NormalForm
                 ' iRegistMode 1 shows the edge view, 0 shows the model view, and any other value
                 ' leaves the display unchanged.
                 Select Case iRegistMode
-                    Case 1
+                    Case EDGE_MODE
                         EdgeDisp()
-                    Case 0
+                    Case MODELREG_MODE
                         ModelDisp()
                 End Select
 
 
                 '異物修正
-            Case 1
+            Case ERRMODELREG_TAB
                 grpDeMask.Controls.Add(Me.figsetSetting)
                 figsetSetting.Location = New Point(13, 15)
                 figsetSetting.DeleteDisable = False
                 DemodelDisp()
 
                 '参照票再登録
-            Case 2
+            Case AREASET_TAB
                 tcNormal.TabPages(tabNo).Controls.Add(Me.figsetSetting)
                 figsetSetting.Location = New Point(13, 15)
                 ' Only the area-setting tab turns deletion off. Cases 0 and 1 set it back to False
@@ -172,13 +172,13 @@ Partial Public Class NormalForm
                 figsetSetting.FigureMax = 1
                 ' The region figure (FIGURE_NO_REGION) is ident 1 with at most one figure.
                 ' CheckFigureRegister in FigureChanged uses the same ident for this tab.
-                figsetSetting.DataIdentNum_Figure = 1
+                figsetSetting.DataIdentNum_Figure = FIGURE_NO_REGION
                 figsetSetting.Enabled = True
                 figsetSetting.NotOnlyFigureEnabled = False
                 imgMain.subNo = 0
 
                 '角度シート
-            Case 3
+            Case DETECTPOINT_TAB
                 ' The detection-point tab uses image layer 6 and leaves the figure editor where the
                 ' previous tab put it.
                 imgMain.subNo = 6
@@ -323,7 +323,7 @@ Partial Public Class NormalForm
 
 
         '登録図形
-        iSerchFigNo = 0
+        iSerchFigNo = FIGURE_NO_MODEL
         '小円登録図形
         iSmallSerchFigNo = 3
         ' Edge level is a whole number from 0 to 255.
@@ -361,7 +361,7 @@ Partial Public Class NormalForm
         ' it with the measurement panel, so only one of the two is visible at a time.
         grpSizeChange.Location = New Point(13, 8)
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.NotOnlyFigureEnabled = False
         'AOI設定とエッジ抽出設定処理まとめ
 
@@ -451,7 +451,7 @@ Partial Public Class NormalForm
 
         ' Gives the array one element so iFigData(0) can be read below.
         ReDim iFigData(0)
-        GetUnitFigure(0, ifig, iFigData)
+        GetUnitFigure(FIGURE_NO_MODEL, ifig, iFigData)
 
         ' The mask button is offered only when the upper 16 bits of the first word of figure 0 are
         ' nonzero. Otherwise the editor is switched into edit mode.
@@ -493,7 +493,7 @@ Partial Public Class NormalForm
 
         Select Case tcNormal.SelectedIndex
             '異物修正
-            Case 1
+            Case ERRMODELREG_TAB
 
                 btnSmallMask.Visible = True
 
@@ -518,11 +518,11 @@ Partial Public Class NormalForm
                 imgMain.Refresh()
 
                 'モデル登録
-            Case 0
+            Case MODELREG_TAB
 
 
                 ReDim ilist(0)
-                GetUnitFigure(0, ifig, ilist)
+                GetUnitFigure(FIGURE_NO_MODEL, ifig, ilist)
 
                 btnMask.Visible = True
                 ' Mask editing is enabled only if a model figure exists, using the same
@@ -535,9 +535,9 @@ Partial Public Class NormalForm
 
                 ' After a cancel on the model tab, the editor goes back to the single model figure
                 ' (ident 0).
-                iSerchFigNo = 0
+                iSerchFigNo = FIGURE_NO_MODEL
                 figsetSetting.FigureMax = 1
-                figsetSetting.DataIdentNum_Figure = 0
+                figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
                 figsetSetting.NotOnlyFigureEnabled = False
 
                 imgMain.subNo = 0
@@ -570,11 +570,11 @@ Partial Public Class NormalForm
 
         Select Case tcNormal.SelectedIndex
             '参照票再登録
-            Case 2
+            Case AREASET_TAB
 
-                Me.CheckFigureRegister(figsetSetting, 1)
+                Me.CheckFigureRegister(figsetSetting, FIGURE_NO_REGION)
 
-            Case 1
+            Case ERRMODELREG_TAB
                 Me.CheckFigureRegister(figsetSetting, iSmallSerchFigNo)
 
                 btnSmallMask.Visible = True
@@ -598,7 +598,7 @@ Partial Public Class NormalForm
                 imgMain.Refresh()
 
                 'モデル登録
-            Case 0
+            Case MODELREG_TAB
 
                 ReDim ilist(0)
 
@@ -619,22 +619,22 @@ Partial Public Class NormalForm
                 Me.CheckFigureRegister(figsetSetting, iSerchFigNo)
 
 
-                GetUnitFigure(0, ifig, ilist)
+                GetUnitFigure(FIGURE_NO_MODEL, ifig, ilist)
 
                 If (ilist(0) And &HFFFF0000) = 0 Then
                     figsetSetting.SwitchEditMode()
                 Else
 
                     btnMask.Visible = True
-                    GetUnitFigure(0, ifig, ilist)
+                    GetUnitFigure(FIGURE_NO_MODEL, ifig, ilist)
                     btnMask.Enabled = True
                 End If
 
                 ' Whatever ident was being edited, the editor is left on the single model figure
                 ' (ident 0) after a change.
-                iSerchFigNo = 0
+                iSerchFigNo = FIGURE_NO_MODEL
                 figsetSetting.FigureMax = 1
-                figsetSetting.DataIdentNum_Figure = 0
+                figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
                 figsetSetting.NotOnlyFigureEnabled = False
                 btnModelDisp.Visible = True
                 btnEdge.Visible = True
@@ -660,7 +660,7 @@ Partial Public Class NormalForm
         Select Case tcNormal.SelectedIndex
 
             '異物修正
-            Case 1
+            Case ERRMODELREG_TAB
                 ' While a figure is being drawn, the mask and edit buttons are hidden. On leaving
                 ' that mode, the mask button's enabled state is recomputed from figure 3.
                 If e.Mode = FZ_CustomControl.FigEditMode.Editing Then
@@ -679,7 +679,7 @@ Partial Public Class NormalForm
                     End If
                     btnSmallEdit.Visible = True
                 End If
-            Case 0
+            Case MODELREG_TAB
                 ' Same rule for the model tab, recomputed from figure 0.
                 If e.Mode = FZ_CustomControl.FigEditMode.Editing Then
                     btnMask.Visible = False
@@ -687,7 +687,7 @@ Partial Public Class NormalForm
                 Else
                     ReDim ilist(0)
 
-                    GetUnitFigure(0, ifig, ilist)
+                    GetUnitFigure(FIGURE_NO_MODEL, ifig, ilist)
 
                     btnMask.Visible = True
                     If (ilist(0) And &HFFFF0000) <> 0 Then
@@ -741,7 +741,7 @@ Partial Public Class NormalForm
 
                 ReDim ilist(0)
 
-                GetUnitFigure(0, ifig, ilist)
+                GetUnitFigure(FIGURE_NO_MODEL, ifig, ilist)
 
                 ' The mask button is only ever enabled here, never disabled. It keeps the False
                 ' set on entering display mode when no model figure exists.
@@ -753,9 +753,9 @@ Partial Public Class NormalForm
 
             btnModelDisp.Text = GetText("ModelDisp")
             imgMain.subNo = 0
-            iSerchFigNo = 0
+            iSerchFigNo = FIGURE_NO_MODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
             figsetSetting.OrNotEnabled = False
             figsetSetting.NotOnlyFigureEnabled = False
         End If
@@ -963,9 +963,9 @@ Partial Public Class NormalForm
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEdit.Click
 
         ' Returns the editor to the single model figure (ident 0) before entering edit mode.
-        iSerchFigNo = 0
+        iSerchFigNo = FIGURE_NO_MODEL
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.NotOnlyFigureEnabled = False
         figsetSetting.SwitchEditMode()
 

@@ -43,10 +43,10 @@ Partial Public Class NormalForm
             pFigure.SetFigureData(unitFigure)
             ' Figures 0 and 3 share one message, figure 1 has its own, and every other number gets
             ' a third.
-            If piFigNo = 0 Or piFigNo = 3 Then
+            If piFigNo = FIGURE_NO_MODEL Or piFigNo = 3 Then
                 MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
 
-            ElseIf piFigNo = 1 Then
+            ElseIf piFigNo = FIGURE_NO_REGION Then
                 MessageDialog.Show(GetText("Message4"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             Else
                 MessageDialog.Show(GetText("Message3"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
@@ -68,7 +68,7 @@ Partial Public Class NormalForm
 
         ' Only EdgeDisp sets iRegistMode to 1 and ModelDisp resets it to 0, so each click switches
         ' between the two views. The button text names the view the next click opens.
-        If iRegistMode = 1 Then '型紙モード
+        If iRegistMode = EDGE_MODE Then '型紙モード
             iProcMode = iRegistMode
             ModelDisp()
             btnEdge.Text = GetText("Edgeextraction")
@@ -126,7 +126,7 @@ Partial Public Class NormalForm
         grpEdge.Visible = True
         btnModelDisp.Visible = False
         imgMain.subNo = 1
-        iRegistMode = 1
+        iRegistMode = EDGE_MODE
     End Sub
 
     Private Sub ModelDisp()
@@ -141,9 +141,9 @@ Partial Public Class NormalForm
             figsetSetting.Enabled = False
         Else
             imgMain.subNo = 0
-            iSerchFigNo = 0
+            iSerchFigNo = FIGURE_NO_MODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
             figsetSetting.NotOnlyFigureEnabled = False
             figsetSetting.Enabled = True
         End If
@@ -151,7 +151,7 @@ Partial Public Class NormalForm
         grpModelRegist.Visible = True
         grpEdge.Visible = False
         btnModelDisp.Visible = True
-        iRegistMode = 0
+        iRegistMode = MODELREG_MODE
     End Sub
     Private Sub chkRotation_CheckStateChanged(sender As Object, e As EventArgs) Handles chkRotation.CheckStateChanged
         ' The angle limit and step can only be edited while rotation is on.
