@@ -64,16 +64,12 @@ Partial Public Class NormalForm
         lblMeassureAngle.Text = Format(UnitDataN("angle"), "0.0000")
     End Sub
     Private Sub btnEdge_Click(sender As Object, e As EventArgs) Handles btnEdge.Click
-        Static iProcMode As Integer = 0
-
         ' Only EdgeDisp sets iRegistMode to 1 and ModelDisp resets it to 0, so each click switches
         ' between the two views. The button text names the view the next click opens.
         If iRegistMode = EDGE_MODE Then '型紙モード
-            iProcMode = iRegistMode
             ModelDisp()
             btnEdge.Text = GetText("Edgeextraction")
         Else '型紙モード以外
-            iProcMode = iRegistMode
             EdgeDisp()
             btnEdge.Text = GetText("Return")
         End If
