@@ -267,8 +267,8 @@ namespace Wait_UI
 
 		private void btnOK_Click( object sender, EventArgs e )
 		{
-			// Save runs before the result is set, so the caller only sees OK after the values are
-			// written.
+			// numWaitTime is bound and writes each edit itself; DataSave is empty. OK (exit mode 1)
+			// keeps the edits.
 			DataSave();
 
 			this.DialogResult = DialogResult.OK;
