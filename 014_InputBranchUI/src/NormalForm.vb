@@ -3,7 +3,7 @@ Public Class NormalForm
 
 #Region "変数定義"
     Private Const HELPFILE As String = "brc_DI.html" 'ヘルプファイル
-    Private bFuncFlg As Boolean = False
+    Private bSyncingCombo As Boolean = False
     Private ENDNAME As String = "(処理終了)" '終了表示名
     Private Const MAXINPUTITEM As Integer = 31 'MAX入力項目数
 #End Region
@@ -21,7 +21,7 @@ Public Class NormalForm
 #Region "OKボタン クリック"
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim si As Integer
-        Dim bFlg As Boolean = False
+        Dim bLoopBack As Boolean = False
 
         For si = 0 To MAXINPUTITEM
             If lstvCondition.Items(si).SubItems(1).Text <> ENDNAME Then
@@ -31,12 +31,12 @@ Public Class NormalForm
                 ' A target at or before this unit forms a loop or a backward jump, so ask before
                 ' saving.
                 If unitNo >= iUnitNo And iUnitNo >= 0 Then
-                    bFlg = True
+                    bLoopBack = True
                     Exit For
                 End If
             End If
         Next si
-        If bFlg = True Then
+        If bLoopBack = True Then
             ' 自分自身を含む場合は、データの更新をやめる
             if FZ_CustomControl.MessageDialog.Show(GetText("Message1") & vbCrLf & _
                                   GetText("Message2"), _
@@ -150,7 +150,7 @@ Public Class NormalForm
     Private Sub lstvCondition_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstvCondition.SelectedIndexChanged
         ' This flag stops the combo change handler from writing back into the row while the combo
         ' is set from that row.
-        bFuncFlg = True
+        bSyncingCombo = True
         Try
             If lstvCondition.Items.Count = 0 Then Exit Sub
             Dim ino As Integer = lstvCondition.FocusedItem.Index
@@ -165,7 +165,7 @@ Public Class NormalForm
         Catch ex As Exception
 
         End Try
-        bFuncFlg = False
+        bSyncingCombo = False
     End Sub
 #End Region
 
@@ -173,7 +173,7 @@ Public Class NormalForm
     Private Sub UnitcmbUnit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitcmbUnit.SelectedIndexChanged
         Try
             ' This handler skips its work while the list handler is syncing the combo.
-            If lstvCondition.Items.Count = 0 Or bFuncFlg = True Then Exit Sub
+            If lstvCondition.Items.Count = 0 Or bSyncingCombo = True Then Exit Sub
             Dim ino As Integer = lstvCondition.FocusedItem.Index
             If UnitcmbUnit.ItemNo = -1 Then
                 lstvCondition.Items(ino).SubItems(1).Text = ENDNAME
