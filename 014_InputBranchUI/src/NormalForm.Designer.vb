@@ -76,7 +76,7 @@ Partial Class NormalForm
         Me.btnHelp.BorderColor = System.Drawing.Color.Empty
         Me.btnHelp.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnHelp.DataIdent = ""
-        Me.btnHelp.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnHelp.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnHelp.DropDownMenu = Nothing
         Me.btnHelp.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnHelp.Icon = Nothing
@@ -101,7 +101,7 @@ Partial Class NormalForm
         Me.btnCancel.BorderColor = System.Drawing.Color.Empty
         Me.btnCancel.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnCancel.DataIdent = ""
-        Me.btnCancel.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnCancel.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnCancel.DropDownMenu = Nothing
         Me.btnCancel.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnCancel.Icon = Nothing
@@ -126,7 +126,7 @@ Partial Class NormalForm
         Me.btnOK.BorderColor = System.Drawing.Color.Empty
         Me.btnOK.ButtonStyle = FZ_CustomControl.ButtonStyle.PushButton
         Me.btnOK.DataIdent = ""
-        Me.btnOK.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.btnOK.DataType = FZ_CustomControl.DATATYPE.None
         Me.btnOK.DropDownMenu = Nothing
         Me.btnOK.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.btnOK.Icon = Nothing
@@ -167,7 +167,7 @@ Partial Class NormalForm
         'UnitcmbUnit
         '
         Me.UnitcmbUnit.DataIdent = ""
-        Me.UnitcmbUnit.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.UnitcmbUnit.DataType = FZ_CustomControl.DATATYPE.None
         Me.UnitcmbUnit.FilterCategory = FZ_FormBase.FZ_Define.CATEGORY.CATEGORY_ALL
         Me.UnitcmbUnit.FilterItemName = ""
         Me.UnitcmbUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -199,7 +199,7 @@ Partial Class NormalForm
         'lblUnit
         '
         Me.lblUnit.DataIdent = ""
-        Me.lblUnit.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.lblUnit.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblUnit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblUnit.Location = New System.Drawing.Point(9, 555)
         Me.lblUnit.Name = "lblUnit"
@@ -216,7 +216,7 @@ Partial Class NormalForm
         'lblDiInputData
         '
         Me.lblDiInputData.DataIdent = ""
-        Me.lblDiInputData.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.lblDiInputData.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDiInputData.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDiInputData.Location = New System.Drawing.Point(111, 522)
         Me.lblDiInputData.Name = "lblDiInputData"
@@ -233,7 +233,7 @@ Partial Class NormalForm
         'lblDiInput
         '
         Me.lblDiInput.DataIdent = ""
-        Me.lblDiInput.DataType = CType(0, FZ_CustomControl.DATATYPE)
+        Me.lblDiInput.DataType = FZ_CustomControl.DATATYPE.None
         Me.lblDiInput.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblDiInput.Location = New System.Drawing.Point(9, 522)
         Me.lblDiInput.Name = "lblDiInput"
