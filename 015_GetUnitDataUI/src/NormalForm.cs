@@ -501,7 +501,7 @@ namespace GetUnitData_UI
 		// **********************************************************************	
 		private void NormalForm_Load(System.Object sender, System.EventArgs e)
 		{
-			// Captions are set first, then data is loaded into the controls with their final text.
+			// Captions are set first. DataLoad is empty; the bound controls read their own unit data.
 			InitControl();
 			DataLoad();
 			// Binding the switch buttons to the tab control comes last, after the captions and
@@ -520,8 +520,8 @@ namespace GetUnitData_UI
 		// **********************************************************************	
 		private void btnOK_Click(System.Object sender, System.EventArgs e)
 		{
-			// The values are saved before DialogResult is set and the form closes, so the caller
-			// sees the stored values once the dialog returns OK.
+			// UnitcmbUnit and numDataNo are bound and write each edit themselves (DataSave is
+			// empty); OK gives exit mode 1, which keeps them.
 			DataSave();
 			DialogResult = System.Windows.Forms.DialogResult.OK;
 			this.Close();
@@ -538,8 +538,7 @@ namespace GetUnitData_UI
 		// **********************************************************************	
 		private void btnCancel_Click(System.Object sender, System.EventArgs e)
 		{
-			// Cancel closes without calling DataSave, so the process item keeps its earlier
-			// values.
+			// Cancel gives exit mode 0, so EndSetupUnit restores the unit's earlier values.
 			DialogResult = System.Windows.Forms.DialogResult.Cancel;
 			this.Close();
 		}
