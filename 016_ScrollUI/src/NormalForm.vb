@@ -186,8 +186,8 @@ Public Class NormalForm
 
         ' 図形表示するために指示
         Dim destFigureNo(0) As Integer
-        Dim destFigureCounter As Integer
-        GetUnitFigure(0, destFigureCounter, destFigureNo)
+        Dim figureKind As Integer
+        GetUnitFigure(0, figureKind, destFigureNo)
         ' Same high-16-bit test as on tab change, applied to stored figure 0 when the form opens.
         Dim maxFigureCounter As Integer = destFigureNo(0) And &HFFFF0000
         If (maxFigureCounter = 0) Then
@@ -325,41 +325,41 @@ Public Class NormalForm
     Private Sub CheckFigureRegister(ByVal figureNo As Integer, ByRef figsetTarget As FigureSetControl, ByVal message As String)
 
         ' 図形登録データをアップデート
-        Dim destFigureNo(0) As Integer
-        figsetTarget.GetFigureData(destFigureNo)
+        Dim formFigure(0) As Integer
+        figsetTarget.GetFigureData(formFigure)
 
         ' データ参照
-        Dim destFigureNo2(0) As Integer
-        Dim destFigureCounter As Integer
-        GetUnitFigure(figureNo, destFigureCounter, destFigureNo2)
+        Dim unitFigure(0) As Integer
+        Dim figureKind As Integer
+        GetUnitFigure(figureNo, figureKind, unitFigure)
 
         ' 比較
-        Dim Comped As Boolean = True
+        Dim isSameFigure As Boolean = True
         ' The low 16 bits of the first element hold the item count that is compared; the high 16
         ' bits are ignored here.
-        Dim maxFigureCounter As Integer = destFigureNo(0) And &HFFFF
-        Dim maxFigureCounter2 As Integer = destFigureNo2(0) And &HFFFF
-        If (maxFigureCounter = maxFigureCounter2) Then
+        Dim formFigureBytes As Integer = formFigure(0) And &HFFFF
+        Dim unitFigureBytes As Integer = unitFigure(0) And &HFFFF
+        If (formFigureBytes = unitFigureBytes) Then
             ' xy座標データ個数
-            Dim destNo As Integer = Math.Ceiling(maxFigureCounter2 / 4)
+            Dim destNo As Integer = Math.Ceiling(unitFigureBytes / 4)
 
             For i As Integer = 0 To destNo - 1
                 ' xy座標を比較
-                If (destFigureNo(i) <> destFigureNo2(i)) Then
-                    Comped = False
+                If (formFigure(i) <> unitFigure(i)) Then
+                    isSameFigure = False
                     Exit For
                 End If
             Next i
         Else
-            Comped = False
+            isSameFigure = False
         End If
 
         ' 図形・i/f機種最新化
-        If (Not Comped) Then
+        If (Not isSameFigure) Then
             ' On any mismatch the control is overwritten with the stored figure and kind, so edits
             ' on the control are dropped and the warning is shown.
-            figsetTarget.FigureKind = destFigureCounter
-            figsetTarget.SetFigureData(destFigureNo2)
+            figsetTarget.FigureKind = figureKind
+            figsetTarget.SetFigureData(unitFigure)
             MessageDialog.Show(message, GetText("MsgboxTitle"), System.Windows.Forms.MessageBoxButtons.OK)
         End If
 
