@@ -335,8 +335,8 @@ Public Class NormalForm
 
         ' 比較
         Dim isSameFigure As Boolean = True
-        ' The low 16 bits of the first element hold the item count that is compared; the high 16
-        ' bits are ignored here.
+        ' The low 16 bits hold the record's byte length; when both lengths match, Ceiling(length/4)
+        ' whole words are compared, word 0 (item count in its high 16 bits) included.
         Dim formFigureBytes As Integer = formFigure(0) And &HFFFF
         Dim unitFigureBytes As Integer = unitFigure(0) And &HFFFF
         If (formFigureBytes = unitFigureBytes) Then
