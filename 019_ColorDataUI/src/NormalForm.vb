@@ -206,7 +206,7 @@ Public Class NormalForm
     Private Sub DataLoad()
 
         ' データロード処理
-        Dim indexes() As Integer
+        Dim figureData() As Integer
         Dim figtype As Integer
 
         ' データの設定
@@ -217,12 +217,12 @@ Public Class NormalForm
         lblDiffAve.Text = Format(Me.UnitDataN("monoAverage"), "0.0000")
         lblDiffDev.Text = Format(Me.UnitDataN("monoDeviation"), "0.0000")
 
-        ReDim indexes(0)
-        Call GetUnitFigure(0, figtype, indexes)
+        ReDim figureData(0)
+        Call GetUnitFigure(0, figtype, figureData)
         figsetAria.FigureKind = figtype
 
         ' 図形が登録されていない場合は図形登録モードにする
-        If (indexes(0) And &HFFFF0000) = 0 Then figsetAria.SwitchEditMode()
+        If (figureData(0) And &HFFFF0000) = 0 Then figsetAria.SwitchEditMode()
 
     End Sub
 
@@ -231,13 +231,13 @@ Public Class NormalForm
         ' 図形が変更されてもとに戻す
         CheckModelRegister()
 
-        Dim indexes(0) As Integer
+        Dim figureData(0) As Integer
 
-        figsetAria.GetFigureData(indexes)
+        figsetAria.GetFigureData(figureData)
 
         ' A zero upper 16 bits in the first element is treated as no figure at all. The same test
         ' is used in DataLoad.
-        If (indexes(0) And &HFFFF0000) = 0 Then
+        If (figureData(0) And &HFFFF0000) = 0 Then
             '図形が存在していない場合（図形が０の場合）は 図形登録モードに変更する
             figsetAria.SwitchEditMode()
         End If
@@ -306,10 +306,10 @@ Public Class NormalForm
     ''' </summary>
     Private Sub CheckModelRegister()
 
-        Dim modelData As Integer
+        Dim figureKind As Integer
         Dim buf() As Integer
         Dim modelBuf() As Integer
-        Dim kind, index, figNum As Integer, returnVal As Boolean = True
+        Dim unitFigureBytes, formFigureBytes, figNum As Integer, returnVal As Boolean = True
 
         ReDim buf(0)
 
@@ -318,18 +318,18 @@ Public Class NormalForm
         'データの存在チェック
         ReDim modelBuf(0)
 
-        Call GetUnitFigure(0, modelData, modelBuf)
+        Call GetUnitFigure(0, figureKind, modelBuf)
 
         returnVal = True
 
-        index = buf(0) And &HFFFF
+        formFigureBytes = buf(0) And &HFFFF
 
-        kind = modelBuf(0) And &HFFFF
+        unitFigureBytes = modelBuf(0) And &HFFFF
 
-        If index = kind Then
+        If formFigureBytes = unitFigureBytes Then
             ' The low 16 bits set how many elements are compared. A low word of 10 compares
             ' elements 0 to 2, and a low word of 0 compares none, so the figures count as equal.
-            figNum = CInt(Math.Ceiling(kind / 4))
+            figNum = CInt(Math.Ceiling(unitFigureBytes / 4))
 
             For i As Integer = 0 To figNum - 1
                 If buf(i) <> modelBuf(i) Then
@@ -344,7 +344,7 @@ Public Class NormalForm
         If returnVal = False Then
 
             'ノーマルForm上の図形をユニットの図形に戻す
-            figsetAria.FigureKind = modelData
+            figsetAria.FigureKind = figureKind
             figsetAria.SetFigureData(modelBuf)
 
             MessageDialog.Show(Me.GetText("Message2"), Me.GetText("MsgboxTitle"), MessageBoxButtons.OK)
