@@ -218,13 +218,13 @@ Partial Public Class NormalForm
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim win As New SelectDisplay(Me)
-        Dim strIndent As String
+        Dim strIdent As String
         If win.ShowDialog() = DialogResult.OK Then
 
             '//全ての項目の基準になる単位面の登録
-            strIndent = ""
+            strIdent = ""
             ' Turns the chosen display name back into its ident. A name not found gives "".
-            NameToIdent(MyClass.displayType, strIndent)
+            NameToIdent(MyClass.displayType, strIdent)
             If innerUnitNo >= 0 Then
                 ' The copy source is about to be overwritten, so a pending paste is cancelled
                 ' instead of copying the new contents.
@@ -232,7 +232,7 @@ Partial Public Class NormalForm
                     copyFromUnitNo = -1
                     btnPaste.Enabled = False
                 End If
-                MyClass.UnitDataS("assign" + innerUnitNo.ToString) = strIndent
+                MyClass.UnitDataS("assign" + innerUnitNo.ToString) = strIdent
                 RefreshListView()
                 imgMain.Refresh()
             End If
@@ -329,14 +329,14 @@ Partial Public Class NormalForm
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Dim strName As String
         Dim iLastIndex As Integer
-        Dim strIdent As String
+        Dim itemName As String
         If innerUnitNo >= 0 Then
             strName = listDisplay.Items(innerUnitNo).Text
             iLastIndex = strName.LastIndexOf(".") + 1
             ' An empty slot gives an empty name, which leaves any earlier copy source and the
             ' Paste state unchanged.
-            strIdent = strName.Substring(iLastIndex, strName.Length - iLastIndex)
-            If strIdent <> "" Then
+            itemName = strName.Substring(iLastIndex, strName.Length - iLastIndex)
+            If itemName <> "" Then
                 copyFromUnitNo = innerUnitNo
                 btnPaste.Enabled = True
             End If

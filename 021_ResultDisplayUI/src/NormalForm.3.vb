@@ -242,7 +242,7 @@ Partial Public Class NormalForm
     '   入力　：　なし
     '   出力　：　なし
     '-----------------------------------------------------------------------------
-    Private Sub displaySet_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles displaySetF.ValueChanged
+    Private Sub displaySetF_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles displaySetF.ValueChanged
         UnitDataN(innerUnitNo.ToString & ".style") = displaySetF.LineStyle                 'フォントスタイル
         UnitDataN(innerUnitNo.ToString & ".width") = displaySetF.LineWidth                 'フォントサイズ
         UnitDataN(innerUnitNo.ToString & ".colorKind") = displaySetF.LineColor             '文字表示色
@@ -358,9 +358,9 @@ Partial Public Class NormalForm
 
     Private Function IsCursorDisp() As Boolean
         Dim bRet As Boolean
-        Dim strTmp2 As String
-        Dim strLC As String
-        Dim lenOrg As Integer
+        Dim rowText As String
+        Dim itemName As String
+        Dim nameStart As Integer
         bRet = False
         ' A negative unit number means nothing is selected, and the cursor panel is then never
         ' chosen.
@@ -368,12 +368,12 @@ Partial Public Class NormalForm
 
             ' The list row index is taken to be the unit number, so the rows of listDisplay must
             ' stay in unit order.
-            strTmp2 = Me.listDisplay.Items(innerUnitNo).Text
+            rowText = Me.listDisplay.Items(innerUnitNo).Text
             ' Takes the text after the last dot of the list row. For "2.abc.xyz" that is "xyz".
             ' With no dot, LastIndexOf gives -1, so the whole text is compared.
-            lenOrg = strTmp2.LastIndexOf(".") + 1
-            strLC = strTmp2.Substring(lenOrg, strTmp2.Length - lenOrg)
-            If strLC = GetText("CursorDisp") Then bRet = True
+            nameStart = rowText.LastIndexOf(".") + 1
+            itemName = rowText.Substring(nameStart, rowText.Length - nameStart)
+            If itemName = GetText("CursorDisp") Then bRet = True
         End If
 
         Return bRet
