@@ -119,8 +119,8 @@ Partial Public Class NormalForm
         displaySetF.JudgementValue = UnitDataN(innerUnitNo.ToString & ".colorValue")    '色判定実数の設定
         displaySetF.LowJudgement = UnitDataN(innerUnitNo.ToString & ".colorLow")        '色判定下限の設定
         displaySetF.UppJudgement = UnitDataN(innerUnitNo.ToString & ".colorUpp")        '色判定上限の設定
-        ' Circle and two-side figures limit the width to 2 and disable the line style. Other
-        ' figures allow widths up to MAX_INTEGER_DIGIT.
+        ' Only the arc (LoadPanelArc passes True) limits the width to 2 and disables the line
+        ' style. Every other figure allows widths up to MAX_INTEGER_DIGIT.
         If bArcflg Then
             displaySetF.LineWidthMax = 2        '円又は2辺タイプのときは幅の設定を2以下にする
             displaySetF.LineStyleEnabled = False        '円タイプのときはスタイルは無効
@@ -165,8 +165,8 @@ Partial Public Class NormalForm
         figsetSetting.FigureKind = kind
         figsetSetting.SetFigureData(figureData)
 
-        ' The figure editing panel stays hidden and OK/Cancel stay disabled until btnPanelFEdit
-        ' switches on edit mode.
+        ' The figure editing panel stays hidden until btnPanelFEdit switches on edit mode.
+        ' OK/Cancel come back only when the panel's OK/Cancel closes it.
         pnlFigSetting.Visible = False
 
         ' OK/Cancel start disabled for each newly loaded unit.
@@ -337,8 +337,8 @@ Partial Public Class NormalForm
         'unitNo.0.2 - 放物線の開始点座標
         'unitNo.0.3 - 放物線の終了点座標
         If e.Mode = FigEditMode.Editing Then
-            ' Only the approximateModeEnd mode moves the highlighted sub number to base plus 2.
-            ' Every other mode returns to the base key.
+            ' Only FigEditMode.Editing moves the highlighted sub number to base plus 2. View
+            ' returns to the base key.
             imgMain.subNo = (innerUnitNo + 1) * Me.DATABOUNDARY + 2
         Else
             '編集中の場所をunitNo.0.0として表示する
