@@ -196,7 +196,6 @@ Partial Public Class NormalForm
         Dim keyForm As New Keyboard
         Dim srcCtl As ImageButton = CType(sender, ImageButton)
         Dim grpParent As GroupPanel = CType(srcCtl.Parent, GroupPanel)
-        Dim result As DialogResult
 
         keyForm.MultiLine = False
         ' Titles are limited to 31 characters.
@@ -207,8 +206,7 @@ Partial Public Class NormalForm
         keyForm.Text = Me.GetText("TitleChange")
 
         '2005.05.27 タイトル文字入力時に大文字・小文字を使用
-        result = keyForm.ShowDialog()
-        If result = DialogResult.OK Then
+        If keyForm.ShowDialog() = DialogResult.OK Then
             Me.UnitDataS("title" & innerUnitNo.ToString) = keyForm.TextString
         End If
         keyForm.Dispose()
