@@ -3,7 +3,7 @@ Public Class NormalForm
     ' ヘルプファイル名
     Const HELPFILE As String = "cmp_filter.html"
     ' 半自動設定機能追加の為　サーバーへ送るデータをスルーする為
-    Dim bThFreDiv As Boolean = False
+    Dim isThroughDisplay As Boolean = False
 
     ''' <summary>
     ''' フォームロード処理
@@ -214,9 +214,9 @@ Public Class NormalForm
     Private Sub btnDispChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDispChange.Click
         ' Each click flips between through display (True) and freeze display (False), and the
         ' label follows the new state.
-        bThFreDiv = Not bThFreDiv
+        isThroughDisplay = Not isThroughDisplay
 
-        If bThFreDiv Then
+        If isThroughDisplay Then
             ' 半自動設定機能追加の為　サーバーへ送るデータをスルーする為
             imgMain.throughDisp = True
             lblthrFreese.Text = GetText("Through")
@@ -254,18 +254,18 @@ Public Class NormalForm
 
 
         '図形数を比較する
-        Dim iLow As Integer
-        Dim iUpp As Integer
+        Dim formFigureBytes As Integer
+        Dim unitFigureBytes As Integer
 
         ' Only the low 16 bits of element 0 are compared, so differences in the upper bits do not
         ' count as a change in figure count.
-        iLow = iPtDataMemory(0) And 65535
-        iUpp = iPtDataUnit(0) And 65535
+        formFigureBytes = iPtDataMemory(0) And 65535
+        unitFigureBytes = iPtDataUnit(0) And 65535
 
-        If iLow = iUpp Then
+        If formFigureBytes = unitFigureBytes Then
 
             '座標値を比較する   
-            For pos As Integer = 0 To CInt(Math.Ceiling(iUpp / 4)) - 1
+            For pos As Integer = 0 To CInt(Math.Ceiling(unitFigureBytes / 4)) - 1
                 If iPtDataMemory(pos) <> iPtDataUnit(pos) Then
                     flag = False
                     Exit For
