@@ -257,8 +257,8 @@ Public Class NormalForm
         Dim formFigureBytes As Integer
         Dim unitFigureBytes As Integer
 
-        ' Only the low 16 bits of element 0 are compared, so differences in the upper bits do not
-        ' count as a change in figure count.
+        ' The byte lengths (low 16 bits) are compared first; when equal, Ceiling(length/4) whole
+        ' words are compared, so word 0's upper 16 bits (the item count) count too.
         formFigureBytes = iPtDataMemory(0) And 65535
         unitFigureBytes = iPtDataUnit(0) And 65535
 
