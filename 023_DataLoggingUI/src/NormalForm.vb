@@ -204,7 +204,7 @@ Public Class NormalForm
         End If
 
         'ファイル名：不正文字入力
-        If Not IsValidFileNameOrPath(Me.txtOutPutData.TextString) Then
+        If Not IsValidFileName(Me.txtOutPutData.TextString) Then
             ' ファイル名が不正文字を含む場合、ダイアログを表示
             FZ_CustomControl.MessageDialog.Show(GetText("Message"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             Exit Function
@@ -219,7 +219,7 @@ Public Class NormalForm
     ''' <param name="name">調べる文字列</param>
     ''' <returns>有効ならTrue、無効ならFalse</returns>
     ''' <remarks></remarks>
-    Public Function IsValidFileNameOrPath(ByVal name As String) As Boolean
+    Public Function IsValidFileName(ByVal name As String) As Boolean
 
         ' A missing name counts as invalid instead of reaching InStr.
         If name Is Nothing Then
