@@ -320,7 +320,7 @@ namespace CameraImage_UI
         {
             imgMain.magnification = -1;
             imgMain.unitNo = unitNo;
-            iSelectCanmeraNo = System.Convert.ToInt32(System.Math.Round(this["cameraNo"]));
+            iSelectCameraNo = System.Convert.ToInt32(System.Math.Round(this["cameraNo"]));
             this["cameraNo"] = 0;
 
             // 画像ウィンドウ設定
@@ -340,7 +340,7 @@ namespace CameraImage_UI
             double val = this["SetupSampling"];
             for (i = 0; i < 4; i++)
             {
-                bSelectIndex[i] = 0;
+                selectedTabIndex[i] = 0;
                 bSetMagnification[i] = false;
             }
             ChangeTabDispay();
@@ -410,7 +410,7 @@ namespace CameraImage_UI
             }
             else
             {
-                SelectedCameraChanged(iSelectCanmeraNo);
+                SelectedCameraChanged(iSelectCameraNo);
                 tcNormal.TabPages[iPage].Controls.Add(btnOK);
                 tcNormal.TabPages[iPage].Controls.Add(btnCancel);
                 tcNormal.TabPages[iPage].Controls.Add(btnHelp);
@@ -449,7 +449,7 @@ namespace CameraImage_UI
             btnOK.Location = new System.Drawing.Point(201, 616);
             btnCancel.Location = new System.Drawing.Point(287, 616);
 
-            bSelectIndex[System.Convert.ToInt32(System.Math.Round(this["cameraNo"]))] = i;
+            selectedTabIndex[System.Convert.ToInt32(System.Math.Round(this["cameraNo"]))] = i;
 
             if (i == 2)
             {
@@ -511,37 +511,33 @@ namespace CameraImage_UI
         {
             try
             {
+                ProcItemForm.ProcItemForm ownerForm = this;
                 // 画像関係
                 switch (iMachineKind)
                 {
                     case (int)eMachineKind.MK_ANALOG:
                         {
-                            ProcItemForm.ProcItemForm argv2 = this;
-                            ctrlCameraSettingAnalog.InitControl(ref argv2);
+                            ctrlCameraSettingAnalog.InitControl(ref ownerForm);
                             break;
                         }
                     case (int)eMachineKind.MK_IEEE1394:
                         {
-                            ProcItemForm.ProcItemForm argv3 = this;
-                            ctrlCameraSettingIEEE1394.InitControl(ref argv3);
+                            ctrlCameraSettingIEEE1394.InitControl(ref ownerForm);
                             break;
                         }
 
                     default:
                         {
-                            ProcItemForm.ProcItemForm argv21 = this;
-                            ctrlCameraSettingDigital.InitControl(ref argv21);
+                            ctrlCameraSettingDigital.InitControl(ref ownerForm);
                             break;
                         }
                 }
                 // 照明
-                ProcItemForm.ProcItemForm argv4 = this;
-                ctrlLightSetting.InitControl(ref argv4);
+                ctrlLightSetting.InitControl(ref ownerForm);
 
                 // 輝度ライン
-                ProcItemForm.ProcItemForm argv5 = this;
                 var withBlock = imgMain;
-                lbcLineBright.InitControl(ref argv5, ref withBlock);
+                lbcLineBright.InitControl(ref ownerForm, ref withBlock);
                 imgMain = withBlock;
 
                 // カメラ選択
@@ -671,11 +667,11 @@ namespace CameraImage_UI
                 grppnlFigureSetI.Visible = false;
                 grppnlImageSetI.Visible = true;
                 existCameraImage = false;
-                string ws = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo);
+                string ownItemIdent = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo);
                 int loopTo1 = unitNo - 1;
                 for (int iNo = 0; iNo <= loopTo1; iNo++)
                 {
-                    if ((FZ_FormBase.FZ_FormBase.GetUnitItemIdent(iNo) ?? "") == (ws ?? ""))
+                    if ((FZ_FormBase.FZ_FormBase.GetUnitItemIdent(iNo) ?? "") == (ownItemIdent ?? ""))
                     {
                         existCameraImage = true;
                         break;
@@ -689,7 +685,7 @@ namespace CameraImage_UI
 
         private void DataSave()
         {
-            this["cameraNo"] = iSelectCanmeraNo;
+            this["cameraNo"] = iSelectCameraNo;
         }
 
         private void DataLoad()
@@ -766,7 +762,7 @@ namespace CameraImage_UI
         private void ChangeTabDispay()
         {
             int curno = System.Convert.ToInt32(System.Math.Round(this["cameraNo"]));
-            int iSelNo = bSelectIndex[curno];
+            int iSelNo = selectedTabIndex[curno];
             int i = iSelNo;
 
             tcNormal2.TabPages[0].Tag = "";
@@ -836,14 +832,14 @@ namespace CameraImage_UI
 
         private void DispCameraSelect()
         {
-            cmbCameraNo.SelectedIndex = iSelectCanmeraNo;
-            this["cameraNo"] = iSelectCanmeraNo;
+            cmbCameraNo.SelectedIndex = iSelectCameraNo;
+            this["cameraNo"] = iSelectCameraNo;
         }
 
         private void cmbCameraNo_SelectedIndexChanged(object sender, System.EventArgs e)
         {
-            iSelectCanmeraNo = cmbCameraNo.SelectedIndex;
-            this["cameraNo"] = iSelectCanmeraNo;
+            iSelectCameraNo = cmbCameraNo.SelectedIndex;
+            this["cameraNo"] = iSelectCameraNo;
             SelectedCameraChanged(cmbCameraNo.SelectedIndex);
         }
 

@@ -33,12 +33,12 @@ namespace CameraImage_UI
         private bool bInit = false;
         private int iMachineKind;
         private int iCameraNo = 0;
-        private int iSelectCanmeraNo = 0;
+        private int iSelectCameraNo = 0;
         private int iLenzkind = 0;
         private bool existCameraImage = false;
         private int prevCameraNo = 0;
         // Indexed by camera number: the inner tab last shown, and the zoom kept per camera.
-        private int[] bSelectIndex = new int[MAX_CAMERA];
+        private int[] selectedTabIndex = new int[MAX_CAMERA];
         private bool[] bSetMagnification = new bool[MAX_CAMERA];
         private double[] magnification = new double[MAX_CAMERA];
         private Point[] pointOrigin = new Point[MAX_CAMERA];
@@ -534,10 +534,10 @@ namespace CameraImage_UI
         // サンプリングの状態確認: sampling needs the model (figure 10); at most 9 points.
         private void CheckSamplingFase()
         {
-            int[] retVal = new int[7];
+            int[] modelFigure = new int[7];
             int iKind = 0;
-            GetUnitFigure(10, ref iKind, ref retVal);
-            btnSampling.Enabled = retVal[0] > 0x10000 && lstPointSet.Items.Count < 9;
+            GetUnitFigure(10, ref iKind, ref modelFigure);
+            btnSampling.Enabled = modelFigure[0] > 0x10000 && lstPointSet.Items.Count < 9;
             btnMakeCalib.Enabled = lstPointSet.Items.Count > 1;
             btnEdit.Enabled = lstPointSet.Items.Count > 0;
             btnDelete.Enabled = lstPointSet.Items.Count > 0;
