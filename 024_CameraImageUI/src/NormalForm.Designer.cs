@@ -337,8 +337,8 @@ namespace CameraImage_UI
             DataLoad();
             // 拡大倍率および原点のデータ初期化
             int i;
-            double val = this["SetupSampling"];
-            for (i = 0; i < 4; i++)
+            _ = this["SetupSampling"];
+            for (i = 0; i < MAX_CAMERA; i++)
             {
                 selectedTabIndex[i] = 0;
                 bSetMagnification[i] = false;
@@ -353,7 +353,7 @@ namespace CameraImage_UI
                 return;
 
             DataSave();
-            double wwork = this["initialSampling"];
+            _ = this["initialSampling"];
             lbcLineBright.VisibleChanged(false);
             DialogResult = System.Windows.Forms.DialogResult.OK;
             FZ_FormBase.FZ_FormBase.ImageUpdate();
@@ -365,7 +365,7 @@ namespace CameraImage_UI
             if (bInit == false)
                 return;
 
-            double wwork = this["initialSampling"];
+            _ = this["initialSampling"];
             lbcLineBright.VisibleChanged(false);
             DialogResult = System.Windows.Forms.DialogResult.Cancel;
             Close();
@@ -387,7 +387,7 @@ namespace CameraImage_UI
             lstPointSet.Items.Clear();
             this["samplingPointNum"] = 0;
             int iPage = tcNormal.SelectedIndex;
-            if (iPage >= 0 && iPage < 4)
+            if (iPage >= 0 && iPage < MAX_CAMERA)
             {
                 tcNormal.TabPages[iPage].Controls.Add(tsbNormal2);
                 tcNormal.TabPages[iPage].Controls.Add(tcNormal2);
@@ -536,9 +536,7 @@ namespace CameraImage_UI
                 ctrlLightSetting.InitControl(ref ownerForm);
 
                 // 輝度ライン
-                var withBlock = imgMain;
-                lbcLineBright.InitControl(ref ownerForm, ref withBlock);
-                imgMain = withBlock;
+                lbcLineBright.InitControl(ref ownerForm, ref imgMain);
 
                 // カメラ選択
                 TabMenu5.Text = GetText("SelectCamera");
@@ -590,8 +588,7 @@ namespace CameraImage_UI
                 GroupPanel6.TitleText = GetText("calibappointMethod");
                 rdoPoint.Text = GetText("PointAppointment");
                 rdoVal.Text = GetText("ValueAppointment");
-                System.Windows.Forms.ListView _lstPointSet = lstPointSet;
-                var _with = _lstPointSet;
+                var _with = lstPointSet;
                 _with.View = System.Windows.Forms.View.Details;
                 _with.Columns.Add(GetText("No"), 37, System.Windows.Forms.HorizontalAlignment.Center);
                 _with.Columns.Add(GetText("Point"), 125, System.Windows.Forms.HorizontalAlignment.Center);
@@ -723,8 +720,7 @@ namespace CameraImage_UI
                 // 輝度ライン
                 lbcLineBright.DataLoad(iCameraNo);
                 iLenzkind = System.Convert.ToInt32(System.Math.Round(this["checkLenz" + iCameraNo.ToString()]));
-                string s = get_UnitDataS("whiteBalance" + iCameraNo.ToString());
-                var s2Array = Strings.Split(s, ",");
+                var s2Array = Strings.Split(get_UnitDataS("whiteBalance" + iCameraNo.ToString()), ",");
                 if (s2Array.Length == 3)
                 {
                     sldRed.Measurement = Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(s2Array[0]);
@@ -762,8 +758,7 @@ namespace CameraImage_UI
         private void ChangeTabDispay()
         {
             int curno = System.Convert.ToInt32(System.Math.Round(this["cameraNo"]));
-            int iSelNo = selectedTabIndex[curno];
-            int i = iSelNo;
+            int i = selectedTabIndex[curno];
 
             tcNormal2.TabPages[0].Tag = "";
             tcNormal2.TabPages[1].Tag = "";
@@ -849,7 +844,7 @@ namespace CameraImage_UI
             int i = prevCameraNo;
             switch (i)
             {
-                case var @case when @case >= 0 && @case < 4:
+                case var @case when @case >= 0 && @case < MAX_CAMERA:
                     {
                         magnification[i] = imgMain.GetMagnification;
                         pointOrigin[i] = imgMain.origin;
@@ -859,7 +854,7 @@ namespace CameraImage_UI
             }
             switch (iSelNo)
             {
-                case var case1 when case1 >= 0 && case1 < 4:
+                case var case1 when case1 >= 0 && case1 < MAX_CAMERA:
                     {
                         if (bSetMagnification[iSelNo] == false)
                         {

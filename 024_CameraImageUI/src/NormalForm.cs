@@ -519,7 +519,7 @@ namespace CameraImage_UI
         {
             double num = this["samplingPointNum"];
             Cursor.Current = Cursors.WaitCursor;
-            double rtn = this["executeSampling"];
+            _ = this["executeSampling"];
             this["operateSamplingNo"] = num;
             var item = new ListViewItem(lstPointSet.Items.Count.ToString());
             item.SubItems.Add("(" + this["samplingPositionX"].ToString() + "," + this["samplingPositionY"].ToString() + ")");
