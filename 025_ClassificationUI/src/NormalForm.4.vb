@@ -92,7 +92,7 @@ Partial Public Class NormalForm
         Dim modelCnt As Integer
         Dim listItem As ListViewItem
         Dim setCount As Integer
-        Dim X, Y As Integer
+        Dim figureKind, Y As Integer
 
 
         '初期化
@@ -112,8 +112,8 @@ Partial Public Class NormalForm
 
                 ' Figure ids are laid out index by index: id = index * NumModel + model. With
                 ' NumModel = 5, index 2, model 3 gives id 13. A model counts as registered when
-                ' the upper 16 bits of extra(0) are nonzero. X is not used here.
-                Call GetUnitFigure(indexCnt * NumModel + modelCnt, X, extra)
+                ' the upper 16 bits of extra(0) are nonzero. figureKind is not used here.
+                Call GetUnitFigure(indexCnt * NumModel + modelCnt, figureKind, extra)
 
                 'もしも登録されていれば
                 If (extra(0) And &HFFFF0000) <> 0 Then
@@ -482,7 +482,7 @@ Partial Public Class NormalForm
     '***************************************************.
     '機能：登録ボタン押下処理
     '***************************************************
-    Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click, btnEntry.Click
+    Private Sub btnEntryEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click, btnEntry.Click
 
         ' Handles both Register and Edit. Unlike tab 1, up to 8 figures may be drawn, deleted and
         ' combined with OR/NOT for the selected model's id.
@@ -510,10 +510,10 @@ Partial Public Class NormalForm
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
         '型宣言
-        Dim bSerchData(4) As Integer
+        Dim emptyFigure(4) As Integer
 
         '削除する
-        SetUnitFigure((indexNo * 5) + modelNo, bSerchData)
+        SetUnitFigure((indexNo * 5) + modelNo, emptyFigure)
 
         'isRegisterを削除
         bRegistCheck(indexNo * 5 + modelNo) = False
@@ -700,7 +700,7 @@ Partial Public Class NormalForm
             Dim imgView As ImageWindowS
             Dim tempgra As Graphics
             Dim temppen As Pen
-            Dim tempX As Integer
+            Dim figureKind As Integer
 
 
             'インデックスナンバーが1桁(20,21…)と2桁(1,2…)を分けているため
@@ -725,7 +725,7 @@ Partial Public Class NormalForm
                             ' frame, drawn directly on screen. The next repaint of that control
                             ' erases it. Every other thumbnail is refreshed so an earlier frame
                             ' disappears.
-                            Call GetUnitFigure(indexNo * NumModel + modelNo, tempX, extra)
+                            Call GetUnitFigure(indexNo * NumModel + modelNo, figureKind, extra)
                             '先頭16ビットがFの場合（登録されている場合）
                             If (extra(0) And &HFFFF0000) <> 0 Then
                                 '登録されているモデルには黄緑の縁をつける
@@ -763,7 +763,7 @@ Partial Public Class NormalForm
         Dim extra(0) As Integer
         Dim iCnt As Integer
         Dim setCount As Integer
-        Dim X, Y As Integer
+        Dim figureKind, Y As Integer
 
         setCount = 0
 
@@ -771,7 +771,7 @@ Partial Public Class NormalForm
         For iCnt = 0 To NumModel - 1
 
             '登録状況を読込
-            Call GetUnitFigure(index * NumModel + iCnt, X, extra)
+            Call GetUnitFigure(index * NumModel + iCnt, figureKind, extra)
 
             If (extra(0) And &HFFFF0000) <> 0 Then
                 '"targetDetNo"に現在のcamerNoの他に"index"番目の
@@ -813,7 +813,7 @@ Partial Public Class NormalForm
         Dim extra(0) As Integer 'ダミー宣言(押さえ込み用)
         Dim imgView As ImageWindowS
         imgView = sender
-        Dim prevX As Integer 'ダミー宣言(押さえ込み用)
+        Dim figureKind As Integer 'ダミー宣言(押さえ込み用)
 
         If imgView IsNot Nothing Then
 
@@ -841,7 +841,7 @@ Partial Public Class NormalForm
                 listIndex.Items(indexNo).Selected = True
 
                 'ボタンの状態設定
-                Call GetUnitFigure(indexNo * NumModel + modelNo, prevX, extra)
+                Call GetUnitFigure(indexNo * NumModel + modelNo, figureKind, extra)
 
                 ' Button state is taken from the stored registration word rather than from the
                 ' list text.

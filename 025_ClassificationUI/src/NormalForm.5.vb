@@ -2650,37 +2650,37 @@ Partial Public Class NormalForm
                 If win IsNot Nothing Then
                     ' Characters 4 and 5 of the Name hold the row, from 0 to 35. For "img123" this
                     ' gives 12.
-                    Dim _n1 As Integer = CInt(win.Name.Substring(3, 2))
+                    Dim row As Integer = CInt(win.Name.Substring(3, 2))
                     ' Character 6 holds the column, from 0 to 4. For "img123" this gives 3.
-                    Dim _n2 As Integer = CInt(win.Name.Substring(5, 1))
+                    Dim column As Integer = CInt(win.Name.Substring(5, 1))
 
                     'UnitNo SubNo
                     win.unitNo = unitNo
                     ' Tiles are numbered row by row across all 36 rows, five per row, starting at
                     ' 1. For example, img000 gives 1, img123 gives 12 * 5 + 3 + 1 = 64, and img354
                     ' gives 35 * 5 + 4 + 1 = 180.
-                    win.subNo = _n1 * 5 + _n2 + 1
+                    win.subNo = row * 5 + column + 1
 
                     ' The 36 rows are split into three side-by-side blocks of 12 rows each. Each
                     ' block moves 210 pixels to the right and shifts up by 12 rows (456 = 38 * 12
                     ' pixels), so every block starts again at y = 15. The last column of one block
                     ' ends at x = 202 + the block's offset, and the next block starts 38 pixels
                     ' later.
-                    If _n1 < 12 Then
+                    If row < 12 Then
                         ' This is the left block. For img000, 35 * 0 + 30 = 30 and 38 * 0 + 15 =
                         ' 15, giving (30, 15). For img114, 35 * 4 + 30 = 170 and 38 * 11 + 15 =
                         ' 433, giving (170, 433).
-                        win.Location = New System.Drawing.Point(35 * _n2 + 30, 38 * _n1 + 15)
-                    ElseIf _n1 < 24 Then
+                        win.Location = New System.Drawing.Point(35 * column + 30, 38 * row + 15)
+                    ElseIf row < 24 Then
                         ' This is the middle block. For img123, 35 * 3 + 30 + 210 = 345 and 38 *
                         ' 12 + 15 - 456 = 15, giving (345, 15).
-                        win.Location = New System.Drawing.Point(35 * _n2 + 30 + 210, 38 * _n1 + 15 - 456)
+                        win.Location = New System.Drawing.Point(35 * column + 30 + 210, 38 * row + 15 - 456)
                     Else
                         ' This is the right block, shifted by 420 pixels and by 24 rows (912 = 38
                         ' * 24). For img354, 35 * 4 + 30 + 420 = 590 and 38 * 35 + 15 - 912 = 433,
                         ' giving (590, 433). The grid therefore reaches x = 622 and y = 465 once
                         ' the 32-pixel tile size is added.
-                        win.Location = New System.Drawing.Point(35 * _n2 + 30 + 420, 38 * _n1 + 15 - 912)
+                        win.Location = New System.Drawing.Point(35 * column + 30 + 420, 38 * row + 15 - 912)
                     End If
 
                     'Click

@@ -180,14 +180,14 @@ Partial Public Class NormalForm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub RegistCheck()
-        Dim FigCount As Integer
+        Dim figureKind As Integer
 
         Dim figureSetting() As Integer
 
         '全SEARCH用Targetの図形数をチェック
         ReDim figureSetting(0)
         For ii As Integer = 0 To NumIndex * NumModel - 1
-            Call GetUnitFigure(ii, FigCount, figureSetting)
+            Call GetUnitFigure(ii, figureKind, figureSetting)
             ' The routine returns early, keeping the red warning, if any slot is still flagged and
             ' its element 0 has a nonzero upper 16 bits. Only when no slot meets both conditions
             ' are all flags cleared and the normal message restored.
