@@ -416,12 +416,12 @@ Public Class NormalForm
         Dim flag As Boolean = True
         ' The low 16 bits of each first word hold the length. Both lengths must match before any
         ' words are compared.
-        Dim modelDataLen As Integer = figureList(0) And 65535
-        Dim figureListLen As Integer = modelData(0) And 65535
-        If modelDataLen = figureListLen Then
+        Dim figureListLen As Integer = figureList(0) And 65535
+        Dim modelDataLen As Integer = modelData(0) And 65535
+        If figureListLen = modelDataLen Then
             ' Words compared = Ceiling(length / 4); a length of 10 gives Ceiling(2.5) = 3, so
             ' indexes 0 to 2. A length of 0 compares nothing and counts as a match.
-            Dim length As Integer = CType(Math.Ceiling(CType(figureListLen / 4, [Double])), Integer)
+            Dim length As Integer = CType(Math.Ceiling(CType(modelDataLen / 4, [Double])), Integer)
             For i As Integer = 0 To length - 1
                 If figureList(i) <> modelData(i) Then
                     flag = False
