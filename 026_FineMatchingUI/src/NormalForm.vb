@@ -421,7 +421,7 @@ Public Class NormalForm
         If figureListLen = modelDataLen Then
             ' Words compared = Ceiling(length / 4); a length of 10 gives Ceiling(2.5) = 3, so
             ' indexes 0 to 2. A length of 0 compares nothing and counts as a match.
-            Dim length As Integer = CType(Math.Ceiling(CType(modelDataLen / 4, [Double])), Integer)
+            Dim length As Integer = CType(Math.Ceiling(modelDataLen / 4), Integer)
             For i As Integer = 0 To length - 1
                 If figureList(i) <> modelData(i) Then
                     flag = False
