@@ -85,7 +85,7 @@ Partial Public Class NormalForm
 
         ' The same Point0..Point7 text keys label both groups, so captions are identical across
         ' the two tabs.
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To MAX_POINTS - 1
             calcBoxList(0, i * 2).Caption = GetText("Point" & i.ToString) & " : X"
             calcBoxList(0, i * 2 + 1).Caption = GetText("Point" & i.ToString) & " : Y"
             calcBoxList(1, i * 2).Caption = GetText("Point" & i.ToString) & " : X"
@@ -233,8 +233,8 @@ Partial Public Class NormalForm
             ' the clamp, the loops below would index past column 15.
             If pointNum < 0 Then
                 pointNum = 0
-            ElseIf pointNum > 8 Then
-                pointNum = 8
+            ElseIf pointNum > MAX_POINTS Then
+                pointNum = MAX_POINTS
             End If
 
             For i = 0 To pointNum - 1
@@ -244,7 +244,7 @@ Partial Public Class NormalForm
 
             ' When pointNum is 8, this loop runs zero times. When pointNum is 0, every pair is
             ' disabled.
-            For i = pointNum To 7
+            For i = pointNum To MAX_POINTS - 1
                 calcBoxList(index, i * 2).Enabled = False
                 calcBoxList(index, i * 2 + 1).Enabled = False
             Next
@@ -253,14 +253,14 @@ Partial Public Class NormalForm
         End If
 
         ' 座標計算モード
-        For i = 0 To 7
+        For i = 0 To MAX_POINTS - 1
             calcBoxList(index, i * 2).Enabled = False
             calcBoxList(index, i * 2 + 1).Enabled = False
 
             ' Group 0 reads setupData0 to setupData15 and group 1 reads setupData16 to
             ' setupData31. For example, index 1 and point 3 give 16 + 6 = 22 for X and 23 for Y.
-            calcBoxList(index, i * 2).CalculateStr = UnitDataS("setupData" & (8 * index * 2 + i * 2).ToString)
-            calcBoxList(index, i * 2 + 1).CalculateStr = UnitDataS("setupData" & (8 * index * 2 + i * 2 + 1).ToString)
+            calcBoxList(index, i * 2).CalculateStr = UnitDataS("setupData" & (MAX_POINTS * 2 * index + i * 2).ToString)
+            calcBoxList(index, i * 2 + 1).CalculateStr = UnitDataS("setupData" & (MAX_POINTS * 2 * index + i * 2 + 1).ToString)
         Next
 
     End Sub
