@@ -37,27 +37,27 @@ Public Module Initialize
 
     Function BeginSetupUnit() As Int32
 
-        Dim argv As New StringBuilder(256)
+        Dim buffer As New StringBuilder(256)
 
         'Get the unit number from command line arguments
-        GetCommandArg(0, argv)
+        GetCommandArg(0, buffer)
         ' CInt throws if argument 0 is not an integer string.
-        unitNo = CInt(argv.ToString)
+        unitNo = CInt(buffer.ToString)
 
         'Get the unit title
-        GetUnitTitle(unitNo, argv)
+        GetUnitTitle(unitNo, buffer)
         ' The buffer is reused for each read; unit 3 titled Search gives "3.Search".
-        unitTitle = unitNo.ToString + "." + argv.ToString
+        unitTitle = unitNo.ToString + "." + buffer.ToString
 
         'Get the unit item ident
-        GetUnitItemIdent(unitNo, argv)
-        itemIdent = argv.ToString
+        GetUnitItemIdent(unitNo, buffer)
+        itemIdent = buffer.ToString
 
         'Open text data
         textHandle = OpenTextData(itemIdent)
 
         'Get start mode from command line arguments (normal / nonstop)
-        If (GetCommandArg(1, argv) = 0) AndAlso (argv.ToString = "Nonstop") Then
+        If (GetCommandArg(1, buffer) = 0) AndAlso (buffer.ToString = "Nonstop") Then
             operateMode = operateNonstop
         Else
             operateMode = operateNormal
