@@ -4,8 +4,8 @@ Partial Public Class ExpressionForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Compared with the effective length from isStringLength; the raw character count is bounded
-    ''' separately by txtString.MaxLength.
+    ''' Compared with the effective length from GetEffectiveLength; the raw character count is
+    ''' bounded separately by txtString.MaxLength.
     ''' </summary>
     Private StringMax As Integer = 32   '翻訳表の最大幅と同じに保っておく。
 
@@ -20,18 +20,18 @@ Partial Public Class ExpressionForm
         ParentProcItem = ParentForm
     End Sub
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFOK.Click
+    Private Sub btnFOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFOK.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFCancel.Click
+    Private Sub btnFCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFCancel.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
 
     Private Sub ExpressionForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        txtString_TextChanged()
+        UpdateTooLongLabel()
     End Sub
 
     Private Sub ExpressionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -73,7 +73,7 @@ Partial Public Class ExpressionForm
             Me.txtString.SelectedText = btn.Text
             Me.txtString.ScrollToCaret()
         End If
-        txtString_TextChanged()
+        UpdateTooLongLabel()
     End Sub
 
     ''' <summary>キャレット位置に文字列を追加(日時入力)</summary>
@@ -83,49 +83,49 @@ Partial Public Class ExpressionForm
         End If
         If Me.txtString.Focused Then
             Dim btn As ImageButton = CType(sender, ImageButton)
-            ' The trailing "#" closes the token for isStringLength; without it the token's
+            ' The trailing "#" closes the token for GetEffectiveLength; without it the token's
             ' characters are not counted.
             Me.txtString.SelectedText = btn.Text + "#"
             Me.txtString.ScrollToCaret()
         End If
-        txtString_TextChanged()
+        UpdateTooLongLabel()
     End Sub
 
     Private Sub btnFLeft_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFLeft.Click
-        Dim offest As Integer = GetLeftLength()
-        Me.txtString.SelectionStart = Me.txtString.SelectionStart - offest
+        Dim offset As Integer = GetLeftLength()
+        Me.txtString.SelectionStart = Me.txtString.SelectionStart - offset
     End Sub
 
     Private Sub btnFRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFRight.Click
-        Dim offest As Integer = GetRightLength()
-        Me.txtString.SelectionStart = Me.txtString.SelectionStart + offest
+        Dim offset As Integer = GetRightLength()
+        Me.txtString.SelectionStart = Me.txtString.SelectionStart + offset
     End Sub
 
     Private Sub btnFBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFBS.Click
         Dim caret As Integer = Me.txtString.SelectionStart
-        Dim offest As Integer = GetLeftLength()
-        ' Removes the offest characters before the caret; caret - offest must be 0 or more. Any
+        Dim offset As Integer = GetLeftLength()
+        ' Removes the offset characters before the caret; caret - offset must be 0 or more. Any
         ' selection length is ignored.
-        Me.txtString.Text = Me.txtString.Text.Substring(0, caret - offest) + _
+        Me.txtString.Text = Me.txtString.Text.Substring(0, caret - offset) + _
                             Me.txtString.Text.Substring(caret, Me.txtString.Text.Length - caret)
-        Me.txtString.SelectionStart = caret - offest
-        txtString_TextChanged()
+        Me.txtString.SelectionStart = caret - offset
+        UpdateTooLongLabel()
     End Sub
 
     Private Sub btnFDEL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFDEL.Click
         Dim caret As Integer = Me.txtString.SelectionStart
-        Dim offest As Integer = GetRightLength()
-        ' Removes the offest characters after the caret; caret + offest must not pass the end of
+        Dim offset As Integer = GetRightLength()
+        ' Removes the offset characters after the caret; caret + offset must not pass the end of
         ' the text. Any selection length is ignored.
         Me.txtString.Text = Me.txtString.Text.Substring(0, caret) + _
-                            Me.txtString.Text.Substring(caret + offest, Me.txtString.Text.Length - caret - offest)
+                            Me.txtString.Text.Substring(caret + offset, Me.txtString.Text.Length - caret - offset)
         Me.txtString.SelectionStart = caret
-        txtString_TextChanged()
+        UpdateTooLongLabel()
     End Sub
 
     Private Sub btnFClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFClear.Click
         Me.txtString.Text = ""
-        txtString_TextChanged()
+        UpdateTooLongLabel()
     End Sub
 
 
@@ -135,7 +135,7 @@ Partial Public Class ExpressionForm
         ' blocks input: txtString.MaxLength on the raw characters, StringMax on the effective
         ' length. The check runs before inserting, so the key that reaches a limit is still
         ' inserted in full and can pass it.
-        Return Me.txtString.Text.Length - Me.txtString.SelectionLength >= Me.txtString.MaxLength Or isStringLength() >= StringMax
+        Return Me.txtString.Text.Length - Me.txtString.SelectionLength >= Me.txtString.MaxLength Or GetEffectiveLength() >= StringMax
     End Function
 
     ''' <summary>テキストサイズを返却(仮想テキストサイズ)</summary>
@@ -144,7 +144,7 @@ Partial Public Class ExpressionForm
     '''        テーブルサイズに合わせた制御が可能になります。
     '''        現在は、簡易的にサイズは定数を採用しています。
     ''' </remarks>
-    Private Function isStringLength() As Integer
+    Private Function GetEffectiveLength() As Integer
         Dim KIND_OTHER As Integer = 0
         Dim KIND_M As Integer = 1
         Dim KIND_E As Integer = 2

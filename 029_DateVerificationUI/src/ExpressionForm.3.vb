@@ -56,7 +56,7 @@ Partial Public Class ExpressionForm
         End If
     End Sub
 
-    Private Sub txtString_TextChanged()
+    Private Sub UpdateTooLongLabel()
         lblStringTooLong.Visible = isOverLength()
     End Sub
 End Class
