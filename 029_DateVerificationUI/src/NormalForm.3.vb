@@ -134,7 +134,7 @@ Partial Public Class NormalForm
     ''' 1, max 12), lblc05 shows "06:" and lblc12 (13) is hidden.
     ''' </summary>
     Private Sub LabelChange(ByVal offset As Integer, ByVal max As Integer, ByVal ident As String)
-        Dim value As String = ""
+        Dim captionPrefix As String = ""
 
         Me.SuspendLayout()
         stopSetting = True
@@ -145,7 +145,7 @@ Partial Public Class NormalForm
             If ctrl.Name.Substring(0, 2) = "rb" Then
                 Dim rb As RadioButtonEx = ctrl
                 If rb.Checked Then
-                    value = rb.Text
+                    captionPrefix = rb.Text
                     Exit For
                 End If
             End If
@@ -180,7 +180,7 @@ Partial Public Class NormalForm
                     ' displayed value NN + offset.
                     UnitDataN("operateStringNo") = no
                     sb.TextString = UnitDataS(ident)
-                    sb.Caption = value & " " & (Integer.Parse(sb.Name.Substring(3, 2)) + offset).ToString("00")
+                    sb.Caption = captionPrefix & " " & (Integer.Parse(sb.Name.Substring(3, 2)) + offset).ToString("00")
                     sb.Visible = True
                 Else
                     sb.Visible = False
