@@ -3,9 +3,9 @@ Imports ProcItemForm
 Module Main
     Sub main()
         Select Case Initialize.BeginSetupUnit()
-            Case Initialize.operateNormal 'The current .exe file is the run after selecting a new unit.
+            Case Initialize.operateNormal 'The unit is set up in normal mode.
                 Application.Run(New NormalForm)
-            Case Initialize.operateNonstop 'The current .exe file is the run after clicking cancel.
+            Case Initialize.operateNonstop 'Nonstop adjustment: this part has no NonstopForm.
         End Select
         ' Runs for every result, after NormalForm closes when one opened.
         Initialize.EndSetupUnit()
