@@ -180,22 +180,22 @@ Public Class NormalForm
         End If
     End Sub
 
-    Private Sub imagMain_Tap(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub RecordTap(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ' Moves with no button held are ignored, so only presses and drags record a tap.
         If e.Button <> System.Windows.Forms.MouseButtons.None Then
-            Dim launchPoint As Point = imgMain.GetLawPoint(e.X, e.Y)
+            Dim tapPoint As Point = imgMain.GetLawPoint(e.X, e.Y)
             'タップ位置の受け渡し
-            SetUnitData("tapX", CDbl(launchPoint.X))
-            SetUnitData("tapY", CDbl(launchPoint.Y))
+            SetUnitData("tapX", CDbl(tapPoint.X))
+            SetUnitData("tapY", CDbl(tapPoint.Y))
             imgMain.Refresh()
         End If
     End Sub
     Private Sub imgMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseDown
-        imagMain_Tap(sender, e)
+        RecordTap(sender, e)
     End Sub
 
     Private Sub imgMain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseMove
-        imagMain_Tap(sender, e)
+        RecordTap(sender, e)
     End Sub
 
     Private Sub imgMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseUp
@@ -229,23 +229,23 @@ Public Class NormalForm
     ''' <remarks></remarks>
     Private Sub CheckModelRegister()
         Dim ret As Boolean
-        Dim figStyle0() As Integer
-        Dim figStyle() As Integer = New Integer() {0}
-        figRegion.GetFigureData(figStyle)
-        figStyle0 = New Integer() {0}
+        Dim unitFigure() As Integer
+        Dim formFigure() As Integer = New Integer() {0}
+        figRegion.GetFigureData(formFigure)
+        unitFigure = New Integer() {0}
         Dim figKind As Integer
-        GetUnitFigure(0, figKind, figStyle0)
+        GetUnitFigure(0, figKind, unitFigure)
         ret = True
-        ' figNum0 is the count in the low 16 bits of the control's figure data, and figNum is the
-        ' count from the unit's stored figure.
-        Dim figNum0 As Integer = figStyle(0) And &HFFFF
-        Dim figNum As Integer = figStyle0(0) And &HFFFF
-        If figNum0 = figNum Then
+        ' formFigureBytes is the count in the low 16 bits of the control's figure data, and
+        ' unitFigureBytes is the count from the unit's stored figure.
+        Dim formFigureBytes As Integer = formFigure(0) And &HFFFF
+        Dim unitFigureBytes As Integer = unitFigure(0) And &HFFFF
+        If formFigureBytes = unitFigureBytes Then
             Dim idx As Integer
             ' The count of 32-bit words compared is the figure count divided by 4, rounded up. For
             ' example, 5 figures compare words 0 and 1, and 4 figures compare only word 0.
-            For idx = 0 To CInt(Math.Ceiling(figNum / 4)) - 1
-                If figStyle(idx) <> figStyle0(idx) Then
+            For idx = 0 To CInt(Math.Ceiling(unitFigureBytes / 4)) - 1
+                If formFigure(idx) <> unitFigure(idx) Then
                     ret = False
                     Exit For
                 End If
@@ -257,7 +257,7 @@ Public Class NormalForm
         ' user is told.
         If Not ret Then
             figRegion.FigureKind = figKind
-            figRegion.SetFigureData(figStyle0)
+            figRegion.SetFigureData(unitFigure)
             FZ_CustomControl.MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), System.Windows.Forms.MessageBoxButtons.OK)
         End If
     End Sub
