@@ -236,14 +236,14 @@ Public Class NormalForm
         Dim figKind As Integer
         GetUnitFigure(0, figKind, unitFigure)
         ret = True
-        ' formFigureBytes is the count in the low 16 bits of the control's figure data, and
-        ' unitFigureBytes is the count from the unit's stored figure.
+        ' formFigureBytes is the byte length in the low 16 bits of the control's figure data, and
+        ' unitFigureBytes is the byte length of the unit's stored figure.
         Dim formFigureBytes As Integer = formFigure(0) And &HFFFF
         Dim unitFigureBytes As Integer = unitFigure(0) And &HFFFF
         If formFigureBytes = unitFigureBytes Then
             Dim idx As Integer
-            ' The count of 32-bit words compared is the figure count divided by 4, rounded up. For
-            ' example, 5 figures compare words 0 and 1, and 4 figures compare only word 0.
+            ' The count of 32-bit words compared is the byte length divided by 4, rounded up. For
+            ' example, a length of 24 compares words 0 to 5, word 0 included in full.
             For idx = 0 To CInt(Math.Ceiling(unitFigureBytes / 4)) - 1
                 If formFigure(idx) <> unitFigure(idx) Then
                     ret = False
