@@ -3,9 +3,9 @@ Imports ProcItemForm
 Module Main
     Sub main()
         Select Case Initialize.BeginSetupUnit()
-            Case 0 'The unit is set up in normal mode.
+            Case Initialize.operateNormal 'The unit is set up in normal mode.
                 Application.Run(New NormalForm)
-            Case 1 'Nonstop adjustment: this part has no NonstopForm.
+            Case Initialize.operateNonstop 'Nonstop adjustment: this part has no NonstopForm.
         End Select
         ' Runs for every result, after the form closes when one opened.
         Initialize.EndSetupUnit()
