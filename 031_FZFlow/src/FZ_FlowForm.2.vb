@@ -7,7 +7,7 @@ Imports System.Threading
 Partial Public Class FZ_FlowForm
     Inherits FZ_PanDAForm.FZ_PanDAForm
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FZ_FlowForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Location = New Point(0, 0)
         Me.Size = New Size(1024, 768)
         ' On Windows CE the form has no border or control box. Elsewhere it is a fixed-size

@@ -203,7 +203,7 @@ Partial Public Class FZ_FlowForm
 
     End Sub
 
-    Private Sub btnMakeFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewFolder.Click
+    Private Sub btnNewFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewFolder.Click
         Dim unitNo As Integer
         Dim nextNo As Integer
 

@@ -30,7 +30,7 @@ Partial Public Class FZ_FlowForm
 
     End Sub
 
-    Private Sub chkUnitflow_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseOtherScene.CheckStateChanged
+    Private Sub chkUseOtherScene_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseOtherScene.CheckStateChanged
 
 
         If chkUseOtherScene.Checked = True Then
