@@ -66,7 +66,7 @@ Partial Public Class FZ_FlowForm
             For i = 0 To m_DragItemCount - 1
                 ' Every dragged item must pass the level check. One failure cancels the whole
                 ' insert before the flow is changed.
-                If ChkPasteUnitLevel2(m_DragItemArray(i), unitNo) = False Then
+                If ChkDragUnitLevel(m_DragItemArray(i), unitNo) = False Then
                     OpenTextData("FZ-Flow")
 
                     ttl = GetText("FlowWarnTitle")
@@ -80,7 +80,7 @@ Partial Public Class FZ_FlowForm
             UnitFlow1.RefreshEnabled = False
 
             '挿入処理
-            If AddItemArray2(unitNo) = False Then
+            If AddDragItemArray(unitNo) = False Then
                 OpenTextData("FZ-Flow")
 
                 ttl = GetText("FlowErrorTitle")
@@ -162,7 +162,7 @@ Partial Public Class FZ_FlowForm
             UnitFlow1.RefreshEnabled = False
 
             '追加処理
-            If AddItemArray2(unitCount) = False Then
+            If AddDragItemArray(unitCount) = False Then
                 OpenTextData("FZ-Flow")
 
                 Dim ttl As String = GetText("FlowErrorTitle")

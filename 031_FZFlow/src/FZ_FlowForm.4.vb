@@ -252,7 +252,7 @@ Partial Public Class FZ_FlowForm
             m_CopyItemArray(i) = m_SelectedItem.UnitNo
         Next
     End Sub
-    Private Sub SetSelectedItemArray2()
+    Private Sub SetDragItemArray()
         m_DragItemCount = UnitFlow2.SelectedItemArray.Count
         ReDim m_DragItemArray(m_DragItemCount - 1)
         Dim m_SelectedItem As FZ_CustomControl.UnitFlowItem
@@ -286,10 +286,10 @@ Partial Public Class FZ_FlowForm
         Next
         Return True
     End Function
-    Private Function AddItemArray2(ByVal m_Dest As Integer) As Boolean
+    Private Function AddDragItemArray(ByVal m_Dest As Integer) As Boolean
         Dim i As Integer
         For i = m_DragItemCount - 1 To 0 Step -1
-            Dim m_CopyCount As Integer = CopyUnitFolder2(m_DragItemArray(i), m_Dest)
+            Dim m_CopyCount As Integer = CopyUnitFolderFromScene(m_DragItemArray(i), m_Dest)
             If m_CopyCount < 1 Then
                 Return False
             End If
@@ -364,7 +364,7 @@ Partial Public Class FZ_FlowForm
         End If
         Return m_Result
     End Function
-    Private Function CopyUnitFolder2(ByVal m_SrcNo As Integer, ByVal m_DestNo As Integer) As Integer
+    Private Function CopyUnitFolderFromScene(ByVal m_SrcNo As Integer, ByVal m_DestNo As Integer) As Integer
         Dim i As Integer
         Dim m_Result As Integer = 0
         Dim m_UnitItem As FZ_CustomControl.UnitFlowItem
@@ -566,7 +566,7 @@ Partial Public Class FZ_FlowForm
         End If
         Return True
     End Function
-    Private Function ChkPasteUnitLevel2(ByVal m_SrcNo As Integer, ByVal m_DstNo As Integer) As Boolean
+    Private Function ChkDragUnitLevel(ByVal m_SrcNo As Integer, ByVal m_DstNo As Integer) As Boolean
         Dim m_DestItem As FZ_CustomControl.UnitFlowItem = UnitFlow1.GetUnitFlowItem(m_DstNo)
         Dim m_DestLevel As Integer = m_DestItem.Level
         Dim i As Integer

@@ -257,7 +257,7 @@ Partial Public Class FZ_FlowForm
 
     Private Sub UnitFlow1_ItemDragDrop(ByVal FromNode As FZ_CustomControl.UnitFlowItem, ByVal ToNode As FZ_CustomControl.UnitFlowItem) Handles UnitFlow1.ItemDragDrop
         Dim lTo As Integer = 0
-        Dim lDef As Integer = 0
+        Dim movedCount As Integer = 0
 
         ' Dragging is ignored in multi-select mode, matching ItemDragEnabled being turned off in
         ' chkSelCnt_CheckStateChanged.
@@ -356,9 +356,9 @@ Partial Public Class FZ_FlowForm
             ' A positive result is how far the units below the moved block shifted, so the
             ' selection becomes ToNode.UnitNo minus it; with ToNode 10 and a result of 3, unit 7
             ' is selected. Zero or less counts as a failure on this downward path.
-            lDef = MoveUnitFolder(FromNode.UnitNo, ToNode.UnitNo)
-            If lDef > 0 Then
-                lTo = ToNode.UnitNo - lDef
+            movedCount = MoveUnitFolder(FromNode.UnitNo, ToNode.UnitNo)
+            If movedCount > 0 Then
+                lTo = ToNode.UnitNo - movedCount
             Else
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
@@ -448,7 +448,7 @@ Partial Public Class FZ_FlowForm
             Exit Sub
         End If
 
-        Call SetSelectedItemArray2() 'コピー
+        Call SetDragItemArray() 'コピー
     End Sub
 
     Private Sub UnitFlow2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UnitFlow2.MouseUp
@@ -511,7 +511,7 @@ Partial Public Class FZ_FlowForm
             For i = 0 To m_DragItemCount - 1
                 ' Units from UnitFlow2 are checked only for level, because they are not part of
                 ' UnitFlow1's own folder ranges.
-                If ChkPasteUnitLevel2(m_DragItemArray(i), m_UnitNo) = False Then
+                If ChkDragUnitLevel(m_DragItemArray(i), m_UnitNo) = False Then
                     Me.OpenTextData("FZ-Flow")
                     FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowWarnTitle"), Me.GetText("FlowWarnMsg5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
                     Exit Sub
@@ -521,7 +521,7 @@ Partial Public Class FZ_FlowForm
             UnitFlow1.RefreshEnabled = False
 
             '選択されているアイテムをコピー
-            If Not AddItemArray2(m_UnitNo) Then
+            If Not AddDragItemArray(m_UnitNo) Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError1") & vbCrLf & Me.GetText("FlowError2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             Else

@@ -164,11 +164,11 @@ Partial Public Class FZ_FlowForm
     ''' key leaves "" and gives False, as does any other text, since the compare is
     ''' case-sensitive.
     ''' </summary>
-    Protected Function GetSystemDataBool(ByVal str1 As String, ByVal str2 As String) As Boolean
+    Protected Function GetSystemDataBool(ByVal section As String, ByVal key As String) As Boolean
 
         Dim str As String = ""
 
-        FZ_FormBase.FZ_FormBase.GetSystemData(str1, str2, str)
+        FZ_FormBase.FZ_FormBase.GetSystemData(section, key, str)
         If str = "True" Then Return True
 
         Return False
