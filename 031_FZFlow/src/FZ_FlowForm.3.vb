@@ -231,7 +231,7 @@ Partial Public Class FZ_FlowForm
         ' A folder is created only when the selected item's Level is 0, 1 or 2. The start marker
         ' goes to unitNo and the end marker to unitNo + 1, so the folder starts empty. Example:
         ' with unitNo 3, FolderStart is at 3, FolderEnd at 4, and the old item moves to 5.
-        If UnitFlow1.SelectItem.Level < 3 Then
+        If UnitFlow1.SelectItem.Level < MAX_FOLDER_LEVEL Then
             '次の選択位置を生成
             nextNo = unitNo + 1
 
@@ -595,7 +595,6 @@ Partial Public Class FZ_FlowForm
     End Sub
 
     Friend Sub SetupMenuLabel()
-        Dim Msg As String
         Me.OpenTextData("FZ-Flow")
 
         'タイトル
@@ -605,8 +604,7 @@ Partial Public Class FZ_FlowForm
         Me.btnAdd.Text = Me.GetText("MenuAddBottom")
 
         '挿入ボタン
-        Msg = Me.GetText("MenuInsert")
-        Me.btnInsert.Text = Msg
+        Me.btnInsert.Text = Me.GetText("MenuInsert")
 
         'プロパティボタン
         Me.btnProperty.Text = Me.GetText("MenuProperty")

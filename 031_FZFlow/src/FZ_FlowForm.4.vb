@@ -559,7 +559,7 @@ Partial Public Class FZ_FlowForm
                 ' Each unit's depth inside the source folder, added to the destination level,
                 ' may not exceed 3. For example, destination level 1 with inner depth 2
                 ' passes, and depth 3 fails. A non-folder source always passes.
-                If m_DestLevel + m_Item.Level - m_SrcLevel > 3 Then
+                If m_DestLevel + m_Item.Level - m_SrcLevel > MAX_FOLDER_LEVEL Then
                     Return False
                 End If
             Next
@@ -581,11 +581,11 @@ Partial Public Class FZ_FlowForm
                 ' missing items are skipped.
                 If m_Item IsNot Nothing Then
                     If m_Item.isFolder Then
-                        If m_DestLevel + m_Item.Level - m_SrcLevel + 1 > 3 Then
+                        If m_DestLevel + m_Item.Level - m_SrcLevel + 1 > MAX_FOLDER_LEVEL Then
                             Return False
                         End If
                     Else
-                        If m_DestLevel + m_Item.Level - m_SrcLevel > 3 Then
+                        If m_DestLevel + m_Item.Level - m_SrcLevel > MAX_FOLDER_LEVEL Then
                             Return False
                         End If
                     End If

@@ -329,12 +329,10 @@ Partial Public Class FZ_FlowForm
                     Exit Sub
                 End If
             End If
-            Dim lto2 As Integer
-            lto2 = ToNode.UnitNo
 
             ' On the upward path only a negative result counts as a failure, and the selection
             ' stays at ToNode.UnitNo.
-            If MoveUnitFolder(FromNode.UnitNo, lto2) < 0 Then
+            If MoveUnitFolder(FromNode.UnitNo, ToNode.UnitNo) < 0 Then
                 Me.OpenTextData("FZ-Flow")
                 FZ_PanDASupport.FZ_SharedClass.ShowMsg(Me.GetText("FlowErrorTitle"), Me.GetText("FlowError5"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.OK, False)
             End If
@@ -437,14 +435,12 @@ Partial Public Class FZ_FlowForm
     End Sub
 
     Private Sub UnitFlow2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UnitFlow2.MouseDown
-        Dim ltest As Integer
 
         ' The drag buffer is emptied on every press. Pressing on no unit leaves it empty, and the
         ' mouse-up then reports that nothing is selected.
         m_DragItemArray = Nothing
         m_DragItemCount = 0
-        ltest = UnitFlow2.SelectUnitNo
-        If ltest = -1 Then
+        If UnitFlow2.SelectUnitNo = -1 Then
             Exit Sub
         End If
 

@@ -81,15 +81,13 @@ Partial Public Class FZ_FlowForm
     Friend Sub MakeSceneList()
 
         Dim i As Integer
-        Dim str As String
 
         cmbScene.Items.Clear()
         For i = 0 To GetSceneCount() - 1
             ' The current scene is left out. With a single scene the list stays empty and no
             ' selection is made.
             If i <> GetSceneNo() Then
-                str = GetSceneTitle(i)
-                cmbScene.Items.Add(String.Format("{0}.{1}", i, str))
+                cmbScene.Items.Add(String.Format("{0}.{1}", i, GetSceneTitle(i)))
             End If
         Next
         ' Clear resets SelectedIndex to -1, so setting it to 0 always raises
