@@ -412,7 +412,7 @@ Partial Public Class FZ_FlowForm
             Exit Sub
         End If
 
-        ''' 数に制限があるところ2
+        ''' 数に制限があるところ
         ''' ユニット数は10001以上にはならない
         If GetUnitCount() > MaxUnitCount Then
             Me.OpenTextData("FZ-Flow")
@@ -451,7 +451,7 @@ Partial Public Class FZ_FlowForm
         Dim i As Integer
         Dim m_UnitNo As Integer
 
-        ''' 数に制限があるところ12
+        ''' 数に制限があるところ
         ''' ユニット数は10001以上にはならない
         If GetUnitCount() > MaxUnitCount Then
             Me.OpenTextData("FZ-Flow")
