@@ -30,7 +30,6 @@ Public Class NonstopForm
         'タブ制御関連
         tsbNonstop.TabControl = tcNonstop
 
-        '↓追加#298/#272 20170208 </十字検査追加指摘事項>
         limCorr.LowValue = UnitDataN("lowerEvolution")
         limCorr.UppValue = UnitDataN("upperEvolution")
         limSerchX.UppValue = UnitDataN("upperX")
@@ -102,7 +101,6 @@ Public Class NonstopForm
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
-        '↓追加#298/#272 20170208 </十字検査追加指摘事項>
         UnitDataN("lowerEvolution") = limCorr.LowValue
         ' Each key must match the one read in the load handler and the box's DataIdentLow or
         ' DataIdentUpp, or the range is saved under another name.
