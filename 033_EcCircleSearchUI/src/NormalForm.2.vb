@@ -471,8 +471,9 @@ Partial Public Class NormalForm
         Dim figureCount As Integer
         GetUnitFigure(0, figureCount, figureData)
 
-        ' SwitchEditMode is called only when the upper 16 bits of the first word are zero. The low
-        ' 16 bits hold the count.
+        ' SwitchEditMode is called only when the upper 16 bits of the first word are zero. The upper
+        ' 16 bits hold the item count (zero means no figure registered); the low 16 bits hold the
+        ' record's byte length.
         If (figureData(0) And &HFFFF0000) = 0 Then
 
             figsetSetting.SwitchEditMode() ' 内部でSetFigEditMode(・・).setFigureDataを呼び出す
@@ -566,8 +567,8 @@ Partial Public Class NormalForm
         intTabNo = tcNormal.SelectedIndex
 
         If intTabNo = 0 Then      'タブNoが図形設定のタブ
-            ' On the figure tab, btnEdge is disabled only while the draw mode is
-            ' EM_DRAW_ADD_NOTONLY.
+            ' On the figure tab, btnEdge is disabled only while the figure control is editing
+            ' (FigEditMode.Editing).
             If e.Mode = FIGEDITMODE.Editing Then
                 Me.btnEdge.Enabled = False
             Else
@@ -624,7 +625,7 @@ Partial Public Class NormalForm
 
     ''' <summary>
     ''' Checks the figure held by figsetTarget against unit figure figureNo. The control is
-    ''' overwritten only when the counts or the compared words differ.
+    ''' overwritten only when the byte lengths or the compared words differ.
     ''' </summary>
     Private Sub CheckFigureRegister(ByVal figureNo As Integer, ByRef figsetTarget As FigureSetControl, ByVal message As String)
         Dim eq As Boolean
@@ -642,8 +643,8 @@ Partial Public Class NormalForm
         GetUnitFigure(figureNo, intCount, figureData)
 
         eq = True
-        ' The first word of figure data packs two fields, and only its low 16 bits are compared
-        ' here as the figure count.
+        ' The first word of figure data packs two fields. Its low 16 bits, the record's byte
+        ' length, are compared; if they are equal, Ceiling(length / 4) words are compared.
         countBefore = figureDataBefore(0) And &HFFFF
         countCurrent = figureData(0) And &HFFFF
         If countBefore = countCurrent Then
