@@ -468,8 +468,8 @@ Partial Public Class NormalForm
         Me.lblMeasureSearchNum.Text = Format(Me.unitDataN("searchCount"), "0")
 
         Dim figureData(0) As Integer
-        Dim figureCount As Integer
-        GetUnitFigure(0, figureCount, figureData)
+        Dim figureKind As Integer
+        GetUnitFigure(0, figureKind, figureData)
 
         ' SwitchEditMode is called only when the upper 16 bits of the first word are zero. The upper
         ' 16 bits hold the item count (zero means no figure registered); the low 16 bits hold the
@@ -479,7 +479,7 @@ Partial Public Class NormalForm
             figsetSetting.SwitchEditMode() ' 内部でSetFigEditMode(・・).setFigureDataを呼び出す
         End If
 
-        GetUnitFigure(4, figureCount, figureData)
+        GetUnitFigure(4, figureKind, figureData)
     End Sub
 #End Region
 
@@ -493,9 +493,9 @@ Partial Public Class NormalForm
 
         If tabNo = 0 Then
             Dim figureDataTmp(0) As Integer
-            Dim intCount As Integer
+            Dim figureKind As Integer
 
-            GetUnitFigure(0, intCount, figureDataTmp)
+            GetUnitFigure(0, figureKind, figureDataTmp)
 
             '常にモデルのサーチをオート図形のみに制限する
             iSerchFigNo = 0
@@ -512,7 +512,7 @@ Partial Public Class NormalForm
     Private Sub figsetSetting_FigureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles figsetSetting.FigureChanged
         Dim tabNo As Integer
         Dim figureData() As Integer
-        Dim figureCount As Integer
+        Dim figureKind As Integer
 
         tabNo = tcNormal.SelectedIndex
         If tabNo = 1 Then
@@ -533,7 +533,7 @@ Partial Public Class NormalForm
 
             Call CheckFigureRegister(iSerchFigNo, figsetSetting, GetText("Message2")) 'マウスで変更時
 
-            Call GetUnitFigure(0, figureCount, figureData)
+            Call GetUnitFigure(0, figureKind, figureData)
 
             If (figureData(0) And &HFFFF0000) = 0 Then
                 'ここの中で量子化されたデータが全てコピーされてしまう
@@ -541,7 +541,7 @@ Partial Public Class NormalForm
             Else
                 ' ここに来ることは今のところないと思われるが、まず１回目のSetFigEditModeで
                 ' データが無い場合は図形が作成されたはず→再び取り出し
-                Call GetUnitFigure(0, figureCount, figureData)
+                Call GetUnitFigure(0, figureKind, figureData)
             End If
             'サーチインデックスを切り戻す
             iSerchFigNo = 0
@@ -561,7 +561,7 @@ Partial Public Class NormalForm
         'モードが変更された時の処理を書く
         Dim intTabNo As Integer
         Dim figureData() As Integer         '図形データ
-        Dim figureCount As Integer          '図形内容数
+        Dim figureKind As Integer
 
         'タブのindexNoをローカルに保存
         intTabNo = tcNormal.SelectedIndex
@@ -575,7 +575,7 @@ Partial Public Class NormalForm
                 Me.btnEdge.Enabled = True
             End If
             ReDim figureData(0)
-            GetUnitFigure(0, figureCount, figureData)
+            GetUnitFigure(0, figureKind, figureData)
 
         End If
 
@@ -632,24 +632,24 @@ Partial Public Class NormalForm
         Dim figureData() As Integer
         Dim figureDataBefore(0) As Integer
 
-        Dim countCurrent As Integer
-        Dim countBefore As Integer
-        Dim intCount As Integer
+        Dim lengthCurrent As Integer
+        Dim lengthBefore As Integer
+        Dim figureKind As Integer
         Dim i As Integer
 
         figsetTarget.GetFigureData(figureDataBefore)
 
         ReDim figureData(0)
-        GetUnitFigure(figureNo, intCount, figureData)
+        GetUnitFigure(figureNo, figureKind, figureData)
 
         eq = True
         ' The first word of figure data packs two fields. Its low 16 bits, the record's byte
         ' length, are compared; if they are equal, Ceiling(length / 4) words are compared.
-        countBefore = figureDataBefore(0) And &HFFFF
-        countCurrent = figureData(0) And &HFFFF
-        If countBefore = countCurrent Then
+        lengthBefore = figureDataBefore(0) And &HFFFF
+        lengthCurrent = figureData(0) And &HFFFF
+        If lengthBefore = lengthCurrent Then
             ' 両者の図形の座標が異なっていないか確認する
-            For i = 0 To CInt(Ceiling(countCurrent / 4)) - 1
+            For i = 0 To CInt(Ceiling(lengthCurrent / 4)) - 1
                 If figureDataBefore(i) <> figureData(i) Then
                     eq = False
                     Exit For
@@ -664,7 +664,7 @@ Partial Public Class NormalForm
         ' of the control's data.
         If eq = False Then
             ' Figure Kindを上書きされないよう、再設定する
-            figsetTarget.FigureKind = intCount
+            figsetTarget.FigureKind = figureKind
             ' イベントは起こるが、そうしたイベント発生も、設定値で上書きするための動作
             figsetTarget.SetFigureData(figureData)
             ' メッセージを出力する

@@ -241,12 +241,12 @@ Partial Public Class NormalForm
     Private Sub colsetReference_ColorExtracted( _
                  ByVal sender As Object, ByVal e As System.EventArgs) Handles colsetReference.ColorExtracted
         If chkColorUmu.Checked = True Then
-            Dim Array1(0) As Integer
+            Dim colorFigure(0) As Integer
             Dim cArea As Integer
             Dim refcolorTemp As Integer
             Dim bakcolorTemp As Integer
-            colsetReference.GetFigureColor(Array1)
-            SetUnitFigure(2, Array1)
+            colsetReference.GetFigureColor(colorFigure)
+            SetUnitFigure(2, colorFigure)
             '計測条件の抽出色を更新
             cArea = UnitDataN("ColorArea")
             ' The foreground radio decides whether the picked colour becomes the reference colour
