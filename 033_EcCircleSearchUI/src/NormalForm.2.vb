@@ -110,7 +110,7 @@ Partial Public Class NormalForm
         End If
 
         Select Case intTabIndex
-            Case 0 'FIGSET
+            Case MODELREG_TAB 'FIGSET
                 '再設定フラグをOFFにする
                 unitDataN("remodel") = 0
 
@@ -119,12 +119,12 @@ Partial Public Class NormalForm
                 Me.grpModelRegist.Controls.Add(Me.figsetSetting)
                 Me.figsetSetting.DeleteDisable = False
                 ' Only the values 1 and 0 redraw. Any other value leaves the image as it is.
-                If iRegistMode = 1 Then
+                If iRegistMode = EDGE_MODE Then
                     Call EdgeDisp()
-                ElseIf iRegistMode = 0 Then
+                ElseIf iRegistMode = MODELREG_MODE Then
                     Call ModelDisp()
                 End If
-            Case 1 'REFFIG
+            Case AREASET_TAB 'REFFIG
                 ' The reference region uses figure 1, with deletion off and at most one figure.
                 ' This matches CheckFigureRegister(1, ...) in FigureChanged.
                 Me.tcNormal.TabPages(intTabIndex).Controls.Add(Me.figsetSetting)
@@ -133,12 +133,12 @@ Partial Public Class NormalForm
                 Me.figsetSetting.FigureKind = 3
                 Me.figsetSetting.FigureMax = 1
                 Me.imgMain.subNo = 0
-                Me.figsetSetting.DataIdentNum_Figure = 1
+                Me.figsetSetting.DataIdentNum_Figure = FIGURE_NO_REGION
                 Me.figsetSetting.Enabled = True
                 Me.figsetSetting.NotOnlyFigureEnabled = False
                 Me.figsetSetting.OrNotEnabled = False
 
-            Case 3 'SERIES
+            Case COLOR_TAB 'SERIES
                 Me.colsetReference.ImageWindow = imgMain
                 ' Colour controls are enabled only while chkColorUmu is checked. This is
                 ' re-evaluated each time the tab is opened.
@@ -156,11 +156,11 @@ Partial Public Class NormalForm
 
                 Me.imgMain.subNo = 0
 
-            Case 4 'ADVANCED
+            Case MEASSURE_TAB 'ADVANCED
                 Me.imgMain.subNo = 4
                 ' Pointing the control back at figure 0 means a figure change on this tab goes
                 ' through the same path as tab 0.
-                Me.figsetSetting.DataIdentNum_Figure = 0
+                Me.figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
                 ' Without a registered figure, every search setting is hidden and only the warning
                 ' is shown.
                 If Me.figsetSetting.FigCount > 0 Then
@@ -340,7 +340,7 @@ Partial Public Class NormalForm
 
 
         ' サーチ図形番号を初期化
-        Me.iSerchFigNo = 0
+        Me.iSerchFigNo = FIGURE_NO_MODEL
         ' Figure number 4 is the same one used by btnSmallEdit, btnEdgeDelEdit and DataLoad.
         Me.iSmallSerchFigNo = 4
 
@@ -421,7 +421,7 @@ Partial Public Class NormalForm
 
         figsetSetting.FigureKind = 3
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.NotOnlyFigureEnabled = False 'モデルの時にTrue
 
         ' 画像サイズを取得
@@ -469,7 +469,7 @@ Partial Public Class NormalForm
 
         Dim figureData(0) As Integer
         Dim figureKind As Integer
-        GetUnitFigure(0, figureKind, figureData)
+        GetUnitFigure(FIGURE_NO_MODEL, figureKind, figureData)
 
         ' SwitchEditMode is called only when the upper 16 bits of the first word are zero. The upper
         ' 16 bits hold the item count (zero means no figure registered); the low 16 bits hold the
@@ -491,17 +491,17 @@ Partial Public Class NormalForm
         Dim tabNo As Integer
         tabNo = tcNormal.SelectedIndex
 
-        If tabNo = 0 Then
+        If tabNo = MODELREG_TAB Then
             Dim figureDataTmp(0) As Integer
             Dim figureKind As Integer
 
-            GetUnitFigure(0, figureKind, figureDataTmp)
+            GetUnitFigure(FIGURE_NO_MODEL, figureKind, figureDataTmp)
 
             '常にモデルのサーチをオート図形のみに制限する
-            iSerchFigNo = 0
+            iSerchFigNo = FIGURE_NO_MODEL
             figsetSetting.FigureKind = 3 'オート図形
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
             figsetSetting.NotOnlyFigureEnabled = False
             Me.imgMain.subNo = 0
             Me.btnEdge.Visible = True
@@ -515,10 +515,10 @@ Partial Public Class NormalForm
         Dim figureKind As Integer
 
         tabNo = tcNormal.SelectedIndex
-        If tabNo = 1 Then
+        If tabNo = AREASET_TAB Then
             'サーチ範囲をの座標設定
-            Call CheckFigureRegister(1, figsetSetting, GetText("Message4"))
-        ElseIf tabNo = 0 Or tabNo = 4 Then
+            Call CheckFigureRegister(FIGURE_NO_REGION, figsetSetting, GetText("Message4"))
+        ElseIf tabNo = MODELREG_TAB Or tabNo = MEASSURE_TAB Then
             ' Tabs 0 and 4 share this path. Any tab other than 0, 1 and 4 ignores figure changes.
             ReDim figureData(0)
 
@@ -533,7 +533,7 @@ Partial Public Class NormalForm
 
             Call CheckFigureRegister(iSerchFigNo, figsetSetting, GetText("Message2")) 'マウスで変更時
 
-            Call GetUnitFigure(0, figureKind, figureData)
+            Call GetUnitFigure(FIGURE_NO_MODEL, figureKind, figureData)
 
             If (figureData(0) And &HFFFF0000) = 0 Then
                 'ここの中で量子化されたデータが全てコピーされてしまう
@@ -541,14 +541,14 @@ Partial Public Class NormalForm
             Else
                 ' ここに来ることは今のところないと思われるが、まず１回目のSetFigEditModeで
                 ' データが無い場合は図形が作成されたはず→再び取り出し
-                Call GetUnitFigure(0, figureKind, figureData)
+                Call GetUnitFigure(FIGURE_NO_MODEL, figureKind, figureData)
             End If
             'サーチインデックスを切り戻す
-            iSerchFigNo = 0
+            iSerchFigNo = FIGURE_NO_MODEL
             'この後モデル図形のコントロールの範囲を初期化して描画
             figsetSetting.FigureKind = 3
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0 'これは必ず必要
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL 'これは必ず必要
             figsetSetting.NotOnlyFigureEnabled = False
             Me.btnEdge.Visible = True
             Me.imgMain.subNo = 0
@@ -566,7 +566,7 @@ Partial Public Class NormalForm
         'タブのindexNoをローカルに保存
         intTabNo = tcNormal.SelectedIndex
 
-        If intTabNo = 0 Then      'タブNoが図形設定のタブ
+        If intTabNo = MODELREG_TAB Then      'タブNoが図形設定のタブ
             ' On the figure tab, btnEdge is disabled only while the figure control is editing
             ' (FigEditMode.Editing).
             If e.Mode = FIGEDITMODE.Editing Then
@@ -575,7 +575,7 @@ Partial Public Class NormalForm
                 Me.btnEdge.Enabled = True
             End If
             ReDim figureData(0)
-            GetUnitFigure(0, figureKind, figureData)
+            GetUnitFigure(FIGURE_NO_MODEL, figureKind, figureData)
 
         End If
 
@@ -602,10 +602,10 @@ Partial Public Class NormalForm
     Private Sub BtnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        iSerchFigNo = 0
+        iSerchFigNo = FIGURE_NO_MODEL
         figsetSetting.FigureKind = 3 'オート図形
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.NotOnlyFigureEnabled = False  'シリーズデータを見るためあえて解除状態で行う。
         figsetSetting.SwitchEditMode()
 

@@ -9,7 +9,7 @@ Partial Public Class NormalForm
         Static iDispMode As Integer = 0
         ' iRegistMode is 1 only after EdgeDisp and 0 only after ModelDisp, so each click swaps the
         ' view. The button text then names the view the next click opens.
-        If iRegistMode = 1 Then
+        If iRegistMode = EDGE_MODE Then
             'モデル表示に切り替える
             iDispMode = iRegistMode
             ModelDisp()
@@ -31,10 +31,10 @@ Partial Public Class NormalForm
         ' subNo is 0 while the figure settings change and becomes 1 at the end. The model view
         ' leaves it at 0.
         imgMain.subNo = 0
-        iSerchFigNo = 0
+        iSerchFigNo = FIGURE_NO_MODEL
         figsetSetting.FigureKind = 3 '円
         figsetSetting.FigureMax = 1 '抽出数
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.NotOnlyFigureEnabled = False
         figsetSetting.Enabled = True
         grpModelRegist.Visible = False
@@ -42,7 +42,7 @@ Partial Public Class NormalForm
 
         '検査結果やエラーのクリア
         imgMain.subNo = 1
-        iRegistMode = 1
+        iRegistMode = EDGE_MODE
     End Sub
     ''' <summary>
     ''' Any nonzero ModelExistState counts as a registered model.
@@ -63,16 +63,16 @@ Partial Public Class NormalForm
     ''' </summary>
     Sub ModelDisp()
         imgMain.subNo = 0
-        iSerchFigNo = 0
+        iSerchFigNo = FIGURE_NO_MODEL
         figsetSetting.FigureKind = 3 '円
         figsetSetting.FigureMax = 1 '抽出数
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.NotOnlyFigureEnabled = False
         figsetSetting.Enabled = True
         grpModelRegist.Visible = True
         grpEdge.Visible = False
 
-        iRegistMode = 0
+        iRegistMode = MODELREG_MODE
     End Sub
 #End Region
 #Region "---計測-----------------------------"
@@ -246,7 +246,7 @@ Partial Public Class NormalForm
             Dim refcolorTemp As Integer
             Dim bakcolorTemp As Integer
             colsetReference.GetFigureColor(colorFigure)
-            SetUnitFigure(2, colorFigure)
+            SetUnitFigure(FIGURE_NO_COLOR, colorFigure)
             '計測条件の抽出色を更新
             cArea = UnitDataN("ColorArea")
             ' The foreground radio decides whether the picked colour becomes the reference colour
