@@ -167,7 +167,7 @@ Public Class NormalForm
         imgMain.Refresh()
     End Sub
 
-    Private Sub RadioButtonEx1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdDispThrough.CheckedChanged
+    Private Sub rdDispThrough_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdDispThrough.CheckedChanged
 
         Call ColorUpdate()
 
@@ -175,7 +175,7 @@ Public Class NormalForm
 
     End Sub
 
-    Private Sub RadioButtonEx2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdDsipFreeze.CheckedChanged
+    Private Sub rdDsipFreeze_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdDsipFreeze.CheckedChanged
 
         Call ColorUpdate()
 
