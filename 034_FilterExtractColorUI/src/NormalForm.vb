@@ -37,10 +37,10 @@ Public Class NormalForm
         Call ImageKindUpdate()
 
         'データセット
-        Dim fn(0) As Integer
-        Dim fk As Integer
-        Call Me.GetUnitFigure(0, fk, fn)
-        figureset.FigureKind = fk
+        Dim figureData(0) As Integer
+        Dim figureKind As Integer
+        Call Me.GetUnitFigure(0, figureKind, figureData)
+        figureset.FigureKind = figureKind
 
 
         Call ColorUpdate()
@@ -234,28 +234,28 @@ Public Class NormalForm
 
     Private Sub ColorUpdate()
 
-        Dim clorInfo As GroupPanel
+        Dim colorPanel As GroupPanel
 
         Dim i As Integer
 
         For i = 0 To 7
 
-            clorInfo = CType(FindControl(Me, "color" + i.ToString), GroupPanel)
+            colorPanel = CType(FindControl(Me, "color" + i.ToString), GroupPanel)
 
-            If clorInfo Is Nothing Then
+            If colorPanel Is Nothing Then
                 Continue For
             End If
 
             ' Any nonzero flag counts as enabled. An enabled range's swatch shows the average
             ' color of its limits; a disabled range gets frame width 0.
             If Me.UnitDataN("flag" + i.ToString) Then
-                clorInfo.FrameWidth = 20
-                clorInfo.FrameColor = colorExtract.GetAverageColor( _
+                colorPanel.FrameWidth = 20
+                colorPanel.FrameColor = colorExtract.GetAverageColor( _
                 Me.UnitDataN("lowerH" + i.ToString), Me.UnitDataN("upperH" + i.ToString), _
                 Me.UnitDataN("lowerS" + i.ToString), Me.UnitDataN("upperS" + i.ToString), _
                 Me.UnitDataN("lowerV" + i.ToString), Me.UnitDataN("upperV" + i.ToString))
             Else
-                clorInfo.FrameWidth = 0
+                colorPanel.FrameWidth = 0
             End If
 
         Next
@@ -269,12 +269,12 @@ Public Class NormalForm
         ' the extracted image, 10 plus the current range the selected-range image, 20 the binary
         ' image. For example, with range 3 selected, index 2 gives subNo 13. Only -1 is guarded,
         ' so the combo must never hold more than these four entries.
-        Dim th As Integer() = {0, 1, 10 + Me.UnitDataN("colorSetArea"), 20}
+        Dim subNoByKind As Integer() = {0, 1, 10 + Me.UnitDataN("colorSetArea"), 20}
 
 
         If cmbImageKind.SelectedIndex <> -1 Then
 
-            imgMain.subNo = th(cmbImageKind.SelectedIndex)
+            imgMain.subNo = subNoByKind(cmbImageKind.SelectedIndex)
 
         End If
 
