@@ -88,7 +88,7 @@ Public Class FZ_AppMgrForm
     End Sub
 
     '
-    Private Sub btnPnlClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPnlSizeChange.Click
+    Private Sub btnPnlSizeChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPnlSizeChange.Click
         ChangePnlSize()
 
         'パネルの移動とサイズ変更

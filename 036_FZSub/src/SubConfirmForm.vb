@@ -43,7 +43,7 @@ Public Class SubConfirmForm
 #End Region
 
 #Region "フォームイベント処理"
-    Private Sub ConfirmForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub SubConfirmForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.SuspendLayout()
         ' メッセージのサイズをリサイズ
         Dim widnow_size As System.Drawing.Rectangle
