@@ -7,7 +7,7 @@ Public Class FZ_AppMgrForm
 
     Private Const APPMGR_WIDTH_MAX As Integer = 294
     ''' <summary>
-    ''' Also used as a right-side offset when placing buttons in CangePnlLayout.
+    ''' Also used as a right-side offset when placing buttons in LayoutPnlButtons.
     ''' </summary>
     Private Const APPMGR_HEIGHT As Integer = 40
 
@@ -129,11 +129,11 @@ Public Class FZ_AppMgrForm
 
         ' LCDバックライトを消して「バックライトを戻す」フォームを表示します。
         If res = DialogResult.OK Then
-            Dim lcdOK As New BackLightForm()
+            Dim backLightDlg As New BackLightForm()
             ' LCDバックライトを消します。
             SetLcdBacklight(0)
-            lcdOK.ShowDialog()
-            lcdOK.Dispose()
+            backLightDlg.ShowDialog()
+            backLightDlg.Dispose()
 
         End If
         lcdDlg.Dispose()
@@ -162,7 +162,7 @@ Public Class FZ_AppMgrForm
         btnLine.Text = GetText("BtnLine")
     End Sub
 
-    Private Function IsPnlSize() As PNL_SIZE
+    Private Function GetPnlSize() As PNL_SIZE
         Return m_PnlSize
     End Function
 
@@ -176,7 +176,7 @@ Public Class FZ_AppMgrForm
     Private Sub ChangePnlSize()
 
         'フラグ
-        Select Case IsPnlSize()
+        Select Case GetPnlSize()
             Case PNL_SIZE.MIN
                 SetPnlSize(PNL_SIZE.MAX)
             Case PNL_SIZE.MAX
@@ -188,7 +188,7 @@ Public Class FZ_AppMgrForm
     '-------------------------------------------
     'AppMagr上のボタンレイアウト
     '-------------------------------------------
-    Private Sub CangePnlLayout()
+    Private Sub LayoutPnlButtons()
         Dim count As Integer = FZ_PanDAForm.FZ_PanDAForm.GetCoreRACount()
         Dim IlluminationType As Integer = FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.IlluminationType)
 
@@ -252,7 +252,7 @@ Public Class FZ_AppMgrForm
 
         ' After this Select the form is pinned to the bottom-right of a 1024x768 screen. Expanded
         ' gives (730, 728), and collapsed (20 wide) gives (1004, 728).
-        Select Case IsPnlSize()
+        Select Case GetPnlSize()
             Case PNL_SIZE.MIN
                 Me.Width = btnPnlSizeChange.Width
                 Me.Height = APPMGR_HEIGHT
@@ -262,7 +262,7 @@ Public Class FZ_AppMgrForm
 
                 btnPnlSizeChange.Text = "<"
                 btnPnlSizeChange.Location = New Point(0, 0)
-                ' Hidden here; the MAX path makes them visible again through CangePnlLayout.
+                ' Hidden here; the MAX path makes them visible again through LayoutPnlButtons.
                 btnCapture.Visible = False
                 btnLcdOff.Visible = False
                 btnLine.Visible = False
@@ -281,7 +281,7 @@ Public Class FZ_AppMgrForm
 
                 ' Button positions are computed from pnlForm.Width, so this must run after
                 ' pnlForm.Width is set to APPMGR_WIDTH_MAX.
-                CangePnlLayout()
+                LayoutPnlButtons()
         End Select
 
 

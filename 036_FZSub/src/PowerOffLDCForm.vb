@@ -5,9 +5,9 @@ Public Class PowerOffLDCForm
     ''' </summary>
     Private Sub PowerOffLDCForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'フォームのサイズを取得
-        Dim widnow_size As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Dim screenBounds As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
         'フォームの位置をパネルの中央に
-        Me.Location = New Point((widnow_size.Width - Me.Width) / 2, (widnow_size.Height - Me.Height) / 2)
+        Me.Location = New Point((screenBounds.Width - Me.Width) / 2, (screenBounds.Height - Me.Height) / 2)
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
 
         SetupMenuLabel()

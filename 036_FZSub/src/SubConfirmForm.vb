@@ -46,7 +46,7 @@ Public Class SubConfirmForm
     Private Sub SubConfirmForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.SuspendLayout()
         ' メッセージのサイズをリサイズ
-        Dim widnow_size As System.Drawing.Rectangle
+        Dim screenBounds As System.Drawing.Rectangle
         Dim Gr As System.Drawing.Graphics = lblMessage.CreateGraphics()
         ' The text is measured in the label's own font, so changing the font changes the form
         ' size.
@@ -61,9 +61,9 @@ Public Class SubConfirmForm
         Me.Size = New Size(CInt(s.Width) + 40, CInt(s.Height) + 125)
 
         ' フォームのサイズを取得
-        widnow_size = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        screenBounds = System.Windows.Forms.Screen.PrimaryScreen.Bounds
         ' フォームの位置をパネルの中央に
-        Me.Location = New Point((widnow_size.Width - Me.Width) / 2, (widnow_size.Height - Me.Height) / 2)
+        Me.Location = New Point((screenBounds.Width - Me.Width) / 2, (screenBounds.Height - Me.Height) / 2)
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
         Me.ResumeLayout()
     End Sub
