@@ -125,10 +125,9 @@ Public Class FZ_AppMgrForm
     Private Sub btnLcdOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLcdOff.Click
         'バックライトボタンクリック時のハンドラ
         Dim lcdDlg As New PowerOffLDCForm()
-        Dim res As DialogResult = lcdDlg.ShowDialog()
 
         ' LCDバックライトを消して「バックライトを戻す」フォームを表示します。
-        If res = DialogResult.OK Then
+        If lcdDlg.ShowDialog() = DialogResult.OK Then
             Dim backLightDlg As New BackLightForm()
             ' LCDバックライトを消します。
             SetLcdBacklight(0)
@@ -344,7 +343,7 @@ Public Class FZ_AppMgrForm
         End Select
 
         'エラーメッセージ表示時にパラレル出力をONにする
-        FZ_FormBase.FZ_FormBase.PutPort("ParallelIo", 103, 1)
+        FZ_FormBase.FZ_FormBase.PutPort("ParallelIo", FZ_SharedClass.PORT_ERROR, 1)
 
         ' Parallel port 103 is already set to 1, so the output is on while the message is shown.
         dlg.ShowDialog()
@@ -355,7 +354,7 @@ Public Class FZ_AppMgrForm
             ' The output returns to 0 only for IllumConError, and only when IoInitialize returns
             ' 0. For other kinds it stays at 1.
             If FZ_FormBase.FZ_FormBase.IoInitialize("ParallelIo") = 0 Then
-                FZ_FormBase.FZ_FormBase.PutPort("ParallelIo", 103, 0)      'ILをOFF
+                FZ_FormBase.FZ_FormBase.PutPort("ParallelIo", FZ_SharedClass.PORT_ERROR, 0)      'ILをOFF
             End If
         End If
 
