@@ -121,8 +121,8 @@ Public Class NormalForm
     End Sub
 
     Private Sub figsetSetting_ModeChanged(ByVal sender As Object, ByVal e As FigEditModeEventArgs) Handles figsetSetting.ModeChanged
-        Dim val As Double
-        val = UnitDataN("dispTransImage")
+        Dim dispTransImage As Double
+        dispTransImage = UnitDataN("dispTransImage")
         ' While registering, the circle settings and converted-image display are disabled.
         If e.Mode = FigEditMode.Editing Then
             figsetSetting.ImageWindow = imgMain
@@ -141,7 +141,7 @@ Public Class NormalForm
             chkTransImage.Enabled = True
 
         End If
-        If val = 1 Then
+        If dispTransImage = 1 Then
             zoomMain.FitImage()
             zoomMain.Refresh()
         End If
@@ -177,7 +177,7 @@ Public Class NormalForm
     Private Sub CheckModelRegister()
 
         '設定図形のFZ制約を破っていないかチェック 異なっていたら再設定(個数が異なっても初期値で再設定)
-        Dim newFigNgate(0), nowFigNgate(0), kind, cnt, nowcnt As Integer
+        Dim newFigNgate(0), nowFigNgate(0), kind, newLength, nowLength As Integer
         Dim bRes = True
 
         Call figsetSetting.GetFigureData(newFigNgate)
@@ -186,13 +186,13 @@ Public Class NormalForm
         Call GetUnitFigure(0, kind, nowFigNgate)
 
         ' Here the figure count is read from the lower 16 bits of the first word.
-        cnt = newFigNgate(0) And &HFFFF
-        nowcnt = nowFigNgate(0) And &HFFFF
-        If cnt = nowcnt Then
+        newLength = newFigNgate(0) And &HFFFF
+        nowLength = nowFigNgate(0) And &HFFFF
+        If newLength = nowLength Then
 
             ' Compares Ceiling(count / 4) words, e.g. a count of 5 compares elements 0 and 1. With
             ' a count of 0 the loop does not run and the figures count as equal.
-            For i As Integer = 0 To CInt(Ceiling(nowcnt / 4)) - 1
+            For i As Integer = 0 To CInt(Ceiling(nowLength / 4)) - 1
 
                 If newFigNgate(i) <> nowFigNgate(i) Then
                     bRes = False
