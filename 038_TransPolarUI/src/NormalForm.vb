@@ -185,13 +185,13 @@ Public Class NormalForm
         ReDim nowFigNgate(0)
         Call GetUnitFigure(0, kind, nowFigNgate)
 
-        ' Here the figure count is read from the lower 16 bits of the first word.
+        ' Here the record's byte length is read from the lower 16 bits of the first word.
         newLength = newFigNgate(0) And &HFFFF
         nowLength = nowFigNgate(0) And &HFFFF
         If newLength = nowLength Then
 
-            ' Compares Ceiling(count / 4) words, e.g. a count of 5 compares elements 0 and 1. With
-            ' a count of 0 the loop does not run and the figures count as equal.
+            ' Compares Ceiling(length / 4) words, e.g. a length of 5 compares elements 0 and 1. With
+            ' a length of 0 the loop does not run and the figures count as equal.
             For i As Integer = 0 To CInt(Ceiling(nowLength / 4)) - 1
 
                 If newFigNgate(i) <> nowFigNgate(i) Then
