@@ -149,10 +149,8 @@ Public Class NormalForm
     End Sub
 
     Private Sub AttachFigureSetting()
-        Dim val As Double
-        val = UnitDataN("dispTransImage")
         ' Figure editing is attached to imgMain only while the converted image is hidden.
-        If (val = 0) Then
+        If UnitDataN("dispTransImage") = 0 Then
             figsetSetting.ImageWindow = imgMain
         Else
             figsetSetting.ImageWindow = Nothing
