@@ -162,7 +162,7 @@ Public Class NormalForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub btnDispMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDispChange.Click
+    Private Sub btnDispChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDispChange.Click
         ' The label text must follow this flag, or it will show the wrong mode.
         imgMain.throughDisp = Not imgMain.throughDisp
 
