@@ -131,12 +131,12 @@ Public Class NormalForm
 
         ' The low 16 bits of the first element hold a count. When both counts match, the first
         ' ceiling(count/4) elements are compared, so a count of 10 compares 3 elements.
-        Dim unitFigNumWork As Integer = figureData(0) And &HFFFF
-        Dim figNumWork As Integer = figDataUnit(0) And &HFFFF
+        Dim controlFigLength As Integer = figureData(0) And &HFFFF
+        Dim unitFigLength As Integer = figDataUnit(0) And &HFFFF
 
-        If unitFigNumWork = figNumWork Then
-            Dim figCount As Integer = Math.Ceiling(figNumWork / 4)
-            For i As Integer = 0 To figCount - 1
+        If controlFigLength = unitFigLength Then
+            Dim wordCount As Integer = Math.Ceiling(unitFigLength / 4)
+            For i As Integer = 0 To wordCount - 1
                 If figureData(i) <> figDataUnit(i) Then
                     isSameFig = False
                     Exit For
