@@ -129,8 +129,9 @@ Public Class NormalForm
 
         Dim isSameFig As Boolean = True
 
-        ' The low 16 bits of the first element hold a count. When both counts match, the first
-        ' ceiling(count/4) elements are compared, so a count of 10 compares 3 elements.
+        ' The low 16 bits of the first element hold the record's byte length. When both lengths
+        ' match, the first ceiling(length/4) elements are compared, so a length of 10 compares 3
+        ' elements.
         Dim controlFigLength As Integer = figureData(0) And &HFFFF
         Dim unitFigLength As Integer = figDataUnit(0) And &HFFFF
 
