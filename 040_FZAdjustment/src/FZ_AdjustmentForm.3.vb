@@ -237,7 +237,7 @@ Partial Public Class FZ_AdjustmentForm
     '   RS232C(シリアル)設定ボタンの押下時処理
     '【履歴】
     '   2010.03.30
-    Private Sub miSysSerial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSysRS232C.Click
+    Private Sub miSysRS232C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSysRS232C.Click
         ShowSerialWindow()
     End Sub
 
@@ -428,7 +428,7 @@ Partial Public Class FZ_AdjustmentForm
     '   画像ズームのメニュー項目クリック処理
     '【履歴】
     '   2010.06.xx
-    Private Sub miVireImgZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miViewImgZoom.Click
+    Private Sub miViewImgZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miViewImgZoom.Click
         ' The check mark is toggled first, and the new state is copied to windows 1 to 4. Window 0
         ' is not changed.
         miViewImgZoom.Checked = Not miViewImgZoom.Checked

@@ -89,7 +89,7 @@ Public Class JudgeMonitorForm
     End Sub
 
     '閉じる(調整中止)
-    Private Sub ImageButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdjust.Click
+    Private Sub btnAdjust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdjust.Click
         Me.Close()
 
         move_image = False
@@ -98,7 +98,7 @@ Public Class JudgeMonitorForm
     End Sub
 
     'Move
-    Private Sub ImageButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveImage.Click
+    Private Sub btnMoveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveImage.Click
 
         OpenTextData(FZ_PanDASupport.FZ_SharedClass.IDENT_FZMAIN)
 
@@ -156,7 +156,7 @@ Public Class JudgeMonitorForm
 
     End Sub
 
-    Private Sub ImageButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVoid.Click
+    Private Sub btnVoid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVoid.Click
         move_image = False
         ' Continue without moving the file.
         cont_proc = True
