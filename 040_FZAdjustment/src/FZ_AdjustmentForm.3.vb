@@ -648,18 +648,18 @@ Partial Public Class FZ_AdjustmentForm
             End Select
         End If
 
-        ' flg is True only when a window from 1 to 4 is active.
-        Dim flg As Boolean = IIf(ActiveImageNo = 0, False, True)
+        ' windowActive is True only when a window from 1 to 4 is active.
+        Dim windowActive As Boolean = IIf(ActiveImageNo = 0, False, True)
         ' While repeat measuring runs, these controls keep whatever enabled state they already
         ' have.
         If m_RepeatMeasuring = False Then
-            chkApplyAll.Enabled = flg
-            rdoPositionOn.Enabled = flg
-            rdoPositionOff.Enabled = flg
-            cmbSubImage.Enabled = flg
-            cmbImgMode.Enabled = flg
-            miViewPosDisp.Enabled = flg
-            miViewImgMode.Enabled = flg
+            chkApplyAll.Enabled = windowActive
+            rdoPositionOn.Enabled = windowActive
+            rdoPositionOff.Enabled = windowActive
+            cmbSubImage.Enabled = windowActive
+            cmbImgMode.Enabled = windowActive
+            miViewPosDisp.Enabled = windowActive
+            miViewImgMode.Enabled = windowActive
         End If
 
         SetLblActiveViewNo(ActiveImageNo)
@@ -1029,7 +1029,7 @@ Partial Public Class FZ_AdjustmentForm
     '   2008.xx.xx
     Friend Sub ShowSelectImageWindow()
 
-        Dim rmst As Boolean = False
+        Dim remeasureAfterClose As Boolean = False
 
         MeasureStop()
         HideBackground(True)
@@ -1068,7 +1068,7 @@ Partial Public Class FZ_AdjustmentForm
             If chkAutoReMeasure.Checked = True And _
                chkMeasSelectImg.Checked = True Then
 
-                rmst = True
+                remeasureAfterClose = True
             End If
         End If
         ' FilePath, FileFlg and FileIndex are all read above, before the dialog is disposed.
@@ -1083,7 +1083,7 @@ Partial Public Class FZ_AdjustmentForm
         ' The remeasure runs only after the dialog is disposed and measuring has restarted. It
         ' needs an OK result with both the auto-remeasure and measure-selected-image boxes
         ' checked.
-        If rmst = True Then
+        If remeasureAfterClose = True Then
             'リメジャー
             RemeasOnButton()
         End If

@@ -44,9 +44,9 @@ Partial Public Class FZ_AdjustmentForm
         MeasureStop()
         HideBackground(True)
 
-        Dim Captin As String = GetText("CrearMeasurementTitle")
-        Dim Text As String = GetText("CrearMeasurementConfirm")
-        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK_CANCEL) = Windows.Forms.DialogResult.OK Then
+        Dim caption As String = GetText("CrearMeasurementTitle")
+        Dim messageText As String = GetText("CrearMeasurementConfirm")
+        If ShowMsg(caption, messageText, ConfirmForm.BUTTON_TYPE.OK_CANCEL) = Windows.Forms.DialogResult.OK Then
             ClearMeasureData()
             RefreshTextWindow()
             RefreshJudgeWindow()
@@ -59,9 +59,9 @@ Partial Public Class FZ_AdjustmentForm
         MeasureStop()
         HideBackground(True)
 
-        Dim Captin As String = GetText("CrearLoggingImageTitle")
-        Dim Text As String = GetText("CrearLoggingImageConfirm")
-        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK_CANCEL) = Windows.Forms.DialogResult.OK Then
+        Dim caption As String = GetText("CrearLoggingImageTitle")
+        Dim messageText As String = GetText("CrearLoggingImageConfirm")
+        If ShowMsg(caption, messageText, ConfirmForm.BUTTON_TYPE.OK_CANCEL) = Windows.Forms.DialogResult.OK Then
             ClearImageLogCount()
             ' A logged image chosen for remeasuring would no longer exist after the log is
             ' cleared, so select-image mode is switched off.
@@ -89,9 +89,9 @@ Partial Public Class FZ_AdjustmentForm
         Catch ex As Exception
             ' Loads the support text so that the error strings below resolve.
             OpenTextData("FZ-PanDASupport")   'テキスト読込
-            Dim Captin As String = GetText("ErrorTitle")
-            Dim Text As String = GetText("ErrorMemory1") & vbCrLf & GetText("ErrorMemory2")
-            Call ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK)
+            Dim caption As String = GetText("ErrorTitle")
+            Dim messageText As String = GetText("ErrorMemory1") & vbCrLf & GetText("ErrorMemory2")
+            Call ShowMsg(caption, messageText, ConfirmForm.BUTTON_TYPE.OK)
         End Try
 
         HideBackground(False)
@@ -101,9 +101,9 @@ Partial Public Class FZ_AdjustmentForm
         MeasureStop()
         HideBackground(True)
 
-        Dim Captin As String = GetText("SaveDataTitle")
-        Dim Text As String = GetText("SaveDataConfirm")
-        If ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.YES_NO) = Windows.Forms.DialogResult.Yes Then
+        Dim caption As String = GetText("SaveDataTitle")
+        Dim messageText As String = GetText("SaveDataConfirm")
+        If ShowMsg(caption, messageText, ConfirmForm.BUTTON_TYPE.YES_NO) = Windows.Forms.DialogResult.Yes Then
             With New SaveProgressForm(AddressOf SaveSettingProcess)
                 .ShowDialog()
                 .Dispose()
@@ -115,16 +115,16 @@ Partial Public Class FZ_AdjustmentForm
     End Sub
 
     Friend Function SaveSettingProcess(ByVal Count As Integer) As Boolean
-        Dim ExitCode As Integer
+        Dim saveResult As Integer
 
         ' Step1: Save Operation Panel
         SaveOperationPnl()
 
         ' Step2: Processing Save File
-        ExitCode = SaveSettingToFlash()
+        saveResult = SaveSettingToFlash()
 
         ' note: Return True if success.
-        If ExitCode = 0 Then
+        If saveResult = 0 Then
             Return True
         Else
             Return False
@@ -503,9 +503,9 @@ Partial Public Class FZ_AdjustmentForm
                 ' does not keep retrying a missing file.
                 If m_RepeatMeasuring Then RepeatMeasOnButton()
                 MeasureStop()
-                Dim Captin As String = GetText("MenuRemeasure")
-                Dim Text As String = GetText("SelectImageErrorAccess1") & vbCrLf & GetText("SelectImageErrorAccess2")
-                ShowMsg(Captin, Text, ConfirmForm.BUTTON_TYPE.OK)
+                Dim caption As String = GetText("MenuRemeasure")
+                Dim messageText As String = GetText("SelectImageErrorAccess1") & vbCrLf & GetText("SelectImageErrorAccess2")
+                ShowMsg(caption, messageText, ConfirmForm.BUTTON_TYPE.OK)
                 SetRemeasFilePath("")
                 chkMeasSelectImg.Checked = False
                 ChangeEnableControlSelectImg(False)
@@ -516,7 +516,7 @@ Partial Public Class FZ_AdjustmentForm
             End If
             ' Remembers whether the repeat timer was running, since it is switched off next. The
             ' judge monitor only acts when it was.
-            Dim Timpoll As Boolean = timPolling.Enabled
+            Dim wasPolling As Boolean = timPolling.Enabled
 
             ' The timer is off while this measurement runs, so a tick raised during DoEvents or
             ' the judge dialog cannot start another remeasurement on top of this one.
@@ -528,26 +528,26 @@ Partial Public Class FZ_AdjustmentForm
             Dim imagefile As String = GetRemeasFilePath()
             Measure(GetRemeasFilePath(), MeasureWait.NoWait)
 
-            Dim retFlg As Boolean = True
-            If chkMonitorJG.Checked = True And chkRepeatMeas.Checked = True And Timpoll = True Then   '指定モニタが有効で、繰返し有効、計測前はタイマー稼動
+            Dim continueRepeat As Boolean = True
+            If chkMonitorJG.Checked = True And chkRepeatMeas.Checked = True And wasPolling = True Then   '指定モニタが有効で、繰返し有効、計測前はタイマー稼動
                 ' Waits, pumping messages, until m_DisplayExecuted is True, so the total judge
                 ' below is read only after this measurement has been displayed. The loop has no
                 ' timeout.
                 Do
                     Application.DoEvents()
                 Loop While m_DisplayExecuted = False
-                Dim closeflg As Integer = GetTotalJudge()
+                Dim totalJudge As Integer = GetTotalJudge()
                 Dim fileName As String = GetRemeasFilePath()
                 ' A total judge of -1 counts as NG and 1 as OK. Any other value never opens the
                 ' monitor.
-                If (cmbMonitorJG_Type.Text = "NG" And closeflg = -1) Or _
-                    (cmbMonitorJG_Type.Text = "OK" And closeflg = 1) Then
+                If (cmbMonitorJG_Type.Text = "NG" And totalJudge = -1) Or _
+                    (cmbMonitorJG_Type.Text = "OK" And totalJudge = 1) Then
                     If MonitorJudgeMovePath = "" Then
                         ' On first use, the move folder defaults to the image's own folder. The
                         ' folder chosen in the dialog is kept for later moves.
                         MonitorJudgeMovePath = fileName.Substring(0, fileName.LastIndexOfAny("\/".ToCharArray()))
                     End If
-                    Using jgImgDlg As New JudgeMonitorForm(fileName, closeflg)
+                    Using jgImgDlg As New JudgeMonitorForm(fileName, totalJudge)
                         jgImgDlg.MovePath = MonitorJudgeMovePath
                         jgImgDlg.ShowDialog()
                         MonitorJudgeMovePath = jgImgDlg.MovePath
@@ -558,15 +558,15 @@ Partial Public Class FZ_AdjustmentForm
                                 ' removed image.
                                 Me.SelectImgNextOnButton()
                                 ' Copy with overwrite, then delete. A failure in either step sets
-                                ' retFlg to False, which stops repeating. If the copy succeeds and
-                                ' the delete fails, the image exists in both places.
+                                ' continueRepeat to False, which stops repeating. If the copy succeeds
+                                ' and the delete fails, the image exists in both places.
                                 System.IO.File.Copy(fileName, jgImgDlg.MoveFileName, True)
                                 System.IO.File.Delete(fileName)
                             Catch ex As Exception
-                                retFlg = False
+                                continueRepeat = False
                                 MessageDialog.Show(Me.GetText("ErrorFailedExec3"), Me.GetText("JudgeMonitorBtn1"))
                             End Try
-                            If retFlg Then
+                            If continueRepeat Then
                                 ' Rebuilds the list from the name that followed the moved image.
                                 ' If the start file was the one moved, the current file becomes
                                 ' the new start.
@@ -581,7 +581,7 @@ Partial Public Class FZ_AdjustmentForm
                         End If
                         ' Repeating goes on only if the user chose to continue and the move did
                         ' not fail.
-                        retFlg = jgImgDlg.ProcContinue And retFlg
+                        continueRepeat = jgImgDlg.ProcContinue And continueRepeat
                     End Using
                 End If
             End If
@@ -590,7 +590,7 @@ Partial Public Class FZ_AdjustmentForm
             timPolling.Enabled = m_RepeatMeasuring
 
             If m_RepeatMeasuring Then
-                If retFlg = False Then
+                If continueRepeat = False Then
                     RepeatMeasOnButton()
                 Else
                     Me.SelectImgNextOnButton()
@@ -609,7 +609,7 @@ Partial Public Class FZ_AdjustmentForm
                 End If
             End If
         Else
-            Dim Timpoll As Boolean = timPolling.Enabled
+            Dim wasPolling As Boolean = timPolling.Enabled
             timPolling.Enabled = False
             If CheckImageMode() = FZ_SharedClass.IMG_MODE.Through Then
                 ChangeImageMode(FZ_SharedClass.IMG_MODE.Freeze)
@@ -619,30 +619,30 @@ Partial Public Class FZ_AdjustmentForm
                 Measure(LoggingFileIndex, MeasureWait.NoWait)
             End If
 
-            Dim retFlg As Boolean = True
-            If chkMonitorJG.Checked = True And chkRepeatMeas.Checked = True And Timpoll = True Then   '指定モニタが有効で、繰返し有効、計測前はタイマー稼動
+            Dim continueRepeat As Boolean = True
+            If chkMonitorJG.Checked = True And chkRepeatMeas.Checked = True And wasPolling = True Then   '指定モニタが有効で、繰返し有効、計測前はタイマー稼動
                 Do
                     Application.DoEvents()
                 Loop While m_DisplayExecuted = False
-                Dim closeflg As Integer = GetTotalJudge()
+                Dim totalJudge As Integer = GetTotalJudge()
                 Dim imagefile As Integer = LoggingFileIndex
-                If (cmbMonitorJG_Type.Text = "NG" And closeflg = -1) Or _
-                    (cmbMonitorJG_Type.Text = "OK" And closeflg = 1) Then
+                If (cmbMonitorJG_Type.Text = "NG" And totalJudge = -1) Or _
+                    (cmbMonitorJG_Type.Text = "OK" And totalJudge = 1) Then
                     ' A logged image has no file path. The label text is passed with a leading
                     ' "!", and only ProcContinue is read back; no move is done here.
-                    Using jgImgDlg As New JudgeMonitorForm("!" & lblImgName.Text, closeflg)
+                    Using jgImgDlg As New JudgeMonitorForm("!" & lblImgName.Text, totalJudge)
                         jgImgDlg.ShowDialog()
-                        retFlg = jgImgDlg.ProcContinue
+                        continueRepeat = jgImgDlg.ProcContinue
                     End Using
                 End If
             End If
             timPolling.Enabled = m_RepeatMeasuring
 
             If m_RepeatMeasuring Then
-                If retFlg = True Then Me.SelectImgNextOnButton()
+                If continueRepeat = True Then Me.SelectImgNextOnButton()
                 ' Logged images repeat until the index comes back round to the starting one, or
                 ' until the user stops. The start image is then measured once more.
-                If LoggingFileIndex = m_RepeatRemeasStartLoggingIndex Or retFlg = False Then
+                If LoggingFileIndex = m_RepeatRemeasStartLoggingIndex Or continueRepeat = False Then
                     RepeatMeasOnButton()
                     Measure(LoggingFileIndex, MeasureWait.NoWait)
                 End If

@@ -33,8 +33,8 @@ Partial Public Class FZ_AdjustmentForm
         Dim NoneFixedEnabledTop As Integer = 0
         Dim NoneFixedExpandHeight As Integer = 0
         Dim AssignPnlSum As Integer = 0
-        Dim SumHeight As Double = 0.0
-        Dim DeltaHeight(4) As Integer
+        Dim LowerShare As Double = 0.0
+        Dim PanelHeight(4) As Integer
         Dim UnitTypeHeightSum As Integer = 0
         Dim RestHeight As Integer = 0
         Dim RestHeightNonFixed As Integer = 0
@@ -52,31 +52,31 @@ Partial Public Class FZ_AdjustmentForm
             End If
         Next
 
-        SumHeight = 0
+        LowerShare = 0
 
         ' With two flexible panels they are taken to be NoneFixedEnabledTop and the panel just
         ' above it.
         If NoneFixedEnabledCount = 2 Then
             RestHeight = 0
-            ' SumHeight is the lower panel's share of the pair's previous heights. Example: 174
+            ' LowerShare is the lower panel's share of the pair's previous heights. Example: 174
             ' and 348 give 348 / 522, about 0.667.
-            SumHeight = m_pnlInitSizeY(NoneFixedEnabledTop) / (m_pnlInitSizeY(NoneFixedEnabledTop - 1) + m_pnlInitSizeY(NoneFixedEnabledTop))
+            LowerShare = m_pnlInitSizeY(NoneFixedEnabledTop) / (m_pnlInitSizeY(NoneFixedEnabledTop - 1) + m_pnlInitSizeY(NoneFixedEnabledTop))
         End If
 
         For i As Integer = 0 To UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(i) Then
                 If Not m_pnlOpened(i) Then
                     ' A closed panel keeps a 20-pixel height whether fixed or not.
-                    DeltaHeight(i) = 20
+                    PanelHeight(i) = 20
                 ElseIf m_pnlFixed(i) Then
-                    DeltaHeight(i) = m_pnlInitSizeY(i)
+                    PanelHeight(i) = m_pnlInitSizeY(i)
                 Else
                     ' Flexible panels start at zero and are given their share of RestHeight below.
-                    DeltaHeight(i) = 0
+                    PanelHeight(i) = 0
                 End If
-                UnitTypeHeightSum += DeltaHeight(i)
+                UnitTypeHeightSum += PanelHeight(i)
             Else
-                DeltaHeight(i) = 0
+                PanelHeight(i) = 0
             End If
         Next
 
@@ -89,56 +89,56 @@ Partial Public Class FZ_AdjustmentForm
             Dim HeightBuf0min As Integer = 0
             Dim HeightBuf1min As Integer = 0
             'Ratio
-            HeightBuf0 = CInt(RestHeight * (1 - SumHeight))
-            HeightBuf1 = CInt(RestHeight * (SumHeight))
+            HeightBuf0 = CInt(RestHeight * (1 - LowerShare))
+            HeightBuf1 = CInt(RestHeight * (LowerShare))
             HeightBuf0min = 0
             HeightBuf1min = 0
 
             ' Strictly greater keeps the ratio height; otherwise the minimum is used and the
             ' shortfall is recorded for the other panel.
             If (HeightBuf0 > m_pnlMinSizeY(NoneFixedEnabledTop - 1)) Then
-                DeltaHeight(NoneFixedEnabledTop - 1) = HeightBuf0
+                PanelHeight(NoneFixedEnabledTop - 1) = HeightBuf0
             Else
-                DeltaHeight(NoneFixedEnabledTop - 1) = m_pnlMinSizeY(NoneFixedEnabledTop - 1)
+                PanelHeight(NoneFixedEnabledTop - 1) = m_pnlMinSizeY(NoneFixedEnabledTop - 1)
                 HeightBuf0min = m_pnlMinSizeY(NoneFixedEnabledTop - 1) - HeightBuf0
             End If
 
             If (HeightBuf1 > m_pnlMinSizeY(NoneFixedEnabledTop)) Then
-                DeltaHeight(NoneFixedEnabledTop) = HeightBuf1
+                PanelHeight(NoneFixedEnabledTop) = HeightBuf1
             Else
-                DeltaHeight(NoneFixedEnabledTop) = m_pnlMinSizeY(NoneFixedEnabledTop)
+                PanelHeight(NoneFixedEnabledTop) = m_pnlMinSizeY(NoneFixedEnabledTop)
                 HeightBuf1min = m_pnlMinSizeY(NoneFixedEnabledTop) - HeightBuf1
             End If
 
             ' Each panel gives up what the other borrowed to reach its minimum, so the pair still
             ' fills RestHeight. Example: RestHeight 300, lower minimum 120, split 200/100 becomes
             ' 180/120.
-            DeltaHeight(NoneFixedEnabledTop - 1) -= HeightBuf1min
-            DeltaHeight(NoneFixedEnabledTop) -= HeightBuf0min
+            PanelHeight(NoneFixedEnabledTop - 1) -= HeightBuf1min
+            PanelHeight(NoneFixedEnabledTop) -= HeightBuf0min
 
             'UnitTypeHeight ApplyNewUnitTypeHeight To InitialUnitTypeHeight
-            m_pnlInitSizeY(NoneFixedEnabledTop - 1) = DeltaHeight(NoneFixedEnabledTop - 1)
+            m_pnlInitSizeY(NoneFixedEnabledTop - 1) = PanelHeight(NoneFixedEnabledTop - 1)
             ' This and the line above store the split as the initial sizes, so the next call takes
             ' its ratio from it.
-            m_pnlInitSizeY(NoneFixedEnabledTop) = DeltaHeight(NoneFixedEnabledTop)
+            m_pnlInitSizeY(NoneFixedEnabledTop) = PanelHeight(NoneFixedEnabledTop)
         ElseIf NoneFixedEnabledCount = 1 Then
             ' A single flexible panel takes all of RestHeight.
-            DeltaHeight(NoneFixedEnabledTop) = RestHeight
+            PanelHeight(NoneFixedEnabledTop) = RestHeight
         End If
 
-        Dim NextPnlNo As Integer
+        Dim PrevPnlNo As Integer
 
         ' Each enabled panel is stacked below the panel SearchPnlPrevEnabled returns, using that
         ' panel's position and height. A negative result puts it at PNL_OFFSET_Y.
         For iPnlNo As Integer = 0 To FZ_CustomControl.UnitFlow.MAX_UNIT_TYPE - 1
             If m_pnlEnabled(iPnlNo) Then
-                NextPnlNo = SearchPnlPrevEnabled(iPnlNo)
-                If NextPnlNo >= 0 Then  'if fixed mode or extawin unit is enabled?
-                    m_pnlPosY(iPnlNo) = m_pnlPosY(NextPnlNo) + DeltaHeight(NextPnlNo)
+                PrevPnlNo = SearchPnlPrevEnabled(iPnlNo)
+                If PrevPnlNo >= 0 Then  'if fixed mode or extawin unit is enabled?
+                    m_pnlPosY(iPnlNo) = m_pnlPosY(PrevPnlNo) + PanelHeight(PrevPnlNo)
                 Else
                     m_pnlPosY(iPnlNo) = PNL_OFFSET_Y
                 End If
-                m_pnlSizeY(iPnlNo) = DeltaHeight(iPnlNo)
+                m_pnlSizeY(iPnlNo) = PanelHeight(iPnlNo)
             Else
                 ' A disabled panel keeps its old height; only its Y is reset.
                 m_pnlPosY(iPnlNo) = PNL_OFFSET_Y
