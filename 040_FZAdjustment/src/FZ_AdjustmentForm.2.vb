@@ -444,17 +444,17 @@ Partial Public Class FZ_AdjustmentForm
                 ' it. With no visible window in any of these modes, the reply stays 0.
                 If wndImage(index).Visible And _
                    wndImage(index).ImageMode = IMG_MODE.THROUGH Then
-                    modeCurrent = 0
+                    modeCurrent = SERIAL_DISPCOND_THROUGH
                     Exit For
                 End If
                 If wndImage(index).Visible And _
                    wndImage(index).ImageMode = IMG_MODE.FREEZE Then
-                    modeCurrent = 1
+                    modeCurrent = SERIAL_DISPCOND_FREEZE
                     Exit For
                 End If
                 If wndImage(index).Visible And _
                    wndImage(index).ImageMode = IMG_MODE.LastNG Then
-                    modeCurrent = 2
+                    modeCurrent = SERIAL_DISPCOND_LASTNG
                 End If
             Next
 
@@ -473,11 +473,11 @@ Partial Public Class FZ_AdjustmentForm
                 Exit Sub
             End Try
             Select Case aValue
-                Case 0
+                Case SERIAL_DISPCOND_THROUGH
                     aMode = IMG_MODE.THROUGH
-                Case 1
+                Case SERIAL_DISPCOND_FREEZE
                     aMode = IMG_MODE.FREEZE
-                Case 2
+                Case SERIAL_DISPCOND_LASTNG
                     aMode = IMG_MODE.LastNG
                 Case Else
                     result = -2

@@ -418,8 +418,7 @@ Partial Public Class FZ_AdjustmentForm
     Private Sub miHelpManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miHelpManual.Click
         OpenTextData(FZ_SharedClass.IDENT_FZMAIN)
         ' The help file name comes from the text set, so the manual opened follows the language.
-        Dim fName As String = GetText("HelpIndex")
-        FZ_FormBase.FZ_FormBase.ShowHelp(fName)
+        FZ_FormBase.FZ_FormBase.ShowHelp(GetText("HelpIndex"))
     End Sub
 
 #End Region

@@ -340,13 +340,11 @@ Partial Public Class FZ_AdjustmentForm
 
     Friend Sub ExecLanguageSetting()
         Dim frm As New LanguageSettingForm
-        Dim ret As DialogResult
         Dim exitCode As Integer
 
-        ret = frm.ShowDialog()
         exitCode = 0
 
-        If ret = DialogResult.OK Then
+        If frm.ShowDialog() = DialogResult.OK Then
             '更新処理
             If frm.FlagLanguageChange Then
                 Dim savedlg As New SaveProgressForm(AddressOf SaveSettingProcess)

@@ -152,7 +152,7 @@ Public Class JudgeMonitorForm
     '初期位置画面中央
     Private Sub JudgeMonitorForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.Location = CType(FZ_CustomControl.ControlBase.SetCenterScreen(Me), Point)
+        Me.Location = FZ_CustomControl.ControlBase.SetCenterScreen(Me)
 
     End Sub
 
