@@ -439,7 +439,7 @@ Partial Public Class FZ_AdjustmentForm
             Dim index As Integer
             ' Window 0 is skipped, as in Load, where it gets no image-click or zoom handlers.
             For index = 1 To 4
-                ' The first visible window in THROUGH or FREEZE mode decides the reply. LAST_TAKEN
+                ' The first visible window in THROUGH or FREEZE mode decides the reply. LastNG
                 ' sets 2 without leaving the loop, so a later THROUGH or FREEZE window overrides
                 ' it. With no visible window in any of these modes, the reply stays 0.
                 If wndImage(index).Visible And _

@@ -84,7 +84,7 @@ Partial Public Class FZ_AdjustmentForm
     '【履歴】
     '   2008.xx.xx
     Private Sub miView4Images_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miView4Images.Click
-        ' The four-image item uses NUM_3. This matches combo index 2 in
+        ' The four-image item uses DISP_NUM.FourImages (3). This matches combo index 2 in
         ' cmbDispNum_SelectedIndexChanged.
         ChangeNumOfDispImages(FZ_Main.DISP_NUM.FourImages)
         ChangeImageLayout(pnlImageWindow)
@@ -666,7 +666,7 @@ Partial Public Class FZ_AdjustmentForm
     End Sub
 
     '【機能】
-    '   画像表示部のクリック処理
+    '   Detail Resultのクリック処理
     '【履歴】
     '   2008.xx.xx
     Private Sub pnlDetailResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnlDetailResult.Click
