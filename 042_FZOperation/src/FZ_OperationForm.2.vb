@@ -56,7 +56,7 @@ Partial Public Class FZ_OperationForm
 
             ImageWindowLoad()
             InitOperationPnl()
-            SetShoutCutBtn()
+            SetShortcutButtons()
             CalcPnl()
             SetPnlRestructuredA()
             SwitchPnlCtrlShowed()
@@ -149,8 +149,8 @@ Partial Public Class FZ_OperationForm
         ' The right edges are captured before the refresh. Each label is then resized to its text
         ' while its right edge stays fixed. Example: with a right edge of 500 and a text width of
         ' 120, Left becomes 380.
-        Dim width As Integer = Me.lblSceneGroup.Left + Me.lblSceneGroup.Width
-        Dim width2 As Integer = Me.lblScene.Left + Me.lblScene.Width
+        Dim sceneGroupRight As Integer = Me.lblSceneGroup.Left + Me.lblSceneGroup.Width
+        Dim sceneRight As Integer = Me.lblScene.Left + Me.lblScene.Width
 
         ImageWindowLoad()
 
@@ -165,11 +165,11 @@ Partial Public Class FZ_OperationForm
 
         Dim g As Graphics = CreateGraphics()
         Dim w As Integer = CInt(g.MeasureString(lblSceneGroup.Text, lblSceneGroup.Font).Width)
-        Me.lblSceneGroup.Left = width - w
+        Me.lblSceneGroup.Left = sceneGroupRight - w
         Me.lblSceneGroup.Width = w
 
         w = CInt(g.MeasureString(lblScene.Text, lblScene.Font).Width)
-        Me.lblScene.Left = width2 - w
+        Me.lblScene.Left = sceneRight - w
         Me.lblScene.Width = w
         g.Dispose()
 
@@ -596,11 +596,11 @@ Partial Public Class FZ_OperationForm
 
         ' The apply-all, position and sub-image controls work only while a window 1 to 4 is
         ' active.
-        Dim boRet As Boolean = IIf(ActiveImageNo = 0, False, True)
-        chkApplyAll.Enabled = boRet
-        rdoPositionOn.Enabled = boRet
-        rdoPositionOff.Enabled = boRet
-        cmbSubImage.Enabled = boRet
+        Dim windowSelected As Boolean = IIf(ActiveImageNo = 0, False, True)
+        chkApplyAll.Enabled = windowSelected
+        rdoPositionOn.Enabled = windowSelected
+        rdoPositionOff.Enabled = windowSelected
+        cmbSubImage.Enabled = windowSelected
         SetLblActiveViewNo(ActiveImageNo)
     End Sub
 

@@ -149,8 +149,8 @@ Partial Public Class FZ_OperationForm
 		Dim SceneGroupNo As Integer
 		Dim SceneNo As Integer
 		Dim ActiveUnitNo As Integer
-		Dim ActiveItemNo As Integer
-		GetTextWindow(ActiveUnitNo, ActiveItemNo)
+		Dim textWindowVisible As Integer
+		GetTextWindow(ActiveUnitNo, textWindowVisible)
 
 		MakeUnitList()
 
@@ -427,10 +427,10 @@ Partial Public Class FZ_OperationForm
 
 
 	Private Sub LoadOperationPnl()
-		Dim privilege As Boolean
+		Dim toolBoxProtected As Boolean
 		Dim systemdata As Main_SystemData
 
-		privilege = PasswordProtected(PASSWORD_BIT.ToolBox)
+		toolBoxProtected = PasswordProtected(PASSWORD_BIT.ToolBox)
 		systemdata = New Main_SystemData()
 		systemdata.Load()
 		m_pnlCtrlOpened = systemdata.PanelControlOpened()
@@ -448,7 +448,7 @@ Partial Public Class FZ_OperationForm
         m_pnlInitSizeY(3) = systemdata.PanelSize_WindowNavi()
         m_pnlEnabled(4) = systemdata.PanelEnabled_Adjustment()
         m_pnlInitSizeY(4) = systemdata.PanelSize_Adjustment()
-        If privilege Then ' パスワードがかかっている場合
+        If toolBoxProtected Then ' パスワードがかかっている場合
             ' Adjustment starts closed whatever its saved state.
             m_pnlOpened(4) = False
         Else

@@ -350,7 +350,7 @@ Partial Public Class FZ_OperationForm
     ''' Sizes and places the template button from settings, then creates one button per shortcut
     ''' entry inside gplPanel4 with the template's look.
     ''' </summary>
-    Private Sub SetShoutCutBtn()
+    Private Sub SetShortcutButtons()
         Dim ID As Integer
         Dim SPACE As Integer
         Dim strKey As String = ""
@@ -435,9 +435,9 @@ Partial Public Class FZ_OperationForm
     Private Sub GetShortCutSetting()
         Dim j As Integer
         Dim i As Integer
-        Dim tmpKey As String
+        Dim funcKey As String
         Dim strRet As String = ""
-        Dim tmpCount As Integer = 0
+        Dim configuredCount As Integer = 0
 
         '使用ショートカット数を取得
         m_FuncCount = GetShortcutCount()
@@ -450,13 +450,13 @@ Partial Public Class FZ_OperationForm
 
         '設定されているショートカットキー数を取得
         GetSystemData("PanDA", "SHORTCUT_COUNT", strRet)
-        ' A missing count leaves tmpCount at 0, which gives only the spare button.
+        ' A missing count leaves configuredCount at 0, which gives only the spare button.
         If strRet <> "" Then
-            tmpCount = CInt(Val(strRet))
+            configuredCount = CInt(Val(strRet))
         End If
-        ' ReDim n makes n + 1 slots, room for the spare plus tmpCount entries.
-        ReDim m_FuncID(tmpCount)
-        ReDim m_FuncName(tmpCount)
+        ' ReDim n makes n + 1 slots, room for the spare plus configuredCount entries.
+        ReDim m_FuncID(configuredCount)
+        ReDim m_FuncName(configuredCount)
 
         '予備機能を追加
         m_FuncID(0) = GetShortcutID(-1)
@@ -465,16 +465,16 @@ Partial Public Class FZ_OperationForm
         m_FuncCount = 1
 
         '設定からキーを参照し、機能と対応付けしていく
-        For j = 0 To tmpCount - 1
-            tmpKey = ""
+        For j = 0 To configuredCount - 1
+            funcKey = ""
             ' Format with an empty pattern gives the plain number, so the keys read
             ' SHORTCUT_FUNC0, SHORTCUT_FUNC1 and so on.
-            GetSystemData("PanDA", "SHORTCUT_FUNC" & Format(j, ""), tmpKey)
-            If tmpKey <> "" Then
+            GetSystemData("PanDA", "SHORTCUT_FUNC" & Format(j, ""), funcKey)
+            If funcKey <> "" Then
                 For i = 0 To GetShortcutCount() - 1
-                    If tmpKey = GetShortcutID(i) Then
-                        m_FuncID(m_FuncCount) = tmpKey
-                        m_FuncName(m_FuncCount) = GetText(tmpKey)
+                    If funcKey = GetShortcutID(i) Then
+                        m_FuncID(m_FuncCount) = funcKey
+                        m_FuncName(m_FuncCount) = GetText(funcKey)
                         m_FuncCount = m_FuncCount + 1
                         Exit For
                     End If
@@ -483,27 +483,27 @@ Partial Public Class FZ_OperationForm
         Next j
     End Sub
 
-    Private Sub SetSC_ButtonEnabled(ByVal tmpFlg As Boolean)
+    Private Sub SetSC_ButtonEnabled(ByVal isEnabled As Boolean)
         Dim ctrl As Control                '20110803 add
-        Dim tmpID As String                '20110803
-        Dim tmpStr As String               '20110803
+        Dim funcID As String               '20110803
+        Dim slotText As String             '20110803
 
-        rdoPositionOn.Enabled = tmpFlg                                  '20110803 update
-        rdoPositionOff.Enabled = tmpFlg                                 '20110803 update
-        cmbSubImage.Enabled = tmpFlg
+        rdoPositionOn.Enabled = isEnabled                               '20110803 update
+        rdoPositionOff.Enabled = isEnabled                              '20110803 update
+        cmbSubImage.Enabled = isEnabled
 
         For Each ctrl In gplPanel4.Controls
             If String.Compare(ctrl.ToString, "FZ_CustomControl.ImageButton") = 0 Then   '20110803 add
-                tmpStr = Replace(ctrl.Name, BTN_SHORTCUT_NAME, "")
+                slotText = Replace(ctrl.Name, BTN_SHORTCUT_NAME, "")
                 ' A name without the shortcut prefix gives Val 0, so such a button is looked up as
                 ' entry 0, the spare function.
-                tmpID = m_FuncID(CInt(Val(tmpStr)))
+                funcID = m_FuncID(CInt(Val(slotText)))
 
-                If tmpID = "SC_MEASURE_C" Then        '20121128 add
+                If funcID = "SC_MEASURE_C" Then        '20121128 add
                     Continue For                      '20121128 add 現在測長機能は、必ず押せる形とする
                 End If
 
-                ctrl.Enabled = tmpFlg
+                ctrl.Enabled = isEnabled
             End If
         Next ctrl
     End Sub
@@ -512,11 +512,11 @@ Partial Public Class FZ_OperationForm
         Dim objControlProperty As ControlProperty
         Dim g As Graphics
         Dim pt As Point
-        Dim sizeX As Integer
-        Dim sizeY As SizeF
+        Dim sampleWidth As Integer
+        Dim textSize As SizeF
         Dim tempStr As String = ""
 
-        sizeY = New SizeF()    'BUGパッチ対応 2015.01.09
+        textSize = New SizeF()    'BUGパッチ対応 2015.01.09
         objControlProperty = New ControlProperty()
         objControlProperty.Load()
         g = Me.CreateGraphics()
@@ -538,9 +538,9 @@ Partial Public Class FZ_OperationForm
         pt = New Point(CInt(objControlProperty.TranModeLeft), CInt(objControlProperty.TranModeTop))
         lblOperatingMsg.Location = pt
         lblOperatingMsg.Font = New Font("Arial", GetSizeLabel(CInt(objControlProperty.TranModeSize)), FontStyle.Regular)
-        sizeY = g.MeasureString(lblOperatingMsg.Text, lblOperatingMsg.Font)
-        lblOperatingMsg.Width = CInt(sizeY.Width)
-        lblOperatingMsg.Height = CInt(sizeY.Height)
+        textSize = g.MeasureString(lblOperatingMsg.Text, lblOperatingMsg.Font)
+        lblOperatingMsg.Width = CInt(textSize.Width)
+        lblOperatingMsg.Height = CInt(textSize.Height)
 
         '搬送進捗
         If objControlProperty.TranTimeVisible = True Then
@@ -555,45 +555,45 @@ Partial Public Class FZ_OperationForm
 
         'シーングループ
         lblSceneGroup.Font = New Font("Arial", GetSizeLabel(CInt(objControlProperty.SceneGroupSize)), FontStyle.Regular)
-        sizeY = g.MeasureString("0.シーングループ 0", lblSceneGroup.Font)
-        ' sizeX is the width of a long sample line in the scene group font. Both scene labels take
-        ' it as their width, so it must be measured before the scene label below.
-        sizeX = CInt(g.MeasureString("00.１２３４５６７８９０１２３４５６７８９", lblSceneGroup.Font).Width)
+        textSize = g.MeasureString("0.シーングループ 0", lblSceneGroup.Font)
+        ' sampleWidth is the width of a long sample line in the scene group font. Both scene labels
+        ' take it as their width, so it must be measured before the scene label below.
+        sampleWidth = CInt(g.MeasureString("00.１２３４５６７８９０１２３４５６７８９", lblSceneGroup.Font).Width)
         lblSceneGroup.Visible = objControlProperty.SceneGroupVisible
         ' Right-aligns the label: its right edge lands where the short sample text would end when
         ' drawn from the configured left.
-        pt = New Point(CInt(objControlProperty.SceneGroupLeft) + CInt(sizeY.Width) - sizeX, CInt(objControlProperty.SceneGroupTop))
+        pt = New Point(CInt(objControlProperty.SceneGroupLeft) + CInt(textSize.Width) - sampleWidth, CInt(objControlProperty.SceneGroupTop))
         lblSceneGroup.Location = pt
-        lblSceneGroup.Width = sizeX
-        lblSceneGroup.Height = CInt(sizeY.Height)
+        lblSceneGroup.Width = sampleWidth
+        lblSceneGroup.Height = CInt(textSize.Height)
 
         'シーン
         lblScene.Font = New Font("Arial", GetSizeLabel(CInt(objControlProperty.SceneSize)), FontStyle.Regular)
-        sizeY = g.MeasureString("1.シーン 0", lblScene.Font)
+        textSize = g.MeasureString("1.シーン 0", lblScene.Font)
         lblScene.Visible = objControlProperty.SceneVisible
-        ' sizeX here still comes from the scene group font, not the scene font.
-        pt = New Point(CInt(objControlProperty.SceneLeft) + CInt(sizeY.Width) - sizeX, CInt(objControlProperty.SceneTop))
+        ' sampleWidth here still comes from the scene group font, not the scene font.
+        pt = New Point(CInt(objControlProperty.SceneLeft) + CInt(textSize.Width) - sampleWidth, CInt(objControlProperty.SceneTop))
         lblScene.Location = pt
-        lblScene.Width = sizeX
-        lblScene.Height = CInt(sizeY.Height)
+        lblScene.Width = sampleWidth
+        lblScene.Height = CInt(textSize.Height)
 
         '改探合致呼称(エラー)
         lblLogError.Visible = False
         pt = New Point(CInt(objControlProperty.ErrorLeft), CInt(objControlProperty.ErrorTop))
         lblLogError.Location = pt
         lblLogError.Font = New Font("Arial", GetSizeLabel(CInt(objControlProperty.ErrorSize)), FontStyle.Regular)
-        sizeY = g.MeasureString(lblLogError.Text, lblLogError.Font)
-        lblLogError.Width = CInt(sizeY.Width)
-        lblLogError.Height = CInt(sizeY.Height)
+        textSize = g.MeasureString(lblLogError.Text, lblLogError.Font)
+        lblLogError.Width = CInt(textSize.Width)
+        lblLogError.Height = CInt(textSize.Height)
 
         'PLCエラー
         lblPLCError.Visible = False
         pt = New Point(CInt(objControlProperty.PLCErrorLeft), CInt(objControlProperty.PLCErrorTop))
         lblPLCError.Location = pt
         lblPLCError.Font = New Font("Arial", GetSizeLabel(CInt(objControlProperty.PLCErrorSize)), FontStyle.Regular)
-        sizeY = g.MeasureString(lblPLCError.Text, lblPLCError.Font)
-        lblPLCError.Width = CInt(sizeY.Width)
-        lblPLCError.Height = CInt(sizeY.Height)
+        textSize = g.MeasureString(lblPLCError.Text, lblPLCError.Font)
+        lblPLCError.Width = CInt(textSize.Width)
+        lblPLCError.Height = CInt(textSize.Height)
         g.Dispose()
 
         ' Both error labels were hidden above. Their configured visibility is only kept here in

@@ -218,8 +218,8 @@ Partial Public Class FZ_SimpleOperationForm
     '　　② 表示数ウィンドウ数にあった表示レイアウト(１，２，４)を行う．
     '　　③ 全てのウィンドウの表示制御を行う．
     Private Sub ImageWindowLoad()
-        Dim PreSceneGroupNo As Integer       '前回のシーングループ番号
-        Dim PreSceneNo As Integer            '前回のシーン番号
+        Dim activeUnitNo As Integer          '前回のシーングループ番号
+        Dim textWindowVisible As Integer     '前回のシーン番号
         Dim WndVisible As Integer
         Dim i As Integer
         Dim SelectNo As Integer              'select win no
@@ -233,7 +233,7 @@ Partial Public Class FZ_SimpleOperationForm
             If wndImage(i).Visible Then WndVisible = WndVisible + 1
         Next i
         '前選択状態とテキスト表示ウィンドウの表示を取得する．
-        Call GetTextWindow(PreSceneGroupNo, PreSceneNo)
+        Call GetTextWindow(activeUnitNo, textWindowVisible)
         'ユニットリストを作成する．
         MakeUnitList()
         '表示レイアウトの設定
@@ -255,9 +255,9 @@ Partial Public Class FZ_SimpleOperationForm
         End Select
         '②  表示数に沿ってイメージウィンドウのレイアウトの設定
         Call ChangeImageLayout(pnlImageWindow)
-        ' Focus and selection are restored from the scene group read before the unit list was
-        ' rebuilt.
-        Call UnitListSetFocus(PreSceneGroupNo, False, False)
+        ' Focus and selection are restored from the text window's active unit, read before the
+        ' unit list was rebuilt.
+        Call UnitListSetFocus(activeUnitNo, False, False)
         Call UnitListSelectedDisplay()
         ' Judgeウィンドウを更新する
         Call RefreshJudgeWindow()

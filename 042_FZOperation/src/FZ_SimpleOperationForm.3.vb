@@ -8,7 +8,7 @@ Partial Public Class FZ_SimpleOperationForm
     Private Sub LoadOperationPnl()
         'パネルの有効性、開閉状態、初期状態での大きさを設定する
 
-        Dim Forbidden_to_close As Boolean = PasswordProtected(PASSWORD_BIT.ToolBox)
+        Dim toolBoxProtected As Boolean = PasswordProtected(PASSWORD_BIT.ToolBox)
         Dim dataCls As FZ_PanDASupport.Main_SystemData
 
         dataCls = New FZ_PanDASupport.Main_SystemData
@@ -37,7 +37,7 @@ Partial Public Class FZ_SimpleOperationForm
 
         ' While the operation password bit is set, the Adjustment panel always starts closed,
         ' whatever state was stored.
-        If Forbidden_to_close Then
+        If toolBoxProtected Then
             m_pnlOpened(OPE_PNLCTRL.Adjustment) = False
         Else
             m_pnlOpened(OPE_PNLCTRL.Adjustment) = dataCls.PanelOpened_Adjustment
@@ -925,47 +925,47 @@ Partial Public Class FZ_SimpleOperationForm
     End Sub
 
     '----------------------------- ショートカットボタンの追加
-    Private Sub SetShoutCutBtn()
+    Private Sub SetShortcutButtons()
         Dim i As Integer
-        Dim xx As String = ""
-        Dim P1 As Point
-        Dim adjV As Integer
+        Dim settingText As String = ""
+        Dim buttonPos As Point
+        Dim buttonPitch As Integer
 
-        P1 = btnCallExt_base.Location
+        buttonPos = btnCallExt_base.Location
 
-        adjV = 5 'ボタン間隔の既定値
+        buttonPitch = 5 'ボタン間隔の既定値
 
         'ボタン高さの設定
-        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Height", xx)
+        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Height", settingText)
         ' Val returns 0 for empty or non-numeric text, so a missing, zero or negative setting
         ' keeps the designer value. Convert.ToInt16 throws OverflowException above 32767.
-        If Val(xx) > 0 Then
-            btnCallExt_base.Height = System.Convert.ToInt16(Val(xx))
+        If Val(settingText) > 0 Then
+            btnCallExt_base.Height = System.Convert.ToInt16(Val(settingText))
         End If
 
         'ボタン幅の設定
-        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Width", xx)
-        If Val(xx) > 0 Then
-            btnCallExt_base.Width = System.Convert.ToInt16(Val(xx))
+        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Width", settingText)
+        If Val(settingText) > 0 Then
+            btnCallExt_base.Width = System.Convert.ToInt16(Val(settingText))
         End If
 
         'ボタン位置の設定(V)
-        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Top", xx)
-        If Val(xx) > 0 Then
-            P1.Y = System.Convert.ToInt16(Val(xx))
+        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Top", settingText)
+        If Val(settingText) > 0 Then
+            buttonPos.Y = System.Convert.ToInt16(Val(settingText))
         End If
 
         'ボタン位置の設定(H)
-        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Left", xx)
-        If Val(xx) > 0 Then
-            P1.X = System.Convert.ToInt16(Val(xx))
+        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Left", settingText)
+        If Val(settingText) > 0 Then
+            buttonPos.X = System.Convert.ToInt16(Val(settingText))
         End If
 
-        btnCallExt_base.Location = P1
+        btnCallExt_base.Location = buttonPos
 
-        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Pitch", xx)
-        If Val(xx) > 0 Then
-            adjV = System.Convert.ToInt16(Val(xx))
+        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SC_Button_Pitch", settingText)
+        If Val(settingText) > 0 Then
+            buttonPitch = System.Convert.ToInt16(Val(settingText))
         End If
 
         Call GetShortCutSetting()
@@ -974,11 +974,11 @@ Partial Public Class FZ_SimpleOperationForm
             btnCallExtFnc = New ImageButton()
             btnCallExtFnc.Name = BTN_SHORTCUT_NAME & i.ToString
             btnCallExtFnc.Text = m_FuncName(i)
-            P1.X = btnCallExt_base.Location.X
+            buttonPos.X = btnCallExt_base.Location.X
             ' The buttons stack down from the base button. Example: top 10, height 30, pitch 5
             ' gives 10, 45, 80.
-            P1.Y = btnCallExt_base.Location.Y + (btnCallExt_base.Height + adjV) * i
-            btnCallExtFnc.Location = P1
+            buttonPos.Y = btnCallExt_base.Location.Y + (btnCallExt_base.Height + buttonPitch) * i
+            btnCallExtFnc.Location = buttonPos
             btnCallExtFnc.Height = btnCallExt_base.Height
             btnCallExtFnc.Width = btnCallExt_base.Width
             btnCallExtFnc.ButtonStyle = btnCallExt_base.ButtonStyle
@@ -996,7 +996,7 @@ Partial Public Class FZ_SimpleOperationForm
         Next
 
         '最終位置をセット
-        m_pnlInitSizeY(OPE_PNLCTRL.Adjustment) = (btnCallExt_base.Location.Y + (btnCallExt_base.Height + adjV) * (m_FuncCount + 1))
+        m_pnlInitSizeY(OPE_PNLCTRL.Adjustment) = (btnCallExt_base.Location.Y + (btnCallExt_base.Height + buttonPitch) * (m_FuncCount + 1))
 
     End Sub
 
@@ -1008,19 +1008,19 @@ Partial Public Class FZ_SimpleOperationForm
         OpenTextData("FZ-PanDASupport")
 
         Dim i As Integer, j As Integer
-        Dim rec As Integer = 0
-        Dim tmp As String
-        Dim zz As String = ""
+        Dim configuredCount As Integer = 0
+        Dim funcKey As String
+        Dim countText As String = ""
 
-        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SHORTCUT_COUNT", zz)
-        If zz <> "" Then
-            rec = Val(zz)
+        FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SHORTCUT_COUNT", countText)
+        If countText <> "" Then
+            configuredCount = Val(countText)
         End If
 
-        ' Slot 0 plus up to rec configured entries fit in rec + 1 slots. An empty SHORTCUT_COUNT
-        ' gives rec 0, leaving only the favourite.
-        ReDim m_FuncID(rec)
-        ReDim m_FuncName(rec)
+        ' Slot 0 plus up to configuredCount entries fit in configuredCount + 1 slots. An empty
+        ' SHORTCUT_COUNT gives configuredCount 0, leaving only the favourite.
+        ReDim m_FuncID(configuredCount)
+        ReDim m_FuncName(configuredCount)
 
         ' Slot 0 is always the favourite. The count restarts at 1, so configured shortcuts follow
         ' it.
@@ -1028,23 +1028,23 @@ Partial Public Class FZ_SimpleOperationForm
         m_FuncName(0) = GetText(m_FuncID(0))  '←表示用テキストの取得
         m_FuncCount = 1
 
-        For i = 0 To rec - 1
+        For i = 0 To configuredCount - 1
 
-            tmp = ""
+            funcKey = ""
             ' Keys are read as SHORTCUT_FUNC0, SHORTCUT_FUNC1, and so on.
-            FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SHORTCUT_FUNC" & Format(i, ""), tmp)
+            FZ_FormBase.FZ_FormBase.GetSystemData("PanDA", "SHORTCUT_FUNC" & Format(i, ""), funcKey)
 
             ' SC_NONSTOP entries, empty entries and IDs not found in the shortcut list are
             ' skipped. A repeated ID is accepted each time it appears.
-            If tmp = "SC_NONSTOP" Then
+            If funcKey = "SC_NONSTOP" Then
                 Continue For
             End If
 
-            If tmp <> "" Then
+            If funcKey <> "" Then
                 For j = 0 To GetShortcutCount() - 1
-                    If tmp = GetShortcutID(j) Then
-                        m_FuncID(m_FuncCount) = tmp
-                        m_FuncName(m_FuncCount) = GetText(tmp)     '←表示用テキストの取得
+                    If funcKey = GetShortcutID(j) Then
+                        m_FuncID(m_FuncCount) = funcKey
+                        m_FuncName(m_FuncCount) = GetText(funcKey)     '←表示用テキストの取得
                         m_FuncCount += 1
                         Exit For
                     End If

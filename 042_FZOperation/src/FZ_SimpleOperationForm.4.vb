@@ -46,36 +46,36 @@ Partial Public Class FZ_SimpleOperationForm
     ''' <summary>
     ''' 機能ボタンの有効／無効設定
     ''' </summary>
-    ''' <param name="tmpFlg">True：有効/False：無効</param>
+    ''' <param name="isEnabled">True：有効/False：無効</param>
     ''' <remarks></remarks>
-    Private Sub SetSC_ButtonEnabled(ByVal tmpFlg As Boolean)
+    Private Sub SetSC_ButtonEnabled(ByVal isEnabled As Boolean)
 
         ' The position radios and the sub-image combo always follow the same flag as the buttons.
-        rdoPositionOn.Enabled = tmpFlg
-        rdoPositionOff.Enabled = tmpFlg
-        cmbSubImage.Enabled = tmpFlg
+        rdoPositionOn.Enabled = isEnabled
+        rdoPositionOff.Enabled = isEnabled
+        cmbSubImage.Enabled = isEnabled
 
-        Dim cnt As Control
+        Dim ctrl As Control
         Dim FuncID As String
         ' 1..9 ボタン有効／無効設定
-        For Each cnt In gplPanel4.Controls
+        For Each ctrl In gplPanel4.Controls
             ' Only children whose ToString equals this type name are touched. The index comes from
             ' the name after BTN_SHORTCUT_NAME, so "btnCallExtFnc3" reads m_FuncID(3). m_FuncID
             ' must cover every such index.
-            If 0 = String.Compare(cnt.ToString(), "FZ_CustomControl.ImageButton") Then
+            If 0 = String.Compare(ctrl.ToString(), "FZ_CustomControl.ImageButton") Then
 
                 ' ExtFunc名取得
-                FuncID = m_FuncID(Val(Replace(cnt.Name, BTN_SHORTCUT_NAME, "")))
+                FuncID = m_FuncID(Val(Replace(ctrl.Name, BTN_SHORTCUT_NAME, "")))
 
                 ' 無効に設定されていた場合は更新しない
                 If FuncID = "SC_MEASURE_C" Then
                     ' Buttons bound to SC_MEASURE_C keep their current Enabled state whatever
-                    ' tmpFlg is.
+                    ' isEnabled is.
                     Continue For
                 End If
 
                 ' ボタン有効／無効設定
-                cnt.Enabled = tmpFlg
+                ctrl.Enabled = isEnabled
 
             End If
         Next
@@ -89,124 +89,124 @@ Partial Public Class FZ_SimpleOperationForm
     ''' <remarks>環境設定ファイル読込・判定結果・操作モード・シーン・エラー・画像モード</remarks>
     Private Sub SetControlProperty()
 
-        Dim Ctlpro As ControlProperty
+        Dim ctlProperty As ControlProperty
         Dim pntCtl As Point
         Dim intLblWid As Integer
-        Dim SinLblFnt As SizeF
-        SinLblFnt = New SizeF
+        Dim textSize As SizeF
+        textSize = New SizeF
 
-        Ctlpro = New ControlProperty
+        ctlProperty = New ControlProperty
         ' Settings are reread on every call, so saved changes apply the next time this runs.
-        Ctlpro.Load()
+        ctlProperty.Load()
         Dim DGraph As Graphics
         ' Used only to measure text for the label sizes below.
         DGraph = Me.CreateGraphics
         ' 判定結果表示
-        If Ctlpro.JudgeResultFastVisible Then
+        If ctlProperty.JudgeResultFastVisible Then
             ' The top is raised by five pixels per size code, so code 2 sits 10 px above the saved
             ' top.
             FZ_PanDAForm.FZ_PanDAForm.SetJudgeWindow(pnlStatus.Handle,
-                           CInt(Ctlpro.JudgeResultFastLeft),
-                           CInt(Ctlpro.JudgeResultFastTop) - (CInt(Ctlpro.JudgeResultFastSize) * 5), GetSizeGraphics(Ctlpro.JudgeResultFastSize))
+                           CInt(ctlProperty.JudgeResultFastLeft),
+                           CInt(ctlProperty.JudgeResultFastTop) - (CInt(ctlProperty.JudgeResultFastSize) * 5), GetSizeGraphics(ctlProperty.JudgeResultFastSize))
         Else
             ' When hidden, the judge window gets no handle and a fixed position and size.
             FZ_PanDAForm.FZ_PanDAForm.SetJudgeWindow(Nothing, 6, -5, 90)
         End If
         ' 操作モード
-        lblOperatingMsg.Visible = Ctlpro.TranModeFastVisible
-        pntCtl = New Point(Ctlpro.TranModeFastLeft, Ctlpro.TranModeFastTop)
+        lblOperatingMsg.Visible = ctlProperty.TranModeFastVisible
+        pntCtl = New Point(ctlProperty.TranModeFastLeft, ctlProperty.TranModeFastTop)
         lblOperatingMsg.Location = pntCtl
-        lblOperatingMsg.Font = New Font("Arial", GetSizeLabel(Ctlpro.TranModeFastSize), FontStyle.Regular)
+        lblOperatingMsg.Font = New Font("Arial", GetSizeLabel(ctlProperty.TranModeFastSize), FontStyle.Regular)
         ' The size fits the text present now, so later text changes need another measure.
-        SinLblFnt = DGraph.MeasureString(lblOperatingMsg.Text, lblOperatingMsg.Font)
+        textSize = DGraph.MeasureString(lblOperatingMsg.Text, lblOperatingMsg.Font)
         ' The Single width is converted to whole pixels on assignment.
-        lblOperatingMsg.Width = SinLblFnt.Width
-        lblOperatingMsg.Height = SinLblFnt.Height
+        lblOperatingMsg.Width = textSize.Width
+        lblOperatingMsg.Height = textSize.Height
         ' シーングループ
-        lblSceneGroup.Font = New Font("Arial", GetSizeLabel(Ctlpro.SceneGroupFastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString("0.シーングループ 0", lblSceneGroup.Font)
+        lblSceneGroup.Font = New Font("Arial", GetSizeLabel(ctlProperty.SceneGroupFastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString("0.シーングループ 0", lblSceneGroup.Font)
         ' The label gets exactly the current text width, so text set later is not re-measured
         ' here.
         intLblWid = DGraph.MeasureString(lblSceneGroup.Text, lblSceneGroup.Font).Width
-        lblSceneGroup.Visible = Ctlpro.SceneGroupFastVisible
+        lblSceneGroup.Visible = ctlProperty.SceneGroupFastVisible
         ' The right edge is anchored at Left plus the sample width, so the label grows leftward.
         ' For example, Left 100, sample 150 and text 120 give x = 130.
-        pntCtl = New Point(CInt(Ctlpro.SceneGroupFastLeft) + CInt(SinLblFnt.Width) - intLblWid, Ctlpro.SceneGroupFastTop)
+        pntCtl = New Point(CInt(ctlProperty.SceneGroupFastLeft) + CInt(textSize.Width) - intLblWid, ctlProperty.SceneGroupFastTop)
         lblSceneGroup.Location = pntCtl
         lblSceneGroup.Width = intLblWid
-        lblSceneGroup.Height = SinLblFnt.Height
+        lblSceneGroup.Height = textSize.Height
         ' シーン
-        lblScene.Font = New Font("Arial", GetSizeLabel(Ctlpro.SceneFastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString("1.シーン 0", lblScene.Font)
+        lblScene.Font = New Font("Arial", GetSizeLabel(ctlProperty.SceneFastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString("1.シーン 0", lblScene.Font)
         intLblWid = DGraph.MeasureString(lblScene.Text, lblScene.Font).Width
-        lblScene.Visible = Ctlpro.SceneFastVisible
-        pntCtl = New Point(CInt(Ctlpro.SceneFastLeft) + CInt(SinLblFnt.Width) - intLblWid, Ctlpro.SceneFastTop)
+        lblScene.Visible = ctlProperty.SceneFastVisible
+        pntCtl = New Point(CInt(ctlProperty.SceneFastLeft) + CInt(textSize.Width) - intLblWid, ctlProperty.SceneFastTop)
         lblScene.Location = pntCtl
         lblScene.Width = intLblWid
-        lblScene.Height = SinLblFnt.Height
+        lblScene.Height = textSize.Height
 
         ' エラー表示
-        lblLogError.Visible = Ctlpro.ErrorFastVisible
-        pntCtl = New Point(Ctlpro.ErrorFastLeft, Ctlpro.ErrorFastTop)
+        lblLogError.Visible = ctlProperty.ErrorFastVisible
+        pntCtl = New Point(ctlProperty.ErrorFastLeft, ctlProperty.ErrorFastTop)
         lblLogError.Location = pntCtl
-        lblLogError.Font = New Font("Arial", GetSizeLabel(Ctlpro.ErrorFastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString(lblLogError.Text, lblLogError.Font)
-        lblLogError.Width = SinLblFnt.Width
-        lblLogError.Height = SinLblFnt.Height
+        lblLogError.Font = New Font("Arial", GetSizeLabel(ctlProperty.ErrorFastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString(lblLogError.Text, lblLogError.Font)
+        lblLogError.Width = textSize.Width
+        lblLogError.Height = textSize.Height
         ' 応答エラー表示
         lblPLCError.Visible = False
         ' This label always starts hidden here. Its saved visibility is held in blnErrorPLCVisible
         ' instead.
-        pntCtl = New Point(Ctlpro.PLCErrorFastLeft, Ctlpro.PLCErrorFastTop)
+        pntCtl = New Point(ctlProperty.PLCErrorFastLeft, ctlProperty.PLCErrorFastTop)
         lblPLCError.Location = pntCtl
-        lblPLCError.Font = New Font("Arial", GetSizeLabel(Ctlpro.PLCErrorFastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString(lblPLCError.Text, lblPLCError.Font)
-        lblPLCError.Width = SinLblFnt.Width
-        lblPLCError.Height = SinLblFnt.Height
+        lblPLCError.Font = New Font("Arial", GetSizeLabel(ctlProperty.PLCErrorFastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString(lblPLCError.Text, lblPLCError.Font)
+        lblPLCError.Width = textSize.Width
+        lblPLCError.Height = textSize.Height
 
         '画像モード
-        lblImageMode.Visible = Ctlpro.Image0FastVisible
+        lblImageMode.Visible = ctlProperty.Image0FastVisible
 
-        pntCtl = New Point(Ctlpro.Image0FastLeft, Ctlpro.Image0FastTop)
+        pntCtl = New Point(ctlProperty.Image0FastLeft, ctlProperty.Image0FastTop)
         lblImageMode.Location = pntCtl
-        lblImageMode.Font = New Font("Arial", GetSizeLabel(Ctlpro.Image0FastSize), FontStyle.Regular)
+        lblImageMode.Font = New Font("Arial", GetSizeLabel(ctlProperty.Image0FastSize), FontStyle.Regular)
         ' Measured against a fixed sample, so the width does not depend on the current mode text.
         ' All four image labels use the same sample.
-        SinLblFnt = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode.Font)
-        lblImageMode.Width = SinLblFnt.Width
-        lblImageMode.Height = SinLblFnt.Height
+        textSize = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode.Font)
+        lblImageMode.Width = textSize.Width
+        lblImageMode.Height = textSize.Height
 
-        lblImageMode1.Visible = Ctlpro.Image1FastVisible
+        lblImageMode1.Visible = ctlProperty.Image1FastVisible
 
-        pntCtl = New Point(Ctlpro.Image1FastLeft, Ctlpro.Image1FastTop)
+        pntCtl = New Point(ctlProperty.Image1FastLeft, ctlProperty.Image1FastTop)
         lblImageMode1.Location = pntCtl
-        lblImageMode1.Font = New Font("Arial", GetSizeLabel(Ctlpro.Image1FastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode1.Font)
-        lblImageMode1.Width = SinLblFnt.Width
-        lblImageMode1.Height = SinLblFnt.Height
+        lblImageMode1.Font = New Font("Arial", GetSizeLabel(ctlProperty.Image1FastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode1.Font)
+        lblImageMode1.Width = textSize.Width
+        lblImageMode1.Height = textSize.Height
 
-        lblImageMode2.Visible = Ctlpro.Image2FastVisible
-        pntCtl = New Point(Ctlpro.Image2FastLeft, Ctlpro.Image2FastTop)
+        lblImageMode2.Visible = ctlProperty.Image2FastVisible
+        pntCtl = New Point(ctlProperty.Image2FastLeft, ctlProperty.Image2FastTop)
         lblImageMode2.Location = pntCtl
-        lblImageMode2.Font = New Font("Arial", GetSizeLabel(Ctlpro.Image2FastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode2.Font)
-        lblImageMode2.Width = SinLblFnt.Width
-        lblImageMode2.Height = SinLblFnt.Height
+        lblImageMode2.Font = New Font("Arial", GetSizeLabel(ctlProperty.Image2FastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode2.Font)
+        lblImageMode2.Width = textSize.Width
+        lblImageMode2.Height = textSize.Height
 
-        lblImageMode3.Visible = Ctlpro.Image3FastVisible
-        pntCtl = New Point(Ctlpro.Image3FastLeft, Ctlpro.Image3FastTop)
+        lblImageMode3.Visible = ctlProperty.Image3FastVisible
+        pntCtl = New Point(ctlProperty.Image3FastLeft, ctlProperty.Image3FastTop)
         lblImageMode3.Location = pntCtl
-        lblImageMode3.Font = New Font("Arial", GetSizeLabel(Ctlpro.Image3FastSize), FontStyle.Regular)
-        SinLblFnt = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode3.Font)
-        lblImageMode3.Width = SinLblFnt.Width
-        lblImageMode3.Height = SinLblFnt.Height
+        lblImageMode3.Font = New Font("Arial", GetSizeLabel(ctlProperty.Image3FastSize), FontStyle.Regular)
+        textSize = DGraph.MeasureString("9:カメラ画像 フリーズ", lblImageMode3.Font)
+        lblImageMode3.Width = textSize.Width
+        lblImageMode3.Height = textSize.Height
         DGraph.Dispose()
 
         'エラー表示フラグ
-        blnErrorVisible = Ctlpro.ErrorFastVisible
+        blnErrorVisible = ctlProperty.ErrorFastVisible
 
         '応答エラー表示フラグ
-        blnErrorPLCVisible = Ctlpro.PLCErrorFastVisible
+        blnErrorPLCVisible = ctlProperty.PLCErrorFastVisible
     End Sub
 
     ''' <summary>

@@ -11,9 +11,9 @@ Partial Public Class FZ_SimpleOperationForm
 
 #End Region
 
-#Region "FZ_OperationForm_Load イベント"
+#Region "FZ_SimpleOperationForm_Load イベント"
   ' 機能：Loadイベント
-  Private Sub FZ_OperationForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub FZ_SimpleOperationForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     Try
 
@@ -59,7 +59,7 @@ Partial Public Class FZ_SimpleOperationForm
 
       '運転画面 パネル関係
       Call InitOperationPnl()    'パネル関係の初期設定
-      Call SetShoutCutBtn()      'ショートカットボタン設定
+      Call SetShortcutButtons() 'ショートカットボタン設定
       Call CalcPnl()             '各パネルの可視と不可視の条件を指定
       Call SetPnlRestructuredA()
       Call SetSizeWndPnl()
@@ -94,9 +94,9 @@ Partial Public Class FZ_SimpleOperationForm
   End Sub
 #End Region
 
-#Region "FZ_OperationForm_Activated イベント"
+#Region "FZ_SimpleOperationForm_Activated イベント"
   ' 機能：Activatedイベント
-  Private Sub FZ_OperationForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+  Private Sub FZ_SimpleOperationForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
     ' Activated fires every time the form regains focus. This flag makes the startup checks and
     ' the start of measurement run only once.
     If m_IsExecuted = False Then
@@ -127,7 +127,7 @@ Partial Public Class FZ_SimpleOperationForm
 
 #End Region
 
-  Private Sub FZ_OperationForm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+  Private Sub FZ_SimpleOperationForm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
     ' Panel state is saved before measurement and output are torn down.
     Call SaveOperationPnl()
 
@@ -149,7 +149,7 @@ Partial Public Class FZ_SimpleOperationForm
   ''' Runs before each measurement. It clears error labels and timers, refreshes the result windows
   ''' and re-aligns the scene labels.
   ''' </summary>
-  Private Sub FZ_OperationForm_MeasureInit() Handles MeasureInit1.MeasureInit
+  Private Sub FZ_SimpleOperationForm_MeasureInit() Handles MeasureInit1.MeasureInit
 
     '測定前に呼ばれる関数
 
@@ -401,7 +401,7 @@ Partial Public Class FZ_SimpleOperationForm
       result = 0
     ElseIf argumentCount > 0 Then
       '開くべきイメージ
-      Dim IntImageMode As FZ_SharedClass.IMG_MODE
+      Dim imageMode As FZ_SharedClass.IMG_MODE
 
       Dim intCode As Integer
       Try
@@ -416,11 +416,11 @@ Partial Public Class FZ_SimpleOperationForm
 
       Select Case intCode
         Case 0
-          IntImageMode = FZ_SharedClass.IMG_MODE.Through
+          imageMode = FZ_SharedClass.IMG_MODE.Through
         Case 1
-          IntImageMode = FZ_SharedClass.IMG_MODE.Freeze
+          imageMode = FZ_SharedClass.IMG_MODE.Freeze
         Case 2
-          IntImageMode = FZ_SharedClass.IMG_MODE.LastNG
+          imageMode = FZ_SharedClass.IMG_MODE.LastNG
         ' An out-of-range code leaves the image mode unchanged and returns -2.
         Case Else
           '例外設定
@@ -428,7 +428,7 @@ Partial Public Class FZ_SimpleOperationForm
           Exit Sub
       End Select
 
-      Call ChangeImageMode(IntImageMode, True)
+      Call ChangeImageMode(imageMode, True)
 
       result = 0
 
@@ -450,7 +450,7 @@ Partial Public Class FZ_SimpleOperationForm
   End Sub
 
 
-  Private Sub btnAdjustForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCallExt_base.Click
+  Private Sub btnCallExt_base_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCallExt_base.Click
     If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.SwitchAdjust) = False Then Exit Sub
     ExitCode = -1
     Me.Close()
