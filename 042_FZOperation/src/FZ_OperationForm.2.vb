@@ -116,7 +116,7 @@ Partial Public Class FZ_OperationForm
             ' output goes to 1. The Closed handler undoes these in reverse order.
             SetMeasureOut(1)                                                            ' T04.03 コードシグナル   運転再開時にONに設定する
             MeasureStart()
-            RunOut("ParallelIo", 1)
+            RunOut(IDENT_PARALLELIO, 1)
             lstUnitList.Mode = UnitFlowMode.ShowName Or UnitFlowMode.ShowSubText Or UnitFlowMode.ShowIcon
         End If
     End Sub
@@ -128,7 +128,7 @@ Partial Public Class FZ_OperationForm
         SaveOperationPnl()
         MeasureStop()
         SetMeasureOut(0)                                                                ' T04.03 コードシグナル
-        RunOut("ParallelIo", 0)                                                         ' T04.03（A) コード出力初期化 
+        RunOut(IDENT_PARALLELIO, 0)                                                     ' T04.03（A) コード出力初期化 
 
         ' The window handles are passed as IntPtr.Zero so that nothing keeps drawing into panels
         ' that are being destroyed. -1 addresses every image window.
@@ -260,12 +260,12 @@ Partial Public Class FZ_OperationForm
             ' The panel layout is saved first so that the file includes the current layout.
             SaveOperationPnl()
             If SaveSystemDataFile(argumentVisual(0)) = 0 Then
-                result = 0
+                result = SERIAL_OK
             Else
-                result = -1
+                result = SERIAL_ER_FAILED
             End If
         Else
-            result = -2
+            result = SERIAL_ER_ARGUMENT
         End If
 
         MeasureStart()                                                                  ' 計測を再開
@@ -287,12 +287,12 @@ Partial Public Class FZ_OperationForm
                 SetPnlRestructuredA()
                 SwitchPnlCtrlShowed()
                 SetSizeWndPnl()
-                result = 0
+                result = SERIAL_OK
             Else
-                result = -1
+                result = SERIAL_ER_FAILED
             End If
         Else
-            result = -2
+            result = SERIAL_ER_ARGUMENT
         End If
 
         MeasureStart()                                                                  ' 計測を再開
@@ -309,12 +309,12 @@ Partial Public Class FZ_OperationForm
         If argumentCount > 0 Then                                                       ' 引数がある時パラメータをバックアップファイルに出力する
             SaveOperationPnl()
             If SaveBackupDataFile(argumentVisual(0)) = 0 Then
-                result = 0
+                result = SERIAL_OK
             Else
-                result = -1
+                result = SERIAL_ER_FAILED
             End If
         Else
-            result = -2
+            result = SERIAL_ER_ARGUMENT
         End If
 
         MeasureStart()                                                                  ' 計測を再開
@@ -336,12 +336,12 @@ Partial Public Class FZ_OperationForm
                 SetPnlRestructuredA()
                 SwitchPnlCtrlShowed()
                 SetSizeWndPnl()
-                result = 0
+                result = SERIAL_OK
             Else
-                result = -1
+                result = SERIAL_ER_FAILED
             End If
         Else
-            result = -2
+            result = SERIAL_ER_ARGUMENT
         End If
 
         MeasureStart()                                                                  ' 計測を再開
@@ -358,9 +358,9 @@ Partial Public Class FZ_OperationForm
         SaveOperationPnl()
         ' This command takes no arguments, so it returns only 0 or -1.
         If SaveSettingToFlash() = 0 Then
-            result = 0
+            result = SERIAL_OK
         Else
-            result = -1
+            result = SERIAL_ER_FAILED
         End If
 
         MeasureStart()                                                                  ' 計測を再開
@@ -382,42 +382,42 @@ Partial Public Class FZ_OperationForm
             '現在表示している画像の内、一枚目の画像のモードを適用
             For i As Integer = 1 To 4
                 If wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.Through Then
-                    mode = 0
+                    mode = SERIAL_DISPCOND_THROUGH
                     Exit For
                 ElseIf wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.Freeze Then
-                    mode = 1
+                    mode = SERIAL_DISPCOND_FREEZE
                     Exit For
                 ElseIf wndImage(i).Visible = True And wndImage(i).ImageMode = IMG_MODE.LastNG Then
-                    mode = 2
+                    mode = SERIAL_DISPCOND_LASTNG
                     Exit For
                 End If
             Next
             Call SendString(ioIdent, CStr(mode))
-            result = 0
+            result = SERIAL_OK
         ElseIf argumentCount > 0 Then
             Dim imgMode As IMG_MODE
             Dim argMode As Integer
             Try
                 argMode = CInt(argumentVisual(0))
             Catch ex As Exception
-                result = -2
+                result = SERIAL_ER_ARGUMENT
                 Exit Sub
             End Try
             Select Case argMode
-                Case 0
+                Case SERIAL_DISPCOND_THROUGH
                     imgMode = IMG_MODE.Through
-                Case 1
+                Case SERIAL_DISPCOND_FREEZE
                     imgMode = IMG_MODE.Freeze
-                Case 2
+                Case SERIAL_DISPCOND_LASTNG
                     imgMode = IMG_MODE.LastNG
                 ' Any other value returns -2 and leaves the image mode unchanged.
                 Case Else
-                    result = -2
+                    result = SERIAL_ER_ARGUMENT
                     Exit Sub
             End Select
             ' True applies the mode to all windows, not only the active one.
             ChangeImageMode(imgMode, True)
-            result = 0
+            result = SERIAL_OK
         End If
     End Sub
 
@@ -428,7 +428,7 @@ Partial Public Class FZ_OperationForm
         ' -1 tells the caller to switch screens rather than end.
         ExitCode = -1                                                                   ' フォーム終了コードを「画面遷移」にセット
         Me.Close()
-        result = 0
+        result = SERIAL_OK
 
     End Sub
 

@@ -387,11 +387,11 @@ Partial Public Class FZ_OperationForm
 					End If
 
 				Case "SC_CLRERROR"
-					PutPort("ParallelIO", 103, &H0)
+					PutPort("ParallelIO", PORT_ERROR, PORT_SIGNAL_OFF)
 				Case "SC_CLRPARALLEL"
 					' All outputs are cleared before port 102 is written.
 					PutAll("ParallelIO", 0UI)
-					PutPort("ParallelIO", 102, &H0)
+					PutPort("ParallelIO", PORT_OR0, PORT_SIGNAL_OFF)
 
 			End Select
 		End If

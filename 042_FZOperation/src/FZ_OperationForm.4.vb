@@ -514,7 +514,6 @@ Partial Public Class FZ_OperationForm
         Dim pt As Point
         Dim sampleWidth As Integer
         Dim textSize As SizeF
-        Dim tempStr As String = ""
 
         textSize = New SizeF()    'BUGパッチ対応 2015.01.09
         objControlProperty = New ControlProperty()

@@ -425,9 +425,9 @@ Partial Public Class FZ_SimpleOperationForm
                         wndImage(cn).ZoomEnabled = Not wndImage(cn).ZoomEnabled
                     Next
                     If wndImage(1).ZoomEnabled Then
-                        CType(sender, FZ_CustomControl.ImageButton).ImageEnabledOFF = ButtonImageList.Images.Item(1)
+                        btnCall.ImageEnabledOFF = ButtonImageList.Images.Item(1)
                     Else
-                        CType(sender, FZ_CustomControl.ImageButton).ImageEnabledOFF = Nothing
+                        btnCall.ImageEnabledOFF = Nothing
                     End If
 
                     '検査データのクリア
@@ -488,7 +488,7 @@ Partial Public Class FZ_SimpleOperationForm
                         ' The flag is set before the timer starts so the first tick measures at
                         ' once instead of waiting for a display event.
                         m_DisplayExecuted = True
-                        CType(sender, FZ_CustomControl.ImageButton).ImageEnabledOFF = ButtonImageList.Images.Item(1)
+                        btnCall.ImageEnabledOFF = ButtonImageList.Images.Item(1)
 
                         timPolling.Enabled = True
                     Else
@@ -497,17 +497,17 @@ Partial Public Class FZ_SimpleOperationForm
                         timPolling.Enabled = False
                         m_RepeatMeasuring = False
                         SetSC_ButtonEnabled(True)
-                        CType(sender, FZ_CustomControl.ImageButton).ImageEnabledOFF = Nothing
+                        btnCall.ImageEnabledOFF = Nothing
                     End If
                 Case "SC_CLRERROR"
-                    Call PutPort("ParallelIO", 103, 0)
+                    Call PutPort("ParallelIO", FZ_SharedClass.PORT_ERROR, FZ_SharedClass.PORT_SIGNAL_OFF)
 
 
                     '평행 I/O상태를 클리어한다.
                 Case "SC_CLRPARALLEL"
                     ' Every ParallelIO output is zeroed before port 102 is written.
                     Call PutAll("ParallelIO", 0UI)
-                    Call PutPort("ParallelIO", 102, 0)
+                    Call PutPort("ParallelIO", FZ_SharedClass.PORT_OR0, FZ_SharedClass.PORT_SIGNAL_OFF)
 
 
             End Select

@@ -69,7 +69,7 @@ Partial Public Class FZ_SimpleOperationForm
       ' Any nonzero core number gives the status panel an RGB(0,128,255) background. Zero keeps
       ' the designer color.
       If FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo() <> 0 Then
-        pnlStatus.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        pnlStatus.BackColor = System.Drawing.Color.FromArgb(0, 128, 255)
       End If
 
       Me.ResumeLayout()
@@ -120,7 +120,7 @@ Partial Public Class FZ_SimpleOperationForm
       ' undoes these in reverse order.
       Call FZ_PanDAForm.FZ_PanDAForm.SetMeasureOut(1)
       Call FZ_PanDAForm.FZ_PanDAForm.MeasureStart()
-      Call RunOut("ParallelIo", 1)
+      Call RunOut(FZ_SharedClass.IDENT_PARALLELIO, 1)
 
     End If
   End Sub
@@ -135,7 +135,7 @@ Partial Public Class FZ_SimpleOperationForm
     Call FZ_PanDAForm.FZ_PanDAForm.MeasureStop()
 
     '外部出力の終了
-    Call FZ_FormBase.FZ_FormBase.RunOut("ParallelIo", 0)
+    Call FZ_FormBase.FZ_FormBase.RunOut(FZ_SharedClass.IDENT_PARALLELIO, 0)
     Call FZ_PanDAForm.FZ_PanDAForm.SetMeasureOut(0)
 
     '描画系の解放
@@ -284,12 +284,12 @@ Partial Public Class FZ_SimpleOperationForm
         SwitchPnlCtrlShowed()
         SetSizeWndPnl()
 
-        result = 0
+        result = FZ_SharedClass.SERIAL_OK
       Else
-        result = -1
+        result = FZ_SharedClass.SERIAL_ER_FAILED
       End If
     Else
-      result = -2
+      result = FZ_SharedClass.SERIAL_ER_ARGUMENT
     End If
 
     '計測再開
@@ -304,12 +304,12 @@ Partial Public Class FZ_SimpleOperationForm
       ' The current panel state is stored first so it goes into the saved file.
       SaveOperationPnl()
       If FZ_MainForm.SaveBackupDataFile(argumentVisual(0)) = 0 Then
-        result = 0
+        result = FZ_SharedClass.SERIAL_OK
       Else
-        result = -1
+        result = FZ_SharedClass.SERIAL_ER_FAILED
       End If
     Else
-      result = -2
+      result = FZ_SharedClass.SERIAL_ER_ARGUMENT
     End If
 
     '計測再開
@@ -328,12 +328,12 @@ Partial Public Class FZ_SimpleOperationForm
         SwitchPnlCtrlShowed()
         SetSizeWndPnl()
 
-        result = 0
+        result = FZ_SharedClass.SERIAL_OK
       Else
-        result = -1
+        result = FZ_SharedClass.SERIAL_ER_FAILED
       End If
     Else
-      result = -2
+      result = FZ_SharedClass.SERIAL_ER_ARGUMENT
     End If
 
     '計測再開
@@ -347,12 +347,12 @@ Partial Public Class FZ_SimpleOperationForm
     If argumentCount > 0 Then
       SaveOperationPnl()
       If FZ_MainForm.SaveSystemDataFile(argumentVisual(0)) = 0 Then
-        result = 0
+        result = FZ_SharedClass.SERIAL_OK
       Else
-        result = -1
+        result = FZ_SharedClass.SERIAL_ER_FAILED
       End If
     Else
-      result = -2
+      result = FZ_SharedClass.SERIAL_ER_ARGUMENT
     End If
 
     '計測再開
@@ -368,9 +368,9 @@ Partial Public Class FZ_SimpleOperationForm
 
     SaveOperationPnl()
     If FZ_MainForm.SaveSettingToFlash() = 0 Then
-      result = 0
+      result = FZ_SharedClass.SERIAL_OK
     Else
-      result = -1
+      result = FZ_SharedClass.SERIAL_ER_FAILED
     End If
 
     '計測再開
@@ -386,19 +386,19 @@ Partial Public Class FZ_SimpleOperationForm
         ' Only windows 1 to 4 are scanned. The first visible window in ImageMode 1 or 2 ends the
         ' scan. ImageMode 3 keeps scanning, so a later 1 or 2 overrides it. With no match the
         ' reply is 0.
-        If wndImage(j).Visible = True And wndImage(j).ImageMode = 1 Then
-          intDispMode = 0
+        If wndImage(j).Visible = True And wndImage(j).ImageMode = FZ_SharedClass.IMG_MODE.Through Then
+          intDispMode = FZ_SharedClass.SERIAL_DISPCOND_THROUGH
           Exit For
-        ElseIf wndImage(j).Visible = True And wndImage(j).ImageMode = 2 Then
-          intDispMode = 1
+        ElseIf wndImage(j).Visible = True And wndImage(j).ImageMode = FZ_SharedClass.IMG_MODE.Freeze Then
+          intDispMode = FZ_SharedClass.SERIAL_DISPCOND_FREEZE
           Exit For
-        ElseIf wndImage(j).Visible = True And wndImage(j).ImageMode = 3 Then
-          intDispMode = 2
+        ElseIf wndImage(j).Visible = True And wndImage(j).ImageMode = FZ_SharedClass.IMG_MODE.LastNG Then
+          intDispMode = FZ_SharedClass.SERIAL_DISPCOND_LASTNG
         End If
       Next
 
       SendString(ioIdent, CStr(intDispMode))
-      result = 0
+      result = FZ_SharedClass.SERIAL_OK
     ElseIf argumentCount > 0 Then
       '開くべきイメージ
       Dim imageMode As FZ_SharedClass.IMG_MODE
@@ -407,30 +407,30 @@ Partial Public Class FZ_SimpleOperationForm
       Try
         intCode = CInt(argumentVisual(0))
       Catch ex As InvalidCastException
-        result = -2
+        result = FZ_SharedClass.SERIAL_ER_ARGUMENT
         Exit Sub
       Catch ex As OverflowException
-        result = -2
+        result = FZ_SharedClass.SERIAL_ER_ARGUMENT
         Exit Sub
       End Try
 
       Select Case intCode
-        Case 0
+        Case FZ_SharedClass.SERIAL_DISPCOND_THROUGH
           imageMode = FZ_SharedClass.IMG_MODE.Through
-        Case 1
+        Case FZ_SharedClass.SERIAL_DISPCOND_FREEZE
           imageMode = FZ_SharedClass.IMG_MODE.Freeze
-        Case 2
+        Case FZ_SharedClass.SERIAL_DISPCOND_LASTNG
           imageMode = FZ_SharedClass.IMG_MODE.LastNG
         ' An out-of-range code leaves the image mode unchanged and returns -2.
         Case Else
           '例外設定
-          result = -2
+          result = FZ_SharedClass.SERIAL_ER_ARGUMENT
           Exit Sub
       End Select
 
       Call ChangeImageMode(imageMode, True)
 
-      result = 0
+      result = FZ_SharedClass.SERIAL_OK
 
     End If
 
@@ -445,7 +445,7 @@ Partial Public Class FZ_SimpleOperationForm
     ExitCode = -1
     Me.Close()
 
-    result = 0
+    result = FZ_SharedClass.SERIAL_OK
 
   End Sub
 
