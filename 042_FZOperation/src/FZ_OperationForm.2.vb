@@ -49,7 +49,7 @@ Partial Public Class FZ_OperationForm
                 End If
             Next
 
-            UnitListInitialize(pnlFlow)                                                 ' T01.00 進捗表示詳細化
+            UnitListInitialize(pnlFlow)                                                 ' 進捗表示詳細化
             ' The text results are drawn into this panel's handle. pnlDetailResult_Paint redraws
             ' them, and the Closed handler releases the handle.
             SetTextWindow(pnlDetailResult.Handle)
@@ -62,7 +62,7 @@ Partial Public Class FZ_OperationForm
             SwitchPnlCtrlShowed()
             SetSizeWndPnl()
 
-            If GetCoreRANo() <> 0 Then                                                  ' T02.01 アドレス帯情報
+            If GetCoreRANo() <> 0 Then                                                  ' アドレス帯情報
                 pnlStatus.BackColor = Color.FromArgb(0, 128, 255)                       ' ステータスバー背景色を変更
             End If
 
@@ -70,9 +70,9 @@ Partial Public Class FZ_OperationForm
 
             ' The panel sizes are stored after ResumeLayout and SetControlProperty, so the sizes
             ' recorded are the final ones that RestorePanelSize later returns to.
-            SetControlProperty()                                                        ' T03.00 操作パネル可変化
+            SetControlProperty()                                                        ' 操作パネル可変化
             StorePanelSize(1)
-            StorePanelSize(2)                                                           ' T03.01 低解像度画面対応
+            StorePanelSize(2)                                                           ' 低解像度画面対応
             StorePanelSize(3)
             StorePanelSize(4)
 
@@ -93,7 +93,7 @@ Partial Public Class FZ_OperationForm
         If m_IsExecuted = False Then
             m_IsExecuted = True                                                         ' 他のフォームから戻ってきたときにフォーム状態がアクティブ化→メッセージ繰り返しを防止
 
-            HideBackground(True, True)                                                  ' T02.02 低解像度用
+            HideBackground(True, True)                                                  ' 低解像度用
 
 
             ' カメラの接続状態をチェックする
@@ -110,11 +110,11 @@ Partial Public Class FZ_OperationForm
                 ShowMsg(strTitle, strMsg, ConfirmForm.BUTTON_TYPE.OK, False)
             End If
 
-            HideBackground(False)                                                       ' T02.02 低解像度用
+            HideBackground(False)                                                       ' 低解像度用
 
             ' The code signal is set to 1 and measurement starts before the parallel I/O run
             ' output goes to 1. The Closed handler undoes these in reverse order.
-            SetMeasureOut(1)                                                            ' T04.03 コードシグナル   運転再開時にONに設定する
+            SetMeasureOut(1)                                                            ' コードシグナル   運転再開時にONに設定する
             MeasureStart()
             RunOut(IDENT_PARALLELIO, 1)
             lstUnitList.Mode = UnitFlowMode.ShowName Or UnitFlowMode.ShowSubText Or UnitFlowMode.ShowIcon
@@ -127,12 +127,12 @@ Partial Public Class FZ_OperationForm
         ' the outputs are reset to 0.
         SaveOperationPnl()
         MeasureStop()
-        SetMeasureOut(0)                                                                ' T04.03 コードシグナル
-        RunOut(IDENT_PARALLELIO, 0)                                                     ' T04.03（A) コード出力初期化 
+        SetMeasureOut(0)                                                                ' コードシグナル
+        RunOut(IDENT_PARALLELIO, 0)                                                     ' コード出力初期化 
 
         ' The window handles are passed as IntPtr.Zero so that nothing keeps drawing into panels
         ' that are being destroyed. -1 addresses every image window.
-        SetImageWindow(-1, IntPtr.Zero)                                                 ' T02.00 ウィンドウ数可変 表示ウィンドウを閉じる(PanDA本体は全ウィンドウ始末できない)
+        SetImageWindow(-1, IntPtr.Zero)                                                 ' ウィンドウ数可変 表示ウィンドウを閉じる(PanDA本体は全ウィンドウ始末できない)
         SetTextWindow(IntPtr.Zero)
         SetJudgeWindow(IntPtr.Zero, 0, 0, 0)
         SetTimeWindow(IntPtr.Zero, 0, 0, 0)
@@ -368,7 +368,7 @@ Partial Public Class FZ_OperationForm
     End Sub
 
 
-#Region "<T02.03 統合バージョン仕様追加>"
+#Region "統合バージョン仕様追加"
 
     Private Sub scdDISPCOND_SerialCommand(ByVal ioIdent As String, _
                              ByVal argumentCount As Integer, _
@@ -462,7 +462,7 @@ Partial Public Class FZ_OperationForm
             If ActiveImageNo > 4 Then ImageWindow_Click(0)
         Else
             ChangeNumOfDispImages(FZ_Main.DISP_NUM.Thumbnail)                           ' サムネイル表示
-            ChangeImageLayout(pnlImageWindow)                                           ' ウィンドウレイアウト変更 (T02.00)
+            ChangeImageLayout(pnlImageWindow)                                           ' ウィンドウレイアウト変更
             If ActiveImageNo > 4 Then ImageWindow_Click(0)
         End If
     End Sub
@@ -508,7 +508,7 @@ Partial Public Class FZ_OperationForm
 
         UnitListSetFocus(wndImage(ActiveImageNo).UnitNo, True, False)
         ' Window 0 is refreshed to mirror the changed active window.
-        wndImage(0).SetImageWindow(wndImage(ActiveImageNo))                             ' T02.04
+        wndImage(0).SetImageWindow(wndImage(ActiveImageNo))
     End Sub
 
     Private Sub cmbSubImage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSubImage.SelectedIndexChanged
@@ -528,7 +528,7 @@ Partial Public Class FZ_OperationForm
         ' Choosing a sub-image always turns position view off.
         rdoPositionOn.Checked = False
         rdoPositionOff.Checked = True
-        wndImage(0).SetImageWindow(wndImage(ActiveImageNo))                             ' T02.04
+        wndImage(0).SetImageWindow(wndImage(ActiveImageNo))
 
     End Sub
 
@@ -553,7 +553,7 @@ Partial Public Class FZ_OperationForm
     End Sub
 
     Private Sub ImageWindow_Click(ByVal WindowNo As Integer)
-        If wndImage(4) Is Nothing Then Exit Sub                                         ' T02.00 一度もイベントが発生していない場合は処理終了
+        If wndImage(4) Is Nothing Then Exit Sub                                         ' 一度もイベントが発生していない場合は処理終了
 
         If ActiveImageNo <> 0 Then                                                      ' 全画面表示でない場合のアクティブイメージ切り替え時処理
             ' The previous window and the mirror window 0 are deactivated before switching, so
@@ -568,8 +568,8 @@ Partial Public Class FZ_OperationForm
 
             wndImage(ActiveImageNo).Active = True
             wndImage(0).Active = True
-            ChangeImageMode(wndImage(ActiveImageNo).ImageMode)                          ' T02.00 イメージモードの変更　T02.06
-            wndImage(0).SetImageWindow(wndImage(ActiveImageNo))                         ' T02.04
+            ChangeImageMode(wndImage(ActiveImageNo).ImageMode)                          ' イメージモードの変更
+            wndImage(0).SetImageWindow(wndImage(ActiveImageNo))
 
             UnitListSetFocus(wndImage(ActiveImageNo).UnitNo, True, False)
             UnitListSelectedDisplay()
