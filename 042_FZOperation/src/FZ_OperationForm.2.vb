@@ -113,7 +113,8 @@ Partial Public Class FZ_OperationForm
             HideBackground(False)                                                       ' 低解像度用
 
             ' The code signal is set to 1 and measurement starts before the parallel I/O run
-            ' output goes to 1. The Closed handler undoes these in reverse order.
+            ' output goes to 1. The Closed handler stops measurement first, then sets the code
+            ' signal and then the run output back to 0.
             SetMeasureOut(1)                                                            ' コードシグナル   運転再開時にONに設定する
             MeasureStart()
             RunOut(IDENT_PARALLELIO, 1)
@@ -685,8 +686,8 @@ Partial Public Class FZ_OperationForm
 
     Private Sub btnPanel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel4.Click
 
-        ' When panel 4 is already open, the adjustment-set password is required. Otherwise the
-        ' adjustment-execution password is required.
+        ' While panel 4 is open, closing it needs the ChangeLayout password; opening it needs the
+        ' ToolBox password.
         If m_pnlOpened(4) Then
             If PasswordEntry(PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
         Else

@@ -489,7 +489,8 @@ Partial Public Class FZ_OperationForm
 
 	''' <summary>
 	''' Order matters: loaded heights must be in place before InitPnlSizeVal copies them, and
-	''' InitPnlHeight only fills in Flow and Detail heights that were loaded as 0.
+	''' InitPnlHeight only fills in Flow and Detail heights that were loaded as 0 and always
+	''' resets Preview, WindowNavi and Adjustment.
 	''' </summary>
 	Private Sub InitOperationPnl()
 		' 全パネル初期化

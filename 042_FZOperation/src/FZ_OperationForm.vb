@@ -81,8 +81,8 @@ Partial Public Class FZ_OperationForm
 
 
     ''' <summary>
-    ''' These arrays are declared without bounds and stay Nothing until sized with ReDim. Indexing
-    ''' them earlier throws NullReferenceException.
+    ''' These arrays are declared without bounds and are allocated with five slots in the
+    ''' constructor.
     ''' </summary>
     Private m_TempPosY() As Integer
     Private m_TempInitSizeY() As Integer

@@ -342,8 +342,8 @@ Partial Public Class FZ_SimpleOperationForm
 
                 '終了
                 Case "SC_OPERATION"
-                    ' Leaving requires the start/stop measurement password; if it is refused,
-                    ' nothing changes.
+                    ' Leaving requires the SwitchAdjust password; if it is refused, nothing
+                    ' changes.
                     If FZ_SharedClass.PasswordEntry(FZ_PanDASupport.FZ_SharedClass.PASSWORD_BIT.SwitchAdjust) = False Then Exit Sub
 
                     ' ExitCode is set before Close so it is already in place when closing is

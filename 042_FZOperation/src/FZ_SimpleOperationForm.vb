@@ -117,7 +117,7 @@ Partial Public Class FZ_SimpleOperationForm
       End If
       Call HideBackground(False)
       ' Output is enabled, then measurement starts, then parallel I/O goes on. The Closed handler
-      ' undoes these in reverse order.
+      ' stops measurement first, then turns parallel I/O off, then disables output.
       Call FZ_PanDAForm.FZ_PanDAForm.SetMeasureOut(1)
       Call FZ_PanDAForm.FZ_PanDAForm.MeasureStart()
       Call RunOut(FZ_SharedClass.IDENT_PARALLELIO, 1)
@@ -714,7 +714,8 @@ Partial Public Class FZ_SimpleOperationForm
   End Sub
 
   Private Sub btnPanel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPanel4.Click
-    ' Closing panel 4 needs the operator password. Opening it needs the adjustment password.
+    ' While panel 4 is open, closing it needs the ChangeLayout password; opening it needs the
+    ' ToolBox password.
     If m_pnlOpened(4) = True Then
       If FZ_SharedClass.PasswordEntry(FZ_SharedClass.PASSWORD_BIT.ChangeLayout) = False Then Exit Sub
     Else
