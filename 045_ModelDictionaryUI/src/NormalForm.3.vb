@@ -200,8 +200,8 @@ Partial Public Class NormalForm
             ' number + 2. With NumIndex 3 and NumModel 4 these are 12/13 and 13/14.
             If rbRegion.Checked Then
                 figsetSetting.FigureMax = 1
-                figsetSetting.DataIdentNum_Figure = CInt(NumIndex * NumModel)
-                imgMain.subNo = CInt(NumIndex * NumModel + 1)
+                figsetSetting.DataIdentNum_Figure = NumIndex * NumModel
+                imgMain.subNo = NumIndex * NumModel + 1
                 ' Auto extraction is enabled only once at least one figure has been drawn.
                 If figsetSetting.FigCount > 0 Then
                     btnAutoRegion.Enabled = True
@@ -213,9 +213,9 @@ Partial Public Class NormalForm
                 btnAutoModel.Enabled = False
                 btnClearModel.Enabled = False
             Else
-                figsetSetting.FigureMax = CInt(NumIndex)
-                figsetSetting.DataIdentNum_Figure = CInt(NumIndex * NumModel + 1)
-                imgMain.subNo = CInt(NumIndex * NumModel + 2)
+                figsetSetting.FigureMax = NumIndex
+                figsetSetting.DataIdentNum_Figure = NumIndex * NumModel + 1
+                imgMain.subNo = NumIndex * NumModel + 2
 
                 btnAutoRegion.Enabled = False
                 If figsetSetting.FigCount > 0 Then

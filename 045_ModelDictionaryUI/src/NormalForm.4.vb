@@ -28,7 +28,7 @@ Partial Public Class NormalForm
         For i = 0 To NumIndex - 1
             ' Setting operateIndexNo first selects which character the following UnitDataN reads
             ' refer to, so the three reads below depend on this order.
-            UnitDataN("operateIndexNo") = CType(i, Double)
+            UnitDataN("operateIndexNo") = i
 
             lviParam = New ListViewItem(strChara.Substring(i, 1))
             lviParam.SubItems.Add(UnitDataN("lowerCorrelation").ToString)
@@ -52,15 +52,15 @@ Partial Public Class NormalForm
         ' When cbAllSet is checked, the value goes to every character and every list row,
         ' otherwise only to paramIndex. listParam must already hold NumIndex rows, as
         ' RefreshListParam builds them, or Items(i) throws.
-        If CType(Me.cbAllSet, CheckBox).Checked = True Then
+        If Me.cbAllSet.Checked = True Then
             For i = 0 To NumIndex - 1
-                UnitDataN("operateIndexNo") = CType(i, Double)
-                UnitDataN("lowerCorrelation") = CType(Me.vsCorr.Value, Double)
+                UnitDataN("operateIndexNo") = i
+                UnitDataN("lowerCorrelation") = Me.vsCorr.Value
                 Me.listParam.Items(i).SubItems(1).Text = Me.vsCorr.Value.ToString
             Next
         Else
-            UnitDataN("operateIndexNo") = CType(Me.paramIndex, Double)
-            UnitDataN("lowerCorrelation") = CType(Me.vsCorr.Value, Double)
+            UnitDataN("operateIndexNo") = Me.paramIndex
+            UnitDataN("lowerCorrelation") = Me.vsCorr.Value
             Me.listParam.Items(Me.paramIndex).SubItems(1).Text = Me.vsCorr.Value.ToString
         End If
 
@@ -76,15 +76,15 @@ Partial Public Class NormalForm
 
         Dim i As Integer
 
-        If CType(Me.cbAllSet, CheckBox).Checked = True Then
+        If Me.cbAllSet.Checked = True Then
             For i = 0 To NumIndex - 1
-                UnitDataN("operateIndexNo") = CType(i, Double)
-                UnitDataN("roughCandidate") = CType(Me.vsRCand.Value, Double)
+                UnitDataN("operateIndexNo") = i
+                UnitDataN("roughCandidate") = Me.vsRCand.Value
                 Me.listParam.Items(i).SubItems(2).Text = Me.vsRCand.Value.ToString
             Next
         Else
-            UnitDataN("operateIndexNo") = CType(Me.paramIndex, Double)
-            UnitDataN("roughCandidate") = CType(Me.vsRCand.Value, Double)
+            UnitDataN("operateIndexNo") = Me.paramIndex
+            UnitDataN("roughCandidate") = Me.vsRCand.Value
             Me.listParam.Items(Me.paramIndex).SubItems(2).Text = Me.vsRCand.Value.ToString
         End If
 
@@ -100,15 +100,15 @@ Partial Public Class NormalForm
 
         Dim i As Integer
 
-        If CType(Me.cbAllSet, CheckBox).Checked = True Then
+        If Me.cbAllSet.Checked = True Then
             For i = 0 To NumIndex - 1
-                UnitDataN("operateIndexNo") = CType(i, Double)
-                UnitDataN("detailCandidate") = CType(Me.vsDCand.Value, Double)
+                UnitDataN("operateIndexNo") = i
+                UnitDataN("detailCandidate") = Me.vsDCand.Value
                 Me.listParam.Items(i).SubItems(3).Text = Me.vsDCand.Value.ToString
             Next
         Else
-            UnitDataN("operateIndexNo") = CType(Me.paramIndex, Double)
-            UnitDataN("detailCandidate") = CType(Me.vsDCand.Value, Double)
+            UnitDataN("operateIndexNo") = Me.paramIndex
+            UnitDataN("detailCandidate") = Me.vsDCand.Value
             Me.listParam.Items(Me.paramIndex).SubItems(3).Text = Me.vsDCand.Value.ToString
         End If
 
@@ -308,7 +308,7 @@ Partial Public Class NormalForm
                 ' In region mode only automatic region setting is offered, and in model mode only
                 ' automatic model setting and clearing. Each needs at least one figure in the
                 ' control.
-                If CType(Me.rbRegion, RadioButton).Checked = True Then
+                If Me.rbRegion.Checked = True Then
                     If Me.figsetSetting.FigCount > 0 Then
                         Me.btnAutoRegion.Enabled = True
                     Else
@@ -402,7 +402,7 @@ Partial Public Class NormalForm
         Me.figsetSetting.FigureMax = 8
 
         ' 登録番号を指定
-        Me.figsetSetting.DataIdentNum_Figure = CType(Me.indexNo * Me.NumModel + Me.modelNo, Integer)
+        Me.figsetSetting.DataIdentNum_Figure = Me.indexNo * Me.NumModel + Me.modelNo
 
         Me.grppnlRegister.Visible = True
         Me.grppnlIndex.Visible = False
@@ -424,10 +424,10 @@ Partial Public Class NormalForm
         Dim figTemp(4) As Integer
 
         ' 図形データの削除
-        SetUnitFigure(CType(Me.indexNo * 5 + Me.modelNo, Integer), figTemp)
+        SetUnitFigure(Me.indexNo * Me.NumModel + Me.modelNo, figTemp)
 
         ' 登録チェック用フラグを無効に変更
-        bRegistCheck(CType(Me.indexNo * 5 + Me.modelNo, Integer)) = False
+        bRegistCheck(Me.indexNo * Me.NumModel + Me.modelNo) = False
         ' Runs after the flag is cleared, so deleting the last flagged model can also clear the
         ' warning.
         RegistCheck()
@@ -456,7 +456,7 @@ Partial Public Class NormalForm
 
             Case 2  ' 辞書登録タブの場合
 
-                If CType(Me.rbRegion, RadioButton).Checked = True Then
+                If Me.rbRegion.Checked = True Then
                     ' subNo is set to the same values FigureChanged uses after storing, so
                     ' cancelling leaves the view as it would be after a save in the current radio
                     ' mode.
@@ -485,7 +485,7 @@ Partial Public Class NormalForm
                 RefreshModelImage()
 
                 ' ボタン制御
-                If CType(Me.listModel.Items(Me.modelNo), ListViewItem).SubItems(1).Text = "" Then
+                If Me.listModel.Items(Me.modelNo).SubItems(1).Text = "" Then
                     Me.btnEntry.Enabled = True
                     Me.btnEdit.Enabled = False
                     Me.btnDelete.Enabled = False
@@ -511,7 +511,7 @@ Partial Public Class NormalForm
 
             Case 2  ' 辞書登録タブの場合
 
-                If CType(Me.rbRegion, RadioButton).Checked = True Then
+                If Me.rbRegion.Checked = True Then
 
                     ' 図形データの設定
                     Dim figTemp(0) As Integer
@@ -519,7 +519,7 @@ Partial Public Class NormalForm
                     ' The region figure lives in the first slot after all character slots, and the
                     ' model figure in the next one. For example, 36 characters with 5 models each
                     ' put them at slots 180 and 181.
-                    SetUnitFigure(CType(Me.NumIndex * Me.NumModel, Integer), figTemp)
+                    SetUnitFigure(Me.NumIndex * Me.NumModel, figTemp)
 
                     ' カーソルを次に
                     Me.imgMain.subNo = Me.NumIndex * Me.NumModel + 1
@@ -529,7 +529,7 @@ Partial Public Class NormalForm
                     ' 図形データの設定
                     Dim figTemp(0) As Integer
                     Me.figsetSetting.GetFigureData(figTemp)
-                    SetUnitFigure(CType(Me.NumIndex * Me.NumModel + 1, Integer), figTemp)
+                    SetUnitFigure(Me.NumIndex * Me.NumModel + 1, figTemp)
 
                     ' カーソルを次に
                     Me.imgMain.subNo = Me.NumIndex * Me.NumModel + 2
@@ -548,7 +548,7 @@ Partial Public Class NormalForm
 
                 ' If the control's figure does not match what is stored for this slot, the control
                 ' is reset to the stored figure and Message2 is shown.
-                CheckFigureRegister(CType(Me.indexNo * Me.NumModel + Me.modelNo, Integer), figsetSetting, GetText("Message2"))
+                CheckFigureRegister(Me.indexNo * Me.NumModel + Me.modelNo, figsetSetting, GetText("Message2"))
 
                 ' With no figure left, edit mode is switched again and the registration flag,
                 ' message and panels are left unchanged.
@@ -559,7 +559,7 @@ Partial Public Class NormalForm
                 Else
 
                     ' 登録チェック用フラグを無効に変更
-                    bRegistCheck(CType(Me.indexNo * Me.NumModel + Me.modelNo, Integer)) = False
+                    bRegistCheck(Me.indexNo * Me.NumModel + Me.modelNo) = False
                     RegistCheck()
 
                     ' オブジェクトの表示に戻す
@@ -578,7 +578,7 @@ Partial Public Class NormalForm
                 End If
 
                 ' ボタン制御
-                If CType(Me.listModel.Items(Me.modelNo), ListViewItem).SubItems(1).Text = "" Then
+                If Me.listModel.Items(Me.modelNo).SubItems(1).Text = "" Then
                     Me.btnEntry.Enabled = True
                     Me.btnEdit.Enabled = False
                     Me.btnDelete.Enabled = False
@@ -669,7 +669,7 @@ Partial Public Class NormalForm
         Dim i, figType As Integer
 
         For i = 0 To NumIndex * NumModel - 1
-            GetUnitFigure(CType(i, Integer), figType, figTemp)
+            GetUnitFigure(i, figType, figTemp)
             ' A nonzero upper 16 bits in element 0 of a figure is what this form treats as a
             ' registered figure, here and in every other list and view routine. The loop stops at
             ' the first slot that is still flagged and registered, so the warning stays until each
@@ -720,11 +720,11 @@ Partial Public Class NormalForm
 
             lviTemp = New ListViewItem(strChara.Substring(i, 1))
 
-            UnitDataN("operateIndexNo") = CType(i, Double)
+            UnitDataN("operateIndexNo") = i
             lviTemp.SubItems.Add(UnitDataN("modelNum").ToString)
 
             For j = 0 To NumModel - 1
-                GetUnitFigure(CType(i * NumModel + j, Integer), figType, figTemp)
+                GetUnitFigure(i * NumModel + j, figType, figTemp)
 
                 If (figTemp(0) And &HFFFF0000) <> 0 Then
                     Me.listModel.Items(j).SubItems(1).Text = "(100,100)"
@@ -781,7 +781,7 @@ Partial Public Class NormalForm
 
         ' ボタン制御
         Try
-            If CType(Me.listModel.Items(Me.modelNo), ListViewItem).SubItems(1).Text = "" Then
+            If Me.listModel.Items(Me.modelNo).SubItems(1).Text = "" Then
                 Me.btnEntry.Enabled = True
                 Me.btnEdit.Enabled = False
                 Me.btnDelete.Enabled = False
@@ -822,7 +822,7 @@ Partial Public Class NormalForm
             ' ボタン制御
             Try
                 If Me.listModel.Items.Count <> 0 Then
-                    If CType(Me.listModel.Items(Me.modelNo), ListViewItem).SubItems(1).Text = "" Then
+                    If Me.listModel.Items(Me.modelNo).SubItems(1).Text = "" Then
                         Me.btnEntry.Enabled = True
                         Me.btnEdit.Enabled = False
                         Me.btnDelete.Enabled = False
@@ -911,7 +911,7 @@ Partial Public Class NormalForm
                         If ctl.Name = headName & Me.indexNo.ToString & Me.modelNo.ToString Then
 
                             ' 図形データの取得
-                            GetUnitFigure(CType(Me.indexNo * Me.NumModel + Me.modelNo, Integer), i, figTemp)
+                            GetUnitFigure(Me.indexNo * Me.NumModel + Me.modelNo, i, figTemp)
 
                             If (figTemp(0) And &HFFFF0000) <> 0 Then
 
@@ -959,12 +959,12 @@ Partial Public Class NormalForm
 
         ' モデル一覧の更新
         For i = 0 To NumModel - 1
-            GetUnitFigure(CType(index * NumModel + i, Integer), figType, figTemp)
+            GetUnitFigure(index * NumModel + i, figType, figTemp)
 
             If (figTemp(0) And &HFFFF0000) <> 0 Then
 
                 ' 図形パラメータ
-                UnitDataN("operateModelNo") = CType(indexNo * NumModel + i, Double)
+                UnitDataN("operateModelNo") = indexNo * NumModel + i
                 ' Coordinates are shown as integers. CType rounds a Double to the nearest integer
                 ' with halves going to even, so 12.5 becomes 12 and 13.5 becomes 14.
                 Me.listModel.Items(i).SubItems(1).Text = "(" & CType(UnitDataN("standardX"), Integer).ToString & "," & CType(UnitDataN("standardY"), Integer).ToString & ")"
@@ -1027,7 +1027,7 @@ Partial Public Class NormalForm
                 Me.listIndex.Items(Me.indexNo).Selected = True
 
                 ' 図形データの取得
-                GetUnitFigure(CType(Me.indexNo * Me.NumModel + Me.modelNo, Integer), i, figTemp)
+                GetUnitFigure(Me.indexNo * Me.NumModel + Me.modelNo, i, figTemp)
 
                 If (figTemp(0) And &HFFFF0000) <> 0 Then
 
