@@ -394,7 +394,7 @@ Partial Public Class NormalForm
     '   戻値：
     '   備考：
     ' ---------------------------------------------------------------------------------
-    Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEntry.Click, btnEdit.Click
+    Private Sub btnEntryEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEntry.Click, btnEdit.Click
 
         ' 図形の登録モードに変更
         Me.figsetSetting.SwitchEditMode()

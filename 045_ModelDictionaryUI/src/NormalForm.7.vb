@@ -23,13 +23,13 @@ Partial Public Class NormalForm
 	' 全インデックスの自動モデル抽出
 	'-----------------------------------------------------------------------
 	Private Sub btnAutoModel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAutoModel.Click
-		Dim dNum As Integer
+		Dim modelCount As Integer
 		' autoModel yields the number of models extracted. Above 0, the count is shown in
 		' front of the localized text; otherwise the error appears.
-		dNum = CInt(Me.UnitDataN("autoModel"))
-		If (dNum > 0) Then
+		modelCount = CInt(Me.UnitDataN("autoModel"))
+		If (modelCount > 0) Then
 			Dim strText As String
-			strText = dNum.ToString() & Me.GetText("NormalAutoModel")
+			strText = modelCount.ToString() & Me.GetText("NormalAutoModel")
 			MessageDialog.Show(strText, Me.GetText("AutoModel"), MessageBoxButtons.OK)
 		Else
 			MessageDialog.Show(Me.GetText("ErrAutoModel"), Me.GetText("MsgboxTitle"), MessageBoxButtons.OK)
@@ -390,7 +390,7 @@ Partial Public Class NormalForm
 	'-----------------------------------------------------------------------
 	' 自動抽出：表示
 	'-----------------------------------------------------------------------
-	Private Sub pnlView_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseUp
+	Private Sub imgMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseUp
 		Dim mx As Double, my As Double
 		' Clicks act only on the third tab, with editMode 1, while models are being edited. VB
 		' "And" evaluates all three tests.
