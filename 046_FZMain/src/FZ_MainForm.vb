@@ -399,18 +399,18 @@ Partial Public Class FZ_MainForm
 
 
     Protected Function CheckCameraConnection() As Boolean
-        Dim connector As Integer = GetSystemInfo(SystemInfoKind.CameraType)
-        Dim connectType As Integer = GetSystemInfo(SystemInfoKind.ControllerModel)
+        Dim cameraType As Integer = GetSystemInfo(SystemInfoKind.CameraType)
+        Dim controllerModel As Integer = GetSystemInfo(SystemInfoKind.ControllerModel)
         Dim i As Integer
 
         Dim needConnection As Boolean = False
 
         'コネクタとタイプごとに判別
-        Select Case connector
+        Select Case cameraType
 
             Case 0
                 For i = 0 To 3
-                    If connectType = 1 Then 'カメラデュアル
+                    If controllerModel = 1 Then 'カメラデュアル
                         If GetCameraInfo(i, 11, -1) > 1600 Then
                             needConnection = True
                         End If
@@ -490,23 +490,23 @@ Partial Public Class FZ_MainForm
         Return FZ_SharedClass.GetFolderPath(name)
     End Function
 
-    Friend Shared Function SaveBackupDataFile(ByVal str As String) As Integer
-        Return FZ_PanDASupport.SaveLoad.SaveBackupDataFile(str)
+    Friend Shared Function SaveBackupDataFile(ByVal fileName As String) As Integer
+        Return FZ_PanDASupport.SaveLoad.SaveBackupDataFile(fileName)
     End Function
 
 
-    Friend Shared Function LoadBackupDataFile(ByVal str As String) As Integer
-        Return FZ_PanDASupport.SaveLoad.LoadBackupDataFile(str)
+    Friend Shared Function LoadBackupDataFile(ByVal fileName As String) As Integer
+        Return FZ_PanDASupport.SaveLoad.LoadBackupDataFile(fileName)
     End Function
 
 
-    Friend Shared Function SaveSystemDataFile(ByVal str As String) As Integer
-        Return FZ_PanDASupport.SaveLoad.SaveSystemDataFile(str)
+    Friend Shared Function SaveSystemDataFile(ByVal fileName As String) As Integer
+        Return FZ_PanDASupport.SaveLoad.SaveSystemDataFile(fileName)
     End Function
 
 
-    Friend Shared Function LoadSystemDataFile(ByVal str As String) As Integer
-        Return FZ_PanDASupport.SaveLoad.LoadSystemDataFile(str)
+    Friend Shared Function LoadSystemDataFile(ByVal fileName As String) As Integer
+        Return FZ_PanDASupport.SaveLoad.LoadSystemDataFile(fileName)
     End Function
 
 
@@ -515,24 +515,24 @@ Partial Public Class FZ_MainForm
     End Function
 
     '取得関数を作成する
-    Protected Function GetSystemDataBool(ByVal str1 As String, ByVal str2 As String, ByVal def As Boolean) As Boolean
+    Protected Function GetSystemDataBool(ByVal section As String, ByVal key As String, ByVal defaultValue As Boolean) As Boolean
         Dim tmp As String = ""
-        GetSystemData(str1, str2, tmp)
+        GetSystemData(section, key, tmp)
         If tmp = "True" Then
             Return True
         End If
-        If tmp = "" Then Return def
+        If tmp = "" Then Return defaultValue
         Return False
     End Function
 
-    Protected Function GetSystemDataInt(ByVal str1 As String, ByVal str2 As String, ByVal def As Integer) As Integer
+    Protected Function GetSystemDataInt(ByVal section As String, ByVal key As String, ByVal defaultValue As Integer) As Integer
         Dim tmp As String = ""
-        GetSystemData(str1, str2, tmp)
+        GetSystemData(section, key, tmp)
         Dim rtn As Integer
         Try
             rtn = Integer.Parse(tmp)
         Catch
-            Return def
+            Return defaultValue
         End Try
 
         Return rtn
@@ -568,9 +568,9 @@ Partial Public Class FZ_MainForm
                 Dim directory As String
                 Dim fname As String
 
-                Dim system As Captuer_SystemData = New Captuer_SystemData
-                system.Load()
-                directory = system.captureDirectory
+                Dim captureSettings As Captuer_SystemData = New Captuer_SystemData
+                captureSettings.Load()
+                directory = captureSettings.captureDirectory
                 If directory.EndsWith("\") = False Then directory = directory & "\"
                 fname = Date.Now.ToString("yyyy-MM-dd_HH-mm-ss-fff") & ".bmp"
 
