@@ -115,7 +115,6 @@ Partial Public Class FZ_MainForm
         End If
         If item.UnitNo >= 0 Then
             Dim No As Integer = item.UnitNo
-            Dim Name As String = item.Text
 
             RefreshTextWindow()
 
@@ -280,9 +279,9 @@ Partial Public Class FZ_MainForm
             Exit Sub
         End If
 
-        ReDim Mag(4)
-        ReDim OrgX(4)
-        ReDim OrgY(4)
+        ReDim Mag(NUM_OF_DISPLAYS)
+        ReDim OrgX(NUM_OF_DISPLAYS)
+        ReDim OrgY(NUM_OF_DISPLAYS)
         Mag(0) = -1
         OrgX(0) = 0
         OrgY(0) = 0
@@ -411,11 +410,11 @@ Partial Public Class FZ_MainForm
             Case 0
                 For i = 0 To 3
                     If controllerModel = 1 Then 'カメラデュアル
-                        If GetCameraInfo(i, 11, -1) > 1600 Then
+                        If GetCameraInfo(i, CameraInfoKind.ResolutionX, -1) > 1600 Then
                             needConnection = True
                         End If
                     Else
-                        If GetCameraInfo(i, 11, -1) > 640 Then
+                        If GetCameraInfo(i, CameraInfoKind.ResolutionX, -1) > 640 Then
                             needConnection = True
                         End If
                     End If
@@ -423,7 +422,7 @@ Partial Public Class FZ_MainForm
 
             Case 1
                 For i = 0 To 3
-                    If GetCameraInfo(i, 11, -1) > 1600 Then
+                    If GetCameraInfo(i, CameraInfoKind.ResolutionX, -1) > 1600 Then
                         needConnection = True
                     End If
                 Next
@@ -463,7 +462,7 @@ Partial Public Class FZ_MainForm
                 Else
                     Dim title As String = GetText("PasswordEntry")
                     Dim msg As String = GetText("PasswordIncorrect")
-                    Dim Result As Integer = FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
+                    FZ_SharedClass.ShowMsg(title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
 
                     key.TextString = ""
                 End If
@@ -544,17 +543,17 @@ Partial Public Class FZ_MainForm
     End Sub
     Private Sub scdMEASIMAGE_SerialCommand(ByVal ioIdent As String, ByVal argumentCount As Integer, ByVal argumentVisual() As String, ByRef result As Integer) Handles scdMEASIMAGE.SerialCommand
 
-        result = -1
+        result = SERIAL_ER_FAILED
 
         Select Case argumentCount
             Case 1
                 If System.IO.File.Exists(argumentVisual(0)) = True Then
                     If Measure(argumentVisual(0), MeasureWait.WaitMeasureProc) = 0 Then
-                        result = 0
+                        result = SERIAL_OK
                     End If
                 End If
             Case Else
-                result = -2
+                result = SERIAL_ER_ARGUMENT
 
         End Select
 
@@ -575,19 +574,19 @@ Partial Public Class FZ_MainForm
                 fname = Date.Now.ToString("yyyy-MM-dd_HH-mm-ss-fff") & ".bmp"
 
                 If ScreenCapture(directory & fname) = 0 Then
-                    result = 0
+                    result = SERIAL_OK
                 Else
-                    result = -1
+                    result = SERIAL_ER_FAILED
                 End If
             Case 1
                 If ScreenCapture(argumentVisual(0)) = 0 Then
-                    result = 0
+                    result = SERIAL_OK
                 Else
-                    result = -1
+                    result = SERIAL_ER_FAILED
                 End If
 
             Case Else
-                result = -2
+                result = SERIAL_ER_ARGUMENT
 
         End Select
 
