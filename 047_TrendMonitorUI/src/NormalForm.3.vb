@@ -268,7 +268,7 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '上（上限）ボタン(右)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaUpR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaUpR.Click
+    Private Sub btnAreaUpR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaUpR.Click
         If bInit = False Then
             Exit Sub
         End If
@@ -292,10 +292,10 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '上（上限）ボタン(右)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaUpR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpR.MouseDown
+    Private Sub btnAreaUpR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpR.MouseDown
         ' Because the first tick waits 500 ms, a short press steps once, through the Click handler
         ' only. Holding longer adds repeated steps from timGlaphMax_Tick.
-        btnUpDiv = 0
+        heldButtonCode = 0
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -303,7 +303,7 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '上（上限）ボタン(右)を離した時
     '----------------------------------------------------
-    Private Sub btnAriaUpR_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpR.MouseUp
+    Private Sub btnAreaUpR_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpR.MouseUp
         ' Stops the repeat. Timer cases 0–11 never move the slider themselves, so the slider is
         ' brought in line with the box here, at release.
         timGlaphMax.Enabled = False
@@ -316,15 +316,15 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '上（上限）ボタン(左)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaUpL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpL.MouseDown
-        btnUpDiv = 1
+    Private Sub btnAreaUpL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpL.MouseDown
+        heldButtonCode = 1
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
     '----------------------------------------------------
     '上（上限）ボタン(左)を離した時
     '----------------------------------------------------
-    Private Sub btnAriaUpL_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpL.MouseUp
+    Private Sub btnAreaUpL_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaUpL.MouseUp
         timGlaphMax.Enabled = False
         Call TrackBarValueSet(trkAreaMax, numAreaMax)
         trkAreaMax.Refresh()
@@ -335,15 +335,15 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '下（下限）ボタン(右)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaDwnR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnR.MouseDown
-        btnUpDiv = 2
+    Private Sub btnAreaDwnR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnR.MouseDown
+        heldButtonCode = 2
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
     '----------------------------------------------------
     '下（下限）ボタン(右)を離した時
     '----------------------------------------------------
-    Private Sub btnAriaDwnR_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnR.MouseUp
+    Private Sub btnAreaDwnR_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnR.MouseUp
         timGlaphMax.Enabled = False
         Call TrackBarValueSet(trkAreaMin, numAreaMin)
         trkAreaMin.Refresh()
@@ -354,15 +354,15 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '下（下限）ボタン(左)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaDwnL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnL.MouseDown
-        btnUpDiv = 3
+    Private Sub btnAreaDwnL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnL.MouseDown
+        heldButtonCode = 3
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
     '----------------------------------------------------
     '下（下限）ボタン(左)を離した時
     '----------------------------------------------------
-    Private Sub btnAriaDwnL_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnL.MouseUp
+    Private Sub btnAreaDwnL_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAreaDwnL.MouseUp
         timGlaphMax.Enabled = False
         Call TrackBarValueSet(trkAreaMin, numAreaMin)
         trkAreaMin.Refresh()
@@ -373,7 +373,7 @@ Partial Public Class NormalForm
     '上（上限）ボタン(右)を押した時
     '----------------------------------------------------
     Private Sub btnWarningUpR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnWarningUpR.MouseDown
-        btnUpDiv = 4
+        heldButtonCode = 4
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -393,7 +393,7 @@ Partial Public Class NormalForm
     '上（上限）ボタン(左)を押した時
     '----------------------------------------------------
     Private Sub btnWarningUpL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnWarningUpL.MouseDown
-        btnUpDiv = 5
+        heldButtonCode = 5
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -412,7 +412,7 @@ Partial Public Class NormalForm
     '下（下限）ボタン(右)を押した時
     '----------------------------------------------------
     Private Sub btnWarningDwnR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnWarningDwnR.MouseDown
-        btnUpDiv = 6
+        heldButtonCode = 6
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -431,7 +431,7 @@ Partial Public Class NormalForm
     '下（下限）ボタン(左)を押した時
     '----------------------------------------------------
     Private Sub btnWarningDwnL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnWarningDwnL.MouseDown
-        btnUpDiv = 7
+        heldButtonCode = 7
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -450,7 +450,7 @@ Partial Public Class NormalForm
     '上（上限）ボタン(右)を押した時
     '----------------------------------------------------
     Private Sub btnJudgeUpR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnJudgeUpR.MouseDown
-        btnUpDiv = 8
+        heldButtonCode = 8
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -471,7 +471,7 @@ Partial Public Class NormalForm
     '上（上限）ボタン(左)を押した時
     '----------------------------------------------------
     Private Sub btnJudgeUpL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnJudgeUpL.MouseDown
-        btnUpDiv = 9
+        heldButtonCode = 9
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -491,7 +491,7 @@ Partial Public Class NormalForm
     '下（下限）ボタン(右)を押した時
     '----------------------------------------------------
     Private Sub btnJudgeDwnR_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnJudgeDwnR.MouseDown
-        btnUpDiv = 10
+        heldButtonCode = 10
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -511,7 +511,7 @@ Partial Public Class NormalForm
     '下（下限）ボタン(左)を押した時
     '----------------------------------------------------
     Private Sub btnJudgeDwnL_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnJudgeDwnL.MouseDown
-        btnUpDiv = 11
+        heldButtonCode = 11
         timGlaphMax.Interval = 500
         timGlaphMax.Enabled = True
     End Sub
@@ -543,11 +543,11 @@ Partial Public Class NormalForm
             ' 最初に開始時間だけ設定
             timGlaphMax.Interval = 100
 
-            ' btnUpDiv is set by the MouseDown handler of the button being held. Codes 0–3 are the
-            ' graph range buttons, 4–7 the warning limit buttons and 8–11 the judgment limit
+            ' heldButtonCode is set by the MouseDown handler of the button being held. Codes 0–3 are
+            ' the graph range buttons, 4–7 the warning limit buttons and 8–11 the judgment limit
             ' buttons. Each group is in the order upper right, upper left, lower right, lower
             ' left.
-            Select Case btnUpDiv
+            Select Case heldButtonCode
 
                 Case 0
 
@@ -715,7 +715,7 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '上（上限）ボタン(左)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaUpL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaUpL.Click
+    Private Sub btnAreaUpL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaUpL.Click
         If bInit = False Then
             Exit Sub
         End If
@@ -737,7 +737,7 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '下（下限）ボタン(右)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaDwnR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaDwnR.Click
+    Private Sub btnAreaDwnR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaDwnR.Click
         If bInit = False Then
             Exit Sub
         End If
@@ -759,7 +759,7 @@ Partial Public Class NormalForm
     '----------------------------------------------------
     '下（下限）ボタン(左)を押した時
     '----------------------------------------------------
-    Private Sub btnAriaDwnL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaDwnL.Click
+    Private Sub btnAreaDwnL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAreaDwnL.Click
         If bInit = False Then
             Exit Sub
         End If

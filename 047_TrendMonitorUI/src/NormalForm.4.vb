@@ -23,7 +23,7 @@ Partial Public Class NormalForm
     ''' <history>
     ''' 2009.09.01 電流値・電圧値の上昇履歴表示形式変更
     ''' </history>
-    Private Sub lstvMeasure_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstvHistory.SelectedIndexChanged
+    Private Sub lstvHistory_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstvHistory.SelectedIndexChanged
         ' Acts only when the list has focus, so selection changes made from code do not reach the
         ' graph.
         If lstvHistory.Focused Then
@@ -205,7 +205,7 @@ Partial Public Class NormalForm
     ''' <history>
     ''' 2007.11.08 2回目の実行時に範囲がフリーズする不具合を修正
     ''' </history>
-    Private Sub trkAriaMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles trkAreaMin.ValueChanged
+    Private Sub trkAreaMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles trkAreaMin.ValueChanged
         If IsNothing(trkAreaMin.Tag) = False Then
             If CBool(trkAreaMin.Tag) = True Then
                 Exit Sub
@@ -268,7 +268,7 @@ Partial Public Class NormalForm
     ''' <history>
     ''' 2007.11.08 2回目の実行時に範囲がフリーズする不具合を修正
     ''' </history>
-    Private Sub trkAriaMax_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles trkAreaMax.ValueChanged
+    Private Sub trkAreaMax_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles trkAreaMax.ValueChanged
         If IsNothing(trkAreaMax.Tag) = False Then
             If CBool(trkAreaMax.Tag) = True Then
                 Exit Sub
@@ -1202,7 +1202,7 @@ Partial Public Class NormalForm
     Private Sub btnMoveUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMoveUp.MouseDown
         '(V01.20.10)
 
-        btnUpDiv = 12
+        heldButtonCode = 12
         ' timGlaphMax runs at 500 ms only while a move or size button is held; each MouseUp below
         ' disables it.
         Me.timGlaphMax.Interval = 500
@@ -1260,7 +1260,7 @@ Partial Public Class NormalForm
     Private Sub btnMoveDown_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMoveDown.MouseDown
         '(V01.20.10)
 
-        btnUpDiv = 13
+        heldButtonCode = 13
         Me.timGlaphMax.Interval = 500
         Me.timGlaphMax.Enabled = True
 
@@ -1314,7 +1314,7 @@ Partial Public Class NormalForm
     Private Sub btnSizeUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSizeUp.MouseDown
         '(V01.20.10)
 
-        btnUpDiv = 14
+        heldButtonCode = 14
         Me.timGlaphMax.Interval = 500
         Me.timGlaphMax.Enabled = True
 
@@ -1368,7 +1368,7 @@ Partial Public Class NormalForm
     Private Sub btnSizeDown_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSizeDown.MouseDown
         '(V01.20.10)
 
-        btnUpDiv = 15
+        heldButtonCode = 15
         Me.timGlaphMax.Interval = 500
         Me.timGlaphMax.Enabled = True
 

@@ -95,7 +95,7 @@ Partial Public Class NormalForm
     Private Sub ListCreate(ByVal bRefresh As Boolean)
         ' Static, so it keeps the page last built across calls; with bRefresh False the list is
         ' rebuilt only when vscPage holds a different page.
-        Static lHistoryCount As Integer
+        Static lastBuiltPage As Integer
 
         Dim i As Integer
         Dim maxIndex As Integer
@@ -103,7 +103,7 @@ Partial Public Class NormalForm
         Dim itm As Windows.Forms.ListViewItem
 
         ' 前回のリフレッシュ時から、更新が無ければ処理を抜ける
-        If Not bRefresh And lHistoryCount = CInt(vscPage.Value) Then
+        If Not bRefresh And lastBuiltPage = CInt(vscPage.Value) Then
             Exit Sub
         End If
 
@@ -128,7 +128,7 @@ Partial Public Class NormalForm
                 " / " & vscPage.MaxValue.ToString
         End If
 
-        lHistoryCount = CInt(vscPage.Value)
+        lastBuiltPage = CInt(vscPage.Value)
 
         With lstvHistory
             ' リストビューの更新を停止する
@@ -139,12 +139,12 @@ Partial Public Class NormalForm
 
             ' With holdMaxCount 2500 on page 3, maxIndex is 2499 and minIndex 2000; on page 2 the
             ' rows run 1000 to 1999.
-            If CInt(UnitDataN("holdMaxCount")) - 1 > MAXITEMCOUNT * lHistoryCount - 1 Then
-                maxIndex = MAXITEMCOUNT * lHistoryCount - 1
+            If CInt(UnitDataN("holdMaxCount")) - 1 > MAXITEMCOUNT * lastBuiltPage - 1 Then
+                maxIndex = MAXITEMCOUNT * lastBuiltPage - 1
             Else
                 maxIndex = CInt(UnitDataN("holdMaxCount")) - 1
             End If
-            minIndex = MAXITEMCOUNT * (lHistoryCount - 1)
+            minIndex = MAXITEMCOUNT * (lastBuiltPage - 1)
 
             ' リストビューに履歴を追加していく
             For i = minIndex To maxIndex

@@ -81,7 +81,7 @@ Partial Public Class NormalForm
     ''' <summary> 初期化完了フラグ </summary>
     Private bInit As Boolean = False
     ''' <summary> 上下ボタンの操作分度 </summary>
-    Private btnUpDiv As Integer = 0
+    Private heldButtonCode As Integer = 0
     ''' <summary> スライダの値を動かす際を参考するユニット </summary>
     Private MoveUnit As Double = 1
     ''' <summary> 判定範囲の値移動に使うユニット </summary>
