@@ -274,13 +274,13 @@ Partial Public Class NormalForm
         End If
 
         '上限値が下限値以下にならない
-        If (numAreaMax.Measurement + 1 <= numAreaMin.Measurement) Then
+        If (numAreaMax.Measurement + MOVEVALUE <= numAreaMin.Measurement) Then
             numAreaMax.Measurement = numAreaMin.Measurement + 0.0001
             '最大値を超えない
-        ElseIf (numAreaMax.Measurement + 1) > numAreaMax.MaxValue Then
+        ElseIf (numAreaMax.Measurement + MOVEVALUE) > numAreaMax.MaxValue Then
             numAreaMax.Measurement = numAreaMax.MaxValue
         Else
-            numAreaMax.Measurement = numAreaMax.Measurement + 1
+            numAreaMax.Measurement = numAreaMax.Measurement + MOVEVALUE
         End If
 
         Call TrackBarValueSet(trkAreaMax, numAreaMax)
@@ -552,34 +552,34 @@ Partial Public Class NormalForm
                 Case 0
 
                     '上限値が下限以下にならない
-                    If numAreaMax.Measurement + 1 <= numAreaMin.Measurement Then
+                    If numAreaMax.Measurement + MOVEVALUE <= numAreaMin.Measurement Then
                         numAreaMax.Measurement = numAreaMin.Measurement + 0.0001
                     Else
-                        numAreaMax.Measurement = numAreaMax.Measurement + 1
+                        numAreaMax.Measurement = numAreaMax.Measurement + MOVEVALUE
                     End If
                 Case 1
                     '上限値が下限以下にならない
-                    If numAreaMax.Measurement - 1 <= numAreaMin.Measurement Then
+                    If numAreaMax.Measurement - MOVEVALUE <= numAreaMin.Measurement Then
                         numAreaMax.Measurement = numAreaMin.Measurement + 0.0001
                     Else
-                        numAreaMax.Measurement = numAreaMax.Measurement - 1
+                        numAreaMax.Measurement = numAreaMax.Measurement - MOVEVALUE
                     End If
 
                 Case 2
 
                     '下限値が上限以上にならない
-                    If numAreaMin.Measurement + 1 >= numAreaMax.Measurement Then
+                    If numAreaMin.Measurement + MOVEVALUE >= numAreaMax.Measurement Then
                         numAreaMin.Measurement = numAreaMax.Measurement - 0.0001
                     Else
-                        numAreaMin.Measurement = numAreaMin.Measurement + 1
+                        numAreaMin.Measurement = numAreaMin.Measurement + MOVEVALUE
                     End If
 
                 Case 3
                     '下限値が上限以上にならない
-                    If numAreaMin.Measurement - 1 >= numAreaMax.Measurement Then
+                    If numAreaMin.Measurement - MOVEVALUE >= numAreaMax.Measurement Then
                         numAreaMin.Measurement = numAreaMax.Measurement - 0.0001
                     Else
-                        numAreaMin.Measurement = numAreaMin.Measurement - 1
+                        numAreaMin.Measurement = numAreaMin.Measurement - MOVEVALUE
                     End If
 
                 Case 4
@@ -721,10 +721,10 @@ Partial Public Class NormalForm
         End If
 
         '上限値が下限以下にならない
-        If numAreaMax.Measurement - 1 <= numAreaMin.Measurement Then
+        If numAreaMax.Measurement - MOVEVALUE <= numAreaMin.Measurement Then
             numAreaMax.Measurement = numAreaMin.Measurement + 0.0001
-        ElseIf numAreaMax.MinValue < numAreaMax.Measurement - 1 Then
-            numAreaMax.Measurement = numAreaMax.Measurement - 1
+        ElseIf numAreaMax.MinValue < numAreaMax.Measurement - MOVEVALUE Then
+            numAreaMax.Measurement = numAreaMax.Measurement - MOVEVALUE
         Else
             numAreaMax.Measurement = numAreaMax.MinValue
         End If
@@ -742,13 +742,13 @@ Partial Public Class NormalForm
             Exit Sub
         End If
         '下限値が上限以上にならない
-        If numAreaMin.Measurement + 1 >= numAreaMax.Measurement Then
+        If numAreaMin.Measurement + MOVEVALUE >= numAreaMax.Measurement Then
             numAreaMin.Measurement = numAreaMax.Measurement - 0.0001
             '最大値を超えない
-        ElseIf numAreaMin.Measurement + 1 > numAreaMin.MaxValue Then
+        ElseIf numAreaMin.Measurement + MOVEVALUE > numAreaMin.MaxValue Then
             numAreaMin.Measurement = numAreaMin.MaxValue
         Else
-            numAreaMin.Measurement = numAreaMin.Measurement + 1
+            numAreaMin.Measurement = numAreaMin.Measurement + MOVEVALUE
         End If
         Call TrackBarValueSet(trkAreaMin, numAreaMin)
 
@@ -764,13 +764,13 @@ Partial Public Class NormalForm
             Exit Sub
         End If
         '下限値が上限以上にならない
-        If numAreaMin.Measurement - 1 >= numAreaMax.Measurement Then
+        If numAreaMin.Measurement - MOVEVALUE >= numAreaMax.Measurement Then
             numAreaMin.Measurement = numAreaMax.Measurement - 0.0001
             '最小値を下回らない
-        ElseIf numAreaMin.Measurement - 1 < numAreaMin.MinValue Then
+        ElseIf numAreaMin.Measurement - MOVEVALUE < numAreaMin.MinValue Then
             numAreaMin.Measurement = numAreaMin.MinValue
         Else
-            numAreaMin.Measurement = numAreaMin.Measurement - 1
+            numAreaMin.Measurement = numAreaMin.Measurement - MOVEVALUE
         End If
         Call TrackBarValueSet(trkAreaMin, numAreaMin)
 

@@ -214,7 +214,6 @@ Partial Public Class NormalForm
         ' Static, so it keeps its value between calls. It blocks re-entry while this handler is
         ' still running, including re-entry through the box changes made below.
         Static bTmDownAreaMinChange As Boolean = False
-        Dim dMinValue As Double = 0
 
         If bTmDownAreaMinChange = False Then
 
@@ -276,7 +275,6 @@ Partial Public Class NormalForm
         End If
         ' Static re-entry guard, the mirror of the one in the lower range handler.
         Static bTmDownAreaMaxChange As Boolean = False
-        Dim dMaxValue As Double = 0
 
         If bTmDownAreaMaxChange = False Then
 
@@ -955,7 +953,6 @@ Partial Public Class NormalForm
         Dim dAreaMin As Double = 0
         Dim dWarningMax As Double = 0
         Dim dWarningMin As Double = 0
-        Dim dip As Long = 0
 
         ' The warning values are saved before the box limits change, so they can be applied again
         ' within the new limits.
@@ -1064,7 +1061,6 @@ Partial Public Class NormalForm
     Private Sub DispMaxMin2()
         Dim dAreaMax As Double = 0
         Dim dAreaMin As Double = 0
-        Dim i As Integer = 0
 
         Try
 
