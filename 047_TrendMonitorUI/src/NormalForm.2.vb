@@ -17,8 +17,9 @@ Partial Public Class NormalForm
         '「トレンドモニター切替タブ」タブコントロール設定
         tsbNormal.TabControl = tcNormal
 
-        ' Set last, so the step-button handlers, which return while this is False, ignore clicks
-        ' raised during loading. The ValueChanged handlers do not check it.
+        ' Set last, so the handlers that return while this is False ignore events raised during
+        ' loading: the judge, warning and graph range step buttons (not btnWarningUpR), the hold
+        ' timer and numButton_ValueChanged. The other ValueChanged handlers do not check it.
         bInit = True
     End Sub
 #End Region

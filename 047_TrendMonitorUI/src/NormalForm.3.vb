@@ -115,8 +115,9 @@ Partial Public Class NormalForm
     '上（上限）ボタンを押した時
     '----------------------------------------------------
     Private Sub btnWarningUpL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWarningUpL.Click
-        ' Does nothing while bInit is False. The same guard opens the other step handlers and the
-        ' timer.
+        ' Does nothing while bInit is False. The same guard opens the other judge, warning and
+        ' graph range step handlers and the timer; btnWarningUpR_Click and the move and size
+        ' buttons have none.
         If bInit = False Then
             Exit Sub
         End If

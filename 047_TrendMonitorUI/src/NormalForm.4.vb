@@ -1195,8 +1195,8 @@ Partial Public Class NormalForm
         '(V01.20.10)
 
         heldButtonCode = 12
-        ' timGlaphMax runs at 500 ms only while a move or size button is held; each MouseUp below
-        ' disables it.
+        ' timGlaphMax fires first after 500 ms, then every 100 ms (timGlaphMax_Tick shortens the
+        ' interval), until a MouseUp below disables it.
         Me.timGlaphMax.Interval = 500
         Me.timGlaphMax.Enabled = True
 
