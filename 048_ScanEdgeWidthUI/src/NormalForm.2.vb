@@ -83,13 +83,13 @@ Partial Public Class NormalForm
 
         '描画タイプをチェックし、手動編集モードに切り替える。
 
-        Dim pFigTypes() As Integer = {0}
-        Dim iFigCount As Integer
+        Dim figData() As Integer = {0}
+        Dim figType As Integer
 
-        GetUnitFigure(0, iFigCount, pFigTypes)
-        ' Only the high 16 bits of the first figure type are tested. When they are all zero, the
+        GetUnitFigure(0, figType, figData)
+        ' Only the high 16 bits of the first figure word are tested. When they are all zero, the
         ' area editor opens in manual edit mode.
-        If (pFigTypes(0) And &HFFFF0000) = 0 Then
+        If (figData(0) And &HFFFF0000) = 0 Then
             figsetArea.SwitchEditMode()
         End If
 
@@ -142,7 +142,7 @@ Partial Public Class NormalForm
         If No = 2 Then
             ' This re-reads the enabled state of the area currently chosen in valRegionCol, so the
             ' checkbox matches the unit.
-            Call valAreaNoC_ValueChanged(sender, e)
+            Call valRegionCol_ValueChanged(sender, e)
         End If
         If No = 3 Then
             ' RadioButtonEx3/4 are usable only in projection mode. This matches
@@ -156,7 +156,7 @@ Partial Public Class NormalForm
             End If
             ' This re-syncs the mono area checkbox and the slider range and key with the current
             ' radio choice.
-            Call valAreaNoM_ValueChanged(sender, e)
+            Call valRegionMono_ValueChanged(sender, e)
             Call EdgeLevelMode_CheckedChanged_Mono(sender, e)
         End If
 
@@ -307,7 +307,7 @@ Partial Public Class NormalForm
         ' A colour is applied only while the spec colour check is on.
         If chkSpec.Checked = True Then
             '描画色設定
-            Dim Color As Integer
+            Dim edgeColor As Integer
             Dim colorDev As Integer
             Dim pcolors() As Integer = {0}
 
@@ -323,12 +323,12 @@ Partial Public Class NormalForm
             End If
 
             ' コントロールの色設定
-            Color = CInt(UnitDataN("Color"))       'エッジ色
+            edgeColor = CInt(UnitDataN("Color"))   'エッジ色
             colorDev = CInt(UnitDataN("colorDev"))       'エッジ色
             ' 色彩設定器
-            colsetEdge.R = ((Color And &HFF0000) / &H10000)
-            colsetEdge.G = ((Color And &HFF00) / &H100)
-            colsetEdge.B = ((Color And &HFF))
+            colsetEdge.R = ((edgeColor And &HFF0000) / &H10000)
+            colsetEdge.G = ((edgeColor And &HFF00) / &H100)
+            colsetEdge.B = ((edgeColor And &HFF))
             colsetEdge.GR = ((colorDev And &HFF0000) / &H10000)
             colsetEdge.GG = ((colorDev And &HFF00) / &H100)
             colsetEdge.GB = ((colorDev And &HFF))
@@ -406,8 +406,8 @@ Partial Public Class NormalForm
         ' with the unit data.
         CheckSpecColor()
         rdoSou_CheckedChanged(sender, e)
-        valAreaNoC_ValueChanged(sender, e)
-        valAreaNoM_ValueChanged(sender, e)
+        valRegionCol_ValueChanged(sender, e)
+        valRegionMono_ValueChanged(sender, e)
     End Sub
 
     ' FROM 2008/04/26 テンプレートマッチング　色設定　スペック色
@@ -422,10 +422,10 @@ Partial Public Class NormalForm
     ' TO
     ''' <summary>
     ''' now_edit is shared by both checkboxes and both area selectors. Setting Checked in
-    ''' valAreaNoC/M_ValueChanged raises this event, and the guard stops that from writing the state
-    ''' straight back with SetAreaEnabled.
+    ''' valRegionCol/Mono_ValueChanged raises this event, and the guard stops that from writing the
+    ''' state straight back with SetAreaEnabled.
     ''' </summary>
-    Private Sub chkAreaEnabled_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAreaEnabledC.CheckStateChanged
+    Private Sub chkAreaEnabledC_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAreaEnabledC.CheckStateChanged
         If now_edit Then
             Exit Sub
         End If
@@ -460,7 +460,7 @@ Partial Public Class NormalForm
         now_edit = False
     End Sub
 
-    Private Sub valAreaNoM_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRegionMono.ValueChanged
+    Private Sub valRegionMono_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRegionMono.ValueChanged
         If now_edit Then
             Exit Sub
         End If
@@ -478,7 +478,7 @@ Partial Public Class NormalForm
         now_edit = False
     End Sub
 
-    Private Sub valAreaNoC_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRegionCol.ValueChanged
+    Private Sub valRegionCol_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRegionCol.ValueChanged
         If now_edit Then
             Exit Sub
         End If
