@@ -98,7 +98,7 @@ Partial Public Class NormalForm
         SetMeasureData()
 
         ' FROM 2008/05/25 テンプレートマッチングカラー・モノクロ使用
-        UnitDataN("cameraColor") = CDbl(GetImageFormat(0))
+        UnitDataN("cameraColor") = GetImageFormat(0)
         ' TO
 
     End Sub
