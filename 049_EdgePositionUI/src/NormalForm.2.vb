@@ -188,13 +188,13 @@ Partial Public Class NormalForm
         coorsetOutput.CalibrationModeSupport = True
         coorsetOutput.ScrollModeSupport = True
 
-        Dim nFigType(0) As Integer
-        Dim nFig As Integer
-        GetUnitFigure(0, nFig, nFigType)
-        ' Only the upper 16 bits of the figure type are tested. The same test is made in
+        Dim figData(0) As Integer
+        Dim figType As Integer
+        GetUnitFigure(0, figType, figData)
+        ' Only the upper 16 bits of the first figure word are tested. The same test is made in
         ' figsetModel_FigureChanged and, with the opposite sense, when the measuring tabs are
         ' shown.
-        If (nFigType(0) And &HFFFF0000) = 0 Then
+        If (figData(0) And &HFFFF0000) = 0 Then
             'カラーが全く無いとき．
             figsetModel.SwitchEditMode()
         End If
@@ -290,15 +290,15 @@ Partial Public Class NormalForm
             End If
 
             tcNormal.TabPages(nIndex).Controls.Add(grpProfile)
-            ' The expand option is disabled first and enabled again only if both figure type tests
+            ' The expand option is disabled first and enabled again only if both figure data tests
             ' pass, so it never stays enabled from an earlier page.
             chkGraphExpand.Enabled = False '3Dグラフ設定無効.
 
-            Dim nFigType(0) As Integer
-            Dim nFig As Integer
-            GetUnitFigure(0, nFig, nFigType)
-            If (nFigType(0) And &HFFFF0000) <> 0 Then
-                If (nFigType(1) And &H140) <> 0 Then
+            Dim figData(0) As Integer
+            Dim figType As Integer
+            GetUnitFigure(0, figType, figData)
+            If (figData(0) And &HFFFF0000) <> 0 Then
+                If (figData(1) And &H140) <> 0 Then
                     chkGraphExpand.Enabled = True '3Dグラフ設定有効.
                 End If
             End If
@@ -379,7 +379,7 @@ Partial Public Class NormalForm
 
 #Region "   エッジ色指定      -------------------------------------------------"
     Private Sub colsetEdge_ColorExtracted(ByVal sender As Object, ByVal e As System.EventArgs) Handles colsetEdge.ColorExtracted
-        Dim level As Integer
+        Dim result As Integer
         Dim nColor As Integer
         Dim nColorDev As Integer
 
@@ -395,10 +395,10 @@ Partial Public Class NormalForm
             colsetEdge.GetFigureColor(nFigColor)
 
             'ユニットデータ書き込み.
-            level = SetUnitFigure(1, nFigColor)
+            result = SetUnitFigure(1, nFigColor)
             ' SetUnitFigure returns 0 on success. Only -120 shows a message; other nonzero results
             ' are dropped without notice.
-            If level = 0 Then
+            If result = 0 Then
                 '書き込み完了.
                 '抽出された設定を反映.
                 nColor = UnitDataN("colorArea")
@@ -415,7 +415,7 @@ Partial Public Class NormalForm
                 colsetEdge.GB = (nColorDev And &HFF)
             Else
                 '失敗.
-                If level = -120 Then
+                If result = -120 Then
                     MessageDialog.Show(GetText("Message3"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
                     Return
                 End If
@@ -435,11 +435,11 @@ Partial Public Class NormalForm
         ' CheckModelRegister runs before the new figure data is read.
         CheckModelRegister()
 
-        Dim nType(0) As Integer
+        Dim figData(0) As Integer
 
-        figsetModel.GetFigureData(nType)
+        figsetModel.GetFigureData(figData)
 
-        If (nType(0) And &HFFFF0000) = 0 Then
+        If (figData(0) And &HFFFF0000) = 0 Then
             'カラーが全く無いとき．
             figsetModel.SwitchEditMode()
         End If

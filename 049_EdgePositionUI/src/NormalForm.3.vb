@@ -39,8 +39,8 @@ Partial Public Class NormalForm
         Dim data(0) As Integer
         Me.figsetModel.GetFigureData(data)
         Dim udata(0) As Integer
-        Dim firstAdr As Integer
-        GetUnitFigure(0, firstAdr, udata)
+        Dim figType As Integer
+        GetUnitFigure(0, figType, udata)
         ret = True
         ' The low 16 bits of the first element are used as the count. When the counts match,
         ' Ceiling(count / 4) elements are compared, e.g. a count of 10 compares elements 0 to 2.
