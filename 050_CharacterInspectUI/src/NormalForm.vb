@@ -71,14 +71,14 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub cmbSelectDic_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectDic.SelectedIndexChanged, UnitDic0.SelectedIndexChanged, UnitDic1.SelectedIndexChanged, UnitDic2.SelectedIndexChanged, UnitDic3.SelectedIndexChanged
-        Dim tmpIndex As Integer
+        Dim dicIndex As Integer
         Dim dicID As Integer = -1
         ' The upper bound is 35, so the array holds 36 entries, one for each chkIndex box.
         Dim checkBox(35) As FZ_CustomControl.CheckBoxEx
 
         ' The index always comes from cmbSelectDic, even when one of the UnitDic controls raised
         ' the event.
-        tmpIndex = cmbSelectDic.SelectedIndex
+        dicIndex = cmbSelectDic.SelectedIndex
         ' チェックボックス設定
         checkBox(0) = chkIndex0
         checkBox(1) = chkIndex1
@@ -118,7 +118,7 @@ Partial Public Class NormalForm
         checkBox(35) = chkIndex35
 
         ' Dic番号取得
-        dicID = CInt(UnitDataN("dicUnit" & tmpIndex.ToString))
+        dicID = CInt(UnitDataN("dicUnit" & dicIndex.ToString))
         Dim dicName As String = ""
         FZ_FormBase.FZ_FormBase.GetUnitData(dicID, "string", dicName)
         ' Each of the 36 boxes takes one character of the dictionary string. When the string is
@@ -136,7 +136,7 @@ Partial Public Class NormalForm
                 checkBox(i).Enabled = True
                 ' Binds the box to the setting for this dictionary and character. For example,
                 ' dictionary 1, character 5 gives "Model1Enable5".
-                checkBox(i).DataIdent = "Model" & tmpIndex.ToString & "Enable" & i.ToString
+                checkBox(i).DataIdent = "Model" & dicIndex.ToString & "Enable" & i.ToString
             Catch ex As Exception
                 checkBox(i).Text = ""
                 checkBox(i).Enabled = False
