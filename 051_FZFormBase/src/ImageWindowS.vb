@@ -16,7 +16,7 @@ Public Class ImageWindowS
     Dim _unitNo As Integer
     Dim _subNo As Integer
     Dim _magnification As Double
-    Dim _magnification2 As Double
+    Dim _magnificationInUse As Double
     Dim _origin As Point
     Dim _throughDisp As Boolean
 
@@ -34,8 +34,8 @@ Public Class ImageWindowS
             If Not Me.Site Is Nothing AndAlso Me.Site.DesignMode = True Then Exit Property
             ' SetupDisp takes the zoom ByRef, so it is handed a copy; _magnification keeps the
             ' value that was asked for.
-            _magnification2 = _magnification
-            SetupDisp(Me.Handle, _unitNo, _subNo, _magnification2, _origin.X, _origin.Y)
+            _magnificationInUse = _magnification
+            SetupDisp(Me.Handle, _unitNo, _subNo, _magnificationInUse, _origin.X, _origin.Y)
         End Set
     End Property
 
@@ -46,8 +46,8 @@ Public Class ImageWindowS
         Set(ByVal Value As Integer)
             _subNo = Value
             If Not Me.Site Is Nothing AndAlso Me.Site.DesignMode = True Then Exit Property
-            _magnification2 = _magnification
-            SetupDisp(Me.Handle, _unitNo, _subNo, _magnification2, _origin.X, _origin.Y)
+            _magnificationInUse = _magnification
+            SetupDisp(Me.Handle, _unitNo, _subNo, _magnificationInUse, _origin.X, _origin.Y)
         End Set
     End Property
 
@@ -58,8 +58,8 @@ Public Class ImageWindowS
         Set(ByVal Value As Double)
             _magnification = Value
             If Not Me.Site Is Nothing AndAlso Me.Site.DesignMode = True Then Exit Property
-            _magnification2 = _magnification
-            SetupDisp(Me.Handle, _unitNo, _subNo, _magnification2, _origin.X, _origin.Y)
+            _magnificationInUse = _magnification
+            SetupDisp(Me.Handle, _unitNo, _subNo, _magnificationInUse, _origin.X, _origin.Y)
         End Set
     End Property
 
@@ -96,14 +96,14 @@ P:
 
     Public Sub Redraw()
         If Not Me.Site Is Nothing AndAlso Me.Site.DesignMode = True Then Exit Sub
-        _magnification2 = _magnification
-        SetupDisp(Me.Handle, _unitNo, _subNo, _magnification2, _origin.X, _origin.Y)
+        _magnificationInUse = _magnification
+        SetupDisp(Me.Handle, _unitNo, _subNo, _magnificationInUse, _origin.X, _origin.Y)
     End Sub
 
     Public Function GetMagnification() As Double
         ' Returns 1 when the copy is zero or negative, e.g. before any SetupDisp call.
-        If _magnification2 > 0 Then
-            GetMagnification = _magnification2
+        If _magnificationInUse > 0 Then
+            GetMagnification = _magnificationInUse
         Else
             GetMagnification = 1
         End If
@@ -113,8 +113,8 @@ P:
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         If redrawDisabled Then Exit Sub
         If Not Me.Site Is Nothing AndAlso Me.Site.DesignMode = True Then Exit Sub
-        _magnification2 = _magnification
-        SetupDisp(Me.Handle, _unitNo, _subNo, _magnification2, _origin.X, _origin.Y)
+        _magnificationInUse = _magnification
+        SetupDisp(Me.Handle, _unitNo, _subNo, _magnificationInUse, _origin.X, _origin.Y)
     End Sub
 
     '2004/11/02 Redraw
@@ -127,8 +127,8 @@ P:
         MyBase.OnResize(e)
         If redrawDisabled Then Exit Sub
         If Not Me.Site Is Nothing AndAlso Me.Site.DesignMode = True Then Exit Sub
-        _magnification2 = _magnification
-        SetupDisp(Me.Handle, _unitNo, _subNo, _magnification2, _origin.X, _origin.Y)
+        _magnificationInUse = _magnification
+        SetupDisp(Me.Handle, _unitNo, _subNo, _magnificationInUse, _origin.X, _origin.Y)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
