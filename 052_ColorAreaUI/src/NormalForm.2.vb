@@ -464,26 +464,26 @@ Partial Public Class NormalForm
         Dim iFigsGet(0) As Integer
         Dim iFigsData() As Integer
         Dim iCount As Integer
-        Dim iRet As Integer
-        Dim i7 As Integer
+        Dim iStoredSize As Integer
+        Dim iEditSize As Integer
         Dim iI As Integer
         Dim blCheck As Boolean
-        Dim iTemp As Integer
+        Dim iFigureType As Integer
 
 
         'データ取得
         figsetColorArea.GetFigureData(iFigsGet)
         '一旦全て０にリセット
         ReDim iFigsData(0)
-        GetUnitFigure(0, iTemp, iFigsData)
+        GetUnitFigure(0, iFigureType, iFigsData)
         blCheck = True
         ' The low 16 bits of the first word are the count; a differing count fails the check
         ' before any word is compared.
-        i7 = iFigsGet(0) And &HFFFF
-        iRet = iFigsData(0) And &HFFFF
-        If i7 = iRet Then
-            'iFigsGetでiRet回分のデータがあります
-            iCount = Math.Ceiling(iRet / 4)
+        iEditSize = iFigsGet(0) And &HFFFF
+        iStoredSize = iFigsData(0) And &HFFFF
+        If iEditSize = iStoredSize Then
+            'iFigsGetでiStoredSize回分のデータがあります
+            iCount = Math.Ceiling(iStoredSize / 4)
             For iI = 0 To iCount - 1
                 '値が一致しない場合は問題がある
                 If iFigsGet(iI) <> iFigsData(iI) Then
@@ -577,14 +577,14 @@ Partial Public Class NormalForm
      rdArea5.CheckedChanged, rdArea6.CheckedChanged, rdArea7.CheckedChanged, _
      rdArea3.CheckedChanged, rdArea2.CheckedChanged, rdArea1.CheckedChanged, rdArea0.CheckedChanged
 
-        Dim iRadio As RadioButtonEx
+        Dim radio As RadioButtonEx
         Dim iColorSetArea As Integer
 
 
         iColorSetArea = UnitDataN("colorSetArea")
 
-        iRadio = CType(sender, RadioButtonEx)
-        If iRadio.Checked = True Then
+        radio = CType(sender, RadioButtonEx)
+        If radio.Checked = True Then
             ' Rebinds the pad, the OR check and the background combo to keys suffixed with the
             ' area number, so area 2 edits "upperH2", "ornot2" and "backGround2".
             colextColorArea.DataIdent_HUpp = "upperH" & iColorSetArea.ToString
@@ -611,7 +611,7 @@ Partial Public Class NormalForm
 
     End Sub
 
-    Private Sub CheckBoxEx1_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+    Private Sub chkColor_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
      CheckBoxEx1.CheckStateChanged, CheckBoxEx2.CheckStateChanged, CheckBoxEx3.CheckStateChanged, CheckBoxEx4.CheckStateChanged, _
          CheckBoxEx5.CheckStateChanged, CheckBoxEx6.CheckStateChanged, CheckBoxEx7.CheckStateChanged, CheckBoxEx8.CheckStateChanged
 
@@ -750,16 +750,16 @@ Partial Public Class NormalForm
     ''' </summary>
     Private Sub ImageKindUpdate()
 
-        Dim iAreaNo(3) As Integer
-        iAreaNo(0) = 0
-        iAreaNo(1) = 5
-        iAreaNo(2) = 10 + UnitDataN("colorSetArea")
-        iAreaNo(3) = 20
+        Dim iSubNo(3) As Integer
+        iSubNo(0) = 0
+        iSubNo(1) = 5
+        iSubNo(2) = 10 + UnitDataN("colorSetArea")
+        iSubNo(3) = 20
 
         ' Index -1 means nothing is selected and subNo is left as it is; cmbImageKind holds four
-        ' items, so iAreaNo is indexed in range only while that list stays at four.
+        ' items, so iSubNo is indexed in range only while that list stays at four.
         If cmbImageKind.SelectedIndex <> -1 Then
-            imgMain.subNo = iAreaNo(cmbImageKind.SelectedIndex)
+            imgMain.subNo = iSubNo(cmbImageKind.SelectedIndex)
         End If
 
     End Sub
