@@ -189,9 +189,9 @@ Partial Public Class NormalForm
         ' Format 1 shows subNo 1, format 2 follows the image kind combo, and any other format
         ' shows subNo 0.
         Select Case GetImageFormat(0)
-            Case 1
+            Case ImportedImageType.MONO
                 imgMain.subNo = 1
-            Case 2
+            Case ImportedImageType.COLOR
                 Call ImageKindUpdate()
             Case Else
                 imgMain.subNo = 0
