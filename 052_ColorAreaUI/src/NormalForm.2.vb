@@ -335,7 +335,7 @@ Partial Public Class NormalForm
             '領域設定に線を描画しない場合の処理
             figsetColorArea.GetFigureData(iFigsGet)
             ' Only the upper 16 bits of the first figure word are tested here; the low 16 bits
-            ' hold the count that CheckModelRegister compares.
+            ' hold the byte length that CheckModelRegister compares.
             iRet = iFigsGet(0) And &HFFFF0000
             If iRet = 0 Then
                 figsetColorArea.SwitchEditMode()
@@ -477,8 +477,8 @@ Partial Public Class NormalForm
         ReDim iFigsData(0)
         GetUnitFigure(0, iFigureType, iFigsData)
         blCheck = True
-        ' The low 16 bits of the first word are the count; a differing count fails the check
-        ' before any word is compared.
+        ' The low 16 bits of the first word are the record's byte length; a differing length fails
+        ' the check before any word is compared.
         iEditSize = iFigsGet(0) And &HFFFF
         iStoredSize = iFigsData(0) And &HFFFF
         If iEditSize = iStoredSize Then
