@@ -244,24 +244,24 @@ Public Class CameraSettingControlAnalog
         End With
 
         '選択したコンボボックスの項目にする
-        Dim dwrSS
-        dwrSS = Me.parentForm.UnitDataN("shutterSpeed" & iCameraNo)     '構造体使用でアクセスできた。
-        Dim SScnt As Integer = -1
+        Dim storedSpeed
+        storedSpeed = Me.parentForm.UnitDataN("shutterSpeed" & iCameraNo)     '構造体使用でアクセスできた。
+        Dim matchIndex As Integer = -1
         For i As Integer = 0 To Me.cmbShutterSpeedNormal.Items.Count - 1
             ' Items are compared the same way the handler stores them, by the number after "1/".
-            If Val(Me.cmbShutterSpeedNormal.Items(i).ToString.Substring(2)) = dwrSS Then
-                SScnt = i
+            If Val(Me.cmbShutterSpeedNormal.Items(i).ToString.Substring(2)) = storedSpeed Then
+                matchIndex = i
                 Exit For
             End If
         Next
 
         ' A stored speed that is not in this model's list is replaced by the first item, so the
         ' stored value matches the combo.
-        If SScnt = -1 Then
+        If matchIndex = -1 Then
             Me.cmbShutterSpeedNormal.SelectedIndex = 0
             Me.parentForm.UnitDataN("shutterSpeed" & iCameraNo) = Val(Me.cmbShutterSpeedNormal.Items(0).ToString.Substring(2))
         Else
-            Me.cmbShutterSpeedNormal.SelectedIndex = SScnt
+            Me.cmbShutterSpeedNormal.SelectedIndex = matchIndex
         End If
 
     End Sub
@@ -277,14 +277,14 @@ Public Class CameraSettingControlAnalog
 
         End Select
 
-        Dim prmSync As Integer = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.NORMAL_SYNC_ACTIVE_LINES, -1)
+        Dim activeLines As Integer = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.NORMAL_SYNC_ACTIVE_LINES, -1)
 
         With limsldPartial
             .MinValue = 0
             ' The slider indexes lines from 0. For example, 484 active lines give MaxValue 483.
             ' Zero or a negative count gives 0.
-            If prmSync > 0 Then
-                .MaxValue = prmSync - 1
+            If activeLines > 0 Then
+                .MaxValue = activeLines - 1
             Else
                 .MaxValue = 0
             End If
@@ -304,14 +304,14 @@ Public Class CameraSettingControlAnalog
 
         'パターンロード
 
-        Dim Y(,) As Integer = If(CInt(Me.parentForm.UnitDataN("frameMode" & iCameraNo)) = 1, partialListField, partialListFrame)
+        Dim lineTable(,) As Integer = If(CInt(Me.parentForm.UnitDataN("frameMode" & iCameraNo)) = 1, partialListField, partialListFrame)
 
         '選択したコンボボックスの項目にする
 
         Dim startY As Integer = Me.parentForm.UnitDataN("startY" & iCameraNo)
         Dim endY As Integer = Me.parentForm.UnitDataN("endY" & iCameraNo)
 
-        Dim PartialCnt As Integer = -1
+        Dim matchIndex As Integer = -1
 
         With cmbPartialLineNum
 
@@ -319,14 +319,14 @@ Public Class CameraSettingControlAnalog
             .Items.Clear()
             .BeginUpdate()
 
-            For i As Integer = 0 To Y.GetLength(0) - 1
+            For i As Integer = 0 To lineTable.GetLength(0) - 1
 
                 ' The combo text is the line count alone, and SavePartialLine looks the row up by
                 ' that text, so counts must stay unique within each table.
-                .Items.Add(Y(i, 0).ToString)
+                .Items.Add(lineTable(i, 0).ToString)
 
-                If (Y(i, 1) = startY And Y(i, 2) = endY) Then
-                    PartialCnt = i
+                If (lineTable(i, 1) = startY And lineTable(i, 2) = endY) Then
+                    matchIndex = i
                 End If
 
             Next
@@ -336,12 +336,12 @@ Public Class CameraSettingControlAnalog
         End With
 
         '位置検索＆保存
-        If PartialCnt = -1 Then
+        If matchIndex = -1 Then
             Me.cmbPartialLineNum.SelectedIndex = 0
-            Me.parentForm.UnitDataN("startY" & iCameraNo) = Y(0, 1)
-            Me.parentForm.UnitDataN("endY" & iCameraNo) = Y(0, 2)
+            Me.parentForm.UnitDataN("startY" & iCameraNo) = lineTable(0, 1)
+            Me.parentForm.UnitDataN("endY" & iCameraNo) = lineTable(0, 2)
         Else
-            Me.cmbPartialLineNum.SelectedIndex = PartialCnt
+            Me.cmbPartialLineNum.SelectedIndex = matchIndex
         End If
 
     End Sub
@@ -354,14 +354,14 @@ Public Class CameraSettingControlAnalog
                 Exit Sub
         End Select
 
-        Dim Y(,) As Integer = If(CInt(Me.parentForm.UnitDataN("frameMode" & iCameraNo)) = 1, partialListField, partialListFrame)
+        Dim lineTable(,) As Integer = If(CInt(Me.parentForm.UnitDataN("frameMode" & iCameraNo)) = 1, partialListField, partialListFrame)
 
-        Dim Text As String = Me.cmbPartialLineNum.Text
+        Dim lineCountText As String = Me.cmbPartialLineNum.Text
         ' If no row matches the combo text, nothing is saved.
-        For i As Integer = 0 To Y.GetLength(0) - 1
-            If Y(i, 0).ToString = Text Then
-                Me.parentForm.UnitDataN("startY" & iCameraNo) = Y(i, 1)
-                Me.parentForm.UnitDataN("endY" & iCameraNo) = Y(i, 2)
+        For i As Integer = 0 To lineTable.GetLength(0) - 1
+            If lineTable(i, 0).ToString = lineCountText Then
+                Me.parentForm.UnitDataN("startY" & iCameraNo) = lineTable(i, 1)
+                Me.parentForm.UnitDataN("endY" & iCameraNo) = lineTable(i, 2)
                 Exit For
             End If
         Next

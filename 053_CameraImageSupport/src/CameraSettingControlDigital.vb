@@ -104,7 +104,7 @@ Public Class CameraSettingControlDigital
 
         Dim iU As Integer
         Dim iL As Integer
-        Dim cicMaxLine As Integer
+        Dim iCamMaxLine As Integer
         With limsldPartial
             iL = CType(.LowValue, Integer)
             iU = CType(.UppValue, Integer)
@@ -120,10 +120,10 @@ Public Class CameraSettingControlDigital
             ' The camera's line count overrides the slider here. A count from 1800 up to 2043
             ' always forces the end line to count - 1 (1944 gives 1943). A count of 2044 or more
             ' raises any end line below 1921 to 1921.
-            cicMaxLine = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.ResolutionY, -1)
-            If cicMaxLine >= 1800 And cicMaxLine < 2044 Then
-                iU = cicMaxLine - 1
-            ElseIf cicMaxLine >= 2044 AndAlso iU < 1921 Then
+            iCamMaxLine = FZ_FormBase.FZ_FormBase.GetCameraInfo(iCameraNo, FZ_FormBase.FZ_FormBase.CameraInfoKind.ResolutionY, -1)
+            If iCamMaxLine >= 1800 And iCamMaxLine < 2044 Then
+                iU = iCamMaxLine - 1
+            ElseIf iCamMaxLine >= 2044 AndAlso iU < 1921 Then
                 iU = 1921
             End If
             .UppValue = iU
@@ -200,7 +200,7 @@ Public Class CameraSettingControlDigital
     Public Sub DataLoad(ByVal cameraNo As Integer)
 
         Dim iIndex As Integer
-        Dim bFind As Boolean, iTemp As Integer
+        Dim bFind As Boolean, iSelectIndex As Integer
         Dim dVal As Double
 
         iCameraNo = cameraNo
@@ -226,12 +226,12 @@ Public Class CameraSettingControlDigital
         ' 値読み込み
         dVal = parentForm.UnitDataN("shutterSpeed" & iCameraNo)
         ' コンボボックス設定値リストから読み込んだ値と同値の項目を取得
-        iTemp = 0 : bFind = False
+        iSelectIndex = 0 : bFind = False
         ' The first item whose denominator equals the stored value selects standard mode. With no
         ' match, direct mode is used and the combo falls back to item 0.
         For iIndex = 0 To cmbShutterSpeedNormal.Items.Count - 1
             If Val(cmbShutterSpeedNormal.Items(iIndex).ToString.Substring(2)) = dVal Then
-                iTemp = iIndex
+                iSelectIndex = iIndex
                 bFind = True
                 Exit For
             End If
@@ -251,7 +251,7 @@ Public Class CameraSettingControlDigital
         ' シャッターコントールに読み込んだ値を設定
         numShutterSpeedDirect.Measurement = dVal
         ' コンボボックスヲ選択
-        cmbShutterSpeedNormal.SelectedIndex = iTemp
+        cmbShutterSpeedNormal.SelectedIndex = iSelectIndex
 
         '==========================
         '* カメラゲイン選択

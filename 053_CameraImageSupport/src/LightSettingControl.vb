@@ -209,25 +209,25 @@ Public Class LightSettingControl
         '初期化されていなければ、何もしない
         If bInit = False Then Exit Sub
 
-        Dim bMaxNum As Integer = 0
+        Dim iPatternCount As Integer = 0
 
         '選択されているパターン番号の決定
         Select Case iLightKind
             Case LightKind.Intel_4, LightKind.Intel_8
-                bMaxNum = PaternIntel.GetLength(0)
+                iPatternCount = PaternIntel.GetLength(0)
             Case LightKind.MG_WAVE
-                bMaxNum = PaternMG.GetLength(0)
+                iPatternCount = PaternMG.GetLength(0)
             Case LightKind.LTC20
-                bMaxNum = PaternLTC20.GetLength(0)
+                iPatternCount = PaternLTC20.GetLength(0)
             Case LightKind.LTC50
-                bMaxNum = PaternLTC50.GetLength(0)
+                iPatternCount = PaternLTC50.GetLength(0)
             Case Else
                 Exit Sub
         End Select
 
         ' Because iSelectPattern starts at -1, the first click shows pattern 0, and after the last
         ' row it wraps to 0. With the 17-row Intel table, pattern 16 is followed by 0.
-        If iSelectPattern >= bMaxNum - 1 Then
+        If iSelectPattern >= iPatternCount - 1 Then
             iSelectPattern = 0
         Else
             iSelectPattern = iSelectPattern + 1
