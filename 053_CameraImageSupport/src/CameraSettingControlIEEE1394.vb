@@ -13,14 +13,11 @@ Public Class CameraSettingControlIEEE1394
         ' written back.
         If bInit = False Then Exit Sub
 
-        Dim data As String
         ' Stored as "red,1,blue" with the middle field fixed at 1, e.g. red 120 and blue 95 give
         ' "120,1,95".
-        data = CStr(numRed.Measurement) & "," & _
-                CStr(1) & "," & _
+        parentForm.UnitDataS("whiteBalance") = CStr(numRed.Measurement) & "," & _
+                "1" & "," & _
                 CStr(numBlue.Measurement)
-
-        parentForm.UnitDataS("whiteBalance") = data
     End Sub
     Private Sub numStepDelay_ValueChanged(ByVal sender As Object, _
                                             ByVal e As System.EventArgs) _
