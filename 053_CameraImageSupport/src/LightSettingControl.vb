@@ -5,8 +5,8 @@ Public Class LightSettingControl
 
 #Region "定数定義"
     ''' <summary>
-    ''' These values are compared with the result of GetCameraInfo for LIGHTINFO, and any other
-    ''' value is treated as no adjustable light.
+    ''' These values are compared with the result of GetCameraInfo for CameraInfoKind.LightType,
+    ''' and any other value is treated as no adjustable light.
     ''' </summary>
     Public Enum LightKind
         None = 0
