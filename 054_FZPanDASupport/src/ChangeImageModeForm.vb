@@ -42,7 +42,7 @@ Public Class ChangeImageModeForm
 
         ' The text data must be opened before any GetText call below, including those in
         ' SetComboItem.
-        Me.OpenTextData("FZ-PanDASupport")
+        Me.OpenTextData(IDENT_FZPANDASUPPORT)
 
         Me.Text = Me.GetText("ImageModeTitle")
         Me.lblImageMode.Text = Me.GetText("ImageModeLabel")
@@ -56,9 +56,9 @@ Public Class ChangeImageModeForm
     Friend Sub SetComboItem()
 
         Dim data As New ArrayList
-        data.Add(New ImageMode(1, Me.GetText("ImageModeThrough")))
-        data.Add(New ImageMode(2, Me.GetText("ImageModeFreeze")))
-        data.Add(New ImageMode(3, Me.GetText("ImageModeLastNG")))
+        data.Add(New ImageMode(CInt(IMG_MODE.Through), Me.GetText("ImageModeThrough")))
+        data.Add(New ImageMode(CInt(IMG_MODE.Freeze), Me.GetText("ImageModeFreeze")))
+        data.Add(New ImageMode(CInt(IMG_MODE.LastNG), Me.GetText("ImageModeLastNG")))
 
         Me.cmbImageMode.DataSource = data
         Me.cmbImageMode.DisplayMember = "Display"

@@ -302,7 +302,7 @@ Public Class FZ_SharedClass
     Public Shared Function GetShortcutCount() As Integer
         ' Returns 14, the same value as SC_FUNC.COUNT (SC_OPERATION through SC_CLRPARALLEL
         ' less one), so both must move together if shortcuts are added.
-        Return PORT_DO14
+        Return SC_FUNC.COUNT
     End Function
 
     '数値型のシステムデータの読込

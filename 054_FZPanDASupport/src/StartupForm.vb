@@ -50,7 +50,7 @@ Public Class StartupForm
         Catch ex As Exception
             ' Text data is opened again so GetText works even when the failure came before
             ' SetupMenuLabel.
-            OpenTextData("FZ-PanDASupport")
+            OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
 
             Dim strCaption As String = GetText("ErrorTitle")
             Dim strBody As String = GetText("ErrorMemory1") & vbNewLine & _
@@ -78,7 +78,7 @@ Public Class StartupForm
     End Sub
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
-        OpenTextData("FZ-PanDASupport")
+        OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
 
         Dim helpKey As String = GetText("HelpStartup")
 
@@ -103,7 +103,7 @@ Public Class StartupForm
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub SetupMenuLabel()
-        OpenTextData("FZ-PanDASupport")
+        OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
 
         ' タイトルの設定
         Me.Text = GetText("StartupTitle")
@@ -139,7 +139,7 @@ Public Class StartupForm
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub SetupSceneList()
-        OpenTextData("FZ-PanDASupport")
+        OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
 
         For i As Integer = 0 To GetSceneCount() - 1
             cmbScene.Items.Add(String.Format("{0}.{1}", i, GetSceneTitle(i)))
@@ -153,7 +153,7 @@ Public Class StartupForm
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub SetupSceneGroupList()
-        OpenTextData("FZ-PanDASupport")
+        OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
 
         ' The scene group list always has 32 entries, numbered 0 to 31.
         For i As Integer = 0 To 31
