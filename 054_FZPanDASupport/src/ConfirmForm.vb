@@ -56,7 +56,7 @@ Public Class ConfirmForm
     Private Sub ConfirmForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.SuspendLayout()
         ' メッセージのサイズをリサイズ
-        Dim widnow_size As System.Drawing.Rectangle
+        Dim screenBounds As System.Drawing.Rectangle
         Dim Gr As System.Drawing.Graphics = lblMessage.CreateGraphics()
         Dim s As System.Drawing.SizeF = Gr.MeasureString(lblMessage.Text, lblMessage.Font)
         Gr.Dispose()
@@ -76,8 +76,8 @@ Public Class ConfirmForm
         Next
 
         ' フォームの位置を画面の中央に
-        widnow_size = System.Windows.Forms.Screen.PrimaryScreen.Bounds
-        Me.Location = New Point(CInt((widnow_size.Width - Me.Width) / 2), CInt((widnow_size.Height - Me.Height) / 2))
+        screenBounds = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Me.Location = New Point(CInt((screenBounds.Width - Me.Width) / 2), CInt((screenBounds.Height - Me.Height) / 2))
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
         Me.ResumeLayout()
     End Sub

@@ -306,13 +306,13 @@ Public Class FZ_SharedClass
     End Function
 
     '数値型のシステムデータの読込
-    Public Shared Function GetSystemDataInt(ByVal str1 As String, ByVal str2 As String, ByVal def As Integer) As Integer
+    Public Shared Function GetSystemDataInt(ByVal section As String, ByVal key As String, ByVal def As Integer) As Integer
         Dim buf As String, val As Integer
 
         ' Starting from "" means that if GetSystemData leaves buf unchanged, the parse fails
         ' and def is returned.
         buf = ""
-        GetSystemData(str1, str2, buf)
+        GetSystemData(section, key, buf)
         Try 'データに異常があった時更新されない為
             ' Any text that is not a whole Int32 falls back to def, e.g. "abc" or
             ' "2147483648".
@@ -426,10 +426,10 @@ Public Class FZ_SharedClass
 
         'パスワードチェック(システムファイルが正常の場合)
         '==========================================================
-        Using seikei As New FZ_PanDAForm.FZ_PanDAForm
+        Using textForm As New FZ_PanDAForm.FZ_PanDAForm
             Using form As New Keyboard
-                seikei.OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
-                form.Text = seikei.GetText("PasswordEntry")
+                textForm.OpenTextData(FZ_SharedClass.IDENT_FZPANDASUPPORT)
+                form.Text = textForm.GetText("PasswordEntry")
                 form.PasswordChar = "*"c
                 form.MaxLength = 16
                 form.MultiLine = False
@@ -441,7 +441,7 @@ Public Class FZ_SharedClass
                     If (sys.passwordString.Equals(form.TextString)) Then
                         Return True
                     Else
-                        FZ_SharedClass.ShowMsg(seikei.GetText("PasswordEntry"), seikei.GetText("PasswordIncorrect"))
+                        FZ_SharedClass.ShowMsg(textForm.GetText("PasswordEntry"), textForm.GetText("PasswordIncorrect"))
                         ' Clears the field so the next attempt does not start from the
                         ' rejected text.
                         form.TextString = ""

@@ -166,7 +166,7 @@ Public Class SceneMaintenanceForm
         Dim MsgTitle As String          ' ﾒｯｾﾝｼﾞﾀｲﾄﾙ
         Dim MsgBody As String           ' ﾒｯｾｰｼﾞ本文
         Dim CopySceneTitle As String    ' ｺﾋﾟｰ元のシーン名
-        Dim MoveSceneTitle As String    ' 貼付先のシーン名
+        Dim PasteSceneTitle As String   ' 貼付先のシーン名
         Dim ConfirmMsg As String        ' 確認ﾒｯｾｰｼﾞ
         Dim ConfirmMsg1 As String       ' 確認ﾒｯｾｰｼﾞ１
         Dim ConfirmMsg2 As String       ' 確認ﾒｯｾｰｼﾞ２
@@ -182,14 +182,14 @@ Public Class SceneMaintenanceForm
                 ' メッセージの内容を設定
                 MsgTitle = GetText("MaintenanceOverwriteTitle")
                 CopySceneTitle = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(CopySceneNo)
-                MoveSceneTitle = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(lstScene.SelectedIndex)
+                PasteSceneTitle = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(lstScene.SelectedIndex)
                 ConfirmMsg1 = GetText("MaintenanceOverwriteConfirm1")
                 ConfirmMsg2 = GetText("MaintenanceOverwriteConfirm2")
                 ConfirmMsg3 = GetText("MaintenanceOverwriteConfirm3")
                 ' The placeholders are not in order. The text reads Confirm3, source title,
                 ' Confirm1, target title, Confirm2. For source A and target B that is "<Confirm3>
                 ' 'A' <Confirm1> 'B' <Confirm2>".
-                ConfirmMsg = String.Format("{4} '{0}' {2} '{1}' {3}", CopySceneTitle, MoveSceneTitle, _
+                ConfirmMsg = String.Format("{4} '{0}' {2} '{1}' {3}", CopySceneTitle, PasteSceneTitle, _
                                             ConfirmMsg1, ConfirmMsg2, ConfirmMsg3)
 
                 ' オーバーライトを行って良いか問い合わせる
