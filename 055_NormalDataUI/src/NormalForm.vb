@@ -184,7 +184,7 @@ Public Class NormalForm
     'メソッド：SetupDataからコントロールにデータを入れる（汎用変換データ）
     '------------------------------------------------------------------------------
     Private Sub DataLoad()
-        Dim seltype As Integer                  '通信方式の種類
+        Dim dataFormat As Integer               '通信方式の種類
         Dim intdigit As Integer                 '整数部桁数
         Dim priIoModule As String = ""          '通信方式: 主I/O機器
 
@@ -271,9 +271,9 @@ Public Class NormalForm
         End If
 
         '演算表現
-        seltype = CInt(Me.UnitDataN("dataFormat"))
+        dataFormat = CInt(Me.UnitDataN("dataFormat"))
         'バイナリ
-        If seltype = 1 Then
+        If dataFormat = 1 Then
             'それ以外
             Me.cmbInteger.Enabled = False           '整数部桁数
             Me.cmbSmallNumber.Enabled = False       '小数部桁数
