@@ -265,7 +265,7 @@ Public Class NormalForm
             Me.cmbInteger.SelectedIndex = intdigit - 1
         ElseIf intdigit > MAX_INTEGER_DIGIT Then
             ' 9 is the last index of the ten entries, that is MAX_INTEGER_DIGIT - 1.
-            Me.cmbInteger.SelectedIndex = 9
+            Me.cmbInteger.SelectedIndex = MAX_INTEGER_DIGIT - 1
         Else
             Me.cmbInteger.SelectedIndex = 0
         End If
