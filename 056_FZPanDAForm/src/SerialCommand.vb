@@ -80,15 +80,15 @@ Public Class SerialCommand
 			handled = True
 			Return 2147483646
 		End If
-		' ioIdentを取得する
-		Dim rawIdent As String = ReadString(copyData.lpData, 0, 4096)
+		' コマンド名を取得する
+		Dim rawCommand As String = ReadString(copyData.lpData, 0, 4096)
 		' Compared upper-cased, so a command value matches only if stored in upper case.
-		Dim ioIdent As String = rawIdent.ToUpper()
+		Dim commandName As String = rawCommand.ToUpper()
 		Dim tgtEvent As SerialCommand = Nothing
 		Dim fFind As Boolean = False
 
 		For Each obj As SerialCommand In instance
-			If obj._command = ioIdent Then
+			If obj._command = commandName Then
 				tgtEvent = obj
 				fFind = True
 				Exit For
@@ -101,8 +101,8 @@ Public Class SerialCommand
 			Return 2147483646
 		End If
 
-		' ioIdentの終端を取得する
-		Dim dataOffset As Int32 = (rawIdent.Length + 1) * 2
+		' コマンド名の終端を取得する
+		Dim dataOffset As Int32 = (rawCommand.Length + 1) * 2
 		' 長さを取得する
 		Dim argumentCount As Int32 = Marshal.ReadInt32(copyData.lpData, 4096)
 		' The count is bounded by the UTF-16 characters left in the first block. For example,
@@ -113,21 +113,21 @@ Public Class SerialCommand
 			Return 2147483646
 		End If
 		' 引数の配列を生成する
-		Dim visual(argumentCount) As String
+		Dim arguments(argumentCount) As String
 
 		' The array holds argumentCount + 1 elements, and the last stays Nothing.
 		For j As Int32 = 0 To argumentCount - 1
-			visual(j) = ReadString(copyData.lpData, dataOffset, 4096)
+			arguments(j) = ReadString(copyData.lpData, dataOffset, 4096)
 			' Advances by the string length plus its terminator, in bytes. Once the offset
 			' reaches 4096, ReadString returns empty strings.
-			dataOffset += (visual(j).Length + 1) * 2
+			dataOffset += (arguments(j).Length + 1) * 2
 		Next j
-		Dim result As String = ReadString(copyData.lpData, 4096 + 4, dataSize)
+		Dim ioIdent As String = ReadString(copyData.lpData, 4096 + 4, dataSize)
 		Dim retValue As Int32 = 0
 
 		' イベントを発行する
 		If tgtEvent IsNot Nothing Then
-			tgtEvent.EventFunc(result, argumentCount, visual, retValue)
+			tgtEvent.EventFunc(ioIdent, argumentCount, arguments, retValue)
 			handled = True
 			Return retValue
 		End If
