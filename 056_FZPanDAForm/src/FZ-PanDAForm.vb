@@ -237,7 +237,7 @@ Public Class MeasureDisp
         ' registers instead.
         If instance.Count > 0 AndAlso _userForm IsNot Nothing Then
             _userFormHandle = _userForm.Handle
-            SharedData.AddEventWindow(3, _userFormHandle)
+            SharedData.AddEventWindow(SharedData.EVENT_MEASUREDISP, _userFormHandle)
         End If
         loadFlag = True
     End Sub
@@ -253,12 +253,12 @@ Public Class MeasureDisp
         End Get
         Set(ByVal value As Form)
             _userForm = value
-            WndProcHooker.WndProcHooker.HookWndProc(_userForm, AddressOf OnMeasureDisp, 1028)
+            WndProcHooker.WndProcHooker.HookWndProc(_userForm, AddressOf OnMeasureDisp, WM_MEASUREDISP)
             '通常は運用開始時にhWndは設定できるが、
             'コントロール追加時実行が必要
             If loadFlag Then
                 _userFormHandle = _userForm.Handle
-                SharedData.AddEventWindow(3, _userFormHandle)
+                SharedData.AddEventWindow(SharedData.EVENT_MEASUREDISP, _userFormHandle)
             End If
         End Set
     End Property
@@ -315,15 +315,15 @@ Public Class ErrorProc
     Public Shared Sub OnFormLoad()
         If instance.Count > 0 AndAlso _userForm IsNot Nothing Then
             _userFormHandle = _userForm.Handle
-            SharedData.AddEventWindow(5, _userFormHandle)
+            SharedData.AddEventWindow(SharedData.EVENT_ERRORPROC, _userFormHandle)
         End If
         loadFlag = True
     End Sub
     Private Shared _userForm As Form = Nothing
     Private Shared _userFormHandle As IntPtr = IntPtr.Zero
     ''' <summary>
-    ''' The form and handle are shared across instances, as in MeasureDisp; kind 5 and message 1030
-    ''' take the place of 3 and 1028.
+    ''' The form and handle are shared across instances, as in MeasureDisp; EVENT_ERRORPROC and
+    ''' WM_ERRORPROC take the place of EVENT_MEASUREDISP and WM_MEASUREDISP.
     ''' </summary>
     Public Property userForm() As Form
         Get
@@ -331,12 +331,12 @@ Public Class ErrorProc
         End Get
         Set(ByVal value As Form)
             _userForm = value
-            WndProcHooker.WndProcHooker.HookWndProc(_userForm, AddressOf OnErrorProc, 1030)
+            WndProcHooker.WndProcHooker.HookWndProc(_userForm, AddressOf OnErrorProc, WM_ERRORPROC)
             '通常は運用開始時にhWndは設定できるが、
             'コントロール追加時実行が必要
             If loadFlag Then
                 _userFormHandle = _userForm.Handle
-                SharedData.AddEventWindow(5, _userFormHandle)
+                SharedData.AddEventWindow(SharedData.EVENT_ERRORPROC, _userFormHandle)
             End If
         End Set
     End Property
