@@ -132,8 +132,8 @@ Partial Public Class NormalForm
 
         '図形設定を図形作成モードに(図形がない場合)
         Dim figData(0) As Integer
-        Dim imageNo As Integer
-        Call GetUnitFigure(0, imageNo, figData)
+        Dim figureType As Integer
+        Call GetUnitFigure(0, figureType, figData)
         ' A zero upper half of the first figure word is treated as "no figure registered", so the
         ' setter opens ready to draw one.
         If (figData(0) And &HFFFF0000) = 0 Then
@@ -165,7 +165,7 @@ Partial Public Class NormalForm
 
         Dim index As Integer
         Dim figData(0) As Integer
-        Dim imageNo As Integer
+        Dim figureType As Integer
 
         index = tcNormal.SelectedIndex
         If index >= 0 Then
@@ -211,7 +211,7 @@ Partial Public Class NormalForm
             ' ChangeButtonState then brings the scroll buttons into line.
             chkGraphExpand.Enabled = False
             '画像内に計測領域あり、かつ計測結果あり
-            Call GetUnitFigure(0, imageNo, figData)
+            Call GetUnitFigure(0, figureType, figData)
             If (figData(0) And &HFFFF0000) <> 0 Then
                 ' figData(1) is only examined once the upper half of figData(0) is nonzero.
                 ' Otherwise graph expansion stays disabled and ChangeButtonState turns all four
@@ -428,23 +428,23 @@ Partial Public Class NormalForm
         Dim isSame As Boolean
         Dim figDataBase() As Integer
         Dim figData(0) As Integer
-        Dim graphicNo As Integer
+        Dim figureType As Integer
 
         Call figsetModel.GetFigureData(figData)
         ReDim figDataBase(0)
-        Call GetUnitFigure(0, graphicNo, figDataBase)
+        Call GetUnitFigure(0, figureType, figDataBase)
 
         isSame = True
-        Dim n1 As Integer
-        Dim n2 As Integer
+        Dim editSize As Integer
+        Dim storedSize As Integer
         ' The low 16 bits of the first element set how many Integers are compared: Ceiling(n / 4)
         ' of them. For example, 20 compares indices 0 to 4, and 21 compares 0 to 5. When both are
         ' 0 the loop runs no times and the figures count as the same.
-        n1 = figData(0) And &HFFFF
-        n2 = figDataBase(0) And &HFFFF
-        If n1 = n2 Then
+        editSize = figData(0) And &HFFFF
+        storedSize = figDataBase(0) And &HFFFF
+        If editSize = storedSize Then
             Dim i As Integer
-            For i = 0 To Math.Ceiling(n2 / 4) - 1
+            For i = 0 To Math.Ceiling(storedSize / 4) - 1
                 If figData(i) <> figDataBase(i) Then
                     isSame = False
                     Exit For
