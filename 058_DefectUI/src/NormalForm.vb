@@ -231,7 +231,7 @@ Public Class NormalForm
     'データロード
     '</Summary>
     Private Sub DataLoad()
-        Dim img(0) As Integer
+        Dim figData(0) As Integer
         Dim figkind As Integer
 
         ' The value is shown with four decimals, so 12.3 becomes "12.3000".
@@ -240,9 +240,9 @@ Public Class NormalForm
         lblUpperAreaValue.Text = Format(UnitDataN("area"), "0.0000")
         lblUpperAreaValueM.Text = Format(UnitDataN("area"), "0.0000")
 
-        GetUnitFigure(0, figkind, img)
+        GetUnitFigure(0, figkind, figData)
         figsetSetting.FigureKind = figkind
-        If (img(0) And &HFFFF0000) = 0 Then
+        If (figData(0) And &HFFFF0000) = 0 Then
             ' 登録モードにする
             figsetSetting.SwitchEditMode()
         End If
@@ -292,14 +292,14 @@ Public Class NormalForm
     End Sub
 
     Private Sub figsetSetting_FigureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles figsetSetting.FigureChanged
-        Dim img(0) As Integer
+        Dim figData(0) As Integer
 
         Call CheckModelRegister()
 
-        figsetSetting.GetFigureData(img)
+        figsetSetting.GetFigureData(figData)
         ' When the upper 16 bits of the first word are zero, the control is switched to
         ' registration mode. DataLoad applies the same test.
-        If (img(0) And &HFFFF0000) = 0 Then
+        If (figData(0) And &HFFFF0000) = 0 Then
             ' 登録モードにする
             figsetSetting.SwitchEditMode()
         End If
@@ -308,24 +308,24 @@ Public Class NormalForm
     End Sub
 
     Private Sub CheckModelRegister()
-        Dim imgNew(0), imgOld(0) As Integer
+        Dim figEdit(0), figStored(0) As Integer
         Dim i, size, figkind As Integer
         Dim bRet As Boolean
 
-        figsetSetting.GetFigureData(imgNew)
-        GetUnitFigure(0, figkind, imgOld)
+        figsetSetting.GetFigureData(figEdit)
+        GetUnitFigure(0, figkind, figStored)
 
         bRet = True
         ' The low 16 bits of the first word hold the figure count. Both figure sets are compared
         ' only when their counts match.
-        size = imgNew(0) And &HFFFF
-        If size = (imgOld(0) And &HFFFF) Then  ' 図形の数が一致
+        size = figEdit(0) And &HFFFF
+        If size = (figStored(0) And &HFFFF) Then  ' 図形の数が一致
             ' This converts the count to the number of words compared, rounding up. For example, 5
             ' figures give Ceiling(5 / 4) = 2, so img(0) and img(1) are compared. Word 0 carries
             ' the count, so it is included.
             size = Math.Ceiling(size / 4)  'サイズ変換
             For i = 0 To size - 1
-                If imgNew(i) <> imgOld(i) Then
+                If figEdit(i) <> figStored(i) Then
                     ' 図形データが異なっている
                     bRet = False
                     Exit For
@@ -339,7 +339,7 @@ Public Class NormalForm
         ' FigureChanged calls this first, so its registration-mode check sees the restored data.
         If bRet = False Then
             figsetSetting.FigureKind = figkind
-            figsetSetting.SetFigureData(imgOld)
+            figsetSetting.SetFigureData(figStored)
             FZ_CustomControl.MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
         End If
     End Sub
