@@ -89,13 +89,13 @@ Public Class NormalForm
             .Items.Clear()
             .BeginUpdate()
 
-            .Items.Add(CStr(4))
-            .Items.Add(CStr(8))
-            .Items.Add(CStr(12))
-            .Items.Add(CStr(16))
-            .Items.Add(CStr(24))
-            .Items.Add(CStr(32))
-            .Items.Add(CStr(64))
+            .Items.Add("4")
+            .Items.Add("8")
+            .Items.Add("12")
+            .Items.Add("16")
+            .Items.Add("24")
+            .Items.Add("32")
+            .Items.Add("64")
 
             .EndUpdate()
         End With
@@ -104,13 +104,13 @@ Public Class NormalForm
             .Items.Clear()
             .BeginUpdate()
 
-            .Items.Add(CStr(4))
-            .Items.Add(CStr(8))
-            .Items.Add(CStr(12))
-            .Items.Add(CStr(16))
-            .Items.Add(CStr(24))
-            .Items.Add(CStr(32))
-            .Items.Add(CStr(64))
+            .Items.Add("4")
+            .Items.Add("8")
+            .Items.Add("12")
+            .Items.Add("16")
+            .Items.Add("24")
+            .Items.Add("32")
+            .Items.Add("64")
 
             .EndUpdate()
         End With
@@ -119,13 +119,13 @@ Public Class NormalForm
             .Items.Clear()
             .BeginUpdate()
 
-            .Items.Add(CStr(4))
-            .Items.Add(CStr(8))
-            .Items.Add(CStr(12))
-            .Items.Add(CStr(16))
-            .Items.Add(CStr(24))
-            .Items.Add(CStr(32))
-            .Items.Add(CStr(64))
+            .Items.Add("4")
+            .Items.Add("8")
+            .Items.Add("12")
+            .Items.Add("16")
+            .Items.Add("24")
+            .Items.Add("32")
+            .Items.Add("64")
 
             .EndUpdate()
         End With
@@ -134,13 +134,13 @@ Public Class NormalForm
             .Items.Clear()
             .BeginUpdate()
 
-            .Items.Add(CStr(4))
-            .Items.Add(CStr(8))
-            .Items.Add(CStr(12))
-            .Items.Add(CStr(16))
-            .Items.Add(CStr(24))
-            .Items.Add(CStr(32))
-            .Items.Add(CStr(64))
+            .Items.Add("4")
+            .Items.Add("8")
+            .Items.Add("12")
+            .Items.Add("16")
+            .Items.Add("24")
+            .Items.Add("32")
+            .Items.Add("64")
 
             .EndUpdate()
         End With
