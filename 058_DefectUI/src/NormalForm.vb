@@ -277,8 +277,8 @@ Public Class NormalForm
     End Sub
 
     Private Sub SetChkMeasAreaEnable()
-        ' When checkMeasurementType is 0, both area checkboxes are disabled and also unchecked. An
-        ' unchecked box cannot then stay stored while it is unreachable.
+        ' When checkMeasurementType is 0, both area checkboxes are disabled and also unchecked. A
+        ' checked state then cannot stay stored while the box is unreachable.
         If UnitDataN("checkMeasurementType") = 0 Then
             chkMeasArea.Enabled = False
             chkMeasArea.Checked = False
@@ -316,13 +316,13 @@ Public Class NormalForm
         GetUnitFigure(0, figkind, figStored)
 
         bRet = True
-        ' The low 16 bits of the first word hold the figure count. Both figure sets are compared
-        ' only when their counts match.
+        ' The low 16 bits of the first word hold the record's length in bytes. Both figure sets
+        ' are compared only when their lengths match.
         size = figEdit(0) And &HFFFF
         If size = (figStored(0) And &HFFFF) Then  ' 図形の数が一致
-            ' This converts the count to the number of words compared, rounding up. For example, 5
-            ' figures give Ceiling(5 / 4) = 2, so img(0) and img(1) are compared. Word 0 carries
-            ' the count, so it is included.
+            ' This converts the byte length to the number of words compared, rounding up. For
+            ' example, a 20-byte record gives Ceiling(20 / 4) = 5 words, so words 0 to 4 are
+            ' compared. Word 0 carries the length, so it is included.
             size = Math.Ceiling(size / 4)  'サイズ変換
             For i = 0 To size - 1
                 If figEdit(i) <> figStored(i) Then
