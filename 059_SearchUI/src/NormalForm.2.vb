@@ -219,14 +219,14 @@ Partial Public Class NormalForm
         Dim srch As Integer
         Dim ret As Integer
 
-        Dim cntColor As Boolean = False
+        Dim isColor As Boolean = False
 
         ' The format of image 0 is stored as cameraColor, and only RGB colour counts as colour for
         ' the VGA flag below.
         ret = GetImageFormat(0)
         UnitDataN("cameraColor") = ret
         If ret = CAM_FORMAT.CFMT_RGB_COLOR Then
-            cntColor = True
+            isColor = True
         End If
 
         rdoDo.Text = GetText("Do")
@@ -353,7 +353,7 @@ Partial Public Class NormalForm
             UnitDataN("cameraHeight") = srch
 
             '--- フラグを立てる  2013-10-15
-            If (cntColor = True And (srcw = 640 And srch = 480)) Then      '成立ならば
+            If (isColor = True And (srcw = 640 And srch = 480)) Then      '成立ならば
                 bColorVGA = True
             Else
             End If

@@ -69,10 +69,10 @@ Partial Public Class NormalForm
         lblSerchAngleVal.Text = Format(UnitDataN("angle"), "0.0000")
 
         Dim figdata1(0) As Integer
-        Dim figNo As Integer
-        GetUnitFigure(0, figNo, figdata1)
+        Dim figureKind As Integer
+        GetUnitFigure(0, figureKind, figdata1)
 
-        figsetSetting.FigureKind = figNo
+        figsetSetting.FigureKind = figureKind
 
         ' A first word with zero in its upper 16 bits is treated as having no figure, so the
         ' control opens in edit mode with model display off.
@@ -117,7 +117,7 @@ Partial Public Class NormalForm
 
     End Sub
 
-    Private Sub chkSubPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSubPic.CheckStateChanged
+    Private Sub chkSubPic_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSubPic.CheckStateChanged
 
         If bInit = False Then Return
 
@@ -274,9 +274,9 @@ Partial Public Class NormalForm
 
         Dim size1, size2 As Integer
         Dim wCnt, i As Integer
-        Dim figNo As Integer
+        Dim figureKind As Integer
         ReDim figdata2(0)
-        GetUnitFigure(figureNo, figNo, figdata2)
+        GetUnitFigure(figureNo, figureKind, figdata2)
 
         CheckFigureRegister = True
 
@@ -302,7 +302,7 @@ Partial Public Class NormalForm
         ' On a mismatch the saved figure is put back into the control, so an edit that differs
         ' from the stored shape is reverted rather than kept.
         If CheckFigureRegister = False Then
-            figsetTarget.FigureKind = figNo
+            figsetTarget.FigureKind = figureKind
             figsetTarget.SetFigureData(figdata2)
             MessageDialog.Show(message, GetText("MsgboxTitle"), MessageBoxButtons.OK)
         End If
@@ -351,8 +351,8 @@ Partial Public Class NormalForm
             MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
         End If
 
-        Dim figNo As Integer
-        GetUnitFigure(0, figNo, figdata1)
+        Dim figureKind As Integer
+        GetUnitFigure(0, figureKind, figdata1)
 
         '非表示データを参照し、自動的に検出位置を切り替える	
         figsetSetting.SetFigureData(figdata1)
