@@ -410,8 +410,6 @@ Partial Public Class NormalForm
 
     Private Sub btnMeassure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeassure.Click
         Dim rtc As Integer
-        Dim mesg As String
-        Dim titl As String
 
         rtc = SetUnitData("autoMeasure", 0)
 
@@ -419,9 +417,7 @@ Partial Public Class NormalForm
         If rtc = -12 Then
 
             'NotEnoughMemoryNG
-            mesg = GetText("MessageMemoryNG5")
-            titl = GetText("MsgboxTitle")
-            FZ_CustomControl.MessageDialog.Show(mesg, titl, MessageBoxButtons.OK)
+            FZ_CustomControl.MessageDialog.Show(GetText("MessageMemoryNG5"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             Return
 
         End If
