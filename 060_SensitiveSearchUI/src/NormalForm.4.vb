@@ -385,8 +385,8 @@ Partial Public Class NormalForm
             chkMakeModel.Visible = False
             chkDisableKeep.Visible = False
             grpImageRegist.Visible = True
-            Dim tempCounter As Integer = UnitDataN("DisableAreaCount")
-            If tempCounter = 0 Then
+            Dim disableAreaCount As Integer = UnitDataN("DisableAreaCount")
+            If disableAreaCount = 0 Then
                 If CheckExistModelData() Then
                     lblAreaCautionMes.Visible = True
                 End If
@@ -438,7 +438,7 @@ Partial Public Class NormalForm
         figsetSetting.Caution()
     End Sub
 
-    Private Sub chkSubPic_Click(ByVal sender As Object, ByVal e As EventArgs) Handles chkSubPic.CheckStateChanged
+    Private Sub chkSubPic_CheckStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSubPic.CheckStateChanged
         If bInit = False Then Exit Sub
 
     End Sub
@@ -540,8 +540,8 @@ Partial Public Class NormalForm
             GetUnitFigure(0, iFigKind, iFigSetting)
             ' First-element values 0 and 4 leave the area caution label as it was.
             If iFigSetting(0) <> 0 And iFigSetting(0) <> 4 Then
-                Dim tempCounter As Integer = UnitDataN("DisableAreaCount")
-                If tempCounter = 0 Then
+                Dim disableAreaCount As Integer = UnitDataN("DisableAreaCount")
+                If disableAreaCount = 0 Then
                     lblAreaCautionMes.Visible = True
                 Else
                     lblAreaCautionMes.Visible = False

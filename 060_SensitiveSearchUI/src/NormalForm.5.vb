@@ -161,7 +161,7 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub btnClearNotArea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearNotArea.Click
-        Dim ItemNo As Integer
+        Dim areaNo As Integer
         Dim ret As Integer
         Dim CautionFlg As Integer = 0
         Dim DisableAreaCnt As Integer
@@ -181,13 +181,13 @@ Partial Public Class NormalForm
         Else
             ' Areas whose kind is -1 are skipped. A -5 result from any area only sets the flag, so
             ' the warning below appears once after the loop, not once per area.
-            For ItemNo = 1 To 100
+            For areaNo = 1 To 100
 
                 '項目黒が選択されている時は、その他も黒に設定する
-                If SetUnitData("GetAreaItemKind", ItemNo) <> -1 Then
+                If SetUnitData("GetAreaItemKind", areaNo) <> -1 Then
                     '項目を黒にする
-                    SetUnitData("SetAreaItemKind", ItemNo * &H10000)
-                    SetUnitData("SetAreaEnabled", ItemNo * &H10000 + 1)
+                    SetUnitData("SetAreaItemKind", areaNo * &H10000)
+                    SetUnitData("SetAreaEnabled", areaNo * &H10000 + 1)
 
                     ret = SetUnitData("ChangeAreaItem", 0)
                     '構造化要素の結合時にエラーになった時、警告はだす
@@ -397,7 +397,7 @@ Partial Public Class NormalForm
         figsetSetting.Caution()
     End Sub
 
-    Private Sub CheckBoxEx1_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPlainAreaInspection.CheckStateChanged
+    Private Sub chkPlainAreaInspection_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPlainAreaInspection.CheckStateChanged
         If Not bInit Then Exit Sub
         bDataChange = True
         figsetSetting.CautionMessage = GetText("Message1")
