@@ -176,7 +176,7 @@ Partial Public Class NormalForm
         UnitDataN("cameraColor") = GetImageFormat(0)
 
         ' --- 倣いの偏差範囲 ---
-        If GetImageFormat(0) = 2 Then
+        If GetImageFormat(0) = FZ_CustomControl.ImportedImageType.COLOR Then
             bColor = True
             With limDeviation
                 .MaxValue = 221

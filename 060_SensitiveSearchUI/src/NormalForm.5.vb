@@ -20,10 +20,7 @@ Partial Public Class NormalForm
 
         ' The labels have already been filled from the unit data when this result is checked.
         If (UnitDataN("judge") = -12) Then
-            Dim Msg As String = GetText("MessageMemoryNG2")
-            Dim Title As String = GetText("MsgboxTitle")
-
-            MessageDialog.Show(Msg, Title, MessageBoxButtons.OK)
+            MessageDialog.Show(GetText("MessageMemoryNG2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             Exit Sub
         End If
 
@@ -109,9 +106,7 @@ Partial Public Class NormalForm
     ''' Any nonzero ModelExistState counts as an existing model.
     ''' </summary>
     Private Function CheckExistModelData() As Boolean
-        Dim state As Double
-        state = UnitDataN("ModelExistState")
-        If state = 0 Then
+        If UnitDataN("ModelExistState") = 0 Then
             CheckExistModelData = False
         Else
             CheckExistModelData = True
