@@ -565,8 +565,8 @@ Partial Public Class NormalForm
                 chkMakeModel.Visible = True
                 chkDisableKeep.Visible = True
                 grpImageRegist.Visible = False
-                ' dispFlag is 1 only while in LookMode. FigureCanceled and CheckFigureRegister set
-                ' it back to 0.
+                ' dispFlag is 1 only while in edit mode (FigEditMode.Editing). FigureCanceled and
+                ' CheckFigureRegister set it back to 0.
                 UnitDataN("dispFlag") = 1
                 '現在のモデル登録状況を取得する
                 If UnitDataN("savemdlimg") = 1 Then
@@ -577,7 +577,7 @@ Partial Public Class NormalForm
                 imgMain.subNo = 0
                 imgMain.Refresh()
             Else
-                ' Leaving LookMode shows the area caution only when no disable areas exist and
+                ' Leaving edit mode shows the area caution only when no disable areas exist and
                 ' model data is present.
                 DisableAreaCount = UnitDataN("DisableAreaCount")
                 If DisableAreaCount = 0 Then
