@@ -92,7 +92,7 @@ namespace FZ_CustomControl
 			}
 			set
 			{
-				// Every drawn property repaints the owning UnitList when the item has one. An item
+				// Every drawn property repaints the owning UnitFlow when the item has one. An item
 				// that is not yet attached only stores the value.
 				text = value;
 				if( parent != null )
