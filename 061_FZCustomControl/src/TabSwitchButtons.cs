@@ -17,7 +17,7 @@ namespace FZ_CustomControl
 		/// imageList1.
 		/// </summary>
 		private int btnwidth = 120;
-		private System.Windows.Forms.Panel lblBlock;
+		private System.Windows.Forms.Panel pnlBlock;
 		private bool _modernStyle = false;
 		private System.Windows.Forms.ImageList imageList1;
 		private System.ComponentModel.IContainer components;		
@@ -38,11 +38,11 @@ namespace FZ_CustomControl
 				btn = new ImageButton[32];
 
 				//--- 背景取得のチェック用ラベル ---
-				lblBlock = new Panel();
+				pnlBlock = new Panel();
 				// Panel behind the buttons. Resize stretches it to the whole control, and Refresh2
 				// widens it up to the last shown tab.
-				lblBlock.Location = new Point(0, 0);
-				this.Controls.Add(lblBlock);
+				pnlBlock.Location = new Point(0, 0);
+				this.Controls.Add(pnlBlock);
 				//---
 
 				ButtonImageOFF = ButtonImageOFF;
@@ -290,7 +290,7 @@ namespace FZ_CustomControl
 							btn[i].BringToFront();
 							j++;
 
-							lblBlock.Width = (i+1) * ButtonWidth;
+							pnlBlock.Width = (i+1) * ButtonWidth;
 						}
 					}
 				}
@@ -415,8 +415,8 @@ namespace FZ_CustomControl
 
 		private void TabSwitchButtons_Resize(object sender, System.EventArgs e)
 		{
-			if(lblBlock!=null){
-				lblBlock.Size = this.Size;
+			if(pnlBlock!=null){
+				pnlBlock.Size = this.Size;
 			}
 		}
 
