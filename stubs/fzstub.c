@@ -2622,7 +2622,7 @@ static void measure_restart(void)
 }
 
 /* ------------------------------------------------------------------------------------------ */
-/* Q. command idents of SetUnitData (native.md 3.4): writing them makes the core act on the     */
+/* Q. command idents of SetUnitData: writing them makes the core act on the                     */
 /*    unit, and SetUnitData returns the command's answer instead of a status.  The value        */
 /*    written stays stored as well, as for any ident.  Also the idents whose value the core     */
 /*    works out (executeSampling, DisableAreaCount, figureType, ModelExistState, CheckCircle,   */
