@@ -100,7 +100,7 @@ Partial Public Class FZ_OperationForm
     Private Const BTN_SHORTCUT_NAME As String = "btnCallExtFnc"
     Private m_FuncCount As Integer
     ''' <summary>
-    ''' Like the panel arrays, these stay Nothing until sized, and indexing them before that throws.
+    ''' These stay Nothing until GetShortCutSetting sizes them, and indexing them before that throws.
     ''' </summary>
     Private m_FuncID() As String
     Private m_FuncName() As String

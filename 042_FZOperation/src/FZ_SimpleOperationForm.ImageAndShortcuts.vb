@@ -218,8 +218,8 @@ Partial Public Class FZ_SimpleOperationForm
     '　　② 表示数ウィンドウ数にあった表示レイアウト(１，２，４)を行う．
     '　　③ 全てのウィンドウの表示制御を行う．
     Private Sub ImageWindowLoad()
-        Dim activeUnitNo As Integer          '前回のシーングループ番号
-        Dim textWindowVisible As Integer     '前回のシーン番号
+        Dim activeUnitNo As Integer          'テキストウインドウのユニット番号
+        Dim textWindowVisible As Integer     'テキストウインドウの表示状態
         Dim WndVisible As Integer
         Dim i As Integer
         Dim SelectNo As Integer              'select win no
