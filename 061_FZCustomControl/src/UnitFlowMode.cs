@@ -20,9 +20,9 @@ namespace FZ_CustomControl
 		Drag = 0x0010,
 		/// <summary>シーンが変わっても作り直す（全シーン）</summary>
 		AllScene = 0x0020,
-		/// <summary>編集用（末尾に追加位置の空項目を置く）</summary>
-		Edit = 0x0040,
 		/// <summary>項目の選択だけを行い、項目ボタンは押せない</summary>
+		Edit = 0x0040,
+		/// <summary>編集用（末尾に追加位置の空項目を置く）</summary>
 		Item_SelectOnly = 0x0080,
 		/// <summary>名前・サブテキスト・アイコンの表示</summary>
 		Display = ShowName | ShowSubText | ShowIcon,
