@@ -463,15 +463,10 @@ Partial Public Class FZ_AdjustmentForm
         ElseIf argumentCount > 0 Then
             '/// éÛêM
             Dim aValue As Integer
-            Try
-                aValue = CInt(argumentVisual(0))
-            Catch ex As InvalidCastException
+            If Not TryGetSerialArgument(argumentVisual(0), aValue) Then
                 result = -2
                 Exit Sub
-            Catch ex As OverflowException
-                result = -2
-                Exit Sub
-            End Try
+            End If
             Select Case aValue
                 Case SERIAL_DISPCOND_THROUGH
                     aMode = IMG_MODE.THROUGH

@@ -398,12 +398,10 @@ Partial Public Class FZ_OperationForm
         ElseIf argumentCount > 0 Then
             Dim imgMode As IMG_MODE
             Dim argMode As Integer
-            Try
-                argMode = CInt(argumentVisual(0))
-            Catch ex As Exception
+            If Not TryGetSerialArgument(argumentVisual(0), argMode) Then
                 result = SERIAL_ER_ARGUMENT
                 Exit Sub
-            End Try
+            End If
             Select Case argMode
                 Case SERIAL_DISPCOND_THROUGH
                     imgMode = IMG_MODE.Through

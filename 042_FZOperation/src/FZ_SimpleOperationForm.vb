@@ -404,15 +404,10 @@ Partial Public Class FZ_SimpleOperationForm
       Dim imageMode As FZ_SharedClass.IMG_MODE
 
       Dim intCode As Integer
-      Try
-        intCode = CInt(argumentVisual(0))
-      Catch ex As InvalidCastException
+      If Not TryGetSerialArgument(argumentVisual(0), intCode) Then
         result = FZ_SharedClass.SERIAL_ER_ARGUMENT
         Exit Sub
-      Catch ex As OverflowException
-        result = FZ_SharedClass.SERIAL_ER_ARGUMENT
-        Exit Sub
-      End Try
+      End If
 
       Select Case intCode
         Case FZ_SharedClass.SERIAL_DISPCOND_THROUGH

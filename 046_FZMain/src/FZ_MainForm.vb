@@ -537,6 +537,21 @@ Partial Public Class FZ_MainForm
         Return rtn
     End Function
 
+    ''' <summary>
+    ''' Reads a serial command's number argument as CInt does. False when the text is no number or
+    ''' lies outside the Integer range; the screens then answer SERIAL_ER_ARGUMENT.
+    ''' </summary>
+    Protected Shared Function TryGetSerialArgument(ByVal text As String, ByRef value As Integer) As Boolean
+        Try
+            value = CInt(text)
+        Catch ex As InvalidCastException
+            Return False
+        Catch ex As OverflowException
+            Return False
+        End Try
+        Return True
+    End Function
+
     'X Y座標のズーム
     Protected Sub ImageWindowZoomChange(ByVal wnd As ImageWindowControl)
         wndImage(0).SetImageWindow(wndImage(ActiveImageNo))
